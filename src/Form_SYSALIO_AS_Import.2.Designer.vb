@@ -1,0 +1,57 @@
+Partial Class Form_SYSALIO_AS_Import
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel_Head As System.Windows.Forms.Panel
+    Friend WithEvents Label_Head As System.Windows.Forms.Label
+    Friend WithEvents Panel_HeadIcon As System.Windows.Forms.Panel
+    Friend WithEvents Panel_AS_Import As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Buttonbar As System.Windows.Forms.Panel
+    Friend WithEvents Button_Cancel As System.Windows.Forms.Button
+    Friend WithEvents Button_Apply As System.Windows.Forms.Button
+    Friend WithEvents Label_Head_Settings As System.Windows.Forms.Label
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Button_Import_AS As System.Windows.Forms.Button
+    Friend WithEvents Button_Focus As System.Windows.Forms.Button
+    Friend WithEvents Panel_Tolerances As System.Windows.Forms.Panel
+    Friend WithEvents Label_LengthTol_Default As System.Windows.Forms.Label
+    Friend WithEvents Panel_Tol_manuell As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Tol1 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_LTol1 As System.Windows.Forms.TextBox
+    Friend WithEvents RadioButtonTol1_Minus As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonTol1_Plus As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonTol1_PlusMinus As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel_Tol2 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButtonTol2_Minus As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonTol2_Plus As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox_LTol2 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel_Tol_Class As System.Windows.Forms.Panel
+    Friend WithEvents Button_Combo_TolClass As System.Windows.Forms.Button
+    Friend WithEvents Label_Dim_TolClass As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_TolClass As System.Windows.Forms.ComboBox
+    Friend WithEvents Label_Tol_Class As System.Windows.Forms.Label
+    Friend WithEvents Panel_Tol_Option As System.Windows.Forms.Panel
+    Friend WithEvents RadioButtonTol3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonTol2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonTol1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label_Head_Import As System.Windows.Forms.Label
+    Friend WithEvents Panel_AS_ImportConfig As System.Windows.Forms.Panel
+    Friend WithEvents Label_ImportConfig As System.Windows.Forms.Label
+    Friend WithEvents Label_Div_ImportConfig1 As System.Windows.Forms.Label
+    Friend WithEvents Panel_AutoExtend_Confirmation As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox_AutoExtend_Confirmation As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_Imp_Config_Anz As System.Windows.Forms.Label
+    Friend WithEvents Button_SFP_Assignments As System.Windows.Forms.Button
+    Friend WithEvents Panel_Config_AutoExtend As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox_Config_AutoExtend As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Label_SFP_Assigments As System.Windows.Forms.Label
+    Friend WithEvents Label_MiterAngle As System.Windows.Forms.Label
+    Friend WithEvents PanelImport_ShowSaveDialog As Panel
+    Friend WithEvents CheckBox_Import_ShowSaveDialog As CheckBox
+    Friend WithEvents Label_DivTol As Label
+    Friend WithEvents Label_Div_ImportConfig2 As Label
+    Friend WithEvents Button_Import_AS_again As Button
+    Friend WithEvents Panel_MiterLimitAngle As Panel
+    Friend WithEvents CheckBox_MiterLimitAngle As CheckBox
+    Friend WithEvents TextBox_MiterLimitAngle As TextBox
+End Class

@@ -1,0 +1,4 @@
+Partial Class Form_SYSALIO_AreaCalc
+    Inherits System.Windows.Forms.Form
+
+End Class

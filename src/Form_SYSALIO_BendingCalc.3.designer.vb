@@ -1,0 +1,52 @@
+Partial Class Form_SYSALIO_BendingCalc
+	Inherits System.Windows.Forms.Form
+
+		Friend WithEvents Label_U_ForcePos As System.Windows.Forms.Label
+    Friend WithEvents TextBox_ForcePos As System.Windows.Forms.TextBox
+		Friend WithEvents Label_ForcePos As System.Windows.Forms.Label
+		Friend WithEvents Panel_Force As System.Windows.Forms.Panel
+		Friend WithEvents Label_U_Force As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Force As System.Windows.Forms.TextBox
+		Friend WithEvents Label_Force As System.Windows.Forms.Label
+		Friend WithEvents PictureBox_TypeOfStress_01 As System.Windows.Forms.PictureBox
+		Friend WithEvents PictureBox_TypeOfStress_02 As System.Windows.Forms.PictureBox
+		Friend WithEvents PictureBox_TypeOfStress_03 As System.Windows.Forms.PictureBox
+		Friend WithEvents PictureBox_TypeOfStress_06 As System.Windows.Forms.PictureBox
+		Friend WithEvents Panel_Results As System.Windows.Forms.Panel
+		Friend WithEvents DataGridView_Results As System.Windows.Forms.DataGridView
+		Friend WithEvents Label_Head_Results As System.Windows.Forms.Label
+		Friend WithEvents Label_Bez_Info As System.Windows.Forms.Label
+		Friend WithEvents Label_TypeOfStress As System.Windows.Forms.Label
+		Friend WithEvents Panel_MatInfo As System.Windows.Forms.Panel
+		Friend WithEvents Panel_PictureBox_GFX As System.Windows.Forms.Panel
+		Friend WithEvents PictureBox_GFX As System.Windows.Forms.PictureBox
+		Friend WithEvents Panel_Beam_Geo As System.Windows.Forms.Panel
+		Friend WithEvents Panel_q As System.Windows.Forms.Panel
+		Friend WithEvents Label_U_q As System.Windows.Forms.Label
+    Friend WithEvents TextBox_q As System.Windows.Forms.TextBox
+		Friend WithEvents Label_q As System.Windows.Forms.Label
+		Friend WithEvents PictureBox_TypeOfStress_12 As System.Windows.Forms.PictureBox
+		Friend WithEvents PictureBox_TypeOfStress_13 As System.Windows.Forms.PictureBox
+		Friend WithEvents PictureBox_TypeOfStress_15 As System.Windows.Forms.PictureBox
+		Friend WithEvents Panel_XPos As System.Windows.Forms.Panel
+		Friend WithEvents Label_U_XPos As System.Windows.Forms.Label
+    Friend WithEvents TextBox_XPos As System.Windows.Forms.TextBox
+		Friend WithEvents Label_XPos As System.Windows.Forms.Label
+		Friend WithEvents Panel_Dzul As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Dzul As System.Windows.Forms.TextBox
+		Friend WithEvents Label_Dzul As System.Windows.Forms.Label
+		Friend WithEvents PictureBox_Warning_I As System.Windows.Forms.PictureBox
+		Friend WithEvents PictureBox_Warning_W As System.Windows.Forms.PictureBox
+		Friend WithEvents PictureBox_Warning_kgm As System.Windows.Forms.PictureBox
+		Friend WithEvents PictureBox_Warning_SigmaBzul As System.Windows.Forms.PictureBox
+		Friend WithEvents PictureBox_Warning_EModul As System.Windows.Forms.PictureBox
+		Friend WithEvents PictureBox_Warning_XPos As System.Windows.Forms.PictureBox
+		Friend WithEvents PictureBox_Warning_q As System.Windows.Forms.PictureBox
+		Friend WithEvents PictureBox_Warning_ForcePos As System.Windows.Forms.PictureBox
+		Friend WithEvents PictureBox_Warning_Force As System.Windows.Forms.PictureBox
+		Friend WithEvents PictureBox_Warning_Length As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents DataGridView_Geo As DataGridView
+    Friend WithEvents Button_Copy As Button
+    Friend WithEvents Button_Print As Button
+End Class

@@ -1,0 +1,4 @@
+Partial Class Form_SYSALIO_Import
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frm_sysalio_datawizard_dim
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class frm_sysalio_main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel_DataGridView_CutList As Panel
+    Friend WithEvents DataGridView_CutList As DataGridView
+    Friend WithEvents Panel_TB_CutList_Sub1 As Panel
+    Friend WithEvents Label_TB_CutList_Sub1 As Label
+    Friend WithEvents Button_Calc As Button
+    Friend WithEvents Panel_TB_CutList_Sub2 As Panel
+    Friend WithEvents Label_TB_CutList_Sub2 As Label
+    Friend WithEvents Button_ViewOrderList As Button
+    Friend WithEvents Button_ViewOffcutList As Button
+    Friend WithEvents Button_ViewCutList As Button
+    Friend WithEvents Panel_TB_CutList_SubEnd As Panel
+    Friend WithEvents Panel_Stck_PL As Panel
+    Friend WithEvents TextBox_Stck_PL As TextBox
+    Friend WithEvents Label_Stck_PL As Label
+    Friend WithEvents Panel_TB_CutList_Sub3 As Panel
+    Friend WithEvents Label_TB_CutList_Sub3 As Label
+    Friend WithEvents Button_Copy_CutList As Button
+    Friend WithEvents Button_Print_CutList As Button
+    Friend WithEvents Panel_DataGridView_OffcutList As Panel
+    Friend WithEvents DataGridView_OffcutList As DataGridView
+    Friend WithEvents Panel_DataGridView_OrderList As Panel
+    Friend WithEvents DataGridView_OrderList As DataGridView
+    Friend WithEvents Panel_TB_Settings_Sub1 As Panel
+    Friend WithEvents Label_TB_Settings_Sub1 As Label
+    Friend WithEvents Button_General As Button
+    Friend WithEvents RadioButton_Help As RadioButton
+    Friend WithEvents Panel_TB_Help As Panel
+    Friend WithEvents Panel_TB_Help_Sub1 As Panel
+    Friend WithEvents Label_TB_Help_Sub1 As Label
+    Friend WithEvents Button_Handbook As Button
+    Friend WithEvents Panel_TB_Help_Sub2 As Panel
+    Friend WithEvents Button_OrderAssistant As Button
+    Friend WithEvents Button_EULA As Button
+    Friend WithEvents Label_TB_Help_Sub2 As Label
+    Friend WithEvents Button_Activate As Button
+    Friend WithEvents Panel_TB_Settings_SubEnd As Panel
+    Friend WithEvents Panel_TB_Help_SubEnd As Panel
+    Friend WithEvents Panel_TB_Help_Sub3 As Panel
+    Friend WithEvents Button_Mail_lormelin As Button
+    Friend WithEvents Label_TB_Help_Sub3 As Label
+    Friend WithEvents Button_HP_lormelin As Button
+    Friend WithEvents Button_UpdateCheck As Button
+    Friend WithEvents Panel_TB_Help_Sub4 As Panel
+    Friend WithEvents Label_TB_Help_Sub4 As Label
+    Friend WithEvents Button_About_SYSALIO As Button
+    Friend WithEvents Button_Intro As Button
+    Friend WithEvents Panel_TB_Settings_Sub2 As Panel
+End Class

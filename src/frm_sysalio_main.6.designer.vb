@@ -1,0 +1,56 @@
+Partial Class frm_sysalio_main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label_TB_Settings_Sub2 As System.Windows.Forms.Label
+    Friend WithEvents Button_StandardProperties As System.Windows.Forms.Button
+    Friend WithEvents Panel_TB_Settings_Sub3 As System.Windows.Forms.Panel
+    Friend WithEvents Button_PropOrderList As System.Windows.Forms.Button
+    Friend WithEvents Label_TB_Settings_Sub3 As System.Windows.Forms.Label
+    Friend WithEvents Button_PropOffcutList As System.Windows.Forms.Button
+    Friend WithEvents Button_PropCutList As System.Windows.Forms.Button
+    Friend WithEvents Button_PropPartsList As System.Windows.Forms.Button
+    Friend WithEvents Panel_TB_Settings_Sub4 As System.Windows.Forms.Panel
+    Friend WithEvents Label_TB_Settings_Sub4 As System.Windows.Forms.Label
+    Friend WithEvents Button_Focus As System.Windows.Forms.Button
+    Friend WithEvents Button_Print_PartsList As System.Windows.Forms.Button
+    Friend WithEvents PictureBox_TrafficLight As System.Windows.Forms.PictureBox
+    Friend WithEvents Label_SB_Stopwatch As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents Button_XCalc As System.Windows.Forms.Button
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents Label_SW As System.Windows.Forms.Label
+    Friend WithEvents Button_RecPos_Up As System.Windows.Forms.Button
+    Friend WithEvents Button_RecPos_Down As System.Windows.Forms.Button
+    Friend WithEvents ToolTip_RecPos_Up As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolTip_RecPos_Down As System.Windows.Forms.ToolTip
+    Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents Button_ExchangeRates As System.Windows.Forms.Button
+    Friend WithEvents Label_SB_Mass_Price As System.Windows.Forms.Label
+    Friend WithEvents Button_DataStructure As System.Windows.Forms.Button
+    Friend WithEvents Button_ViewCutListBar As System.Windows.Forms.Button
+    Friend WithEvents Panel_CutListBar As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox_Bar As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel_HZ As System.Windows.Forms.Panel
+    Friend WithEvents Button_CopyHZ As System.Windows.Forms.Button
+    Friend WithEvents Label_HZ_Text As System.Windows.Forms.Label
+    Friend WithEvents Label_HZ As Label
+    Friend WithEvents Panel_ActualBar As Panel
+    Friend WithEvents Label_ActualBar_Text As Label
+    Friend WithEvents Label_ActualBar As Label
+    Friend WithEvents ComboBox_HZ As ComboBox
+    Friend WithEvents ComboBox_Bar As ComboBox
+    Friend WithEvents Label_CutListGFX As Label
+    Friend WithEvents Panel_DataGridView_CutListBar As Panel
+    Friend WithEvents DataGridView_CutListBar As System.Windows.Forms.DataGridView
+    Friend WithEvents ToolTip_Menu As System.Windows.Forms.ToolTip
+    Friend WithEvents RadioButton_Extras As RadioButton
+    Friend WithEvents Panel_TB_Extras As Panel
+    Friend WithEvents Panel_TB_Extras_Sub2 As Panel
+    Friend WithEvents Label_TB_Extras_Sub2 As Label
+    Friend WithEvents Button_TolCalc As Button
+    Friend WithEvents Panel_TB_Extras_SubEnd As Panel
+    Friend WithEvents Panel_TB_Extras_Sub1 As Panel
+    Friend WithEvents Button_Mat_Editor As Button
+    Friend WithEvents Label_TB_Extras_Sub1 As Label
+    Friend WithEvents Button_HZ_Editor As Button
+End Class

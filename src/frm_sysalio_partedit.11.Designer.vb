@@ -1,0 +1,57 @@
+Partial Class frm_sysalio_partedit
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RadioButtonAlu27 As RadioButton
+    Friend WithEvents RadioButtonAlu24 As RadioButton
+    Friend WithEvents RadioButtonAlu25 As RadioButton
+    Friend WithEvents RadioButtonAlu23 As RadioButton
+    Friend WithEvents RadioButtonAlu21 As RadioButton
+    Friend WithEvents RadioButtonAlu20 As RadioButton
+    Friend WithEvents RadioButtonAlu19 As RadioButton
+    Friend WithEvents RadioButtonAlu18 As RadioButton
+    Friend WithEvents RadioButtonAlu17 As RadioButton
+    Friend WithEvents RadioButtonAlu16 As RadioButton
+    Friend WithEvents RadioButtonAlu15 As RadioButton
+    Friend WithEvents RadioButtonAlu14 As RadioButton
+    Friend WithEvents RadioButtonAlu13 As RadioButton
+    Friend WithEvents RadioButtonAlu12 As RadioButton
+    Friend WithEvents RadioButtonAlu11 As RadioButton
+    Friend WithEvents RadioButtonAlu10 As RadioButton
+    Friend WithEvents RadioButtonAlu9 As RadioButton
+    Friend WithEvents RadioButtonAlu8 As RadioButton
+    Friend WithEvents RadioButtonAlu7 As RadioButton
+    Friend WithEvents RadioButtonAlu6 As RadioButton
+    Friend WithEvents RadioButtonAlu5 As RadioButton
+    Friend WithEvents RadioButtonAlu4 As RadioButton
+    Friend WithEvents RadioButtonAlu3 As RadioButton
+    Friend WithEvents RadioButtonAlu2 As RadioButton
+    Friend WithEvents RadioButtonAlu1 As RadioButton
+    Friend WithEvents Button_SFP_Editor As Button
+    Friend WithEvents ULabel_Beta As Label
+    Friend WithEvents ULabel_Alpha As Label
+    Friend WithEvents Panel_Mass_Price As Panel
+    Friend WithEvents ComboBox_Unit_EPrice As ComboBox
+    Friend WithEvents Panel_EMasse As Panel
+    Friend WithEvents ULabel_EMasse_HGW As Label
+    Friend WithEvents Label_EMasse_kg_HGW As Label
+    Friend WithEvents Label_EMasse_kg As Label
+    Friend WithEvents ULabel_EMasse As Label
+    Friend WithEvents Label_EMasse As Label
+    Friend WithEvents Panel_EPreis As Panel
+    Friend WithEvents Label_EPreis As Label
+    Friend WithEvents ULabel_EPreis As Label
+    Friend WithEvents Label_EPreis_Wert As Label
+    Friend WithEvents picCommercial_kg As PictureBox
+    Friend WithEvents ToolTip_Commercial As ToolTip
+    Friend WithEvents Panel_CuttingLoss_Alpha As Panel
+    Friend WithEvents ULabel_CuttingLoss_Alpha As Label
+    Friend WithEvents Label_CuttingLoss_Alpha As Label
+    Friend WithEvents Panel_CuttingLoss_Beta As Panel
+    Friend WithEvents ULabel_CuttingLoss_Beta As Label
+    Friend WithEvents Label_CuttingLoss_Beta As Label
+    Friend WithEvents Label_ECuttingLoss_Beta As Label
+    Friend WithEvents Label_ECuttingLoss_Alpha As Label
+    Friend WithEvents Panel_Brass As Panel
+    Friend WithEvents RadioButton_Standard_Brass As RadioButton
+    Friend WithEvents RadioButtonBrass16 As RadioButton
+End Class

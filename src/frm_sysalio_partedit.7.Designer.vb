@@ -1,0 +1,56 @@
+Partial Class frm_sysalio_partedit
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel_PartEdit As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Pos As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Pos As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Pos As System.Windows.Forms.Label
+    Friend WithEvents Panel_Stck As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Stck As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Stck As System.Windows.Forms.Label
+    Friend WithEvents Panel_Buttonbar As System.Windows.Forms.Panel
+    Friend WithEvents Button_Cancel As System.Windows.Forms.Button
+    Friend WithEvents Button_Apply As System.Windows.Forms.Button
+    Friend WithEvents Panel_Descr As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Descr As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Descr As System.Windows.Forms.Label
+    Friend WithEvents Panel_ZNr As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_ZNr As System.Windows.Forms.TextBox
+    Friend WithEvents Label_ZNr As System.Windows.Forms.Label
+    Friend WithEvents Panel_Tolerances As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Length As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Length As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Length As System.Windows.Forms.Label
+    Friend WithEvents Panel_Tol1 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_LTol1 As System.Windows.Forms.TextBox
+    Friend WithEvents RadioButtonTol1_Minus As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonTol1_Plus As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonTol1_PlusMinus As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel_Tol2 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_LTol2 As System.Windows.Forms.TextBox
+    Friend WithEvents RadioButtonTol2_Minus As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonTol2_Plus As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel_Bem As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Bem As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Bem As System.Windows.Forms.Label
+    Friend WithEvents Panel_Head As System.Windows.Forms.Panel
+    Friend WithEvents Label_Head As System.Windows.Forms.Label
+    Friend WithEvents Panel_HeadIcon As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Halbzeug As System.Windows.Forms.Panel
+    Friend WithEvents Button_StandardProperties As System.Windows.Forms.Button
+    Friend WithEvents Panel_HZ As System.Windows.Forms.Panel
+    Friend WithEvents Label_HZ As System.Windows.Forms.Label
+    Friend WithEvents Panel_Stahl As Panel
+    Friend WithEvents RadioButton1 As RadioButton
+    Friend WithEvents RadioButton8 As RadioButton
+    Friend WithEvents RadioButton7 As RadioButton
+    Friend WithEvents RadioButton6 As RadioButton
+    Friend WithEvents RadioButton5 As RadioButton
+    Friend WithEvents RadioButton4 As RadioButton
+    Friend WithEvents RadioButton3 As RadioButton
+    Friend WithEvents RadioButton2 As RadioButton
+    Friend WithEvents RadioButton16 As RadioButton
+    Friend WithEvents RadioButton15 As RadioButton
+    Friend WithEvents RadioButton14 As RadioButton
+    Friend WithEvents RadioButton13 As RadioButton
+End Class

@@ -1,0 +1,50 @@
+Partial Class frm_sysalio_partedit
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RadioButton12 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton11 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton32 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton31 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton30 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton29 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton28 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton27 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton26 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton25 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton24 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton23 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton22 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton21 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton20 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton19 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton18 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton17 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel_Choice As System.Windows.Forms.Panel
+    Friend WithEvents Panel_AuswahlInfo As System.Windows.Forms.Panel
+    Friend WithEvents Label_AdvancedInfo As System.Windows.Forms.Label
+    Friend WithEvents Panel_HAuswahl_Info As System.Windows.Forms.Panel
+    Friend WithEvents Label_AdvancedHead As System.Windows.Forms.Label
+    Friend WithEvents Button_Advanced As System.Windows.Forms.Button
+    Friend WithEvents Panel_Gehrung As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Beta As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Beta As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Beta As System.Windows.Forms.Label
+    Friend WithEvents Panel_Alpha As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Alpha As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Alpha As System.Windows.Forms.Label
+    Friend WithEvents Panel_MiterCut As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton_G04 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_G03 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_G02 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_G01 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_G08 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_G07 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_G06 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_G05 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_G00 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_G14 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_G13 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_G12 As System.Windows.Forms.RadioButton
+End Class

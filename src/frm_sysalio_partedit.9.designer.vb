@@ -1,0 +1,53 @@
+Partial Class frm_sysalio_partedit
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RadioButton_G11 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_G10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_G09 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel_MiterCut_Info As System.Windows.Forms.Panel
+    Friend WithEvents Label_GehrungHead As System.Windows.Forms.Label
+    Friend WithEvents Panel_Auswahl As System.Windows.Forms.Panel
+    Friend WithEvents Label_Auswahl As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Auswahl As System.Windows.Forms.ComboBox
+    Friend WithEvents Label_AuswahlText As System.Windows.Forms.Label
+    Friend WithEvents Panel_Mat As System.Windows.Forms.Panel
+    Friend WithEvents Label_MatText As System.Windows.Forms.Label
+    Friend WithEvents Label_Mat As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Mat As System.Windows.Forms.ComboBox
+    Friend WithEvents Label_HZ_Text As System.Windows.Forms.Label
+    Friend WithEvents RadioButton_G16 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_G15 As System.Windows.Forms.RadioButton
+    Friend WithEvents DataGridView_Results As System.Windows.Forms.DataGridView
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolTip_Advanced As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolTip_G00 As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolTip_Auswahl As System.Windows.Forms.ToolTip
+    Friend WithEvents picFav As System.Windows.Forms.PictureBox
+    Friend WithEvents Button_SetFav As System.Windows.Forms.Button
+    Friend WithEvents ToolTip_FavAdd As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolTip_ShowFavsOnly As System.Windows.Forms.ToolTip
+    Friend WithEvents RadioButton33 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton36 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton35 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton34 As System.Windows.Forms.RadioButton
+    Friend WithEvents picDisabled As System.Windows.Forms.PictureBox
+    Friend WithEvents Button_SetDisabled As System.Windows.Forms.Button
+    Friend WithEvents RadioButton_Standard As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel_VA As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton_Standard_VA As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVA30 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVA28 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVA26 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVA22 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVA32 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVA31 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVA29 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVA27 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVA24 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVA25 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVA21 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVA20 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVA19 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVA18 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVA17 As System.Windows.Forms.RadioButton
+End Class

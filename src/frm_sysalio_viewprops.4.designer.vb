@@ -1,0 +1,4 @@
+Partial Class frm_sysalio_viewprops
+    Inherits System.Windows.Forms.Form
+
+End Class

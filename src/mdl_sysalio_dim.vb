@@ -1537,5 +1537,67 @@ Friend Module mdl_sysalio_dim
     'Edition
     Public sLX_Edition(30) As String
 
+    'Start, Sprache, Fenster
+    Public bStart As Boolean 'True während des Programmstarts
+    Public bExpired As Boolean 'zeitlich begrenzte Lizenz abgelaufen (aus bLic_STE_Expired)
+    Public iLanguage As Integer '1 -> de; 2 -> en; zugleich Spalte der Profilnamen
+    Public iLanguageCount As Integer = 28 'Anzahl der Namensspalten in den Profildateien
+    Public sXXX_Version As String 'Version der ini-Datei
+    Public sTStamp As String
+    Public lRuns As Long
+    Public bSetAutoUpdateCheck As Boolean
+    Public bMainWindow_maximized As Boolean
+    Public iMainWindow_width As Integer
+    Public iMainWindow_height As Integer
+    Public iASM_Other(1) As Integer 'iASM_Other[ScaleMode, On/Off]
+
+    'Farben
+    Public Button_BG_Color As Color = Color.FromArgb(210, 214, 219)
+    Public Button_BG_MouseOver_Color As Color = Color.FromArgb(162, 172, 183)
+    Public Button_BG_MouseDown_Color As Color = Color.FromArgb(146, 157, 171)
+    Public Button_Border_BBar_Color As Color = Color.FromArgb(162, 172, 183)
+    Public Button_Border_Color As Color = Color.FromArgb(127, 157, 185)
+    Public Button_BG_Checked_Color As Color = Color.FromArgb(255, 222, 126)
+    Public Button_BG_Color_ButtonField As Color = Color.FromArgb(210, 214, 219)
+    Public Button_Border_ButtonField_Color As Color = Color.FromArgb(162, 172, 183)
+
+    'Währungen
+    Public sCurrencyField(50, 4) As String '1 Symbol, 2 Kurs je EUR, 3 Name, 4 ISO-Code
+    Public iCurrencyCount As Integer
+    Public iCurrencyPointer As Integer = 1
+    Public iCurrencyPointer_Old As Integer = 1
+    Public sCurrencyDate As String
+    Public sCurrencyRate(50, 1) As String 'EZB: 0 ISO-Code, 1 Kurs
+    Public iECB_CCount As Integer
+
+    'Registrierung
+    Public iRegErrNr As Integer
+    Public bRegSuccess As Boolean
+    Public sTXT_KdName As String
+    Public sTXT_KdNr As String
+    Public sTXT_Key As String
+
+    'Update-Check und Bestellung
+    Public iVC_StartPos As Integer
+    Public iVC_EndPos As Integer
+    Public sVC_Content As String
+    Public sVC_VersionServer As String
+    Public sVC_Version As String
+    Public sVC_Price_Basic As String
+    Public sVC_Price As String
+    Public sVC_UPrice As String
+    Public sVC_DB_Version As String
+    Public sVC_PriceUpgrade_BE_ST As String
+    Public bUpdateCheck_manuell As Boolean
+    Public bUpdateCheck_ShowMessage As Boolean
+    Public sOA_PromoCode(3, 1) As String
+    Public iOA_PromoCount As Integer
+    Public iOA_Payment As Integer = 1
+    Public bOA_InfoMail As Boolean
+    Public sOA_Remarks As String
+    Public dOA_LicAnz As Decimal
+    Public dOA_ULicAnz As Decimal
+    Public dOA_PromoDiscount As Decimal
+    Public dOA_GP As Decimal
 
 End Module

@@ -1,0 +1,42 @@
+Imports System.Reflection
+
+'Runs every Public Sub named Test_* of every module in this assembly and ends with "N passed, N failed".
+Module TestRunner
+
+    Public Sub Check(ByVal bCondition As Boolean, ByVal sWhat As String)
+        If Not bCondition Then Throw New Exception("check failed: " & sWhat)
+    End Sub
+
+    'A fresh user folder for a test: the program's data folders point into it.
+    Public Function Fresh_Folders(ByVal sName As String) As String
+        Dim sRoot As String = IO.Path.Combine(IO.Path.GetTempPath(), "sysalio_tests", sName)
+        If IO.Directory.Exists(sRoot) Then IO.Directory.Delete(sRoot, True)
+        IO.Directory.CreateDirectory(sRoot)
+        mdl_basic_io.sAppDataFolder = IO.Path.Combine(sRoot, "appdata")
+        mdl_basic_io.sUserDataFolder = IO.Path.Combine(sRoot, "userdata")
+        IO.Directory.CreateDirectory(mdl_basic_io.sAppDataFolder)
+        IO.Directory.CreateDirectory(mdl_basic_io.sUserDataFolder)
+        Return sRoot
+    End Function
+
+    <STAThread()>
+    Function Main(ByVal args() As String) As Integer
+        Dim iPassed, iFailed As Integer
+        For Each t As Type In Assembly.GetExecutingAssembly().GetTypes()
+            For Each m As MethodInfo In t.GetMethods(BindingFlags.Public Or BindingFlags.Static)
+                If Not m.Name.StartsWith("Test_") Then Continue For
+                If args.Length > 0 AndAlso Not m.Name.Contains(args(0)) Then Continue For
+                Try
+                    m.Invoke(Nothing, Nothing)
+                    iPassed += 1
+                    Console.WriteLine("PASS " & t.Name & "." & m.Name)
+                Catch ex As TargetInvocationException
+                    iFailed += 1
+                    Console.WriteLine("FAIL " & t.Name & "." & m.Name & ": " & ex.InnerException.ToString())
+                End Try
+            Next
+        Next
+        Console.WriteLine(iPassed & " passed, " & iFailed & " failed")
+        Return If(iFailed = 0, 0, 1)
+    End Function
+End Module

@@ -1,0 +1,10 @@
+'Issue 2: the program's forms find their icons and images.
+Module Test_Build
+
+    Public Sub Test_Form_Resources()
+        Dim f As New frm_sysalio_intro
+        Check(f.Icon IsNot Nothing, "intro icon")
+        Check(Global.sysalio.My.Resources.Resources.activate_32 IsNot Nothing, "My.Resources image")
+        f.Dispose()
+    End Sub
+End Module

@@ -85,23 +85,23 @@ Partial Public Class Form_SYSALIO_BendingCalc
                         ' removing or reordering a Rows.Add line in this case shifts all four
                         ' indices.
                         .Item("C1", 5).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 5).Style = oDefaultCellStyleRed
                     End If
 
                     If dDefCalc_Eta_F_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 6).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 6).Style = oDefaultCellStyleRed
                     End If
 
                     If dDefCalc_Eta_ges_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 7).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 7).Style = oDefaultCellStyleRed
                     End If
 
                     'Position rot darstellen, wenn dDefCalc_SigmaBmax_N_mm2 dDefCalc_Re überschreitet
                     If dDefCalc_SigmaBmax_N_mm2 > dDefCalc_Re Then
                         .Item("C1", 9).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 9).Style = oDefaultCellStyleRed
                     End If
 
                 ' This case adds L2 first and has both Eta_max and X_max, so its marked rows are
@@ -129,25 +129,25 @@ Partial Public Class Form_SYSALIO_BendingCalc
                         ' Rows here: L2 0, mass 1, FG 2, FA 3, FB 4, limit 5, Eta_G 6, Eta_F 7,
                         ' Eta_max 8, X_max 9, Mbmax 10, sigma 11.
                         .Item("C1", 6).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 6).Style = oDefaultCellStyleRed
                     End If
 
                     If dDefCalc_Eta_F_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 7).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 7).Style = oDefaultCellStyleRed
                     End If
 
                     ' In this case the combined deflection shown and checked is Eta_max, not
                     ' Eta_ges.
                     If dDefCalc_Eta_max_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 8).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 8).Style = oDefaultCellStyleRed
                     End If
 
                     'Position rot darstellen, wenn dDefCalc_SigmaBmax_N_mm2 dDefCalc_Re überschreitet
                     If dDefCalc_SigmaBmax_N_mm2 > dDefCalc_Re Then
                         .Item("C1", 11).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 11).Style = oDefaultCellStyleRed
                     End If
 
                 ' This case has no angle rows. Sigma is the last row at index 9, so the indices
@@ -168,23 +168,23 @@ Partial Public Class Form_SYSALIO_BendingCalc
 
                     If dDefCalc_Eta_G_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 5).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 5).Style = oDefaultCellStyleRed
                     End If
 
                     If dDefCalc_Eta_F_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 6).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 6).Style = oDefaultCellStyleRed
                     End If
 
                     If dDefCalc_Eta_ges_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 7).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 7).Style = oDefaultCellStyleRed
                     End If
 
                     'Position rot darstellen, wenn dDefCalc_SigmaBmax_N_mm2 dDefCalc_Re überschreitet
                     If dDefCalc_SigmaBmax_N_mm2 > dDefCalc_Re Then
                         .Item("C1", 9).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 9).Style = oDefaultCellStyleRed
                     End If
 
                 ' No FB row is added here, so every marked index is one lower than in case 1: 4,
@@ -210,23 +210,23 @@ Partial Public Class Form_SYSALIO_BendingCalc
                     ' 7, sigma 8.
                     If dDefCalc_Eta_G_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 4).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 4).Style = oDefaultCellStyleRed
                     End If
 
                     If dDefCalc_Eta_F_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 5).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 5).Style = oDefaultCellStyleRed
                     End If
 
                     If dDefCalc_Eta_ges_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 6).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 6).Style = oDefaultCellStyleRed
                     End If
 
                     'Position rot darstellen, wenn dDefCalc_SigmaBmax_N_mm2 dDefCalc_Re überschreitet
                     If dDefCalc_SigmaBmax_N_mm2 > dDefCalc_Re Then
                         .Item("C1", 8).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 8).Style = oDefaultCellStyleRed
                     End If
 
                 ' The extra angle and Eta_XPos rows come after sigma, so the marked indices are
@@ -252,23 +252,23 @@ Partial Public Class Form_SYSALIO_BendingCalc
 
                     If dDefCalc_Eta_G_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 5).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 5).Style = oDefaultCellStyleRed
                     End If
 
                     If dDefCalc_Eta_F_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 6).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 6).Style = oDefaultCellStyleRed
                     End If
 
                     If dDefCalc_Eta_ges_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 7).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 7).Style = oDefaultCellStyleRed
                     End If
 
                     'Position rot darstellen, wenn dDefCalc_SigmaBmax_N_mm2 dDefCalc_Re überschreitet
                     If dDefCalc_SigmaBmax_N_mm2 > dDefCalc_Re Then
                         .Item("C1", 9).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 9).Style = oDefaultCellStyleRed
                     End If
 
                 ' This case has the same first ten rows as case 1, so the indices 5, 6, 7 and 9
@@ -289,22 +289,22 @@ Partial Public Class Form_SYSALIO_BendingCalc
 
                     If dDefCalc_Eta_G_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 5).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 5).Style = oDefaultCellStyleRed
                     End If
 
                     If dDefCalc_Eta_F_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 6).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 6).Style = oDefaultCellStyleRed
                     End If
 
                     If dDefCalc_Eta_ges_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 7).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 7).Style = oDefaultCellStyleRed
                     End If
 
                     If dDefCalc_SigmaBmax_N_mm2 > dDefCalc_Re Then
                         .Item("C1", 9).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 9).Style = oDefaultCellStyleRed
                     End If
 
                 ' SelectedIndex 0 and -1 (no selection) also land here. The row layout and indices
@@ -331,23 +331,23 @@ Partial Public Class Form_SYSALIO_BendingCalc
                     ' 7, sigma 8.
                     If dDefCalc_Eta_G_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 4).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 4).Style = oDefaultCellStyleRed
                     End If
 
                     If dDefCalc_Eta_F_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 5).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 5).Style = oDefaultCellStyleRed
                     End If
 
                     If dDefCalc_Eta_ges_mm > dDefCalc_Eta_zul_mm Then
                         .Item("C1", 6).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 6).Style = oDefaultCellStyleRed
                     End If
 
                     'Position rot darstellen, wenn dDefCalc_SigmaBmax_N_mm2 dDefCalc_Re überschreitet
                     If dDefCalc_SigmaBmax_N_mm2 > dDefCalc_Re Then
                         .Item("C1", 8).Selected = True
-                        .CurrentCell.Style = oDefaultCellStyleRed
+                        .Item("C1", 8).Style = oDefaultCellStyleRed
                     End If
             End Select
 

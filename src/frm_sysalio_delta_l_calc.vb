@@ -84,8 +84,8 @@ Public Class frm_sysalio_delta_l_calc
                     Fill_DGV_Mat()
                 Case "C"
                     iDeltaLCalc_MatTableNo = 2
-                    For i = 1 To iMatAnz
-                        If Trim(sMat(i, 0)) = Trim(sDeltaLCalc_SYSALIO_MatID) Then iDeltaLCalc_MatIndex = i
+                    For i = 1 To iCMatAnz
+                        If Trim(sCMat(i, 0)) = Trim(sDeltaLCalc_SYSALIO_MatID) Then iDeltaLCalc_MatIndex = i
                     Next
                     For i = 0 To 41
                         sDeltaLCalc_Mat(i) = sCMat(iDeltaLCalc_MatIndex, i)

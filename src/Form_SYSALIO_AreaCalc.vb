@@ -443,7 +443,7 @@ Partial Public Class Form_SYSALIO_AreaCalc
         Try
 
             ' Image.FromFile keeps the file open for as long as the image exists.
-            PictureBox_GFX.Image = Image.FromFile(sAreaCalc_GFX_FullFileName)
+            PictureBox_GFX.Image = Image.FromFile(sAreaCalc_GFX_FullFileName.Replace("\", IO.Path.DirectorySeparatorChar))
             PictureBox_GFX.Refresh()
 
         Catch ex As Exception

@@ -121,20 +121,20 @@ Partial Public Class Form_SYSALIO_BendingCalc
         ' pictures loaded before it keep their image, and the later ones stay empty. A Bitmap
         ' created from a file keeps that file locked while the image is in use.
         Try
-            Dim Bitmap_01 As New Bitmap(Application.StartupPath & "\gfx\deflection_calc\dc_01.png")
+            Dim Bitmap_01 As New Bitmap((Application.StartupPath & "\gfx\deflection_calc\dc_01.png").Replace("\", IO.Path.DirectorySeparatorChar))
             PictureBox_TypeOfStress_01.Image = Bitmap_01
-            Dim Bitmap_02 As New Bitmap(Application.StartupPath & "\gfx\deflection_calc\dc_02.png")
+            Dim Bitmap_02 As New Bitmap((Application.StartupPath & "\gfx\deflection_calc\dc_02.png").Replace("\", IO.Path.DirectorySeparatorChar))
             PictureBox_TypeOfStress_02.Image = Bitmap_02
-            Dim Bitmap_03 As New Bitmap(Application.StartupPath & "\gfx\deflection_calc\dc_03.png")
+            Dim Bitmap_03 As New Bitmap((Application.StartupPath & "\gfx\deflection_calc\dc_03.png").Replace("\", IO.Path.DirectorySeparatorChar))
             PictureBox_TypeOfStress_03.Image = Bitmap_03
-            Dim Bitmap_06 As New Bitmap(Application.StartupPath & "\gfx\deflection_calc\dc_06.png")
+            Dim Bitmap_06 As New Bitmap((Application.StartupPath & "\gfx\deflection_calc\dc_06.png").Replace("\", IO.Path.DirectorySeparatorChar))
             PictureBox_TypeOfStress_06.Image = Bitmap_06
 
-            Dim Bitmap_12 As New Bitmap(Application.StartupPath & "\gfx\deflection_calc\dc_12.png")
+            Dim Bitmap_12 As New Bitmap((Application.StartupPath & "\gfx\deflection_calc\dc_12.png").Replace("\", IO.Path.DirectorySeparatorChar))
             PictureBox_TypeOfStress_12.Image = Bitmap_12
-            Dim Bitmap_13 As New Bitmap(Application.StartupPath & "\gfx\deflection_calc\dc_13.png")
+            Dim Bitmap_13 As New Bitmap((Application.StartupPath & "\gfx\deflection_calc\dc_13.png").Replace("\", IO.Path.DirectorySeparatorChar))
             PictureBox_TypeOfStress_13.Image = Bitmap_13
-            Dim Bitmap_15 As New Bitmap(Application.StartupPath & "\gfx\deflection_calc\dc_15.png")
+            Dim Bitmap_15 As New Bitmap((Application.StartupPath & "\gfx\deflection_calc\dc_15.png").Replace("\", IO.Path.DirectorySeparatorChar))
             PictureBox_TypeOfStress_15.Image = Bitmap_15
         Catch ex As Exception
             MsgBox(sLX_MSG(60, 2), vbExclamation, sLX_MSG(60, 1))

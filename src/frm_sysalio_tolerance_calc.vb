@@ -584,7 +584,7 @@ Public Class frm_sysalio_tolerance_calc
         ' the recalculation.
         Language_Set_Dynamic()
         Try
-            PictureBox_GFX.Image = Image.FromFile(sGFX_FullFileName)
+            PictureBox_GFX.Image = Image.FromFile(sGFX_FullFileName.Replace("\", IO.Path.DirectorySeparatorChar))
             PictureBox_GFX.Refresh()
         Catch ex As Exception
             MsgBox(sLX_MSG(60, 2), MsgBoxStyle.Exclamation, sLX_MSG(60, 1))

@@ -123,6 +123,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
 
         Call Fill_ComboBox_Templates()
 
+        Call Set_Units_TC()
         Call Fill_Combo_Unit_Aoa()
         Call Fill_Combo_Unit_Aq()
         Call Fill_Combo_Unit_Vol()

@@ -1,0 +1,78 @@
+Imports System.Reflection
+
+'Issue 10: the calculators, each driven through its own calculation code with the worked example of D_calc.md.
+Module Test_Calculators
+
+    Private Sub Run(ByVal oForm As Object, ByVal sMethod As String)
+        oForm.GetType().GetMethod(sMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oForm, Nothing)
+    End Sub
+
+    Private Function Cell(ByVal dgv As DataGridView, ByVal iRow As Integer) As String
+        Return CStr(dgv.Rows(iRow).Cells(1).Value)
+    End Function
+
+    Public Sub Test_BendingCalc_Example()
+        iDefCalc_DataMode = 2 'as the main window opens it
+        iDefCalc_Dec = 3
+        Dim f As New Form_SYSALIO_BendingCalc
+        f.Show()
+        f.TextBox_I.Text = "100" : f.TextBox_W.Text = "20" : f.TextBox_kgm.Text = "10"
+        f.TextBox_EModul.Text = "210000" : f.TextBox_SigmaBzul.Text = "235"
+        f.TextBox_Length.Text = "3000" : f.TextBox_Force.Text = "1000" : f.TextBox_Dzul.Text = "1000"
+        Check(f.ComboBox_TypeOfStress.SelectedIndex = 1, "centre point load is the first load case")
+        Run(f, "Calc_Bending")
+        Dim dgv As DataGridView = f.DataGridView_Results
+        Check(Cell(dgv, 0) = "30" And Cell(dgv, 1) = "294,3" And Cell(dgv, 2) = "647,15", "m, FG, FA")
+        Check(Cell(dgv, 4) = "3" And Cell(dgv, 5) = "0,493" And Cell(dgv, 6) = "2,679" And Cell(dgv, 7) = "3,171", "deflections")
+        Check(Cell(dgv, 8) = "750" And Cell(dgv, 9) = "37,5" And Cell(dgv, 10) = "0,153", "Mb, sigma, alpha")
+        Check(dgv.Rows(7).Cells(1).Style.BackColor = Color.FromArgb(249, 164, 168), "eta_ges above eta_zul is red")
+        Check(Not f.PictureBox_Warning_I.Visible And f.Button_Copy.Enabled, "inputs accepted, copy enabled")
+        f.Close()
+    End Sub
+
+    Public Sub Test_TechnicalCalc_Square()
+        iUnit_Area_Count = 2
+        sUnit_Area(1, 1) = "m²" : sUnit_Area(1, 2) = "1" : sUnit_Area(2, 1) = "mm²" : sUnit_Area(2, 2) = "1000000"
+        iUnit_Volume_Count = 1 : sUnit_Volume(1, 1) = "cm³" : sUnit_Volume(1, 2) = "1000000"
+        iUnit_Mass_Count = 1 : sUnit_Mass_Field(1, 1) = "kg" : sUnit_Mass_Field(1, 2) = "0.001"
+        For i As Integer = 2 To 29 : sLX_DataWizard_Temp(i) = "T" & i : Next
+        iMatAnz = 1 : sMat(1, 0) = "M_1" : sMat(1, 1) = "Stahl" : sMat(1, 7) = "7.85"
+        iTC_Standard_AqTyp = 1
+        iTechCalc_Dec = 3
+        Dim f As New Form_SYSALIO_TechnicalCalc
+        f.Show()
+        Check(iTC_Standard_Start = 2 And iTC_Standard_End = 17 And f.Panel_Dim1.Visible And Not f.Panel_Dim2.Visible, "square bar template")
+        f.TextBox_Dim1.Text = "10" : f.TextBox_Dim7.Text = "1000"
+        Run(f, "Calc_Technical")
+        Check(f.Label_Aq_Text.Text = "100" And f.Label_Aoa_Text.Text = "0,040" And f.Label_Vol_Text.Text = "100" And f.Label_Mass_Text.Text = "0,785", "Aq, Aoa, V, m")
+        Check(f.DataGridView_Results.RowCount = 17 And Cell(f.DataGridView_Results, 0) = "14,142" And Cell(f.DataGridView_Results, 16) = "0,785", "results grid")
+        Check(f.Button_DeflectionCalc.Enabled, "deflection enabled")
+        f.Close()
+    End Sub
+
+    Public Sub Test_DeltaLCalc_Manual_And_CustomMaterial()
+        bShareware = True
+        iCMatAnz = 1 : sCMat(1, 0) = "C_1" : sCMat(1, 1) = "Eigenes Material"
+        iMatAnz = 1 : sMat(1, 0) = "M_1" : sMat(1, 1) = "Stahl"
+        sDeltaLCalc_SYSALIO_MatID = "C_1"
+        iDeltaLCalc_Dec = 3
+        Dim f As New frm_sysalio_delta_l_calc
+        f.Show()
+        Check(sDeltaLCalc_Mat(1) = "Eigenes Material", "a C_ material is taken from the custom table")
+        f.TextBox_Dim1.Text = "1000" : f.TextBox_Dim2.Text = "20" : f.TextBox_Dim3.Text = "0" : f.TextBox_Dim4.Text = "100"
+        f.TextBox_Dim5.Text = "0.000012" : f.TextBox_Dim6.Text = "0.000012"
+        Run(f, "Calc_DeltaL")
+        Check(dDeltaLCalc_DeltaL_Tminmax = 1.2D, "delta L total 1.2 mm, was " & dDeltaLCalc_DeltaL_Tminmax)
+        f.Close()
+        bShareware = False
+    End Sub
+
+    Public Sub Test_ToleranceCalc_Linear()
+        For i As Integer = 1 To 25 : sLX_TolCalc(i) = "X" & i : Next
+        Dim f As New frm_sysalio_tolerance_calc
+        f.Show()
+        Check(f.Label_Text_Result1.Text = "±0,3" And f.Label_Text_Result2.Text = "99,7" And f.Label_Text_Result3.Text = "100,3", "100 mm class m")
+        f.Close()
+    End Sub
+
+End Module

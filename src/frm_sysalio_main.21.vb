@@ -1,0 +1,430 @@
+Partial Public Class frm_sysalio_main
+    Inherits System.Windows.Forms.Form
+
+#Region "Start und Ende"
+
+    ''' <summary>
+    ''' The program start: data and settings first (Start_Init), then the window. The intro shows
+    ''' as a splash once the main window is on screen, because it reads the licence and edition
+    ''' state that the start sets.
+    ''' </summary>
+    Private Sub frm_sysalio_main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        bStart = True
+        Start_Init()
+
+        Color_Init()
+        Bitmap_Loader()
+        Language_Set()
+        TB_Init()
+
+        iFormBorderWidth = 2
+        iFormBorderTolerance = 6
+        iFormCornerTolerance = 16
+        iForm_Width_Min = 800
+        iForm_Height_Min = 500
+        If iMainWindow_width < iForm_Width_Min Then iMainWindow_width = 1280
+        If iMainWindow_height < iForm_Height_Min Then iMainWindow_height = 800
+        Dim rScreen As Rectangle = Screen.PrimaryScreen.WorkingArea
+        Me.Size = New Size(Math.Min(iMainWindow_width, rScreen.Width), Math.Min(iMainWindow_height, rScreen.Height))
+        Me.Location = New Point(rScreen.Left + (rScreen.Width - Me.Width) \ 2, rScreen.Top + (rScreen.Height - Me.Height) \ 2)
+        If bMainWindow_maximized Then Me.WindowState = FormWindowState.Maximized
+
+        ' Timer1 flashes the trial label between these two colours.
+        Label_SW.Visible = bShareware
+        Label_SW.ForeColor = Color.Orange
+
+        Fill_DGV_PartsList()
+        TB_Manager()
+
+        Ini_Save(sAppDataFolder & "\PreCut\sysalio.ini")
+    End Sub
+
+    Private Sub frm_sysalio_main_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        frm_sysalio_intro.ShowDialog()
+        ' bLoadLast: the last project (sRecent4(0)) opens here once the project files can be opened.
+        bStart = False
+    End Sub
+
+    Private Sub frm_sysalio_main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        bMainWindow_maximized = (Me.WindowState = FormWindowState.Maximized)
+        If Me.WindowState = FormWindowState.Normal Then
+            iMainWindow_width = Me.Width
+            iMainWindow_height = Me.Height
+        End If
+        Ini_Save(sAppDataFolder & "\PreCut\sysalio.ini")
+        If bProjectLoaded Then LockFile_Delete(sSYSALIO_FileNameFull)
+    End Sub
+
+#End Region
+
+#Region "Fenster"
+
+    Private Sub Label_W_End_Click(sender As Object, e As EventArgs) Handles Label_W_End.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Label_W_Min_Click(sender As Object, e As EventArgs) Handles Label_W_Min.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    Private Sub Label_W_Max_Click(sender As Object, e As EventArgs) Handles Label_W_Max.Click
+        If Me.WindowState = FormWindowState.Maximized Then
+            Me.WindowState = FormWindowState.Normal
+        Else
+            Me.WindowState = FormWindowState.Maximized
+        End If
+    End Sub
+
+    ''' <summary>Stretches the window to the full height of the screen.</summary>
+    Private Sub Label_W_Expand_Click(sender As Object, e As EventArgs) Handles Label_W_Expand.Click
+        Dim rScreen As Rectangle = Screen.FromControl(Me).WorkingArea
+        Me.WindowState = FormWindowState.Normal
+        Me.Top = rScreen.Top
+        Me.Height = rScreen.Height
+    End Sub
+
+    Private Sub Label_W_Pos_Click(sender As Object, e As EventArgs) Handles Label_W_Pos.Click
+        ComboBox_W_Pos.DroppedDown = True
+    End Sub
+
+    ''' <summary>Places the window on the left half, the right half or in the middle of the screen.</summary>
+    Private Sub ComboBox_W_Pos_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles ComboBox_W_Pos.SelectionChangeCommitted
+        Dim rScreen As Rectangle = Screen.FromControl(Me).WorkingArea
+        Me.WindowState = FormWindowState.Normal
+        Select Case ComboBox_W_Pos.SelectedIndex
+            Case 0
+                Me.Bounds = New Rectangle(rScreen.Left, rScreen.Top, Math.Max(rScreen.Width \ 2, iForm_Width_Min), rScreen.Height)
+            Case 1
+                Me.Bounds = New Rectangle(rScreen.Right - Math.Max(rScreen.Width \ 2, iForm_Width_Min), rScreen.Top, Math.Max(rScreen.Width \ 2, iForm_Width_Min), rScreen.Height)
+            Case 2
+                Me.Location = New Point(rScreen.Left + (rScreen.Width - Me.Width) \ 2, rScreen.Top + (rScreen.Height - Me.Height) \ 2)
+        End Select
+        Button_Focus.Focus()
+    End Sub
+
+    Private Sub ComboBox_W_Pos_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_W_Pos.DrawItem
+        e.DrawBackground()
+        If e.Index >= 0 Then TextRenderer.DrawText(e.Graphics, ComboBox_W_Pos.Items(e.Index).ToString, ComboBox_W_Pos.Font, e.Bounds, e.ForeColor, TextFormatFlags.VerticalCenter)
+    End Sub
+
+    ' Moving by the top bar and resizing by the window edges, with the mouse captured by the
+    ' control that was pressed (the user32 calls of the Windows version do not exist here).
+    Private pMouseDown As Point
+    Private rBoundsDown As Rectangle
+
+    Private Sub Panel_Top_MouseDown(sender As Object, e As MouseEventArgs) Handles Panel_Top.MouseDown, Label_Top.MouseDown, Panel_TB_Top.MouseDown, Me.MouseDown
+        If e.Button <> MouseButtons.Left Then Exit Sub
+        pMouseDown = Control.MousePosition
+        rBoundsDown = Me.Bounds
+        iSelectedBorder = Border_At(Me.PointToClient(pMouseDown))
+        bMouseLeft_BorderDown = True
+    End Sub
+
+    Private Sub Panel_Top_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel_Top.MouseMove, Label_Top.MouseMove, Panel_TB_Top.MouseMove, Me.MouseMove
+        If Not bMouseLeft_BorderDown Then
+            If sender Is Me Then Me.Cursor = Border_Cursor(Border_At(e.Location))
+            Exit Sub
+        End If
+        If Me.WindowState = FormWindowState.Maximized Then Exit Sub
+        Dim dx As Integer = Control.MousePosition.X - pMouseDown.X
+        Dim dy As Integer = Control.MousePosition.Y - pMouseDown.Y
+        Dim r As Rectangle = rBoundsDown
+        ' Border codes: 0 move, 1 left, 2 right, 4 top, 8 bottom, added up in the corners.
+        If iSelectedBorder = 0 Then
+            r.Offset(dx, dy)
+        Else
+            If (iSelectedBorder And 1) <> 0 Then r = Rectangle.FromLTRB(Math.Min(r.Left + dx, r.Right - iForm_Width_Min), r.Top, r.Right, r.Bottom)
+            If (iSelectedBorder And 2) <> 0 Then r.Width = Math.Max(r.Width + dx, iForm_Width_Min)
+            If (iSelectedBorder And 4) <> 0 Then r = Rectangle.FromLTRB(r.Left, Math.Min(r.Top + dy, r.Bottom - iForm_Height_Min), r.Right, r.Bottom)
+            If (iSelectedBorder And 8) <> 0 Then r.Height = Math.Max(r.Height + dy, iForm_Height_Min)
+        End If
+        Me.Bounds = r
+    End Sub
+
+    Private Sub Panel_Top_MouseUp(sender As Object, e As MouseEventArgs) Handles Panel_Top.MouseUp, Label_Top.MouseUp, Panel_TB_Top.MouseUp, Me.MouseUp
+        bMouseLeft_BorderDown = False
+    End Sub
+
+    Private Sub Panel_Top_DoubleClick(sender As Object, e As EventArgs) Handles Panel_Top.DoubleClick, Label_Top.DoubleClick
+        Label_W_Max_Click(sender, e)
+    End Sub
+
+    ''' <summary>The border under a point of the window (0 = none, used as "move").</summary>
+    Private Function Border_At(p As Point) As Integer
+        Dim iBorder As Integer = 0
+        If p.X < iFormBorderTolerance Then iBorder += 1
+        If p.X >= ClientSize.Width - iFormBorderTolerance Then iBorder += 2
+        If p.Y < iFormBorderTolerance Then iBorder += 4
+        If p.Y >= ClientSize.Height - iFormBorderTolerance Then iBorder += 8
+        ' Near a corner the neighbouring edge counts too.
+        If iBorder = 1 Or iBorder = 2 Then
+            If p.Y < iFormCornerTolerance Then iBorder += 4
+            If p.Y >= ClientSize.Height - iFormCornerTolerance Then iBorder += 8
+        ElseIf iBorder = 4 Or iBorder = 8 Then
+            If p.X < iFormCornerTolerance Then iBorder += 1
+            If p.X >= ClientSize.Width - iFormCornerTolerance Then iBorder += 2
+        End If
+        Return iBorder
+    End Function
+
+    Private Function Border_Cursor(iBorder As Integer) As Cursor
+        Select Case iBorder
+            Case 1, 2 : Return Cursors.SizeWE
+            Case 4, 8 : Return Cursors.SizeNS
+            Case 5, 10 : Return Cursors.SizeNWSE
+            Case 6, 9 : Return Cursors.SizeNESW
+            Case Else : Return Cursors.Default
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' Lays out the window: the top bar, one toolbar row (the active tab's panel), the lists
+    ''' between toolbar and status bar, and the status bar. The form has a thin frame of
+    ''' iFormBorderWidth pixels around everything, which is where it can be resized.
+    ''' </summary>
+    Private Sub frm_sysalio_main_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
+        Dim b As Integer = iFormBorderWidth
+        Dim w As Integer = ClientSize.Width - 2 * b
+        Dim iTop As Integer
+
+        Panel_Top.SetBounds(b, b, w, Panel_Top.Height)
+        Label_W_End.Location = New Point(w - Label_W_End.Width, 0)
+        Label_W_Max.Location = New Point(Label_W_End.Left - Label_W_Max.Width, 0)
+        Label_W_Min.Location = New Point(Label_W_Max.Left - Label_W_Min.Width, 0)
+        Label_W_Pos.Location = New Point(Label_W_Min.Left - Label_W_Pos.Width, 0)
+        ComboBox_W_Pos.Location = New Point(Label_W_Pos.Left, 0)
+        ComboBox_W_Pos.SendToBack()
+        Label_W_Expand.Location = New Point(w - Label_W_Expand.Width, Panel_TB_Top.Top)
+        Label_W_Expand.Visible = (Me.WindowState = FormWindowState.Normal)
+        Panel_TB_Top.Width = Label_W_Expand.Left - Panel_TB_Top.Left
+
+        iTop = Panel_Top.Bottom + 1
+        For Each pnl As Panel In {Panel_TB_PartsList, Panel_TB_CutList, Panel_TB_Settings, Panel_TB_Extras, Panel_TB_Help}
+            pnl.SetBounds(b, iTop, w, pnl.Height)
+        Next
+        iTop = Panel_TB_PartsList.Bottom + 1
+
+        Panel_SB.SetBounds(b, ClientSize.Height - b - Panel_SB.Height, w, Panel_SB.Height)
+
+        Dim h As Integer = Math.Max(Panel_SB.Top - 1 - iTop, 20)
+        For Each pnl As Panel In {Panel_DataGridView_PartList, Panel_DataGridView_CutList, Panel_DataGridView_OffcutList, Panel_DataGridView_OrderList}
+            pnl.SetBounds(b, iTop, w, h)
+            pnl.Controls(0).SetBounds(6, 6, w - 12, h - 12)
+        Next
+        Panel_CutListBar.SetBounds(b, iTop, w, Panel_CutListBar.Height)
+        PictureBox_Bar.Width = w - 12
+        Panel_DataGridView_CutListBar.SetBounds(b, Panel_CutListBar.Bottom + 1, w, Math.Max(Panel_SB.Top - 2 - Panel_CutListBar.Bottom, 20))
+        DataGridView_CutListBar.SetBounds(DataGridView_CutListBar.Left, DataGridView_CutListBar.Top, w - 2 * DataGridView_CutListBar.Left, Panel_DataGridView_CutListBar.Height - DataGridView_CutListBar.Top - 6)
+    End Sub
+
+#End Region
+
+#Region "Register (Tabs)"
+
+    Private Sub RadioButton_Tab_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton_PartsList.CheckedChanged, RadioButton_CutList.CheckedChanged, RadioButton_Settings.CheckedChanged, RadioButton_Extras.CheckedChanged, RadioButton_Help.CheckedChanged
+        If CType(sender, RadioButton).Checked Then TB_Manager()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the toolbar of the checked tab and its content (the parts list, or the cut-list view
+    ''' chosen by iCutListViewMode), and enables the buttons that need a project, a changed project
+    ''' or parts.
+    ''' </summary>
+    Public Sub TB_Manager()
+        Panel_TB_PartsList.Visible = RadioButton_PartsList.Checked
+        Panel_TB_CutList.Visible = RadioButton_CutList.Checked
+        Panel_TB_Settings.Visible = RadioButton_Settings.Checked
+        Panel_TB_Extras.Visible = RadioButton_Extras.Checked
+        Panel_TB_Help.Visible = RadioButton_Help.Checked
+
+        For Each rb As RadioButton In {RadioButton_PartsList, RadioButton_CutList, RadioButton_Settings, RadioButton_Extras, RadioButton_Help}
+            If rb.Checked Then
+                rb.ForeColor = Color.Black
+            Else
+                rb.ForeColor = Color.Gainsboro
+            End If
+        Next
+
+        If RadioButton_CutList.Checked Then
+            Panel_DataGridView_PartList.Visible = False
+            If iCutListViewMode < 1 Or iCutListViewMode > 4 Then iCutListViewMode = 1
+            CutList_ViewManager()
+        Else
+            Panel_DataGridView_CutList.Visible = False
+            Panel_DataGridView_OffcutList.Visible = False
+            Panel_DataGridView_OrderList.Visible = False
+            Panel_DataGridView_CutListBar.Visible = False
+            Panel_CutListBar.Visible = False
+            Panel_DataGridView_PartList.Visible = True
+        End If
+
+        Button_SaveFile.Enabled = bProjectChanged_Save
+        Button_Copy_PartsList.Enabled = iPartsList_Count > 0
+        Button_Print_PartsList.Enabled = iPartsList_Count > 0
+        Button_Export.Enabled = iPartsList_Count > 0
+        Button_RecEdit.Enabled = iPartsList_Count > 0
+        Button_RecCopy.Enabled = iPartsList_Count > 0
+        Button_RecDel.Enabled = iPartsList_Count > 0
+        Button_Calc.Enabled = iPartsList_Count > 0
+        TB_Manager_RecPos()
+    End Sub
+
+    ''' <summary>The top row cannot move up and the last row cannot move down.</summary>
+    Private Sub TB_Manager_RecPos()
+        If bPartsListPosEditor And DataGridView_PartList.RowCount > 0 Then
+            Button_RecPos_Up.Enabled = iCR_Current > 0
+            Button_RecPos_Down.Enabled = iCR_Current < DataGridView_PartList.RowCount - 1
+        Else
+            Button_RecPos_Up.Enabled = False
+            Button_RecPos_Down.Enabled = False
+        End If
+    End Sub
+
+#End Region
+
+#Region "Sprache und Bilder"
+
+    ''' <summary>
+    ''' The window's texts in the loaded language. The title joins the product name with the
+    ''' edition, as the edition dialog does.
+    ''' </summary>
+    Private Sub Language_Set()
+        If bSYSALIO_BasicEdition Then
+            sLX_General(1) = sSYSALIO_General & sLX_General(41)
+        ElseIf bASteel_Pro Then
+            sLX_General(1) = sSYSALIO_General & sLX_General(40)
+        Else
+            sLX_General(1) = sSYSALIO_General & sLX_General(43)
+        End If
+        Me.Text = sLX_General(1) & " - " & sSYSALIO_FileNameShort
+        Label_Top.Text = sLX_General(1) & " - " & sSYSALIO_FileNameShort
+        If bShareware Then Label_SW.Text = sLX_General(20)
+
+        RadioButton_PartsList.Text = sLX_Main_Header_Label_Buttons(1)
+        RadioButton_CutList.Text = sLX_Main_Header_Label_Buttons(2)
+        RadioButton_Settings.Text = sLX_Main_Header_Label_Buttons(3)
+        RadioButton_Extras.Text = sLX_Main_Header_Label_Buttons(4)
+        RadioButton_Help.Text = sLX_Main_Header_Label_Buttons(5)
+        ToolTip_Label_Window.SetToolTip(Label_W_Min, sLX_Main_Header_Label_Buttons(6))
+        ToolTip_Label_Window.SetToolTip(Label_W_Max, sLX_Main_Header_Label_Buttons(7))
+        ToolTip_Label_Window.SetToolTip(Label_W_End, sLX_Main_Header_Label_Buttons(8))
+        ToolTip_Label_Window.SetToolTip(Label_W_Expand, sLX_Main_Header_Label_Buttons(9))
+        ToolTip_Label_Window.SetToolTip(Label_W_Pos, sLX_Main_Header_Label_Buttons(10))
+        ComboBox_W_Pos.Items.Clear()
+        ComboBox_W_Pos.Items.AddRange({sLX_Main_Header_Label_Buttons(11), sLX_Main_Header_Label_Buttons(12), sLX_Main_Header_Label_Buttons(13)})
+
+        Label_TB_PartsList_Sub1.Text = sLX_Main_PartsList(1)
+        Button_NewProject.Text = sLX_Main_PartsList(2)
+        Button_OpenFile.Text = sLX_Main_PartsList(3)
+        Button_SaveFile.Text = sLX_Main_PartsList(4)
+        Button_SaveFileAs.Text = sLX_Main_PartsList(5)
+        Button_ProjectDescription.Text = sLX_Main_PartsList(6)
+        Button_Print_PartsList.Text = sLX_Main_PartsList(7)
+        Button_Copy_PartsList.Text = sLX_Main_PartsList(8)
+        Label_TB_PartsList_Sub2.Text = sLX_Main_PartsList(9)
+        Button_RecAdd.Text = sLX_Main_PartsList(10)
+        Button_RecEdit.Text = sLX_Main_PartsList(11)
+        Button_RecCopy.Text = sLX_Main_PartsList(12)
+        Button_RecDel.Text = sLX_Main_PartsList(13)
+        Label_TB_PartsList_Sub3.Text = sLX_Main_PartsList(14)
+        Button_Import.Text = sLX_Main_PartsList(15)
+        Button_Export.Text = sLX_Main_PartsList(16)
+        Label_TB_PartsList_Sub4.Text = sLX_Main_PartsList(17)
+        Button_AS_Import.Text = sLX_Main_PartsList(18)
+        Button_AS_ProjectData.Text = sLX_Main_PartsList(19)
+
+        Label_TB_CutList_Sub1.Text = sLX_Main_CutList(1)
+        Button_Calc.Text = sLX_Main_CutList(2)
+        Button_XCalc.Text = sLX_Main_CutList(3)
+        Label_Stck_PL.Text = sLX_Main_CutList(4)
+        Label_TB_CutList_Sub2.Text = sLX_Main_CutList(5)
+        Button_ViewCutList.Text = sLX_Main_CutList(6)
+        Button_ViewOffcutList.Text = sLX_Main_CutList(7)
+        Button_ViewOrderList.Text = sLX_Main_CutList(8)
+        Button_ViewCutListBar.Text = sLX_Main_CutList(9)
+        Label_TB_CutList_Sub3.Text = sLX_Main_CutList(10)
+        Button_Print_CutList.Text = sLX_Main_CutList(11)
+        Button_Copy_CutList.Text = sLX_Main_CutList(12)
+        Label_HZ.Text = sLX_Main_CutList(14)
+        Label_ActualBar.Text = sLX_Main_CutList(15)
+        Label_ActualBar_Sum.Text = sLX_Main_CutList(15)
+        Label_BarLength.Text = sLX_Main_CutList(16)
+        Label_Offcut.Text = sLX_Main_CutList(17)
+        Label_Efficiency.Text = sLX_Main_CutList(18)
+        Label_CutAdd.Text = sLX_Main_CutList(19)
+        Label_EndAdd.Text = sLX_Main_CutList(20)
+        Label_Schemes.Text = sLX_Main_CutList(21)
+        Label_Cuttings.Text = sLX_Main_CutList(24)
+        Label_Actual_Scheme.Text = sLX_Main_CutList(26)
+        Label_ClampAdd.Text = sLX_Main_CutList(29)
+
+        Label_TB_Settings_Sub1.Text = sLX_Main_Settings(1)
+        Button_General.Text = sLX_Main_Settings(2)
+        Button_ExchangeRates.Text = sLX_Main_Settings(3)
+        Label_TB_Settings_Sub2.Text = sLX_Main_Settings(4)
+        Button_StandardProperties.Text = sLX_Main_Settings(5)
+        Button_Settings_SFP.Text = sLX_Main_Settings(6)
+        Label_TB_Settings_Sub3.Text = sLX_Main_Settings(7)
+        Button_PropPartsList.Text = sLX_Main_Settings(8)
+        Button_PropCutList.Text = sLX_Main_Settings(9)
+        Button_PropOffcutList.Text = sLX_Main_Settings(10)
+        Button_PropOrderList.Text = sLX_Main_Settings(11)
+        Label_TB_Settings_Sub4.Text = sLX_Main_Settings(12)
+        Button_DataStructure.Text = sLX_Main_Settings(14)
+
+        Label_TB_Extras_Sub1.Text = sLX_Main_Extras(1)
+        Button_Mat_Editor.Text = sLX_Main_Extras(2)
+        Button_HZ_Editor.Text = sLX_Main_Extras(3)
+        Label_TB_Extras_Sub2.Text = sLX_Main_Extras(4)
+        Button_AreaCalc.Text = sLX_Main_Extras(5)
+        Button_TechnicalCalc.Text = sLX_Main_Extras(6)
+        Button_TolCalc.Text = sLX_Main_Extras(7)
+        Button_DeltaLCalc.Text = sLX_Main_Extras(8)
+        Button_DeflectionCalc.Text = sLX_Main_Extras(9)
+        Button_ValueFinder.Text = sLX_Main_Extras(10)
+        Label_TB_Extras_Sub3.Text = sLX_Main_Extras(11)
+        Button_View_ProfileData.Text = sLX_Main_Extras(12)
+
+        Label_TB_Help_Sub1.Text = sLX_Main_Help(1)
+        Button_Handbook.Text = sLX_Main_Help(2)
+        Label_TB_Help_Sub2.Text = sLX_Main_Help(3)
+        Button_SelectEdition.Text = sLX_Main_Help(4)
+        Button_EULA.Text = sLX_Main_Help(5)
+        Button_OrderAssistant.Text = sLX_Main_Help(6)
+        Button_Activate.Text = sLX_Main_Help(7)
+        Label_TB_Help_Sub3.Text = sLX_Main_Help(8)
+        Button_UpdateCheck.Text = sLX_Main_Help(9)
+        Button_HP_lormelin.Text = sLX_Main_Help(10)
+        Button_HP_calnovia.Text = sLX_Main_Help(11)
+        Button_Mail_lormelin.Text = sLX_Main_Help(12)
+        Label_TB_Help_Sub4.Text = sLX_Main_Help(13)
+        Button_Intro.Text = sLX_Main_Help(14)
+        Button_About_SYSALIO.Text = sLX_Main_Help(15)
+
+        ToolTip_RecPos_Up.SetToolTip(Button_RecPos_Up, sLX_Main_TT(1))
+        ToolTip_RecPos_Down.SetToolTip(Button_RecPos_Down, sLX_Main_TT(2))
+
+        Label_SB_PL_PosAnz.Text = sLX_Main_StatusBar(1) & iPartsList_Count.ToString
+        Label_SB_TotalCuts.Text = sLX_Main_StatusBar(2) & iPartsList_CutsTotal.ToString
+    End Sub
+
+    ''' <summary>
+    ''' The custom profiles' icons in P_Bitmap 161 to 200 (custom profile i in slot 160 + i), from
+    ''' the profile's own icon file or the numbered default icon.
+    ''' </summary>
+    Private Sub Bitmap_Loader_C()
+        Dim sIconFile As String
+        For i As Integer = 1 To Math.Min(iCProfil_Anz, 40)
+            If sCProfil_IconFile(i) = "-" Or sCProfil_IconFile(i) = "" Then
+                sIconFile = Application.StartupPath & "\gfx\user_icons\user_" & i.ToString("00") & "_32x32.png"
+            Else
+                sIconFile = sCProfil_IconFile(i)
+            End If
+            P_Bitmap(160 + i) = New Bitmap(sIconFile.Replace("\", IO.Path.DirectorySeparatorChar))
+        Next
+    End Sub
+
+#End Region
+
+End Class

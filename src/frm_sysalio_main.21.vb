@@ -32,6 +32,7 @@ Partial Public Class frm_sysalio_main
         ' Timer1 flashes the trial label between these two colours.
         Label_SW.Visible = bShareware
         Label_SW.ForeColor = Color.Orange
+        Label_SW.Left = RadioButton_Help.Right + 20
 
         Fill_DGV_PartsList()
         TB_Manager()
@@ -114,9 +115,11 @@ Partial Public Class frm_sysalio_main
 
     Private Sub Panel_Top_MouseDown(sender As Object, e As MouseEventArgs) Handles Panel_Top.MouseDown, Label_Top.MouseDown, Panel_TB_Top.MouseDown, Me.MouseDown
         If e.Button <> MouseButtons.Left Then Exit Sub
-        pMouseDown = Control.MousePosition
+        pMouseDown = CType(sender, Control).PointToScreen(e.Location)
         rBoundsDown = Me.Bounds
         iSelectedBorder = Border_At(Me.PointToClient(pMouseDown))
+        ' The window itself shows only in its frame and the gaps between the panels: it resizes.
+        If sender Is Me And iSelectedBorder = 0 Then Exit Sub
         bMouseLeft_BorderDown = True
     End Sub
 
@@ -206,6 +209,7 @@ Partial Public Class frm_sysalio_main
         iTop = Panel_TB_PartsList.Bottom + 1
 
         Panel_SB.SetBounds(b, ClientSize.Height - b - Panel_SB.Height, w, Panel_SB.Height)
+        Label_SB_DateTime.Left = w - Label_SB_DateTime.Width
 
         Dim h As Integer = Math.Max(Panel_SB.Top - 1 - iTop, 20)
         For Each pnl As Panel In {Panel_DataGridView_PartList, Panel_DataGridView_CutList, Panel_DataGridView_OffcutList, Panel_DataGridView_OrderList}
@@ -312,7 +316,9 @@ Partial Public Class frm_sysalio_main
         ToolTip_Label_Window.SetToolTip(Label_W_Expand, sLX_Main_Header_Label_Buttons(9))
         ToolTip_Label_Window.SetToolTip(Label_W_Pos, sLX_Main_Header_Label_Buttons(10))
         ComboBox_W_Pos.Items.Clear()
-        ComboBox_W_Pos.Items.AddRange({sLX_Main_Header_Label_Buttons(11), sLX_Main_Header_Label_Buttons(12), sLX_Main_Header_Label_Buttons(13)})
+        For i As Integer = 11 To 13
+            ComboBox_W_Pos.Items.Add(sLX_Main_Header_Label_Buttons(i) & "")
+        Next
 
         Label_TB_PartsList_Sub1.Text = sLX_Main_PartsList(1)
         Button_NewProject.Text = sLX_Main_PartsList(2)
@@ -407,6 +413,7 @@ Partial Public Class frm_sysalio_main
 
         Label_SB_PL_PosAnz.Text = sLX_Main_StatusBar(1) & iPartsList_Count.ToString
         Label_SB_TotalCuts.Text = sLX_Main_StatusBar(2) & iPartsList_CutsTotal.ToString
+        Label_SB_Stopwatch.Text = sLX_Main_StatusBar(8)
     End Sub
 
     ''' <summary>

@@ -2,14 +2,6 @@
 Partial Module mdl_basic_ini
     Public Sub Ini_Save(ByVal sFName As String)
     End Sub
-    Public Sub LanguageFile_Load()
-    End Sub
-    Public Sub Units_Length_Load()
-    End Sub
-    Public Sub Units_Area_Load()
-    End Sub
-    Public Sub Units_BasicPrice_Load()
-    End Sub
     Public Sub Currencies_Load(ByVal sFName As String)
     End Sub
     Public Sub Currencies_Save(ByVal sFName As String)

@@ -18,6 +18,52 @@ Partial Module mdl_basic_ini
     End Sub
 
 
+    Public Sub Units_Length_Load()
+
+        sFName = Application.StartupPath & "\" & sLanguage & "\units_length_" & sLanguage & ".txt"
+        Call DB_Load(sFName, vbTab)
+
+        iUnit_Length_Count = iDB_Field_ZeilenCount + 1
+        For i1 = 1 To iUnit_Length_Count
+            For i2 = 0 To 4
+                sUnit_Length_Field(i1, i2) = sDB_Field(i1 - 1, i2)
+            Next
+        Next
+
+    End Sub
+
+
+    Public Sub Units_Area_Load()
+
+        sFName = Application.StartupPath & "\" & sLanguage & "\units_area_" & sLanguage & ".txt"
+        Call DB_Load(sFName, vbTab)
+
+        iUnit_Area_Count = iDB_Field_ZeilenCount + 1
+        For i1 = 1 To iUnit_Area_Count
+            For i2 = 0 To 4
+                sUnit_Area(i1, i2) = sDB_Field(i1 - 1, i2)
+            Next
+        Next
+
+    End Sub
+
+
+    Public Sub Units_BasicPrice_Load()
+
+        sFName = Application.StartupPath & "\" & sLanguage & "\units_basicprice_" & sLanguage & ".txt"
+        Call DB_Load(sFName, vbTab)
+
+        ' Column 4 = "SYSALIO" marks the price units this program offers.
+        iUnit_BasicPrice_Count = iDB_Field_ZeilenCount + 1
+        For i1 = 1 To iUnit_BasicPrice_Count
+            For i2 = 0 To 4
+                sUnit_BasicPrice(i1, i2) = sDB_Field(i1 - 1, i2)
+            Next
+        Next
+
+    End Sub
+
+
     Public Sub Units_Mass_Load()
 
         sFName = Application.StartupPath & "\" & sLanguage & "\units_mass_" & sLanguage & ".txt"

@@ -290,17 +290,10 @@ Partial Public Class frm_sysalio_main
 #Region "Sprache und Bilder"
 
     ''' <summary>
-    ''' The window's texts in the loaded language. The title joins the product name with the
-    ''' edition, as the edition dialog does.
+    ''' The window's texts in the loaded language. sLX_General(1) already carries the edition
+    ''' (LanguageFile_Load).
     ''' </summary>
     Private Sub Language_Set()
-        If bSYSALIO_BasicEdition Then
-            sLX_General(1) = sSYSALIO_General & sLX_General(41)
-        ElseIf bASteel_Pro Then
-            sLX_General(1) = sSYSALIO_General & sLX_General(40)
-        Else
-            sLX_General(1) = sSYSALIO_General & sLX_General(43)
-        End If
         Me.Text = sLX_General(1) & " - " & sSYSALIO_FileNameShort
         Label_Top.Text = sLX_General(1) & " - " & sSYSALIO_FileNameShort
         If bShareware Then Label_SW.Text = sLX_General(20)
@@ -348,7 +341,7 @@ Partial Public Class frm_sysalio_main
         Button_ViewCutList.Text = sLX_Main_CutList(6)
         Button_ViewOffcutList.Text = sLX_Main_CutList(7)
         Button_ViewOrderList.Text = sLX_Main_CutList(8)
-        Button_ViewCutListBar.Text = sLX_Main_CutList(9)
+        Button_ViewCutListBar.Text = sLX_Main_CutList(28)
         Label_TB_CutList_Sub3.Text = sLX_Main_CutList(10)
         Button_Print_CutList.Text = sLX_Main_CutList(11)
         Button_Copy_CutList.Text = sLX_Main_CutList(12)

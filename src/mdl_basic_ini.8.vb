@@ -266,7 +266,6 @@ Partial Module mdl_basic_ini
         If sTStamp = "" Or sTStamp = "-" Then sTStamp = Now.ToShortDateString
 
         LanguageFile_Load()
-        sSYSALIO_General = sLX_General(1)
 
         Check_Version()
         If Val(sLicNr) = 71 Then Check_STE_LicExpired()

@@ -44,8 +44,8 @@ Partial Module mdl_basic_ini
         sDB_Field(0, 5) = "Version:"
         sDB_Field(0, 6) = iDB_FileVersion.ToString
 
-        ' Each profile takes 11 + M + T*M + T rows (M materials, T types). With M = 2 and T =
-        ' 3 that is 22 rows.
+        ' Each profile takes 10 + M + T*M + T rows (M materials, T types). With M = 2 and T =
+        ' 3 that is 21 rows.
         For iCP_Anz = 1 To iCProfil_Anz
 
             iZeCnt = iZeCnt + 1
@@ -74,9 +74,7 @@ Partial Module mdl_basic_ini
                 sDB_Field(iZeCnt + 1, i) = sCProfil_BezK(iCP_Anz, i)
             Next i
             sDB_Field(iZeCnt + 1, 29) = iCProfil_BezK_No(iCP_Anz).ToString
-            ' This step and the one below leave the row after BezK empty. It is saved as a row
-            ' of "-" fields.
-            iZeCnt += 2
+            iZeCnt += 1
 
             iZeCnt += 1
             sDB_Field(iZeCnt, 0) = "MAT"

@@ -1,0 +1,85 @@
+'Issue 4: the shipped material and profile databases load through the program's loaders and save back unchanged.
+Module Test_Databases
+
+    Function Shipped(ByVal sName As String) As String
+        Dim sFile As String = Application.StartupPath & "\data\db\" & sName
+        ' A missing file would stop the test in DB_Load's message box.
+        Check(IO.File.Exists(sFile.Replace("\", IO.Path.DirectorySeparatorChar)), "shipped " & sName)
+        Return sFile
+    End Function
+
+    Public Sub Test_Databases_Load_Shipped()
+        S_Mat_Load(Shipped("s_material.rdb"))
+        Check(bSMaterial_CorrectVersion And iMatAnz > 0 And iMatColAnz = 40, "s_material: tag, count, 41 fields")
+        For i As Integer = 1 To iMatAnz
+            Check(sMat(i, 0).StartsWith("M") And Val(sMat(i, 5)) >= 1 And Val(sMat(i, 5)) <= 4 And Val(sMat(i, 7)) > 0, "material " & i)
+        Next
+        C_Mat_Load(Shipped("c_material.rdb"))
+        Check(bCMaterial_CorrectVersion And iCMatAnz = 0, "c_material empty")
+        C_Profile_Load(Shipped("sfp-04.rdb"))
+        Check(bCProfil_CorrectVersion And iCProfil_Anz = 0, "sfp-04 empty")
+
+        S_Profile_Load(Shipped("sfp-01.rdb"))
+        VA_Profile_Load(Shipped("sfp-07.rdb"))
+        Alu_Profile_Load(Shipped("sfp-08.rdb"))
+        Brass_Profile_Load(Shipped("sfp-09.rdb"))
+        Check(iSProfil_Anz = 40 And iVAProfil_Anz = 31 And iAluProfil_Anz = 16 And iBrassProfil_Anz = 18, "one profile per fixed button")
+        ' Every profile needs a material of s_material, a size, a stock-length row and its picture.
+        For p As Integer = 1 To 40
+            Check(iSProfil_MatAnz(p) >= 1 And iSProfil_TypAnz(p) >= 1 And sSProfil_Bez(p, 1) <> "-" And sSProfil_Bez(p, 2) <> "-", "steel " & p)
+            Check(sSProfil_Typ(p, 1, 17).Length >= 12 And Val(sSProfil_Typ(p, 1, 6)) > 0, "steel type row " & p)
+            Check(IO.File.Exists(IO.Path.Combine(Application.StartupPath, "gfx", "p_gfx", sSProfil_GFX(p))), "steel gfx " & p)
+        Next
+        For p As Integer = 1 To 18
+            Check(iBrassProfil_MatAnz(p) >= 1 And iBrassProfil_TypAnz(p) >= 1 And Val(sBrassProfil_Typ(p, 1, 6)) > 0, "brass " & p)
+            Dim bFound As Boolean = False
+            For i As Integer = 1 To iMatAnz
+                If sMat(i, 0) = sBrassProfil_Mat(p, 1, 1) Then bFound = True
+            Next
+            Check(bFound, "brass material in s_material " & p)
+        Next
+    End Sub
+
+    Public Sub Test_Databases_SProfile_Save_Unchanged()
+        Fresh_Folders("db_save")
+        S_Profile_Load(Shipped("sfp-01.rdb"))
+        S_Profile_Save(sUserDataFolder & "\sfp-01.rdb")
+        Check(IO.File.ReadAllBytes(IO.Path.Combine(sUserDataFolder, "sfp-01.rdb")).SequenceEqual(IO.File.ReadAllBytes(Shipped("sfp-01.rdb").Replace("\", IO.Path.DirectorySeparatorChar))), "sfp-01 saved unchanged")
+    End Sub
+
+    Public Sub Test_Databases_CProfile_Save_Reload()
+        Fresh_Folders("db_custom")
+        S_Profile_Load(Shipped("sfp-01.rdb"))
+        ' A custom profile made from steel profile 21 (flat bar): 1 material, 4 sizes.
+        iCProfil_Anz = 1 : iCProfil_UniqueIDCounter = 1 : iCProfil_UniqueID(1) = 1
+        sCProfil_IconFile(1) = "-" : sCProfil_GFX(1) = "-" : iCProfil_BezK_No(1) = 1
+        For i As Integer = 1 To 28
+            sCProfil_Bez(1, i) = sSProfil_Bez(21, i) : sCProfil_BezK(1, i) = sSProfil_BezK(21, i)
+        Next
+        iCProfil_MatAnz(1) = iSProfil_MatAnz(21) : iCProfil_TypAnz(1) = iSProfil_TypAnz(21) : iCProfil_GeoAnz(1) = iSProfil_GeoAnz(21)
+        For y As Integer = 1 To 8 : sCProfil_Mat(1, 1, y) = sSProfil_Mat(21, 1, y) : Next
+        For t As Integer = 1 To iCProfil_TypAnz(1)
+            For y As Integer = 0 To 20 : sCProfil_Typ(1, t, y) = sSProfil_Typ(21, t, y) : Next
+            For y As Integer = 0 To 30 : sCProfil_GeoData(1, t, y) = sSProfil_GeoData(21, t, y) : Next
+        Next
+        For r As Integer = 0 To 3
+            For y As Integer = 0 To 30 : sCProfil_GeoTypUnit(1, r, y) = sSProfil_GeoTypUnit(21, r, y) : Next
+        Next
+        Dim sFile As String = sUserDataFolder & "\sfp-04.rdb"
+        ' C_Profile_Save writes nothing in the shareware version; only its format is tested here.
+        Dim bSW As Boolean = bShareware
+        bShareware = False
+        Try
+            C_Profile_Save(sFile)
+            Dim bFirst() As Byte = IO.File.ReadAllBytes(sFile.Replace("\", IO.Path.DirectorySeparatorChar))
+            iCProfil_MatAnz(1) = 0 : sCProfil_Typ(1, 4, 1) = "" : sCProfil_Bez(1, 1) = ""
+            C_Profile_Load(sFile)
+            Check(iCProfil_Anz = 1 And iCProfil_MatAnz(1) = 1 And iCProfil_TypAnz(1) = 4, "custom counts reloaded")
+            Check(sCProfil_Typ(1, 4, 1) = sSProfil_Typ(21, 4, 1) And sCProfil_Bez(1, 1) = sSProfil_Bez(21, 1), "custom rows reloaded")
+            C_Profile_Save(sFile)
+            Check(IO.File.ReadAllBytes(sFile.Replace("\", IO.Path.DirectorySeparatorChar)).SequenceEqual(bFirst), "custom saved unchanged")
+        Finally
+            bShareware = bSW
+        End Try
+    End Sub
+End Module

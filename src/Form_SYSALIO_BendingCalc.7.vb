@@ -6,8 +6,8 @@ Partial Public Class Form_SYSALIO_BendingCalc
     ''' <summary>
     ''' Shows the profile, geometry and material the calculation starts from, by iDefCalc_DataMode:
     ''' 0/1 the profile handed over by GetData_BendingCalc, 3 the template of the technical-values
-    ''' calculator, 2 (and others) blank inputs. Technical-value codes 155/156 = Iy/Iz [cm⁴] and
-    ''' 159/160 = Wy/Wz [cm³] carry I and W.
+    ''' calculator, 2 (and others) blank inputs. Technical-value codes 157/158 = Iy/Iz [cm⁴] and
+    ''' 161/162 = Wy/Wz [cm³] carry I and W.
     ''' </summary>
     Private Sub Show_ProfileData()
         Dim sGeoTyp(30) As String
@@ -60,10 +60,10 @@ Partial Public Class Form_SYSALIO_BendingCalc
                     Dim iCode As Integer = CInt(Val(sGeoTyp(i)))
                     Dim dValue As Decimal = CDec(Val(Replace(sGeoData(i) & "", ",", ".")))
                     Select Case iCode
-                        Case 155 : dDefCalc_Iy = dValue
-                        Case 156 : dDefCalc_Iz = dValue
-                        Case 159 : dDefCalc_Wy = dValue
-                        Case 160 : dDefCalc_Wz = dValue
+                        Case 157 : dDefCalc_Iy = dValue
+                        Case 158 : dDefCalc_Iz = dValue
+                        Case 161 : dDefCalc_Wy = dValue
+                        Case 162 : dDefCalc_Wz = dValue
                     End Select
                     If iCode > 2 And dValue <> 0 Then DataGridView_Geo.Rows.Add(sTechnical_Values(iCode, 2) & ":", CStr(dValue), sTechnical_Values(iCode, 3))
                 Next
@@ -87,10 +87,10 @@ Partial Public Class Form_SYSALIO_BendingCalc
                 For i As Integer = iTC_Standard_Start To iTC_Standard_End
                     Dim dValue As Decimal = CDec(Val(Replace(sTC_Results(i) & "", ",", ".")))
                     Select Case iTC_AI_Pointer(i)
-                        Case 155 : dDefCalc_Iy = dValue
-                        Case 156 : dDefCalc_Iz = dValue
-                        Case 159 : dDefCalc_Wy = dValue
-                        Case 160 : dDefCalc_Wz = dValue
+                        Case 157 : dDefCalc_Iy = dValue
+                        Case 158 : dDefCalc_Iz = dValue
+                        Case 161 : dDefCalc_Wy = dValue
+                        Case 162 : dDefCalc_Wz = dValue
                     End Select
                 Next
                 Label_Bez_Info.Text = sLX_TechCalc(1)
@@ -119,13 +119,13 @@ Partial Public Class Form_SYSALIO_BendingCalc
     Private Sub Show_IW()
         If iDefCalc_DataMode = 2 Then Exit Sub
         If RadioButton1.Checked Then
-            Label_I.Text = sTechnical_Values(155, 1) & " " & sTechnical_Values(155, 2) & ":"
-            Label_W.Text = sTechnical_Values(159, 1) & " " & sTechnical_Values(159, 2) & ":"
+            Label_I.Text = sTechnical_Values(157, 1) & " " & sTechnical_Values(157, 2) & ":"
+            Label_W.Text = sTechnical_Values(161, 1) & " " & sTechnical_Values(161, 2) & ":"
             TextBox_I.Text = Replace(dDefCalc_Iy.ToString, ",", ".")
             TextBox_W.Text = Replace(dDefCalc_Wy.ToString, ",", ".")
         Else
-            Label_I.Text = sTechnical_Values(156, 1) & " " & sTechnical_Values(156, 2) & ":"
-            Label_W.Text = sTechnical_Values(160, 1) & " " & sTechnical_Values(160, 2) & ":"
+            Label_I.Text = sTechnical_Values(158, 1) & " " & sTechnical_Values(158, 2) & ":"
+            Label_W.Text = sTechnical_Values(162, 1) & " " & sTechnical_Values(162, 2) & ":"
             TextBox_I.Text = Replace(dDefCalc_Iz.ToString, ",", ".")
             TextBox_W.Text = Replace(dDefCalc_Wz.ToString, ",", ".")
         End If

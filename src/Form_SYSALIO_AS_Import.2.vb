@@ -176,7 +176,7 @@ Partial Public Class Form_SYSALIO_AS_Import
     iAS_Dec_Gehrungswinkel_Tmp = iAS_Dec_Gehrungswinkel
     Dec_Manager()
     ' A stored name shorter than 3 characters counts as no previous import.
-    If sAS_LastImportedFileNameFull.Length < 3 Then
+    If Len(sAS_LastImportedFileNameFull) < 3 Then
       Button_Import_AS_again.Enabled = False
     End If
     ' Erzeugt für alle Kontrollelemente die Tab-Reihenfolge zeilenweise von links nach rechts

@@ -259,6 +259,8 @@ Tol_Error:
             If dLength > 4000 Then Y = 9
             If dLength > 8000 Then Y = 0
 
+            ' The ISO 2768 table is filled by the tolerance calculator's TC_DataSet.
+            frm_sysalio_tolerance_calc.TC_DataSet()
             dPE_TolC_Length_Tol = dLTol_LengthField(X, Y)
 
             ' A zero table value is shown as not available, with both limits at 0.
@@ -385,9 +387,7 @@ Tol_Error:
             rSaveChanges = MsgBox(sLX_MSG(120, 2) & vbNewLine & sLX_MSG(120, 3), MsgBoxStyle.Question + MsgBoxStyle.YesNo, sLX_MSG(120, 1))
             If rSaveChanges = vbYes Then
                 Dim sFNameShortNoExt As String
-                ' This drops the last four characters, so it needs a name at least four characters
-                ' long, such as one ending in a three-letter extension.
-                sFNameShortNoExt = sSYSALIO_FileNameShort.Substring(0, sSYSALIO_FileNameShort.Length - 4)
+                sFNameShortNoExt = IO.Path.GetFileNameWithoutExtension(sSYSALIO_FileNameShort)
                 frm_sysalio_main.SYSALIO_SaveFileDialog(sFNameShortNoExt)
             End If
         End If

@@ -140,11 +140,11 @@ Partial Public Class Form_SYSALIO_AS_Import
             'Semi finsihed material - ITEM NUMBER
             'check:
             If sASteel_Halbzeug(i).Length < 4 Then
-                ' Appends one space to a text shorter than four characters. A three-character text
+                ' Pads a text shorter than four characters with spaces. A three-character text
                 ' such as "IPE" becomes "IPE ", long enough for the four-character "RHSØ" test
                 ' below. The space stays in the text and reaches column 23 and the auto-assign
                 ' lookup.
-                sASteel_Halbzeug(i) = sASteel_Halbzeug(i) & " "
+                sASteel_Halbzeug(i) = sASteel_Halbzeug(i).PadRight(4)
             End If
 
             'HAuswahl = 1 = Alu
@@ -1719,7 +1719,7 @@ Partial Public Class Form_SYSALIO_AS_Import
             ' Replacing the list detaches it from the open project file. Its lock file is removed
             ' unless the project is write-protected, and the name and window titles are cleared. A
             ' name of seven characters or fewer is treated as no open file.
-            If sSYSALIO_FileNameFull.Length > 7 Then
+            If Len(sSYSALIO_FileNameFull) > 7 Then
                 If bSYSALIO_Write_Protected = False Then
                     LockFile_Delete(sSYSALIO_FileNameFull)
                 End If

@@ -158,7 +158,7 @@ Partial Public Class Form_SYSALIO_AS_Import
 
     ''' <summary>
     ''' Needs at least the 20 header rows that Save writes and a first field starting with the
-    ''' SYSALIO042 or SYSALIO041 tag. Substring needs that field to hold at least 13 characters.
+    ''' SYSALIO042 or SYSALIO041 tag.
     ''' </summary>
     Private Sub SYSALIO_ASImportConfig_Load(ByVal sSYSALIO_FName As String)
         DB_Load(sSYSALIO_FName, vbTab)
@@ -166,7 +166,7 @@ Partial Public Class Form_SYSALIO_AS_Import
         If iDB_Field_ZeilenCount < 20 Then
             Wrong_Format = True
         Else
-            If sDB_Field(0, 0).Substring(0, 13) = "SYSALIO042-Import" OrElse sDB_Field(0, 0).Substring(0, 13) = "SYSALIO041-Import" Then
+            If Strings.Left(sDB_Field(0, 0), 17) = "SYSALIO042-Import" OrElse Strings.Left(sDB_Field(0, 0), 17) = "SYSALIO041-Import" Then
                 For i As Integer = 0 To iDB_Field_ZeilenCount - 1
                     For k As Integer = 0 To 9
                         ' Only columns 0 to 9 are copied, each without leading CR/LF characters.

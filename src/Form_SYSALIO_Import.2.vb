@@ -465,7 +465,7 @@ Partial Public Class Form_SYSALIO_Import
         Button_Focus.Focus()
 
         ' Testfunktion - damit kann es kein Abruzch geben
-        If bExpired = True Then GoTo Ausgang
+        If bExpired = True Then Exit Sub
 
         ' Toleranzeinstellungen auf Gültigkeit überprüfen - 2023/03/12
         If RadioButton_ImpConfig.Checked = True Then
@@ -488,13 +488,12 @@ Partial Public Class Form_SYSALIO_Import
             ' MCP_Fil_NotSafe: Das geöffnete Projekt soll vor dem Import
             '                  abgespeichert werden?
             Dim iMsgAns As MsgBoxResult = MsgBox(sLX_MSG(120, 2) & vbNewLine & sLX_MSG(120, 3), MsgBoxStyle.Question Or MsgBoxStyle.YesNo, sLX_MSG(120, 1))
-            ' Cuts the last four characters, assuming the short name ends in a dot and a
-            ' three-letter extension: "Job1.sysalio" gives "Job1". Answering No continues the import
-            ' without saving.
+            ' The whole extension is dropped: "Job1.sysalio" gives "Job1". Answering No continues
+            ' the import without saving.
             If iMsgAns = MsgBoxResult.Yes Then
 
                 ' Frage, wo gespeichert wird und sofort speichern
-                sTmp = sSYSALIO_FileNameShort.Substring(0, sSYSALIO_FileNameShort.Length - 4)
+                sTmp = IO.Path.GetFileNameWithoutExtension(sSYSALIO_FileNameShort)
 
                 ' Save File Dialog anzeigen
                 frm_sysalio_main.SYSALIO_SaveFileDialog(sTmp)
@@ -504,6 +503,21 @@ Partial Public Class Form_SYSALIO_Import
 
         ' String auslesen
         Dim CV As String = Clipboard.GetText()
+
+        ' DateiNamen hinzufügen
+        sSYSALIO_ImportFileNameFull = "Clipboard.sysalio"
+
+        ' Zeilen und Felder wie beim Textimport übertragen
+        SYSALIO_Import_Fields(CV)
+
+    End Sub
+
+    ''' <summary>
+    ''' Splits the clipboard or text-file contents into rows and fields, maps them to the seven
+    ''' slots of sSYSALIO_ImportPartsList and hands them to SYSALIO_Converter_Txt.
+    ''' </summary>
+    Private Sub SYSALIO_Import_Fields(ByVal CV As String)
+
 
         ' Trennzeichen festlegen
         Dim CVSep As String = ""
@@ -604,53 +618,43 @@ Partial Public Class Form_SYSALIO_Import
         ' Used as a flag (0 or 1), not as a count. It only decides whether the warning is shown
         ' after the import.
         Dim iErrCnt As Integer = 0
+
+        ' The column number of each slot (Pos, Stck, ZNr, Benennung, HZ, Mat, Length) is read from
+        ' the text boxes, which Init_Import fills in the fixed, manual and configuration modes
+        ' alike; 0 marks a column that is not imported.
+        Dim iSeq() As Integer = {0, CInt(Val(TextBox_Pos.Text)), CInt(Val(TextBox_Stck.Text)), CInt(Val(TextBox_ZNr.Text)), CInt(Val(TextBox_Benennung.Text)), CInt(Val(TextBox_HZ.Text)), CInt(Val(TextBox_Mat.Text)), CInt(Val(TextBox_Length.Text))}
+
         For i As Integer = 1 To iZA
             For ii As Integer = 0 To 6
 
-                ' In configuration mode Get_Import_Settings is not called above, so the sort mode
-                ' here is the value last stored.
-                If iImport_SortMode = 1 Then
-                    ' festes Modus
-                    Try
-                        ' Fixed mode takes the first seven fields in order. Indexes past the
-                        ' array's second bound throw, and those cells become "-".
-                        sSYSALIO_ImportPartsList(i, ii) = sImport_ClipboardField(i, ii)
-                    Catch ex As Exception
-                        sSYSALIO_ImportPartsList(i, ii) = "-"
-                        iErrCnt = 1
-                    End Try
-
-                Else
-
-                    ' Sequence numbers are 1-based column positions and the clipboard fields are
-                    ' 0-based, hence the minus 1: Pos with sequence 3 reads field 2. A sequence of
-                    ' 0 gives index -1, which throws and is caught below.
-                    Try
-                        ' wenn Feld-Nummer leer war setzte - dann min-Wert
-                        If sImport_ClipboardField(i, iImport_Sequence(ii + 1) - 1) = Nothing Then
-                            sImport_ClipboardField(i, iImport_Sequence(ii + 1) - 1) = "-"
-                        End If
-
-                        sSYSALIO_ImportPartsList(i, ii) = sImport_ClipboardField(i, iImport_Sequence(ii + 1) - 1)
-
-
-                    Catch ex As Exception
-
-                        ' Any index outside the clipboard array ends here. The cell becomes "-"
-                        ' and the warning flag is set, while the import still goes on.
-                        sSYSALIO_ImportPartsList(i, ii) = "-"
-                        iErrCnt = 1
-
-                    End Try
+                ' Sequence numbers are 1-based column positions and the clipboard fields are
+                ' 0-based, hence the minus 1: Pos with sequence 3 reads field 2. A column that is
+                ' not imported has 0 and is skipped.
+                If iSeq(ii + 1) < 1 Then
+                    sSYSALIO_ImportPartsList(i, ii) = "-"
+                    Continue For
                 End If
+                Try
+                    ' wenn Feld-Nummer leer war setzte - dann min-Wert
+                    If sImport_ClipboardField(i, iSeq(ii + 1) - 1) = Nothing Then
+                        sImport_ClipboardField(i, iSeq(ii + 1) - 1) = "-"
+                    End If
+
+                    sSYSALIO_ImportPartsList(i, ii) = sImport_ClipboardField(i, iSeq(ii + 1) - 1)
+
+                Catch ex As Exception
+
+                    ' Any index outside the clipboard array ends here. The cell becomes "-"
+                    ' and the warning flag is set, while the import still goes on.
+                    sSYSALIO_ImportPartsList(i, ii) = "-"
+                    iErrCnt = 1
+
+                End Try
             Next
         Next
 
         ' 1) In CSV-Export updaten!
         SYSALIO_Converter_Txt(iZA)
-
-        ' 2) DateiNamen hinzufügen - mit LastSlash
-        sSYSALIO_ImportFileNameFull = "Clipboard.sysalio"
 
         ' 3) Info -> Clipboard-Import ist fertig
         Me.Close()
@@ -670,13 +674,11 @@ Ablauf_01: ' keine Felder oder keine Zeilen
         ' Wenn keine Felder existieren -> Warnung!
         MsgBox(sLX_MSG(123, 2), MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, sLX_MSG(123, 1))
 
-' The expired case jumps here and so skips every message.
-Ausgang:
-
     End Sub
 
     ' Textdatei in Parts-List einlesen nach Einstellung #Delimiter-Char "x"
-    Private Sub Button_Import_Text_Click(sender As Object, e As EventArgs) Handles Button_Import_Text.Click
+    ' Die CSV-Schaltfläche liest genauso, nur mit dem CSV-Dateifilter.
+    Private Sub Button_Import_Text_Click(sender As Object, e As EventArgs) Handles Button_Import_Text.Click, Button_Import_CSV.Click
         Button_Focus.Focus()
 
         ' Fehler: Testfunktion
@@ -703,7 +705,7 @@ Ausgang:
             If iMsgAns = MsgBoxResult.Yes Then
 
                 ' Frage, wo gespeichert wird und sofort speichern
-                sTmp = sSYSALIO_FileNameShort.Substring(0, sSYSALIO_FileNameShort.Length - 4)
+                sTmp = IO.Path.GetFileNameWithoutExtension(sSYSALIO_FileNameShort)
 
                 ' Save File Dialog anzeigen
                 frm_sysalio_main.SYSALIO_SaveFileDialog(sTmp)
@@ -717,6 +719,7 @@ Ausgang:
 
             With OFDlg
                 .Filter = sLX_Import(12) ' txt-Dateien (*.txt)|*.txt"
+                If sender Is Button_Import_CSV Then .Filter = sLX_Import(10) ' csv-Dateien (*.csv)|*.csv
                 .InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
                 .Title = sLX_General(1) & " - " & sLX_Import(28)
                 If .ShowDialog = DialogResult.OK Then

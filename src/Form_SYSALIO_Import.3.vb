@@ -142,6 +142,8 @@ Fehler:
 			If dLength > 4000 Then iLengthRange = 9
 			If dLength > 8000 Then iLengthRange = 0
 
+			' The ISO 2768 table is filled by the tolerance calculator's TC_DataSet.
+			frm_sysalio_tolerance_calc.TC_DataSet()
 			dPE_TolC_Length_Tol = dLTol_LengthField(iTolClass, iLengthRange)
 			' A zero table entry means no tolerance is defined for this class and length, and
 			' "n/a" is shown.
@@ -275,7 +277,7 @@ Ende:
 
 		' A file is accepted only if it has at least 20 rows, a "SYSALIO041-Import" header, and a
 		' second header cell other than "Advance Steel - Import".
-		If (iDB_Field_ZeilenCount >= 20) AndAlso Strings.Left(sDB_Field(0, 0), 13) = "SYSALIO041-Import" AndAlso Trim(sDB_Field(0, 1)) <> "Advance Steel - Import" Then
+		If (iDB_Field_ZeilenCount >= 20) AndAlso Strings.Left(sDB_Field(0, 0), 17) = "SYSALIO041-Import" AndAlso Trim(sDB_Field(0, 1)) <> "Advance Steel - Import" Then
 
 			For iRow As Integer = 0 To iDB_Field_ZeilenCount - 1
 				' Only columns 0 to 9 are copied.

@@ -425,7 +425,7 @@ Tol_Error:
         SYSALIO_Import_AS(sAS_LastImportedFileNameFull)
     End Sub
 
-    Private Sub SYSALIO_Import_AS(ByVal sSYSALIO_FName As String)
+    Friend Sub SYSALIO_Import_AS(ByVal sSYSALIO_FName As String)
         Dim X As Integer, Y As Integer
 
         bImp_Config_AutoExtend = CheckBox_Config_AutoExtend.Checked

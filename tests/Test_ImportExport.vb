@@ -1,0 +1,154 @@
+Imports System.Reflection
+
+'Issue 9: import of parts lists (text file, clipboard, AS CSV), import configurations, export.
+Module Test_ImportExport
+
+    Private Function Forms() As Global.sysalio.My.MyProject.MyForms
+        Return Global.sysalio.My.MyProject.Forms
+    End Function
+
+    'Fresh folders and an empty parts list; the grids that the imports refill get their column widths
+    '(the ini gives them in the program).
+    Private Sub Fresh_PartsList(ByVal sTestName As String)
+        Fresh_Folders(sTestName)
+        iPartsList_CountMax = 20000
+        iPartsList_Count = 0
+        bProjectChanged_Save = False
+        For Each a As Integer() In {iPartsList_ColWidth, iCutList_ColWidth, iOffCutList_ColWidth, iOrderList_ColWidth}
+            For i As Integer = 0 To a.Length - 1
+                a(i) = 80
+            Next
+        Next
+    End Sub
+
+    'A fresh import form in manual sort mode: Pos, Stck, ZNr, Benennung and Length in columns 1 to 5.
+    Private Function Import_Form(ByVal sTestName As String) As Form_SYSALIO_Import
+        Fresh_PartsList(sTestName)
+        Dim f As Form_SYSALIO_Import = Forms.Form_SYSALIO_Import
+        f.RadioButton1.Checked = True
+        f.RadioButton_SortModeManual.Checked = True
+        For Each c As CheckBox In {f.CheckBox_Pos, f.CheckBox_Stck, f.CheckBox_ZNr, f.CheckBox_Benennung, f.CheckBox_Length}
+            c.Checked = True
+        Next
+        f.CheckBox_HZ.Checked = False
+        f.CheckBox_Mat.Checked = False
+        f.TextBox_Pos.Text = "1" : f.TextBox_Stck.Text = "2" : f.TextBox_ZNr.Text = "3"
+        f.TextBox_Benennung.Text = "4" : f.TextBox_HZ.Text = "0" : f.TextBox_Mat.Text = "0" : f.TextBox_Length.Text = "5"
+        f.RadioButtonTol1.Checked = True
+        Return f
+    End Function
+
+    'A text file with a header, decimal commas and a class tolerance; the last line has no length.
+    Public Sub Test_Import_TextFile()
+        Dim f As Form_SYSALIO_Import = Import_Form("import_txt")
+        f.CheckBox_DeleteColumnHeader.Checked = True
+        f.RadioButton_DecSep2.Checked = True
+        f.ComboBox_TolClass.Items.AddRange({"f", "m", "c", "v"})
+        f.ComboBox_TolClass.SelectedIndex = 1
+        f.RadioButtonTol2.Checked = True
+        Dim sFile As String = IO.Path.Combine(sUserDataFolder, "parts.txt")
+        IO.File.WriteAllText(sFile, "Pos" & vbTab & "Qty" & vbTab & "Drawing" & vbTab & "Name" & vbTab & "Length" & vbCrLf &
+            "1" & vbTab & "2" & vbTab & "Z-1" & vbTab & """Beam""" & vbTab & "1250,5" & vbCrLf &
+            "2" & vbTab & "4" & vbTab & "Z-2" & vbTab & "Post" & vbTab & "800" & vbCrLf &
+            "3" & vbTab & "1" & vbTab & "Z-3" & vbTab & "Brace" & vbCrLf, System.Text.Encoding.UTF8)
+
+        f.SYSALIO_Import_Txt(sFile)
+
+        Check(iPartsList_Count = 3, "three parts, header skipped: " & iPartsList_Count)
+        Check(sSYSALIO_PartsList(1, 2) = "2" And sSYSALIO_PartsList(1, 3) = "Z-1" And sSYSALIO_PartsList(1, 4) = """Beam""", "row 1 fields, quotes kept")
+        Check(sSYSALIO_PartsList(1, 11) = "1250.5", "decimal comma becomes dot: " & sSYSALIO_PartsList(1, 11))
+        Check(sSYSALIO_PartsList(1, 14).Contains("(m)") And Val(Replace(sSYSALIO_PartsList(1, 12), ",", ".")) = 1.2, "ISO 2768 m for 1250.5: " & sSYSALIO_PartsList(1, 14))
+        Check(sSYSALIO_PartsList(2, 11) = "800" And sSYSALIO_PartsList(2, 4) = "Post", "row 2")
+        Check(sSYSALIO_PartsList(3, 11) = "100" And sSYSALIO_PartsList(3, 4) = "Brace", "missing length gets 100, CR trimmed: " & sSYSALIO_PartsList(3, 11))
+        Check(sSYSALIO_PartsList(3, 5) = "-1" And sSYSALIO_PartsList(3, 15) = "000", "unresolved profile, no miter")
+        Check(bProjectChanged_Save, "project changed")
+    End Sub
+
+    'The clipboard button: three tab-separated rows, none with a header.
+    Public Sub Test_Import_Clipboard()
+        Dim f As Form_SYSALIO_Import = Import_Form("import_clip")
+        f.CheckBox_DeleteColumnHeader.Checked = False
+        f.CheckBox_RemoveQuotes.Checked = True
+        Clipboard.SetText("7" & vbTab & "1" & vbTab & "A" & vbTab & """Rail""" & vbTab & "100" & vbLf &
+                          "8" & vbTab & "2" & vbTab & "B" & vbTab & "Post" & vbTab & "200" & vbLf &
+                          "9" & vbTab & "3" & vbTab & "C" & vbTab & "Bar" & vbTab & "300")
+
+        GetType(Form_SYSALIO_Import).GetMethod("Button_Import_Clipboard_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
+
+        Check(iPartsList_Count = 3, "three parts: " & iPartsList_Count)
+        Check(sSYSALIO_PartsList(1, 1) = "7" And sSYSALIO_PartsList(1, 4) = "Rail" And sSYSALIO_PartsList(3, 11) = "300", "rows, quotes removed")
+        Check(sSYSALIO_ImportFileNameFull = "Clipboard.sysalio", "import name")
+    End Sub
+
+    'A configuration written by the import form loads again (header tag of 17 characters).
+    Public Sub Test_ImportConfig_SaveLoad()
+        Dim f As Form_SYSALIO_Import = Import_Form("import_imp")
+        Dim sFile As String = IO.Path.Combine(sUserDataFolder, "test.imp")
+        f.TextBox_Descr.Text = "Workshop"
+        iImp_Config_Anz = 1
+        Dim sConv() As String = {"", "KVH60x120", "C24", "4", "1", "160", "3", "1", "KVH 60x120"}
+        For k As Integer = 1 To 8
+            sImp_Config_Field(20, k) = sConv(k)
+        Next
+        f.SYSALIO_ImportConfig_Save(sFile)
+        sImp_Config_Field(0, 1) = "" : sImp_Config_Field(20, 1) = ""
+
+        f.SYSALIO_ImportConfig_Load(sFile)
+
+        Check(sImp_Config_Field(0, 1) = "Workshop" And sImp_Config_Field(4, 3) = "1" And sImp_Config_Field(10, 3) = "5", "configuration rows loaded")
+        Check(f.SYSALIO_Auto_Assign(" KVH60x120 ", "C24") = 20 And f.SYSALIO_Auto_Assign("KVH60x120", "C30") = 0, "assignment found")
+    End Sub
+
+    'An Advance Steel CSV: ten project data rows, then three parts of grades the converter does not map.
+    Public Sub Test_Import_AS()
+        Fresh_PartsList("import_as")
+        iImp_Config_Anz = 0
+        Dim f As Form_SYSALIO_AS_Import = Forms.Form_SYSALIO_AS_Import
+        f.RadioButtonTol1.Checked = True
+        sASImp_Config_FileNameFull = IO.Path.Combine(sUserDataFolder, "as.imp")
+        Dim sFile As String = IO.Path.Combine(sUserDataFolder, "as.csv")
+        IO.File.WriteAllText(sFile, "Hall 3" & vbCrLf & "P-0815" & vbCrLf & "Client" & vbCrLf & "Building" & vbCrLf & "Site" & vbCrLf &
+            "Customer" & vbCrLf & "2024-01-02" & vbCrLf & "Designer" & vbCrLf & "2024-01-03" & vbCrLf & "Drafter" & vbCrLf &
+            "A1;2;Rafter;KVH60x120;C24;2400;0;0;0;0" & vbCrLf &
+            "A2;1;Post;KVH60x120;C30;1800;0;0;0;0" & vbCrLf &
+            "A3;4;Strut;FL10x100;GL24;950;0;0;0;0" & vbCrLf, System.Text.Encoding.UTF8)
+
+        f.SYSALIO_Import_AS(sFile)
+
+        Check(iPartsList_Count = 3, "three parts: " & iPartsList_Count)
+        Check(sASteel_Import_PD(1) = "Hall 3" And sASteel_Import_PD(10) = "Drafter" And sPDescr(1) = "P-0815", "project data")
+        Check(sSYSALIO_PartsList(1, 3) = "A1" And sSYSALIO_PartsList(1, 2) = "2" And sSYSALIO_PartsList(1, 11) = "2400", "row 1")
+        Check(sSYSALIO_PartsList(2, 5) = "-1" And sSYSALIO_PartsList(3, 23) = "FL10x100 · GL24 · (imported)", "unknown grade stays unresolved, remark")
+        Check(IO.File.Exists(sASImp_Config_FileNameFull), "AS configuration saved")
+    End Sub
+
+    'CSV export of three parts: position, quantity, drawing number, length; dot becomes comma.
+    Public Sub Test_Export_CSV()
+        Fresh_Folders("export")
+        iPartsList_Count = 3
+        For i As Integer = 1 To 3
+            sSYSALIO_PartsList(i, 1) = "0" & i
+            sSYSALIO_PartsList(i, 2) = CStr(i)
+            sSYSALIO_PartsList(i, 3) = "Z;" & i
+            sSYSALIO_PartsList(i, 11) = (i * 100 + 0.5).ToString(Globalization.CultureInfo.InvariantCulture)
+        Next
+        Dim f As Form_SYSALIO_Export = Forms.Form_SYSALIO_Export
+        For i As Integer = 0 To iPL_ColAnz
+            bPartsList_ExportCol(i) = False
+        Next
+        For Each c As CheckBox In {f.CheckBox1, f.CheckBox2, f.CheckBox3, f.CheckBox7}
+            c.Checked = True
+        Next
+        f.CheckBoxU7.Checked = False
+        f.CheckBox13.Checked = False : f.CheckBox14.Checked = False : f.CheckBox15.Checked = False
+        iSYSALIO_ExportMode = 2
+        Dim sFile As String = IO.Path.Combine(sUserDataFolder, "parts.csv")
+
+        f.SYSALIO_Export(sFile)
+
+        Dim sRows() As String = IO.File.ReadAllText(sFile).Split({vbCrLf, vbCr}, StringSplitOptions.RemoveEmptyEntries)
+        Check(sRows.Length = 3, "three rows: " & sRows.Length)
+        Check(sRows(0) = "01;1;Z,1;100,5" And sRows(2) = "03;3;Z,3;300,5", "rows: " & sRows(0))
+    End Sub
+
+End Module

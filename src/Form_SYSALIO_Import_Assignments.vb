@@ -103,6 +103,7 @@ Public Class Form_SYSALIO_Import_Assignments
             ' This drops all rows and columns so the grid is rebuilt from the working copy. It
             ' runs again after every delete.
             .RowCount = 1
+            .CurrentCell = Nothing 'Mono: removing the columns must not leave a current cell behind
             .ColumnCount = 0
             .Refresh()
 

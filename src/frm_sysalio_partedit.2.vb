@@ -6,7 +6,7 @@ Partial Public Class frm_sysalio_partedit
     ''' the panels, fills the fields from defaults or from the parts list row iDB_Index, and loads
     ''' the custom profile icons.
     ''' </summary>
-    Private Sub frm_sysalio_partedit_Load(sender As Object, e As EventArgs)
+    Private Sub frm_sysalio_partedit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim ctrl As Control
         Dim i As Integer
 

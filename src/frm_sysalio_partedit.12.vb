@@ -22,7 +22,7 @@ Partial Public Class frm_sysalio_partedit
         Next
 
         'Kein
-        Me.RadioButton_G00.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\000.png")))
+        Me.RadioButton_G00.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\000.png")).Replace("\", IO.Path.DirectorySeparatorChar))
         ' G00 is shown in every mode and every set. Its image, on the line above, is loaded
         ' outside any Try. A missing or unreadable 000.png therefore throws out of this method
         ' before any other button is set up, and the final check loop does not run.
@@ -38,19 +38,19 @@ Partial Public Class frm_sysalio_partedit
                 ' none of the tags shown here.
                 Try
                     'A_VQ90
-                    Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\001.png")))
+                    Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\001.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                     Me.RadioButton_G01.Tag = "001"
                     Me.RadioButton_G01.Visible = True
 
-                    Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\002.png")))
+                    Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\002.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                     Me.RadioButton_G02.Tag = "002"
                     Me.RadioButton_G02.Visible = True
 
-                    Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\003.png")))
+                    Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\003.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                     Me.RadioButton_G03.Tag = "003"
                     Me.RadioButton_G03.Visible = True
 
-                    Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\004.png")))
+                    Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\004.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                     Me.RadioButton_G04.Tag = "004"
                     Me.RadioButton_G04.Visible = True
                 Catch ex As Exception
@@ -83,27 +83,27 @@ Partial Public Class frm_sysalio_partedit
                         ' to 59, is wider than that. A stored "058" is kept and matches no button.
                         Try
                             'A_VQ45Min
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\050.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\050.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "050"
                             Me.RadioButton_G01.Visible = True
 
-                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\051.png")))
+                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\051.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G02.Tag = "051"
                             Me.RadioButton_G02.Visible = True
 
-                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\052.png")))
+                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\052.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G03.Tag = "052"
                             Me.RadioButton_G03.Visible = True
 
-                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\053.png")))
+                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\053.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G04.Tag = "053"
                             Me.RadioButton_G04.Visible = True
 
-                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\054.png")))
+                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\054.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G05.Tag = "054"
                             Me.RadioButton_G05.Visible = True
 
-                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\055.png")))
+                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\055.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G06.Tag = "055"
                             Me.RadioButton_G06.Visible = True
 
@@ -127,39 +127,39 @@ Partial Public Class frm_sysalio_partedit
                         ' "075" reads as 75, which is above 69, and becomes "060".
                         Try
                             'A_VQ45Max
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\060.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\060.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "060"
                             Me.RadioButton_G01.Visible = True
 
-                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\061.png")))
+                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\061.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G02.Tag = "061"
                             Me.RadioButton_G02.Visible = True
 
-                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\062.png")))
+                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\062.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G03.Tag = "062"
                             Me.RadioButton_G03.Visible = True
 
-                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\063.png")))
+                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\063.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G04.Tag = "063"
                             Me.RadioButton_G04.Visible = True
 
-                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\064.png")))
+                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\064.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G05.Tag = "064"
                             Me.RadioButton_G05.Visible = True
 
-                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\065.png")))
+                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\065.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G06.Tag = "065"
                             Me.RadioButton_G06.Visible = True
 
-                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\066.png")))
+                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\066.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G07.Tag = "066"
                             Me.RadioButton_G07.Visible = True
 
-                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\067.png")))
+                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\067.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G08.Tag = "067"
                             Me.RadioButton_G08.Visible = True
 
-                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\068.png")))
+                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\068.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G09.Tag = "068"
                             Me.RadioButton_G09.Visible = True
                             If (Val(sG_Index) < 60 Or Val(sG_Index) > 69) = True Then
@@ -173,27 +173,27 @@ Partial Public Class frm_sysalio_partedit
                         ' falls back to "040".
                         Try
                             'C_UG28Klein
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\040.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\040.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "040"
                             Me.RadioButton_G01.Visible = True
 
-                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\041.png")))
+                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\041.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G02.Tag = "041"
                             Me.RadioButton_G02.Visible = True
 
-                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\042.png")))
+                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\042.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G03.Tag = "042"
                             Me.RadioButton_G03.Visible = True
 
-                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\043.png")))
+                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\043.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G04.Tag = "043"
                             Me.RadioButton_G04.Visible = True
 
-                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\044.png")))
+                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\044.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G05.Tag = "044"
                             Me.RadioButton_G05.Visible = True
 
-                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\045.png")))
+                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\045.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G06.Tag = "045"
                             Me.RadioButton_G06.Visible = True
                             ' "050" from set 1 reads as 50, which is above 49, so switching to
@@ -207,67 +207,67 @@ Partial Public Class frm_sysalio_partedit
                     Case 4
                         Try
                             ' T_RU45
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\020.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\020.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "020"
                             Me.RadioButton_G01.Visible = True
 
-                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\021.png")))
+                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\021.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G02.Tag = "021"
                             Me.RadioButton_G02.Visible = True
 
-                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\022.png")))
+                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\022.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G03.Tag = "022"
                             Me.RadioButton_G03.Visible = True
 
-                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\023.png")))
+                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\023.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G04.Tag = "023"
                             Me.RadioButton_G04.Visible = True
 
-                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\024.png")))
+                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\024.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G05.Tag = "024"
                             Me.RadioButton_G05.Visible = True
 
-                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\025.png")))
+                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\025.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G06.Tag = "025"
                             Me.RadioButton_G06.Visible = True
 
-                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\026.png")))
+                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\026.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G07.Tag = "026"
                             Me.RadioButton_G07.Visible = True
 
-                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\027.png")))
+                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\027.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G08.Tag = "027"
                             Me.RadioButton_G08.Visible = True
 
-                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\028.png")))
+                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\028.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G09.Tag = "028"
                             Me.RadioButton_G09.Visible = True
 
-                            Me.RadioButton_G10.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\029.png")))
+                            Me.RadioButton_G10.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\029.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G10.Tag = "029"
                             Me.RadioButton_G10.Visible = True
 
-                            Me.RadioButton_G11.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\030.png")))
+                            Me.RadioButton_G11.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\030.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G11.Tag = "030"
                             Me.RadioButton_G11.Visible = True
 
-                            Me.RadioButton_G12.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\031.png")))
+                            Me.RadioButton_G12.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\031.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G12.Tag = "031"
                             Me.RadioButton_G12.Visible = True
 
-                            Me.RadioButton_G13.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\032.png")))
+                            Me.RadioButton_G13.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\032.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G13.Tag = "032"
                             Me.RadioButton_G13.Visible = True
 
-                            Me.RadioButton_G14.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\033.png")))
+                            Me.RadioButton_G14.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\033.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G14.Tag = "033"
                             Me.RadioButton_G14.Visible = True
 
-                            Me.RadioButton_G15.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\034.png")))
+                            Me.RadioButton_G15.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\034.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G15.Tag = "034"
                             Me.RadioButton_G15.Visible = True
 
-                            Me.RadioButton_G16.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\035.png")))
+                            Me.RadioButton_G16.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\035.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G16.Tag = "035"
                             Me.RadioButton_G16.Visible = True
                             ' The range 20 to 39 covers twenty codes, while the tags shown run
@@ -284,39 +284,39 @@ Partial Public Class frm_sysalio_partedit
                         ' Set 5 shows 070 to 078 on nine buttons and accepts 70 to 79.
                         Try
                             'C_UG45
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\070.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\070.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "070"
                             Me.RadioButton_G01.Visible = True
 
-                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\071.png")))
+                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\071.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G02.Tag = "071"
                             Me.RadioButton_G02.Visible = True
 
-                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\072.png")))
+                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\072.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G03.Tag = "072"
                             Me.RadioButton_G03.Visible = True
 
-                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\073.png")))
+                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\073.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G04.Tag = "073"
                             Me.RadioButton_G04.Visible = True
 
-                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\074.png")))
+                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\074.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G05.Tag = "074"
                             Me.RadioButton_G05.Visible = True
 
-                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\075.png")))
+                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\075.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G06.Tag = "075"
                             Me.RadioButton_G06.Visible = True
 
-                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\076.png")))
+                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\076.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G07.Tag = "076"
                             Me.RadioButton_G07.Visible = True
 
-                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\077.png")))
+                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\077.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G08.Tag = "077"
                             Me.RadioButton_G08.Visible = True
 
-                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\078.png")))
+                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\078.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G09.Tag = "078"
                             Me.RadioButton_G09.Visible = True
                             If (Val(sG_Index) < 70 Or Val(sG_Index) > 79) = True Then
@@ -331,11 +331,11 @@ Partial Public Class frm_sysalio_partedit
                         ' keep any tag given earlier.
                         Try
                             ' B_'C_UG28>    C_UG95 (für Einfache Minimalcut)
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\080.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\080.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "080"
                             Me.RadioButton_G01.Visible = True
 
-                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\081.png")))
+                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\081.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G02.Tag = "081"
                             Me.RadioButton_G02.Visible = True
 
@@ -343,55 +343,55 @@ Partial Public Class frm_sysalio_partedit
                             ' before 086, and 094 sits between 086 and 088. The Tag, not the
                             ' button position, identifies the shape, so moving a button changes
                             ' only where it appears.
-                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\083.png")))
+                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\083.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G03.Tag = "083"
                             Me.RadioButton_G03.Visible = True
 
-                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\082.png")))
+                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\082.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G04.Tag = "082"
                             Me.RadioButton_G04.Visible = True
 
-                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\084.png")))
+                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\084.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G05.Tag = "084"
                             Me.RadioButton_G05.Visible = True
 
-                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\085.png")))
+                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\085.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G06.Tag = "085"
                             Me.RadioButton_G06.Visible = True
 
-                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\087.png")))
+                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\087.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G07.Tag = "087"
                             Me.RadioButton_G07.Visible = True
 
-                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\086.png")))
+                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\086.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G08.Tag = "086"
                             Me.RadioButton_G08.Visible = True
 
-                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\094.png")))
+                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\094.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G09.Tag = "094"
                             Me.RadioButton_G09.Visible = True
 
-                            Me.RadioButton_G10.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\088.png")))
+                            Me.RadioButton_G10.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\088.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G10.Tag = "088"
                             Me.RadioButton_G10.Visible = True
 
-                            Me.RadioButton_G11.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\089.png")))
+                            Me.RadioButton_G11.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\089.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G11.Tag = "089"
                             Me.RadioButton_G11.Visible = True
 
-                            Me.RadioButton_G12.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\090.png")))
+                            Me.RadioButton_G12.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\090.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G12.Tag = "090"
                             Me.RadioButton_G12.Visible = True
 
-                            Me.RadioButton_G13.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\091.png")))
+                            Me.RadioButton_G13.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\091.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G13.Tag = "091"
                             Me.RadioButton_G13.Visible = True
 
-                            Me.RadioButton_G14.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\092.png")))
+                            Me.RadioButton_G14.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\092.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G14.Tag = "092"
                             Me.RadioButton_G14.Visible = True
 
-                            Me.RadioButton_G15.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\093.png")))
+                            Me.RadioButton_G15.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\093.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G15.Tag = "093"
                             Me.RadioButton_G15.Visible = True
 
@@ -408,35 +408,35 @@ Partial Public Class frm_sysalio_partedit
                     Case 7
                         Try
                             'C_UG95Range
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\100.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\100.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "100"
                             Me.RadioButton_G01.Visible = True
 
-                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\101.png")))
+                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\101.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G02.Tag = "101"
                             Me.RadioButton_G02.Visible = True
 
-                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\102.png")))
+                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\102.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G03.Tag = "102"
                             Me.RadioButton_G03.Visible = True
 
-                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\103.png")))
+                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\103.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G04.Tag = "103"
                             Me.RadioButton_G04.Visible = True
 
-                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\104.png")))
+                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\104.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G05.Tag = "104"
                             Me.RadioButton_G05.Visible = True
 
-                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\105.png")))
+                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\105.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G06.Tag = "105"
                             Me.RadioButton_G06.Visible = True
 
-                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\107.png")))
+                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\107.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G07.Tag = "107"
                             Me.RadioButton_G07.Visible = True
 
-                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\108.png")))
+                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\108.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G08.Tag = "108"
                             Me.RadioButton_G08.Visible = True
 
@@ -454,19 +454,19 @@ Partial Public Class frm_sysalio_partedit
                         ' from earlier sets are still seen by the final check loop.
                         Try
                             ' C_KL95Kl
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\120.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\120.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "120"
                             Me.RadioButton_G01.Visible = True
 
-                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\121.png")))
+                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\121.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G02.Tag = "121"
                             Me.RadioButton_G02.Visible = True
 
-                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\122.png")))
+                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\122.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G03.Tag = "122"
                             Me.RadioButton_G03.Visible = True
 
-                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\123.png")))
+                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\123.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G04.Tag = "123"
                             Me.RadioButton_G04.Visible = True
 
@@ -484,39 +484,39 @@ Partial Public Class frm_sysalio_partedit
                         ' 130 to 139. A stored "139" is kept without a matching button.
                         Try
                             'C_KL95Gr
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\130.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\130.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "130"
                             Me.RadioButton_G01.Visible = True
 
-                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\131.png")))
+                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\131.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G02.Tag = "131"
                             Me.RadioButton_G02.Visible = True
 
-                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\132.png")))
+                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\132.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G03.Tag = "132"
                             Me.RadioButton_G03.Visible = True
 
-                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\137.png")))
+                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\137.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G04.Tag = "137"
                             Me.RadioButton_G04.Visible = True
 
-                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\138.png")))
+                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\138.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G05.Tag = "138"
                             Me.RadioButton_G05.Visible = True
 
-                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\133.png")))
+                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\133.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G06.Tag = "133"
                             Me.RadioButton_G06.Visible = True
 
-                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\136.png")))
+                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\136.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G07.Tag = "136"
                             Me.RadioButton_G07.Visible = True
 
-                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\134.png")))
+                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\134.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G08.Tag = "134"
                             Me.RadioButton_G08.Visible = True
 
-                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\135.png")))
+                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\135.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G09.Tag = "135"
                             Me.RadioButton_G09.Visible = True
 
@@ -532,71 +532,71 @@ Partial Public Class frm_sysalio_partedit
                         ' not numeric order: 243, 244, 245 and 246 appear between lower codes.
                         Try
                             'Z-Prof
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\230.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\230.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "230"
                             Me.RadioButton_G01.Visible = True
 
-                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\231.png")))
+                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\231.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G02.Tag = "231"
                             Me.RadioButton_G02.Visible = True
 
-                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\232.png")))
+                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\232.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G03.Tag = "232"
                             Me.RadioButton_G03.Visible = True
 
-                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\243.png")))
+                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\243.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G04.Tag = "243"
                             Me.RadioButton_G04.Visible = True
 
-                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\244.png")))
+                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\244.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G05.Tag = "244"
                             Me.RadioButton_G05.Visible = True
 
-                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\233.png")))
+                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\233.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G06.Tag = "233"
                             Me.RadioButton_G06.Visible = True
 
-                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\236.png")))
+                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\236.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G07.Tag = "236"
                             Me.RadioButton_G07.Visible = True
 
-                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\234.png")))
+                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\234.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G08.Tag = "234"
                             Me.RadioButton_G08.Visible = True
 
-                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\235.png")))
+                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\235.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G09.Tag = "235"
                             Me.RadioButton_G09.Visible = True
 
-                            Me.RadioButton_G10.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\237.png")))
+                            Me.RadioButton_G10.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\237.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G10.Tag = "237"
                             Me.RadioButton_G10.Visible = True
 
-                            Me.RadioButton_G11.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\238.png")))
+                            Me.RadioButton_G11.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\238.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G11.Tag = "238"
                             Me.RadioButton_G11.Visible = True
 
-                            Me.RadioButton_G12.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\245.png")))
+                            Me.RadioButton_G12.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\245.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G12.Tag = "245"
                             Me.RadioButton_G12.Visible = True
 
-                            Me.RadioButton_G13.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\246.png")))
+                            Me.RadioButton_G13.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\246.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G13.Tag = "246"
                             Me.RadioButton_G13.Visible = True
 
-                            Me.RadioButton_G14.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\239.png")))
+                            Me.RadioButton_G14.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\239.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G14.Tag = "239"
                             Me.RadioButton_G14.Visible = True
 
-                            Me.RadioButton_G15.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\242.png")))
+                            Me.RadioButton_G15.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\242.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G15.Tag = "242"
                             Me.RadioButton_G15.Visible = True
 
-                            Me.RadioButton_G16.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\240.png")))
+                            Me.RadioButton_G16.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\240.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G16.Tag = "240"
                             Me.RadioButton_G16.Visible = True
 
-                            Me.RadioButton_G17.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\241.png")))
+                            Me.RadioButton_G17.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\241.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G17.Tag = "241"
                             Me.RadioButton_G17.Visible = True
 
@@ -615,39 +615,39 @@ Partial Public Class frm_sysalio_partedit
                         ' to no set in this Select, so a stored "150" falls back to "160".
                         Try
                             'B_DB125KL
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\160.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\160.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "160"
                             Me.RadioButton_G01.Visible = True
 
-                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\161.png")))
+                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\161.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G02.Tag = "161"
                             Me.RadioButton_G02.Visible = True
 
-                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\162.png")))
+                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\162.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G03.Tag = "162"
                             Me.RadioButton_G03.Visible = True
 
-                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\163.png")))
+                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\163.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G04.Tag = "163"
                             Me.RadioButton_G04.Visible = True
 
-                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\164.png")))
+                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\164.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G05.Tag = "164"
                             Me.RadioButton_G05.Visible = True
 
-                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\165.png")))
+                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\165.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G06.Tag = "165"
                             Me.RadioButton_G06.Visible = True
 
-                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\166.png")))
+                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\166.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G07.Tag = "166"
                             Me.RadioButton_G07.Visible = True
 
-                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\167.png")))
+                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\167.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G08.Tag = "167"
                             Me.RadioButton_G08.Visible = True
 
-                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\168.png")))
+                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\168.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G09.Tag = "168"
                             Me.RadioButton_G09.Visible = True
                             If (Val(sG_Index) < 160 Or Val(sG_Index) > 169) = True Then
@@ -660,27 +660,27 @@ Partial Public Class frm_sysalio_partedit
                         ' Set 12 shows 170 to 175 and accepts 170 to 179.
                         Try
                             'Sabo_Kleiner_Links / Rechts
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\170.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\170.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "170"
                             Me.RadioButton_G01.Visible = True
 
-                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\171.png")))
+                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\171.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G02.Tag = "171"
                             Me.RadioButton_G02.Visible = True
 
-                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\172.png")))
+                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\172.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G03.Tag = "172"
                             Me.RadioButton_G03.Visible = True
 
-                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\173.png")))
+                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\173.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G04.Tag = "173"
                             Me.RadioButton_G04.Visible = True
 
-                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\174.png")))
+                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\174.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G05.Tag = "174"
                             Me.RadioButton_G05.Visible = True
 
-                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\175.png")))
+                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\175.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G06.Tag = "175"
                             Me.RadioButton_G06.Visible = True
 
@@ -694,27 +694,27 @@ Partial Public Class frm_sysalio_partedit
                         ' Set 13 shows 180 to 185 and accepts 180 to 189.
                         Try
                             'Sabo_Kleiner_Oben
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\180.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\180.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "180"
                             Me.RadioButton_G01.Visible = True
 
-                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\181.png")))
+                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\181.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G02.Tag = "181"
                             Me.RadioButton_G02.Visible = True
 
-                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\182.png")))
+                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\182.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G03.Tag = "182"
                             Me.RadioButton_G03.Visible = True
 
-                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\183.png")))
+                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\183.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G04.Tag = "183"
                             Me.RadioButton_G04.Visible = True
 
-                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\184.png")))
+                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\184.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G05.Tag = "184"
                             Me.RadioButton_G05.Visible = True
 
-                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\185.png")))
+                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\185.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G06.Tag = "185"
                             Me.RadioButton_G06.Visible = True
                             If (Val(sG_Index) < 180 Or Val(sG_Index) > 189) = True Then
@@ -726,7 +726,7 @@ Partial Public Class frm_sysalio_partedit
                     Case 14
                         Try
                             'Sabo_Kleiner_Unten
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\190.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\190.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "190"
                             Me.RadioButton_G01.Visible = True
 
@@ -743,19 +743,19 @@ Partial Public Class frm_sysalio_partedit
                         ' Set 15 shows four shapes, 200 to 203, and accepts 200 to 209.
                         Try
                             'Sabo_Links_Kleiner
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\200.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\200.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "200"
                             Me.RadioButton_G01.Visible = True
 
-                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\201.png")))
+                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\201.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G02.Tag = "201"
                             Me.RadioButton_G02.Visible = True
 
-                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\202.png")))
+                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\202.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G03.Tag = "202"
                             Me.RadioButton_G03.Visible = True
 
-                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\203.png")))
+                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\203.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G04.Tag = "203"
                             Me.RadioButton_G04.Visible = True
                             If (Val(sG_Index) < 200 Or Val(sG_Index) > 209) = True Then
@@ -770,39 +770,39 @@ Partial Public Class frm_sysalio_partedit
                         ' set 10 reads as 248, which is below 250, and becomes "250".
                         Try
                             ' A_VQ90Min
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\250.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\250.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "250"
                             Me.RadioButton_G01.Visible = True
 
-                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\251.png")))
+                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\251.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G02.Tag = "251"
                             Me.RadioButton_G02.Visible = True
 
-                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\252.png")))
+                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\252.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G03.Tag = "252"
                             Me.RadioButton_G03.Visible = True
 
-                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\253.png")))
+                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\253.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G04.Tag = "253"
                             Me.RadioButton_G04.Visible = True
 
-                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\254.png")))
+                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\254.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G05.Tag = "254"
                             Me.RadioButton_G05.Visible = True
 
-                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\255.png")))
+                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\255.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G06.Tag = "255"
                             Me.RadioButton_G06.Visible = True
 
-                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\256.png")))
+                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\256.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G07.Tag = "256"
                             Me.RadioButton_G07.Visible = True
 
-                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\257.png")))
+                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\257.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G08.Tag = "257"
                             Me.RadioButton_G08.Visible = True
 
-                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\258.png")))
+                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\258.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G09.Tag = "258"
                             Me.RadioButton_G09.Visible = True
 
@@ -818,39 +818,39 @@ Partial Public Class frm_sysalio_partedit
                         ' back to "270".
                         Try
                             'B_KL95
-                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\270.png")))
+                            Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\270.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G01.Tag = "270"
                             Me.RadioButton_G01.Visible = True
 
-                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\271.png")))
+                            Me.RadioButton_G02.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\271.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G02.Tag = "271"
                             Me.RadioButton_G02.Visible = True
 
-                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\272.png")))
+                            Me.RadioButton_G03.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\272.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G03.Tag = "272"
                             Me.RadioButton_G03.Visible = True
 
-                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\273.png")))
+                            Me.RadioButton_G04.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\273.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G04.Tag = "273"
                             Me.RadioButton_G04.Visible = True
 
-                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\274.png")))
+                            Me.RadioButton_G05.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\274.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G05.Tag = "274"
                             Me.RadioButton_G05.Visible = True
 
-                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\275.png")))
+                            Me.RadioButton_G06.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\275.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G06.Tag = "275"
                             Me.RadioButton_G06.Visible = True
 
-                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\276.png")))
+                            Me.RadioButton_G07.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\276.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G07.Tag = "276"
                             Me.RadioButton_G07.Visible = True
 
-                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\277.png")))
+                            Me.RadioButton_G08.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\277.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G08.Tag = "277"
                             Me.RadioButton_G08.Visible = True
 
-                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\278.png")))
+                            Me.RadioButton_G09.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\278.png")).Replace("\", IO.Path.DirectorySeparatorChar))
                             Me.RadioButton_G09.Tag = "278"
                             Me.RadioButton_G09.Visible = True
                             If (Val(sG_Index) < 270 Or Val(sG_Index) > 279) = True Then

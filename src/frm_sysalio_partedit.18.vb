@@ -69,7 +69,7 @@ Partial Public Class frm_sysalio_partedit
                 ' For group 4, "-" or "background" means the default image; any other value is
                 ' used as the full path unchanged.
                 If mdl_sysalio_dim.sGFX_File = "-" Or mdl_sysalio_dim.sGFX_File = "background" Then
-                    mdl_sysalio_dim.sGFX_FullFileName = Application.StartupPath & "\gfx\p_gfx\background.png"
+                    mdl_sysalio_dim.sGFX_FullFileName = (Application.StartupPath & "\gfx\p_gfx\background.png").Replace("\", IO.Path.DirectorySeparatorChar)
                 Else
                     mdl_sysalio_dim.sGFX_FullFileName = mdl_sysalio_dim.sGFX_File
                 End If
@@ -78,7 +78,7 @@ Partial Public Class frm_sysalio_partedit
                 If mdl_sysalio_dim.sGFX_File = "background" Then
                     mdl_sysalio_dim.sGFX_File = "background.png"
                 End If
-                mdl_sysalio_dim.sGFX_FullFileName = Application.StartupPath & "\gfx\p_gfx\" & mdl_sysalio_dim.sGFX_File
+                mdl_sysalio_dim.sGFX_FullFileName = (Application.StartupPath & "\gfx\p_gfx\" & mdl_sysalio_dim.sGFX_File).Replace("\", IO.Path.DirectorySeparatorChar)
         End Select
         mdl_sysalio_dim.sDefCalc_GFX_FullFileName = mdl_sysalio_dim.sGFX_FullFileName
         ' The form closes only when opened from the bending calculation.

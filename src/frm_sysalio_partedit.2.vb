@@ -639,9 +639,9 @@ Partial Public Class frm_sysalio_partedit
         For i = 1 To iCProfil_Anz
             If sCProfil_IconFile(i) = "-" Then
                 If i < 10 Then
-                    sCProfil_IconFullFileName = Application.StartupPath & "\gfx\user_icons\user_0" & i.ToString & "_32x32.png"
+                    sCProfil_IconFullFileName = (Application.StartupPath & "\gfx\user_icons\user_0" & i.ToString & "_32x32.png").Replace("\", IO.Path.DirectorySeparatorChar)
                 Else
-                    sCProfil_IconFullFileName = Application.StartupPath & "\gfx\user_icons\user_" & i.ToString & "_32x32.png"
+                    sCProfil_IconFullFileName = (Application.StartupPath & "\gfx\user_icons\user_" & i.ToString & "_32x32.png").Replace("\", IO.Path.DirectorySeparatorChar)
                 End If
             Else
                 sCProfil_IconFullFileName = sCProfil_IconFile(i)

@@ -626,7 +626,7 @@ Partial Public Class frm_sysalio_partedit
             Case "4"
                 'castings
                 If sGFX_File = "-" Or sGFX_File = "background" Then
-                    sGFX_FullFileName = Application.StartupPath & "\gfx\p_gfx\background.png"
+                    sGFX_FullFileName = (Application.StartupPath & "\gfx\p_gfx\background.png").Replace("\", IO.Path.DirectorySeparatorChar)
 
                 Else
                     sGFX_FullFileName = sGFX_File
@@ -636,7 +636,7 @@ Partial Public Class frm_sysalio_partedit
                 ' here.
                 If sGFX_File = "background" Then sGFX_File = "background.png"
 
-                sGFX_FullFileName = Application.StartupPath & "\gfx\p_gfx\" & sGFX_File
+                sGFX_FullFileName = (Application.StartupPath & "\gfx\p_gfx\" & sGFX_File).Replace("\", IO.Path.DirectorySeparatorChar)
         End Select
 
         ' If loading fails, a message is shown and PictureBox_GFX keeps its previous image, which

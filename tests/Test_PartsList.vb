@@ -1,0 +1,128 @@
+Imports System.Reflection
+
+'Parts list: the part editor writes parts into sSYSALIO_PartsList; delete and move renumber/swap rows.
+Module Test_PartsList
+
+    'Runs a private routine of a form as its event would (sender Nothing, EventArgs.Empty).
+    Private Sub Run(ByVal f As Object, ByVal sName As String)
+        Dim m As MethodInfo = f.GetType().GetMethod(sName, BindingFlags.NonPublic Or BindingFlags.Instance)
+        If m.GetParameters().Length = 0 Then
+            m.Invoke(f, Nothing)
+        Else
+            m.Invoke(f, New Object() {Nothing, EventArgs.Empty})
+        End If
+    End Sub
+
+    'One steel profile (index 1) with two sizes and two materials, and the blank pictures the editor loads.
+    Private Sub Setup_Catalogue()
+        Fresh_Folders("partslist")
+        Dim sGfx As String = IO.Path.Combine(Application.StartupPath, "gfx")
+        IO.Directory.CreateDirectory(IO.Path.Combine(sGfx, "p_gfx"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(sGfx, "miter_cut"))
+        Using bmp As New Drawing.Bitmap(2, 2)
+            bmp.Save(IO.Path.Combine(sGfx, "p_gfx", "background.png"), Drawing.Imaging.ImageFormat.Png)
+            For i As Integer = 0 To 4
+                bmp.Save(IO.Path.Combine(sGfx, "miter_cut", "00" & i.ToString & ".png"), Drawing.Imaging.ImageFormat.Png)
+            Next
+        End Using
+
+        iLanguage = 1
+        iPartsList_CountMax = 20000
+        iPartsList_Count = 0
+        iDB_Index = 0
+        For i As Integer = 10 To 13 : sLX_TolCalc(i) = "class " & i.ToString : Next
+        sPE_Tol_Default(1) = "1" : sPE_Tol_Default(2) = "1" : sPE_Tol_Default(3) = "0" : sPE_Tol_Default(4) = "0"
+        sCurrencyField(1, 1) = "EUR" : sCurrencyField(1, 2) = "1"
+        iCurrencyPointer = 1
+        sHAuswahl_Last = "2"
+        bPartEditAddAlwaysExtended = False
+
+        sSProfil_Bez(1, 1) = "Flachstahl"
+        sSProfil_GFX(1) = "background.png"
+        sSProfil_BezK(1, 1) = "FL" : iSProfil_BezK_No(1) = 1
+        iSProfil_TypAnz(1) = 2 : iSProfil_GeoAnz(1) = 1 : iSProfil_MatAnz(1) = 2
+        sSProfil_GeoData(1, 1, 0) = "FL 40x5" : sSProfil_GeoData(1, 2, 0) = "FL 50x5"
+        sSProfil_Mat(1, 1, 5) = "1" : sSProfil_Mat(1, 1, 2) = "S235JR"
+        sSProfil_Mat(1, 2, 5) = "1" : sSProfil_Mat(1, 2, 2) = "S355J2"
+        Dim iRow As Integer = 0
+        For g As Integer = 1 To 2
+            For m As Integer = 1 To 2
+                iRow = (g - 1) * 2 + m
+                sSProfil_Typ(1, iRow, 1) = sSProfil_GeoData(1, g, 0) & " " & sSProfil_Mat(1, m, 2)
+                sSProfil_Typ(1, iRow, 6) = (1.57 * g).ToString(Globalization.CultureInfo.InvariantCulture)
+                sSProfil_Typ(1, iRow, 7) = (1.57 * g).ToString(Globalization.CultureInfo.InvariantCulture)
+                sSProfil_Typ(1, iRow, 16) = "0"
+            Next
+        Next
+        iSProfil_GeoPointer(1) = 1 : iSProfil_MatPointer(1) = 1
+    End Sub
+
+    Public Sub Test_PartEdit_Add_Edit()
+        Setup_Catalogue()
+
+        ' Add: expert view, steel profile 1, second size, second material, 3 pieces of 1250 mm.
+        iPartEditMode = 1
+        Dim f As New frm_sysalio_partedit
+        Run(f, "frm_sysalio_partedit_Load")
+        Check(f.TextBox_Pos.Text = "01", "new part proposes position 01, got " & f.TextBox_Pos.Text)
+        f.TextBox_Stck.Text = "3"
+        f.TextBox_Length.Text = "1250"
+        Run(f, "Button_Advanced_Click")
+        f.RadioButton1.Checked = True
+        f.ComboBox_Auswahl.SelectedIndex = 1
+        f.ComboBox_Mat.SelectedIndex = 1
+        Run(f, "Button_Apply_Click")
+        Check(bPartEdit_Canceled = False, "apply is not a cancel")
+        Check(iPartsList_Count = 1, "one part in the list, got " & iPartsList_Count)
+        Check(sSYSALIO_PartsList(1, 0) = "1" And sSYSALIO_PartsList(1, 1) = "01" And sSYSALIO_PartsList(1, 2) = "3", "record, position, quantity")
+        Check(sSYSALIO_PartsList(1, 5) = "2" And sSYSALIO_PartsList(1, 6) = "1", "group and profile, got " & sSYSALIO_PartsList(1, 5) & "/" & sSYSALIO_PartsList(1, 6))
+        Check(sSYSALIO_PartsList(1, 8) = "2" And sSYSALIO_PartsList(1, 9) = "2", "size and material pointers, got " & sSYSALIO_PartsList(1, 8) & "/" & sSYSALIO_PartsList(1, 9))
+        Check(sSYSALIO_PartsList(1, 10) = "FL 50x5 S355J2", "catalogue designation, got " & sSYSALIO_PartsList(1, 10))
+        Check(sSYSALIO_PartsList(1, 11) = "1250" And sSYSALIO_PartsList(1, 14) = "-" And sSYSALIO_PartsList(1, 15) = "000", "length, tolerance text, miter code")
+
+        ' Edit: the editor loads the row, a new quantity and length are written back in place.
+        iPartEditMode = 3
+        iDB_Index = 1
+        Dim f2 As New frm_sysalio_partedit
+        Run(f2, "frm_sysalio_partedit_Load")
+        Check(f2.TextBox_Length.Text = "1250" And f2.TextBox_Stck.Text = "3", "edit loads the row")
+        Check(f2.ComboBox_Auswahl.SelectedIndex = 1 And f2.ComboBox_Mat.SelectedIndex = 1, "edit restores size and material")
+        f2.TextBox_Stck.Text = "5"
+        f2.TextBox_Length.Text = "800"
+        f2.RadioButtonTol3.Checked = True
+        f2.RadioButtonTol1_PlusMinus.Checked = True
+        f2.TextBox_LTol1.Text = "0.5"
+        Run(f2, "Button_Apply_Click")
+        Check(iPartsList_Count = 1, "edit keeps the count")
+        Check(sSYSALIO_PartsList(1, 2) = "5" And sSYSALIO_PartsList(1, 11) = "800", "edit writes quantity and length")
+        Check(sSYSALIO_PartsList(1, 10) = "FL 50x5 S355J2", "edit keeps the profile, got " & sSYSALIO_PartsList(1, 10))
+        Check(sSYSALIO_PartsList(1, 12) = "0.5" And sSYSALIO_PartsList(1, 13) = "-0.5" And sSYSALIO_PartsList(1, 14) = "± 0.5", "manual tolerance, got " & sSYSALIO_PartsList(1, 14))
+
+        ' Cancel leaves the list unchanged.
+        iPartEditMode = 2
+        Dim f3 As New frm_sysalio_partedit
+        Run(f3, "frm_sysalio_partedit_Load")
+        f3.TextBox_Stck.Text = "9"
+        Run(f3, "Button_Cancel_Click")
+        Check(bPartEdit_Canceled = True And iPartsList_Count = 1 And sSYSALIO_PartsList(1, 2) = "5", "cancel changes nothing")
+    End Sub
+
+    Public Sub Test_PartsList_Delete_Move()
+        iPartsList_Count = 3
+        For i As Integer = 1 To 3
+            For j As Integer = 0 To iPL_ColAnz : sSYSALIO_PartsList(i, j) = "-" : Next
+            sSYSALIO_PartsList(i, 0) = i.ToString
+            sSYSALIO_PartsList(i, 1) = "0" & i.ToString
+            sSYSALIO_PartsList(i, 4) = "part " & i.ToString
+        Next
+        Dim m As New frm_sysalio_main
+        m.PartsList_Swap(2, 3)
+        Check(sSYSALIO_PartsList(2, 4) = "part 3" And sSYSALIO_PartsList(3, 4) = "part 2", "move swaps the parts")
+        Check(sSYSALIO_PartsList(2, 1) = "02" And sSYSALIO_PartsList(3, 0) = "3", "record numbers and positions stay in place")
+        m.PartsList_Delete(1)
+        Check(iPartsList_Count = 2, "delete lowers the count")
+        Check(sSYSALIO_PartsList(1, 0) = "1" And sSYSALIO_PartsList(1, 4) = "part 3" And sSYSALIO_PartsList(2, 0) = "2" And sSYSALIO_PartsList(2, 4) = "part 2", "rows move up and are renumbered")
+        Check(sSYSALIO_PartsList(3, 4) = "", "the freed row is emptied")
+    End Sub
+
+End Module

@@ -62,8 +62,10 @@ Partial Public Class frm_sysalio_partedit
         End With
 
         ' The tolerance text is rebuilt only in the second tolerance mode, and only after the
-        ' length text has been tidied.
+        ' length text has been tidied. Mass, price, surface and volume follow the new length.
         If RadioButtonTol2.Checked Then Create_TolString()
+        Show_Mass_Price_CutLoss()
+        Show_Ao_V()
     End Sub
 
     ''' <summary>

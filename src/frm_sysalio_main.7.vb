@@ -151,17 +151,10 @@ Partial Public Class frm_sysalio_main
         '-----------------------------------------------------------------------------------------------------------------------------
         With DataGridView_PartList
             ' Clears every row and column so each call rebuilds the grid from nothing. The styling
-<<<<<<< HEAD
             ' below relies on grid row n-1 holding record n.
             .RowCount = 1
             .CurrentCell = Nothing 'Mono: removing the columns must not leave a current cell behind
             .ColumnCount = 0
-=======
-            ' below relies on grid row n-1 holding record n. Rows go before columns: Mono's grid
-            ' fails moving a current cell while RowCount/ColumnCount remove columns.
-            .Rows.Clear()
-            .Columns.Clear()
->>>>>>> i5
             .Refresh()
             ' Set before any row is added so that every added row takes this height.
             .RowTemplate.Height = 34

@@ -85,7 +85,7 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
         Select Case sHAuswahl
             Case "4"
                 If sGFX_File = "-" Or sGFX_File = "background" Then
-                    sGFX_FullFileName = Application.StartupPath & "\gfx\p_gfx\background.png"
+                    sGFX_FullFileName = (Application.StartupPath & "\gfx\p_gfx\background.png").Replace("\", IO.Path.DirectorySeparatorChar)
                 Else
                     sGFX_FullFileName = sGFX_File
                 End If
@@ -95,7 +95,7 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
                 PictureBox_GFX.Image = frm_sysalio_datawizard_edit.PictureBox_GFX.Image
 
             Case Else
-                sGFX_FullFileName = Application.StartupPath & "\gfx\p_gfx\" & sGFX_File
+                sGFX_FullFileName = (Application.StartupPath & "\gfx\p_gfx\" & sGFX_File).Replace("\", IO.Path.DirectorySeparatorChar)
         End Select
 
         If sHAuswahl <> "99" Then

@@ -11,12 +11,12 @@ Partial Public Class frm_sysalio_datawizard_edit
             iDW_Mat_CurrentRow = -1
             For i = 0 To DataGridView_Mat.RowCount - 1
                 If DataGridView_Mat.Rows(i).Selected = True Then
-                    iDW_Dim_CurrentRow = i
+                    iDW_Mat_CurrentRow = i
                     Exit For
                 End If
             Next
             ' Material arrays are 1-based, grid rows 0-based, hence the +1.
-            iDW_Mat_Index = iDW_Dim_CurrentRow + 1
+            iDW_Mat_Index = iDW_Mat_CurrentRow + 1
         End If
     End Sub
 

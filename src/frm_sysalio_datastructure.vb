@@ -243,7 +243,7 @@ Public Class frm_sysalio_datastructure
                 ErrMsg = 1
                 GoTo Aus
             End If
-            iPDF_Rule_SubPath = 1
+            iPDF_Rule_SubPath = 2
         End If
         '
         If RadioButton_RS3.Checked = True Then

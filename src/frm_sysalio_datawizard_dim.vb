@@ -1,7 +1,7 @@
 Partial Public Class frm_sysalio_datawizard_dim
     Inherits System.Windows.Forms.Form
 
-    Private Sub frm_sysalio_datawizard_dim_Load(sender As Object, e As EventArgs)
+    Private Sub frm_sysalio_datawizard_dim_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' AutoScaleMode is changed only when iASM_Other(1) is 1.
         If iASM_Other(1) = 1 Then Me.AutoScaleMode = iASM_Other(0)
@@ -219,7 +219,7 @@ Partial Public Class frm_sysalio_datawizard_dim
 
     End Sub
 
-    Private Sub frm_sysalio_datawizard_dim_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub frm_sysalio_datawizard_dim_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         If bZoomWindow_GFX_Show Then Form_SYSALIO_ZoomWindow_GFX.Close()
         ' The flag is cleared even when no zoom window was open.
         bZoomWindow_GFX_Show = False

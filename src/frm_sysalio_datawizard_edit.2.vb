@@ -291,5 +291,129 @@ Partial Public Class frm_sysalio_datawizard_edit
         Fill_DGV_Info()
     End Sub
 
+    ''' <summary>
+    ''' Same as Set_VAProfileData_Tmp but reads the steel (S) profile tables.
+    ''' </summary>
+    Private Sub Set_SProfileData_Tmp()
+        Dim music_temp, music_temp2, music_LoopEnd, music_CharPos As Integer
+
+        Select Case iDataWizard_Mode
+            Case 1
+
+                iDW_UID = iSProfil_UniqueIDCounter + 1
+                iDataWizard_Auswahl = iSProfil_Anz + 1
+                sDW_Bez = "-"
+                sDW_BezK = "-"
+                sDW_GFXFile = "-"
+                sDW_IconFile = "-"
+                iDW_MiterCutSet = 0
+                iDW_Standard_AqTyp = 0
+                iDW_Standard_Dec = 3
+                iDW_Standard_Start = 0
+                iDW_MatAnz = 0
+                iDW_MatPointer = 0
+                sDW_Mat = Nothing : ReDim sDW_Mat(12, 41)
+                iDW_TypAnz = 0
+                sDW_Typ = Nothing : ReDim sDW_Typ(12000, 20)
+                iDW_GeoAnz = 1
+                sDW_GeoTypUnit = Nothing : ReDim sDW_GeoTypUnit(3, 30)
+                sDW_GeoData = Nothing : ReDim sDW_GeoData(999, 30)
+                sDW_DefaultChoice_LL = "000001000000"
+                CheckBox_LL_6000.Checked = True
+                sDW_Default_LL_mm = "0"
+                sDW_Default_LLmin = "0"
+                sDW_Default_CutAdd = "1.5"
+                sDW_Default_EndAdd = "10"
+                sDW_Default_ClampAdd = "300"
+                For music_temp = 0 To 2
+                    iDW_AutoCalc(music_temp) = 0
+                Next music_temp
+                sDW_Typ = Nothing : ReDim sDW_Typ(12000, 20)
+                sDW_GeoTypUnit(0, 0) = "0"
+                sDW_GeoTypUnit(1, 0) = "Bez"
+                sDW_GeoTypUnit(2, 0) = "0"
+                sDW_GeoTypUnit(3, 0) = "-"
+
+
+            Case 2
+
+                iDW_UID = iSProfil_UniqueID(iDataWizard_Auswahl)
+                sDW_Bez = sSProfil_Bez(iDataWizard_Auswahl, iLanguage)
+                sDW_BezK = sSProfil_BezK(iDataWizard_Auswahl, iLanguage)
+                sDW_GFXFile = sSProfil_GFX(iDataWizard_Auswahl)
+                sDW_IconFile = sSProfil_IconFile(iDataWizard_Auswahl)
+                iDW_MiterCutSet = iSProfil_MiterCutSet(iDataWizard_Auswahl)
+                iDW_Standard_AqTyp = iSProfil_Standard_AqTyp(iDataWizard_Auswahl)
+                iDW_Standard_Dec = iSProfil_Standard_Dec(iDataWizard_Auswahl)
+                iDW_Standard_Start = iSProfil_Standard_Start(iDataWizard_Auswahl)
+                iDW_MatAnz = iSProfil_MatAnz(iDataWizard_Auswahl)
+                iDW_MatPointer = 0
+                For music_LoopEnd = 1 To iDW_MatAnz
+                    For music_CharPos = 0 To 40
+                        sDW_Mat(music_LoopEnd, music_CharPos) = sSProfil_Mat(iDataWizard_Auswahl, music_LoopEnd, music_CharPos)
+                    Next music_CharPos
+                Next music_LoopEnd
+                iDW_TypAnz = iSProfil_TypAnz(iDataWizard_Auswahl)
+                music_temp2 = 0
+                For music_temp = 1 To iDW_TypAnz
+                    For music_LoopEnd = 1 To iDW_MatAnz
+                        music_temp2 = music_temp2 + 1
+                        For music_CharPos = 0 To 20
+                            sDW_Typ(music_temp2, music_CharPos) = sSProfil_Typ(iDataWizard_Auswahl, music_temp2, music_CharPos)
+                        Next music_CharPos
+                    Next music_LoopEnd
+                Next music_temp
+                iDW_GeoAnz = iSProfil_GeoAnz(iDataWizard_Auswahl)
+                For music_LoopEnd = 0 To 3
+                    For music_temp = 1 To iDW_GeoAnz
+                        sDW_GeoTypUnit(music_LoopEnd, music_temp) = sSProfil_GeoTypUnit(iDataWizard_Auswahl, music_LoopEnd, music_temp)
+                    Next music_temp
+                Next music_LoopEnd
+                For music_temp = 1 To iDW_TypAnz
+                    For music_LoopEnd = 0 To iDW_GeoAnz - 1
+                        sDW_GeoData(music_temp, music_LoopEnd) = sSProfil_GeoData(iDataWizard_Auswahl, music_temp, music_LoopEnd)
+                    Next music_LoopEnd
+                Next music_temp
+                sDW_DefaultChoice_LL = sDW_Typ(1, 17)
+                sDW_Default_LL_mm = sDW_Typ(1, 18)
+                sDW_Default_LLmin = sDW_Typ(1, 8)
+                sDW_Default_CutAdd = sDW_Typ(1, 9)
+                sDW_Default_EndAdd = sDW_Typ(1, 10)
+                sDW_Default_ClampAdd = sDW_Typ(1, 11)
+                For music_LoopEnd = 0 To 2
+                    iDW_AutoCalc(music_LoopEnd) = iSProfil_AutoCalc(iDataWizard_Auswahl, music_LoopEnd)
+                Next music_LoopEnd
+                For music_temp = 1 To iDW_TypAnz * iDW_MatAnz
+                    For music_LoopEnd = 0 To 20
+                        sDW_Typ(music_temp, music_LoopEnd) = sSProfil_Typ(iDataWizard_Auswahl, music_temp, music_LoopEnd)
+                    Next music_LoopEnd
+                Next music_temp
+
+        End Select
+
+
+        CheckBox_LL_1000.Checked = (Val(sDW_DefaultChoice_LL.Substring(0, 1)) <> 0)
+        CheckBox_LL_2000.Checked = (Val(sDW_DefaultChoice_LL.Substring(1, 1)) <> 0)
+        CheckBox_LL_3000.Checked = (Val(sDW_DefaultChoice_LL.Substring(2, 1)) <> 0)
+        CheckBox_LL_4000.Checked = (Val(sDW_DefaultChoice_LL.Substring(3, 1)) <> 0)
+        CheckBox_LL_5000.Checked = (Val(sDW_DefaultChoice_LL.Substring(4, 1)) <> 0)
+        CheckBox_LL_6000.Checked = (Val(sDW_DefaultChoice_LL.Substring(5, 1)) <> 0)
+        CheckBox_LL_8000.Checked = (Val(sDW_DefaultChoice_LL.Substring(6, 1)) <> 0)
+        CheckBox_LL_10000.Checked = (Val(sDW_DefaultChoice_LL.Substring(7, 1)) <> 0)
+        CheckBox_LL_12000.Checked = (Val(sDW_DefaultChoice_LL.Substring(8, 1)) <> 0)
+        CheckBox_LL_15000.Checked = (Val(sDW_DefaultChoice_LL.Substring(9, 1)) <> 0)
+        CheckBox_LL_18000.Checked = (Val(sDW_DefaultChoice_LL.Substring(10, 1)) <> 0)
+        CheckBox_LL_User.Checked = (Val(sDW_DefaultChoice_LL.Substring(11, 1)) <> 0)
+        TextBox_LL_User.Enabled = CheckBox_LL_User.Checked
+        TextBox_LL_User.Text = sDW_Default_LL_mm
+        TextBox_LLmin.Text = sDW_Default_LLmin
+        TextBox_CutAdd.Text = sDW_Default_CutAdd
+        TextBox_EndAdd.Text = sDW_Default_EndAdd
+        TextBox_ClampAdd.Text = sDW_Default_ClampAdd
+
+        Fill_DGV_Mat()
+        Fill_DGV_Info()
+    End Sub
+
 
 End Class

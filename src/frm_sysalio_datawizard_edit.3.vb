@@ -334,9 +334,9 @@ Partial Public Class frm_sysalio_datawizard_edit
                     ' Slots are padded to two digits, so slot 7 gives user_07_32x32.png and slot
                     ' 12 gives user_12_32x32.png. From slot 100 on, three digits appear.
                     If iDataWizard_Auswahl < 10 Then
-                        sCProfil_IconFullFileName = Application.StartupPath & "\gfx\user_icons\user_0" & iDataWizard_Auswahl.ToString & "_32x32.png"
+                        sCProfil_IconFullFileName = (Application.StartupPath & "\gfx\user_icons\user_0" & iDataWizard_Auswahl.ToString & "_32x32.png").Replace("\", IO.Path.DirectorySeparatorChar)
                     Else
-                        sCProfil_IconFullFileName = Application.StartupPath & "\gfx\user_icons\user_" & iDataWizard_Auswahl.ToString & "_32x32.png"
+                        sCProfil_IconFullFileName = (Application.StartupPath & "\gfx\user_icons\user_" & iDataWizard_Auswahl.ToString & "_32x32.png").Replace("\", IO.Path.DirectorySeparatorChar)
                     End If
                     Label_FileName_Icon.Text = "-"
                     Button_Reset_Icon.Enabled = False
@@ -362,7 +362,7 @@ Partial Public Class frm_sysalio_datawizard_edit
 
         sGFX_File = sDW_GFXFile
         If sGFX_File = "-" Then
-            sGFX_File = Application.StartupPath & "\gfx\p_gfx\background.png"
+            sGFX_File = (Application.StartupPath & "\gfx\p_gfx\background.png").Replace("\", IO.Path.DirectorySeparatorChar)
             Label_FileName_GFX.Text = "-"
             Button_Reset_GFX.Enabled = False
         Else
@@ -374,7 +374,7 @@ Partial Public Class frm_sysalio_datawizard_edit
                     ' Non-user profiles store only the file name, relative to gfx\p_gfx, while
                     ' user profiles store a full path. Reset is therefore offered only for user
                     ' profiles.
-                    sGFX_File = Application.StartupPath & "\gfx\p_gfx\" & sGFX_File
+                    sGFX_File = (Application.StartupPath & "\gfx\p_gfx\" & sGFX_File).Replace("\", IO.Path.DirectorySeparatorChar)
                     Label_FileName_GFX.Text = sGFX_File
                     Button_Reset_GFX.Enabled = False
             End Select

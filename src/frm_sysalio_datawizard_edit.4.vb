@@ -111,9 +111,9 @@ Partial Public Class frm_sysalio_datawizard_edit
         If iDataWizard_Auswahl < 10 Then
             ' The number is padded to two digits: 7 gives user_07_32x32.png, 12 gives
             ' user_12_32x32.png.
-            sCProfil_IconFullFileName = Application.StartupPath & "\gfx\user_icons\user_0" & (iDataWizard_Auswahl).ToString & "_32x32.png"
+            sCProfil_IconFullFileName = (Application.StartupPath & "\gfx\user_icons\user_0" & (iDataWizard_Auswahl).ToString & "_32x32.png").Replace("\", IO.Path.DirectorySeparatorChar)
         Else
-            sCProfil_IconFullFileName = Application.StartupPath & "\gfx\user_icons\user_" & (iDataWizard_Auswahl).ToString & "_32x32.png"
+            sCProfil_IconFullFileName = (Application.StartupPath & "\gfx\user_icons\user_" & (iDataWizard_Auswahl).ToString & "_32x32.png").Replace("\", IO.Path.DirectorySeparatorChar)
         End If
 
         ' A missing default icon only shows a message; the custom file is still cleared and saved
@@ -134,7 +134,7 @@ Partial Public Class frm_sysalio_datawizard_edit
     Private Sub btn_Reset_GFX_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_Reset_GFX.Click
         Button_Focus.Focus()
         ' Loads the bundled default background from the gfx folder under the program directory.
-        sGFX_File = Application.StartupPath & "\gfx\p_gfx\background.png"
+        sGFX_File = (Application.StartupPath & "\gfx\p_gfx\background.png").Replace("\", IO.Path.DirectorySeparatorChar)
         Try
             PictureBox_GFX.Image = Image.FromFile(sGFX_File)
             PictureBox_GFX.Refresh()
@@ -192,7 +192,7 @@ Partial Public Class frm_sysalio_datawizard_edit
         ' SelectedIndex is zero-based while sLX_DataWizard_MC starts at 1, hence the +1; the
         ' picture name uses the zero-based index, e.g. mcset_0.png.
         Label_MC_Text.Text = " " & sLX_DataWizard_MC(iDW_MiterCutSet + 1)
-        sMC_Set_FullFileName = Application.StartupPath & "\gfx\miter_cut\mcset_" & iDW_MiterCutSet.ToString & ".png"
+        sMC_Set_FullFileName = (Application.StartupPath & "\gfx\miter_cut\mcset_" & iDW_MiterCutSet.ToString & ".png").Replace("\", IO.Path.DirectorySeparatorChar)
         ' Saving comes before the picture load so a missing picture does not stop the new set from
         ' being stored.
         Button_Manager_SaveDB()

@@ -382,7 +382,7 @@ Partial Public Class frm_sysalio_datawizard_edit
 
 #Region "Resize-Prozedur"
 
-    Private Sub frm_sysalio_datawizard_edit_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frm_sysalio_datawizard_edit_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
 
         ' Komponenten anpassen
         Panel_Head.Width = ClientSize.Width

@@ -47,7 +47,7 @@ Partial Public Class frm_sysalio_datawizard_edit
         End If
     End Sub
 
-    Private Sub frm_sysalio_datawizard_edit_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frm_sysalio_datawizard_edit_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ResizeEnd
         Dim sColumn As String = ""
         Dim axis As Integer
 

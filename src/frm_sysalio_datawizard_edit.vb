@@ -8,7 +8,7 @@ Partial Public Class frm_sysalio_datawizard_edit
     ''' before the profile load, language and profile display follow, and the template is applied
     ''' last.
     ''' </summary>
-    Private Sub frm_sysalio_datawizard_edit_Load(sender As Object, e As EventArgs)
+    Private Sub frm_sysalio_datawizard_edit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Set before any other step and cleared only as the last step of the load, so the whole
         ' setup runs with the flag on.

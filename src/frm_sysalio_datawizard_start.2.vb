@@ -21,11 +21,11 @@ Partial Public Class frm_sysalio_datawizard_start
             ' the numbered default set. Any other value is taken as a complete file path.
             If sCProfil_IconFile(d) = "-" Then
                 If d < 10 Then
-                    sCProfil_IconFullFileName = Application.StartupPath &
-                                                     "\gfx\user_icons\user_0" & d.ToString & "_32x32.png"
+                    sCProfil_IconFullFileName = (Application.StartupPath &
+                                                     "\gfx\user_icons\user_0" & d.ToString & "_32x32.png").Replace("\", IO.Path.DirectorySeparatorChar)
                 Else
-                    sCProfil_IconFullFileName = Application.StartupPath &
-                                                     "\gfx\user_icons\user_" & d.ToString & "_32x32.png"
+                    sCProfil_IconFullFileName = (Application.StartupPath &
+                                                     "\gfx\user_icons\user_" & d.ToString & "_32x32.png").Replace("\", IO.Path.DirectorySeparatorChar)
                 End If
             Else
                 sCProfil_IconFullFileName = sCProfil_IconFile(d)

@@ -18,7 +18,7 @@ Partial Public Class frm_sysalio_datawizard_start
         iDataWizard_Auswahl = 0 'Values 1-40
 
         Label_AdvancedInfo.Text = "-"
-        sGFX_File = Application.StartupPath & "\gfx\p_gfx\background.png"
+        sGFX_File = (Application.StartupPath & "\gfx\p_gfx\background.png").Replace("\", IO.Path.DirectorySeparatorChar)
 
         Try
             PictureBox_GFX.Image = Image.FromFile(sGFX_File)
@@ -102,19 +102,19 @@ Partial Public Class frm_sysalio_datawizard_start
                 ' iDataWizard_Auswahl must already hold the slot of the checked radio button. The
                 ' radio handlers set it before calling this method.
                 Label_AdvancedInfo.Text = sSProfil_Bez(iDataWizard_Auswahl, iLanguage)
-                sGFX_File = Application.StartupPath & "\gfx\p_gfx\" & sSProfil_GFX(iDataWizard_Auswahl)
+                sGFX_File = (Application.StartupPath & "\gfx\p_gfx\" & sSProfil_GFX(iDataWizard_Auswahl)).Replace("\", IO.Path.DirectorySeparatorChar)
 
             Case 7 'ComboBox Visible-A
                 Label_AdvancedInfo.Text = sVAProfil_Bez(iDataWizard_Auswahl, iLanguage)
-                sGFX_File = Application.StartupPath & "\gfx\p_gfx\" & sVAProfil_GFX(iDataWizard_Auswahl)
+                sGFX_File = (Application.StartupPath & "\gfx\p_gfx\" & sVAProfil_GFX(iDataWizard_Auswahl)).Replace("\", IO.Path.DirectorySeparatorChar)
 
             Case 8 'ComboBox Aluminium
                 Label_AdvancedInfo.Text = sAluProfil_Bez(iDataWizard_Auswahl, iLanguage)
-                sGFX_File = Application.StartupPath & "\gfx\p_gfx\" & sAluProfil_GFX(iDataWizard_Auswahl)
+                sGFX_File = (Application.StartupPath & "\gfx\p_gfx\" & sAluProfil_GFX(iDataWizard_Auswahl)).Replace("\", IO.Path.DirectorySeparatorChar)
 
             Case 9 'ComboBox Brass
                 Label_AdvancedInfo.Text = sBrassProfil_Bez(iDataWizard_Auswahl, iLanguage)
-                sGFX_File = Application.StartupPath & "\gfx\p_gfx\" & sBrassProfil_GFX(iDataWizard_Auswahl)
+                sGFX_File = (Application.StartupPath & "\gfx\p_gfx\" & sBrassProfil_GFX(iDataWizard_Auswahl)).Replace("\", IO.Path.DirectorySeparatorChar)
 
             ' Every category value not listed above, including 4, takes this branch. Here the
             ' stored GFX value is used as a full path, without the gfx\p_gfx folder.
@@ -130,7 +130,7 @@ Partial Public Class frm_sysalio_datawizard_start
         ' Only the exact text "-" is replaced. Any other path that cannot be loaded ends in the
         ' message below.
         If sGFX_File = "-" Then 'Placeholder -> Hintergrundgrafik bei Profil ohne Grafik.
-            sGFX_File = Application.StartupPath & "\gfx\p_gfx\background.png"
+            sGFX_File = (Application.StartupPath & "\gfx\p_gfx\background.png").Replace("\", IO.Path.DirectorySeparatorChar)
         End If
 
         Try

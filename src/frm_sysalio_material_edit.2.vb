@@ -1,7 +1,7 @@
 Partial Public Class frm_sysalio_material_edit
     Inherits System.Windows.Forms.Form
 
-    Private Sub frm_sysalio_material_edit_Load(sender As Object, e As EventArgs)
+    Private Sub frm_sysalio_material_edit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' The scale mode from element 0 is applied only when element 1 equals 1. Otherwise the
         ' designer's AutoScaleMode stays in effect.

@@ -131,6 +131,7 @@ Public Class frm_sysalio_material_select
 
             ' Arbeitsmodus
             .RowCount = 1
+            .CurrentCell = Nothing 'Mono: removing the columns must not leave a current cell behind
             ' Setting ColumnCount to 0 also removes all rows, so every call rebuilds the grid from
             ' scratch.
             .ColumnCount = 0

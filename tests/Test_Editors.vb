@@ -1,0 +1,122 @@
+Imports System.Reflection
+
+'Issue 11: the material editor and the data wizard save through the program's own savers and read back.
+Module Test_Editors
+
+    Private WithEvents tDriver As Windows.Forms.Timer
+    Private qSizes As New Queue(Of String)
+
+    Private Sub Invoke_Private(ByVal o As Object, ByVal sName As String, ByVal ParamArray args() As Object)
+        o.GetType().GetMethod(sName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(o, args)
+    End Sub
+
+    'Answers the program's modal dialogs: message boxes get their first button (OK), the size dialog gets the next size name and Apply.
+    Private Sub tDriver_Tick(sender As Object, e As EventArgs) Handles tDriver.Tick
+        For Each f As Form In Application.OpenForms
+            If f.GetType().Name.Contains("MessageBox") Then
+                For Each c As Control In f.Controls
+                    If TypeOf c Is Button Then CType(c, Button).PerformClick() : Exit Sub
+                Next
+            ElseIf TypeOf f Is frm_sysalio_datawizard_dim AndAlso f.Visible AndAlso qSizes.Count > 0 Then
+                CType(f, frm_sysalio_datawizard_dim).TextBox_Bez.Text = qSizes.Dequeue()
+                Invoke_Private(f, "Button_OK_Click", Nothing, EventArgs.Empty)
+                Exit Sub
+            End If
+        Next
+    End Sub
+
+    Private Sub Start_Driver()
+        If tDriver Is Nothing Then tDriver = New Windows.Forms.Timer With {.Interval = 100}
+        tDriver.Start()
+    End Sub
+
+    Private Sub Language_Stub()
+        If sLX_MSG(152, 2) Is Nothing Then sLX_MSG(152, 2) = "#1 entfernen?"
+        For i As Integer = 1 To 4 : If sLX_MatClasses(i) Is Nothing Then sLX_MatClasses(i) = "Klasse " & i
+        Next
+        For i As Integer = 1 To 29
+            If sLX_DataWizard_MC(i) Is Nothing Then sLX_DataWizard_MC(i) = "MC " & i
+            If sLX_DataWizard_Temp(i) Is Nothing Then sLX_DataWizard_Temp(i) = "Vorlage " & i
+        Next
+    End Sub
+
+    Private Sub New_CMaterial(ByVal sBez As String)
+        'one user material, as the material editor's Apply stores it (mode 1)
+        iMaterialEditor_EditMode = 1
+        Dim f As New frm_sysalio_material_edit
+        f.Show()
+        f.TextBox_Bez.Text = sBez
+        f.TextBox_Dim1.Text = "7.85"
+        Invoke_Private(f, "Button_Apply_Click", Nothing, EventArgs.Empty)
+        f.Dispose()
+    End Sub
+
+    Public Sub Test_Material_Editor_Add_Edit_Delete()
+        Fresh_Folders("material_editor")
+        Language_Stub()
+        Start_Driver()
+        Dim sFile As String = sUserDataFolder & "\c_material.rdb"
+        iMatAnz = 0 : iCMatAnz = 0 : iCMat_Last_ID = 0 : iCMatColAnz = 40
+
+        New_CMaterial("Testwerkstoff")
+        C_Mat_Load(sFile)
+        Check(iCMatAnz = 1 AndAlso sCMat(1, 0) = "C_1" AndAlso sCMat(1, 1) = "Testwerkstoff" AndAlso sCMat(1, 7) = "7.85", "added material saved and reloaded")
+
+        iMaterialEditor_EditMode = 3 : iMaterialEditor_MCShow = 2 : iMaterialEditor_Index = 1
+        Dim f As New frm_sysalio_material_edit
+        f.Show()
+        Check(f.TextBox_Bez.Text = "Testwerkstoff", "edit shows the stored record")
+        f.TextBox_Bez.Text = "Testwerkstoff neu"
+        Invoke_Private(f, "Button_Apply_Click", Nothing, EventArgs.Empty)
+        f.Dispose()
+        C_Mat_Load(sFile)
+        Check(iCMatAnz = 1 AndAlso sCMat(1, 1) = "Testwerkstoff neu", "edited material saved and reloaded")
+
+        'delete from the selection list (user view), confirming its question
+        iMaterialEditor_Mode = 1
+        Dim s As New frm_sysalio_material_select
+        s.Show()
+        s.RadioButton_Mat_C.Checked = True
+        iMaterialEditor_Index = 1
+        Invoke_Private(s, "Button_Mat_Remove_Click", Nothing, EventArgs.Empty)
+        s.Dispose()
+        C_Mat_Load(sFile)
+        Check(iCMatAnz = 0, "deleted material gone after reload")
+        tDriver.Stop()
+    End Sub
+
+    Public Sub Test_DataWizard_Custom_Profile()
+        Fresh_Folders("datawizard")
+        Language_Stub()
+        Start_Driver()
+        bShareware = False
+        iLanguage = 1
+        iMatAnz = 0 : iCMatAnz = 0 : iCMat_Last_ID = 0 : iCMatColAnz = 40
+        New_CMaterial("Profilwerkstoff")
+        iCProfil_Anz = 0 : iCProfil_UniqueIDCounter = 0
+
+        iDW_HAuswahl = 4 : iDataWizard_Mode = 1
+        Dim w As New frm_sysalio_datawizard_edit
+        w.Show()
+        w.TextBox_HZ.Text = "Testprofil"
+        w.TextBox_HZ_short.Text = "TP"
+        iDW_MatAddTableNo = 2 : iDW_MatAddIndex = 1
+        Invoke_Private(w, "Material_Add")
+        Invoke_Private(w, "Button_Manager_SaveDB")
+        Check(w.Button_SaveDB.Enabled = False, "a new profile without a size cannot be saved")
+
+        qSizes.Enqueue("20") : qSizes.Enqueue("30")
+        Invoke_Private(w, "Button_Dim_Add_Click", Nothing, EventArgs.Empty)
+        Invoke_Private(w, "Button_Dim_Add_Click", Nothing, EventArgs.Empty)
+        Check(iDW_TypAnz = 2, "two sizes added")
+        Invoke_Private(w, "Button_SaveDB_Click", Nothing, EventArgs.Empty)
+        w.Dispose()
+
+        iCProfil_Anz = 0
+        C_Profile_Load(sUserDataFolder & "\sfp-04.rdb")
+        Check(iCProfil_Anz = 1 AndAlso sCProfil_Bez(1, 1) = "Testprofil", "custom profile reloaded")
+        Check(iCProfil_TypAnz(1) = 2 AndAlso iCProfil_MatAnz(1) = 1, "two sizes and one material reloaded")
+        Check(sCProfil_GeoData(1, 2, 0) = "30" AndAlso sCProfil_Mat(1, 1, 2) = "Profilwerkstoff", "size names and material reloaded")
+        tDriver.Stop()
+    End Sub
+End Module

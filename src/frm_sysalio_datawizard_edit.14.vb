@@ -153,4 +153,17 @@ Partial Public Class frm_sysalio_datawizard_edit
 
 #End Region
 
+#Region "DGV"
+
+    ' Mono's DataGridView throws on values past the last column (.NET ignores them), so a row gets
+    ' only as many values as the grid has columns.
+    Private Function DGV_Values(ByVal iCount As Integer, ByVal ParamArray oValues() As Object) As Object()
+        If oValues.Length <= iCount Then Return oValues
+        Dim oRow(iCount - 1) As Object
+        Array.Copy(oValues, oRow, iCount)
+        Return oRow
+    End Function
+
+#End Region
+
 End Class

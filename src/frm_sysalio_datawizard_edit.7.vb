@@ -200,7 +200,7 @@ Partial Public Class frm_sysalio_datawizard_edit
                 Next A
                 ' The values are passed in column order: the hidden ID is the 1-based entry number
                 ' t, then C0, then C1 to C30.
-                .Rows.Add(t.ToString, sDW_GeoData(t, 0), s2(1), s2(2), s2(3), s2(4), s2(5), s2(6), s2(7), s2(8), s2(9), s2(10), s2(11), s2(12), s2(13), s2(14), s2(15), s2(16), s2(17), s2(18), s2(19), s2(20), s2(21), s2(22), s2(23), s2(24), s2(25), s2(26), s2(27), s2(28), s2(29), s2(30))
+                .Rows.Add(DGV_Values(.ColumnCount, t.ToString, sDW_GeoData(t, 0), s2(1), s2(2), s2(3), s2(4), s2(5), s2(6), s2(7), s2(8), s2(9), s2(10), s2(11), s2(12), s2(13), s2(14), s2(15), s2(16), s2(17), s2(18), s2(19), s2(20), s2(21), s2(22), s2(23), s2(24), s2(25), s2(26), s2(27), s2(28), s2(29), s2(30)))
 
             Next t
             GoTo Next3
@@ -212,7 +212,7 @@ Next1:
             For A = 1 To 30
                 s2(A) = Replace(sDW_GeoData(t, A), ".", ",")
             Next A
-            .Rows.Add(t.ToString, sDW_GeoData(t, 0), s2(1), s2(2), s2(3), s2(4), s2(5), s2(6), s2(7), s2(8), s2(9), s2(10), s2(11), s2(12), s2(13), s2(14), s2(15), s2(16), s2(17), s2(18), s2(19), s2(20), s2(21), s2(22), s2(23), s2(24), s2(25), s2(26), s2(27), s2(28), s2(29), s2(30))
+            .Rows.Add(DGV_Values(.ColumnCount, t.ToString, sDW_GeoData(t, 0), s2(1), s2(2), s2(3), s2(4), s2(5), s2(6), s2(7), s2(8), s2(9), s2(10), s2(11), s2(12), s2(13), s2(14), s2(15), s2(16), s2(17), s2(18), s2(19), s2(20), s2(21), s2(22), s2(23), s2(24), s2(25), s2(26), s2(27), s2(28), s2(29), s2(30)))
             .Refresh()
             GoTo Next3
 Next2:

@@ -212,16 +212,12 @@ Partial Public Class Form_SYSALIO_BendingCalc
         Call Calc_Bending()
     End Sub
 
+    'Materialinfo anzeigen (Materialeditor Ansicht, Mode 5)
     Private Sub Button_ViewMatInfo_Click(sender As Object, e As EventArgs) Handles Button_ViewMatInfo.Click
         Button_Focus.Focus()
-        Dim sOut As String = ""
-        For i As Integer = 1 To iMatAnz
-            If Trim(sMat(i, 0)) = Trim(sDefCalc_MatID) Then sOut = sMat(i, 1) & vbCrLf & sMat(i, 2) & vbCrLf & sMat(i, 3)
-        Next
-        For i As Integer = 1 To iCMatAnz
-            If Trim(sCMat(i, 0)) = Trim(sDefCalc_MatID) Then sOut = sCMat(i, 1) & vbCrLf & sCMat(i, 2) & vbCrLf & sCMat(i, 3)
-        Next
-        MsgBox(sOut, MsgBoxStyle.Information, sLX_PartEdit(82))
+        sMatView_Index = sDefCalc_MatID
+        iMaterialEditor_EditMode = 5
+        frm_sysalio_material_edit.ShowDialog()
     End Sub
 
     Private Sub Button_Copy_Click(sender As Object, e As EventArgs) Handles Button_Copy.Click

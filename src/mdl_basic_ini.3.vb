@@ -264,14 +264,12 @@ WrongLicNr:         Continue Do 'Loop
     Public Sub BASIC_ShowHelpFile()
         Dim sFName As String
         sFName = "de\handbuch_sysalio.pdf"
-        If Not sLanguage = "de" Then
-            If Not FileExists(sLanguage & sLX_General(14)) Then
+        If Not sLanguage = "de" And Not FileExists(sLanguage & sLX_General(14)) Then
                 Try
                     System.Diagnostics.Process.Start(sFName)
                 Catch ex As Exception
                     MsgBox(sLX_MSG(105, 2), MsgBoxStyle.Critical, sLX_MSG(105, 1))
                 End Try
-            End If
         Else
             Try
                 System.Diagnostics.Process.Start(sLanguage & sLX_General(14))

@@ -1,0 +1,62 @@
+Imports System.Reflection
+
+'Issue 13: registration, price list.
+Module Test_Licence
+
+    Private sMsgBoxCaption As String
+
+    'Closes the next message box from a timer, so a handler that shows one does not block the test.
+    Private Function MsgBox_Closer() As Timer
+        sMsgBoxCaption = Nothing
+        Dim oTimer As New Timer With {.Interval = 200}
+        AddHandler oTimer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms
+                                        If f.GetType().Name = "MessageBoxForm" Then
+                                            sMsgBoxCaption = f.Text
+                                            f.Close()
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        oTimer.Start()
+        Return oTimer
+    End Function
+
+    Public Sub Test_Register_WrongKey_Refused()
+        Fresh_Folders("licence")
+        IO.Directory.CreateDirectory(IO.Path.Combine(sAppDataFolder, "PreCut"))
+        sLanguage = "de"
+        LanguageFile_Load()
+        ReDim sKey(4)
+        bShareware = True
+        bSYSALIO_BasicEdition = False : bASteel_Pro = False
+
+        Dim frm As New frm_sysalio_register
+        frm.Show()
+        frm.TextBox_KdName.Text = "Max Muster"
+        frm.TextBox_KdNr.Text = "12345"
+        frm.TextBox_Key0.Text = "PCOST"
+        frm.TextBox_Key1.Text = "ABCDE"
+        frm.TextBox_Key2.Text = "FGHIJ"
+        frm.TextBox_Key3.Text = "KLMNO"
+        Dim oTimer As Timer = MsgBox_Closer()
+        GetType(frm_sysalio_register).GetMethod("Button_Apply_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {Nothing, EventArgs.Empty})
+        oTimer.Dispose()
+
+        Check(iRegErrNr = 9, "key error code")
+        Check(sMsgBoxCaption = sLX_MSG(103, 1), "the form's key error message")
+        Check(bShareware And Not bRegSuccess, "still unregistered")
+        Check(Not IO.File.Exists(IO.Path.Combine(sAppDataFolder, "PreCut", "pcoreg.ini")), "no licence file written")
+        Check(frm.TextBox_Key1.Text = "", "key fields cleared")
+        frm.Close()
+    End Sub
+
+    Public Sub Test_PriceList_Keeps_Ini_Grid()
+        ReDim sDB_Field(10, 4)
+        sDB_Field(6, 1) = "/home/x/data"
+        SYSALIO_PriceList()
+        Check(sDB_Field(6, 1) = "/home/x/data", "ini grid untouched")
+        Check(Val(Replace(sVC_Price, ",", ".")) > Val(Replace(sVC_Price_Basic, ",", ".")) And Val(Replace(sVC_UPrice, ",", ".")) > 0, "prices with a decimal comma")
+    End Sub
+
+End Module

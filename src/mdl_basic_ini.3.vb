@@ -233,6 +233,7 @@ WrongLicNr:         Continue Do 'Loop
     End Sub
     Public Sub Order_Save()
 
+        ReDim sDB_Field(10, 1)
         sDB_Field(0, 0) = "c-no:"           'c-no:
         sDB_Field(0, 1) = sOA_KdNr
         sDB_Field(1, 0) = "company:"           'company:

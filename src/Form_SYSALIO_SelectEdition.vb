@@ -239,7 +239,7 @@ Public Class Form_SYSALIO_SelectEdition
         Try
             ' If Process.Start cannot open the target, an error message is shown and the dialog
             ' stays open.
-            System.Diagnostics.Process.Start(sLanguage & sLX_General(44)) 'Editions-Vergleich
+            Shell_Open(sLanguage & sLX_General(44)) 'Editions-Vergleich
         Catch ex As Exception
             MsgBox(sLX_MSG(105, 2), MsgBoxStyle.Critical, sLX_MSG(105, 1))
         End Try

@@ -86,19 +86,19 @@ Public Class frm_sysalio_info
   Private Sub LinkLabel_Web_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_Web.LinkClicked
 
     ' The opened address is fixed here, apart from the label text; change both together.
-    Process.Start("https://www.vendor-one.example")
+    Shell_Open("https://www.vendor-one.example")
 
   End Sub
 
   Private Sub LinkLabel_News_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_News.LinkClicked
 
-    Process.Start("https://x.com/vendor_one_news")
+    Shell_Open("https://x.com/vendor_one_news")
 
   End Sub
 
   Private Sub LinkLabel_Email_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_Email.LinkClicked
 
-    Process.Start("mailto:info@vendor-one.example")
+    Shell_Open("mailto:info@vendor-one.example")
 
   End Sub
 
@@ -155,11 +155,11 @@ Public Class frm_sysalio_info
   End Sub
 
   Private Sub LinkLabel_Web_calnovia_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_Web_calnovia.LinkClicked
-    Process.Start("https://www.vendor-two.example")
+    Shell_Open("https://www.vendor-two.example")
   End Sub
 
   Private Sub LinkLabel_Email_calnovia_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_Email_calnovia.LinkClicked
-    Process.Start("mailto:info@vendor-two.example")
+    Shell_Open("mailto:info@vendor-two.example")
 
   End Sub
 

@@ -35,17 +35,17 @@ Partial Public Class frm_sysalio_main
     Private Sub Button_HP_lormelin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_HP_lormelin.Click
         Button_Focus.Focus()
         bUpdateCheck_manuell = True
-        System.Diagnostics.Process.Start("https://www.lormelin.example")
+        Shell_Open("https://www.lormelin.example")
     End Sub
 
     Private Sub Button_HP_calnovia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_HP_calnovia.Click
         Button_Focus.Focus()
-        System.Diagnostics.Process.Start("https://www.calnovia.example")
+        Shell_Open("https://www.calnovia.example")
     End Sub
 
     Private Sub Button_Mail_lormelin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Mail_lormelin.Click
         Button_Focus.Focus()
-        System.Diagnostics.Process.Start("mailto:lormelin@lormelin.example")
+        Shell_Open("mailto:lormelin@lormelin.example")
     End Sub
 
     Private Sub Button_Intro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Intro.Click

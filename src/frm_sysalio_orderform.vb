@@ -280,7 +280,7 @@ Public Class frm_sysalio_orderform
         ' focus to it raises Leave on the box being edited, so its normalising and recalculation
         ' run first.
         Button_Focus.Focus()
-        System.Diagnostics.Process.Start("https://www.vendor.example/preisliste/")
+        Shell_Open("https://www.vendor.example/preisliste/")
     End Sub
 
     Private Sub Button_OrderForm_Click(sender As Object, e As EventArgs) Handles Button_Orderform.Click
@@ -555,7 +555,7 @@ Wrong:  Select Case iWrong
         If sSubject.Length > 0 Then AddMailParam(sParam, "subject=" & Uri.EscapeDataString(sSubject))
         If sBody.Length > 0 Then AddMailParam(sParam, "body=" & Uri.EscapeDataString(sBody))
 
-        Process.Start("mailto: " & sRecipient & sParam)
+        Shell_Open("mailto: " & sRecipient & sParam)
 
     End Sub
 

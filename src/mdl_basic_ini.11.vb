@@ -11,4 +11,17 @@ Partial Module mdl_basic_ini
         sVC_UPrice = "19,90"
         sVC_PriceUpgrade_BE_ST = "10,00"
     End Sub
+    '--------------------------------------------------------------------------------------------------
+    ''' <summary>
+    ''' Opens a document, web page or mail link with the desktop's program, as Process.Start does on
+    ''' Windows. Mono's shell execute never hands these to xdg-open (it throws), so there xdg-open is
+    ''' started directly, with "/" for the "\" of the program's relative paths.
+    ''' </summary>
+    Public Sub Shell_Open(ByVal sTarget As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", """" & sTarget.Replace("\", "/") & """")
+        Else
+            Process.Start(sTarget)
+        End If
+    End Sub
 End Module

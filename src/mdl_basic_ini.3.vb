@@ -267,13 +267,13 @@ WrongLicNr:         Continue Do 'Loop
         sFName = "de\handbuch_sysalio.pdf"
         If Not sLanguage = "de" And Not FileExists(sLanguage & sLX_General(14)) Then
                 Try
-                    System.Diagnostics.Process.Start(sFName)
+                    Shell_Open(sFName)
                 Catch ex As Exception
                     MsgBox(sLX_MSG(105, 2), MsgBoxStyle.Critical, sLX_MSG(105, 1))
                 End Try
         Else
             Try
-                System.Diagnostics.Process.Start(sLanguage & sLX_General(14))
+                Shell_Open(sLanguage & sLX_General(14))
             Catch ex As Exception
                 MsgBox(sLX_MSG(105, 2), MsgBoxStyle.Critical, sLX_MSG(105, 1))
             End Try
@@ -282,14 +282,14 @@ WrongLicNr:         Continue Do 'Loop
     End Sub
     Public Sub BASIC_ShowLicenseText()
         Try
-            System.Diagnostics.Process.Start(sLanguage & sLX_General(15))
+            Shell_Open(sLanguage & sLX_General(15))
         Catch ex As Exception
             MsgBox(sLX_MSG(106, 2), MsgBoxStyle.Critical, sLX_MSG(106, 1))
         End Try
     End Sub
     Public Sub BASIC_ShowOrderForm()
         Try
-            System.Diagnostics.Process.Start(sLanguage & sLX_General(13))
+            Shell_Open(sLanguage & sLX_General(13))
         Catch ex As Exception
             MsgBox(sLX_MSG(106, 2), MsgBoxStyle.Critical, sLX_MSG(106, 1))
         End Try
@@ -297,7 +297,7 @@ WrongLicNr:         Continue Do 'Loop
     Public Sub BASIC_ShowPDF(ByVal sPDF_FullFilename As String)
 
         Try
-            System.Diagnostics.Process.Start(sPDF_FullFilename)
+            Shell_Open(sPDF_FullFilename)
         Catch ex As Exception
             MsgBox(Replace(sLX_MSG(105, 2), "#1", sPDF_FullFilename), MsgBoxStyle.Critical, sLX_MSG(105, 1))
         End Try

@@ -51,6 +51,17 @@ Module Test_Licence
         frm.Close()
     End Sub
 
+    Public Sub Test_Order_Save_Load()
+        Fresh_Folders("order")
+        ReDim sDB_Field(5, 1) 'a small grid left by the last DB_Load, e.g. pcoreg.ini
+        sOA_KdNr = "-" : sOA_Company = "Muster GmbH" : sOA_Anrede = "Herr" : sOA_Vorname = "Max" : sOA_Name = "Muster"
+        sOA_Street = "Hauptstr. 1" : sOA_ZIP = "12345" : sOA_City = "Berlin" : sOA_Country = "DE" : sOA_Email = "max@example.com" : sOA_Register = "Muster GmbH"
+        Order_Save()
+        sOA_City = "" : sOA_Register = ""
+        Order_Load()
+        Check(sOA_City = "Berlin" And sOA_Register = "Muster GmbH" And sOA_Company = "Muster GmbH", "order.ini read back")
+    End Sub
+
     Public Sub Test_PriceList_Keeps_Ini_Grid()
         ReDim sDB_Field(10, 4)
         sDB_Field(6, 1) = "/home/x/data"

@@ -33,6 +33,7 @@ Partial Public Class frm_sysalio_main
         Label_SW.Visible = bShareware
         Label_SW.ForeColor = Color.Orange
         Label_SW.Left = RadioButton_Help.Right + 20
+        If Not bShareware Then XHideActivate()
 
         Fill_DGV_PartsList()
         TB_Manager()

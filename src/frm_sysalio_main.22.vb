@@ -141,6 +141,27 @@ Partial Public Class frm_sysalio_main
     End Sub
 
     ''' <summary>
+    ''' Supplies the pictures of the image columns, which Fill_DGV_PartsList inserts empty: C7 the
+    ''' profile picture chosen by C6 (field 7), C16 the miter-cut picture chosen by C15, PDF the
+    ''' drawing symbol (as the cut list's CellFormatting does).
+    ''' </summary>
+    Private Sub DataGridView_PartList_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DataGridView_PartList.CellFormatting
+        ' While Fill_DGV_PartsList rebuilds the columns, C6/C15 may already be gone.
+        If e.RowIndex < 0 Or bFillMode = True Then Exit Sub
+        Dim g As Object
+        Select Case DataGridView_PartList.Columns(e.ColumnIndex).Name
+            Case "C7"
+                g = DataGridView_PartList.Rows(e.RowIndex).Cells("C6").Value
+                If g >= "0" AndAlso g <= "999" Then e.Value = P_Bitmap(CInt(g)) Else e.Value = EmptyBitmap
+            Case "C16"
+                g = DataGridView_PartList.Rows(e.RowIndex).Cells("C15").Value
+                If g >= "000" AndAlso g <= "999" Then e.Value = G_Bitmap(CInt(g)) Else e.Value = EmptyBitmap
+            Case "PDF"
+                e.Value = PDF_Bitmap
+        End Select
+    End Sub
+
+    ''' <summary>
     ''' Opens the part editor as profile viewer (mode 0); it returns to the profile shown last.
     ''' </summary>
     Private Sub Button_View_ProfileData_Click(sender As Object, e As EventArgs) Handles Button_View_ProfileData.Click

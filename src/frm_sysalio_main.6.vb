@@ -137,7 +137,7 @@ Partial Public Class frm_sysalio_main
                 ' 11, the pointer stays 0 and column 0 is read. A cell holding "25,5" gives
                 ' 0.00255.
                 dSProfile_Geo_KG_Per_M = Val(Replace(sSProfil_GeoData(iSYSALIO_SProfile_Pointer, iSYSALIO_SProfile_Len, iSProfile_Geo_LengthPointer), ",", ".")) / 10000
-                dSProfile_Geo_Surface_Qm = Val(Replace(sSProfil_GeoData(iSYSALIO_SProfile_Pointer, iSYSALIO_SProfile_Len, iSProfile_Geo_AreaPointer), ",", "."))
+                If iSProfile_Geo_AreaPointer > 0 Then dSProfile_Geo_Surface_Qm = Val(Replace(sSProfil_GeoData(iSYSALIO_SProfile_Pointer, iSYSALIO_SProfile_Len, iSProfile_Geo_AreaPointer), ",", "."))
                 '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
             Case "4"
                 'C-Profil
@@ -163,7 +163,7 @@ Partial Public Class frm_sysalio_main
                 Next
 
                 dSProfile_Geo_KG_Per_M = Val(Replace(sCProfil_GeoData(iSYSALIO_SProfile_Pointer, iSYSALIO_SProfile_Len, iSProfile_Geo_LengthPointer), ",", ".")) / 10000
-                dSProfile_Geo_Surface_Qm = Val(Replace(sCProfil_GeoData(iSYSALIO_SProfile_Pointer, iSYSALIO_SProfile_Len, iSProfile_Geo_AreaPointer), ",", "."))
+                If iSProfile_Geo_AreaPointer > 0 Then dSProfile_Geo_Surface_Qm = Val(Replace(sCProfil_GeoData(iSYSALIO_SProfile_Pointer, iSYSALIO_SProfile_Len, iSProfile_Geo_AreaPointer), ",", "."))
                 '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
             Case "7"
                 'V/A-Profil
@@ -187,7 +187,7 @@ Partial Public Class frm_sysalio_main
                 Next
 
                 dSProfile_Geo_KG_Per_M = Val(Replace(sVAProfil_GeoData(iSYSALIO_SProfile_Pointer, iSYSALIO_SProfile_Len, iSProfile_Geo_LengthPointer), ",", ".")) / 10000
-                dSProfile_Geo_Surface_Qm = Val(Replace(sVAProfil_GeoData(iSYSALIO_SProfile_Pointer, iSYSALIO_SProfile_Len, iSProfile_Geo_AreaPointer), ",", "."))
+                If iSProfile_Geo_AreaPointer > 0 Then dSProfile_Geo_Surface_Qm = Val(Replace(sVAProfil_GeoData(iSYSALIO_SProfile_Pointer, iSYSALIO_SProfile_Len, iSProfile_Geo_AreaPointer), ",", "."))
                 '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
             Case "8"
                 'Alu-Profil
@@ -211,7 +211,7 @@ Partial Public Class frm_sysalio_main
                 Next
 
                 dSProfile_Geo_KG_Per_M = Val(Replace(sAluProfil_GeoData(iSYSALIO_SProfile_Pointer, iSYSALIO_SProfile_Len, iSProfile_Geo_LengthPointer), ",", ".")) / 10000
-                dSProfile_Geo_Surface_Qm = Val(Replace(sAluProfil_GeoData(iSYSALIO_SProfile_Pointer, iSYSALIO_SProfile_Len, iSProfile_Geo_AreaPointer), ",", "."))
+                If iSProfile_Geo_AreaPointer > 0 Then dSProfile_Geo_Surface_Qm = Val(Replace(sAluProfil_GeoData(iSYSALIO_SProfile_Pointer, iSYSALIO_SProfile_Len, iSProfile_Geo_AreaPointer), ",", "."))
                 '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
             Case "9"
                 'Brass-Profil
@@ -235,7 +235,7 @@ Partial Public Class frm_sysalio_main
                 Next
 
                 dSProfile_Geo_KG_Per_M = Val(Replace(sBrassProfil_GeoData(iSYSALIO_SProfile_Pointer, iSYSALIO_SProfile_Len, iSProfile_Geo_LengthPointer), ",", ".")) / 10000
-                dSProfile_Geo_Surface_Qm = Val(Replace(sBrassProfil_GeoData(iSYSALIO_SProfile_Pointer, iSYSALIO_SProfile_Len, iSProfile_Geo_AreaPointer), ",", "."))
+                If iSProfile_Geo_AreaPointer > 0 Then dSProfile_Geo_Surface_Qm = Val(Replace(sBrassProfil_GeoData(iSYSALIO_SProfile_Pointer, iSYSALIO_SProfile_Len, iSProfile_Geo_AreaPointer), ",", "."))
                 '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
             Case Else
                 'St?ck-Profil

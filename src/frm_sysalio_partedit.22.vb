@@ -6,7 +6,8 @@ Partial Public Class frm_sysalio_partedit
     ''' <summary>
     ''' Writes the part into sSYSALIO_PartsList: modes 1 and 2 append a row after the last one,
     ''' mode 3 overwrites row iDB_Index. Mode 4 hands the profile to the deflection calculation.
-    ''' A length of 0 (what TextBox_Length_Leave makes of an empty or invalid entry) is refused.
+    ''' A length of 0 (what TextBox_Length_Leave makes of an empty or invalid entry) is refused
+    ''' (message 69, in the style of the other input-error messages 65 and 71).
     ''' </summary>
     Private Sub Button_Apply_Click(sender As Object, e As EventArgs) Handles Button_Apply.Click
         Dim iRow As Integer
@@ -21,7 +22,7 @@ Partial Public Class frm_sysalio_partedit
         If Val(Replace(TextBox_Length.Text, ",", ".")) <= 0 Then
             TextBox_Length.Focus()
             TextBox_Length.SelectAll()
-            MsgBox(sLX_MSG(51, 2) & vbNewLine & sLX_MSG(51, 3), MsgBoxStyle.Information, sLX_MSG(51, 1))
+            MsgBox(sLX_MSG(69, 2), MsgBoxStyle.Critical, sLX_MSG(69, 1))
             Exit Sub
         End If
 

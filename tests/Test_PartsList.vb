@@ -107,6 +107,24 @@ Module Test_PartsList
         Check(bPartEdit_Canceled = True And iPartsList_Count = 1 And sSYSALIO_PartsList(1, 2) = "5", "cancel changes nothing")
     End Sub
 
+    'Price from the type row's rate (column 4, unit code 1 = mass x length x rate); a profile without an
+    'area column (code 12/60) gets no area from its designation text (shipped layout: "50x5" in column 0).
+    Public Sub Test_PartsList_Mass_Price()
+        Setup_Catalogue()
+        iSProfil_GeoAnz(1) = 2
+        sSProfil_GeoTypUnit(1, 0, 2) = "11"
+        sSProfil_GeoData(1, 2, 0) = "50x5" : sSProfil_GeoData(1, 2, 2) = "2.5"
+        sSProfil_Typ(1, 3, 4) = "2" : sSProfil_Typ(1, 3, 5) = "1"
+        iUnit_Area_Pointer_PartsList = 4 : sUnit_Area(4, 2) = "1"
+        For j As Integer = 0 To iPL_ColAnz : sSYSALIO_PartsList(1, j) = "-" : Next
+        sSYSALIO_PartsList(1, 2) = "2" : sSYSALIO_PartsList(1, 5) = "2" : sSYSALIO_PartsList(1, 6) = "1"
+        sSYSALIO_PartsList(1, 8) = "2" : sSYSALIO_PartsList(1, 9) = "1" : sSYSALIO_PartsList(1, 11) = "1250"
+        Dim m As New frm_sysalio_main
+        m.Mass_Price_Actualizer(1, 1)
+        Check(Val(sSYSALIO_PartsList(1, 21)) = 7.85 And Val(sSYSALIO_PartsList(1, 22)) = 15.7, "unit/total price 7.85/15.70, got " & sSYSALIO_PartsList(1, 21) & "/" & sSYSALIO_PartsList(1, 22))
+        Check(Val(Replace(sSYSALIO_PartsList(1, 27), ",", ".")) < 1, "area not taken from the designation, got " & sSYSALIO_PartsList(1, 27))
+    End Sub
+
     Public Sub Test_PartsList_Delete_Move()
         iPartsList_Count = 3
         For i As Integer = 1 To 3

@@ -6,8 +6,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
     ''' <summary>
     ''' Shows the profile, geometry and material the calculation starts from, by iDefCalc_DataMode:
     ''' 0/1 the profile handed over by GetData_BendingCalc, 3 the template of the technical-values
-    ''' calculator, 2 (and others) blank inputs. Technical-value codes 157/158 = Iy/Iz [cm⁴] and
-    ''' 161/162 = Wy/Wz [cm³] carry I and W.
+    ''' calculator, 2 (and others) blank inputs. I and W come from the technical-value codes (Set_IW).
     ''' </summary>
     Private Sub Show_ProfileData()
         Dim sGeoTyp(30) As String
@@ -59,12 +58,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
                 For i As Integer = 1 To Math.Min(iGeoAnz - 1, 30)
                     Dim iCode As Integer = CInt(Val(sGeoTyp(i)))
                     Dim dValue As Decimal = CDec(Val(Replace(sGeoData(i) & "", ",", ".")))
-                    Select Case iCode
-                        Case 157 : dDefCalc_Iy = dValue
-                        Case 158 : dDefCalc_Iz = dValue
-                        Case 161 : dDefCalc_Wy = dValue
-                        Case 162 : dDefCalc_Wz = dValue
-                    End Select
+                    Set_IW(iCode, dValue)
                     If iCode > 2 And dValue <> 0 Then DataGridView_Geo.Rows.Add(sTechnical_Values(iCode, 2) & ":", CStr(dValue), sTechnical_Values(iCode, 3))
                 Next
                 Label_HZ_Text.Text = sDefCalc_HZ
@@ -86,12 +80,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
                 Next
                 For i As Integer = iTC_Standard_Start To iTC_Standard_End
                     Dim dValue As Decimal = CDec(Val(Replace(sTC_Results(i) & "", ",", ".")))
-                    Select Case iTC_AI_Pointer(i)
-                        Case 157 : dDefCalc_Iy = dValue
-                        Case 158 : dDefCalc_Iz = dValue
-                        Case 161 : dDefCalc_Wy = dValue
-                        Case 162 : dDefCalc_Wz = dValue
-                    End Select
+                    Set_IW(iTC_AI_Pointer(i), dValue)
                 Next
                 Label_Bez_Info.Text = sLX_TechCalc(1)
                 Label_HZ_Text.Text = Form_SYSALIO_TechnicalCalc.Label_Templates_Text.Text
@@ -114,18 +103,34 @@ Partial Public Class Form_SYSALIO_BendingCalc
     End Sub
 
     ''' <summary>
+    ''' Takes I [cm⁴] and W [cm³] from a value with technical-value code iCode: 13/14 I (Iy = Iz),
+    ''' 15 Iy, 16 Iz, 21/22 Wel (Wel,y = Wel,z), 23 Wel,y, 56 Wel,y min, 24 Wel,z. A later code
+    ''' overwrites an earlier one.
+    ''' </summary>
+    Private Sub Set_IW(iCode As Integer, dValue As Decimal)
+        Select Case iCode
+            Case 13, 14 : dDefCalc_Iy = dValue : dDefCalc_Iz = dValue
+            Case 15 : dDefCalc_Iy = dValue
+            Case 16 : dDefCalc_Iz = dValue
+            Case 21, 22 : dDefCalc_Wy = dValue : dDefCalc_Wz = dValue
+            Case 23, 56 : dDefCalc_Wy = dValue
+            Case 24 : dDefCalc_Wz = dValue
+        End Select
+    End Sub
+
+    ''' <summary>
     ''' Writes I and W about the axis chosen by RadioButton1 (y) / RadioButton2 (z) into the inputs.
     ''' </summary>
     Private Sub Show_IW()
         If iDefCalc_DataMode = 2 Then Exit Sub
         If RadioButton1.Checked Then
-            Label_I.Text = sTechnical_Values(157, 1) & " " & sTechnical_Values(157, 2) & ":"
-            Label_W.Text = sTechnical_Values(161, 1) & " " & sTechnical_Values(161, 2) & ":"
+            Label_I.Text = sTechnical_Values(15, 1) & " " & sTechnical_Values(15, 2) & ":"
+            Label_W.Text = sTechnical_Values(23, 1) & " " & sTechnical_Values(23, 2) & ":"
             TextBox_I.Text = Replace(dDefCalc_Iy.ToString, ",", ".")
             TextBox_W.Text = Replace(dDefCalc_Wy.ToString, ",", ".")
         Else
-            Label_I.Text = sTechnical_Values(158, 1) & " " & sTechnical_Values(158, 2) & ":"
-            Label_W.Text = sTechnical_Values(162, 1) & " " & sTechnical_Values(162, 2) & ":"
+            Label_I.Text = sTechnical_Values(16, 1) & " " & sTechnical_Values(16, 2) & ":"
+            Label_W.Text = sTechnical_Values(24, 1) & " " & sTechnical_Values(24, 2) & ":"
             TextBox_I.Text = Replace(dDefCalc_Iz.ToString, ",", ".")
             TextBox_W.Text = Replace(dDefCalc_Wz.ToString, ",", ".")
         End If

@@ -11,6 +11,25 @@ Module Test_Calculators
         Return CStr(dgv.Rows(iRow).Cells(1).Value)
     End Function
 
+    Public Sub Test_AreaCalc_Rectangle()
+        sLanguage = "de"
+        LanguageFile_Load() : Technical_Values_Load() : AreaCalc_Types_Load() : Units_Length_Load() : Units_Area_Load()
+        iAreaCalc_Unit_L_Pointer = 2 : iAreaCalc_Unit_A_Pointer = 4 : iAreaCalc_Unit_Ages_Pointer = 4 'mm, m²
+        iAreaCalc_Auswahl = 0 : iAreaCalc_Dec = 0
+        Dim f As New Form_SYSALIO_AreaCalc
+        f.Show()
+        f.RadioButton_Area1.Checked = True
+        f.TextBox_Inp1.Text = "2000" : f.TextBox_Inp2.Text = "1000"
+        Run(f, "Calc_Area")
+        Dim dgv As DataGridView = f.DataGridView_Results
+        Check(f.Label_A.Text = "2" And f.Label_Ages.Text = "2", "A and Ages in m², was " & f.Label_A.Text)
+        Check(dgv.RowCount = 5 AndAlso Cell(dgv, 0) = "2236" And Cell(dgv, 1) = "1000" And Cell(dgv, 2) = "500" And Cell(dgv, 3) = "1118" And Cell(dgv, 4) = "6000", "e, ey, ez, e/2, U")
+        f.TextBox_Anz.Text = "3"
+        Run(f, "Calc_Area")
+        Check(f.Label_Ages.Text = "6", "three pieces")
+        f.Close()
+    End Sub
+
     Public Sub Test_BendingCalc_Example()
         iDefCalc_DataMode = 2 'as the main window opens it
         iDefCalc_Dec = 3
@@ -48,6 +67,11 @@ Module Test_Calculators
         Check(f.DataGridView_Results.RowCount = 17 And Cell(f.DataGridView_Results, 0) = "14,142" And Cell(f.DataGridView_Results, 16) = "0,785", "results grid")
         Check(f.Button_DeflectionCalc.Enabled, "deflection enabled")
         f.Close()
+        iDefCalc_DataMode = 3 'as the deflection button hands the template on
+        Dim fb As New Form_SYSALIO_BendingCalc
+        fb.Show()
+        Check(fb.TextBox_I.Text = "0.083" And fb.TextBox_W.Text = "0.167", "I (code 14) and W (code 22) reach the bending calculator, was " & fb.TextBox_I.Text & " / " & fb.TextBox_W.Text)
+        fb.Close()
     End Sub
 
     Public Sub Test_DeltaLCalc_Manual_And_CustomMaterial()

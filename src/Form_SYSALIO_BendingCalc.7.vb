@@ -65,7 +65,10 @@ Partial Public Class Form_SYSALIO_BendingCalc
                 Label_Mat_Text.Text = sDefCalc_MatBez
                 For i As Integer = 1 To iMatAnz
                     For j As Integer = 1 To 3
-                        If Trim(sMat(i, j)) <> "" And Trim(sDefCalc_MatBez) = Trim(sMat(i, j)) Then sDefCalc_MatID = sMat(i, 0)
+                        If Trim(sMat(i, j)) <> "" And Trim(sDefCalc_MatBez) = Trim(sMat(i, j)) Then
+                            sDefCalc_MatID = sMat(i, 0)
+                            Show_Mat_E_Re(sMat(i, 8), sMat(i, 34))
+                        End If
                     Next
                 Next
                 TextBox_kgm.Text = Replace(dDefCalc_kgm.ToString, ",", ".")
@@ -86,6 +89,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
                 Label_HZ_Text.Text = Form_SYSALIO_TechnicalCalc.Label_Templates_Text.Text
                 Label_Mat_Text.Text = Form_SYSALIO_TechnicalCalc.Label_Mat_Text.Text
                 sDefCalc_MatID = sTC_Mat(0) & ""
+                Show_Mat_E_Re(sTC_Mat(8), sTC_Mat(34))
                 TextBox_kgm.Text = Replace(dTC_kgm.ToString, ",", ".")
                 PictureBox_GFX.Image = Form_SYSALIO_TechnicalCalc.PictureBox_GFX.Image
 
@@ -116,6 +120,15 @@ Partial Public Class Form_SYSALIO_BendingCalc
             Case 23, 56 : dDefCalc_Wy = dValue
             Case 24 : dDefCalc_Wz = dValue
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' E-modulus at 20 °C (material column 8) and Re / Rp0,2 min (column 34), the columns the
+    ''' material editor shows them in.
+    ''' </summary>
+    Private Sub Show_Mat_E_Re(sE As String, sRe As String)
+        TextBox_EModul.Text = Replace(CStr(Val(Replace(sE & "", ",", "."))), ",", ".")
+        TextBox_SigmaBzul.Text = Replace(CStr(Val(Replace(sRe & "", ",", "."))), ",", ".")
     End Sub
 
     ''' <summary>
@@ -215,18 +228,6 @@ Partial Public Class Form_SYSALIO_BendingCalc
         If Not CType(sender, RadioButton).Checked Then Exit Sub
         Show_IW()
         Call Calc_Bending()
-    End Sub
-
-    Private Sub Button_ViewMatInfo_Click(sender As Object, e As EventArgs) Handles Button_ViewMatInfo.Click
-        Button_Focus.Focus()
-        Dim sOut As String = ""
-        For i As Integer = 1 To iMatAnz
-            If Trim(sMat(i, 0)) = Trim(sDefCalc_MatID) Then sOut = sMat(i, 1) & vbCrLf & sMat(i, 2) & vbCrLf & sMat(i, 3)
-        Next
-        For i As Integer = 1 To iCMatAnz
-            If Trim(sCMat(i, 0)) = Trim(sDefCalc_MatID) Then sOut = sCMat(i, 1) & vbCrLf & sCMat(i, 2) & vbCrLf & sCMat(i, 3)
-        Next
-        MsgBox(sOut, MsgBoxStyle.Information, sLX_PartEdit(82))
     End Sub
 
     Private Sub Button_Copy_Click(sender As Object, e As EventArgs) Handles Button_Copy.Click

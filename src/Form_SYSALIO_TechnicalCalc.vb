@@ -120,6 +120,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
         Next
 
         Language_Set()
+        Call Dec_Manager()
 
         Call Fill_ComboBox_Templates()
 

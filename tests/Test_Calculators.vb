@@ -55,8 +55,8 @@ Module Test_Calculators
         iUnit_Volume_Count = 1 : sUnit_Volume(1, 1) = "cm³" : sUnit_Volume(1, 2) = "1000000"
         iUnit_Mass_Count = 1 : sUnit_Mass_Field(1, 1) = "kg" : sUnit_Mass_Field(1, 2) = "0.001"
         For i As Integer = 2 To 29 : sLX_DataWizard_Temp(i) = "T" & i : Next
-        iMatAnz = 1 : sMat(1, 0) = "M_1" : sMat(1, 1) = "Stahl" : sMat(1, 7) = "7.85"
-        iTC_Standard_AqTyp = 1
+        iMatAnz = 1 : sMat(1, 0) = "M_1" : sMat(1, 1) = "Stahl" : sMat(1, 7) = "7.85" : sMat(1, 8) = "210000" : sMat(1, 34) = "235"
+        iTC_MatIndex = 0 : iTC_Standard_AqTyp = 1
         iTechCalc_Dec = 3
         Dim f As New Form_SYSALIO_TechnicalCalc
         f.Show()
@@ -71,6 +71,7 @@ Module Test_Calculators
         Dim fb As New Form_SYSALIO_BendingCalc
         fb.Show()
         Check(fb.TextBox_I.Text = "0.083" And fb.TextBox_W.Text = "0.167", "I (code 14) and W (code 22) reach the bending calculator, was " & fb.TextBox_I.Text & " / " & fb.TextBox_W.Text)
+        Check(fb.TextBox_EModul.Text = "210000" And fb.TextBox_SigmaBzul.Text = "235", "E and Re from material columns 8 and 34")
         fb.Close()
     End Sub
 

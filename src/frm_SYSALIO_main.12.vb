@@ -59,7 +59,7 @@ Partial Public Class frm_sysalio_main
         End If
 
         If iPartsList_Count <> 0 Then
-            DataGridView_CutList.RowCount = 1
+            DataGridView_CutList.RowCount = 0
             DataGridView_CutList.ColumnCount = 0
             DataGridView_CutList.Refresh()
             iProgress = 0

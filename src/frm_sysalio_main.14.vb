@@ -40,7 +40,7 @@ Partial Public Class frm_sysalio_main
         With DataGridView_OffcutList
 
             ' Clearing the columns lets each call rebuild the layout from the current settings.
-            .RowCount = 1
+            .RowCount = 0
             .ColumnCount = 0
             .Refresh()
 

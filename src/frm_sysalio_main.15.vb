@@ -28,7 +28,7 @@ Partial Public Class frm_sysalio_main
         With DataGridView_OrderList
             ' Setting ColumnCount to 0 drops all columns and rows, so each call rebuilds the grid
             ' from scratch. That is why the totals above are reset too.
-            .RowCount = 1
+            .RowCount = 0
             .ColumnCount = 0
             .Refresh()
             'Für DGV

@@ -59,7 +59,7 @@ Partial Public Class frm_sysalio_main
         End If
 
         'Vorbereitung DGV_CutList
-        DataGridView_CutList.RowCount = 1
+        DataGridView_CutList.RowCount = 0
         ' Columns are cleared first. Every exit after this point leaves the cut grid empty until a
         ' full run completes.
         DataGridView_CutList.ColumnCount = 0

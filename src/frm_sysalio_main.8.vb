@@ -44,7 +44,7 @@ Partial Public Class frm_sysalio_main
         cls.SelectionBackColor = Color.Tomato
 
         With DataGridView_CutList
-            .RowCount = 1
+            .RowCount = 0
             .ColumnCount = 0
             .Refresh()
             .RowTemplate.Height = 34

@@ -27,9 +27,10 @@ Partial Public Class frm_sysalio_main
         DefaultCellStyle_Bar_Markup.BackColor = Color.FromArgb(249, 164, 168)
         DefaultCellStyle_Bar_Markup.SelectionBackColor = Color.Tomato
         With DataGridView_CutListBar
-            ' Setting ColumnCount to 0 removes every column and with it every row, so the grid is
-            ' rebuilt from scratch on each call.
-            .RowCount = 1
+            ' Rows go before the columns, so that no image cell is formatted while the columns are
+            ' removed (Mono formats them and C15 is gone by then). The grid is rebuilt from scratch
+            ' on each call.
+            .RowCount = 0
             .ColumnCount = 0
             .Refresh() 'Clear Grid
 

@@ -1,0 +1,109 @@
+Imports System.Reflection
+
+'Issue 7: the cut calculation and the per-bar view of its result.
+Module Test_CutCalc
+
+    'Writes part i of the parts list as the part editor's Apply does (standard bar: column 5 = "-1").
+    Private Sub Part_Set(ByVal i As Integer, ByVal sPos As String, ByVal iQty As Integer, ByVal sGeo As String, ByVal sLength As String)
+        For c As Integer = 0 To 32
+            sSYSALIO_PartsList(i, c) = "-"
+        Next
+        sSYSALIO_PartsList(i, 0) = i.ToString
+        sSYSALIO_PartsList(i, 1) = sPos
+        sSYSALIO_PartsList(i, 2) = iQty.ToString
+        sSYSALIO_PartsList(i, 5) = "-1"
+        sSYSALIO_PartsList(i, 6) = "0"
+        sSYSALIO_PartsList(i, 7) = "0"
+        sSYSALIO_PartsList(i, 8) = sGeo
+        sSYSALIO_PartsList(i, 9) = "1"
+        sSYSALIO_PartsList(i, 10) = "Bar " & sGeo
+        sSYSALIO_PartsList(i, 11) = sLength
+        sSYSALIO_PartsList(i, 12) = "0"
+        sSYSALIO_PartsList(i, 15) = "000"
+        sSYSALIO_PartsList(i, 16) = "000"
+        sSYSALIO_PartsList(i, 17) = "0"
+        sSYSALIO_PartsList(i, 18) = "0"
+    End Sub
+
+    Private Function Num(ByVal s As String) As Double
+        Return Val(Replace(s, ",", "."))
+    End Function
+
+    'Five parts over two profile groups on 6000 stock bars (end allowance 10, cut allowance 4), calculated
+    'through Button_Calc as the program does; then every bar of both groups is shown in the sum view.
+    Public Sub Test_CutCalc_Bars()
+        Fresh_Folders("cutcalc")
+        sKdNr = "-"   'the unregistered program's placeholder (pcoreg.ini without a key)
+        bCutCalc_ShowSettingsSFP = False
+        iCutCalcMode = 1
+        sLL_Radio = "000001000000"
+        For c As Integer = 0 To 18 : sStBar_Profil_Typ(c) = "0" : Next
+        sStBar_Profil_Typ(1) = "Standard bar"
+        sStBar_Profil_Typ(6) = "1.5"
+        sStBar_Profil_Typ(8) = "500"
+        sStBar_Profil_Typ(9) = "4"
+        sStBar_Profil_Typ(10) = "10"
+        sStBar_Profil_Typ(18) = "6000"
+        For c As Integer = 0 To 24 : iCutList_ColWidth(c) = 60 : iOffCutList_ColWidth(Math.Min(c, 20)) = 60 : Next
+        For c As Integer = 0 To iOrderList_ColWidth.Length - 1 : iOrderList_ColWidth(c) = 60 : Next
+        Part_Set(1, "01", 4, "1", "2900")
+        Part_Set(2, "02", 1, "1", "1500")
+        Part_Set(3, "03", 2, "1", "700")
+        Part_Set(4, "04", 3, "2", "2000")
+        Part_Set(5, "05", 2, "2", "1200")
+        iPartsList_Count = 5
+        iPartsList_CutsTotal = 12
+        bCutListBar_Sum = True
+        iCutListViewMode = 4
+
+        Dim f As frm_sysalio_main = sysalio.My.MyProject.Forms.frm_sysalio_main
+        f.TextBox_Stck_PL.Text = "1"
+        'calculated twice: the second run rebuilds grids that already hold image columns
+        For iRun As Integer = 1 To 2
+            GetType(frm_sysalio_main).GetMethod("Button_Calc_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {Nothing, EventArgs.Empty})
+        Next
+
+        'every part cut once per piece, none over length
+        Check(iCutList_Count = 12, "12 cuts, got " & iCutList_Count)
+        For i As Integer = 1 To 5
+            Dim iCuts As Integer = 0
+            For n As Integer = 1 To iCutList_Count
+                If sSYSALIO_CutList(n, 2).StartsWith(sSYSALIO_PartsList(i, 1) & " (") Then iCuts += 1
+            Next
+            Check(iCuts = Val(sSYSALIO_PartsList(i, 2)), "part " & i & " cut " & iCuts & " times")
+        Next
+        Check(f.ComboBox_HZ.Items.Count = 2, "two profile groups")
+
+        'walk every scheme of both groups with the move buttons
+        Dim iBars, iCutsShown, iOffcuts As Integer
+        For h As Integer = 0 To 1
+            f.ComboBox_HZ.SelectedIndex = h
+            Check(iCLB_Sum_StangenAnz = 2, "group " & h & ": two cut schemes, got " & iCLB_Sum_StangenAnz)
+            Check(f.ComboBox_Bar.Items.Count = iCLB_Sum_StangenAnz, "bar combo lists the schemes")
+            Check(Not f.Button_Bar_MoveBack.Enabled, "no way back from the first scheme")
+            For k As Integer = 1 To iCLB_Sum_StangenAnz
+                If k > 1 Then
+                    Dim oldPicture As Image = f.PictureBox_Bar.Image
+                    GetType(frm_sysalio_main).GetMethod("Button_Bar_MoveNext_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {Nothing, EventArgs.Empty})
+                    Check(iCLB_Sum_Bar_Pointer = k, "MoveNext reaches scheme " & k)
+                    Check(f.PictureBox_Bar.Image IsNot oldPicture, "MoveNext draws a new bar picture")
+                End If
+                Dim b As Integer = iCutListBar_Bar_Pointer
+                Check(b = iCLB_SumShowMap(k), "pointer follows the scheme map")
+                Check(f.Label_Cuttings_Text.Text = iCutPosAnzahl(b).ToString And iCutListBar_Count = iCutPosAnzahl(b), "cuts of bar " & b)
+                Dim dOffcut As Double = Num(f.Label_Offcut_Text.Text)
+                Check(dOffcut >= 0, "bar " & f.Label_ActualBar_Text.Text & " within its stock length (offcut " & dOffcut & ")")
+                iBars += iSchnittschemaAnz(b)
+                iCutsShown += iSchnittschemaAnz(b) * iCutPosAnzahl(b)
+                If dOffcut >= 500 Then iOffcuts += iSchnittschemaAnz(b)
+            Next
+            Check(Not f.Button_Bar_MoveNext.Enabled, "no way on from the last scheme")
+        Next
+        'group 1: 2 x (2900, 2900) and (1500, 700, 700); group 2: (2000, 2000, 1200) and (2000, 1200)
+        Check(iBars = 5, "five bars, got " & iBars)
+        Check(iCutsShown = iCutList_Count, "every cut on a bar")
+        Check(iOffcuts = iOffCutList_Count And iOffCutList_Count = 3, "offcuts " & iOffcuts & " / " & iOffCutList_Count)
+        f.ComboBox_HZ.SelectedIndex = 0
+        Check(f.Label_Schemes_Text.Text = "2 x" And sCLB_dyn_PL_Pos(1, 1) = "01 (1), 01 (3)", "scheme of two bars lists both parts: " & sCLB_dyn_PL_Pos(1, 1))
+    End Sub
+End Module

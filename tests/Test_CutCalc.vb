@@ -30,13 +30,21 @@ Module Test_CutCalc
     End Function
 
     'Five parts over two profile groups on 6000 stock bars (end allowance 10, cut allowance 4), calculated
-    'through Button_Calc as the program does; then every bar of both groups is shown in the sum view.
+    'through Button_Calc as the program does, by CutCalc (mode 1) and CutCalcPro (mode 4); then every bar
+    'of both groups is shown in the sum view.
     Public Sub Test_CutCalc_Bars()
+        For Each iMode As Integer In {1, 4}
+            CutCalc_Bars(iMode)
+        Next
+    End Sub
+
+    Private Sub CutCalc_Bars(ByVal iMode As Integer)
         Fresh_Folders("cutcalc")
         sKdNr = "-"   'the unregistered program's placeholder (pcoreg.ini without a key)
         bCutCalc_ShowSettingsSFP = False
-        iCutCalcMode = 1
+        iCutCalcMode = iMode
         sLL_Radio = "000001000000"
+        sLL_Check = "000001001000"
         For c As Integer = 0 To 18 : sStBar_Profil_Typ(c) = "0" : Next
         sStBar_Profil_Typ(1) = "Standard bar"
         sStBar_Profil_Typ(6) = "1.5"

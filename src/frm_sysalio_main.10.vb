@@ -109,16 +109,16 @@ Partial Public Class frm_sysalio_main
                 .Rows.Add(New Object() {"∑:", " ", " ", "201", " ", " ", " ", " ", " ", " ", " ", " ", " ", " ", "999", " ", " ", " ", " ", " ", sDummi_CLBar(19), sDummi_CLBar(20), " "})
                 If (.Columns.Item("C0").Visible = True) Then
                     .Item("C0", iCutListBar_Count).Selected = True
-                    .CurrentCell.Style = cellstyle
+                    .Item("C0", iCutListBar_Count).Style = cellstyle
                 End If
             End If
             If .Columns.Item("C19").Visible = True Then
                 .Item("C19", iCutListBar_Count).Selected = True
-                .CurrentCell.Style = cellstyle
+                .Item("C19", iCutListBar_Count).Style = cellstyle
             End If
             If .Columns.Item("C20").Visible = True Then
                 .Item("C20", iCutListBar_Count).Selected = True
-                .CurrentCell.Style = cellstyle
+                .Item("C20", iCutListBar_Count).Style = cellstyle
             End If
             ' Scrolls to the first visible column of row 0 and then selects row 0, so the view
             ' goes back to the top left after the sum row is added.

@@ -341,17 +341,17 @@ Partial Public Class frm_sysalio_main
                     ' This relies on the sum row sitting at index iOffCutList_Count, directly
                     ' after the offcut rows.
                     .Item("C0", iOffCutList_Count).Selected = True
-                    .CurrentCell.Style = sdgvstyle
+                    .Item("C0", iOffCutList_Count).Style = sdgvstyle
                 End If
             End If
 
             If .Columns("C9").Visible = True Then
                 .Item("C9", iOffCutList_Count).Selected = True
-                .CurrentCell.Style = sdgvstyle
+                .Item("C9", iOffCutList_Count).Style = sdgvstyle
             End If
             If .Columns("C10").Visible = True Then
                 .Item("C10", iOffCutList_Count).Selected = True
-                .CurrentCell.Style = sdgvstyle
+                .Item("C10", iOffCutList_Count).Style = sdgvstyle
             End If
 
 

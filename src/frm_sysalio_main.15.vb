@@ -220,13 +220,13 @@ Partial Public Class frm_sysalio_main
                     ' On a single-line If, both statements joined by the colon run only when the
                     ' column is visible. Rows are 0-based here while order entries start at 1,
                     ' hence i - 1.
-                    If .Columns("C9").Visible Then .Item("C9", i - 1).Selected = True : .CurrentCell.Style = DGC_CC1
-                    If .Columns("C16").Visible Then .Item("C16", i - 1).Selected = True : .CurrentCell.Style = DGC_CC1
-                    If .Columns("C17").Visible Then .Item("C17", i - 1).Selected = True : .CurrentCell.Style = DGC_CC1
+                    If .Columns("C9").Visible Then .Item("C9", i - 1).Selected = True : .Item("C9", i - 1).Style = DGC_CC1
+                    If .Columns("C16").Visible Then .Item("C16", i - 1).Selected = True : .Item("C16", i - 1).Style = DGC_CC1
+                    If .Columns("C17").Visible Then .Item("C17", i - 1).Selected = True : .Item("C17", i - 1).Style = DGC_CC1
                 ElseIf sSYSALIO_OrderList(i, 11) = "YYYYY" Then 'Remark() - 2020_10_21
-                    If .Columns("C9").Visible Then .Item("C9", i - 1).Selected = True : .CurrentCell.Style = DGC_CC2
-                    If .Columns("C16").Visible Then .Item("C16", i - 1).Selected = True : .CurrentCell.Style = DGC_CC2
-                    If .Columns("C17").Visible Then .Item("C17", i - 1).Selected = True : .CurrentCell.Style = DGC_CC2
+                    If .Columns("C9").Visible Then .Item("C9", i - 1).Selected = True : .Item("C9", i - 1).Style = DGC_CC2
+                    If .Columns("C16").Visible Then .Item("C16", i - 1).Selected = True : .Item("C16", i - 1).Style = DGC_CC2
+                    If .Columns("C17").Visible Then .Item("C17", i - 1).Selected = True : .Item("C17", i - 1).Style = DGC_CC2
                 End If
             Next
             'Zeige Summe_mG am Ende des Warenkorbs
@@ -258,15 +258,15 @@ Partial Public Class frm_sysalio_main
                 .Rows.Add(" ", "∑:", " ", " ", " ", " ", "201", " ", " ", " ", " ", " ", " ", sDummi_OL(22), " ", sDummi_OL(24), " ")
                 ' Entries occupy rows 0 to iOrderList_Count - 1, so the sum row just added has
                 ' index iOrderList_Count.
-                If .Columns("C1").Visible Then .Item("C1", iOrderList_Count).Selected = True : .CurrentCell.Style = dgcs_Summe
+                If .Columns("C1").Visible Then .Item("C1", iOrderList_Count).Selected = True : .Item("C1", iOrderList_Count).Style = dgcs_Summe
             End If
             If .Columns("C12").Visible Then
                 .Item("C12", iOrderList_Count).Selected = True
-                .CurrentCell.Style = dgcs_Summe
+                .Item("C12", iOrderList_Count).Style = dgcs_Summe
             End If
             If .Columns("C14").Visible Then
                 .Item("C14", iOrderList_Count).Selected = True
-                .CurrentCell.Style = dgcs_Summe
+                .Item("C14", iOrderList_Count).Style = dgcs_Summe
             End If
             For i As Integer = 0 To .Columns.Count
                 If .Columns.Item(i).Visible = True Then 'sichtbare Spalte mit kleinstem Index

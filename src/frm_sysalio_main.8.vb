@@ -264,7 +264,7 @@ Partial Public Class frm_sysalio_main
                     If .Columns("C11").Visible = True Then
                         ' selects the one row
                         .Item("C11", icounter - 1).Selected = True
-                        .CurrentCell.Style = cls
+                        .Item("C11", icounter - 1).Style = cls
                     End If
                 End If
             Next
@@ -320,21 +320,21 @@ Partial Public Class frm_sysalio_main
                 .Rows.Add("∑:", " ", " ", "201", " ", " ", " ", " ", " ", " ", " ", " ", " ", " ", "999", " ", " ", " ", " ", " ", sDummi_CL(19), sDummi_CL(20), " ")
 
                 If .Columns("C0").Visible = True Then
-                    ' The bold style goes to the current cell, so each target cell is selected
-                    ' before its style is set.
+                    ' The bold style is set on the target cell itself: a grid that was never shown
+                    ' has no current cell.
                     .Item("C0", iCutList_Count).Selected = True
-                    .CurrentCell.Style = clsSum
+                    .Item("C0", iCutList_Count).Style = clsSum
                 End If
             End If
 
             If .Columns("C19").Visible = True Then
                 .Item("C19", iCutList_Count).Selected = True
-                .CurrentCell.Style = clsSum
+                .Item("C19", iCutList_Count).Style = clsSum
             End If
 
             If .Columns("C20").Visible = True Then
                 .Item("C20", iCutList_Count).Selected = True
-                .CurrentCell.Style = clsSum
+                .Item("C20", iCutList_Count).Style = clsSum
             End If
 
 

@@ -355,7 +355,7 @@ Partial Public Class frm_sysalio_main
                         ' with the markup style.
                         If sSYSALIO_CutList(n, 1) = "XXXXX" Then
                             .Item("C11", n - 1).Selected = True
-                            .CurrentCell.Style = DefaultCellStyle_Bar_Markup
+                            .Item("C11", n - 1).Style = DefaultCellStyle_Bar_Markup
                         End If
                     End If
                 Next

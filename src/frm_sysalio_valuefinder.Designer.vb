@@ -347,9 +347,9 @@ Partial Class frm_sysalio_valuefinder
         Me.Button_Expand.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button_Expand.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button_Expand.ForeColor = System.Drawing.Color.Black
-        Me.Button_Expand.Location = New System.Drawing.Point(250, 143)
+        Me.Button_Expand.Location = New System.Drawing.Point(10, 170)
         Me.Button_Expand.Name = "Button_Expand"
-        Me.Button_Expand.Size = New System.Drawing.Size(160, 24)
+        Me.Button_Expand.Size = New System.Drawing.Size(200, 24)
         Me.Button_Expand.TabIndex = 5
         Me.Button_Expand.TabStop = False
         Me.Button_Expand.Text = "_Optionen"
@@ -363,7 +363,7 @@ Partial Class frm_sysalio_valuefinder
         Me.Panel_DB.Controls.Add(Me.CheckBox_Alu)
         Me.Panel_DB.Controls.Add(Me.CheckBox_Stainless)
         Me.Panel_DB.Controls.Add(Me.CheckBox_Steel)
-        Me.Panel_DB.Location = New System.Drawing.Point(10, 172)
+        Me.Panel_DB.Location = New System.Drawing.Point(10, 198)
         Me.Panel_DB.Name = "Panel_DB"
         Me.Panel_DB.Size = New System.Drawing.Size(400, 130)
         Me.Panel_DB.TabIndex = 105

@@ -114,7 +114,9 @@ Public Class frm_sysalio_valuefinder
     End Sub
 
     Private Sub RadioButton_Tol_Percent_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton_Tol_Percent.CheckedChanged
+        ' The two radio buttons sit in different panels, so each clears the other.
         If RadioButton_Tol_Percent.Checked Then
+            RadioButton_Tol_Value.Checked = False
             iVF_CalcMode = 1
             CalcMode_Manager()
         End If
@@ -122,6 +124,7 @@ Public Class frm_sysalio_valuefinder
 
     Private Sub RadioButton_Tol_Value_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton_Tol_Value.CheckedChanged
         If RadioButton_Tol_Value.Checked Then
+            RadioButton_Tol_Percent.Checked = False
             iVF_CalcMode = 0
             CalcMode_Manager()
         End If
@@ -168,10 +171,10 @@ Public Class frm_sysalio_valuefinder
         Calc_Tol()
         Select Case iVF_CalcMode
             Case 1
-                sVF_Input(3) = Math.Round(dVF_Tol_Value, 4).ToString
+                sVF_Input(3) = Math.Round(CDbl(dVF_Tol_Value), 4).ToString
                 TextBox_Dim3.Text = sVF_Input(3)
             Case Else
-                sVF_Input(2) = Math.Round(dVF_Tol_Percent, 4).ToString
+                sVF_Input(2) = Math.Round(CDbl(dVF_Tol_Percent), 4).ToString
                 TextBox_Dim2.Text = sVF_Input(2)
         End Select
 

@@ -1,8 +1,4 @@
 'TEMPORARY: empty placeholders so the build compiles until issue 12 lands; delete when implemented.
-Partial Module mdl_basic_ini
-    Public Sub Get_EZB()
-    End Sub
-End Module
 Partial Class frm_sysalio_viewprops
     Private Sub Button_CA1_Manager()
     End Sub

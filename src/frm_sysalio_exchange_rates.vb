@@ -85,7 +85,10 @@ Public Class frm_sysalio_exchange_rates
 
         Get_EZB()
         ' On a failed download, the rates, date label and change flag stay as they were.
-        If bExchangeRates_UpdateError Then Exit Sub
+        If bExchangeRates_UpdateError Then
+            MsgBox(sLX_ExchangeRates(9), MsgBoxStyle.Information, sLX_Main_Settings(3))
+            Exit Sub
+        End If
 
         ' Codes not listed here are ignored. Each code's case fixes which sCurrencyField row
         ' receives its rate.

@@ -41,6 +41,17 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        'Address of the ECB's daily reference rates (Get_EZB); app.config / sysalio.exe.config can
+        'point it at another file, e.g. file:///.../stubs/ecb/eurofxref-daily.xml.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.ecb.europa.eu/stats/eurofxref/eurofxref-daily.xml")>  _
+        Public ReadOnly Property EZB_URL() As String
+            Get
+                Return CType(Me("EZB_URL"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -222,7 +222,8 @@ Partial Public Class frm_sysalio_viewprops
                 CheckBoxU10.Enabled = CheckBox10.Checked
 
                 Panel25.Visible = True
-                Panel25.Enabled = CheckBox11.Checked
+                ' In the parts list the angle column is CheckBox10, loaded just above.
+                Panel25.Enabled = CheckBox10.Checked
                 CheckBox25.Text = sLX_ViewProps(47)
                 CheckBox25.Checked = bPartsList_Show_AlphaBetaAlt
 
@@ -290,6 +291,7 @@ Partial Public Class frm_sysalio_viewprops
                 End If
                 CheckBox_VE_VG.Enabled = True
                 CheckBoxU_VE_VG.Visible = True
+                CheckBoxU_VE_VG.Text = ""
                 CheckBoxU_VE_VG.Checked = bPartsList_ColUnitVisible(29)
                 CheckBoxU_VE_VG.Enabled = CheckBox_VE_VG.Checked
                 PictureBox_VE_VG.Visible = True
@@ -404,6 +406,7 @@ Partial Public Class frm_sysalio_viewprops
                 Button_CA1_0.Visible = True
                 Button_CA1_1.Visible = True
                 Button_CA1_2.Visible = True
+                iCA1 = iPartsList_PrintColAlignment(1)
                 Button_CA1_Manager()
 
                 Panel_CLB_Sum.Visible = False
@@ -558,6 +561,7 @@ Partial Public Class frm_sysalio_viewprops
                 ' The CW15 buttons are made visible before Button_CW15_Manager is called.
                 Button_CW15_0.Visible = True
                 Button_CW15_1.Visible = True
+                iCW15 = iCutList_ColDone_Wide
                 Button_CW15_Manager()
 
                 '----Print Format---

@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 'Issue 12: general settings, exchange rates (ECB stand-in), standard and view properties.
 Module Test_Settings
 
@@ -23,6 +25,120 @@ Module Test_Settings
         Finally
             Global.sysalio.My.MySettings.Default("EZB_URL") = sURL_Old
         End Try
+    End Sub
+
+    'Calls a dialog's private event handler the way its button would.
+    Sub Handler(ByVal f As Form, ByVal sName As String)
+        f.GetType().GetMethod(sName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {Nothing, EventArgs.Empty})
+    End Sub
+
+    Function Ini_Cell(ByVal iRow As Integer, ByVal iCol As Integer) As String
+        Return IO.File.ReadAllLines(IO.Path.Combine(sAppDataFolder, "PreCut", "sysalio.ini"))(iRow).Split(ControlChars.Tab)(iCol)
+    End Function
+
+    'The template ini stamped with this test program's version: Ini_Load would otherwise migrate
+    'it (the test exe is not version 4.6) and shift the list columns.
+    Sub Fresh_Ini()
+        Dim sIni As String = IO.Path.Combine(sAppDataFolder, "PreCut", "sysalio.ini")
+        Dim sText As String = IO.File.ReadAllText(IO.Path.Combine(Application.StartupPath, "ini", "PreCut", "sysalio.ini"))
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(sIni))
+        IO.File.WriteAllText(sIni, sText.Replace("version" & vbTab & "4.6.0", "version" & vbTab & Application.ProductVersion), Text.Encoding.UTF8)
+    End Sub
+
+    Public Sub Test_Settings_General()
+        Fresh_Folders("settings")
+        Fresh_Ini()
+        Start_Init()
+        ' The language switches live and Cancel goes back.
+        Dim f As New frm_sysalio_settings
+        f.Show()
+        f.ComboBox_Language.SelectedItem = "english"
+        Check(sLanguage = "en" And sLX_General(11) = "Cancel" And f.Button_Apply.Text = "Apply", "live English")
+        Handler(f, "Button_Cancel_Click")
+        Check(sLanguage = "de" And sLX_General(11) = "Abbrechen", "Cancel goes back")
+
+        f = New frm_sysalio_settings
+        f.Show()
+        f.ComboBox_Language.SelectedItem = "english"
+        f.ComboBox_CurrencyBaseUnit.SelectedIndex = 2
+        f.CheckBox_LoadLast.Checked = True
+        f.CheckBox_VCheck.Checked = False
+        f.RadioButton_BF1.Checked = True
+        f.RadioButtonTol2.Checked = True
+        f.ComboBox_TolClass.SelectedIndex = 3
+        Handler(f, "Button_Apply_Click")
+        Check(Ini_Cell(4, 1) = "en" And Ini_Cell(11, 3) = "3" And Ini_Cell(223, 1) = "1" And Ini_Cell(9, 1) = "2" And Ini_Cell(9, 2) = "3", "ini written")
+
+        sLanguage = "de" : iCurrencyPointer = 1 : bLoadLast = False : bBigFonts = False : sPE_Tol_Default(1) = "1"
+        Start_Init()
+        Check(sLanguage = "en" And iLanguage = 2 And iCurrencyPointer = 3 And bLoadLast And Not bSetAutoUpdateCheck And bBigFonts, "read back at the start")
+        Check(sPE_Tol_Default(1) = "2" And sPE_Tol_Default(2) = "3", "tolerance read back")
+        sLanguage = "de" : LanguageFile_Load()
+    End Sub
+
+    Public Sub Test_Settings_ExchangeRates()
+        Dim sURL_Old As String = Global.sysalio.My.MySettings.Default.EZB_URL
+        Fresh_Folders("rates")
+        Fresh_Ini()
+        Start_Init()
+        Try
+            Global.sysalio.My.MySettings.Default("EZB_URL") = Stub_URL()
+            Dim f As New frm_sysalio_exchange_rates
+            f.Show()
+            f.ECB_Update()
+            f.CheckBox_Update.Checked = True
+            Handler(f, "Button_Apply_Click")
+        Finally
+            Global.sysalio.My.MySettings.Default("EZB_URL") = sURL_Old
+        End Try
+        sCurrencyField(3, 2) = "0"
+        Currencies_Load(sAppDataFolder & "\PreCut\currencies.rdb")
+        Check(iCurrencyCount = 13 And sCurrencyField(3, 2) = "1.1512" And sCurrencyField(2, 2) = "0.9329" And sCurrencyField(11, 2) = "98.4", "rates saved, RUB kept")
+        Check(sCurrencyDate = Now.ToShortDateString And Ini_Cell(5, 2) = "1", "date and auto-update flag")
+    End Sub
+
+    Public Sub Test_Settings_StandardProps()
+        Fresh_Folders("stdprops")
+        Fresh_Ini()
+        Start_Init()
+        Dim f As New frm_sysalio_standardprops
+        f.Show()
+        f.TextBox_HZ.Text = "Flat bar 40x5"
+        f.TextBox_Length.Text = "6500"
+        Handler(f, "Button_Apply_Click")
+        Check(bStdBar_Changed And sStBar_Profil_Typ(1) = "Flat bar 40x5" And dStdBar_Length = 6500, "standard bar in use")
+        Check(Ini_Cell(194, 1) = "Flat bar 40x5" And Ini_Cell(211, 1) = "6500", "ini written")
+    End Sub
+
+    Public Sub Test_Settings_ViewProps()
+        Fresh_Folders("viewprops")
+        Fresh_Ini()
+        Start_Init()
+        ' The main window's grid as its Load fills it.
+        bStart = True
+        Global.sysalio.My.MyProject.Forms.frm_sysalio_main.Fill_DGV_PartsList()
+        bStart = False
+        ' Mode 1, parts list: the remarks option follows the angle column (CheckBox10).
+        bPartsList_ColVisible(17) = True
+        bPartsList_ColVisible(19) = False
+        ' As the main window's button does.
+        iViewPropMode = 1
+        bViewProps_Start = True
+        Dim f As New frm_sysalio_viewprops
+        f.Show()
+        Check(f.Panel25.Enabled, "sub-option from the angle column")
+        f.CheckBox3.Checked = False
+        f.CheckBoxU8.Checked = Not f.CheckBoxU8.Checked
+        Check(f.CheckBox8.Text.EndsWith("[mm]") = Not f.CheckBoxU8.Checked, "caption follows the unit tick")
+        f.Button_CA1_2.PerformClick()
+        f.ComboBox_Unit_Ao.SelectedIndex = 2
+        f.RadioButton3.Checked = True
+        Handler(f, "Button_Apply_Click")
+        Check(bViewProps_Apply And Not bPartsList_ColVisible(3) And iPartsList_PrintColAlignment(1) = 2, "applied")
+        Check(Not Global.sysalio.My.MyProject.Forms.frm_sysalio_main.DataGridView_PartList.Columns("C3").Visible, "grid follows")
+        Check(Ini_Cell(28, 3) = "0" And Ini_Cell(62, 4).StartsWith("2") And Ini_Cell(13, 1) = "3" And Ini_Cell(62, 2) = "1", "ini written")
+        Start_Init()
+        Check(Not bPartsList_ColVisible(3) And iPartsList_PrintColAlignment(1) = 2 And iUnit_Area_Pointer_PartsList = 3, "read back")
     End Sub
 
 End Module

@@ -41,6 +41,8 @@ Partial Public Class frm_sysalio_main
 
             ' Clearing the columns lets each call rebuild the layout from the current settings.
             .RowCount = 1
+            ' Mono leaves the current cell on a removed column and throws; no cell is current while the columns go.
+            .CurrentCell = Nothing
             .ColumnCount = 0
             .Refresh()
 

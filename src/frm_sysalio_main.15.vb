@@ -29,6 +29,8 @@ Partial Public Class frm_sysalio_main
             ' Setting ColumnCount to 0 drops all columns and rows, so each call rebuilds the grid
             ' from scratch. That is why the totals above are reset too.
             .RowCount = 1
+            ' Mono leaves the current cell on a removed column and throws; no cell is current while the columns go.
+            .CurrentCell = Nothing
             .ColumnCount = 0
             .Refresh()
             'Für DGV

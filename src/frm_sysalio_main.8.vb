@@ -45,6 +45,8 @@ Partial Public Class frm_sysalio_main
 
         With DataGridView_CutList
             .RowCount = 1
+            ' Mono leaves the current cell on a removed column and throws; no cell is current while the columns go.
+            .CurrentCell = Nothing
             .ColumnCount = 0
             .Refresh()
             .RowTemplate.Height = 34

@@ -30,6 +30,8 @@ Partial Public Class frm_sysalio_main
             ' Setting ColumnCount to 0 removes every column and with it every row, so the grid is
             ' rebuilt from scratch on each call.
             .RowCount = 1
+            ' Mono leaves the current cell on a removed column and throws; no cell is current while the columns go.
+            .CurrentCell = Nothing
             .ColumnCount = 0
             .Refresh() 'Clear Grid
 

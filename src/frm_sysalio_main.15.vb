@@ -312,6 +312,7 @@ Partial Public Class frm_sysalio_main
             Units_Length_Load()
             Units_Area_Load()
             Units_Volume_Load()
+            Units_Mass_Load() 'Namen je Sprache
             '2022-10-30
             Technical_Values_Load()
             VF_Types_Load() 'Verwendungszweck-Profile

@@ -36,18 +36,8 @@ Module Test_Settings
         Return IO.File.ReadAllLines(IO.Path.Combine(sAppDataFolder, "PreCut", "sysalio.ini"))(iRow).Split(ControlChars.Tab)(iCol)
     End Function
 
-    'The template ini stamped with this test program's version: Ini_Load would otherwise migrate
-    'it (the test exe is not version 4.6) and shift the list columns.
-    Sub Fresh_Ini()
-        Dim sIni As String = IO.Path.Combine(sAppDataFolder, "PreCut", "sysalio.ini")
-        Dim sText As String = IO.File.ReadAllText(IO.Path.Combine(Application.StartupPath, "ini", "PreCut", "sysalio.ini"))
-        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(sIni))
-        IO.File.WriteAllText(sIni, sText.Replace("version" & vbTab & "4.6.0", "version" & vbTab & Application.ProductVersion), Text.Encoding.UTF8)
-    End Sub
-
     Public Sub Test_Settings_General()
         Fresh_Folders("settings")
-        Fresh_Ini()
         Start_Init()
         ' The language switches live and Cancel goes back.
         Dim f As New frm_sysalio_settings
@@ -79,7 +69,6 @@ Module Test_Settings
     Public Sub Test_Settings_ExchangeRates()
         Dim sURL_Old As String = Global.sysalio.My.MySettings.Default.EZB_URL
         Fresh_Folders("rates")
-        Fresh_Ini()
         Start_Init()
         Try
             Global.sysalio.My.MySettings.Default("EZB_URL") = Stub_URL()
@@ -99,7 +88,6 @@ Module Test_Settings
 
     Public Sub Test_Settings_StandardProps()
         Fresh_Folders("stdprops")
-        Fresh_Ini()
         Start_Init()
         Dim f As New frm_sysalio_standardprops
         f.Show()
@@ -112,7 +100,6 @@ Module Test_Settings
 
     Public Sub Test_Settings_ViewProps()
         Fresh_Folders("viewprops")
-        Fresh_Ini()
         Start_Init()
         ' The main window's grid as its Load fills it.
         bStart = True

@@ -230,6 +230,14 @@ Partial Public Class Form_SYSALIO_BendingCalc
         Call Calc_Bending()
     End Sub
 
+    'Materialinfo anzeigen (Materialeditor Ansicht, Mode 5)
+    Private Sub Button_ViewMatInfo_Click(sender As Object, e As EventArgs) Handles Button_ViewMatInfo.Click
+        Button_Focus.Focus()
+        sMatView_Index = sDefCalc_MatID
+        iMaterialEditor_EditMode = 5
+        frm_sysalio_material_edit.ShowDialog()
+    End Sub
+
     Private Sub Button_Copy_Click(sender As Object, e As EventArgs) Handles Button_Copy.Click
         Dim sOut As String
         Button_Focus.Focus()

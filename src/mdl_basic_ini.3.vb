@@ -233,6 +233,7 @@ WrongLicNr:         Continue Do 'Loop
     End Sub
     Public Sub Order_Save()
 
+        ReDim sDB_Field(10, 1)
         sDB_Field(0, 0) = "c-no:"           'c-no:
         sDB_Field(0, 1) = sOA_KdNr
         sDB_Field(1, 0) = "company:"           'company:
@@ -264,17 +265,15 @@ WrongLicNr:         Continue Do 'Loop
     Public Sub BASIC_ShowHelpFile()
         Dim sFName As String
         sFName = "de\handbuch_sysalio.pdf"
-        If Not sLanguage = "de" Then
-            If Not FileExists(sLanguage & sLX_General(14)) Then
+        If Not sLanguage = "de" And Not FileExists(sLanguage & sLX_General(14)) Then
                 Try
-                    System.Diagnostics.Process.Start(sFName)
+                    Shell_Open(sFName)
                 Catch ex As Exception
                     MsgBox(sLX_MSG(105, 2), MsgBoxStyle.Critical, sLX_MSG(105, 1))
                 End Try
-            End If
         Else
             Try
-                System.Diagnostics.Process.Start(sLanguage & sLX_General(14))
+                Shell_Open(sLanguage & sLX_General(14))
             Catch ex As Exception
                 MsgBox(sLX_MSG(105, 2), MsgBoxStyle.Critical, sLX_MSG(105, 1))
             End Try
@@ -283,14 +282,14 @@ WrongLicNr:         Continue Do 'Loop
     End Sub
     Public Sub BASIC_ShowLicenseText()
         Try
-            System.Diagnostics.Process.Start(sLanguage & sLX_General(15))
+            Shell_Open(sLanguage & sLX_General(15))
         Catch ex As Exception
             MsgBox(sLX_MSG(106, 2), MsgBoxStyle.Critical, sLX_MSG(106, 1))
         End Try
     End Sub
     Public Sub BASIC_ShowOrderForm()
         Try
-            System.Diagnostics.Process.Start(sLanguage & sLX_General(13))
+            Shell_Open(sLanguage & sLX_General(13))
         Catch ex As Exception
             MsgBox(sLX_MSG(106, 2), MsgBoxStyle.Critical, sLX_MSG(106, 1))
         End Try
@@ -298,7 +297,7 @@ WrongLicNr:         Continue Do 'Loop
     Public Sub BASIC_ShowPDF(ByVal sPDF_FullFilename As String)
 
         Try
-            System.Diagnostics.Process.Start(sPDF_FullFilename)
+            Shell_Open(sPDF_FullFilename)
         Catch ex As Exception
             MsgBox(Replace(sLX_MSG(105, 2), "#1", sPDF_FullFilename), MsgBoxStyle.Critical, sLX_MSG(105, 1))
         End Try

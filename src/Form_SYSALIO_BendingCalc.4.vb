@@ -35,19 +35,19 @@ Partial Public Class Form_SYSALIO_BendingCalc
 
             '3 Spalten definieren
             'C0: Bezeichnung
-            .Columns.Add("C0", sLX_PartEdit(22))
+            .Columns.Add("C0", sLX_DeltaLCalc(6))
             .Columns("C0").MinimumWidth = 50
             .Columns("C0").Width = 255
             .Columns("C0").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
 
             'C1: Wert
-            .Columns.Add("C1", sLX_PartEdit(23))
+            .Columns.Add("C1", sLX_DeltaLCalc(7))
             .Columns("C1").MinimumWidth = 50
             .Columns("C1").Width = 81
             .Columns("C1").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
 
             'C2: Einheit
-            .Columns.Add("C2", sLX_PartEdit(24))
+            .Columns.Add("C2", sLX_DeltaLCalc(8))
             .Columns("C2").MinimumWidth = 40
             .Columns("C2").Width = 43  'Damit Einheit in Zeile C1 der Farbwechsel mit angezeigt wird
             .Columns("C2").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft

@@ -4,7 +4,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
     ''' <summary>
     ''' Applies the template chosen in ComboBox_Templates: area type, slot range, the technical-value
     ''' row of every dimension and result (iTC_AI_Pointer), the dimension labels and panels, the
-    ''' dimensions last entered for this type, the picture; then recalculates.
+    ''' dimensions last entered for this type, the picture; then recalculates (blank while it has none).
     ''' </summary>
     Private Sub Set_Template_TC()
         ' Listenposition (1..28) -> Typ, Umkehrung von Fill_ComboBox_Templates
@@ -44,7 +44,8 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
         Catch ex As Exception
         End Try
 
-        Calc_Technical()
+        ' A template without dimensions yet is shown blank, not answered with the input message.
+        If dTC_Dim(iTC_Standard_AqTyp, 1) <> 0 Then Calc_Technical() Else Clear_Results()
     End Sub
 
     ''' <summary>

@@ -28,10 +28,12 @@ Module Test_Databases
         For p As Integer = 1 To 40
             Check(iSProfil_MatAnz(p) >= 1 And iSProfil_TypAnz(p) >= 1 And sSProfil_Bez(p, 1) <> "-" And sSProfil_Bez(p, 2) <> "-", "steel " & p)
             Check(sSProfil_Typ(p, 1, 17).Length >= 12 And Val(sSProfil_Typ(p, 1, 6)) > 0, "steel type row " & p)
+            ' A rate of 0 shows every price as 0.00 (unit 1 = per kg of the trade weight, column 7).
+            Check(Val(sSProfil_Typ(p, 1, 4)) > 0 And sSProfil_Typ(p, 1, 5) = "1" And Val(sSProfil_Typ(p, 1, 7)) > 0, "steel price per kg " & p)
             Check(IO.File.Exists(IO.Path.Combine(Application.StartupPath, "gfx", "p_gfx", sSProfil_GFX(p))), "steel gfx " & p)
         Next
         For p As Integer = 1 To 18
-            Check(iBrassProfil_MatAnz(p) >= 1 And iBrassProfil_TypAnz(p) >= 1 And Val(sBrassProfil_Typ(p, 1, 6)) > 0, "brass " & p)
+            Check(iBrassProfil_MatAnz(p) >= 1 And iBrassProfil_TypAnz(p) >= 1 And Val(sBrassProfil_Typ(p, 1, 6)) > 0 And Val(sBrassProfil_Typ(p, 1, 4)) > 0, "brass " & p)
             Dim bFound As Boolean = False
             For i As Integer = 1 To iMatAnz
                 If sMat(i, 0) = sBrassProfil_Mat(p, 1, 1) Then bFound = True

@@ -36,6 +36,7 @@ Partial Public Class frm_sysalio_main
         If Not bShareware Then XHideActivate()
 
         Fill_DGV_PartsList()
+        DGV_Reset()
         TB_Manager()
 
         Ini_Save(sAppDataFolder & "\PreCut\sysalio.ini")

@@ -358,7 +358,8 @@ Partial Public Class frm_sysalio_print
             '-------------------------------------------------------------------
 
             'Zoom überflüssig
-            CType(PrintPreviewDialog1.Controls(1), System.Windows.Forms.ToolStrip).Items(0).Visible = False
+            ' Mono's dialog has a ToolBar there, not a ToolStrip.
+            If TypeOf PrintPreviewDialog1.Controls(1) Is System.Windows.Forms.ToolStrip Then CType(PrintPreviewDialog1.Controls(1), System.Windows.Forms.ToolStrip).Items(0).Visible = False
 
             '-------------------------------------------------------------------------------------------
             'Umbruch schwarz 1 oder rot 0 unterdrücken für Print Laufzettel

@@ -1,0 +1,95 @@
+Imports System.Reflection
+Imports System.Drawing.Printing
+
+'Issue 8: lists are printed through frm_sysalio_print's PrintPage code onto a bitmap page.
+Module Test_Print
+
+    Private Sub Run(ByVal f As Object, ByVal sName As String, ByVal ParamArray oArgs() As Object)
+        Dim m As MethodInfo = f.GetType().GetMethod(sName, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public)
+        If m.GetParameters().Length = 0 Then m.Invoke(f, Nothing) Else m.Invoke(f, If(oArgs.Length > 0, oArgs, New Object() {Nothing, EventArgs.Empty}))
+    End Sub
+
+    'Prints one page of the list iPrintListType (A4 landscape, 100 dpi) and returns it.
+    Private Function Print_Page(ByVal f As frm_sysalio_print, ByRef bMore As Boolean) As Drawing.Bitmap
+        Dim bmp As New Drawing.Bitmap(1169, 827)
+        Using g As Drawing.Graphics = Drawing.Graphics.FromImage(bmp)
+            g.Clear(Drawing.Color.White)
+            Dim ps As New PageSettings()
+            ps.Landscape = True
+            Dim e As New PrintPageEventArgs(g, New Drawing.Rectangle(100, 100, 969, 627), New Drawing.Rectangle(0, 0, 1169, 827), ps)
+            Run(f, "PrintDocument1_PrintPage", Nothing, e)
+            bMore = e.HasMorePages
+        End Using
+        Return bmp
+    End Function
+
+    'Number of pixel rows with dark pixels between y1 and y2 in the column band x1..x2.
+    Private Function Ink_Rows(ByVal bmp As Drawing.Bitmap, ByVal x1 As Integer, ByVal x2 As Integer, ByVal y1 As Integer, ByVal y2 As Integer) As Integer
+        Dim n As Integer = 0
+        For y As Integer = y1 To y2
+            For x As Integer = x1 To x2
+                If bmp.GetPixel(x, y).GetBrightness() < 0.5 Then n += 1 : Exit For
+            Next
+        Next
+        Return n
+    End Function
+
+    'A part as the part editor writes it (standard bar, as in Test_CutCalc).
+    Private Sub Part_Set(ByVal i As Integer, ByVal iQty As Integer, ByVal sGeo As String, ByVal sLength As String)
+        For c As Integer = 0 To 32
+            sSYSALIO_PartsList(i, c) = "-"
+        Next
+        sSYSALIO_PartsList(i, 0) = i.ToString
+        sSYSALIO_PartsList(i, 1) = i.ToString("00")
+        sSYSALIO_PartsList(i, 2) = iQty.ToString
+        sSYSALIO_PartsList(i, 5) = "-1"
+        sSYSALIO_PartsList(i, 6) = "0" : sSYSALIO_PartsList(i, 7) = "0"
+        sSYSALIO_PartsList(i, 8) = sGeo : sSYSALIO_PartsList(i, 9) = "1"
+        sSYSALIO_PartsList(i, 10) = "Bar " & sGeo
+        sSYSALIO_PartsList(i, 11) = sLength
+        sSYSALIO_PartsList(i, 12) = "0"
+        sSYSALIO_PartsList(i, 15) = "000" : sSYSALIO_PartsList(i, 16) = "000"
+        sSYSALIO_PartsList(i, 17) = "0" : sSYSALIO_PartsList(i, 18) = "0"
+    End Sub
+
+    Private Function Main_Form() As frm_sysalio_main
+        Fresh_Folders("print")
+        Start_Init()
+        For c As Integer = 0 To iPartsList_ColWidth.Length - 1 : iPartsList_ColWidth(c) = 80 : Next
+        For c As Integer = 0 To 24 : iCutList_ColWidth(c) = 60 : iOffCutList_ColWidth(Math.Min(c, 20)) = 60 : Next
+        For c As Integer = 0 To iOrderList_ColWidth.Length - 1 : iOrderList_ColWidth(c) = 60 : Next
+        Return Global.sysalio.My.MyProject.Forms.frm_sysalio_main
+    End Function
+
+    Public Sub Test_Print_PartsList()
+        Dim fMain As frm_sysalio_main = Main_Form()
+        Check(bShareware, "unregistered program")
+        For i As Integer = 1 To 30
+            Part_Set(i, 2, "1", (1000 + i).ToString)
+        Next
+        iPartsList_Count = 30
+        fMain.Fill_DGV_PartsList()
+        Check(fMain.DataGridView_PartList.Rows.Count = 30, "30 parts in the grid")
+
+        iPrintListType = 1
+        bPartsList_PrintProjectDescription = False
+        iPartsList_PrintFont = 1
+        iPartsList_GFX_PrintSize = 0
+        Dim f As New frm_sysalio_print
+        Run(f, "PrintDocument1_BeginPrint", Nothing, New PrintEventArgs())
+        Dim bMore As Boolean
+        Dim bmp1 As Drawing.Bitmap = Print_Page(f, bMore)
+        bmp1.Save(IO.Path.Combine(IO.Path.GetTempPath(), "sysalio_tests", "print", "page1.png"))
+        Check(iPrintResultCounter = iResultsPerPage And iResultsPerPage < 30, "page 1 holds iResultsPerPage rows, got " & iPrintResultCounter)
+        ' Length column: right half of the page below the headings carries one text line per row.
+        Dim iInk As Integer = Ink_Rows(bmp1, 60, 1110, 140, 760)
+        Check(iInk > iResultsPerPage * 6, "rows drawn on page 1, ink rows " & iInk)
+        Dim iPages As Integer = 1
+        Do While bMore And iPages < 10
+            Print_Page(f, bMore)
+            iPages += 1
+        Loop
+        Check(iPrintResultCounter = 30 And iPages = iSeitenAnz And iSeite = iSeitenAnz, "the list ends on page iSeitenAnz, got " & iPages & " of " & iSeitenAnz)
+    End Sub
+
+End Module

@@ -92,4 +92,48 @@ Module Test_Print
         Check(iPrintResultCounter = 30 And iPages = iSeitenAnz And iSeite = iSeitenAnz, "the list ends on page iSeitenAnz, got " & iPages & " of " & iSeitenAnz)
     End Sub
 
+    'Calculated as in Test_CutCalc (two groups on 6000 bars); each result view printed as Button_Print_CutList
+    'chooses it: 2 cut list, 3 offcut list, 4 order list, 5 the bar shown (PrintDocument1) and all bars (PrintDocument2).
+    Public Sub Test_Print_CutLists()
+        Dim fMain As frm_sysalio_main = Main_Form()
+        sKdNr = "-"
+        bCutCalc_ShowSettingsSFP = False
+        iCutCalcMode = 1
+        sLL_Radio = "000001000000"
+        sLL_Check = "000001001000"
+        For c As Integer = 0 To 18 : sStBar_Profil_Typ(c) = "0" : Next
+        sStBar_Profil_Typ(1) = "Standard bar" : sStBar_Profil_Typ(6) = "1.5" : sStBar_Profil_Typ(8) = "500"
+        sStBar_Profil_Typ(9) = "4" : sStBar_Profil_Typ(10) = "10" : sStBar_Profil_Typ(18) = "6000"
+        Part_Set(1, 4, "1", "2900") : Part_Set(2, 1, "1", "1500") : Part_Set(3, 2, "1", "700")
+        Part_Set(4, 3, "2", "2000") : Part_Set(5, 2, "2", "1200")
+        iPartsList_Count = 5
+        fMain.Fill_DGV_PartsList()
+        bCutListBar_Sum = True
+        bCutList_ShowSum = True
+        fMain.TextBox_Stck_PL.Text = "1"
+        Run(fMain, "Button_Calc_Click")
+        Check(iCutList_Count = 12, "12 cuts")
+
+        For Each iType As Integer In {2, 3, 4, 5}
+            iCutListViewMode = iType - 1
+            Run(fMain, "CutList_ViewManager")
+            iPrintListType = iType
+            Dim f As New frm_sysalio_print
+            f.RadioButton1.Checked = True
+            Run(f, "PrintDocument1_BeginPrint", Nothing, New PrintEventArgs())
+            Dim bMore As Boolean
+            Dim bmp As Drawing.Bitmap = Print_Page(f, bMore)
+            bmp.Save(IO.Path.Combine(IO.Path.GetTempPath(), "sysalio_tests", "print", "list" & iType & ".png"))
+            Dim iPages As Integer = 1
+            Do While bMore And iPages < 10
+                Print_Page(f, bMore)
+                iPages += 1
+            Loop
+            Dim dgv As DataGridView = {fMain.DataGridView_CutList, fMain.DataGridView_OffcutList, fMain.DataGridView_OrderList, fMain.DataGridView_CutListBar}(iType - 2)
+            Check(iPrintResultCounter = dgv.Rows.Count And dgv.Rows.Count > 1 And iSeite = iPages, "list " & iType & ": all " & dgv.Rows.Count & " rows printed, got " & iPrintResultCounter)
+            Dim iInk As Integer = Ink_Rows(bmp, 60, 1110, 160, 700)
+            Check(iInk > dgv.Rows.Count * 6, "list " & iType & ": rows drawn, ink rows " & iInk)
+        Next
+    End Sub
+
 End Module

@@ -98,10 +98,10 @@ Public Class Form_SYSALIO_Print_Reports
             ' the page bounds from DefaultPageSettings.
             PrintDocument1.DefaultPageSettings.Landscape = False
             ' Relies on the framework's own control order inside PrintPreviewDialog: Controls(1)
-            ' is its ToolStrip and Items(0) its print button. If that order differs, the
-            ' DirectCast throws InvalidCastException. Hiding the button means printing only
-            ' happens through Button_Print and its printer dialog.
-            DirectCast(PrintPreviewDialog1.Controls(1), ToolStrip).Items(0).Visible = False
+            ' is its ToolStrip and Items(0) its print button (Mono's dialog has a ToolBar there,
+            ' so the button stays). Hiding the button means printing only happens through
+            ' Button_Print and its printer dialog.
+            If TypeOf PrintPreviewDialog1.Controls(1) Is ToolStrip Then DirectCast(PrintPreviewDialog1.Controls(1), ToolStrip).Items(0).Visible = False
 
             .Document = PrintDocument1
             ' Modal; the menu stays open after the preview closes, unlike printing.
@@ -170,7 +170,8 @@ Public Class Form_SYSALIO_Print_Reports
         e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
         e.Graphics.TextRenderingHint = TextRenderingHint.AntiAlias
 
-        Using gr As Graphics = e.Graphics
+        ' Not disposed here: the print controller ends the page with it (Mono loses the job).
+        Dim gr As Graphics = e.Graphics
 
             Dim rectf As New Rectangle(e.MarginBounds.Left - iPos, e.MarginBounds.Top - iPosAddY, e.MarginBounds.Width + iPos + iPosAddX, e.MarginBounds.Height + iPosAddY + iTopAdd)
 
@@ -1232,7 +1233,6 @@ Public Class Form_SYSALIO_Print_Reports
                     Next i
                 End Using
             End If
-        End Using
     End Sub
 
 End Class

@@ -104,6 +104,8 @@ Public Class Form_SYSALIO_Print_Reports
             If TypeOf PrintPreviewDialog1.Controls(1) Is ToolStrip Then DirectCast(PrintPreviewDialog1.Controls(1), ToolStrip).Items(0).Visible = False
 
             .Document = PrintDocument1
+            ' Mono's preview and print dialog keep the document's last controller: reset it.
+            PrintDocument1.PrintController = New StandardPrintController()
             ' Modal; the menu stays open after the preview closes, unlike printing.
             .ShowDialog()
         End With
@@ -122,6 +124,8 @@ Public Class Form_SYSALIO_Print_Reports
         pd.AllowSelection = False
         pd.AllowCurrentPage = False
         pd.Document = PrintDocument1
+        ' Mono's preview and print dialog keep the document's last controller: reset it.
+        PrintDocument1.PrintController = New StandardPrintController()
         ' DocumentName is the job name shown in the print queue. Type 1 uses the same text as its
         ' page title; every other type uses the form caption text.
         Select Case iPrintReport_Type

@@ -274,6 +274,8 @@ Partial Public Class frm_sysalio_print
                 PrintDocument1.DocumentName = sSYSALIO_FileNameShort
             End If
             '-------------------------------------------------------------------
+            ' Mono's preview and print dialog keep the document's last controller: reset it.
+            .Document.PrintController = New Printing.StandardPrintController()
 
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
 
@@ -378,6 +380,8 @@ Partial Public Class frm_sysalio_print
                 .Document = PrintDocument1
             End If
             '-------------------------------------------------------------------
+            ' Mono's preview and print dialog keep the document's last controller: reset it.
+            .Document.PrintController = New Printing.StandardPrintController()
 
             .ShowDialog()
 

@@ -155,7 +155,7 @@ Partial Public Class frm_sysalio_main
             .RowCount = 1
             .CurrentCell = Nothing 'Mono: removing the columns must not leave a current cell behind
             .ColumnCount = 0
-            .Refresh()
+            ' No Refresh here: Mono's grid would paint from its old horizontal scroll column and fail.
             ' Set before any row is added so that every added row takes this height.
             .RowTemplate.Height = 34
 

@@ -264,7 +264,7 @@ Partial Public Class frm_sysalio_print
             .AllowCurrentPage = False
             '-------------- 1. Teil +1 Teil --------------------------------------------
             '504: Summenliste Teil 2
-            If iPrintListType = 5 And iPrint_CutListBar_Sum_Mode = 2 Then
+            If iPrintListType = 5 And bCutListBar_Sum = True And iPrint_CutListBar_Sum_Mode = 2 Then
 
                 .Document = PrintDocument2
                 PrintDocument2.DocumentName = sSYSALIO_FileNameShort

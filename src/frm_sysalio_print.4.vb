@@ -119,7 +119,8 @@ Partial Public Class frm_sysalio_print
         off_logo_width = 100 - ImageLogo.Width
         off_logo_height = Int((48 - ImageLogo.Height) / 2)
 
-        Using gfxPage As Graphics = e.Graphics
+        ' Not disposed here: the print controller ends the page with it (Mono crashes otherwise).
+        Dim gfxPage As Graphics = e.Graphics
         With gfxPage
             ' Order matters. The bar index is mapped through iCLB_SumShowMap, and the main form
             ' then rebuilds the bar graphic and refills DataGridView_CutListBar for that bar. The
@@ -1309,7 +1310,6 @@ Partial Public Class frm_sysalio_print
                 Bar_Restorer()
             End If
         End With
-        End Using
     End Sub
 
 

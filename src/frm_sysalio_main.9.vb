@@ -32,7 +32,7 @@ Partial Public Class frm_sysalio_main
             ' on each call.
             .RowCount = 0
             .ColumnCount = 0
-            .Refresh() 'Clear Grid
+            ' No Refresh here: Mono's grid would paint from its old horizontal scroll column and fail.
 
             ' Set before any row is added, because the template only applies to rows created
             ' afterwards.

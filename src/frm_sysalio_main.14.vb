@@ -42,7 +42,7 @@ Partial Public Class frm_sysalio_main
             ' Clearing the columns lets each call rebuild the layout from the current settings.
             .RowCount = 0
             .ColumnCount = 0
-            .Refresh()
+            ' No Refresh here: Mono's grid would paint from its old horizontal scroll column and fail.
 
             .RowTemplate.Height = 34
 

@@ -30,7 +30,7 @@ Partial Public Class frm_sysalio_main
             ' from scratch. That is why the totals above are reset too.
             .RowCount = 0
             .ColumnCount = 0
-            .Refresh()
+            ' No Refresh here: Mono's grid would paint from its old horizontal scroll column and fail.
             'Für DGV
             .RowTemplate.Height = 34 'bei 20 minimal kleinste Spaltenhöhe für Bilder
             .Columns.Add("C0", "")

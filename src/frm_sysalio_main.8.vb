@@ -46,7 +46,7 @@ Partial Public Class frm_sysalio_main
         With DataGridView_CutList
             .RowCount = 0
             .ColumnCount = 0
-            .Refresh()
+            ' No Refresh here: Mono's grid would paint from its old horizontal scroll column and fail.
             .RowTemplate.Height = 34
 
 

@@ -10,17 +10,28 @@ Module Test_Print
     End Sub
 
     'Prints one page of the list iPrintListType (A4 landscape, 100 dpi) and returns it.
-    Private Function Print_Page(ByVal f As frm_sysalio_print, ByRef bMore As Boolean) As Drawing.Bitmap
+    Private Function Print_Page(ByVal f As frm_sysalio_print, ByRef bMore As Boolean, Optional ByVal sHandler As String = "PrintDocument1_PrintPage") As Drawing.Bitmap
         Dim bmp As New Drawing.Bitmap(1169, 827)
         Using g As Drawing.Graphics = Drawing.Graphics.FromImage(bmp)
             g.Clear(Drawing.Color.White)
             Dim ps As New PageSettings()
             ps.Landscape = True
             Dim e As New PrintPageEventArgs(g, New Drawing.Rectangle(100, 100, 969, 627), New Drawing.Rectangle(0, 0, 1169, 827), ps)
-            Run(f, "PrintDocument1_PrintPage", Nothing, e)
+            Run(f, sHandler, Nothing, e)
             bMore = e.HasMorePages
+            Check(Graphics_Usable(g), sHandler & ": the page Graphics stays open for the print controller")
         End Using
         Return bmp
+    End Function
+
+    'The print controller ends the page with the page's Graphics (Mono loses or crashes the job if it was disposed).
+    Private Function Graphics_Usable(ByVal g As Drawing.Graphics) As Boolean
+        Try
+            g.DrawLine(Drawing.Pens.White, 0, 0, 1, 1)
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
     End Function
 
     'Number of pixel rows with dark pixels between y1 and y2 in the column band x1..x2.
@@ -134,6 +145,43 @@ Module Test_Print
             Dim iInk As Integer = Ink_Rows(bmp, 60, 1110, 160, 700)
             Check(iInk > dgv.Rows.Count * 6, "list " & iType & ": rows drawn, ink rows " & iInk)
         Next
+
+        'All bars of the shown product (summary mode, PrintDocument2), one scheme a page.
+        Dim f2 As New frm_sysalio_print
+        Run(fMain, "Bitmap_Loader")
+        Run(f2, "Init_ZH")
+        iSeite = 1 : iPrintResultCounter = 0
+        iCLB_Sum_StangenAnz_Counter = 0 : bPrint_NextBar = True : iCLB_Sum_Bar_Pointer_Old = iCLB_Sum_Bar_Pointer
+        Dim bMore2 As Boolean
+        Dim bmp2 As Drawing.Bitmap = Print_Page(f2, bMore2, "PrintDocument2_PrintPage")
+        Check(Ink_Rows(bmp2, 60, 1110, 160, 700) > 20, "summary page: rows drawn")
+    End Sub
+
+    'A calculator report (area calculator, rectangle of D_calc.md) as its print button prints it.
+    Public Sub Test_Print_Report_Area()
+        Fresh_Folders("print_report")
+        Start_Init()
+        iAreaCalc_Unit_L_Pointer = 2 : iAreaCalc_Unit_A_Pointer = 4 : iAreaCalc_Unit_Ages_Pointer = 4
+        iAreaCalc_Auswahl = 0 : iAreaCalc_Dec = 0
+        Dim fArea As Form_SYSALIO_AreaCalc = Global.sysalio.My.MyProject.Forms.Form_SYSALIO_AreaCalc
+        fArea.Show()
+        fArea.RadioButton_Area1.Checked = True
+        fArea.TextBox_Inp1.Text = "2000" : fArea.TextBox_Inp2.Text = "1000"
+        Run(fArea, "Calc_Area")
+        iPrintReport_Type = 3
+        Dim f As New Form_SYSALIO_Print_Reports
+        Dim bmp As New Drawing.Bitmap(850, 1100)
+        Using g As Drawing.Graphics = Drawing.Graphics.FromImage(bmp)
+            g.Clear(Drawing.Color.White)
+            Dim e As New PrintPageEventArgs(g, New Drawing.Rectangle(100, 100, 650, 900), New Drawing.Rectangle(0, 0, 850, 1100), New PageSettings())
+            Run(f, "PrintDocument1_PrintPage", Nothing, e)
+            Check(Graphics_Usable(g), "report: the page Graphics stays open for the print controller")
+        End Using
+        bmp.Save(IO.Path.Combine(IO.Path.GetTempPath(), "sysalio_tests", "print_report", "area.png"))
+        'Value column of the inputs and results (right-aligned before x = 380).
+        Dim iInk As Integer = Ink_Rows(bmp, 300, 375, 140, 500)
+        Check(iInk > 8 * 6, "inputs and five results drawn, ink rows " & iInk)
+        fArea.Close()
     End Sub
 
 End Module

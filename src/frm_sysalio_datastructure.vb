@@ -239,7 +239,7 @@ Public Class frm_sysalio_datastructure
         If RadioButton_RS2.Checked = True Then
             ' If this check aborts, the globals assigned above are already changed. Only the ini
             ' save and the table refresh are skipped.
-            If sPDescr(1).Length < 1 Then
+            If Len(sPDescr(1)) < 1 Then
                 ErrMsg = 1
                 GoTo Aus
             End If

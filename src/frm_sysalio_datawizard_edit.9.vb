@@ -28,6 +28,12 @@ Partial Public Class frm_sysalio_datawizard_edit
         Dim styleHZ As New DataGridViewCellStyle
 
         styleHZ.Font = fontHZ
+        ' .NET fills the colours a new style leaves empty from the grid's defaults, Mono draws them
+        ' empty (invisible text), so they are set as .NET takes them.
+        styleHZ.BackColor = SystemColors.Window
+        styleHZ.ForeColor = DataGridView_HZ.ForeColor
+        styleHZ.SelectionBackColor = SystemColors.Highlight
+        styleHZ.SelectionForeColor = SystemColors.HighlightText
         ' Replaces the whole default cell style on every call, so settings made to it elsewhere do
         ' not survive a fill.
         DataGridView_HZ.DefaultCellStyle = styleHZ

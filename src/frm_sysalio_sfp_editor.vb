@@ -174,6 +174,10 @@ Public Class frm_sysalio_sfp_editor
         '--- focus auf unsichtbaren Dummy-Button setzen
         Button_Focus.Focus()
 
+        ' Mono scales the controls after the first Resize has placed them, which pushes the button
+        ' bar out of the window; laying them out once more here puts it back.
+        frm_sysalio_sfp_editor_Resize(Me, EventArgs.Empty)
+
     End Sub
 
     Private Sub frm_sysalio_sfp_editor_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize

@@ -117,6 +117,107 @@ Module Test_Editors
         Check(iCProfil_Anz = 1 AndAlso sCProfil_Bez(1, 1) = "Testprofil", "custom profile reloaded")
         Check(iCProfil_TypAnz(1) = 2 AndAlso iCProfil_MatAnz(1) = 1, "two sizes and one material reloaded")
         Check(sCProfil_GeoData(1, 2, 0) = "30" AndAlso sCProfil_Mat(1, 1, 2) = "Profilwerkstoff", "size names and material reloaded")
+        bShareware = True
+        tDriver.Stop()
+    End Sub
+    'A stock profile's material assignment: a cleared box is saved as "5" (not allowed) in sfp-01 (no licence gate here).
+    Public Sub Test_SFP_Editor_Assignment()
+        Fresh_Folders("sfp_editor")
+        Start_Init()
+        Start_Driver()
+        sHAuswahl = "2" : iAuswahl = 1
+        Dim iIndex As Integer = iSProfil_MatAnz(1) + 1   'size 2, material 1
+        Dim f As New frm_sysalio_sfp_editor
+        f.Show()
+        With f.DataGridView_CheckBoxes
+            .CurrentCell = .Rows(1).Cells(1)
+            .CurrentCell.Value = False
+        End With
+        Invoke_Private(f, "DataGridView_CheckBoxes_CellValueChanged", f.DataGridView_CheckBoxes, New DataGridViewCellEventArgs(1, 1))
+        Invoke_Private(f, "Button_Apply_Click", Nothing, EventArgs.Empty)
+        f.Dispose()
+        sSProfil_Typ(1, iIndex, 16) = "0"
+        S_Profile_Load(sUserDataFolder & "\sfp-01.rdb")
+        Check(sSProfil_Typ(1, iIndex, 16) = "5", "cleared assignment saved and reloaded")
+        tDriver.Stop()
+    End Sub
+
+    'Standard-profile settings go to sysalio.ini and come back at the next start.
+    Public Sub Test_Settings_SFP_Saved()
+        Fresh_Folders("settings_sfp")
+        Start_Init()
+        iSettings_SFP_StartMode = 1
+        Dim f As New frm_sysalio_settings_sfp
+        f.Show()
+        f.RadioButton2.Checked = True
+        f.TextBox_CutAdd.Text = "4"
+        f.CheckBox_UseEndAdd.Checked = True
+        Invoke_Private(f, "Button_Apply_Click", Nothing, EventArgs.Empty)
+        f.Dispose()
+        bUse_CutAdd_General = False : dCutAdd_General = 0 : bUse_EndAdd = False
+        Start_Init()
+        Check(bUse_CutAdd_General And dCutAdd_General = 4 And bUse_EndAdd, "settings read back at the start")
+    End Sub
+
+    'The data folder: locked in the shareware version; in the full version the databases follow into the new folder,
+    'and the project-number rule is stored as 2, the value its readers expect.
+    Public Sub Test_DataStructure_Folder()
+        Dim sRoot As String = Fresh_Folders("datastructure")
+        Start_Init()
+        Start_Driver()
+        Dim f As New frm_sysalio_datastructure
+        f.Show()
+        Check(bShareware And Not f.Panel_UserData.Enabled, "shareware: data folder locked")
+        f.Dispose()
+
+        Dim sNew As String = IO.Path.Combine(sRoot, "newdata")
+        IO.Directory.CreateDirectory(sNew)
+        bShareware = False
+        Try
+            sPDescr(1) = "P1"
+            f = New frm_sysalio_datastructure
+            f.Show()
+            f.CheckBox_PDF_ShowButton.Checked = True   'refills the dialog from the globals
+            f.Label_Path_UserData.Text = sNew
+            f.RadioButton_RS2.Checked = True
+            Invoke_Private(f, "Button_Apply_Click", Nothing, EventArgs.Empty)
+            f.Dispose()
+        Finally
+            bShareware = True
+        End Try
+        For Each sName As String In {"sfp-01.rdb", "sfp-04.rdb", "sfp-07.rdb", "sfp-08.rdb", "sfp-09.rdb", "s_material.rdb", "c_material.rdb"}
+            Check(IO.File.Exists(IO.Path.Combine(sNew, sName)), sName & " in the new folder")
+        Next
+        sUserDataFolder = "-" : iPDF_Rule_SubPath = 0
+        Start_Init()
+        Check(sUserDataFolder = sNew And iSProfil_Anz = 40 And iPDF_Rule_SubPath = 2, "new folder and rule read back at the start")
+        sPDescr(1) = Nothing
+        tDriver.Stop()
+    End Sub
+
+    'The profile editor: Apply is locked in the shareware version; in the full version the type row is saved to sfp-01.
+    Public Sub Test_Profileditor_Pro_Saved()
+        Fresh_Folders("profileditor")
+        Start_Init()
+        Start_Driver()
+        sHAuswahl = "2" : iAuswahl = 1 : iSProfil_GeoPointer(1) = 1 : iSProfil_MatPointer(1) = 1 : sGFX_File = sSProfil_GFX(1)
+        Dim f As New Form_SYSALIO_Profileditor_Pro
+        f.Show()
+        Check(Not f.Button_Apply.Enabled, "shareware: Apply locked")
+        f.Dispose()
+        bShareware = False
+        Try
+            f = New Form_SYSALIO_Profileditor_Pro
+            f.Show()
+            f.TextBox_Supplier.Text = "Lieferant X"
+            Invoke_Private(f, "Button_Apply_Click", Nothing, EventArgs.Empty)
+            f.Dispose()
+        Finally
+            bShareware = True
+        End Try
+        sSProfil_Typ(1, 1, 2) = "-"
+        S_Profile_Load(sUserDataFolder & "\sfp-01.rdb")
+        Check(sSProfil_Typ(1, 1, 2) = "Lieferant X", "supplier saved and reloaded")
         tDriver.Stop()
     End Sub
 End Module

@@ -136,6 +136,7 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
             ' Clearing all columns also drops every row, so the grid is rebuilt from scratch with
             ' localized headers on every call.
             .RowCount = 1
+            .CurrentCell = Nothing 'Mono: removing the columns must not leave a current cell behind
             .ColumnCount = 0
             .Refresh()
             .RowTemplate.Height = 20

@@ -563,6 +563,7 @@ Mark02:
         bFillMode = True
         With DataGridView_Info
             .RowCount = 1
+            .CurrentCell = Nothing 'Mono: removing the columns must not leave a current cell behind
             .ColumnCount = 0
             .Refresh()
             .RowTemplate.Height = 20

@@ -106,22 +106,23 @@ Partial Public Class frm_sysalio_datawizard_edit
     Private Sub Set_Template()
 
         Dim iAqTyp() As Integer = {0, 1, 2, 5, 6, 9, 12, 13, 10, 14, 11, 4, 8, 15, 29, 16, 17, 30, 18, 19, 20, 21, 22, 23, 24, 25, 26, 27, 28}
-        ' Per AqTyp 0 to 30: the input symbols (parameters of the Calc_ routine) and the last result slot.
+        ' Per AqTyp 0 to 30: the input symbols (parameters of the Calc_ routine).
         Dim sInputs() As String = {"", "a", "b,t", "", "b,t,Ra,Ri", "b,h", "h,b,t", "", "h,b,t,Ra,Ri", "d", "da,t", "SW", "d", "b,h", "da,di", "b,t",
                                    "b,t,r1,r2", "a,b,s", "a,b,t,r1,r2", "h,b,tw,tf", "h,b,tw,tf,r", "h,b,tw,tf", "h,b,tw,tf,r", "h,bf,tw,tf",
                                    "h,bf,tw,tf,r1,r2", "h,b,tw,tf", "h,b,tw,tf,r", "h,b", "h,b,t", "b,t,r1", "a,b,t,r1"}
-        Dim iEnd() As Integer = {0, 17, 17, 0, 19, 18, 24, 0, 26, 13, 18, 16, 20, 19, 18, 20, 20, 22, 22, 22, 23, 23, 23, 20, 24, 21, 22, 15, 23, 19, 21}
 
         If iDW_Standard_ComboIndex >= 0 And iDW_Standard_ComboIndex < iAqTyp.Length Then iDW_Standard_AqTyp = iAqTyp(iDW_Standard_ComboIndex)
 
         If iDW_Standard_AqTyp > 0 Then
             Dim sSymbol() As String = sInputs(iDW_Standard_AqTyp).Split(","c)
+            ' The technical-value code of every slot, as the technical calculator labels them.
+            Dim iCodes() As Integer = Template_TechnicalValues(iDW_Standard_AqTyp)
             iDW_Standard_Start = sSymbol.Length + 1
-            iDW_Standard_End = iEnd(iDW_Standard_AqTyp)
+            iDW_Standard_End = iCodes.Length - 1
             iDW_AqTyp_AutoCalcEnd = iDW_Standard_End + 1
 
             If iDW_GeoAnz = 0 Then
-                ' Inputs are free dimensions (code 1) in mm; results are free columns filled by the calculation.
+                ' Inputs are free dimensions (code 1) in mm; results take their technical-value code.
                 For i As Integer = 1 To iDW_Standard_End
                     sDW_GeoTypUnit(0, i) = "1"
                     If i < iDW_Standard_Start Then
@@ -129,6 +130,7 @@ Partial Public Class frm_sysalio_datawizard_edit
                         sDW_GeoTypUnit(2, i) = sSymbol(i - 1)
                         sDW_GeoTypUnit(3, i) = "mm"
                     Else
+                        sDW_GeoTypUnit(0, i) = CStr(iCodes(i))
                         sDW_GeoTypUnit(1, i) = "-"
                         sDW_GeoTypUnit(2, i) = "-"
                         sDW_GeoTypUnit(3, i) = "-"

@@ -91,7 +91,8 @@ Partial Public Class frm_sysalio_datawizard_edit
                     .Columns(sGeoName_Signatur).MinimumWidth = 40
 
                     ' Spaltenbreite kalkulieren
-                    .Columns(sGeoName_Signatur).Width = Int((.Width - 210) / (iDW_GeoAnz - 1))
+                    ' .NET raises a width below MinimumWidth to it, Mono throws, so the width is raised here.
+                    .Columns(sGeoName_Signatur).Width = Math.Max(40, Int((.Width - 210) / (iDW_GeoAnz - 1)))
 
                     ' The code is trimmed before matching. Codes "2" and "-" are aligned left, and
                     ' every other code is right-aligned as a number.

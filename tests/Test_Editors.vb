@@ -120,6 +120,23 @@ Module Test_Editors
         bShareware = True
         tDriver.Stop()
     End Sub
+    'A cross-section template in the wizard: its inputs are free dimensions, its results carry the technical-value codes of the template table.
+    Public Sub Test_DataWizard_Template_Codes()
+        Fresh_Folders("datawizard_template")
+        Start_Init()
+        Start_Driver()
+        iDW_HAuswahl = 4 : iDataWizard_Mode = 1
+        Dim w As New frm_sysalio_datawizard_edit
+        w.Show()
+        w.ComboBox_Templates.SelectedIndex = 1   'square bar (Calc_Vkt): input a, results 2..17; the question is confirmed
+        Dim iCodes() As Integer = Template_TechnicalValues(1)
+        Check(iDW_Standard_Start = 2 And iDW_Standard_End = 17 And iDW_GeoAnz = 18, "slots of the template")
+        Check(sDW_GeoTypUnit(0, 1) = "1" And sDW_GeoTypUnit(0, 4) = CStr(iCodes(4)) And sDW_GeoTypUnit(0, 17) = CStr(iCodes(17)), "input free, results coded")
+        Check(w.DataGridView_Dim.Columns(5).HeaderText.StartsWith(sTechnical_Values(iCodes(4), 1)), "result column named from the technical values")
+        w.Dispose()
+        tDriver.Stop()
+    End Sub
+
     'A stock profile's material assignment: a cleared box is saved as "5" (not allowed) in sfp-01 (no licence gate here).
     Public Sub Test_SFP_Editor_Assignment()
         Fresh_Folders("sfp_editor")

@@ -28,6 +28,12 @@ Partial Public Class frm_sysalio_datawizard_edit
         Dim styleHZ As New DataGridViewCellStyle
 
         styleHZ.Font = fontHZ
+        ' .NET fills the colours a new style leaves empty from the grid's defaults, Mono draws them
+        ' empty (invisible text), so they are set as .NET takes them.
+        styleHZ.BackColor = SystemColors.Window
+        styleHZ.ForeColor = DataGridView_HZ.ForeColor
+        styleHZ.SelectionBackColor = SystemColors.Highlight
+        styleHZ.SelectionForeColor = SystemColors.HighlightText
         ' Replaces the whole default cell style on every call, so settings made to it elsewhere do
         ' not survive a fill.
         DataGridView_HZ.DefaultCellStyle = styleHZ
@@ -297,7 +303,9 @@ Partial Public Class frm_sysalio_datawizard_edit
                 .ColumnCount = 0
                 .Refresh()
 
-                .RowTemplate.Height = 20
+                ' 20 fits the 12 pt font under Windows; Mono's substitute font is taller and draws no
+                ' text at all in a row it does not fit, so the row grows with the font there.
+                .RowTemplate.Height = Math.Max(20, fontHZ.Height + 2)
 
                 .Columns.Add("C_ID", "ID")
                 .Columns("C_ID").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft

@@ -16,7 +16,6 @@ Partial Public Class frm_sysalio_main
         Bitmap_Loader()
         Language_Set()
         TB_Init()
-        TextBox_Stck_PL.Text = "1"
 
         iFormBorderWidth = 2
         iFormBorderTolerance = 6

@@ -34,6 +34,9 @@ Partial Public Class frm_sysalio_main
         Label_SW.ForeColor = Color.Orange
         Label_SW.Left = RadioButton_Help.Right + 20
         If Not bShareware Then XHideActivate()
+        ' Sized by its text like the other status labels (Mono draws no line that its fixed
+        ' height cuts).
+        Label_SB_Mass_Price.AutoSize = True
 
         Fill_DGV_PartsList()
         DGV_Reset()
@@ -212,6 +215,7 @@ Partial Public Class frm_sysalio_main
 
         Panel_SB.SetBounds(b, ClientSize.Height - b - Panel_SB.Height, w, Panel_SB.Height)
         Label_SB_DateTime.Left = w - Label_SB_DateTime.Width
+        PictureBox_TrafficLight.Left = Label_SB_DateTime.Left - PictureBox_TrafficLight.Width - 2
 
         Dim h As Integer = Math.Max(Panel_SB.Top - 1 - iTop, 20)
         For Each pnl As Panel In {Panel_DataGridView_PartList, Panel_DataGridView_CutList, Panel_DataGridView_OffcutList, Panel_DataGridView_OrderList}
@@ -221,7 +225,20 @@ Partial Public Class frm_sysalio_main
         Panel_CutListBar.SetBounds(b, iTop, w, Panel_CutListBar.Height)
         PictureBox_Bar.Width = w - 12
         Panel_DataGridView_CutListBar.SetBounds(b, Panel_CutListBar.Bottom + 1, w, Math.Max(Panel_SB.Top - 2 - Panel_CutListBar.Bottom, 20))
-        DataGridView_CutListBar.SetBounds(DataGridView_CutListBar.Left, DataGridView_CutListBar.Top, w - 2 * DataGridView_CutListBar.Left, Panel_DataGridView_CutListBar.Height - DataGridView_CutListBar.Top - 6)
+        ' The bar's figures stand in one row under the grid, as in the designer; each caption is
+        ' as wide as its text, and the value and unit beside it move with it.
+        iTop = Panel_DataGridView_CutListBar.Height - Panel_BarLength.Height - 10
+        Dim iLeft As Integer = Panel_BarLength.Left
+        For Each lbl As Label In {Label_BarLength, Label_CutAdd, Label_EndAdd, Label_Offcut, Label_Efficiency, Label_ClampAdd}
+            Dim iGrow As Integer = lbl.PreferredWidth - lbl.Width
+            For Each c As Control In lbl.Parent.Controls
+                If c.Left > lbl.Left Then c.Left += iGrow
+            Next
+            lbl.Width += iGrow
+            lbl.Parent.SetBounds(iLeft, iTop, lbl.Parent.Width + iGrow, lbl.Parent.Height)
+            iLeft = lbl.Parent.Right + 6
+        Next
+        DataGridView_CutListBar.SetBounds(DataGridView_CutListBar.Left, DataGridView_CutListBar.Top, w - 2 * DataGridView_CutListBar.Left, iTop - 6 - DataGridView_CutListBar.Top)
     End Sub
 
 #End Region
@@ -264,6 +281,10 @@ Partial Public Class frm_sysalio_main
             Panel_CutListBar.Visible = False
             Panel_DataGridView_PartList.Visible = True
         End If
+
+        ' The parts list's totals and the calculation's state share one place in the status bar.
+        Label_SB_Mass_Price.Visible = RadioButton_PartsList.Checked
+        Label_SB_Stopwatch.Visible = Not RadioButton_PartsList.Checked
 
         Button_SaveFile.Enabled = bProjectChanged_Save
         Button_Copy_PartsList.Enabled = iPartsList_Count > 0

@@ -224,6 +224,14 @@ Partial Public Class frm_sysalio_main
         Next
         Panel_CutListBar.SetBounds(b, iTop, w, Panel_CutListBar.Height)
         PictureBox_Bar.Width = w - 12
+        ' The row above the bar keeps within the window: the Halbzeug panel (its text and buttons)
+        ' gives up what the sum view's row lacks, and the panels right of it move along.
+        Dim dx As Integer = Math.Min(Math.Max(w - Panel_HZ.Left - 6 - Panel_ActualBar_Sum.Width - Panel_Actual_Scheme.Width - Panel_Schemes.Width - Panel_Cuttings.Width - 40, 200), 500) - Panel_HZ.Width
+        For Each c As Control In Panel_CutListBar.Controls
+            If c.Top = Panel_HZ.Top And c.Left > Panel_HZ.Left Then c.Left += dx
+        Next
+        Panel_HZ.Width += dx : Label_HZ_Text.Width += dx : ComboBox_HZ.Width += dx
+        Button_Combo_HZ.Left += dx : Button_CopyHZ.Left += dx
         Panel_DataGridView_CutListBar.SetBounds(b, Panel_CutListBar.Bottom + 1, w, Math.Max(Panel_SB.Top - 2 - Panel_CutListBar.Bottom, 20))
         ' The bar's figures stand in one row under the grid, as in the designer; each caption is
         ' as wide as its text, and the value and unit beside it move with it.

@@ -49,6 +49,15 @@ Partial Public Class frm_sysalio_main
         frm_sysalio_intro.ShowDialog()
         ' bLoadLast: the last project (sRecent4(0)) opens here once the project files can be opened.
         bStart = False
+        ' "Update automatically at start" of the exchange-rate dialog: the form's own update (with
+        ' its message when the download fails), kept in the rates file like the dialog's Apply.
+        If bUpdate_ExchangeRates Then
+            frm_sysalio_exchange_rates.ECB_Update()
+            If Not bExchangeRates_UpdateError Then
+                Currencies_Save(sAppDataFolder & "\PreCut\currencies.rdb")
+                Fill_DGV_PartsList()
+            End If
+        End If
     End Sub
 
     Private Sub frm_sysalio_main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing

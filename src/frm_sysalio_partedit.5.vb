@@ -49,6 +49,8 @@ Partial Public Class frm_sysalio_partedit
                     Case "9"
                         Label_AdvancedHead.Text = sLX_PartEdit(50)
                     Case Else
+                        ' Any other group (none used yet) is the custom group the heading names.
+                        sHAuswahl = "4"
                         Label_AdvancedHead.Text = sLX_PartEdit(51)
                 End Select
         End Select
@@ -111,6 +113,7 @@ Partial Public Class frm_sysalio_partedit
             Case "9"
                 Label_AdvancedHead.Text = sLX_PartEdit(50)
             Case Else
+                sHAuswahl = "4"
                 Label_AdvancedHead.Text = sLX_PartEdit(51)
         End Select
 

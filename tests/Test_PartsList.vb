@@ -107,6 +107,18 @@ Module Test_PartsList
         Check(bPartEdit_Canceled = True And iPartsList_Count = 1 And sSYSALIO_PartsList(1, 2) = "5", "cancel changes nothing")
     End Sub
 
+    'Extended add before any group was used: the editor opens the custom group its heading names.
+    Public Sub Test_PartEdit_Extended_NoGroupYet()
+        Setup_Catalogue()
+        sHAuswahl_Last = Nothing
+        bPartEditAddAlwaysExtended = True
+        iPartEditMode = 1
+        Dim f As New frm_sysalio_partedit
+        Run(f, "frm_sysalio_partedit_Load")
+        Check(sHAuswahl = "4", "custom group chosen, got " & sHAuswahl)
+        bPartEditAddAlwaysExtended = False
+    End Sub
+
     'Price from the type row's rate (column 4, unit code 1 = mass x length x rate); a profile without an
     'area column (code 12/60) gets no area from its designation text (shipped layout: "50x5" in column 0).
     Public Sub Test_PartsList_Mass_Price()

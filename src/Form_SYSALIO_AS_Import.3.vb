@@ -385,9 +385,8 @@ Tol_Error:
             rSaveChanges = MsgBox(sLX_MSG(120, 2) & vbNewLine & sLX_MSG(120, 3), MsgBoxStyle.Question + MsgBoxStyle.YesNo, sLX_MSG(120, 1))
             If rSaveChanges = vbYes Then
                 Dim sFNameShortNoExt As String
-                ' This drops the last four characters, so it needs a name at least four characters
-                ' long, such as one ending in a three-letter extension.
-                sFNameShortNoExt = sSYSALIO_FileNameShort.Substring(0, sSYSALIO_FileNameShort.Length - 4)
+                ' The proposed name drops the whole extension.
+                sFNameShortNoExt = IO.Path.GetFileNameWithoutExtension(sSYSALIO_FileNameShort)
                 frm_sysalio_main.SYSALIO_SaveFileDialog(sFNameShortNoExt)
             End If
         End If

@@ -366,9 +366,8 @@ Public Class Form_SYSALIO_Export
         ' Must be set before the dialog. SYSALIO_Export reads it to pick the separator and to decide
         ' whether semicolons are replaced.
         iSYSALIO_ExportMode = 2 'CSV-Dokument
-        ' The last four characters are cut whatever they are, assuming a four-character extension
-        ' such as ".sysalio": "partslist.sysalio" becomes "partslist".
-        sSYSALIO_ExportFileNameXS = sSYSALIO_FileNameShort.Substring(0, Len(sSYSALIO_FileNameShort) - 4)
+        ' The whole extension is dropped: "partslist.sysalio" becomes "partslist".
+        sSYSALIO_ExportFileNameXS = IO.Path.GetFileNameWithoutExtension(sSYSALIO_FileNameShort)
         Call SYSALIO_SaveCSVFileDialog(sSYSALIO_ExportFileNameXS)
     End Sub
 
@@ -402,7 +401,7 @@ Public Class Form_SYSALIO_Export
         End If
         ' Mode 1 selects tab separators, and values keep their semicolons.
         iSYSALIO_ExportMode = 1 'Text-Dokument
-        sSYSALIO_ExportFileNameXS = sSYSALIO_FileNameShort.Substring(0, Len(sSYSALIO_FileNameShort) - 4)
+        sSYSALIO_ExportFileNameXS = IO.Path.GetFileNameWithoutExtension(sSYSALIO_FileNameShort)
         Call SYSALIO_SaveTextFileDialog(sSYSALIO_ExportFileNameXS)
     End Sub
 

@@ -488,13 +488,12 @@ Partial Public Class Form_SYSALIO_Import
             ' MCP_Fil_NotSafe: Das geöffnete Projekt soll vor dem Import
             '                  abgespeichert werden?
             Dim iMsgAns As MsgBoxResult = MsgBox(sLX_MSG(120, 2) & vbNewLine & sLX_MSG(120, 3), MsgBoxStyle.Question Or MsgBoxStyle.YesNo, sLX_MSG(120, 1))
-            ' Cuts the last four characters, assuming the short name ends in a dot and a
-            ' three-letter extension: "Job1.sysalio" gives "Job1". Answering No continues the import
-            ' without saving.
+            ' The proposed name drops the whole extension: "Job1.sysalio" gives "Job1". Answering No
+            ' continues the import without saving.
             If iMsgAns = MsgBoxResult.Yes Then
 
                 ' Frage, wo gespeichert wird und sofort speichern
-                sTmp = sSYSALIO_FileNameShort.Substring(0, sSYSALIO_FileNameShort.Length - 4)
+                sTmp = IO.Path.GetFileNameWithoutExtension(sSYSALIO_FileNameShort)
 
                 ' Save File Dialog anzeigen
                 frm_sysalio_main.SYSALIO_SaveFileDialog(sTmp)
@@ -703,7 +702,7 @@ Ausgang:
             If iMsgAns = MsgBoxResult.Yes Then
 
                 ' Frage, wo gespeichert wird und sofort speichern
-                sTmp = sSYSALIO_FileNameShort.Substring(0, sSYSALIO_FileNameShort.Length - 4)
+                sTmp = IO.Path.GetFileNameWithoutExtension(sSYSALIO_FileNameShort)
 
                 ' Save File Dialog anzeigen
                 frm_sysalio_main.SYSALIO_SaveFileDialog(sTmp)

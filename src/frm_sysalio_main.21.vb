@@ -42,18 +42,19 @@ Partial Public Class frm_sysalio_main
 
     Private Sub frm_sysalio_main_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         frm_sysalio_intro.ShowDialog()
-        ' bLoadLast: the last project (sRecent4(0)) opens here once the project files can be opened.
+        If bLoadLast And Len(sRecent4(0)) > 7 Then Project_Open(sRecent4(0))
         bStart = False
     End Sub
 
     Private Sub frm_sysalio_main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Project_SaveQuestion()
         bMainWindow_maximized = (Me.WindowState = FormWindowState.Maximized)
         If Me.WindowState = FormWindowState.Normal Then
             iMainWindow_width = Me.Width
             iMainWindow_height = Me.Height
         End If
         Ini_Save(sAppDataFolder & "\PreCut\sysalio.ini")
-        If bProjectLoaded Then LockFile_Delete(sSYSALIO_FileNameFull)
+        If bProjectLoaded And Not bSYSALIO_Write_Protected Then LockFile_Delete(sSYSALIO_FileNameFull)
     End Sub
 
 #End Region

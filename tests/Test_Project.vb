@@ -1,0 +1,54 @@
+'Issue 6: the project file (parts list) written by Project_Save and read back by Project_Load.
+Module Test_Project
+
+    Public Sub Test_Project_SaveLoad()
+        Dim sRoot As String = Fresh_Folders("project")
+        Start_Init()
+        Dim sFile As String = IO.Path.Combine(sRoot, "job1.sysalio")
+
+        iPartsList_Count = 3
+        For iRow As Integer = 1 To 3
+            For iCol As Integer = 0 To 32
+                sSYSALIO_PartsList(iRow, iCol) = "r" & iRow & "c" & iCol
+            Next
+        Next
+        For i As Integer = 0 To 6
+            sPDescr(i) = "descr " & i
+        Next
+        sPDescr(5) = "line 1 | line 2"
+        sStBar_Project(18) = "6500"
+        bStBar_UseProjectSettings = True
+        sASteel_Import_PD(3) = "AS data"
+        Project_Save(sFile)
+
+        iPartsList_Count = 0
+        For iRow As Integer = 1 To 3
+            For iCol As Integer = 0 To 32
+                sSYSALIO_PartsList(iRow, iCol) = ""
+            Next
+        Next
+        Array.Clear(sPDescr, 0, sPDescr.Length)
+        sStBar_Project(18) = ""
+        bStBar_UseProjectSettings = False
+        sASteel_Import_PD(3) = ""
+
+        Check(Project_Load(sFile), "project loads")
+        Check(iPartsList_Count = 3, "three parts")
+        For iRow As Integer = 1 To 3
+            For iCol As Integer = 0 To 32
+                Check(sSYSALIO_PartsList(iRow, iCol) = "r" & iRow & "c" & iCol, "part " & iRow & " column " & iCol)
+            Next
+        Next
+        Check(sPDescr(0) = "descr 0" And sPDescr(5) = "line 1 | line 2" And sPDescr(6) = "descr 6", "description")
+        Check(bStBar_UseProjectSettings And sStBar_Project(18) = "6500", "project standard bar")
+        Check(dStdBar_Length = 6500, "project standard bar is the active set")
+        Check(sASteel_Import_PD(3) = "AS data" And sASteel_Import_PD(4) = "", "AS project data, empty cell read back empty")
+
+        ' Not a project: refused, the open list stays.
+        Dim sOther As String = IO.Path.Combine(sRoot, "other.sysalio")
+        IO.File.WriteAllText(sOther, "SYSALIO045-SProfile" & vbTab & "1" & vbCrLf & "x" & vbTab & "y" & vbCr, System.Text.Encoding.Unicode)
+        Check(Not Project_Load(sOther), "other file refused")
+        Check(iPartsList_Count = 3 And sSYSALIO_PartsList(2, 4) = "r2c4" And sPDescr(0) = "descr 0", "list kept")
+    End Sub
+
+End Module

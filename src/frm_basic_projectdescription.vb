@@ -73,9 +73,9 @@ Public Class frm_basic_projectdescription
         TextBox2.Text = sPDescr(2)
         TextBox3.Text = sPDescr(3)
         TextBox4.Text = sPDescr(4)
-        ' Remarks are stored as one line with " | " as separator; Apply turns each CR back into "
-        ' | ".
-        sTempPDTitle = Replace(sPDescr(5), " | ", vbCr)
+        ' Remarks are stored as one line with " | " as separator; Apply turns each line break (CR LF
+        ' here, LF alone under Mono) back into " | ".
+        sTempPDTitle = Replace(sPDescr(5), " | ", vbCrLf)
         TextBox5.Text = sTempPDTitle
         TextBox6.Text = sPDescr(6)
 
@@ -110,8 +110,8 @@ Public Class frm_basic_projectdescription
         sPDescr(2) = Trim(TextBox2.Text)
         sPDescr(3) = Trim(TextBox3.Text)
         sPDescr(4) = Trim(TextBox4.Text)
-        sTMPPDtitle = Replace(TextBox5.Text, vbLf, "")
-        sTMPPDtitle = Replace(TextBox5.Text, vbCr, " | ")
+        sTMPPDtitle = Replace(TextBox5.Text, vbCrLf, vbLf)
+        sTMPPDtitle = Replace(sTMPPDtitle, vbLf, " | ")
         sPDescr(5) = Trim(sTMPPDtitle)
         sPDescr(6) = Trim(TextBox6.Text)
 

@@ -153,6 +153,7 @@ Partial Public Class frm_sysalio_main
             ' Clears every row and column so each call rebuilds the grid from nothing. The styling
             ' below relies on grid row n-1 holding record n.
             .RowCount = 1
+            .CurrentCell = Nothing
             .ColumnCount = 0
             .Refresh()
             ' Set before any row is added so that every added row takes this height.

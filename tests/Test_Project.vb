@@ -19,6 +19,7 @@ Module Test_Project
         sStBar_Project(18) = "6500"
         bStBar_UseProjectSettings = True
         sASteel_Import_PD(3) = "AS data"
+        sASteel_Import_PD(4) = ""
         Project_Save(sFile)
 
         iPartsList_Count = 0

@@ -50,6 +50,9 @@ Module Test_Project
         IO.File.WriteAllText(sOther, "SYSALIO045-SProfile" & vbTab & "1" & vbCrLf & "x" & vbTab & "y" & vbCr, System.Text.Encoding.Unicode)
         Check(Not Project_Load(sOther), "other file refused")
         Check(iPartsList_Count = 3 And sSYSALIO_PartsList(2, 4) = "r2c4" And sPDescr(0) = "descr 0", "list kept")
+        ' Later tests start from an empty list with the default standard bar.
+        iPartsList_Count = 0
+        bStBar_UseProjectSettings = False
     End Sub
 
 End Module

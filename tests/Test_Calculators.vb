@@ -76,6 +76,7 @@ Module Test_Calculators
     End Sub
 
     Public Sub Test_DeltaLCalc_Manual_And_CustomMaterial()
+        Dim bOld As Boolean = bShareware
         bShareware = True
         iCMatAnz = 1 : sCMat(1, 0) = "C_1" : sCMat(1, 1) = "Eigenes Material"
         iMatAnz = 1 : sMat(1, 0) = "M_1" : sMat(1, 1) = "Stahl"
@@ -89,7 +90,7 @@ Module Test_Calculators
         Run(f, "Calc_DeltaL")
         Check(dDeltaLCalc_DeltaL_Tminmax = 1.2D, "delta L total 1.2 mm, was " & dDeltaLCalc_DeltaL_Tminmax)
         f.Close()
-        bShareware = False
+        bShareware = bOld
     End Sub
 
     Public Sub Test_ToleranceCalc_Linear()

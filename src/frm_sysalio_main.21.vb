@@ -34,6 +34,9 @@ Partial Public Class frm_sysalio_main
         Label_SW.ForeColor = Color.Orange
         Label_SW.Left = RadioButton_Help.Right + 20
         If Not bShareware Then XHideActivate()
+        ' Sized by its text like the other status labels (Mono draws no line that its fixed
+        ' height cuts).
+        Label_SB_Mass_Price.AutoSize = True
 
         Fill_DGV_PartsList()
         DGV_Reset()
@@ -44,18 +47,28 @@ Partial Public Class frm_sysalio_main
 
     Private Sub frm_sysalio_main_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         frm_sysalio_intro.ShowDialog()
-        ' bLoadLast: the last project (sRecent4(0)) opens here once the project files can be opened.
+        If bLoadLast And Len(sRecent4(0)) > 7 Then Project_Open(sRecent4(0))
         bStart = False
+        ' "Update automatically at start" of the exchange-rate dialog: the form's own update (with
+        ' its message when the download fails), kept in the rates file like the dialog's Apply.
+        If bUpdate_ExchangeRates Then
+            frm_sysalio_exchange_rates.ECB_Update()
+            If Not bExchangeRates_UpdateError Then
+                Currencies_Save(sAppDataFolder & "\PreCut\currencies.rdb")
+                Fill_DGV_PartsList()
+            End If
+        End If
     End Sub
 
     Private Sub frm_sysalio_main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Project_SaveQuestion()
         bMainWindow_maximized = (Me.WindowState = FormWindowState.Maximized)
         If Me.WindowState = FormWindowState.Normal Then
             iMainWindow_width = Me.Width
             iMainWindow_height = Me.Height
         End If
         Ini_Save(sAppDataFolder & "\PreCut\sysalio.ini")
-        If bProjectLoaded Then LockFile_Delete(sSYSALIO_FileNameFull)
+        If bProjectLoaded And Not bSYSALIO_Write_Protected Then LockFile_Delete(sSYSALIO_FileNameFull)
     End Sub
 
 #End Region
@@ -212,6 +225,7 @@ Partial Public Class frm_sysalio_main
 
         Panel_SB.SetBounds(b, ClientSize.Height - b - Panel_SB.Height, w, Panel_SB.Height)
         Label_SB_DateTime.Left = w - Label_SB_DateTime.Width
+        PictureBox_TrafficLight.Left = Label_SB_DateTime.Left - PictureBox_TrafficLight.Width - 2
 
         Dim h As Integer = Math.Max(Panel_SB.Top - 1 - iTop, 20)
         For Each pnl As Panel In {Panel_DataGridView_PartList, Panel_DataGridView_CutList, Panel_DataGridView_OffcutList, Panel_DataGridView_OrderList}
@@ -220,8 +234,29 @@ Partial Public Class frm_sysalio_main
         Next
         Panel_CutListBar.SetBounds(b, iTop, w, Panel_CutListBar.Height)
         PictureBox_Bar.Width = w - 12
+        ' The row above the bar keeps within the window: the Halbzeug panel (its text and buttons)
+        ' gives up what the sum view's row lacks, and the panels right of it move along.
+        Dim dx As Integer = Math.Min(Math.Max(w - Panel_HZ.Left - 6 - Panel_ActualBar_Sum.Width - Panel_Actual_Scheme.Width - Panel_Schemes.Width - Panel_Cuttings.Width - 40, 200), 500) - Panel_HZ.Width
+        For Each c As Control In Panel_CutListBar.Controls
+            If c.Top = Panel_HZ.Top And c.Left > Panel_HZ.Left Then c.Left += dx
+        Next
+        Panel_HZ.Width += dx : Label_HZ_Text.Width += dx : ComboBox_HZ.Width += dx
+        Button_Combo_HZ.Left += dx : Button_CopyHZ.Left += dx
         Panel_DataGridView_CutListBar.SetBounds(b, Panel_CutListBar.Bottom + 1, w, Math.Max(Panel_SB.Top - 2 - Panel_CutListBar.Bottom, 20))
-        DataGridView_CutListBar.SetBounds(DataGridView_CutListBar.Left, DataGridView_CutListBar.Top, w - 2 * DataGridView_CutListBar.Left, Panel_DataGridView_CutListBar.Height - DataGridView_CutListBar.Top - 6)
+        ' The bar's figures stand in one row under the grid, as in the designer; each caption is
+        ' as wide as its text, and the value and unit beside it move with it.
+        iTop = Panel_DataGridView_CutListBar.Height - Panel_BarLength.Height - 10
+        Dim iLeft As Integer = Panel_BarLength.Left
+        For Each lbl As Label In {Label_BarLength, Label_CutAdd, Label_EndAdd, Label_Offcut, Label_Efficiency, Label_ClampAdd}
+            Dim iGrow As Integer = lbl.PreferredWidth - lbl.Width
+            For Each c As Control In lbl.Parent.Controls
+                If c.Left > lbl.Left Then c.Left += iGrow
+            Next
+            lbl.Width += iGrow
+            lbl.Parent.SetBounds(iLeft, iTop, lbl.Parent.Width + iGrow, lbl.Parent.Height)
+            iLeft = lbl.Parent.Right + 6
+        Next
+        DataGridView_CutListBar.SetBounds(DataGridView_CutListBar.Left, DataGridView_CutListBar.Top, w - 2 * DataGridView_CutListBar.Left, iTop - 6 - DataGridView_CutListBar.Top)
     End Sub
 
 #End Region
@@ -264,6 +299,10 @@ Partial Public Class frm_sysalio_main
             Panel_CutListBar.Visible = False
             Panel_DataGridView_PartList.Visible = True
         End If
+
+        ' The parts list's totals and the calculation's state share one place in the status bar.
+        Label_SB_Mass_Price.Visible = RadioButton_PartsList.Checked
+        Label_SB_Stopwatch.Visible = Not RadioButton_PartsList.Checked
 
         Button_SaveFile.Enabled = bProjectChanged_Save
         Button_Copy_PartsList.Enabled = iPartsList_Count > 0

@@ -265,7 +265,7 @@ WrongLicNr:         Continue Do 'Loop
     Public Sub BASIC_ShowHelpFile()
         Dim sFName As String
         sFName = "de\handbuch_sysalio.pdf"
-        If Not sLanguage = "de" And Not FileExists(sLanguage & sLX_General(14)) Then
+        If Not sLanguage = "de" And Not FileExists((sLanguage & sLX_General(14)).Replace("\", IO.Path.DirectorySeparatorChar)) Then
                 Try
                     Shell_Open(sFName)
                 Catch ex As Exception

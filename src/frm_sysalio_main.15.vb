@@ -329,6 +329,12 @@ Partial Public Class frm_sysalio_main
         ' Exchange Rates Form anzeigen
         Button_Focus.Focus() 'Delete focus from Button
         frm_sysalio_exchange_rates.ShowDialog()
+        If bExchangeRates_Changed Then 'Preise mit den neuen Kursen
+            Fill_DGV_PartsList()
+            Fill_DGV_CutList()
+            Fill_DGV_OffCutList()
+            Fill_DGV_OrderList()
+        End If
     End Sub
 
     'Button Standard Properties

@@ -588,7 +588,9 @@ Partial Public Class frm_sysalio_viewprops
                 Panel_PDF_ShowButton.Visible = False
 
                 RadioButton_CLB_Sum.Checked = bCutListBar_Sum
+                RadioButton_CLB_Single.Checked = Not bCutListBar_Sum
                 RadioButton_BarView1.Checked = bBar_GFX_RL
+                RadioButton_BarView2.Checked = Not bBar_GFX_RL
 
                 Panel_CLB_Sum.Visible = True
                 ' The bar sum and bar view options are always shown in the cut-list modes. They

@@ -65,7 +65,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
                 Label_Mat_Text.Text = sDefCalc_MatBez
                 For i As Integer = 1 To iMatAnz
                     For j As Integer = 1 To 3
-                        If Trim(sMat(i, j)) <> "" And Trim(sDefCalc_MatBez) = Trim(sMat(i, j)) Then
+                        If Trim(sMat(i, j)) <> "" And Trim(Split(sDefCalc_MatBez & "", "  (")(0)) = Trim(sMat(i, j)) Then
                             sDefCalc_MatID = sMat(i, 0)
                             Show_Mat_E_Re(sMat(i, 8), sMat(i, 34))
                         End If
@@ -225,7 +225,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged, RadioButton2.CheckedChanged
-        If Not CType(sender, RadioButton).Checked Then Exit Sub
+        If Not CType(sender, RadioButton).Checked Or Not IsHandleCreated Then Exit Sub
         Show_IW()
         Call Calc_Bending()
     End Sub

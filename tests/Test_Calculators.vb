@@ -49,6 +49,19 @@ Module Test_Calculators
         f.Close()
     End Sub
 
+    'Part editor hand-over (mode 0): the part's kg/m survives the form's construction and the material
+    'is found by its name in the combo text with hints.
+    Public Sub Test_BendingCalc_FromPartEdit()
+        iMatAnz = 1 : sMat(1, 0) = "M_1" : sMat(1, 1) = "S235JR" : sMat(1, 8) = "210000" : sMat(1, 34) = "235"
+        iDefCalc_DataMode = 0 : iDefCalc_HAuswahl = 2 : iDefCalc_Auswahl = 1 : iDefCalc_GeoPointer = 1
+        dDefCalc_kgm = 4.522D : sDefCalc_MatBez = " S235JR  (1.0038 / St37-2)"
+        Dim f As New Form_SYSALIO_BendingCalc
+        f.Show()
+        Check(f.TextBox_kgm.Text = "4.522", "kg/m of the part, was " & f.TextBox_kgm.Text)
+        Check(sDefCalc_MatID = "M_1" And f.TextBox_EModul.Text = "210000", "material found by name")
+        f.Close()
+    End Sub
+
     Public Sub Test_TechnicalCalc_Square()
         iUnit_Area_Count = 2
         sUnit_Area(1, 1) = "m²" : sUnit_Area(1, 2) = "1" : sUnit_Area(2, 1) = "mm²" : sUnit_Area(2, 2) = "1000000"

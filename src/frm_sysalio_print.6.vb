@@ -19,6 +19,8 @@ Partial Public Class frm_sysalio_print
     ''' iPrintResultCounter holds the grid rows printed so far.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ' Under Mono a real printer page is drawn through a bitmap (text otherwise lands off its rows).
+        If Print_Page_Mono(sender, e, Sub(eBmp) PrintDocument1_PrintPage(Nothing, eBmp)) Then Exit Sub
 
         Dim bLandscape As Boolean = True
         Dim i_April_Offset As Integer = 50

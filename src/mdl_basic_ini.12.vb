@@ -27,4 +27,32 @@ Partial Module mdl_basic_ini
         Return New Bitmap(img, iWidth, iHeight)
     End Function
 
+    ''' <summary>
+    ''' Under Mono, libgdiplus places text on a printer page at 100/72 of its position while
+    ''' lines, boxes and images sit right. When really printing there (not previewing), the page
+    ''' code dPage draws onto a 300 dpi bitmap, 3 pixels to the printer page's 1/100 inch unit, and
+    ''' the bitmap is placed on the page. Returns False where the page code draws itself.
+    ''' </summary>
+    Public Function Print_Page_Mono(ByVal sender As Object, ByVal e As Printing.PrintPageEventArgs, ByVal dPage As Action(Of Printing.PrintPageEventArgs)) As Boolean
+        Dim pd As Printing.PrintDocument = TryCast(sender, Printing.PrintDocument)
+        If Type.GetType("Mono.Runtime") Is Nothing OrElse pd Is Nothing OrElse TypeOf pd.PrintController Is Printing.PreviewPrintController Then Return False
+        ' Mono gives the portrait page size also for a landscape page.
+        Dim rPage As Rectangle = e.PageBounds
+        If e.PageSettings.Landscape And rPage.Width < rPage.Height Then rPage = New Rectangle(rPage.X, rPage.Y, rPage.Height, rPage.Width)
+        Using bmp As New Bitmap(rPage.Width * 3, rPage.Height * 3)
+            bmp.SetResolution(300, 300)
+            Using g As Graphics = Graphics.FromImage(bmp)
+                ' 3 pixels a unit (libgdiplus ignores PageUnit Inch on a bitmap); fonts follow the 300 dpi.
+                g.ScaleTransform(3, 3)
+                g.Clear(Color.White)
+                Dim eBmp As New Printing.PrintPageEventArgs(g, e.MarginBounds, rPage, e.PageSettings)
+                dPage(eBmp)
+                e.HasMorePages = eBmp.HasMorePages
+                e.Cancel = eBmp.Cancel
+            End Using
+            e.Graphics.DrawImage(bmp, rPage)
+        End Using
+        Return True
+    End Function
+
 End Module

@@ -12,4 +12,9 @@ Partial Public Class frm_sysalio_main
         TB_Init()
     End Sub
 
+    'F1: Handbuch (the form has KeyPreview)
+    Private Sub frm_sysalio_main_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F1 Then BASIC_ShowHelpFile()
+    End Sub
+
 End Class

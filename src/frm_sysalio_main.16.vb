@@ -60,6 +60,51 @@ Partial Public Class frm_sysalio_main
 
 
     ''' <summary>
+    ''' The project description (or, with bASteel_Pro and bASteel_Override_PD, the imported AS project
+    ''' data) as every list's copy puts it above the table, ending with an empty line.
+    ''' </summary>
+    Private Function Clip_ProjectDescription() As String
+        Dim sClip As String = ""
+        Dim iCount As Integer
+        ' The imported project data is used only when both flags are set. Label 1 is
+        ' the heading, and field n pairs with label n+1.
+        If bASteel_Pro = True And bASteel_Override_PD = True Then
+            sClip = sClip & sLX_AS_ProjectData(1) & vbCrLf
+            For iCount = 1 To 10
+                ' Blank fields are set to "-" in the shared array itself, so the
+                ' change outlasts this copy. A field holding only spaces is not blank
+                ' here; after Trim it prints as empty.
+                If sASteel_Import_PD(iCount) = "" Then sASteel_Import_PD(iCount) = "-"
+                sClip = sClip & sLX_AS_ProjectData(iCount + 1) & vbTab & Trim(sASteel_Import_PD(iCount)) & vbCrLf
+            Next
+            sClip = sClip & vbNewLine
+        Else
+            sClip = sClip & sLX_PDescr(1) & vbCrLf
+            ' Field k pairs with label k+2, except field 6, which is written third
+            ' with label 8. The clipboard order is therefore not the array order.
+            If sPDescr(0) = "" Then sPDescr(0) = "-"
+            sClip = sClip & sLX_PDescr(2) & vbTab & Trim(sPDescr(0)) & vbCrLf
+            If sPDescr(1) = "" Then sPDescr(1) = "-"
+            sClip = sClip & sLX_PDescr(3) & vbTab & Trim(sPDescr(1)) & vbCrLf
+            If sPDescr(6) = "" Then sPDescr(6) = "-"
+            sClip = sClip & sLX_PDescr(8) & vbTab & Trim(sPDescr(6)) & vbCrLf
+            If sPDescr(2) = "" Then sPDescr(2) = "-"
+            sClip = sClip & sLX_PDescr(4) & vbTab & Trim(sPDescr(2)) & vbCrLf
+            If sPDescr(3) = "" Then sPDescr(3) = "-"
+            sClip = sClip & sLX_PDescr(5) & vbTab & Trim(sPDescr(3)) & vbCrLf
+            If sPDescr(4) = "" Then sPDescr(4) = "-"
+            sClip = sClip & sLX_PDescr(6) & vbTab & Trim(sPDescr(4)) & vbCrLf
+            If sPDescr(5) = "" Then sPDescr(5) = "-"
+
+            ' Only LF is removed so a multi-line last field stays on one line. Any CR
+            ' stays in the text.
+            sClip = sClip & sLX_PDescr(7) & vbTab & Trim(Replace(sPDescr(5), vbLf, "")) & vbCrLf
+            sClip = sClip & vbNewLine
+        End If
+        Return sClip
+    End Function
+
+    ''' <summary>
     ''' Builds a tab-separated text of the list picked by iCutListViewMode (1 cut list, 2 offcut
     ''' list, 3 order list, 4 per-bar plan) and puts it on the clipboard. Any other mode value
     ''' copies an empty string but still shows the message.
@@ -85,43 +130,7 @@ Partial Public Class frm_sysalio_main
         Select Case iCutListViewMode
 
             Case 1
-                If bCutList_CopyProjectDescription = True Then
-                    ' The imported project data is used only when both flags are set. Label 1 is
-                    ' the heading, and field n pairs with label n+1.
-                    If bASteel_Pro = True And bASteel_Override_PD = True Then
-                        sClip = sClip & sLX_AS_ProjectData(1) & vbCrLf
-                        For iCount = 1 To 10
-                            ' Blank fields are set to "-" in the shared array itself, so the
-                            ' change outlasts this copy. A field holding only spaces is not blank
-                            ' here; after Trim it prints as empty.
-                            If sASteel_Import_PD(iCount) = "" Then sASteel_Import_PD(iCount) = "-"
-                            sClip = sClip & sLX_AS_ProjectData(iCount + 1) & vbTab & Trim(sASteel_Import_PD(iCount)) & vbCrLf
-                        Next
-                        sClip = sClip & vbNewLine
-                    Else
-                        sClip = sClip & sLX_PDescr(1) & vbCrLf
-                        ' Field k pairs with label k+2, except field 6, which is written third
-                        ' with label 8. The clipboard order is therefore not the array order.
-                        If sPDescr(0) = "" Then sPDescr(0) = "-"
-                        sClip = sClip & sLX_PDescr(2) & vbTab & Trim(sPDescr(0)) & vbCrLf
-                        If sPDescr(1) = "" Then sPDescr(1) = "-"
-                        sClip = sClip & sLX_PDescr(3) & vbTab & Trim(sPDescr(1)) & vbCrLf
-                        If sPDescr(6) = "" Then sPDescr(6) = "-"
-                        sClip = sClip & sLX_PDescr(8) & vbTab & Trim(sPDescr(6)) & vbCrLf
-                        If sPDescr(2) = "" Then sPDescr(2) = "-"
-                        sClip = sClip & sLX_PDescr(4) & vbTab & Trim(sPDescr(2)) & vbCrLf
-                        If sPDescr(3) = "" Then sPDescr(3) = "-"
-                        sClip = sClip & sLX_PDescr(5) & vbTab & Trim(sPDescr(3)) & vbCrLf
-                        If sPDescr(4) = "" Then sPDescr(4) = "-"
-                        sClip = sClip & sLX_PDescr(6) & vbTab & Trim(sPDescr(4)) & vbCrLf
-                        If sPDescr(5) = "" Then sPDescr(5) = "-"
-
-                        ' Only LF is removed so a multi-line last field stays on one line. Any CR
-                        ' stays in the text.
-                        sClip = sClip & sLX_PDescr(7) & vbTab & Trim(Replace(sPDescr(5), vbLf, "")) & vbCrLf
-                        sClip = sClip & vbNewLine
-                    End If
-                End If
+                If bCutList_CopyProjectDescription = True Then sClip = sClip & Clip_ProjectDescription()
 
                 If bCutList_CopyTName = True Then sClip = sClip & sLX_Main_CutList(6) & vbCrLf
 
@@ -155,34 +164,7 @@ Partial Public Class frm_sysalio_main
                 Next iCount
 
             Case 2
-                If bOffCutList_CopyProjectDescription = True Then
-                    If bASteel_Pro = True And bASteel_Override_PD = True Then
-                        sClip = sClip & sLX_AS_ProjectData(1) & vbCrLf
-                        For iCount = 1 To 10
-                            If sASteel_Import_PD(iCount) = "" Then sASteel_Import_PD(iCount) = "-"
-                            sClip = sClip & sLX_AS_ProjectData(iCount + 1) & vbTab & Trim(sASteel_Import_PD(iCount)) & vbCrLf
-                        Next
-                        sClip = sClip & vbNewLine
-                    Else
-                        sClip = sClip & sLX_PDescr(1) & vbCrLf
-                        If sPDescr(0) = "" Then sPDescr(0) = "-"
-                        sClip = sClip & sLX_PDescr(2) & vbTab & Trim(sPDescr(0)) & vbCrLf
-                        If sPDescr(1) = "" Then sPDescr(1) = "-"
-                        sClip = sClip & sLX_PDescr(3) & vbTab & Trim(sPDescr(1)) & vbCrLf
-                        If sPDescr(6) = "" Then sPDescr(6) = "-"
-                        sClip = sClip & sLX_PDescr(8) & vbTab & Trim(sPDescr(6)) & vbCrLf
-                        If sPDescr(2) = "" Then sPDescr(2) = "-"
-                        sClip = sClip & sLX_PDescr(4) & vbTab & Trim(sPDescr(2)) & vbCrLf
-                        If sPDescr(3) = "" Then sPDescr(3) = "-"
-                        sClip = sClip & sLX_PDescr(5) & vbTab & Trim(sPDescr(3)) & vbCrLf
-                        If sPDescr(4) = "" Then sPDescr(4) = "-"
-                        sClip = sClip & sLX_PDescr(6) & vbTab & Trim(sPDescr(4)) & vbCrLf
-                        If sPDescr(5) = "" Then sPDescr(5) = "-"
-
-                        sClip = sClip & sLX_PDescr(7) & vbTab & Trim(Replace(sPDescr(5), vbLf, "")) & vbCrLf
-                        sClip = sClip & vbNewLine
-                    End If
-                End If
+                If bOffCutList_CopyProjectDescription = True Then sClip = sClip & Clip_ProjectDescription()
 
                 If bOffCutList_CopyTName = True Then sClip = sClip & sLX_Main_CutList(7) & vbCrLf
 
@@ -211,34 +193,7 @@ Partial Public Class frm_sysalio_main
                 Next iCount
 
             Case 3
-                If bOrderList_CopyProjectDescription = True Then
-                    If bASteel_Pro = True And bASteel_Override_PD = True Then
-                        sClip = sClip & sLX_AS_ProjectData(1) & vbCrLf
-                        For iCount = 1 To 10
-                            If sASteel_Import_PD(iCount) = "" Then sASteel_Import_PD(iCount) = "-"
-                            sClip = sClip & sLX_AS_ProjectData(iCount + 1) & vbTab & Trim(sASteel_Import_PD(iCount)) & vbCrLf
-                        Next
-                        sClip = sClip & vbNewLine
-                    Else
-                        sClip = sClip & sLX_PDescr(1) & vbCrLf
-                        If sPDescr(0) = "" Then sPDescr(0) = "-"
-                        sClip = sClip & sLX_PDescr(2) & vbTab & Trim(sPDescr(0)) & vbCrLf
-                        If sPDescr(1) = "" Then sPDescr(1) = "-"
-                        sClip = sClip & sLX_PDescr(3) & vbTab & Trim(sPDescr(1)) & vbCrLf
-                        If sPDescr(6) = "" Then sPDescr(6) = "-"
-                        sClip = sClip & sLX_PDescr(8) & vbTab & Trim(sPDescr(6)) & vbCrLf
-                        If sPDescr(2) = "" Then sPDescr(2) = "-"
-                        sClip = sClip & sLX_PDescr(4) & vbTab & Trim(sPDescr(2)) & vbCrLf
-                        If sPDescr(3) = "" Then sPDescr(3) = "-"
-                        sClip = sClip & sLX_PDescr(5) & vbTab & Trim(sPDescr(3)) & vbCrLf
-                        If sPDescr(4) = "" Then sPDescr(4) = "-"
-                        sClip = sClip & sLX_PDescr(6) & vbTab & Trim(sPDescr(4)) & vbCrLf
-                        If sPDescr(5) = "" Then sPDescr(5) = "-"
-
-                        sClip = sClip & sLX_PDescr(7) & vbTab & Trim(Replace(sPDescr(5), vbLf, "")) & vbCrLf
-                        sClip = sClip & vbNewLine
-                    End If
-                End If
+                If bOrderList_CopyProjectDescription = True Then sClip = sClip & Clip_ProjectDescription()
 
                 If bOrderList_CopyTName = True Then sClip = sClip & sLX_Main_CutList(8) & vbCrLf
 
@@ -268,34 +223,7 @@ Partial Public Class frm_sysalio_main
             Case 4
                 ' The per-bar plan reuses the cut-list flags and has no options of its own. Its
                 ' title comes from sLX_PrintMenu(9), not sLX_Main_CutList.
-                If bCutList_CopyProjectDescription = True Then
-                    If bASteel_Pro = True And bASteel_Override_PD = True Then
-                        sClip = sClip & sLX_AS_ProjectData(1) & vbCrLf
-                        For iCount = 1 To 10
-                            If sASteel_Import_PD(iCount) = "" Then sASteel_Import_PD(iCount) = "-"
-                            sClip = sClip & sLX_AS_ProjectData(iCount + 1) & vbTab & Trim(sASteel_Import_PD(iCount)) & vbCrLf
-                        Next
-                        sClip = sClip & vbNewLine
-                    Else
-                        sClip = sClip & sLX_PDescr(1) & vbCrLf
-                        If sPDescr(0) = "" Then sPDescr(0) = "-"
-                        sClip = sClip & sLX_PDescr(2) & vbTab & Trim(sPDescr(0)) & vbCrLf
-                        If sPDescr(1) = "" Then sPDescr(1) = "-"
-                        sClip = sClip & sLX_PDescr(3) & vbTab & Trim(sPDescr(1)) & vbCrLf
-                        If sPDescr(6) = "" Then sPDescr(6) = "-"
-                        sClip = sClip & sLX_PDescr(8) & vbTab & Trim(sPDescr(6)) & vbCrLf
-                        If sPDescr(2) = "" Then sPDescr(2) = "-"
-                        sClip = sClip & sLX_PDescr(4) & vbTab & Trim(sPDescr(2)) & vbCrLf
-                        If sPDescr(3) = "" Then sPDescr(3) = "-"
-                        sClip = sClip & sLX_PDescr(5) & vbTab & Trim(sPDescr(3)) & vbCrLf
-                        If sPDescr(4) = "" Then sPDescr(4) = "-"
-                        sClip = sClip & sLX_PDescr(6) & vbTab & Trim(sPDescr(4)) & vbCrLf
-                        If sPDescr(5) = "" Then sPDescr(5) = "-"
-
-                        sClip = sClip & sLX_PDescr(7) & vbTab & Trim(Replace(sPDescr(5), vbLf, "")) & vbCrLf
-                        sClip = sClip & vbNewLine
-                    End If
-                End If
+                If bCutList_CopyProjectDescription = True Then sClip = sClip & Clip_ProjectDescription()
 
                 If bCutList_CopyTName = True Then sClip = sClip & sLX_PrintMenu(9) & vbCrLf
 

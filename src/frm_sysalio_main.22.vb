@@ -186,33 +186,7 @@ Partial Public Class frm_sysalio_main
         Dim iCount As Integer
         Dim jCount As Integer
 
-        If bPartsList_CopyProjectDescription = True Then
-            If bASteel_Pro = True And bASteel_Override_PD = True Then
-                sClip = sClip & sLX_AS_ProjectData(1) & vbCrLf
-                For iCount = 1 To 10
-                    If sASteel_Import_PD(iCount) = "" Then sASteel_Import_PD(iCount) = "-"
-                    sClip = sClip & sLX_AS_ProjectData(iCount + 1) & vbTab & Trim(sASteel_Import_PD(iCount)) & vbCrLf
-                Next
-                sClip = sClip & vbNewLine
-            Else
-                sClip = sClip & sLX_PDescr(1) & vbCrLf
-                If sPDescr(0) = "" Then sPDescr(0) = "-"
-                sClip = sClip & sLX_PDescr(2) & vbTab & Trim(sPDescr(0)) & vbCrLf
-                If sPDescr(1) = "" Then sPDescr(1) = "-"
-                sClip = sClip & sLX_PDescr(3) & vbTab & Trim(sPDescr(1)) & vbCrLf
-                If sPDescr(6) = "" Then sPDescr(6) = "-"
-                sClip = sClip & sLX_PDescr(8) & vbTab & Trim(sPDescr(6)) & vbCrLf
-                If sPDescr(2) = "" Then sPDescr(2) = "-"
-                sClip = sClip & sLX_PDescr(4) & vbTab & Trim(sPDescr(2)) & vbCrLf
-                If sPDescr(3) = "" Then sPDescr(3) = "-"
-                sClip = sClip & sLX_PDescr(5) & vbTab & Trim(sPDescr(3)) & vbCrLf
-                If sPDescr(4) = "" Then sPDescr(4) = "-"
-                sClip = sClip & sLX_PDescr(6) & vbTab & Trim(sPDescr(4)) & vbCrLf
-                If sPDescr(5) = "" Then sPDescr(5) = "-"
-                sClip = sClip & sLX_PDescr(7) & vbTab & Trim(Replace(sPDescr(5), vbLf, "")) & vbCrLf
-                sClip = sClip & vbNewLine
-            End If
-        End If
+        If bPartsList_CopyProjectDescription = True Then sClip = sClip & Clip_ProjectDescription()
 
         ' The parts list's name is the print menu's title of list type 1.
         If bPartsList_CopyTName = True Then sClip = sClip & sLX_PrintMenu(5) & vbCrLf

@@ -1687,66 +1687,9 @@ Partial Public Class Form_SYSALIO_AS_Import
 
         Next
 
-        'GET Partslist
-
-        bAppendImportedFile = False
-        Dim iTmp As Integer
-        ' The append question is asked only when a list already exists. Otherwise the import
-        ' always replaces.
-        If iPartsList_Count > 0 Then
-            'Message - Add imported Partslist to existing parts list?
-            If MsgBox(sLX_MSG(121, 2) & sLX_MSG(121, 3) & (iPartsList_Count + 1).ToString, vbQuestion + vbYesNo, sLX_MSG(121, 1)) = vbYes Then
-                bAppendImportedFile = True
-            End If
-        End If
-
-        If bAppendImportedFile = True Then
-            ' Appended rows start after the last existing one and are numbered plainly, without
-            ' zero padding. With 12 existing rows and 5 imported, rows 13 to 17 take work rows 1
-            ' to 5. sSYSALIO_PartsList is not resized here, so it must already hold the combined
-            ' count.
-            iTmp = iPartsList_Count + 1
-            ' The count is raised before the loop, which uses the new value as its end.
-            iPartsList_Count = iPartsList_Count + iTxtRowCount
-            For i = iTmp To iPartsList_Count
-                sSYSALIO_PartsList(i, 0) = i.ToString
-                sSYSALIO_PartsList(i, 1) = i.ToString
-                For ii As Integer = 2 To 25
-                    sSYSALIO_PartsList(i, ii) = sSYSALIO_PartsList2(i - iTmp + 1, ii)
-                Next
-            Next
-        Else
-            ' Replacing the list detaches it from the open project file. Its lock file is removed
-            ' unless the project is write-protected, and the name and window titles are cleared. A
-            ' name of seven characters or fewer is treated as no open file.
-            If Len(sSYSALIO_FileNameFull) > 7 Then
-                If bSYSALIO_Write_Protected = False Then
-                    LockFile_Delete(sSYSALIO_FileNameFull)
-                End If
-                sSYSALIO_FileNameFull = ""
-                frm_sysalio_main.Text = sLX_General(1) & " - "
-                frm_sysalio_main.Label_Top.Text = sLX_General(1) & " - "
-            End If
-
-            iPartsList_Count = iTxtRowCount
-            For i = 1 To iPartsList_Count
-                sSYSALIO_PartsList(i, 0) = sSYSALIO_PartsList2(i, 0)
-                ' Leading carriage returns and line feeds are stripped from column 1 in the
-                ' replace path only.
-                sSYSALIO_PartsList(i, 1) = sSYSALIO_PartsList2(i, 1).TrimStart(ControlChars.Cr, ControlChars.Lf)
-                For ii As Integer = 2 To 25
-                    sSYSALIO_PartsList(i, ii) = sSYSALIO_PartsList2(i, ii)
-                Next
-            Next
-        End If
-
-        ' Set just before the grid is filled from sSYSALIO_PartsList, which must be complete by then.
-        iDB_Index = 1
-        frm_sysalio_main.Fill_DGV_PartsList()
-
-        ' Marks the project as changed for both saving and recalculation, in either path.
-        bProjectChanged_Save = True
-        bProjectChanged_Calc = True
+        ' Takes the work rows into the parts list (append or replace). Appended rows are
+        ' renumbered in column 1.
+        PartsList_TakeImported(iTxtRowCount, True)
 
         'Check if Material not found, show message
         '--------------------------------------------

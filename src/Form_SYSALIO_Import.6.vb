@@ -123,49 +123,9 @@ Partial Public Class Form_SYSALIO_Import
             Next
         Next
 
-        'GET Partslist
-        bAppendImportedFile = False
-        Dim iTmp As Integer
-        If iPartsList_Count > 0 Then
-            'Message - Add imported Partslist to existing parts list?
-            If MsgBox(sLX_MSG(121, 2) & sLX_MSG(121, 3) & (iPartsList_Count + 1).ToString, vbQuestion + vbYesNo, sLX_MSG(121, 1)) = vbYes Then
-                bAppendImportedFile = True
-            End If
-        End If
-
-        If bAppendImportedFile = True Then
-            iTmp = iPartsList_Count + 1
-            iPartsList_Count = iPartsList_Count + iCount
-            For i = iTmp To iPartsList_Count
-                sSYSALIO_PartsList(i, 0) = i.ToString
-                For ii As Integer = 1 To 25
-                    sSYSALIO_PartsList(i, ii) = sSYSALIO_PartsList2(i - iTmp + 1, ii)
-                Next
-            Next
-        Else
-            ' Replacing the list detaches it from the open project file, as in the AS import.
-            If Len(sSYSALIO_FileNameFull) > 7 Then
-                If bSYSALIO_Write_Protected = False Then
-                    LockFile_Delete(sSYSALIO_FileNameFull)
-                End If
-                sSYSALIO_FileNameFull = ""
-                frm_sysalio_main.Text = sLX_General(1) & " - "
-                frm_sysalio_main.Label_Top.Text = sLX_General(1) & " - "
-            End If
-
-            iPartsList_Count = iCount
-            For i = 1 To iPartsList_Count
-                For ii As Integer = 0 To 25
-                    sSYSALIO_PartsList(i, ii) = sSYSALIO_PartsList2(i, ii)
-                Next
-            Next
-        End If
-
-        iDB_Index = 1
-        frm_sysalio_main.Fill_DGV_PartsList()
-
-        bProjectChanged_Save = True
-        bProjectChanged_Calc = True
+        ' Takes the work rows into the parts list (append or replace), as the AS import does.
+        ' Appended rows keep the imported column 1.
+        PartsList_TakeImported(iCount, False)
 
     End Sub
 

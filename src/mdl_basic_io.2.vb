@@ -91,4 +91,85 @@ Partial Module mdl_basic_io
 
 #End Region
 
+#Region "Imported parts list"
+
+    ''' <summary>
+    ''' Takes rows 1 to iCount of the work array sSYSALIO_PartsList2 (filled by SYSALIO_Converter_AS
+    ''' or SYSALIO_Converter_Txt) into sSYSALIO_PartsList: appended to the existing list when the user
+    ''' answers yes to MSG 121, otherwise replacing it. Then fills the grid and marks the project as
+    ''' changed. With bRenumberAppended, appended rows get column 1 = their new row number (AS import);
+    ''' without it they keep the imported column 1 (text import).
+    ''' </summary>
+    Public Sub PartsList_TakeImported(ByVal iCount As Integer, ByVal bRenumberAppended As Boolean)
+        Dim i As Integer
+
+        'GET Partslist
+
+        bAppendImportedFile = False
+        Dim iTmp As Integer
+        ' The append question is asked only when a list already exists. Otherwise the import
+        ' always replaces.
+        If iPartsList_Count > 0 Then
+            'Message - Add imported Partslist to existing parts list?
+            If MsgBox(sLX_MSG(121, 2) & sLX_MSG(121, 3) & (iPartsList_Count + 1).ToString, vbQuestion + vbYesNo, sLX_MSG(121, 1)) = vbYes Then
+                bAppendImportedFile = True
+            End If
+        End If
+
+        If bAppendImportedFile = True Then
+            ' Appended rows start after the last existing one. With 12 existing rows and 5
+            ' imported, rows 13 to 17 take work rows 1 to 5. With bRenumberAppended they are
+            ' numbered plainly, without zero padding. sSYSALIO_PartsList is not resized here, so it
+            ' must already hold the combined count.
+            iTmp = iPartsList_Count + 1
+            ' The count is raised before the loop, which uses the new value as its end.
+            iPartsList_Count = iPartsList_Count + iCount
+            For i = iTmp To iPartsList_Count
+                sSYSALIO_PartsList(i, 0) = i.ToString
+                If bRenumberAppended = True Then
+                    sSYSALIO_PartsList(i, 1) = i.ToString
+                Else
+                    sSYSALIO_PartsList(i, 1) = sSYSALIO_PartsList2(i - iTmp + 1, 1)
+                End If
+                For ii As Integer = 2 To 25
+                    sSYSALIO_PartsList(i, ii) = sSYSALIO_PartsList2(i - iTmp + 1, ii)
+                Next
+            Next
+        Else
+            ' Replacing the list detaches it from the open project file. Its lock file is removed
+            ' unless the project is write-protected, and the name and window titles are cleared. A
+            ' name of seven characters or fewer is treated as no open file.
+            If Len(sSYSALIO_FileNameFull) > 7 Then
+                If bSYSALIO_Write_Protected = False Then
+                    LockFile_Delete(sSYSALIO_FileNameFull)
+                End If
+                sSYSALIO_FileNameFull = ""
+                frm_sysalio_main.Text = sLX_General(1) & " - "
+                frm_sysalio_main.Label_Top.Text = sLX_General(1) & " - "
+            End If
+
+            iPartsList_Count = iCount
+            For i = 1 To iPartsList_Count
+                sSYSALIO_PartsList(i, 0) = sSYSALIO_PartsList2(i, 0)
+                ' Leading carriage returns and line feeds are stripped from column 1 in the
+                ' replace path only. The text import's column 1 is a trimmed field or a number,
+                ' so nothing is stripped there.
+                sSYSALIO_PartsList(i, 1) = sSYSALIO_PartsList2(i, 1).TrimStart(ControlChars.Cr, ControlChars.Lf)
+                For ii As Integer = 2 To 25
+                    sSYSALIO_PartsList(i, ii) = sSYSALIO_PartsList2(i, ii)
+                Next
+            Next
+        End If
+
+        ' Set just before the grid is filled from sSYSALIO_PartsList, which must be complete by then.
+        iDB_Index = 1
+        frm_sysalio_main.Fill_DGV_PartsList()
+
+        ' Marks the project as changed for both saving and recalculation, in either path.
+        bProjectChanged_Save = True
+        bProjectChanged_Calc = True
+    End Sub
+
+#End Region
+
 End Module

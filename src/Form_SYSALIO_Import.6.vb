@@ -12,7 +12,6 @@ Partial Public Class Form_SYSALIO_Import
     ''' extends sSYSALIO_PartsList, like SYSALIO_Converter_AS. Only checked columns are read.
     ''' </summary>
     Private Sub SYSALIO_Converter_Txt(ByVal iTxtRowCount As Integer)
-        Dim sNull As String = "00000000000000000000000000000000"
         Dim i As Integer
         Dim iRow As Integer
         Dim iProfilCatPos As Integer
@@ -52,9 +51,7 @@ Partial Public Class Form_SYSALIO_Import
             ' auffüllen, wie beim AS-Import ("1" wird "01", bei 250 Zeilen "001").
             If CheckBox_Pos_Adjusting.Checked = True Or sField(0) = "-" Then
                 Dim iWidth As Integer = Math.Max(2, iCount.ToString.Length)
-                If sSYSALIO_PartsList2(i, 1).Length < iWidth Then
-                    sSYSALIO_PartsList2(i, 1) = sNull.Substring(0, iWidth - sSYSALIO_PartsList2(i, 1).Length) & sSYSALIO_PartsList2(i, 1)
-                End If
+                sSYSALIO_PartsList2(i, 1) = sSYSALIO_PartsList2(i, 1).PadLeft(iWidth, "0"c)
             End If
             'anzahl
             If sField(1) <> "-" Then

@@ -218,11 +218,13 @@ Public Class frm_sysalio_valuefinder
             .Columns.Add("C3", sLX_ValueFinder(14) & " [" & sVF_Types(iVF_Typ, 3) & "]")
             .Columns("C3").Width = 74
             .Columns("C3").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-            ' Catalogue code and profile index of the hit, read by Show_Hit.
+            ' Catalogue code, profile index and picture of the hit, read by Show_Hit.
             .Columns.Add("C4", "H")
             .Columns("C4").Visible = False
             .Columns.Add("C5", "A")
             .Columns("C5").Visible = False
+            .Columns.Add("C6", "GFX")
+            .Columns("C6").Visible = False
             For Each Col As DataGridViewColumn In .Columns
                 Col.SortMode = DataGridViewColumnSortMode.NotSortable
             Next
@@ -276,7 +278,7 @@ Public Class frm_sysalio_valuefinder
                         dVF_TempTol = Math.Abs(CDec(Val(sGeoData(iA, iT, k))) - dVF_Value)
                         If dVF_TempTol <= dVF_Tol_Value Then
                             iVF_HitsCount = iVF_HitsCount + 1
-                            DataGridView_Hits.Rows.Add(sDB, sBez(iA, iLanguage), sGeoData(iA, iT, 0), sGeoData(iA, iT, k), iH, iA)
+                            DataGridView_Hits.Rows.Add(sDB, sBez(iA, iLanguage), sGeoData(iA, iT, 0), sGeoData(iA, iT, k), iH, iA, sGFX(iA))
                         End If
                     Next
                 End If
@@ -297,14 +299,8 @@ Public Class frm_sysalio_valuefinder
             iVF_Auswahl = CInt(.Cells("C5").Value)
             sVF_Profil_Bez = CStr(.Cells("C1").Value)
             Label_Profil_Bez.Text = sVF_Profil_Bez & vbCrLf & CStr(.Cells("C2").Value)
+            sVF_GFX_File = CStr(.Cells("C6").Value)
         End With
-        Select Case iVF_HAuswahl
-            Case 2 : sVF_GFX_File = sSProfil_GFX(iVF_Auswahl)
-            Case 7 : sVF_GFX_File = sVAProfil_GFX(iVF_Auswahl)
-            Case 8 : sVF_GFX_File = sAluProfil_GFX(iVF_Auswahl)
-            Case 9 : sVF_GFX_File = sBrassProfil_GFX(iVF_Auswahl)
-            Case 4 : sVF_GFX_File = sCProfil_GFX(iVF_Auswahl)
-        End Select
         Show_GFX()
     End Sub
 

@@ -7,6 +7,13 @@ Module TestRunner
         If Not bCondition Then Throw New Exception("check failed: " & sWhat)
     End Sub
 
+    'Calls a method of a form (public or not) by reflection: one without parameters as it is, an event handler
+    'with oArgs or, if none are given, as its control would (sender Nothing, EventArgs.Empty).
+    Public Sub Run(ByVal f As Object, ByVal sName As String, ByVal ParamArray oArgs() As Object)
+        Dim m As MethodInfo = f.GetType().GetMethod(sName, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public)
+        If m.GetParameters().Length = 0 Then m.Invoke(f, Nothing) Else m.Invoke(f, If(oArgs.Length > 0, oArgs, New Object() {Nothing, EventArgs.Empty}))
+    End Sub
+
     'A fresh user folder for a test: the program's data folders point into it.
     Public Function Fresh_Folders(ByVal sName As String) As String
         Dim sRoot As String = IO.Path.Combine(IO.Path.GetTempPath(), "sysalio_tests", sName)

@@ -1,11 +1,5 @@
-Imports System.Reflection
-
 'Issue 10: the calculators, each driven through its own calculation code with the worked example of D_calc.md.
 Module Test_Calculators
-
-    Private Sub Run(ByVal oForm As Object, ByVal sMethod As String)
-        oForm.GetType().GetMethod(sMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oForm, Nothing)
-    End Sub
 
     Private Function Cell(ByVal dgv As DataGridView, ByVal iRow As Integer) As String
         Return CStr(dgv.Rows(iRow).Cells(1).Value)

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 'Issue 7: the cut calculation and the per-bar view of its result.
 Module Test_CutCalc
 
@@ -68,7 +66,7 @@ Module Test_CutCalc
         f.TextBox_Stck_PL.Text = "1"
         'calculated twice: the second run rebuilds grids that already hold image columns
         For iRun As Integer = 1 To 2
-            GetType(frm_sysalio_main).GetMethod("Button_Calc_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {Nothing, EventArgs.Empty})
+            Run(f, "Button_Calc_Click")
         Next
 
         'every part cut once per piece, none over length
@@ -92,7 +90,7 @@ Module Test_CutCalc
             For k As Integer = 1 To iCLB_Sum_StangenAnz
                 If k > 1 Then
                     Dim oldPicture As Image = f.PictureBox_Bar.Image
-                    GetType(frm_sysalio_main).GetMethod("Button_Bar_MoveNext_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {Nothing, EventArgs.Empty})
+                    Run(f, "Button_Bar_MoveNext_Click")
                     Check(iCLB_Sum_Bar_Pointer = k, "MoveNext reaches scheme " & k)
                     Check(f.PictureBox_Bar.Image IsNot oldPicture, "MoveNext draws a new bar picture")
                 End If

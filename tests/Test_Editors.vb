@@ -1,14 +1,8 @@
-Imports System.Reflection
-
 'Issue 11: the material editor and the data wizard save through the program's own savers and read back.
 Module Test_Editors
 
     Private WithEvents tDriver As Windows.Forms.Timer
     Private qSizes As New Queue(Of String)
-
-    Private Sub Invoke_Private(ByVal o As Object, ByVal sName As String, ByVal ParamArray args() As Object)
-        o.GetType().GetMethod(sName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(o, args)
-    End Sub
 
     'Answers the program's modal dialogs: message boxes get their first button (OK), the size dialog gets the next size name and Apply.
     Private Sub tDriver_Tick(sender As Object, e As EventArgs) Handles tDriver.Tick
@@ -19,7 +13,7 @@ Module Test_Editors
                 Next
             ElseIf TypeOf f Is frm_sysalio_datawizard_dim AndAlso f.Visible AndAlso qSizes.Count > 0 Then
                 CType(f, frm_sysalio_datawizard_dim).TextBox_Bez.Text = qSizes.Dequeue()
-                Invoke_Private(f, "Button_OK_Click", Nothing, EventArgs.Empty)
+                Run(f, "Button_OK_Click")
                 Exit Sub
             End If
         Next
@@ -47,7 +41,7 @@ Module Test_Editors
         f.Show()
         f.TextBox_Bez.Text = sBez
         f.TextBox_Dim1.Text = "7.85"
-        Invoke_Private(f, "Button_Apply_Click", Nothing, EventArgs.Empty)
+        Run(f, "Button_Apply_Click")
         f.Dispose()
     End Sub
 
@@ -67,7 +61,7 @@ Module Test_Editors
         f.Show()
         Check(f.TextBox_Bez.Text = "Testwerkstoff", "edit shows the stored record")
         f.TextBox_Bez.Text = "Testwerkstoff neu"
-        Invoke_Private(f, "Button_Apply_Click", Nothing, EventArgs.Empty)
+        Run(f, "Button_Apply_Click")
         f.Dispose()
         C_Mat_Load(sFile)
         Check(iCMatAnz = 1 AndAlso sCMat(1, 1) = "Testwerkstoff neu", "edited material saved and reloaded")
@@ -78,7 +72,7 @@ Module Test_Editors
         s.Show()
         s.RadioButton_Mat_C.Checked = True
         iMaterialEditor_Index = 1
-        Invoke_Private(s, "Button_Mat_Remove_Click", Nothing, EventArgs.Empty)
+        Run(s, "Button_Mat_Remove_Click")
         s.Dispose()
         C_Mat_Load(sFile)
         Check(iCMatAnz = 0, "deleted material gone after reload")
@@ -101,15 +95,15 @@ Module Test_Editors
         w.TextBox_HZ.Text = "Testprofil"
         w.TextBox_HZ_short.Text = "TP"
         iDW_MatAddTableNo = 2 : iDW_MatAddIndex = 1
-        Invoke_Private(w, "Material_Add")
-        Invoke_Private(w, "Button_Manager_SaveDB")
+        Run(w, "Material_Add")
+        Run(w, "Button_Manager_SaveDB")
         Check(w.Button_SaveDB.Enabled = False, "a new profile without a size cannot be saved")
 
         qSizes.Enqueue("20") : qSizes.Enqueue("30")
-        Invoke_Private(w, "Button_Dim_Add_Click", Nothing, EventArgs.Empty)
-        Invoke_Private(w, "Button_Dim_Add_Click", Nothing, EventArgs.Empty)
+        Run(w, "Button_Dim_Add_Click")
+        Run(w, "Button_Dim_Add_Click")
         Check(iDW_TypAnz = 2, "two sizes added")
-        Invoke_Private(w, "Button_SaveDB_Click", Nothing, EventArgs.Empty)
+        Run(w, "Button_SaveDB_Click")
         w.Dispose()
 
         iCProfil_Anz = 0
@@ -150,8 +144,8 @@ Module Test_Editors
             .CurrentCell = .Rows(1).Cells(1)
             .CurrentCell.Value = False
         End With
-        Invoke_Private(f, "DataGridView_CheckBoxes_CellValueChanged", f.DataGridView_CheckBoxes, New DataGridViewCellEventArgs(1, 1))
-        Invoke_Private(f, "Button_Apply_Click", Nothing, EventArgs.Empty)
+        Run(f, "DataGridView_CheckBoxes_CellValueChanged", f.DataGridView_CheckBoxes, New DataGridViewCellEventArgs(1, 1))
+        Run(f, "Button_Apply_Click")
         f.Dispose()
         sSProfil_Typ(1, iIndex, 16) = "0"
         S_Profile_Load(sUserDataFolder & "\sfp-01.rdb")
@@ -169,7 +163,7 @@ Module Test_Editors
         f.RadioButton2.Checked = True
         f.TextBox_CutAdd.Text = "4"
         f.CheckBox_UseEndAdd.Checked = True
-        Invoke_Private(f, "Button_Apply_Click", Nothing, EventArgs.Empty)
+        Run(f, "Button_Apply_Click")
         f.Dispose()
         bUse_CutAdd_General = False : dCutAdd_General = 0 : bUse_EndAdd = False
         Start_Init()
@@ -197,7 +191,7 @@ Module Test_Editors
             f.CheckBox_PDF_ShowButton.Checked = True   'refills the dialog from the globals
             f.Label_Path_UserData.Text = sNew
             f.RadioButton_RS2.Checked = True
-            Invoke_Private(f, "Button_Apply_Click", Nothing, EventArgs.Empty)
+            Run(f, "Button_Apply_Click")
             f.Dispose()
         Finally
             bShareware = True
@@ -227,7 +221,7 @@ Module Test_Editors
             f = New Form_SYSALIO_Profileditor_Pro
             f.Show()
             f.TextBox_Supplier.Text = "Lieferant X"
-            Invoke_Private(f, "Button_Apply_Click", Nothing, EventArgs.Empty)
+            Run(f, "Button_Apply_Click")
             f.Dispose()
         Finally
             bShareware = True

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 'Issue 9: import of parts lists (text file, clipboard, AS CSV), import configurations, export.
 Module Test_ImportExport
 
@@ -73,7 +71,7 @@ Module Test_ImportExport
                           "8" & vbTab & "2" & vbTab & "B" & vbTab & "Post" & vbTab & "200" & vbLf &
                           "9" & vbTab & "3" & vbTab & "C" & vbTab & "Bar" & vbTab & "300")
 
-        GetType(Form_SYSALIO_Import).GetMethod("Button_Import_Clipboard_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
+        Run(f, "Button_Import_Clipboard_Click")
 
         Check(iPartsList_Count = 3, "three parts: " & iPartsList_Count)
         Check(sSYSALIO_PartsList(1, 1) = "7" And sSYSALIO_PartsList(1, 4) = "Rail" And sSYSALIO_PartsList(3, 11) = "300", "rows, quotes removed")

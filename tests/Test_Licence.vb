@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 'Issue 13: registration, price list.
 Module Test_Licence
 
@@ -40,7 +38,7 @@ Module Test_Licence
         frm.TextBox_Key2.Text = "FGHIJ"
         frm.TextBox_Key3.Text = "KLMNO"
         Dim oTimer As Timer = MsgBox_Closer()
-        GetType(frm_sysalio_register).GetMethod("Button_Apply_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {Nothing, EventArgs.Empty})
+        Run(frm, "Button_Apply_Click")
         oTimer.Dispose()
 
         Check(iRegErrNr = 9, "key error code")

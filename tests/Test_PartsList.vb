@@ -3,16 +3,6 @@ Imports System.Reflection
 'Parts list: the part editor writes parts into sSYSALIO_PartsList; delete and move renumber/swap rows.
 Module Test_PartsList
 
-    'Runs a private routine of a form as its event would (sender Nothing, EventArgs.Empty).
-    Private Sub Run(ByVal f As Object, ByVal sName As String)
-        Dim m As MethodInfo = f.GetType().GetMethod(sName, BindingFlags.NonPublic Or BindingFlags.Instance)
-        If m.GetParameters().Length = 0 Then
-            m.Invoke(f, Nothing)
-        Else
-            m.Invoke(f, New Object() {Nothing, EventArgs.Empty})
-        End If
-    End Sub
-
     'One steel profile (index 1) with two sizes and two materials, and the blank pictures the editor loads.
     Private Sub Setup_Catalogue()
         Fresh_Folders("partslist")

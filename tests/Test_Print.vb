@@ -1,13 +1,7 @@
-Imports System.Reflection
 Imports System.Drawing.Printing
 
 'Issue 8: lists are printed through frm_sysalio_print's PrintPage code onto a bitmap page.
 Module Test_Print
-
-    Private Sub Run(ByVal f As Object, ByVal sName As String, ByVal ParamArray oArgs() As Object)
-        Dim m As MethodInfo = f.GetType().GetMethod(sName, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public)
-        If m.GetParameters().Length = 0 Then m.Invoke(f, Nothing) Else m.Invoke(f, If(oArgs.Length > 0, oArgs, New Object() {Nothing, EventArgs.Empty}))
-    End Sub
 
     'Prints one page of the list iPrintListType (A4 landscape, 100 dpi) and returns it.
     Private Function Print_Page(ByVal f As frm_sysalio_print, ByRef bMore As Boolean, Optional ByVal sHandler As String = "PrintDocument1_PrintPage") As Drawing.Bitmap

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 'Issue 12: general settings, exchange rates (ECB stand-in), standard and view properties.
 Module Test_Settings
 
@@ -27,11 +25,6 @@ Module Test_Settings
         End Try
     End Sub
 
-    'Calls a dialog's private event handler the way its button would.
-    Sub Handler(ByVal f As Form, ByVal sName As String)
-        f.GetType().GetMethod(sName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {Nothing, EventArgs.Empty})
-    End Sub
-
     Function Ini_Cell(ByVal iRow As Integer, ByVal iCol As Integer) As String
         Return IO.File.ReadAllLines(IO.Path.Combine(sAppDataFolder, "PreCut", "sysalio.ini"))(iRow).Split(ControlChars.Tab)(iCol)
     End Function
@@ -44,7 +37,7 @@ Module Test_Settings
         f.Show()
         f.ComboBox_Language.SelectedItem = "english"
         Check(sLanguage = "en" And sLX_General(11) = "Cancel" And f.Button_Apply.Text = "Apply", "live English")
-        Handler(f, "Button_Cancel_Click")
+        Run(f, "Button_Cancel_Click")
         Check(sLanguage = "de" And sLX_General(11) = "Abbrechen", "Cancel goes back")
 
         f = New frm_sysalio_settings
@@ -56,7 +49,7 @@ Module Test_Settings
         f.RadioButton_BF1.Checked = True
         f.RadioButtonTol2.Checked = True
         f.ComboBox_TolClass.SelectedIndex = 3
-        Handler(f, "Button_Apply_Click")
+        Run(f, "Button_Apply_Click")
         Check(Ini_Cell(4, 1) = "en" And Ini_Cell(11, 3) = "3" And Ini_Cell(223, 1) = "1" And Ini_Cell(9, 1) = "2" And Ini_Cell(9, 2) = "3", "ini written")
 
         sLanguage = "de" : iCurrencyPointer = 1 : bLoadLast = False : bBigFonts = False : sPE_Tol_Default(1) = "1"
@@ -76,7 +69,7 @@ Module Test_Settings
             f.Show()
             f.ECB_Update()
             f.CheckBox_Update.Checked = True
-            Handler(f, "Button_Apply_Click")
+            Run(f, "Button_Apply_Click")
         Finally
             Global.sysalio.My.MySettings.Default("EZB_URL") = sURL_Old
         End Try
@@ -93,7 +86,7 @@ Module Test_Settings
         f.Show()
         f.TextBox_HZ.Text = "Flat bar 40x5"
         f.TextBox_Length.Text = "6500"
-        Handler(f, "Button_Apply_Click")
+        Run(f, "Button_Apply_Click")
         Check(bStdBar_Changed And sStBar_Profil_Typ(1) = "Flat bar 40x5" And dStdBar_Length = 6500, "standard bar in use")
         Check(Ini_Cell(194, 1) = "Flat bar 40x5" And Ini_Cell(211, 1) = "6500", "ini written")
     End Sub
@@ -120,7 +113,7 @@ Module Test_Settings
         f.Button_CA1_2.PerformClick()
         f.ComboBox_Unit_Ao.SelectedIndex = 2
         f.RadioButton3.Checked = True
-        Handler(f, "Button_Apply_Click")
+        Run(f, "Button_Apply_Click")
         Check(bViewProps_Apply And Not bPartsList_ColVisible(3) And iPartsList_PrintColAlignment(1) = 2, "applied")
         Check(Not Global.sysalio.My.MyProject.Forms.frm_sysalio_main.DataGridView_PartList.Columns("C3").Visible, "grid follows")
         Check(Ini_Cell(28, 3) = "0" And Ini_Cell(62, 4).StartsWith("2") And Ini_Cell(13, 1) = "3" And Ini_Cell(62, 2) = "1", "ini written")

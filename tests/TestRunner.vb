@@ -14,6 +14,15 @@ Module TestRunner
         If m.GetParameters().Length = 0 Then m.Invoke(f, Nothing) Else m.Invoke(f, If(oArgs.Length > 0, oArgs, New Object() {Nothing, EventArgs.Empty}))
     End Sub
 
+    'Sets every column width of the given grids (the ini gives them in the program) to iWidth.
+    Public Sub Grid_ColWidths(ByVal iWidth As Integer, ByVal ParamArray aWidths()() As Integer)
+        For Each a As Integer() In aWidths
+            For i As Integer = 0 To a.Length - 1
+                a(i) = iWidth
+            Next
+        Next
+    End Sub
+
     'A fresh user folder for a test: the program's data folders point into it.
     Public Function Fresh_Folders(ByVal sName As String) As String
         Dim sRoot As String = IO.Path.Combine(IO.Path.GetTempPath(), "sysalio_tests", sName)

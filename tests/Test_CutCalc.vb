@@ -1,13 +1,14 @@
 'Issue 7: the cut calculation and the per-bar view of its result.
 Module Test_CutCalc
 
-    'Writes part i of the parts list as the part editor's Apply does (standard bar: column 5 = "-1").
-    Private Sub Part_Set(ByVal i As Integer, ByVal sPos As String, ByVal iQty As Integer, ByVal sGeo As String, ByVal sLength As String)
+    'Writes part i of the parts list (position i as "01", "02", ...) as the part editor's Apply does
+    '(standard bar: column 5 = "-1").
+    Friend Sub Part_Set(ByVal i As Integer, ByVal iQty As Integer, ByVal sGeo As String, ByVal sLength As String)
         For c As Integer = 0 To 32
             sSYSALIO_PartsList(i, c) = "-"
         Next
         sSYSALIO_PartsList(i, 0) = i.ToString
-        sSYSALIO_PartsList(i, 1) = sPos
+        sSYSALIO_PartsList(i, 1) = i.ToString("00")
         sSYSALIO_PartsList(i, 2) = iQty.ToString
         sSYSALIO_PartsList(i, 5) = "-1"
         sSYSALIO_PartsList(i, 6) = "0"
@@ -21,6 +22,29 @@ Module Test_CutCalc
         sSYSALIO_PartsList(i, 16) = "000"
         sSYSALIO_PartsList(i, 17) = "0"
         sSYSALIO_PartsList(i, 18) = "0"
+    End Sub
+
+    'The calculation's input, also printed by Test_Print: the unregistered program, the standard bar
+    '(6000 stock bars, end allowance 10, cut allowance 4) and five parts over two profile groups.
+    Friend Sub CutCalc_Input(ByVal iMode As Integer)
+        sKdNr = "-"   'the unregistered program's placeholder (pcoreg.ini without a key)
+        bCutCalc_ShowSettingsSFP = False
+        iCutCalcMode = iMode
+        sLL_Radio = "000001000000"
+        sLL_Check = "000001001000"
+        For c As Integer = 0 To 18 : sStBar_Profil_Typ(c) = "0" : Next
+        sStBar_Profil_Typ(1) = "Standard bar"
+        sStBar_Profil_Typ(6) = "1.5"
+        sStBar_Profil_Typ(8) = "500"
+        sStBar_Profil_Typ(9) = "4"
+        sStBar_Profil_Typ(10) = "10"
+        sStBar_Profil_Typ(18) = "6000"
+        Part_Set(1, 4, "1", "2900")
+        Part_Set(2, 1, "1", "1500")
+        Part_Set(3, 2, "1", "700")
+        Part_Set(4, 3, "2", "2000")
+        Part_Set(5, 2, "2", "1200")
+        iPartsList_Count = 5
     End Sub
 
     Private Function Num(ByVal s As String) As Double
@@ -38,26 +62,8 @@ Module Test_CutCalc
 
     Private Sub CutCalc_Bars(ByVal iMode As Integer)
         Fresh_Folders("cutcalc")
-        sKdNr = "-"   'the unregistered program's placeholder (pcoreg.ini without a key)
-        bCutCalc_ShowSettingsSFP = False
-        iCutCalcMode = iMode
-        sLL_Radio = "000001000000"
-        sLL_Check = "000001001000"
-        For c As Integer = 0 To 18 : sStBar_Profil_Typ(c) = "0" : Next
-        sStBar_Profil_Typ(1) = "Standard bar"
-        sStBar_Profil_Typ(6) = "1.5"
-        sStBar_Profil_Typ(8) = "500"
-        sStBar_Profil_Typ(9) = "4"
-        sStBar_Profil_Typ(10) = "10"
-        sStBar_Profil_Typ(18) = "6000"
-        For c As Integer = 0 To 24 : iCutList_ColWidth(c) = 60 : iOffCutList_ColWidth(Math.Min(c, 20)) = 60 : Next
-        For c As Integer = 0 To iOrderList_ColWidth.Length - 1 : iOrderList_ColWidth(c) = 60 : Next
-        Part_Set(1, "01", 4, "1", "2900")
-        Part_Set(2, "02", 1, "1", "1500")
-        Part_Set(3, "03", 2, "1", "700")
-        Part_Set(4, "04", 3, "2", "2000")
-        Part_Set(5, "05", 2, "2", "1200")
-        iPartsList_Count = 5
+        CutCalc_Input(iMode)
+        Grid_ColWidths(60, iCutList_ColWidth, iOffCutList_ColWidth, iOrderList_ColWidth)
         iPartsList_CutsTotal = 12
         bCutListBar_Sum = True
         iCutListViewMode = 4

@@ -12,11 +12,7 @@ Module Test_ImportExport
         iPartsList_CountMax = 20000
         iPartsList_Count = 0
         bProjectChanged_Save = False
-        For Each a As Integer() In {iPartsList_ColWidth, iCutList_ColWidth, iOffCutList_ColWidth, iOrderList_ColWidth}
-            For i As Integer = 0 To a.Length - 1
-                a(i) = 80
-            Next
-        Next
+        Grid_ColWidths(80, iPartsList_ColWidth, iCutList_ColWidth, iOffCutList_ColWidth, iOrderList_ColWidth)
     End Sub
 
     'A fresh import form in manual sort mode: Pos, Stck, ZNr, Benennung and Length in columns 1 to 5.

@@ -39,30 +39,11 @@ Module Test_Print
         Return n
     End Function
 
-    'A part as the part editor writes it (standard bar, as in Test_CutCalc).
-    Private Sub Part_Set(ByVal i As Integer, ByVal iQty As Integer, ByVal sGeo As String, ByVal sLength As String)
-        For c As Integer = 0 To 32
-            sSYSALIO_PartsList(i, c) = "-"
-        Next
-        sSYSALIO_PartsList(i, 0) = i.ToString
-        sSYSALIO_PartsList(i, 1) = i.ToString("00")
-        sSYSALIO_PartsList(i, 2) = iQty.ToString
-        sSYSALIO_PartsList(i, 5) = "-1"
-        sSYSALIO_PartsList(i, 6) = "0" : sSYSALIO_PartsList(i, 7) = "0"
-        sSYSALIO_PartsList(i, 8) = sGeo : sSYSALIO_PartsList(i, 9) = "1"
-        sSYSALIO_PartsList(i, 10) = "Bar " & sGeo
-        sSYSALIO_PartsList(i, 11) = sLength
-        sSYSALIO_PartsList(i, 12) = "0"
-        sSYSALIO_PartsList(i, 15) = "000" : sSYSALIO_PartsList(i, 16) = "000"
-        sSYSALIO_PartsList(i, 17) = "0" : sSYSALIO_PartsList(i, 18) = "0"
-    End Sub
-
     Private Function Main_Form() As frm_sysalio_main
         Fresh_Folders("print")
         Start_Init()
-        For c As Integer = 0 To iPartsList_ColWidth.Length - 1 : iPartsList_ColWidth(c) = 80 : Next
-        For c As Integer = 0 To 24 : iCutList_ColWidth(c) = 60 : iOffCutList_ColWidth(Math.Min(c, 20)) = 60 : Next
-        For c As Integer = 0 To iOrderList_ColWidth.Length - 1 : iOrderList_ColWidth(c) = 60 : Next
+        Grid_ColWidths(80, iPartsList_ColWidth)
+        Grid_ColWidths(60, iCutList_ColWidth, iOffCutList_ColWidth, iOrderList_ColWidth)
         Return Global.sysalio.My.MyProject.Forms.frm_sysalio_main
     End Function
 
@@ -97,21 +78,11 @@ Module Test_Print
         Check(iPrintResultCounter = 30 And iPages = iSeitenAnz And iSeite = iSeitenAnz, "the list ends on page iSeitenAnz, got " & iPages & " of " & iSeitenAnz)
     End Sub
 
-    'Calculated as in Test_CutCalc (two groups on 6000 bars); each result view printed as Button_Print_CutList
+    'Calculated from Test_CutCalc's input (two groups on 6000 bars); each result view printed as Button_Print_CutList
     'chooses it: 2 cut list, 3 offcut list, 4 order list, 5 the bar shown (PrintDocument1) and all bars (PrintDocument2).
     Public Sub Test_Print_CutLists()
         Dim fMain As frm_sysalio_main = Main_Form()
-        sKdNr = "-"
-        bCutCalc_ShowSettingsSFP = False
-        iCutCalcMode = 1
-        sLL_Radio = "000001000000"
-        sLL_Check = "000001001000"
-        For c As Integer = 0 To 18 : sStBar_Profil_Typ(c) = "0" : Next
-        sStBar_Profil_Typ(1) = "Standard bar" : sStBar_Profil_Typ(6) = "1.5" : sStBar_Profil_Typ(8) = "500"
-        sStBar_Profil_Typ(9) = "4" : sStBar_Profil_Typ(10) = "10" : sStBar_Profil_Typ(18) = "6000"
-        Part_Set(1, 4, "1", "2900") : Part_Set(2, 1, "1", "1500") : Part_Set(3, 2, "1", "700")
-        Part_Set(4, 3, "2", "2000") : Part_Set(5, 2, "2", "1200")
-        iPartsList_Count = 5
+        CutCalc_Input(1)
         fMain.Fill_DGV_PartsList()
         bCutListBar_Sum = True
         bCutList_ShowSum = True

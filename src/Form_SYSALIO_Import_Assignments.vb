@@ -101,9 +101,9 @@ Public Class Form_SYSALIO_Import_Assignments
 
         With DataGridView_Import_Assignments
             ' This drops all rows and columns so the grid is rebuilt from the working copy. It
-            ' runs again after every delete.
-            .RowCount = 1
-            .CurrentCell = Nothing 'Mono: removing the columns must not leave a current cell behind
+            ' runs again after every delete. Rows go before the columns, so no current cell is
+            ' left behind while Mono removes the columns.
+            .RowCount = 0
             .ColumnCount = 0
             .Refresh()
 

@@ -151,9 +151,9 @@ Partial Public Class frm_sysalio_main
         '-----------------------------------------------------------------------------------------------------------------------------
         With DataGridView_PartList
             ' Clears every row and column so each call rebuilds the grid from nothing. The styling
-            ' below relies on grid row n-1 holding record n.
-            .RowCount = 1
-            .CurrentCell = Nothing 'Mono: removing the columns must not leave a current cell behind
+            ' below relies on grid row n-1 holding record n. Rows go before the columns, so no
+            ' current cell is left behind while Mono removes the columns.
+            .RowCount = 0
             .ColumnCount = 0
             ' No Refresh here: Mono's grid would paint from its old horizontal scroll column and fail.
             ' Set before any row is added so that every added row takes this height.

@@ -845,12 +845,12 @@ Partial Public Class frm_sysalio_main
                         bProfileSelectMessage = True
                         If .Columns("C10").Visible = True Then
                             .Item("C10", lRowCounter - 1).Selected = True
-                            .CurrentCell.Style = cellStyle_unknown
+                            .Item("C10", lRowCounter - 1).Style = cellStyle_unknown
                         End If
                     Case 2
                         If .Columns("C10").Visible = True Then
                             .Item("C10", lRowCounter - 1).Selected = True
-                            .CurrentCell.Style = cellStyle
+                            .Item("C10", lRowCounter - 1).Style = cellStyle
                         End If
                 End Select
 
@@ -898,7 +898,7 @@ Partial Public Class frm_sysalio_main
                     If iPartsList_MultiPos(imp) = 1 Then
                         If .Columns("C1").Visible = True Then
                             DataGridView_PartList.Item("C1", imp - 1).Selected = True
-                            DataGridView_PartList.CurrentCell.Style = cellStyle_Multi
+                            DataGridView_PartList.Item("C1", imp - 1).Style = cellStyle_Multi
                             DataGridView_PartList.Item("C1", imp - 1).Selected = False
                         End If
                     End If

@@ -155,4 +155,27 @@ Module Test_PartsList
         Check(sSYSALIO_PartsList(3, 4) = "", "the freed row is emptied")
     End Sub
 
+    'Positions 01, 02, 01, 04: both parts at 01 get the duplicate colour in C1, in a grid never shown.
+    Public Sub Test_PartsList_DuplicatePos()
+        Fresh_Folders("partslist_dup")
+        Start_Init()
+        Dim sPos() As String = {"", "01", "02", "01", "04"}
+        For i As Integer = 1 To 4
+            For j As Integer = 0 To iPL_ColAnz : sSYSALIO_PartsList(i, j) = "-" : Next
+            sSYSALIO_PartsList(i, 0) = i.ToString
+            sSYSALIO_PartsList(i, 1) = sPos(i)
+            sSYSALIO_PartsList(i, 2) = "1" : sSYSALIO_PartsList(i, 5) = "-1" : sSYSALIO_PartsList(i, 11) = "1000"
+        Next
+        iPartsList_Count = 4
+        Dim m As New frm_sysalio_main
+        m.Fill_DGV_PartsList()
+        ' The grid is sorted by C1, so rows are found by their record number in C0.
+        Dim lGold As New List(Of String)
+        For r As Integer = 0 To m.DataGridView_PartList.RowCount - 1
+            If m.DataGridView_PartList.Item("C1", r).Style.BackColor = Color.Gold Then lGold.Add(CStr(m.DataGridView_PartList.Item("C0", r).Value))
+        Next
+        lGold.Sort()
+        Check(String.Join(" ", lGold) = "1 3", "records 1 and 3 coloured as duplicates, got " & String.Join(" ", lGold))
+    End Sub
+
 End Module

@@ -33,7 +33,8 @@ Partial Public Class frm_sysalio_main
         Label_SW.Visible = bShareware
         Label_SW.ForeColor = Color.Orange
         Label_SW.Left = RadioButton_Help.Right + 20
-        If Not bShareware Then XHideActivate()
+        ' Only the unregistered program offers the activation (the designer shows the button).
+        Button_Activate.Visible = bShareware
         ' Sized by its text like the other status labels (Mono draws no line that its fixed
         ' height cuts).
         Label_SB_Mass_Price.AutoSize = True

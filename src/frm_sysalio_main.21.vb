@@ -333,11 +333,11 @@ Partial Public Class frm_sysalio_main
 
     ''' <summary>
     ''' The window's texts in the loaded language. sLX_General(1) already carries the edition
-    ''' (LanguageFile_Load).
+    ''' (LanguageFile_Load). The status bar's part and cut counts are left to Fill_DGV_PartsList,
+    ''' which every caller runs afterwards or has run with the same count and texts.
     ''' </summary>
     Private Sub Language_Set()
-        Me.Text = sLX_General(1) & " - " & sSYSALIO_FileNameShort
-        Label_Top.Text = sLX_General(1) & " - " & sSYSALIO_FileNameShort
+        Project_Title()
         If bShareware Then Label_SW.Text = sLX_General(20)
 
         RadioButton_PartsList.Text = sLX_Main_Header_Label_Buttons(1)
@@ -446,8 +446,6 @@ Partial Public Class frm_sysalio_main
         ToolTip_RecPos_Up.SetToolTip(Button_RecPos_Up, sLX_Main_TT(1))
         ToolTip_RecPos_Down.SetToolTip(Button_RecPos_Down, sLX_Main_TT(2))
 
-        Label_SB_PL_PosAnz.Text = sLX_Main_StatusBar(1) & iPartsList_Count.ToString
-        Label_SB_TotalCuts.Text = sLX_Main_StatusBar(2) & iPartsList_CutsTotal.ToString
         Label_SB_Stopwatch.Text = sLX_Main_StatusBar(8)
     End Sub
 

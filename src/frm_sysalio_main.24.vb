@@ -89,6 +89,7 @@ Partial Public Class frm_sysalio_main
         ReDim iCutPosAnzahl(iCutListBars_StangenAnz)
         ReDim iSchnittschemaAnz(iCutListBars_StangenAnz)
         ReDim iCLB_SumShowMap(iCutListBars_StangenAnz)
+        Dim iFirst(iCutListBars_StangenAnz) As Integer
         For n = 1 To iCutList_Count
             If iSYSALIO_CutList(n, 0) = iCutListBar_HZ_Pointer Then
                 b = dicBar(sSYSALIO_CutList(n, 1))
@@ -107,6 +108,8 @@ Partial Public Class frm_sysalio_main
                 iCLB_SumShowMap(k) = b
                 iSchnittschemaAnz(b) = 1
             End If
+            ' The first bar of the scheme bar b belongs to.
+            iFirst(b) = iCLB_SumShowMap(k)
         Next
         iCLB_Sum_StangenAnz = k
 
@@ -114,12 +117,6 @@ Partial Public Class frm_sysalio_main
         ReDim sCLB_dyn_lfd_Nr(iCutListBars_StangenAnz, iMaxPos)
         ReDim sCLB_dyn_PL_Pos(iCutListBars_StangenAnz, iMaxPos)
         Dim iRow(iCutListBars_StangenAnz) As Integer
-        Dim iFirst(iCutListBars_StangenAnz) As Integer
-        For k = 1 To iCLB_Sum_StangenAnz
-            For b = iCLB_SumShowMap(k) To iCLB_SumShowMap(k) + iSchnittschemaAnz(iCLB_SumShowMap(k)) - 1
-                iFirst(b) = iCLB_SumShowMap(k)
-            Next
-        Next
         For n = 1 To iCutList_Count
             If iSYSALIO_CutList(n, 0) = iCutListBar_HZ_Pointer Then
                 b = dicBar(sSYSALIO_CutList(n, 1))

@@ -69,7 +69,7 @@ Partial Public Class frm_sysalio_main
             iMainWindow_height = Me.Height
         End If
         Ini_Save(sAppDataFolder & "\PreCut\sysalio.ini")
-        If bProjectLoaded And Not bSYSALIO_Write_Protected Then LockFile_Delete(sSYSALIO_FileNameFull)
+        Project_Close()
     End Sub
 
 #End Region

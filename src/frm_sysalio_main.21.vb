@@ -119,9 +119,10 @@ Partial Public Class frm_sysalio_main
         Button_Focus.Focus()
     End Sub
 
-    Private Sub ComboBox_W_Pos_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_W_Pos.DrawItem
+    Private Sub ComboBox_W_Pos_Recent4_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_W_Pos.DrawItem, ComboBox_Recent4.DrawItem
+        Dim cmb As ComboBox = CType(sender, ComboBox)
         e.DrawBackground()
-        If e.Index >= 0 Then TextRenderer.DrawText(e.Graphics, ComboBox_W_Pos.Items(e.Index).ToString, ComboBox_W_Pos.Font, e.Bounds, e.ForeColor, TextFormatFlags.VerticalCenter)
+        If e.Index >= 0 Then TextRenderer.DrawText(e.Graphics, cmb.Items(e.Index).ToString, cmb.Font, e.Bounds, e.ForeColor, TextFormatFlags.VerticalCenter)
     End Sub
 
     ' Moving by the top bar and resizing by the window edges, with the mouse captured by the

@@ -96,7 +96,6 @@ Partial Public Class frm_sysalio_main
         bProjectChanged_Calc = True
         Fill_DGV_PartsList()
         PartsList_Select(iDB_Index)
-        TB_Manager_RecPos()
     End Sub
 
     Private Sub Button_RecPos_Up_Click(sender As Object, e As EventArgs) Handles Button_RecPos_Up.Click

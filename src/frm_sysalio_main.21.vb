@@ -33,7 +33,8 @@ Partial Public Class frm_sysalio_main
         Label_SW.Visible = bShareware
         Label_SW.ForeColor = Color.Orange
         Label_SW.Left = RadioButton_Help.Right + 20
-        If Not bShareware Then XHideActivate()
+        ' Only the unregistered program offers the activation (the designer shows the button).
+        Button_Activate.Visible = bShareware
         ' Sized by its text like the other status labels (Mono draws no line that its fixed
         ' height cuts).
         Label_SB_Mass_Price.AutoSize = True
@@ -68,7 +69,7 @@ Partial Public Class frm_sysalio_main
             iMainWindow_height = Me.Height
         End If
         Ini_Save(sAppDataFolder & "\PreCut\sysalio.ini")
-        If bProjectLoaded And Not bSYSALIO_Write_Protected Then LockFile_Delete(sSYSALIO_FileNameFull)
+        Project_Close()
     End Sub
 
 #End Region
@@ -118,9 +119,10 @@ Partial Public Class frm_sysalio_main
         Button_Focus.Focus()
     End Sub
 
-    Private Sub ComboBox_W_Pos_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_W_Pos.DrawItem
+    Private Sub ComboBox_W_Pos_Recent4_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_W_Pos.DrawItem, ComboBox_Recent4.DrawItem
+        Dim cmb As ComboBox = CType(sender, ComboBox)
         e.DrawBackground()
-        If e.Index >= 0 Then TextRenderer.DrawText(e.Graphics, ComboBox_W_Pos.Items(e.Index).ToString, ComboBox_W_Pos.Font, e.Bounds, e.ForeColor, TextFormatFlags.VerticalCenter)
+        If e.Index >= 0 Then TextRenderer.DrawText(e.Graphics, cmb.Items(e.Index).ToString, cmb.Font, e.Bounds, e.ForeColor, TextFormatFlags.VerticalCenter)
     End Sub
 
     ' Moving by the top bar and resizing by the window edges, with the mouse captured by the
@@ -332,11 +334,11 @@ Partial Public Class frm_sysalio_main
 
     ''' <summary>
     ''' The window's texts in the loaded language. sLX_General(1) already carries the edition
-    ''' (LanguageFile_Load).
+    ''' (LanguageFile_Load). The status bar's part and cut counts are left to Fill_DGV_PartsList,
+    ''' which every caller runs afterwards or has run with the same count and texts.
     ''' </summary>
     Private Sub Language_Set()
-        Me.Text = sLX_General(1) & " - " & sSYSALIO_FileNameShort
-        Label_Top.Text = sLX_General(1) & " - " & sSYSALIO_FileNameShort
+        Project_Title()
         If bShareware Then Label_SW.Text = sLX_General(20)
 
         RadioButton_PartsList.Text = sLX_Main_Header_Label_Buttons(1)
@@ -445,8 +447,6 @@ Partial Public Class frm_sysalio_main
         ToolTip_RecPos_Up.SetToolTip(Button_RecPos_Up, sLX_Main_TT(1))
         ToolTip_RecPos_Down.SetToolTip(Button_RecPos_Down, sLX_Main_TT(2))
 
-        Label_SB_PL_PosAnz.Text = sLX_Main_StatusBar(1) & iPartsList_Count.ToString
-        Label_SB_TotalCuts.Text = sLX_Main_StatusBar(2) & iPartsList_CutsTotal.ToString
         Label_SB_Stopwatch.Text = sLX_Main_StatusBar(8)
     End Sub
 

@@ -35,7 +35,7 @@ Partial Module mdl_basic_ini
     ''' </summary>
     Public Function Print_Page_Mono(ByVal sender As Object, ByVal e As Printing.PrintPageEventArgs, ByVal dPage As Action(Of Printing.PrintPageEventArgs)) As Boolean
         Dim pd As Printing.PrintDocument = TryCast(sender, Printing.PrintDocument)
-        If Type.GetType("Mono.Runtime") Is Nothing OrElse pd Is Nothing OrElse TypeOf pd.PrintController Is Printing.PreviewPrintController Then Return False
+        If Type.GetType("Mono.Runtime") Is Nothing OrElse pd Is Nothing OrElse pd.PrintController.IsPreview Then Return False
         ' Mono gives the portrait page size also for a landscape page.
         Dim rPage As Rectangle = e.PageBounds
         If e.PageSettings.Landscape And rPage.Width < rPage.Height Then rPage = New Rectangle(rPage.X, rPage.Y, rPage.Height, rPage.Width)

@@ -598,53 +598,8 @@ Partial Public Class frm_sysalio_print
             'Y Startposition der senkrechten Spaltenlinien
             s_startLine += mdl_sysalio_dim.iZH + mdl_sysalio_dim.iZH + 2
 
-            'Trennlinie über dem Footer
-            .DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H, e.MarginBounds.Top + e.MarginBounds.Height - 40 + i_Logo_height,
-                      e.MarginBounds.Width + e.MarginBounds.Left + i_April_Offset, e.MarginBounds.Top + e.MarginBounds.Height - 40 + i_Logo_height)
-
-            'Footer für SYSALIO_Print
-            Using myFont3 As New Font("Arial", 6, FontStyle.Regular)
-
-                ' Footer lines are at Top + Height + 7, + 19 and + 31, below the footer rule at
-                ' Top + Height + 3.
-                sTemp = sLX_PrintProject(3) & Application.ProductVersion 'NETxxx
-                .DrawString(sTemp, myFont3, Brushes.Black,
-                            e.MarginBounds.Left + 10 - i_PageOffset_H, e.MarginBounds.Top + e.MarginBounds.Height - 36 + i_Logo_height)
-
-                sTemp = sLX_PrintProject(4) & Now.ToLongDateString & "   " & Now.ToLongTimeString 'NETxxx
-                .DrawString(sTemp, myFont3, Brushes.Black,
-                            e.MarginBounds.Left + 10 - i_PageOffset_H, e.MarginBounds.Top + e.MarginBounds.Height - 24 + i_Logo_height)
-
-                sTemp = sLX_PrintProject(2) & sSYSALIO_FileNameFull 'NETxxx
-                .DrawString(sTemp, myFont3, Brushes.Black,
-                            e.MarginBounds.Left + 10 - i_PageOffset_H, e.MarginBounds.Top + e.MarginBounds.Height - 12 + i_Logo_height)
-
-                ' Val returns 0 for a licence number that does not start with digits, so such a
-                ' number also takes this first branch unless shareware is set.
-                If (Val(mdl_basic_ini.sLicNr) < 71 And bShareware = False) Then
-                    sTemp = sLX_PrintProject(5) & CStr(iSeite) & sLX_PrintProject(6) & CStr(iSeitenAnz) 'NETxxx Seite X von X
-                    .DrawString(sTemp, myFont3, Brushes.Black,
-                                e.MarginBounds.Left + 510 + i_April_Offset, e.MarginBounds.Top + e.MarginBounds.Height - 24 + i_Logo_height)
-                Else
-                    If bShareware Then
-                        sTemp = sLX_General(20) 'NETxxx Free License
-                        .DrawString(sTemp, myFont3, Brushes.Black,
-                                    e.MarginBounds.Left + 450 + i_April_Offset - Int(i_PageOffset_H / 2), e.MarginBounds.Top + e.MarginBounds.Height - 36 + i_Logo_height)
-
-                        sTemp = sLX_PrintProject(5) & CStr(iSeite) & sLX_PrintProject(6) & CStr(iSeitenAnz) 'NETxxx Page X of X
-                        .DrawString(sTemp, myFont3, Brushes.Black,
-                                    e.MarginBounds.Left + 450 + i_April_Offset - Int(i_PageOffset_H / 2), e.MarginBounds.Top + e.MarginBounds.Height - 24 + i_Logo_height)
-                    Else
-                        sTemp = sLX_General(16) 'NETxxx NOT VALID, IF PRINTED
-                        .DrawString(sTemp, myFont3, Brushes.Black,
-                                    e.MarginBounds.Left + 480 + i_April_Offset - Int(i_PageOffset_H / 2), e.MarginBounds.Top + e.MarginBounds.Height - 36 + i_Logo_height)
-
-                        sTemp = sLX_PrintProject(5) & CStr(iSeite) & sLX_PrintProject(6) & CStr(iSeitenAnz) 'NETxxx Page X of X
-                        .DrawString(sTemp, myFont3, Brushes.Black,
-                                    e.MarginBounds.Left + 480 + i_April_Offset - Int(i_PageOffset_H / 2), e.MarginBounds.Top + e.MarginBounds.Height - 24 + i_Logo_height)
-                    End If
-                End If
-            End Using
+            'Trennlinie und Footer für SYSALIO_Print
+            Print_Footer(e, i_PageOffset_H, i_April_Offset, i_Logo_height)
 
             'Scope: Stangenbreite ZH und GrafikElement + iOffset_30
             iOffset_30 = 0

@@ -356,8 +356,10 @@ Partial Public Class frm_sysalio_print
     End Sub
 
     ''' <summary>
-    ''' Footer of PrintDocument2: version, print date, file, page x of y; the shareware version
-    ''' prints its notice above the page number.
+    ''' Footer of both list pages (PrintDocument1 and PrintDocument2): rule, version, print date,
+    ''' file, page x of y; the shareware version prints its notice above the page number. With
+    ''' i_Logo_height 43 the lines are at Top + Height + 7, + 19 and + 31, below the rule at
+    ''' Top + Height + 3.
     ''' </summary>
     Private Sub Print_Footer(ByVal e As PrintPageEventArgs, ByVal i_PageOffset_H As Integer, ByVal i_April_Offset As Integer, ByVal i_Logo_height As Integer)
         Dim g As Graphics = e.Graphics
@@ -369,6 +371,8 @@ Partial Public Class frm_sysalio_print
             g.DrawString(sLX_PrintProject(4) & Now.ToLongDateString & "   " & Now.ToLongTimeString, myFont3, Brushes.Black, e.MarginBounds.Left + 10 - i_PageOffset_H, yF - 24)
             g.DrawString(sLX_PrintProject(2) & sSYSALIO_FileNameFull, myFont3, Brushes.Black, e.MarginBounds.Left + 10 - i_PageOffset_H, yF - 12)
             sTemp = sLX_PrintProject(5) & CStr(iSeite) & sLX_PrintProject(6) & CStr(iSeitenAnz) 'NETxxx Seite X von X
+            ' Val returns 0 for a licence number that does not start with digits, so such a
+            ' number also takes this first branch unless shareware is set.
             If (Val(mdl_basic_ini.sLicNr) < 71 And bShareware = False) Then
                 g.DrawString(sTemp, myFont3, Brushes.Black, e.MarginBounds.Left + 510 + i_April_Offset, yF - 24)
             ElseIf bShareware Then

@@ -8,13 +8,11 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
     ''' </summary>
     Private Sub Set_Template_TC()
         ' Listenposition (1..28) -> Typ, Umkehrung von Fill_ComboBox_Templates
-        Dim iAqTyp() As Integer = {0, 1, 2, 5, 6, 9, 12, 13, 10, 14, 11, 4, 8, 15, 29, 16, 17, 30, 18, 19, 20, 21, 22, 23, 24, 25, 26, 27, 28}
-        Dim iDims() As Integer = {0, 1, 2, 2, 3, 1, 1, 2, 2, 2, 1, 4, 5, 2, 3, 4, 3, 4, 5, 4, 5, 4, 5, 4, 6, 4, 5, 2, 3}
         Dim iPos As Integer = ComboBox_Templates.SelectedIndex + 1
         If iPos < 1 Or iPos > 28 Then Exit Sub
 
-        iTC_Standard_AqTyp = iAqTyp(iPos)
-        iTC_GeoAnz = iDims(iPos)
+        iTC_Standard_AqTyp = Template_AqTyp(iPos)
+        iTC_GeoAnz = Template_Inputs(iTC_Standard_AqTyp).Length
         iTC_Standard_Start = iTC_GeoAnz + 1
         Dim iCodes() As Integer = Template_TechnicalValues(iTC_Standard_AqTyp)
         iTC_Standard_End = iCodes.Length - 1

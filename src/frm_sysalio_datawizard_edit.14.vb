@@ -105,16 +105,11 @@ Partial Public Class frm_sysalio_datawizard_edit
     ''' </summary>
     Private Sub Set_Template()
 
-        Dim iAqTyp() As Integer = {0, 1, 2, 5, 6, 9, 12, 13, 10, 14, 11, 4, 8, 15, 29, 16, 17, 30, 18, 19, 20, 21, 22, 23, 24, 25, 26, 27, 28}
-        ' Per AqTyp 0 to 30: the input symbols (parameters of the Calc_ routine).
-        Dim sInputs() As String = {"", "a", "b,t", "", "b,t,Ra,Ri", "b,h", "h,b,t", "", "h,b,t,Ra,Ri", "d", "da,t", "SW", "d", "b,h", "da,di", "b,t",
-                                   "b,t,r1,r2", "a,b,s", "a,b,t,r1,r2", "h,b,tw,tf", "h,b,tw,tf,r", "h,b,tw,tf", "h,b,tw,tf,r", "h,bf,tw,tf",
-                                   "h,bf,tw,tf,r1,r2", "h,b,tw,tf", "h,b,tw,tf,r", "h,b", "h,b,t", "b,t,r1", "a,b,t,r1"}
-
-        If iDW_Standard_ComboIndex >= 0 And iDW_Standard_ComboIndex < iAqTyp.Length Then iDW_Standard_AqTyp = iAqTyp(iDW_Standard_ComboIndex)
+        If iDW_Standard_ComboIndex >= 0 And iDW_Standard_ComboIndex <= 28 Then iDW_Standard_AqTyp = Template_AqTyp(iDW_Standard_ComboIndex)
 
         If iDW_Standard_AqTyp > 0 Then
-            Dim sSymbol() As String = sInputs(iDW_Standard_AqTyp).Split(","c)
+            ' The input symbols (parameters of the Calc_ routine).
+            Dim sSymbol() As String = Template_Inputs(iDW_Standard_AqTyp)
             ' The technical-value code of every slot, as the technical calculator labels them.
             Dim iCodes() As Integer = Template_TechnicalValues(iDW_Standard_AqTyp)
             iDW_Standard_Start = sSymbol.Length + 1

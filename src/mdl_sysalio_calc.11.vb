@@ -3,6 +3,26 @@ Option Explicit On
 Partial Module mdl_sysalio_calc
 
     ''' <summary>
+    ''' Area type (iTC_Standard_AqTyp / iDW_Standard_AqTyp) of the template at position iPos
+    ''' (1..28; 0 gives 0) of ComboBox_Templates, the inverse of Fill_ComboBox_Templates.
+    ''' </summary>
+    Public Function Template_AqTyp(iPos As Integer) As Integer
+        Dim iAqTyp() As Integer = {0, 1, 2, 5, 6, 9, 12, 13, 10, 14, 11, 4, 8, 15, 29, 16, 17, 30, 18, 19, 20, 21, 22, 23, 24, 25, 26, 27, 28}
+        Return iAqTyp(iPos)
+    End Function
+
+    ''' <summary>
+    ''' Input symbols of a standard template by its area type (0 to 30): the parameters of its
+    ''' Calc_* routine, which fill the slots 1 .. Length (the template's dimensions).
+    ''' </summary>
+    Public Function Template_Inputs(iAqTyp As Integer) As String()
+        Dim sInputs() As String = {"", "a", "b,t", "", "b,t,Ra,Ri", "b,h", "h,b,t", "", "h,b,t,Ra,Ri", "d", "da,t", "SW", "d", "b,h", "da,di", "b,t",
+                                   "b,t,r1,r2", "a,b,s", "a,b,t,r1,r2", "h,b,tw,tf", "h,b,tw,tf,r", "h,b,tw,tf", "h,b,tw,tf,r", "h,bf,tw,tf",
+                                   "h,bf,tw,tf,r1,r2", "h,b,tw,tf", "h,b,tw,tf,r", "h,b", "h,b,t", "b,t,r1", "a,b,t,r1"}
+        Return sInputs(iAqTyp).Split(","c)
+    End Function
+
+    ''' <summary>
     ''' Technical-value codes (rows of sTechnical_Values) of a standard template, by its area type
     ''' (iTC_Standard_AqTyp / iDW_Standard_AqTyp): entry k belongs to slot k, first the dimensions
     ''' (1 .. dims), then the result slots that the Calc_* routine fills (dims+1 .. iDW_Standard_End).

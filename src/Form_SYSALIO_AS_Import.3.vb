@@ -259,8 +259,6 @@ Tol_Error:
             If dLength > 4000 Then Y = 9
             If dLength > 8000 Then Y = 0
 
-            ' The ISO 2768 table is filled by the tolerance calculator's TC_DataSet.
-            frm_sysalio_tolerance_calc.TC_DataSet()
             dPE_TolC_Length_Tol = dLTol_LengthField(X, Y)
 
             ' A zero table value is shown as not available, with both limits at 0.

@@ -142,8 +142,6 @@ Fehler:
 			If dLength > 4000 Then iLengthRange = 9
 			If dLength > 8000 Then iLengthRange = 0
 
-			' The ISO 2768 table is filled by the tolerance calculator's TC_DataSet.
-			frm_sysalio_tolerance_calc.TC_DataSet()
 			dPE_TolC_Length_Tol = dLTol_LengthField(iTolClass, iLengthRange)
 			' A zero table entry means no tolerance is defined for this class and length, and
 			' "n/a" is shown.

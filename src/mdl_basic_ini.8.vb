@@ -280,6 +280,8 @@ Partial Module mdl_basic_ini
         VF_Types_Load()
         AreaCalc_Types_Load()
         SpecialChars_Load()
+        ' The ISO 2768 tolerance tables, read by the part editor, the imports and the tolerance calculator.
+        frm_sysalio_tolerance_calc.TC_DataSet()
         Currencies_Load(sPreCut & "\currencies.rdb")
         ' The chosen currency is kept in the ini's price-unit cell (Ini_Save); 0 means EUR.
         iCurrencyPointer = iUnit_Price

@@ -107,6 +107,23 @@ Module Test_PartsList
         Check(bPartEdit_Canceled = True And iPartsList_Count = 1 And sSYSALIO_PartsList(1, 2) = "5", "cancel changes nothing")
     End Sub
 
+    'A part with an ISO 2768 class gets the table tolerance in a fresh session, the tolerance calculator never opened.
+    Public Sub Test_PartEdit_TolClass_FreshStart()
+        Array.Clear(dLTol_LengthField, 0, dLTol_LengthField.Length)
+        Fresh_Folders("partslist_tol")
+        Start_Init()
+        Setup_Catalogue()
+        iPartEditMode = 1
+        Dim f As New frm_sysalio_partedit
+        Run(f, "frm_sysalio_partedit_Load")
+        f.TextBox_Stck.Text = "1"
+        f.TextBox_Length.Text = "1250"
+        f.RadioButtonTol2.Checked = True
+        f.ComboBox_TolClass.SelectedIndex = 1    'class m, 1000 .. 2000 mm: ± 1.2
+        Run(f, "Button_Apply_Click")
+        Check(sSYSALIO_PartsList(1, 12) = "1.2" And sSYSALIO_PartsList(1, 13) = "-1.2", "ISO 2768 m tolerance, got " & sSYSALIO_PartsList(1, 14))
+    End Sub
+
     'Extended add before any group was used: the editor opens the custom group its heading names.
     Public Sub Test_PartEdit_Extended_NoGroupYet()
         Setup_Catalogue()

@@ -5,10 +5,11 @@ Module Test_ImportExport
         Return Global.sysalio.My.MyProject.Forms
     End Function
 
-    'Fresh folders and an empty parts list; the grids that the imports refill get their column widths
+    'Fresh folders, the program's start and an empty parts list; the grids that the imports refill get their column widths
     '(the ini gives them in the program).
     Private Sub Fresh_PartsList(ByVal sTestName As String)
         Fresh_Folders(sTestName)
+        Start_Init()
         iPartsList_CountMax = 20000
         iPartsList_Count = 0
         bProjectChanged_Save = False

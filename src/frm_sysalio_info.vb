@@ -28,20 +28,18 @@ Public Class frm_sysalio_info
     Dim iDummy As Integer
 
     sFName = sAppDataFolder + "\PreCut\pcoreg.ini"
-    If FileExists(sFName) Then
-      DB_Load(sFName, vbTab)
-      sKdName = sDB_Field(0, 1)
-      sKdNr = sDB_Field(1, 1)
-      sLicenseKey = sDB_Field(2, 1)
-      sLicenseDate = sDB_Field(3, 1)
-    End If
+    DB_Load(sFName, vbTab)
+    sKdName = sDB_Field(0, 1)
+    sKdNr = sDB_Field(1, 1)
+    sLicenseKey = sDB_Field(2, 1)
+    sLicenseDate = sDB_Field(3, 1)
     sLicenseDate2 = ""
 
     ' Reads the registration file before Language_Set runs, because Language_Set shows sKdName,
     ' sKdNr and sLicenseDate2. Only a date of exactly 10 characters is converted; anything else,
     ' including an empty field, shows "-". Each character's code is lowered by 17 (code 66 becomes
     ' 49), and positions 3 and 6 always get the fixed code 46 whatever was stored.
-    If Len(sLicenseDate) = 10 Then
+    If sLicenseDate.Length = 10 Then
       For i = 1 To 10
         iDummy = Asc(Mid(sLicenseDate, i, 1)) - 17
         If i = 3 Then iDummy = 46

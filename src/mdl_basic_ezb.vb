@@ -21,11 +21,10 @@ Module mdl_basic_ezb
             End Using
             ' The elements stand in the ECB's namespace; only the local name is compared.
             For Each xEl As Xml.XmlElement In xDoc.GetElementsByTagName("*")
-                If xEl.LocalName <> "Cube" Then Continue For
-                If xEl.HasAttribute("time") Then
+                If xEl.LocalName = "Cube" And xEl.HasAttribute("time") Then
                     sDate = Date.ParseExact(xEl.GetAttribute("time"), "yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture).ToShortDateString
                 End If
-                If xEl.HasAttribute("currency") And xEl.HasAttribute("rate") And iCount <= UBound(sRate, 1) Then
+                If xEl.LocalName = "Cube" And xEl.HasAttribute("currency") And xEl.HasAttribute("rate") And iCount <= UBound(sRate, 1) Then
                     If Not Double.TryParse(xEl.GetAttribute("rate"), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, d) OrElse d <= 0 Then Exit Sub
                     sRate(iCount, 0) = Trim(xEl.GetAttribute("currency")).ToUpper
                     sRate(iCount, 1) = Trim(xEl.GetAttribute("rate"))

@@ -3,7 +3,7 @@ Module Test_Build
 
     Public Sub Test_Form_Resources()
         Dim f As New frm_sysalio_intro
-        Check(f.Icon IsNot Nothing, "intro icon")
+        Check(f.BackgroundImage IsNot Nothing, "intro picture")
         Check(Global.sysalio.My.Resources.Resources.activate_32 IsNot Nothing, "My.Resources image")
         f.Dispose()
     End Sub

@@ -84,34 +84,37 @@ Module Test_Editors
         Language_Stub()
         Start_Driver()
         bShareware = False
-        iLanguage = 1
-        iMatAnz = 0 : iCMatAnz = 0 : iCMat_Last_ID = 0 : iCMatColAnz = 40
-        New_CMaterial("Profilwerkstoff")
-        iCProfil_Anz = 0 : iCProfil_UniqueIDCounter = 0
+        Try
+            iLanguage = 1
+            iMatAnz = 0 : iCMatAnz = 0 : iCMat_Last_ID = 0 : iCMatColAnz = 40
+            New_CMaterial("Profilwerkstoff")
+            iCProfil_Anz = 0 : iCProfil_UniqueIDCounter = 0
 
-        iDW_HAuswahl = 4 : iDataWizard_Mode = 1
-        Dim w As New frm_sysalio_datawizard_edit
-        w.Show()
-        w.TextBox_HZ.Text = "Testprofil"
-        w.TextBox_HZ_short.Text = "TP"
-        iDW_MatAddTableNo = 2 : iDW_MatAddIndex = 1
-        Run(w, "Material_Add")
-        Run(w, "Button_Manager_SaveDB")
-        Check(w.Button_SaveDB.Enabled = False, "a new profile without a size cannot be saved")
+            iDW_HAuswahl = 4 : iDataWizard_Mode = 1
+            Dim w As New frm_sysalio_datawizard_edit
+            w.Show()
+            w.TextBox_HZ.Text = "Testprofil"
+            w.TextBox_HZ_short.Text = "TP"
+            iDW_MatAddTableNo = 2 : iDW_MatAddIndex = 1
+            Run(w, "Material_Add")
+            Run(w, "Button_Manager_SaveDB")
+            Check(w.Button_SaveDB.Enabled = False, "a new profile without a size cannot be saved")
 
-        qSizes.Enqueue("20") : qSizes.Enqueue("30")
-        Run(w, "Button_Dim_Add_Click")
-        Run(w, "Button_Dim_Add_Click")
-        Check(iDW_TypAnz = 2, "two sizes added")
-        Run(w, "Button_SaveDB_Click")
-        w.Dispose()
+            qSizes.Enqueue("20") : qSizes.Enqueue("30")
+            Run(w, "Button_Dim_Add_Click")
+            Run(w, "Button_Dim_Add_Click")
+            Check(iDW_TypAnz = 2, "two sizes added")
+            Run(w, "Button_SaveDB_Click")
+            w.Dispose()
+        Finally
+            bShareware = True
+        End Try
 
         iCProfil_Anz = 0
         C_Profile_Load(sUserDataFolder & "\sfp-04.rdb")
         Check(iCProfil_Anz = 1 AndAlso sCProfil_Bez(1, 1) = "Testprofil", "custom profile reloaded")
         Check(iCProfil_TypAnz(1) = 2 AndAlso iCProfil_MatAnz(1) = 1, "two sizes and one material reloaded")
         Check(sCProfil_GeoData(1, 2, 0) = "30" AndAlso sCProfil_Mat(1, 1, 2) = "Profilwerkstoff", "size names and material reloaded")
-        bShareware = True
         tDriver.Stop()
     End Sub
     'A cross-section template in the wizard: its inputs are free dimensions, its results carry the technical-value codes of the template table.

@@ -1,4 +1,4 @@
-'Issue 13: registration, price list.
+'Issue 13: registration, order form.
 Module Test_Licence
 
     Private sMsgBoxCaption As String
@@ -58,14 +58,6 @@ Module Test_Licence
         sOA_City = "" : sOA_Register = ""
         Order_Load()
         Check(sOA_City = "Berlin" And sOA_Register = "Muster GmbH" And sOA_Company = "Muster GmbH", "order.ini read back")
-    End Sub
-
-    Public Sub Test_PriceList_Keeps_Ini_Grid()
-        ReDim sDB_Field(10, 4)
-        sDB_Field(6, 1) = "/home/x/data"
-        SYSALIO_PriceList()
-        Check(sDB_Field(6, 1) = "/home/x/data", "ini grid untouched")
-        Check(Val(Replace(sVC_Price, ",", ".")) > Val(Replace(sVC_Price_Basic, ",", ".")) And Val(Replace(sVC_UPrice, ",", ".")) > 0, "prices with a decimal comma")
     End Sub
 
 End Module

@@ -3,19 +3,9 @@ Imports System.Reflection
 'Parts list: the part editor writes parts into sSYSALIO_PartsList; delete and move renumber/swap rows.
 Module Test_PartsList
 
-    'One steel profile (index 1) with two sizes and two materials, and the blank pictures the editor loads.
+    'One steel profile (index 1) with two sizes and two materials; the editor loads the build's placeholder pictures.
     Private Sub Setup_Catalogue()
         Fresh_Folders("partslist")
-        Dim sGfx As String = IO.Path.Combine(Application.StartupPath, "gfx")
-        IO.Directory.CreateDirectory(IO.Path.Combine(sGfx, "p_gfx"))
-        IO.Directory.CreateDirectory(IO.Path.Combine(sGfx, "miter_cut"))
-        Using bmp As New Drawing.Bitmap(2, 2)
-            bmp.Save(IO.Path.Combine(sGfx, "p_gfx", "background.png"), Drawing.Imaging.ImageFormat.Png)
-            For i As Integer = 0 To 4
-                bmp.Save(IO.Path.Combine(sGfx, "miter_cut", "00" & i.ToString & ".png"), Drawing.Imaging.ImageFormat.Png)
-            Next
-        End Using
-
         iLanguage = 1
         iPartsList_CountMax = 20000
         iPartsList_Count = 0
@@ -144,21 +134,28 @@ Module Test_PartsList
         Check(Val(Replace(sSYSALIO_PartsList(1, 27), ",", ".")) < 1, "area not taken from the designation, got " & sSYSALIO_PartsList(1, 27))
     End Sub
 
+    'The main window's buttons: the first of three parts is moved down, then deleted.
     Public Sub Test_PartsList_Delete_Move()
+        Fresh_Folders("partslist_move")
+        Start_Init()
         iPartsList_Count = 3
         For i As Integer = 1 To 3
             For j As Integer = 0 To iPL_ColAnz : sSYSALIO_PartsList(i, j) = "-" : Next
             sSYSALIO_PartsList(i, 0) = i.ToString
             sSYSALIO_PartsList(i, 1) = "0" & i.ToString
+            sSYSALIO_PartsList(i, 2) = "1" : sSYSALIO_PartsList(i, 5) = "-1" : sSYSALIO_PartsList(i, 11) = "1000"
             sSYSALIO_PartsList(i, 4) = "part " & i.ToString
         Next
         Dim m As New frm_sysalio_main
-        m.PartsList_Swap(2, 3)
-        Check(sSYSALIO_PartsList(2, 4) = "part 3" And sSYSALIO_PartsList(3, 4) = "part 2", "move swaps the parts")
-        Check(sSYSALIO_PartsList(2, 1) = "02" And sSYSALIO_PartsList(3, 0) = "3", "record numbers and positions stay in place")
-        m.PartsList_Delete(1)
-        Check(iPartsList_Count = 2, "delete lowers the count")
-        Check(sSYSALIO_PartsList(1, 0) = "1" And sSYSALIO_PartsList(1, 4) = "part 3" And sSYSALIO_PartsList(2, 0) = "2" And sSYSALIO_PartsList(2, 4) = "part 2", "rows move up and are renumbered")
+        m.Fill_DGV_PartsList()
+        Run(m, "PartsList_Select", 1)
+        Run(m, "Button_RecPos_Down_Click")
+        Check(sSYSALIO_PartsList(1, 4) = "part 2" And sSYSALIO_PartsList(2, 4) = "part 1", "move swaps the parts")
+        Check(sSYSALIO_PartsList(2, 1) = "02" And sSYSALIO_PartsList(2, 0) = "2" And iDB_Index = 2, "record numbers and positions stay, the moved part stays selected")
+        bDelQuest = False
+        Run(m, "Button_RecDel_Click")
+        Check(iPartsList_Count = 2 And m.DataGridView_PartList.RowCount = 2, "delete lowers the count")
+        Check(sSYSALIO_PartsList(1, 4) = "part 2" And sSYSALIO_PartsList(2, 0) = "2" And sSYSALIO_PartsList(2, 4) = "part 3", "rows move up and are renumbered")
         Check(sSYSALIO_PartsList(3, 4) = "", "the freed row is emptied")
     End Sub
 

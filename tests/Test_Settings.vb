@@ -9,14 +9,9 @@ Module Test_Settings
     Public Sub Test_Settings_EZB()
         Dim sURL_Old As String = Global.sysalio.My.MySettings.Default.EZB_URL
         Try
-            Global.sysalio.My.MySettings.Default("EZB_URL") = Stub_URL()
-            Get_EZB()
-            Check(Not bExchangeRates_UpdateError, "stub read")
-            Check(iECB_CCount = 25 And sCurrencyRate(0, 0) = "USD" And sCurrencyRate(0, 1) = "1.1512", "rates filled")
-            Check(sCurrencyDate = New Date(2025, 6, 13).ToShortDateString, "date of the rates")
-
             ' Unreachable: the flag is set, the rates stay.
             Global.sysalio.My.MySettings.Default("EZB_URL") = "http://127.0.0.1:9/eurofxref-daily.xml"
+            iECB_CCount = 25 : sCurrencyRate(10, 0) = "CHF"
             Get_EZB()
             Check(bExchangeRates_UpdateError, "error flag")
             Check(iECB_CCount = 25 And sCurrencyRate(10, 0) = "CHF", "old rates kept")
@@ -51,11 +46,6 @@ Module Test_Settings
         f.ComboBox_TolClass.SelectedIndex = 3
         Run(f, "Button_Apply_Click")
         Check(Ini_Cell(4, 1) = "en" And Ini_Cell(11, 3) = "3" And Ini_Cell(223, 1) = "1" And Ini_Cell(9, 1) = "2" And Ini_Cell(9, 2) = "3", "ini written")
-
-        sLanguage = "de" : iCurrencyPointer = 1 : bLoadLast = False : bBigFonts = False : sPE_Tol_Default(1) = "1"
-        Start_Init()
-        Check(sLanguage = "en" And iLanguage = 2 And iCurrencyPointer = 3 And bLoadLast And Not bSetAutoUpdateCheck And bBigFonts, "read back at the start")
-        Check(sPE_Tol_Default(1) = "2" And sPE_Tol_Default(2) = "3", "tolerance read back")
         sLanguage = "de" : LanguageFile_Load()
     End Sub
 

@@ -57,7 +57,7 @@ Partial Public Class frm_sysalio_main
     ''' Removes row iIndex of sSYSALIO_PartsList; the rows after it move up one place and column 0
     ''' is renumbered 1..iPartsList_Count.
     ''' </summary>
-    Friend Sub PartsList_Delete(ByVal iIndex As Integer)
+    Private Sub PartsList_Delete(ByVal iIndex As Integer)
         For i As Integer = iIndex To iPartsList_Count - 1
             For j As Integer = 0 To iPL_ColAnz
                 sSYSALIO_PartsList(i, j) = sSYSALIO_PartsList(i + 1, j)
@@ -77,7 +77,7 @@ Partial Public Class frm_sysalio_main
     ''' column 1): the part and its neighbour exchange their data through sSYSALIO_PartsListTemp,
     ''' while record number and position stay in place.
     ''' </summary>
-    Friend Sub PartsList_Swap(ByVal iIndex As Integer, ByVal iIndexNeighbour As Integer)
+    Private Sub PartsList_Swap(ByVal iIndex As Integer, ByVal iIndexNeighbour As Integer)
         For j As Integer = 2 To iPL_ColAnz
             sSYSALIO_PartsListTemp(j) = sSYSALIO_PartsList(iIndex, j)
             sSYSALIO_PartsList(iIndex, j) = sSYSALIO_PartsList(iIndexNeighbour, j)

@@ -159,7 +159,7 @@ Public Class Form_SYSALIO_Print_Reports
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' Under Mono a real printer page is drawn through a bitmap (text otherwise lands off its rows).
-        If Print_Page_Mono(sender, e, Sub(eBmp) PrintDocument1_PrintPage(Nothing, eBmp)) Then Exit Sub
+        If Print_Page_Mono(sender, e, AddressOf PrintDocument1_PrintPage) Then Exit Sub
         Dim bPrintMode_Shareware As Boolean = True
         Dim iPos As Integer = 0
         Dim iPosAddX As Integer = 50

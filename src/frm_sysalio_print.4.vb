@@ -18,7 +18,7 @@ Partial Public Class frm_sysalio_print
     ''' </summary>
     Private Sub PrintDocument2_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
         ' Under Mono a real printer page is drawn through a bitmap (text otherwise lands off its rows).
-        If Print_Page_Mono(sender, e, Sub(eBmp) PrintDocument2_PrintPage(Nothing, eBmp)) Then Exit Sub
+        If Print_Page_Mono(sender, e, AddressOf PrintDocument2_PrintPage) Then Exit Sub
 
         Dim i_SumLine As Integer
         Dim bLandscape As Boolean = True

@@ -20,7 +20,7 @@ Partial Public Class frm_sysalio_print
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' Under Mono a real printer page is drawn through a bitmap (text otherwise lands off its rows).
-        If Print_Page_Mono(sender, e, Sub(eBmp) PrintDocument1_PrintPage(Nothing, eBmp)) Then Exit Sub
+        If Print_Page_Mono(sender, e, AddressOf PrintDocument1_PrintPage) Then Exit Sub
 
         Dim bLandscape As Boolean = True
         Dim i_April_Offset As Integer = 50

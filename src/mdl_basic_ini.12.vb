@@ -29,16 +29,23 @@ Partial Module mdl_basic_ini
 
     ''' <summary>
     ''' Under Mono, libgdiplus places text on a printer page at 100/72 of its position while
-    ''' lines, boxes and images sit right. When really printing there (not previewing), the page
-    ''' code dPage draws onto a 300 dpi bitmap, 3 pixels to the printer page's 1/100 inch unit, and
-    ''' the bitmap is placed on the page. Returns False where the page code draws itself.
+    ''' lines, boxes and images sit right. When really printing there, the page code dPage draws
+    ''' onto a 300 dpi bitmap, 3 pixels to the printer page's 1/100 inch unit, and the bitmap is
+    ''' placed on the page. Mono's preview pages are portrait: a landscape page given portrait
+    ''' goes through the same bitmap, drawn scaled to the preview page's width. Returns False
+    ''' where the page code draws itself (other preview pages, not under Mono).
     ''' </summary>
-    Public Function Print_Page_Mono(ByVal sender As Object, ByVal e As Printing.PrintPageEventArgs, ByVal dPage As Action(Of Printing.PrintPageEventArgs)) As Boolean
-        Dim pd As Printing.PrintDocument = TryCast(sender, Printing.PrintDocument)
-        If Type.GetType("Mono.Runtime") Is Nothing OrElse pd Is Nothing OrElse pd.PrintController.IsPreview Then Return False
+    Public Function Print_Page_Mono(ByVal sender As Object, ByVal e As Printing.PrintPageEventArgs, ByVal dPage As Printing.PrintPageEventHandler) As Boolean
+        Dim pd As Printing.PrintDocument = CType(sender, Printing.PrintDocument)
+        If Type.GetType("Mono.Runtime") Is Nothing OrElse pd Is Nothing Then Return False
         ' Mono gives the portrait page size also for a landscape page.
         Dim rPage As Rectangle = e.PageBounds
         If e.PageSettings.Landscape And rPage.Width < rPage.Height Then rPage = New Rectangle(rPage.X, rPage.Y, rPage.Height, rPage.Width)
+        Dim rDraw As Rectangle = rPage
+        If pd.PrintController.IsPreview Then
+            If rPage.Width = e.PageBounds.Width Then Return False
+            rDraw = New Rectangle(rPage.X, rPage.Y, e.PageBounds.Width, CInt(e.PageBounds.Width * rPage.Height / rPage.Width))
+        End If
         Using bmp As New Bitmap(rPage.Width * 3, rPage.Height * 3)
             bmp.SetResolution(300, 300)
             Using g As Graphics = Graphics.FromImage(bmp)
@@ -46,11 +53,11 @@ Partial Module mdl_basic_ini
                 g.ScaleTransform(3, 3)
                 g.Clear(Color.White)
                 Dim eBmp As New Printing.PrintPageEventArgs(g, e.MarginBounds, rPage, e.PageSettings)
-                dPage(eBmp)
+                dPage(Nothing, eBmp)
                 e.HasMorePages = eBmp.HasMorePages
                 e.Cancel = eBmp.Cancel
             End Using
-            e.Graphics.DrawImage(bmp, rPage)
+            e.Graphics.DrawImage(bmp, rDraw)
         End Using
         Return True
     End Function

@@ -149,4 +149,27 @@ Module Test_Print
         fArea.Close()
     End Sub
 
+    'Issue 21: the preview of the parts list (landscape) shows the whole page; Mono's preview pages are portrait.
+    Public Sub Test_Print_Preview_Landscape()
+        Dim fMain As frm_sysalio_main = Main_Form()
+        For i As Integer = 1 To 4
+            Part_Set(i, 2, "1", (1000 + i).ToString)
+        Next
+        iPartsList_Count = 4
+        fMain.Fill_DGV_PartsList()
+        iPrintListType = 1
+        Dim f As New frm_sysalio_print
+        Run(f, "Init_ZH")
+        f.PrintDocument1.DefaultPageSettings.Landscape = True
+        Dim pc As New PreviewPrintController()
+        f.PrintDocument1.PrintController = pc
+        f.PrintDocument1.Print()
+        Dim bmp As Drawing.Bitmap = pc.GetPreviewPageInfo()(0).Image
+        bmp.Save(IO.Path.Combine(IO.Path.GetTempPath(), "sysalio_tests", "print", "preview.png"))
+        'The frame's right edge (at 1119 of the page's 1169 units) is a line down the preview page.
+        Dim xRight As Integer = CInt(bmp.Width * 1119 / 1169)
+        Dim iInk As Integer = Ink_Rows(bmp, xRight - 3, xRight + 3, 0, bmp.Height - 1)
+        Check(iInk > bmp.Width / 2, "the frame's right edge on the preview page, ink rows " & iInk & " of " & bmp.Width & "x" & bmp.Height)
+    End Sub
+
 End Module

@@ -142,7 +142,14 @@ Partial Public Class frm_sysalio_print
             For i As Integer = 0 To 16
                 If iSPvisible(i) = 1 And sCol(i) <> "" Then
                     sTemp = Print_Heading(dgv, i, sCol(i))
-                    ModString(e, g, iFontSize, sTemp, iPositSums(i + 1) - iPositSums(i) - 4)
+                    ' Shortened as drawn: bold, with the "..." counted.
+                    If g.MeasureString(sTemp, myFont).Width > iPositSums(i + 1) - iPositSums(i) - 4 Then
+                        For k As Integer = sTemp.Length - 1 To 3 Step -1
+                            sTemp = sTemp.Substring(0, k)
+                            If g.MeasureString(sTemp & "...", myFont).Width < iPositSums(i + 1) - iPositSums(i) - 4 Then Exit For
+                        Next
+                        sTemp = sTemp & "..."
+                    End If
                     g.DrawString(sTemp, myFont, Brushes.Black, e.MarginBounds.Left + iPositSums(i), e.MarginBounds.Top + iLinepos + iOffset_ZH)
                 End If
             Next

@@ -172,4 +172,30 @@ Module Test_Print
         Check(iInk > bmp.Width / 2, "the frame's right edge on the preview page, ink rows " & iInk & " of " & bmp.Width & "x" & bmp.Height)
     End Sub
 
+    'Issue 21: shortened column headings stay inside their columns (measured bold, with the "...").
+    Public Sub Test_Print_Headings_Fit()
+        Dim fMain As frm_sysalio_main = Main_Form()
+        Part_Set(1, 2, "1", "1001")
+        iPartsList_Count = 1
+        fMain.Fill_DGV_PartsList()
+        iPrintListType = 1
+        bPartsList_PrintProjectDescription = False
+        Dim bmp As Drawing.Bitmap
+        Dim bShareware_Old As Boolean = bShareware
+        bShareware = False   'no watermark over the headings
+        Try
+            bmp = Print_Page(New frm_sysalio_print, False)
+        Finally
+            bShareware = bShareware_Old
+        End Try
+        'The last 3 units of each column (the separator sits 4 before the next column) carry no heading ink.
+        Dim x As Integer = 100 + 5 - 50
+        For i As Integer = 1 To 13
+            If iPartsList_SPvisible(i) = 1 Then
+                x += iPartsList_SPGB(i)
+                Check(Ink_Rows(bmp, x - 3, x - 1, 158, 158 + iZH - 1) = 0, "heading of print slot " & i & " ends inside its column")
+            End If
+        Next
+    End Sub
+
 End Module

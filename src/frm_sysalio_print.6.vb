@@ -179,7 +179,9 @@ Partial Public Class frm_sysalio_print
             End If
             If bSum Then g.DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H, y_cf, e.MarginBounds.Right + i_April_Offset, y_cf)
 
-            Using myFont As New Font("Arial", iFontSize, If(bSum, FontStyle.Bold, FontStyle.Regular))
+            Dim fsRow As FontStyle = FontStyle.Regular
+            If bSum Then fsRow = FontStyle.Bold
+            Using myFont As New Font("Arial", iFontSize, fsRow)
                 For z As Integer = 0 To 16
                     If iSPvisible(z) = 1 And sCol(z) <> "" Then
                         If sCol(z).Contains(":") Then
@@ -273,17 +275,19 @@ Partial Public Class frm_sysalio_print
         If Zeichen_bmp Is Nothing Then Exit Sub
         Select Case iGFX_PrintSize
             Case 1
-                g.DrawImage(mdl_basic_ini.AutoStretchImage(Zeichen_bmp, If(bCutShape, 64, 48)), x, y)
+                If bCutShape Then Zeichen_bmp = mdl_basic_ini.AutoStretchImage(Zeichen_bmp, 64) Else Zeichen_bmp = mdl_basic_ini.AutoStretchImage(Zeichen_bmp, 48)
             Case 2
-                g.DrawImage(mdl_basic_ini.AutoStretchImage(Zeichen_bmp, If(bCutShape, 96, 64)), x, y)
-            Case Else
-                g.DrawImage(Zeichen_bmp, x, y)
+                If bCutShape Then Zeichen_bmp = mdl_basic_ini.AutoStretchImage(Zeichen_bmp, 96) Else Zeichen_bmp = mdl_basic_ini.AutoStretchImage(Zeichen_bmp, 64)
         End Select
+        g.DrawImage(Zeichen_bmp, x, y)
     End Sub
 
     ''' <summary>
     ''' Project description block of PrintDocument2 (standard version): labels sLX_PDescr(2..8),
-    ''' values sPDescr(0..6), three columns in landscape, one wide column in portrait.
+    ''' values sPDescr(0..6), three columns in landscape, one wide column in portrait. With
+    ''' bASteel_Pro and bASteel_Override_PD the AS project data take its place as in PrintDocument2:
+    ''' the fields switched on in sAS_PD_Print fill the slots in order (landscape three columns of
+    ''' three, portrait six rows and three beside them).
     ''' </summary>
     Private Sub Print_ProjectDescription(ByVal e As PrintPageEventArgs, ByRef iLinepos As Integer, ByVal i_PageOffset_H As Integer, ByVal i_April_Offset As Integer)
         Dim g As Graphics = e.Graphics
@@ -292,30 +296,67 @@ Partial Public Class frm_sysalio_print
         Using brushBackground As New Drawing2D.LinearGradientBrush(rectProjDesc, Color.WhiteSmoke, Color.Gainsboro, Drawing2D.LinearGradientMode.Vertical)
             g.FillRectangle(brushBackground, rectProjDesc)
         End Using
+        Dim bAS As Boolean = bASteel_Pro And bASteel_Override_PD
+        Dim sTemp As String = sLX_PDescr(1)
+        If bAS Then
+            If Val(sAS_PD_Print.Substring(0, 1)) = 1 Then
+                sTemp = sLX_AS_ProjectData(15) & ":  " & sASteel_Import_PD(1)
+                If e.PageSettings.Landscape Then ModString(e, g, 10, sTemp, 1020) Else ModString(e, g, 10, sTemp, 620)
+            Else
+                sTemp = sLX_AS_ProjectData(1)
+            End If
+        End If
         Using myFont2 As New Font("Arial", 10, FontStyle.Bold)
-            g.DrawString(sLX_PDescr(1), myFont2, Brushes.Black, x0 + 10, e.MarginBounds.Top + iLinepos)
+            g.DrawString(sTemp, myFont2, Brushes.Black, x0 + 10, e.MarginBounds.Top + iLinepos)
         End Using
 
         ' Label, value sPDescr index, label x, value x, row, max. length
         Dim iTab(,) As Integer
         Dim iHeight As Integer
+        Dim iFont As Integer
         If e.PageSettings.Landscape Then
             iTab = {{2, 0, 10, 100, 0, 46}, {3, 1, 10, 100, 1, 46}, {8, 6, 10, 100, 2, 46}, {4, 2, 400, 490, 0, 31}, {5, 3, 400, 490, 1, 31}, {7, 5, 400, 490, 2, 96}, {6, 4, 700, 790, 0, 46}}
             iHeight = 68
+            iFont = 8
         Else
             iTab = {{2, 0, 10, 110, 0, 66}, {3, 1, 10, 110, 1, 66}, {8, 6, 10, 110, 2, 66}, {4, 2, 10, 110, 3, 36}, {5, 3, 380, 440, 3, 31}, {6, 4, 10, 110, 4, 66}, {7, 5, 10, 110, 5, 86}}
             iHeight = 114
+            iFont = 9
         End If
-        Using myFont2 As New Font("Arial", If(e.PageSettings.Landscape, 8, 9), FontStyle.Regular)
-            For k As Integer = 0 To iTab.GetUpperBound(0)
-                Dim y As Integer = e.MarginBounds.Top + iLinepos + 10 + iTab(k, 4) * 15 + 11
-                g.DrawString(sLX_PDescr(iTab(k, 0)), myFont2, Brushes.Black, x0 + iTab(k, 2), y)
-                Dim sTemp As String = Trim(sPDescr(iTab(k, 1)) & "")
-                If sTemp = "" Then sTemp = "-"
-                sTemp = Replace(sTemp, Chr(10), "")
-                If sTemp.Length > iTab(k, 5) Then sTemp = sTemp.Substring(0, iTab(k, 5) - 1) & "..."
-                g.DrawString(sTemp, myFont2, Brushes.Black, x0 + iTab(k, 3), y)
-            Next
+        If bAS Then iFont = 8
+        Using myFont2 As New Font("Arial", iFont, FontStyle.Regular)
+            If bAS Then
+                ' Field i (2..10) is printed when character i of sAS_PD_Print is 1, label 130 left of the value.
+                Dim iSlot As Integer = 0
+                For i As Integer = 2 To 10
+                    If Val(sAS_PD_Print.Substring(i - 1, 1)) = 1 Then
+                        Dim iCol, iRow, iMax As Integer
+                        If e.PageSettings.Landscape Then
+                            iCol = Int(iSlot / 3) * 357 : iRow = iSlot Mod 3 : iMax = 210
+                        ElseIf iSlot > 5 Then
+                            iCol = 337 : iRow = iSlot - 6 : iMax = 190
+                        Else
+                            iCol = 0 : iRow = iSlot : iMax = 190
+                        End If
+                        iSlot += 1
+                        Dim y As Integer = e.MarginBounds.Top + iLinepos + 10 + iRow * 15 + 11
+                        g.DrawString(sLX_AS_ProjectData(i + 1), myFont2, Brushes.Black, x0 + 10 + iCol, y)
+                        sTemp = sASteel_Import_PD(i)
+                        ModString(e, g, 8, sTemp, iMax)
+                        g.DrawString(sTemp, myFont2, Brushes.Black, x0 + 140 + iCol, y)
+                    End If
+                Next
+            Else
+                For k As Integer = 0 To iTab.GetUpperBound(0)
+                    Dim y As Integer = e.MarginBounds.Top + iLinepos + 10 + iTab(k, 4) * 15 + 11
+                    g.DrawString(sLX_PDescr(iTab(k, 0)), myFont2, Brushes.Black, x0 + iTab(k, 2), y)
+                    sTemp = Trim(sPDescr(iTab(k, 1)) & "")
+                    If sTemp = "" Then sTemp = "-"
+                    sTemp = Replace(sTemp, Chr(10), "")
+                    If sTemp.Length > iTab(k, 5) Then sTemp = sTemp.Substring(0, iTab(k, 5) - 1) & "..."
+                    g.DrawString(sTemp, myFont2, Brushes.Black, x0 + iTab(k, 3), y)
+                Next
+            End If
         End Using
         g.DrawLine(Pens.Black, x0, e.MarginBounds.Top + iLinepos + iHeight, e.MarginBounds.Right + i_April_Offset, e.MarginBounds.Top + iLinepos + iHeight)
         iLinepos += iHeight + 4
@@ -346,7 +387,8 @@ Partial Public Class frm_sysalio_print
                     If sTemp = "" Then sTemp = "-"
                     If sTemp.Length > 66 Then sTemp = sTemp.Substring(0, 65) & "..."
                     g.DrawString(sField(k, 0), myFont, Brushes.Black, x, e.MarginBounds.Top + iLinepos + CInt(sField(k, 3)))
-                    g.DrawString(sTemp, myFont, Brushes.Black, x + 90 + If(k < 2, 30, 0), e.MarginBounds.Top + iLinepos + CInt(sField(k, 3)))
+                    If k < 2 Then x = x + 30
+                    g.DrawString(sTemp, myFont, Brushes.Black, x + 90, e.MarginBounds.Top + iLinepos + CInt(sField(k, 3)))
                 Next
             End Using
             iLinepos += iZH

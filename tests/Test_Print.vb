@@ -198,4 +198,30 @@ Module Test_Print
         Next
     End Sub
 
+    'Issue 19: with the AS project data in place of the description, the list page prints the fields switched on
+    'in sAS_PD_Print in slot order (landscape: slot 7 is row 1 of the third column, value at 140 + 714).
+    Public Sub Test_Print_ASProjectData()
+        Dim fMain As frm_sysalio_main = Main_Form()
+        Part_Set(1, 2, "1", "1001")
+        iPartsList_Count = 1
+        fMain.Fill_DGV_PartsList()
+        iPrintListType = 1
+        bPartsList_PrintProjectDescription = True
+        For i As Integer = 1 To 10
+            sASteel_Import_PD(i) = "Feld " & i & " mit langem Inhalt"
+        Next
+        sASteel_Import_PD(8) = "-"
+        sAS_PD_Print = "1011111111"   'field 2 off: field 9 moves into slot 7, which field 8 ("-") takes with field 2 on
+        Dim bmp As Drawing.Bitmap
+        Dim bPro_Old As Boolean = bASteel_Pro
+        Dim bOverride_Old As Boolean = bASteel_Override_PD
+        bASteel_Pro = True : bASteel_Override_PD = True
+        Try
+            bmp = Print_Page(New frm_sysalio_print, False)
+        Finally
+            bASteel_Pro = bPro_Old : bASteel_Override_PD = bOverride_Old
+        End Try
+        Check(Ink_Rows(bmp, 50 + 140 + 714 + 20, 1100, 179, 192) > 5, "field 9 printed in slot 7")
+    End Sub
+
 End Module

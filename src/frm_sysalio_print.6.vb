@@ -143,10 +143,11 @@ Partial Public Class frm_sysalio_print
                 If iSPvisible(i) = 1 And sCol(i) <> "" Then
                     sTemp = Print_Heading(dgv, i, sCol(i))
                     ' Shortened as drawn: bold, with the "..." counted.
-                    If g.MeasureString(sTemp, myFont).Width > iPositSums(i + 1) - iPositSums(i) - 4 Then
+                    Dim iMaxWidth As Integer = iPositSums(i + 1) - iPositSums(i) - 4
+                    If g.MeasureString(sTemp, myFont).Width > iMaxWidth Then
                         For k As Integer = sTemp.Length - 1 To 3 Step -1
                             sTemp = sTemp.Substring(0, k)
-                            If g.MeasureString(sTemp & "...", myFont).Width < iPositSums(i + 1) - iPositSums(i) - 4 Then Exit For
+                            If g.MeasureString(sTemp & "...", myFont).Width < iMaxWidth Then Exit For
                         Next
                         sTemp = sTemp & "..."
                     End If

@@ -149,4 +149,79 @@ Module Test_Print
         fArea.Close()
     End Sub
 
+    'Issue 21: the preview of the parts list (landscape) shows the whole page; Mono's preview pages are portrait.
+    Public Sub Test_Print_Preview_Landscape()
+        Dim fMain As frm_sysalio_main = Main_Form()
+        For i As Integer = 1 To 4
+            Part_Set(i, 2, "1", (1000 + i).ToString)
+        Next
+        iPartsList_Count = 4
+        fMain.Fill_DGV_PartsList()
+        iPrintListType = 1
+        Dim f As New frm_sysalio_print
+        Run(f, "Init_ZH")
+        f.PrintDocument1.DefaultPageSettings.Landscape = True
+        Dim pc As New PreviewPrintController()
+        f.PrintDocument1.PrintController = pc
+        f.PrintDocument1.Print()
+        Dim bmp As Drawing.Bitmap = pc.GetPreviewPageInfo()(0).Image
+        bmp.Save(IO.Path.Combine(IO.Path.GetTempPath(), "sysalio_tests", "print", "preview.png"))
+        'The frame's right edge (at 1119 of the page's 1169 units) is a line down the preview page.
+        Dim xRight As Integer = CInt(bmp.Width * 1119 / 1169)
+        Dim iInk As Integer = Ink_Rows(bmp, xRight - 3, xRight + 3, 0, bmp.Height - 1)
+        Check(iInk > bmp.Width / 2, "the frame's right edge on the preview page, ink rows " & iInk & " of " & bmp.Width & "x" & bmp.Height)
+    End Sub
+
+    'Issue 21: shortened column headings stay inside their columns (measured bold, with the "...").
+    Public Sub Test_Print_Headings_Fit()
+        Dim fMain As frm_sysalio_main = Main_Form()
+        Part_Set(1, 2, "1", "1001")
+        iPartsList_Count = 1
+        fMain.Fill_DGV_PartsList()
+        iPrintListType = 1
+        bPartsList_PrintProjectDescription = False
+        Dim bmp As Drawing.Bitmap
+        Dim bShareware_Old As Boolean = bShareware
+        bShareware = False   'no watermark over the headings
+        Try
+            bmp = Print_Page(New frm_sysalio_print, False)
+        Finally
+            bShareware = bShareware_Old
+        End Try
+        'The last 3 units of each column (the separator sits 4 before the next column) carry no heading ink.
+        Dim x As Integer = 100 + 5 - 50
+        For i As Integer = 1 To 13
+            If iPartsList_SPvisible(i) = 1 Then
+                x += iPartsList_SPGB(i)
+                Check(Ink_Rows(bmp, x - 3, x - 1, 158, 158 + iZH - 1) = 0, "heading of print slot " & i & " ends inside its column")
+            End If
+        Next
+    End Sub
+
+    'Issue 19: with the AS project data in place of the description, the list page prints the fields switched on
+    'in sAS_PD_Print in slot order (landscape: slot 7 is row 1 of the third column, value at 140 + 714).
+    Public Sub Test_Print_ASProjectData()
+        Dim fMain As frm_sysalio_main = Main_Form()
+        Part_Set(1, 2, "1", "1001")
+        iPartsList_Count = 1
+        fMain.Fill_DGV_PartsList()
+        iPrintListType = 1
+        bPartsList_PrintProjectDescription = True
+        For i As Integer = 1 To 10
+            sASteel_Import_PD(i) = "Feld " & i & " mit langem Inhalt"
+        Next
+        sASteel_Import_PD(8) = "-"
+        sAS_PD_Print = "1011111111"   'field 2 off: field 9 moves into slot 7, which field 8 ("-") takes with field 2 on
+        Dim bmp As Drawing.Bitmap
+        Dim bPro_Old As Boolean = bASteel_Pro
+        Dim bOverride_Old As Boolean = bASteel_Override_PD
+        bASteel_Pro = True : bASteel_Override_PD = True
+        Try
+            bmp = Print_Page(New frm_sysalio_print, False)
+        Finally
+            bASteel_Pro = bPro_Old : bASteel_Override_PD = bOverride_Old
+        End Try
+        Check(Ink_Rows(bmp, 50 + 140 + 714 + 20, 1100, 179, 192) > 5, "field 9 printed in slot 7")
+    End Sub
+
 End Module

@@ -5,9 +5,10 @@ Partial Module mdl_basic_ini
     ''' smaller image keeps its size unless bEnlarge is set.
     ''' </summary>
     Public Function AutoSizeImage(ByVal img As Image, ByVal iWidth As Integer, ByVal iHeight As Integer, ByVal bEnlarge As Boolean) As Bitmap
-        Dim dScale As Double = Math.Min(iWidth / img.Width, iHeight / img.Height)
+        Dim dScale As Double = iWidth / img.Width
+        If iHeight / img.Height < dScale Then dScale = iHeight / img.Height
         If dScale > 1 And Not bEnlarge Then dScale = 1
-        Return New Bitmap(img, Math.Max(1, CInt(img.Width * dScale)), Math.Max(1, CInt(img.Height * dScale)))
+        Return Image_Scaled(img, dScale)
     End Function
 
     ''' <summary>
@@ -16,8 +17,18 @@ Partial Module mdl_basic_ini
     ''' </summary>
     Public Function AutoStretchImage(ByVal img As Image, ByVal iSize As Integer) As Bitmap
         If img Is Nothing Then Return New Bitmap(iSize, iSize)
-        Dim dScale As Double = iSize / Math.Max(img.Width, img.Height)
-        Return New Bitmap(img, Math.Max(1, CInt(img.Width * dScale)), Math.Max(1, CInt(img.Height * dScale)))
+        Dim dScale As Double = iSize / img.Width
+        If img.Height > img.Width Then dScale = iSize / img.Height
+        Return Image_Scaled(img, dScale)
+    End Function
+
+    'The image scaled by dScale, at least 1 x 1 pixel.
+    Private Function Image_Scaled(ByVal img As Image, ByVal dScale As Double) As Bitmap
+        Dim w As Integer = CInt(img.Width * dScale)
+        Dim h As Integer = CInt(img.Height * dScale)
+        If w < 1 Then w = 1
+        If h < 1 Then h = 1
+        Return New Bitmap(img, w, h)
     End Function
 
     ''' <summary>

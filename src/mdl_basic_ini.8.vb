@@ -173,7 +173,8 @@ Partial Module mdl_basic_ini
         Next
 
         ' The template's 10 recent rows are written even when fewer are in use.
-        iRowLast = Math.Max(234, 224 + iRecentMax)
+        iRowLast = 224 + iRecentMax
+        If iRowLast < 234 Then iRowLast = 234
         For iRow = 0 To iRowLast
             ' DB_Load leaves the LF of the CR LF line end in column 0; it must not pile up.
             If sDB_Field(iRow, 0) <> "" Then sDB_Field(iRow, 0) = sDB_Field(iRow, 0).Replace(vbLf, "")

@@ -242,11 +242,11 @@ Public Class frm_sysalio_valuefinder
         bVF_SearchSuccessful = False
         Fill_DGV_Hits()
 
-        If bVF_Search_Steel Then VF_Search_DB(2, sLX_PartEdit(42), iSProfil_Anz, sSProfil_Bez, sSProfil_GFX, iSProfil_TypAnz, iSProfil_GeoAnz, sSProfil_GeoTypUnit, sSProfil_GeoData)
-        If bVF_Search_Stainless Then VF_Search_DB(7, sLX_PartEdit(43), iVAProfil_Anz, sVAProfil_Bez, sVAProfil_GFX, iVAProfil_TypAnz, iVAProfil_GeoAnz, sVAProfil_GeoTypUnit, sVAProfil_GeoData)
-        If bVF_Search_Alu Then VF_Search_DB(8, sLX_PartEdit(44), iAluProfil_Anz, sAluProfil_Bez, sAluProfil_GFX, iAluProfil_TypAnz, iAluProfil_GeoAnz, sAluProfil_GeoTypUnit, sAluProfil_GeoData)
-        If bVF_Search_Brass Then VF_Search_DB(9, sLX_PartEdit(45), iBrassProfil_Anz, sBrassProfil_Bez, sBrassProfil_GFX, iBrassProfil_TypAnz, iBrassProfil_GeoAnz, sBrassProfil_GeoTypUnit, sBrassProfil_GeoData)
-        If bVF_Search_User Then VF_Search_DB(4, sLX_PartEdit(46), iCProfil_Anz, sCProfil_Bez, sCProfil_GFX, iCProfil_TypAnz, iCProfil_GeoAnz, sCProfil_GeoTypUnit, sCProfil_GeoData)
+        If bVF_Search_Steel Then VF_Search_DB(2, sLX_PartEdit(42), iSProfil_Anz, sSProfil_Bez, sSProfil_GFX, iSProfil_TypAnz, iSProfil_GeoAnz, sSProfil_GeoTypUnit, sSProfil_GeoData, iSProfil_MatAnz, sSProfil_Typ)
+        If bVF_Search_Stainless Then VF_Search_DB(7, sLX_PartEdit(43), iVAProfil_Anz, sVAProfil_Bez, sVAProfil_GFX, iVAProfil_TypAnz, iVAProfil_GeoAnz, sVAProfil_GeoTypUnit, sVAProfil_GeoData, iVAProfil_MatAnz, sVAProfil_Typ)
+        If bVF_Search_Alu Then VF_Search_DB(8, sLX_PartEdit(44), iAluProfil_Anz, sAluProfil_Bez, sAluProfil_GFX, iAluProfil_TypAnz, iAluProfil_GeoAnz, sAluProfil_GeoTypUnit, sAluProfil_GeoData, iAluProfil_MatAnz, sAluProfil_Typ)
+        If bVF_Search_Brass Then VF_Search_DB(9, sLX_PartEdit(45), iBrassProfil_Anz, sBrassProfil_Bez, sBrassProfil_GFX, iBrassProfil_TypAnz, iBrassProfil_GeoAnz, sBrassProfil_GeoTypUnit, sBrassProfil_GeoData, iBrassProfil_MatAnz, sBrassProfil_Typ)
+        If bVF_Search_User Then VF_Search_DB(4, sLX_PartEdit(46), iCProfil_Anz, sCProfil_Bez, sCProfil_GFX, iCProfil_TypAnz, iCProfil_GeoAnz, sCProfil_GeoTypUnit, sCProfil_GeoData, iCProfil_MatAnz, sCProfil_Typ)
 
         bVF_SearchSuccessful = (iVF_HitsCount > 0)
         If bVF_SearchSuccessful Then
@@ -266,11 +266,22 @@ Public Class frm_sysalio_valuefinder
     ''' <summary>
     ''' One catalogue: every size of every profile whose GEO column carries the type's
     ''' technical-value code (GeoTypUnit row 0) and whose value lies within the tolerance.
-    ''' Columns 1 .. GeoAnz - 1 hold values; column 0 is the size name.
+    ''' Columns 1 .. GeoAnz - 1 hold values; column 0 is the size name. m' (code 61) stands in
+    ''' column 6 of the type rows, TypAnz * MatAnz of them (one per size and material).
     ''' </summary>
     Private Sub VF_Search_DB(ByVal iH As Integer, ByVal sDB As String, ByVal iAnz As Integer, ByVal sBez(,) As String, ByVal sGFX() As String, _
-                             ByVal iTypAnz() As Integer, ByVal iGeoAnz() As Integer, ByVal sGeoTypUnit(,,) As String, ByVal sGeoData(,,) As String)
+                             ByVal iTypAnz() As Integer, ByVal iGeoAnz() As Integer, ByVal sGeoTypUnit(,,) As String, ByVal sGeoData(,,) As String, _
+                             ByVal iMatAnz() As Integer, ByVal sTyp(,,) As String)
         For iA = 1 To iAnz
+            If Trim(sVF_Types(iVF_Typ, 4)) = "61" Then
+                For iT = 1 To iTypAnz(iA) * iMatAnz(iA)
+                    dVF_TempTol = Math.Abs(CDec(Val(sTyp(iA, iT, 6))) - dVF_Value)
+                    If dVF_TempTol <= dVF_Tol_Value Then
+                        iVF_HitsCount = iVF_HitsCount + 1
+                        DataGridView_Hits.Rows.Add(sDB, sBez(iA, iLanguage), sTyp(iA, iT, 1), sTyp(iA, iT, 6), iH, iA, sGFX(iA))
+                    End If
+                Next
+            End If
             For k = 1 To iGeoAnz(iA) - 1
                 bVF_CheckTyp = (Trim(sGeoTypUnit(iA, 0, k)) = Trim(sVF_Types(iVF_Typ, 4)))
                 If bVF_CheckTyp Then

@@ -47,4 +47,17 @@ Module Test_ValueFinder
         Check(Not bVF_SearchSuccessful And f.DataGridView_Hits.RowCount = 0 And f.Label_Hits.Text = sLX_ValueFinder(17) And sLX_ValueFinder(17) <> "", "no hit")
     End Sub
 
+    'Issue 20.6: m' (kg/m) stands in column 6 of the type rows, one per size and material.
+    Public Sub Test_ValueFinder_KgPerMetre()
+        Fresh_Folders("valuefinder_kgm")
+        Start_Init()
+        iVF_Typ = 9 : iVF_CalcMode = 0
+        sVF_Input(1) = "8.635" : sVF_Input(2) = "0" : sVF_Input(3) = "0.01"
+        Dim f As New frm_sysalio_valuefinder
+        f.Show()
+        Run(f, "Button_Search_Click")
+        Check(f.Label_Hits.Text = sLX_ValueFinder(16) & " 2" And Hits(f) = "60x5 - S235JR;60x5 - S355J2;", "SHS 60x5 in both steels: " & Hits(f))
+        f.Close()
+    End Sub
+
 End Module

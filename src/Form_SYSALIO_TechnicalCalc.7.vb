@@ -17,7 +17,8 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
         Dim iCodes() As Integer = Template_TechnicalValues(iTC_Standard_AqTyp)
         iTC_Standard_End = iCodes.Length - 1
         For i As Integer = 0 To 30
-            iTC_AI_Pointer(i) = If(i <= iTC_Standard_End, iCodes(i), 0)
+            iTC_AI_Pointer(i) = 0
+            If i <= iTC_Standard_End Then iTC_AI_Pointer(i) = iCodes(i)
         Next
 
         Dim pDim() As Panel = {Nothing, Panel_Dim1, Panel_Dim2, Panel_Dim3, Panel_Dim4, Panel_Dim5, Panel_Dim6}

@@ -9,7 +9,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
     ''' calculator, 2 (and others) blank inputs. I and W come from the technical-value codes (Set_IW).
     ''' </summary>
     Private Sub Show_ProfileData()
-        Dim sGeoTyp(30) As String
+        Dim sGeoTyp(3, 30) As String
         Dim sGeoData(30) As String
         Dim iGeoAnz As Integer = 0
 
@@ -39,26 +39,27 @@ Partial Public Class Form_SYSALIO_BendingCalc
                 For i As Integer = 0 To 30
                     Select Case iDefCalc_HAuswahl
                         Case 2
-                            iGeoAnz = iSProfil_GeoAnz(iA) : sGeoTyp(i) = sSProfil_GeoTypUnit(iA, 0, i) : sGeoData(i) = sSProfil_GeoData(iA, iG, i)
+                            iGeoAnz = iSProfil_GeoAnz(iA) : sGeoTyp(0, i) = sSProfil_GeoTypUnit(iA, 0, i) : sGeoTyp(2, i) = sSProfil_GeoTypUnit(iA, 2, i) : sGeoTyp(3, i) = sSProfil_GeoTypUnit(iA, 3, i) : sGeoData(i) = sSProfil_GeoData(iA, iG, i)
                             If i = 0 Then Label_Bez_Info.Text = sSProfil_Bez(iA, iLanguage)
                         Case 4
-                            iGeoAnz = iCProfil_GeoAnz(iA) : sGeoTyp(i) = sCProfil_GeoTypUnit(iA, 0, i) : sGeoData(i) = sCProfil_GeoData(iA, iG, i)
+                            iGeoAnz = iCProfil_GeoAnz(iA) : sGeoTyp(0, i) = sCProfil_GeoTypUnit(iA, 0, i) : sGeoTyp(2, i) = sCProfil_GeoTypUnit(iA, 2, i) : sGeoTyp(3, i) = sCProfil_GeoTypUnit(iA, 3, i) : sGeoData(i) = sCProfil_GeoData(iA, iG, i)
                             If i = 0 Then Label_Bez_Info.Text = sCProfil_Bez(iA, iLanguage)
                         Case 7
-                            iGeoAnz = iVAProfil_GeoAnz(iA) : sGeoTyp(i) = sVAProfil_GeoTypUnit(iA, 0, i) : sGeoData(i) = sVAProfil_GeoData(iA, iG, i)
+                            iGeoAnz = iVAProfil_GeoAnz(iA) : sGeoTyp(0, i) = sVAProfil_GeoTypUnit(iA, 0, i) : sGeoTyp(2, i) = sVAProfil_GeoTypUnit(iA, 2, i) : sGeoTyp(3, i) = sVAProfil_GeoTypUnit(iA, 3, i) : sGeoData(i) = sVAProfil_GeoData(iA, iG, i)
                             If i = 0 Then Label_Bez_Info.Text = sVAProfil_Bez(iA, iLanguage)
                         Case 8
-                            iGeoAnz = iAluProfil_GeoAnz(iA) : sGeoTyp(i) = sAluProfil_GeoTypUnit(iA, 0, i) : sGeoData(i) = sAluProfil_GeoData(iA, iG, i)
+                            iGeoAnz = iAluProfil_GeoAnz(iA) : sGeoTyp(0, i) = sAluProfil_GeoTypUnit(iA, 0, i) : sGeoTyp(2, i) = sAluProfil_GeoTypUnit(iA, 2, i) : sGeoTyp(3, i) = sAluProfil_GeoTypUnit(iA, 3, i) : sGeoData(i) = sAluProfil_GeoData(iA, iG, i)
                             If i = 0 Then Label_Bez_Info.Text = sAluProfil_Bez(iA, iLanguage)
                         Case 9
-                            iGeoAnz = iBrassProfil_GeoAnz(iA) : sGeoTyp(i) = sBrassProfil_GeoTypUnit(iA, 0, i) : sGeoData(i) = sBrassProfil_GeoData(iA, iG, i)
+                            iGeoAnz = iBrassProfil_GeoAnz(iA) : sGeoTyp(0, i) = sBrassProfil_GeoTypUnit(iA, 0, i) : sGeoTyp(2, i) = sBrassProfil_GeoTypUnit(iA, 2, i) : sGeoTyp(3, i) = sBrassProfil_GeoTypUnit(iA, 3, i) : sGeoData(i) = sBrassProfil_GeoData(iA, iG, i)
                             If i = 0 Then Label_Bez_Info.Text = sBrassProfil_Bez(iA, iLanguage)
                     End Select
                 Next
                 For i As Integer = 1 To Math.Min(iGeoAnz - 1, 30)
-                    Dim iCode As Integer = CInt(Val(sGeoTyp(i)))
+                    Dim iCode As Integer = CInt(Val(sGeoTyp(0, i)))
                     Dim dValue As Decimal = CDec(Val(Replace(sGeoData(i) & "", ",", ".")))
                     Set_IW(iCode, dValue)
+                    If iCode < 2 And dValue <> 0 Then DataGridView_Geo.Rows.Add(sGeoTyp(2, i) & ":", CStr(dValue), sGeoTyp(3, i))
                     If iCode > 2 And dValue <> 0 Then DataGridView_Geo.Rows.Add(sTechnical_Values(iCode, 2) & ":", CStr(dValue), sTechnical_Values(iCode, 3))
                 Next
                 Label_HZ_Text.Text = sDefCalc_HZ
@@ -135,17 +136,16 @@ Partial Public Class Form_SYSALIO_BendingCalc
     ''' Writes I and W about the axis chosen by RadioButton1 (y) / RadioButton2 (z) into the inputs.
     ''' </summary>
     Private Sub Show_IW()
-        If iDefCalc_DataMode = 2 Then Exit Sub
         If RadioButton1.Checked Then
             Label_I.Text = sTechnical_Values(15, 1) & " " & sTechnical_Values(15, 2) & ":"
             Label_W.Text = sTechnical_Values(23, 1) & " " & sTechnical_Values(23, 2) & ":"
-            TextBox_I.Text = Replace(dDefCalc_Iy.ToString, ",", ".")
-            TextBox_W.Text = Replace(dDefCalc_Wy.ToString, ",", ".")
+            If iDefCalc_DataMode <> 2 Then TextBox_I.Text = Replace(dDefCalc_Iy.ToString, ",", ".")
+            If iDefCalc_DataMode <> 2 Then TextBox_W.Text = Replace(dDefCalc_Wy.ToString, ",", ".")
         Else
             Label_I.Text = sTechnical_Values(16, 1) & " " & sTechnical_Values(16, 2) & ":"
             Label_W.Text = sTechnical_Values(24, 1) & " " & sTechnical_Values(24, 2) & ":"
-            TextBox_I.Text = Replace(dDefCalc_Iz.ToString, ",", ".")
-            TextBox_W.Text = Replace(dDefCalc_Wz.ToString, ",", ".")
+            If iDefCalc_DataMode <> 2 Then TextBox_I.Text = Replace(dDefCalc_Iz.ToString, ",", ".")
+            If iDefCalc_DataMode <> 2 Then TextBox_W.Text = Replace(dDefCalc_Wz.ToString, ",", ".")
         End If
     End Sub
 
@@ -248,7 +248,8 @@ Partial Public Class Form_SYSALIO_BendingCalc
         sOut &= Label_Head_BeamData.Text & vbCrLf
         sOut &= Label_Bez_Info.Text & vbCrLf
         sOut &= Label_HZ.Text & Chr(9) & Trim(Label_HZ_Text.Text) & vbCrLf
-        If Panel_Orientation.Visible Then sOut &= If(RadioButton1.Checked, RadioButton1.Text, RadioButton2.Text) & vbCrLf
+        If Panel_Orientation.Visible And RadioButton1.Checked Then sOut &= RadioButton1.Text & vbCrLf
+        If Panel_Orientation.Visible And RadioButton2.Checked Then sOut &= RadioButton2.Text & vbCrLf
         sOut &= Label_I.Text & Chr(9) & Replace(TextBox_I.Text, ".", ",") & Chr(9) & Label_U_I.Text & vbCrLf
         sOut &= Label_W.Text & Chr(9) & Replace(TextBox_W.Text, ".", ",") & Chr(9) & Label_U_W.Text & vbCrLf
         sOut &= Label_kgm.Text & Chr(9) & Replace(TextBox_kgm.Text, ".", ",") & Chr(9) & Label_U_kgm.Text & vbCrLf
@@ -285,7 +286,8 @@ Partial Public Class Form_SYSALIO_BendingCalc
         Dim tbInput As System.Windows.Forms.TextBox = CType(sender, System.Windows.Forms.TextBox)
         Select Case Asc(e.KeyChar)
             Case 44, 46 ' =, und .
-                If tbInput.Text.IndexOf(".") = -1 Then tbInput.AppendText(If(tbInput.Text.Length = 0, "0.", "."))
+                If tbInput.Text.Length = 0 Then tbInput.AppendText("0")
+                If tbInput.Text.IndexOf(".") = -1 Then tbInput.AppendText(".")
                 e.Handled = True
             Case 48 ' und 0
                 If tbInput.Text = "0" Then e.Handled = True

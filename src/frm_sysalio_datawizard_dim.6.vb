@@ -20,10 +20,10 @@ Partial Public Class frm_sysalio_datawizard_dim
             bDoBreak = 1
         Else ' Doppelte Bezeichnung
             For i As Integer = 1 To iDW_TypAnz
-                ' The type's own row is skipped, so saving without renaming is not reported as a
-                ' duplicate. The comparison is exact, so names differing only in case or spaces
-                ' count as distinct.
-                If TextBox_Bez.Text = sDW_GeoData(i, 0) And Not i = iDW_Dim_Index Then
+                ' When editing (mode 3), the type's own row is skipped, so saving without renaming is
+                ' not reported as a duplicate. The comparison is exact, so names differing only in
+                ' case or spaces count as distinct.
+                If TextBox_Bez.Text = sDW_GeoData(i, 0) And Not (i = iDW_Dim_Index And iDataWizard_Dim_Mode = 3) Then
                     bDoBreak = 2
                     Exit For
                 End If

@@ -186,6 +186,7 @@ Partial Public Class frm_sysalio_datawizard_edit
                 Else
                     For i = 1 To iCMatAnz
                         If Trim(sCMat(i, 0)) = Trim(sDW_Mat(m, 1)) Then
+                            sName = sCMat(i, CInt(Val(sCMat(i, 4))))
                             sSize = sCMat(i, 7)
                             bSizeLookUp = False
                             Exit For
@@ -318,6 +319,7 @@ Partial Public Class frm_sysalio_datawizard_edit
                 Else
                     For i = 1 To iCMatAnz
                         If Trim(sCMat(i, 0)) = Trim(sDW_Mat(m, 1)) Then
+                            sName = sCMat(i, CInt(Val(sCMat(i, 4))))
                             sSize = sCMat(i, 7)
                             bSizeLookUp = False
                             Exit For

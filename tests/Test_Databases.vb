@@ -84,4 +84,59 @@ Module Test_Databases
             bShareware = bSW
         End Try
     End Sub
+
+    'Issue 20.8/20.9: sizes in the data wizard. Two timers answer its modal dialogs, so one still runs while the
+    'other waits in a message box: the size dialog gets the next name and Apply ("" cancels it).
+    Private WithEvents tDW_Size As Timer
+    Private WithEvents tDW_Msg As Timer
+    Private sDW_Answers() As String
+    Private iDW_Answer As Integer
+
+    Private Sub tDW_Size_Tick(sender As Object, e As EventArgs) Handles tDW_Size.Tick
+        For Each f As Form In Application.OpenForms
+            If TypeOf f Is frm_sysalio_datawizard_dim And f.Visible Then
+                iDW_Answer = iDW_Answer + 1
+                If sDW_Answers(iDW_Answer - 1) = "" Then
+                    Run(f, "Button_Cancel_Click")
+                Else
+                    CType(f, frm_sysalio_datawizard_dim).TextBox_Bez.Text = sDW_Answers(iDW_Answer - 1)
+                    Run(f, "Button_OK_Click")
+                End If
+                Exit Sub
+            End If
+        Next
+    End Sub
+
+    Private Sub tDW_Msg_Tick(sender As Object, e As EventArgs) Handles tDW_Msg.Tick
+        For Each f As Form In Application.OpenForms
+            If f.GetType().Name.Contains("MessageBox") Then
+                For Each c As Control In f.Controls
+                    If TypeOf c Is Button Then CType(c, Button).PerformClick() : Exit Sub
+                Next
+            End If
+        Next
+    End Sub
+
+    'A size named like the selected row is refused on Add; a user material's type rows carry its own name.
+    Public Sub Test_DataWizard_Sizes()
+        Fresh_Folders("datawizard_sizes")
+        Start_Init()
+        iCMatAnz = 1 : sCMat(1, 0) = "C_1" : sCMat(1, 1) = "Eigenwerkstoff" : sCMat(1, 4) = "1" : sCMat(1, 7) = "7.85"
+        tDW_Size = New Timer With {.Interval = 100} : tDW_Msg = New Timer With {.Interval = 100}
+        tDW_Size.Start() : tDW_Msg.Start()
+        iDW_HAuswahl = 4 : iDataWizard_Mode = 1
+        Dim w As New frm_sysalio_datawizard_edit
+        w.Show()
+        w.TextBox_HZ.Text = "Testrohr"
+        iDW_MatAddTableNo = 1 : iDW_MatAddIndex = 1 : Run(w, "Material_Add")
+        iDW_MatAddTableNo = 2 : iDW_MatAddIndex = 1 : Run(w, "Material_Add")
+        sDW_Answers = New String() {"60.3x4", "60.3x4", "", "48.3x4"} : iDW_Answer = 0
+        Run(w, "Button_Dim_Add_Click")
+        Run(w, "Button_Dim_Add_Click")
+        Check(iDW_TypAnz = 1 And iDW_Answer = 3, "a second 60.3x4 is refused")
+        Run(w, "Button_Dim_Insert_Click")
+        Check(sDW_Typ(1, 1) = "48.3x4 - S235JR" And sDW_Typ(2, 1) = "48.3x4 - Eigenwerkstoff" And sDW_Typ(4, 1) = "60.3x4 - Eigenwerkstoff", "type rows: " & sDW_Typ(2, 1) & " / " & sDW_Typ(4, 1))
+        w.Dispose()
+        tDW_Size.Stop() : tDW_Msg.Stop()
+    End Sub
 End Module

@@ -303,9 +303,9 @@ Partial Public Class frm_sysalio_datawizard_edit
                 .ColumnCount = 0
                 .Refresh()
 
-                ' 20 fits the 12 pt font under Windows; Mono's substitute font is taller and draws no
-                ' text at all in a row it does not fit, so the row grows with the font there.
-                .RowTemplate.Height = Math.Max(20, fontHZ.Height + 2)
+                ' Mono draws no text at all in a row lower than the font plus 6 px, so the row
+                ' follows the font.
+                .RowTemplate.Height = fontHZ.Height + 6
 
                 .Columns.Add("C_ID", "ID")
                 .Columns("C_ID").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft

@@ -55,7 +55,8 @@ Partial Public Class Form_SYSALIO_BendingCalc
                             If i = 0 Then Label_Bez_Info.Text = sBrassProfil_Bez(iA, iLanguage)
                     End Select
                 Next
-                For i As Integer = 1 To Math.Min(iGeoAnz - 1, 30)
+                If iGeoAnz > 31 Then iGeoAnz = 31
+                For i As Integer = 1 To iGeoAnz - 1
                     Dim iCode As Integer = CInt(Val(sGeoTyp(0, i)))
                     Dim dValue As Decimal = CDec(Val(Replace(sGeoData(i) & "", ",", ".")))
                     Set_IW(iCode, dValue)

@@ -92,7 +92,8 @@ Partial Public Class frm_sysalio_datawizard_edit
 
                     ' Spaltenbreite kalkulieren
                     ' .NET raises a width below MinimumWidth to it, Mono throws, so the width is raised here.
-                    .Columns(sGeoName_Signatur).Width = Math.Max(40, Int((.Width - 210) / (iDW_GeoAnz - 1)))
+                    .Columns(sGeoName_Signatur).Width = 40
+                    If Int((.Width - 210) / (iDW_GeoAnz - 1)) > 40 Then .Columns(sGeoName_Signatur).Width = Int((.Width - 210) / (iDW_GeoAnz - 1))
 
                     ' The code is trimmed before matching. Codes "2" and "-" are aligned left, and
                     ' every other code is right-aligned as a number.

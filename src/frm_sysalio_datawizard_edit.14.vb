@@ -121,7 +121,7 @@ Partial Public Class frm_sysalio_datawizard_edit
                 For i As Integer = 1 To iDW_Standard_End
                     sDW_GeoTypUnit(0, i) = "1"
                     If i < iDW_Standard_Start Then
-                        sDW_GeoTypUnit(1, i) = sSymbol(i - 1)
+                        sDW_GeoTypUnit(1, i) = sTechnical_Values(iCodes(i), 1)
                         sDW_GeoTypUnit(2, i) = sSymbol(i - 1)
                         sDW_GeoTypUnit(3, i) = "mm"
                     Else

@@ -120,7 +120,7 @@ Partial Module mdl_sysalio_calc
             ' gives mm².
             Dim W_x As Decimal = Math.Sqrt((J_z * 10000) / (Aq * 100))
 
-            Dim Sx_d_l As Decimal = R - (4 * R * Math.Sin(phi2) ^ 3 / (3 * (2 - Math.Sin(l_psi))))
+            Dim Sx_d_l As Decimal = R - (4 * R * Math.Sin(phi2) ^ 3 / (3 * (l_psi - Math.Sin(l_psi))))
 
             Dim W_xs As Decimal = (J_x / Sx_d_l) * 10
             Dim W_ys As Decimal = (J_y / d_2) * 10

@@ -30,6 +30,8 @@ Module Test_PartsList
         sSProfil_Bez(1, 1) = "Flachstahl"
         sSProfil_GFX(1) = "background.png"
         sSProfil_BezK(1, 1) = "FL" : iSProfil_BezK_No(1) = 1
+        ' no miter-cut set (the shipped profile 1 now has one, left over from the tests that load it)
+        iSProfil_MiterCutSet(1) = 0
         iSProfil_TypAnz(1) = 2 : iSProfil_GeoAnz(1) = 1 : iSProfil_MatAnz(1) = 2
         sSProfil_GeoData(1, 1, 0) = "FL 40x5" : sSProfil_GeoData(1, 2, 0) = "FL 50x5"
         sSProfil_Mat(1, 1, 5) = "1" : sSProfil_Mat(1, 1, 2) = "S235JR"

@@ -148,6 +148,10 @@ Partial Public Class frm_sysalio_partedit
 
                 Panel_Ao_V.Visible = False
 
+                ' The standard bar needs no profile choice: Apply is open and its miter cuts are shown.
+                Button_Apply.Enabled = True
+                Show_GFX_G()
+
             Case 1 '-"expert"
                 ' Both branches give the same size; they differ only in whether Panel_Ao_V shows,
                 ' hidden for modes 0 and 4.

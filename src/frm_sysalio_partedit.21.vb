@@ -358,7 +358,7 @@ Partial Public Class frm_sysalio_partedit
                     Case "9"
                         sValue = sBrassProfil_Mat(iAuswahl, iBrassProfil_MatPointer(iAuswahl), k + 1)
                 End Select
-                If sValue <> "" And sValue <> "-" Then .Rows.Add(sLX_MatEdit(k) & ":", sValue, " ")
+                If sValue <> "" And sValue <> "-" Then .Rows.Add(sLX_MatEdit(k), sValue, " ")
             Next
         End With
     End Sub

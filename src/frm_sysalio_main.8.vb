@@ -273,12 +273,13 @@ Partial Public Class frm_sysalio_main
             If iCutList_Count >= 1 Then
                 ' The totals are kept in sDummi_CL(19) and sDummi_CL(20) because
                 ' DGV_CutList_ShowSum reads them from there. They must be set before it runs.
-                sDummi_CL(19) = dPartsList_TotalMass_kg_HGW.ToString("f3")
-                If bCutList_ColUnitVisible(19) Then sDummi_CL(19) = dPartsList_TotalMass_kg_HGW.ToString("f3") & " " & sUnit_Mass
+                ' The parts-list totals are for one set; the cut list holds iPartsList_Faktor sets.
+                sDummi_CL(19) = (dPartsList_TotalMass_kg_HGW * iPartsList_Faktor).ToString("f3")
+                If bCutList_ColUnitVisible(19) Then sDummi_CL(19) = (dPartsList_TotalMass_kg_HGW * iPartsList_Faktor).ToString("f3") & " " & sUnit_Mass
 
-                sDummi_CL(20) = dPartsList_TotalPrice.ToString("f2")
+                sDummi_CL(20) = (dPartsList_TotalPrice * iPartsList_Faktor).ToString("f2")
 
-                If bCutList_ColUnitVisible(20) Then sDummi_CL(20) = dPartsList_TotalPrice.ToString("f2") & " " & sCurrencyField(iCurrencyPointer, 1)
+                If bCutList_ColUnitVisible(20) Then sDummi_CL(20) = (dPartsList_TotalPrice * iPartsList_Faktor).ToString("f2") & " " & sCurrencyField(iCurrencyPointer, 1)
 
                 ' Image columns are inserted only after all rows exist, so every Rows.Add
                 ' value list skips them. CellFormatting picks icons by the indexes 4 and 13,

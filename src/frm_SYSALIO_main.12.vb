@@ -231,11 +231,11 @@ Partial Public Class frm_sysalio_main
                         ' The full delivery length is stored before any allowance comes off; it is
                         ' the reference for efficiency, order rows and the oversize classes.
                         dCL_Lieferlaenge(iTyp) = dLL_Length
+                        dCutAdd = Val(Trim(Replace(sSProfil_Typ(iProfil_ID, Int((iProfil_Var - 1) * iSProfil_MatAnz(iProfil_ID)) + iProfil_Mat, 9), ",", ".")))
+                        If bUse_CutAdd_General Then
+                            dCutAdd = dCutAdd_General
+                        End If
                         If bUse_EndAdd Then
-                            dCutAdd = Val(Trim(Replace(sSProfil_Typ(iProfil_ID, Int((iProfil_Var - 1) * iSProfil_MatAnz(iProfil_ID)) + iProfil_Mat, 9), ",", ".")))
-                            If bUse_CutAdd_General Then
-                                dCutAdd = dCutAdd_General
-                            End If
                             ' The bar slots receive the usable length: delivery length less end
                             ' allowance, then less clamp allowance. Example: 6000 − 20 − 150 =
                             ' 5830.
@@ -322,11 +322,11 @@ Partial Public Class frm_sysalio_main
                             End Select
                         End If
                         dCL_Lieferlaenge(iTyp) = dLL_Length
+                        dCutAdd = Val(Trim(Replace(sCProfil_Typ(iProfil_ID, Int((iProfil_Var - 1) * iCProfil_MatAnz(iProfil_ID)) + iProfil_Mat, 9), ",", ".")))
+                        If bUse_CutAdd_General Then
+                            dCutAdd = dCutAdd_General
+                        End If
                         If bUse_EndAdd Then
-                            dCutAdd = Val(Trim(Replace(sCProfil_Typ(iProfil_ID, Int((iProfil_Var - 1) * iCProfil_MatAnz(iProfil_ID)) + iProfil_Mat, 9), ",", ".")))
-                            If bUse_CutAdd_General Then
-                                dCutAdd = dCutAdd_General
-                            End If
                             dLL_Length = dLL_Length - dEndAdd
                         End If
                         dCL_CutAdd(iTyp) = dCutAdd
@@ -410,11 +410,11 @@ Partial Public Class frm_sysalio_main
                             End Select
                         End If
                         dCL_Lieferlaenge(iTyp) = dLL_Length
+                        dCutAdd = Val(Trim(Replace(sVAProfil_Typ(iProfil_ID, Int((iProfil_Var - 1) * iVAProfil_MatAnz(iProfil_ID)) + iProfil_Mat, 9), ",", ".")))
+                        If bUse_CutAdd_General Then
+                            dCutAdd = dCutAdd_General
+                        End If
                         If bUse_EndAdd Then
-                            dCutAdd = Val(Trim(Replace(sVAProfil_Typ(iProfil_ID, Int((iProfil_Var - 1) * iVAProfil_MatAnz(iProfil_ID)) + iProfil_Mat, 9), ",", ".")))
-                            If bUse_CutAdd_General Then
-                                dCutAdd = dCutAdd_General
-                            End If
                             dLL_Length = dLL_Length - dEndAdd
                         End If
                         dCL_CutAdd(iTyp) = dCutAdd
@@ -498,11 +498,11 @@ Partial Public Class frm_sysalio_main
                             End Select
                         End If
                         dCL_Lieferlaenge(iTyp) = dLL_Length
+                        dCutAdd = Val(Trim(Replace(sAluProfil_Typ(iProfil_ID, Int((iProfil_Var - 1) * iAluProfil_MatAnz(iProfil_ID)) + iProfil_Mat, 9), ",", ".")))
+                        If bUse_CutAdd_General Then
+                            dCutAdd = dCutAdd_General
+                        End If
                         If bUse_EndAdd Then
-                            dCutAdd = Val(Trim(Replace(sAluProfil_Typ(iProfil_ID, Int((iProfil_Var - 1) * iAluProfil_MatAnz(iProfil_ID)) + iProfil_Mat, 9), ",", ".")))
-                            If bUse_CutAdd_General Then
-                                dCutAdd = dCutAdd_General
-                            End If
                             dLL_Length = dLL_Length - dEndAdd
                         End If
                         dCL_CutAdd(iTyp) = dCutAdd
@@ -586,11 +586,11 @@ Partial Public Class frm_sysalio_main
                             End Select
                         End If
                         dCL_Lieferlaenge(iTyp) = dLL_Length
+                        dCutAdd = Val(Trim(Replace(sBrassProfil_Typ(iProfil_ID, Int((iProfil_Var - 1) * iBrassProfil_MatAnz(iProfil_ID)) + iProfil_Mat, 9), ",", ".")))
+                        If bUse_CutAdd_General Then
+                            dCutAdd = dCutAdd_General
+                        End If
                         If bUse_EndAdd Then
-                            dCutAdd = Val(Trim(Replace(sBrassProfil_Typ(iProfil_ID, Int((iProfil_Var - 1) * iBrassProfil_MatAnz(iProfil_ID)) + iProfil_Mat, 9), ",", ".")))
-                            If bUse_CutAdd_General Then
-                                dCutAdd = dCutAdd_General
-                            End If
                             dLL_Length = dLL_Length - dEndAdd
                         End If
                         dCL_CutAdd(iTyp) = dCutAdd

@@ -403,4 +403,13 @@ UpdateCheck_Failed:
             iOrderList_ColWidth(iCol) = DataGridView_OrderList.Columns(sCol).Width
         End If
     End Sub
+    Private Sub DataGridView_PartList_ColumnWidthChanged(sender As Object, e As DataGridViewColumnEventArgs) Handles DataGridView_PartList.ColumnWidthChanged
+        Dim sCol As String = e.Column.Name
+        ' The PDF button column has no number and no stored width.
+        If sCol = "PDF" Then Exit Sub
+        Dim iCol As Integer = CType(Int(sCol.Substring(1)), Integer)
+        If DataGridView_PartList.RowCount > 0 Then
+            iPartsList_ColWidth(iCol) = DataGridView_PartList.Columns(sCol).Width
+        End If
+    End Sub
 End Class

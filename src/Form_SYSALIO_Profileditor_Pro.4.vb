@@ -95,22 +95,22 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
                         dPEdi_PricePerUnit = dPEdi_HGW_LL(i) * dPEdi_BasicPrice / 1000
                     Case 3               ' € / m
                         dPEdi_PricePerUnit = dPEdi_LL(i) / 1000 * dPEdi_BasicPrice
-                    Case 7               ' US $ / kg
+                    Case 7               ' CHF / kg
                         ' Foreign price units are converted to base currency by dividing by that
-                        ' currency's column 2 rate. The row is fixed per case (2 = US $, 3 = CHF,
+                        ' currency's column 2 rate. The row is fixed per case (2 = CHF, 3 = US $,
                         ' 4 = GBP, 5 = YEN), independent of the selected currency. The rate must
                         ' be non-zero: Val gives 0 for an empty or non-numeric field, and the
                         ' resulting infinite Double cannot be converted to Decimal.
                         dPEdi_PricePerUnit = dPEdi_HGW_LL(i) * dPEdi_BasicPrice / Val(sCurrencyField(2, 2))
-                    Case 8               ' US $ / t
+                    Case 8               ' CHF / t
                         dPEdi_PricePerUnit = dPEdi_HGW_LL(i) * dPEdi_BasicPrice / 1000 / Val(sCurrencyField(2, 2))
-                    Case 9               ' US $ / m
+                    Case 9               ' CHF / m
                         dPEdi_PricePerUnit = dPEdi_LL(i) / 1000 * dPEdi_BasicPrice / Val(sCurrencyField(2, 2))
-                    Case 13               ' CHF / kg
+                    Case 13               ' US $ / kg
                         dPEdi_PricePerUnit = dPEdi_HGW_LL(i) * dPEdi_BasicPrice / Val(sCurrencyField(3, 2))
-                    Case 14               ' CHF / t
+                    Case 14               ' US $ / t
                         dPEdi_PricePerUnit = dPEdi_HGW_LL(i) * dPEdi_BasicPrice / 1000 / Val(sCurrencyField(3, 2))
-                    Case 15               ' CHF / m
+                    Case 15               ' US $ / m
                         dPEdi_PricePerUnit = dPEdi_LL(i) / 1000 * dPEdi_BasicPrice / Val(sCurrencyField(3, 2))
                     Case 19               ' GBP / kg
                         dPEdi_PricePerUnit = dPEdi_HGW_LL(i) * dPEdi_BasicPrice / Val(sCurrencyField(4, 2))

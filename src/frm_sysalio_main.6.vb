@@ -377,28 +377,28 @@ Partial Public Class frm_sysalio_main
                     ' Per-piece codes ignore the volume: length 3000 and price 4 give 12.
                     dPreIS = (dLength / 1000) * dStBarProfile_Geo_KG_Per_M
 
-                Case 7 '"USD/M" 'US-$ per Meter
+                Case 7 '"CHF/M" 'Sfr per Meter
 
                     ' Foreign-currency codes divide by the rate in column 2 of that currency's row
-                    ' in sCurrencyField (row 2 for USD, 3 for CHF, 4 for CNY, 5 for CAD). That
+                    ' in sCurrencyField (row 2 for CHF, 3 for USD, 4 for GBP, 5 for JPY). That
                     ' rate cell must hold a nonzero number.
                     dPreIS = (((dStBarProfile_Geo_Volume_CBM * dLength) / 1000) * dStBarProfile_Geo_KG_Per_M) / Val(sCurrencyField(2, 2))
 
-                Case 8 '"USD/KG" 'US-$ per Kilogramm'
+                Case 8 '"CHF/KG" 'Sfr per Kilogramm'
 
                     dPreIS = ((((dStBarProfile_Geo_Volume_CBM * dLength) / 1000) * dStBarProfile_Geo_KG_Per_M) / 1000) / Val(sCurrencyField(2, 2))
 
-                Case 9 '"USD/ST" 'US-$ per stck'
+                Case 9 '"CHF/ST" ' Sfr per stck'
 
                     dPreIS = ((dLength / 1000) * dStBarProfile_Geo_KG_Per_M) / Val(sCurrencyField(2, 2))
 
-                Case 13 '"CHF/M" 'Sfr per Meter
+                Case 13 '"USD/M" 'US-$ per Meter
                     dPreIS = (((dStBarProfile_Geo_Volume_CBM * dLength) / 1000) * dStBarProfile_Geo_KG_Per_M) / Val(sCurrencyField(3, 2))
 
-                Case 14 '"CHF/KG" 'Sfr per Kilogramm'
+                Case 14 '"USD/KG" 'US-$ per Kilogramm'
                     dPreIS = ((((dStBarProfile_Geo_Volume_CBM * dLength) / 1000) * dStBarProfile_Geo_KG_Per_M) / 1000) / Val(sCurrencyField(3, 2))
 
-                Case 15 '"CHF/ST" ' Sfr per stck'
+                Case 15 '"USD/ST" 'US-$ per stck'
 
                     dPreIS = ((dLength / 1000) * dStBarProfile_Geo_KG_Per_M) / Val(sCurrencyField(3, 2))
 

@@ -404,6 +404,28 @@ Public Class frm_sysalio_settings
         ' Nothing on an Integer is 0, which means no error.
         Dim iFehler As Integer = Nothing
 
+        ' The checks come before any setting is taken, so a refused Apply followed by Cancel
+        ' leaves every setting as it was.
+        If RadioButtonTol3.Checked = True Then
+            'Test: Toleranz-Kombinationen?
+            If RadioButtonTol1_Plus.Checked = True And RadioButtonTol2_Plus.Checked = True Then
+                If Val(Replace(TextBox_LTol1.Text, ",", ".")) <= Val(Replace(TextBox_LTol2.Text, ",", ".")) Then
+                    iFehler = 9
+                    ' The jump skips Ini_Save and Close, so the dialog stays open with
+                    ' TextBox_LTol2 selected for correction.
+                    GoTo Weiter
+                End If
+            End If
+            ' Both minus: Tol1 must be smaller than Tol2 so that -Tol1 stays above -Tol2. For
+            ' example -0.2/-0.5 passes, while -0.5/-0.2 sets error 9.
+            If RadioButtonTol1_Minus.Checked = True And RadioButtonTol2_Minus.Checked = True Then
+                If Val(Replace(TextBox_LTol1.Text, ",", ".")) >= Val(Replace(TextBox_LTol2.Text, ",", ".")) Then
+                    iFehler = 9
+                    GoTo Weiter
+                End If
+            End If
+        End If
+
         bSetAutoUpdateCheck = CheckBox_VCheck.Checked
         bLoadLast = CheckBox_LoadLast.Checked
         bPartEditAddAlwaysExtended = CheckBox_PE_ext.Checked
@@ -431,24 +453,6 @@ Public Class frm_sysalio_settings
         sPE_Tol_Default(2) = ComboBox_TolClass.SelectedIndex
         If RadioButtonTol3.Checked = True Then
             sPE_Tol_Default(1) = 3
-
-            'Test: Toleranz-Kombinationen?
-            If RadioButtonTol1_Plus.Checked = True And RadioButtonTol2_Plus.Checked = True Then
-                If Val(Replace(TextBox_LTol1.Text, ",", ".")) <= Val(Replace(TextBox_LTol2.Text, ",", ".")) Then
-                    iFehler = 9
-                    ' The jump skips Ini_Save and Close, so the dialog stays open with
-                    ' TextBox_LTol2 selected for correction.
-                    GoTo Weiter
-                End If
-            End If
-            ' Both minus: Tol1 must be smaller than Tol2 so that -Tol1 stays above -Tol2. For
-            ' example -0.2/-0.5 passes, while -0.5/-0.2 sets error 9.
-            If RadioButtonTol1_Minus.Checked = True And RadioButtonTol2_Minus.Checked = True Then
-                If Val(Replace(TextBox_LTol1.Text, ",", ".")) >= Val(Replace(TextBox_LTol2.Text, ",", ".")) Then
-                    iFehler = 9
-                    GoTo Weiter
-                End If
-            End If
 
             ' Fields 3 and 4 hold signed text for the upper and lower value. Mode 1 means Tol1 is
             ' plus, mode 2 means minus. Tol2 takes its sign from iLTol2_Mode, and a value of zero

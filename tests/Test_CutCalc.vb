@@ -118,4 +118,47 @@ Module Test_CutCalc
         f.ComboBox_HZ.SelectedIndex = 0
         Check(f.Label_Schemes_Text.Text = "2 x" And sCLB_dyn_PL_Pos(1, 1) = "01 (1), 01 (3)", "scheme of two bars lists both parts: " & sCLB_dyn_PL_Pos(1, 1))
     End Sub
+
+    'Two sets of the parts list: the cut list's sum row holds both sets, as its rows add up.
+    Public Sub Test_CutCalc_SumRow_Sets()
+        Fresh_Folders("cutcalc_sum")
+        Start_Init()
+        CutCalc_Input(1)
+        sStBar_Profil_Typ(4) = "2" : sStBar_Profil_Typ(5) = "3"
+        bCutList_ShowSum = True : bCutList_ColVisible(19) = True : bCutList_ColVisible(20) = True
+        Dim f As frm_sysalio_main = sysalio.My.MyProject.Forms.frm_sysalio_main
+        f.Fill_DGV_PartsList()
+        f.TextBox_Stck_PL.Text = "2"
+        Run(f, "Button_Calc_Click")
+        Dim dMass, dPrice As Double
+        For r As Integer = 0 To iCutList_Count - 1
+            dMass = dMass + Num(CStr(f.DataGridView_CutList.Item("C19", r).Value))
+            dPrice = dPrice + Num(CStr(f.DataGridView_CutList.Item("C20", r).Value))
+        Next
+        Dim dSumMass As Double = Num(CStr(f.DataGridView_CutList.Item("C19", iCutList_Count).Value))
+        Dim dSumPrice As Double = Num(CStr(f.DataGridView_CutList.Item("C20", iCutList_Count).Value))
+        Check(iCutList_Count = 24 And dMass > 0 And dPrice > 0, "24 cuts with mass and price")
+        Check(Math.Abs(dSumMass - dMass) < 0.01 And Math.Abs(dSumPrice - dPrice) < 0.01, "sum row " & dSumMass & " / " & dSumPrice & ", rows add up to " & dMass & " / " & dPrice)
+    End Sub
+
+    'Without the bar-end allowance the per-bar view still shows the profile's cut allowance (1.5 mm).
+    Public Sub Test_CutCalc_CutAdd_NoEndAdd()
+        Fresh_Folders("cutcalc_cutadd")
+        Start_Init()
+        CutCalc_Input(1)
+        bUse_EndAdd = False : bUse_CutAdd_General = False
+        'part 1: steel profile 1, size 1, material 1 of the shipped sfp-01 (40x4 - S235JR, cut allowance 1.5)
+        sSYSALIO_PartsList(1, 5) = "2" : sSYSALIO_PartsList(1, 6) = "1" : sSYSALIO_PartsList(1, 7) = "1"
+        sSYSALIO_PartsList(1, 8) = "1" : sSYSALIO_PartsList(1, 9) = "1" : sSYSALIO_PartsList(1, 10) = "40x4 - S235JR"
+        iCutListViewMode = 4
+        Dim f As frm_sysalio_main = sysalio.My.MyProject.Forms.frm_sysalio_main
+        f.Fill_DGV_PartsList()
+        f.TextBox_Stck_PL.Text = "1"
+        Run(f, "Button_Calc_Click")
+        For h As Integer = 0 To f.ComboBox_HZ.Items.Count - 1
+            If CStr(f.ComboBox_HZ.Items(h)).Contains("40x4") Then f.ComboBox_HZ.SelectedIndex = h
+        Next
+        Check(f.Label_HZ_Text.Text.Contains("40x4") And Num(f.Label_CutAdd_Text.Text) = 1.5, "cut allowance 1.5 for 40x4, got " & f.Label_CutAdd_Text.Text)
+    End Sub
+
 End Module

@@ -185,4 +185,55 @@ Module Test_PartsList
         Check(String.Join(" ", lGold) = "1 3", "records 1 and 3 coloured as duplicates, got " & String.Join(" ", lGold))
     End Sub
 
+    'Simple (standard-bar) view after the expert view: Apply is open and the miter cuts are offered;
+    'miter 002 at 30 degrees costs 3 / cos 30 = 3.464 mm.
+    Public Sub Test_PartEdit_Simple_Miter()
+        Setup_Catalogue()
+        sStBar_Profil_Typ(9) = "3"
+        iPartEditMode = 1
+        Dim f As New frm_sysalio_partedit
+        f.Show()
+        Run(f, "Button_Advanced_Click")
+        Run(f, "Button_Advanced_Click")
+        Check(f.Button_Apply.Enabled And f.RadioButton_G02.Visible, "simple view: Apply open, miter 002 offered")
+        f.RadioButton_G02.Checked = True
+        f.TextBox_Length.Text = "1200"
+        f.TextBox_Alpha.Text = "30"
+        Run(f, "TextBox_Alpha_KeyUp", f.TextBox_Alpha, New KeyEventArgs(Keys.D0))
+        Check(Val(Replace(f.Label_ECuttingLoss_Alpha.Text, ",", ".")) = 3.464, "cutting loss 3.464, got " & f.Label_ECuttingLoss_Alpha.Text)
+        Run(f, "Button_Apply_Click")
+        Check(sSYSALIO_PartsList(1, 5) = "-1" And sSYSALIO_PartsList(1, 15) = "002" And sSYSALIO_PartsList(1, 17) = "30", "standard bar, miter 002 at 30")
+        f.Dispose()
+    End Sub
+
+    'The properties grid shows a material value under its caption as the language file gives it.
+    Public Sub Test_PartEdit_Properties_Caption()
+        Setup_Catalogue()
+        sLX_MatEdit(7) = "Dichte:"
+        sSProfil_Mat(1, 1, 8) = "7.85"
+        iPartEditMode = 1
+        Dim f As New frm_sysalio_partedit
+        Run(f, "frm_sysalio_partedit_Load")
+        Run(f, "Button_Advanced_Click")
+        f.RadioButton1.Checked = True
+        f.ComboBox_Mat.SelectedIndex = 0
+        Run(f, "Button_ShowProperties_Click")
+        Check(CStr(f.DataGridView_Properties.Item(0, 0).Value) = "Dichte:" And CStr(f.DataGridView_Properties.Item(1, 0).Value) = "7.85", "caption 'Dichte:', got " & CStr(f.DataGridView_Properties.Item(0, 0).Value))
+    End Sub
+
+    'A parts-list column width dragged after the last refill is the one saved and read back.
+    Public Sub Test_PartsList_ColWidth_Saved()
+        Fresh_Folders("partslist_width")
+        Start_Init()
+        Part_Set(1, 1, "1", "1000")
+        iPartsList_Count = 1
+        Dim m As New frm_sysalio_main
+        m.Fill_DGV_PartsList()
+        m.DataGridView_PartList.Columns("C3").Width = 151
+        Ini_Save(sAppDataFolder & "\PreCut\sysalio.ini")
+        iPartsList_ColWidth(3) = 0
+        Start_Init()
+        Check(iPartsList_ColWidth(3) = 151, "width 151 kept, got " & iPartsList_ColWidth(3))
+    End Sub
+
 End Module

@@ -121,4 +121,61 @@ Module Test_Settings
         Check(Not bPartsList_ColVisible(3) And iPartsList_PrintColAlignment(1) = 2 And iUnit_Area_Pointer_PartsList = 3, "read back")
     End Sub
 
+    'A standard-bar price in "US $/m" is converted with the US dollar rate: 2.5 US$/m x 1200 mm shown in US$ is 3.00.
+    Public Sub Test_Settings_PriceUnit_USD()
+        Fresh_Folders("price_usd")
+        Start_Init()
+        Dim f As New frm_sysalio_standardprops
+        f.Show()
+        f.ComboBox_Unit_BasicPrice.SelectedItem = "US $/m"
+        f.TextBox_BasicPrice.Text = "2.5"
+        Run(f, "Button_Apply_Click")
+        f.Dispose()
+        For i As Integer = 1 To iCurrencyCount
+            If sCurrencyField(i, 4) = "USD" Then iCurrencyPointer = i
+        Next
+        bPartEditAddAlwaysExtended = False
+        iPartEditMode = 1
+        Dim p As New frm_sysalio_partedit
+        Run(p, "frm_sysalio_partedit_Load")
+        p.TextBox_Length.Text = "1200"
+        Run(p, "TextBox_Length_Leave")
+        Check(Val(Replace(p.Label_EPreis_Wert.Text, ",", ".")) = 3, "3.00 US$, got " & p.Label_EPreis_Wert.Text)
+        iCurrencyPointer = 1
+    End Sub
+
+    Private WithEvents tMsgOK As Windows.Forms.Timer
+
+    'Answers the program's message boxes with their first button (OK).
+    Private Sub tMsgOK_Tick(sender As Object, e As EventArgs) Handles tMsgOK.Tick
+        For Each f As Form In Application.OpenForms
+            If f.GetType().Name.Contains("MessageBox") Then
+                For Each c As Control In f.Controls
+                    If TypeOf c Is Button Then CType(c, Button).PerformClick() : Exit Sub
+                Next
+            End If
+        Next
+    End Sub
+
+    'Cancel after a refused Apply (message 89: manual tolerance -0.5 / -0.2) keeps the tolerance default.
+    Public Sub Test_Settings_Cancel_After_Refused_Apply()
+        Fresh_Folders("settings_refused")
+        Start_Init()
+        sPE_Tol_Default(1) = "1"
+        If tMsgOK Is Nothing Then tMsgOK = New Windows.Forms.Timer With {.Interval = 100}
+        tMsgOK.Start()
+        Dim f As New frm_sysalio_settings
+        f.Show()
+        f.RadioButtonTol3.Checked = True
+        f.RadioButtonTol1_Minus.Checked = True
+        f.RadioButtonTol2_Minus.Checked = True
+        f.TextBox_LTol1.Text = "0.5"
+        f.TextBox_LTol2.Text = "0.2"
+        Run(f, "Button_Apply_Click")
+        Check(f.Visible, "refused Apply leaves the dialog open")
+        Run(f, "Button_Cancel_Click")
+        tMsgOK.Stop()
+        Check(sPE_Tol_Default(1) = "1", "tolerance mode kept, got " & sPE_Tol_Default(1))
+    End Sub
+
 End Module

@@ -337,11 +337,11 @@ Partial Public Class frm_sysalio_main
                     dCL_Lieferlaenge(t1) = dZuschnittL1
                     dCL_Lieferlaenge2(t1) = dZuschnittL2
 
+                    dCutLossBeta = Val(Trim(Replace(sSProfil_Typ(t2, Int((t3 - 1) * iSProfil_MatAnz(t2)) + iCL_ProfilTyp_Field(t1, 3), 9), ",", ".")))
+                    If bUse_CutAdd_General = True Then
+                        dCutLossBeta = dCutAdd_General
+                    End If
                     If bUse_EndAdd = True Then
-                        dCutLossBeta = Val(Trim(Replace(sSProfil_Typ(t2, Int((t3 - 1) * iSProfil_MatAnz(t2)) + iCL_ProfilTyp_Field(t1, 3), 9), ",", ".")))
-                        If bUse_CutAdd_General = True Then
-                            dCutLossBeta = dCutAdd_General
-                        End If
 
                         ' The usable bar length is stock minus end allowance minus clamp
                         ' allowance. For example, 6000 − 20 − 150 = 5830.
@@ -484,11 +484,11 @@ Partial Public Class frm_sysalio_main
                     dCL_Lieferlaenge(t1) = dZuschnittL1
                     dCL_Lieferlaenge2(t1) = dZuschnittL2
 
+                    dCutLossBeta = Val(Trim(Replace(sCProfil_Typ(t2, Int((t3 - 1) * iCProfil_MatAnz(t2)) + iCL_ProfilTyp_Field(t1, 3), 9), ",", ".")))
+                    If bUse_CutAdd_General = True Then
+                        dCutLossBeta = dCutAdd_General
+                    End If
                     If bUse_EndAdd = True Then
-                        dCutLossBeta = Val(Trim(Replace(sCProfil_Typ(t2, Int((t3 - 1) * iCProfil_MatAnz(t2)) + iCL_ProfilTyp_Field(t1, 3), 9), ",", ".")))
-                        If bUse_CutAdd_General = True Then
-                            dCutLossBeta = dCutAdd_General
-                        End If
 
                         dZuschnittL1 = dZuschnittL1 - dEndAdd
                         dZuschnittL2 = dZuschnittL2 - dEndAdd
@@ -629,11 +629,11 @@ Partial Public Class frm_sysalio_main
                     dCL_Lieferlaenge(t1) = dZuschnittL1
                     dCL_Lieferlaenge2(t1) = dZuschnittL2
 
+                    dCutLossBeta = Val(Trim(Replace(sVAProfil_Typ(t2, Int((t3 - 1) * iVAProfil_MatAnz(t2)) + iCL_ProfilTyp_Field(t1, 3), 9), ",", ".")))
+                    If bUse_CutAdd_General = True Then
+                        dCutLossBeta = dCutAdd_General
+                    End If
                     If bUse_EndAdd = True Then
-                        dCutLossBeta = Val(Trim(Replace(sVAProfil_Typ(t2, Int((t3 - 1) * iVAProfil_MatAnz(t2)) + iCL_ProfilTyp_Field(t1, 3), 9), ",", ".")))
-                        If bUse_CutAdd_General = True Then
-                            dCutLossBeta = dCutAdd_General
-                        End If
 
                         dZuschnittL1 = dZuschnittL1 - dEndAdd
                         dZuschnittL2 = dZuschnittL2 - dEndAdd
@@ -774,11 +774,11 @@ Partial Public Class frm_sysalio_main
                     dCL_Lieferlaenge(t1) = dZuschnittL1
                     dCL_Lieferlaenge2(t1) = dZuschnittL2
 
+                    dCutLossBeta = Val(Trim(Replace(sAluProfil_Typ(t2, Int((t3 - 1) * iAluProfil_MatAnz(t2)) + iCL_ProfilTyp_Field(t1, 3), 9), ",", ".")))
+                    If bUse_CutAdd_General = True Then
+                        dCutLossBeta = dCutAdd_General
+                    End If
                     If bUse_EndAdd = True Then
-                        dCutLossBeta = Val(Trim(Replace(sAluProfil_Typ(t2, Int((t3 - 1) * iAluProfil_MatAnz(t2)) + iCL_ProfilTyp_Field(t1, 3), 9), ",", ".")))
-                        If bUse_CutAdd_General = True Then
-                            dCutLossBeta = dCutAdd_General
-                        End If
 
                         dZuschnittL1 = dZuschnittL1 - dEndAdd
                         dZuschnittL2 = dZuschnittL2 - dEndAdd
@@ -919,11 +919,11 @@ Partial Public Class frm_sysalio_main
                     dCL_Lieferlaenge(t1) = dZuschnittL1
                     dCL_Lieferlaenge2(t1) = dZuschnittL2
 
+                    dCutLossBeta = Val(Trim(Replace(sBrassProfil_Typ(t2, Int((t3 - 1) * iBrassProfil_MatAnz(t2)) + iCL_ProfilTyp_Field(t1, 3), 9), ",", ".")))
+                    If bUse_CutAdd_General = True Then
+                        dCutLossBeta = dCutAdd_General
+                    End If
                     If bUse_EndAdd = True Then
-                        dCutLossBeta = Val(Trim(Replace(sBrassProfil_Typ(t2, Int((t3 - 1) * iBrassProfil_MatAnz(t2)) + iCL_ProfilTyp_Field(t1, 3), 9), ",", ".")))
-                        If bUse_CutAdd_General = True Then
-                            dCutLossBeta = dCutAdd_General
-                        End If
 
                         dZuschnittL1 = dZuschnittL1 - dEndAdd
                         dZuschnittL2 = dZuschnittL2 - dEndAdd

@@ -25,9 +25,12 @@ Partial Public Class frm_sysalio_main
         If iMainWindow_width < iForm_Width_Min Then iMainWindow_width = 1280
         If iMainWindow_height < iForm_Height_Min Then iMainWindow_height = 800
         Dim rScreen As Rectangle = Screen.PrimaryScreen.WorkingArea
-        Me.Size = New Size(Math.Min(iMainWindow_width, rScreen.Width), Math.Min(iMainWindow_height, rScreen.Height))
+        Me.Size = New Size(iMainWindow_width, iMainWindow_height)
+        If Me.Width > rScreen.Width Then Me.Width = rScreen.Width
+        If Me.Height > rScreen.Height Then Me.Height = rScreen.Height
         Me.Location = New Point(rScreen.Left + (rScreen.Width - Me.Width) \ 2, rScreen.Top + (rScreen.Height - Me.Height) \ 2)
-        If bMainWindow_maximized Then Me.WindowState = FormWindowState.Maximized
+        rBoundsRestore = Me.Bounds
+        If bMainWindow_maximized Then Me.Bounds = rScreen
 
         ' Timer1 flashes the trial label between these two colours.
         Label_SW.Visible = bShareware
@@ -63,8 +66,10 @@ Partial Public Class frm_sysalio_main
 
     Private Sub frm_sysalio_main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Project_SaveQuestion()
-        bMainWindow_maximized = (Me.WindowState = FormWindowState.Maximized)
-        If Me.WindowState = FormWindowState.Normal Then
+        If bMainWindow_maximized Then
+            iMainWindow_width = rBoundsRestore.Width
+            iMainWindow_height = rBoundsRestore.Height
+        ElseIf Me.WindowState = FormWindowState.Normal Then
             iMainWindow_width = Me.Width
             iMainWindow_height = Me.Height
         End If
@@ -84,18 +89,25 @@ Partial Public Class frm_sysalio_main
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
+    ' Maximised by hand, as Mono leaves WindowState to a window manager and reads it back as
+    ' Normal: the window fills the working area and keeps its bounds to restore.
+    Private rBoundsRestore As Rectangle
+
     Private Sub Label_W_Max_Click(sender As Object, e As EventArgs) Handles Label_W_Max.Click
-        If Me.WindowState = FormWindowState.Maximized Then
-            Me.WindowState = FormWindowState.Normal
+        If bMainWindow_maximized Then
+            bMainWindow_maximized = False
+            Me.Bounds = rBoundsRestore
         Else
-            Me.WindowState = FormWindowState.Maximized
+            rBoundsRestore = Me.Bounds
+            bMainWindow_maximized = True
+            Me.Bounds = Screen.FromControl(Me).WorkingArea
         End If
     End Sub
 
     ''' <summary>Stretches the window to the full height of the screen.</summary>
     Private Sub Label_W_Expand_Click(sender As Object, e As EventArgs) Handles Label_W_Expand.Click
         Dim rScreen As Rectangle = Screen.FromControl(Me).WorkingArea
-        Me.WindowState = FormWindowState.Normal
+        If bMainWindow_maximized Then Label_W_Max_Click(sender, e)
         Me.Top = rScreen.Top
         Me.Height = rScreen.Height
     End Sub
@@ -107,12 +119,14 @@ Partial Public Class frm_sysalio_main
     ''' <summary>Places the window on the left half, the right half or in the middle of the screen.</summary>
     Private Sub ComboBox_W_Pos_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles ComboBox_W_Pos.SelectionChangeCommitted
         Dim rScreen As Rectangle = Screen.FromControl(Me).WorkingArea
-        Me.WindowState = FormWindowState.Normal
+        Dim iHalf As Integer = rScreen.Width \ 2
+        If iHalf < iForm_Width_Min Then iHalf = iForm_Width_Min
+        If bMainWindow_maximized Then Label_W_Max_Click(sender, e)
         Select Case ComboBox_W_Pos.SelectedIndex
             Case 0
-                Me.Bounds = New Rectangle(rScreen.Left, rScreen.Top, Math.Max(rScreen.Width \ 2, iForm_Width_Min), rScreen.Height)
+                Me.Bounds = New Rectangle(rScreen.Left, rScreen.Top, iHalf, rScreen.Height)
             Case 1
-                Me.Bounds = New Rectangle(rScreen.Right - Math.Max(rScreen.Width \ 2, iForm_Width_Min), rScreen.Top, Math.Max(rScreen.Width \ 2, iForm_Width_Min), rScreen.Height)
+                Me.Bounds = New Rectangle(rScreen.Right - iHalf, rScreen.Top, iHalf, rScreen.Height)
             Case 2
                 Me.Location = New Point(rScreen.Left + (rScreen.Width - Me.Width) \ 2, rScreen.Top + (rScreen.Height - Me.Height) \ 2)
         End Select
@@ -145,18 +159,23 @@ Partial Public Class frm_sysalio_main
             If sender Is Me Then Me.Cursor = Border_Cursor(Border_At(e.Location))
             Exit Sub
         End If
-        If Me.WindowState = FormWindowState.Maximized Then Exit Sub
+        If bMainWindow_maximized Then Exit Sub
         Dim dx As Integer = Control.MousePosition.X - pMouseDown.X
         Dim dy As Integer = Control.MousePosition.Y - pMouseDown.Y
         Dim r As Rectangle = rBoundsDown
-        ' Border codes: 0 move, 1 left, 2 right, 4 top, 8 bottom, added up in the corners.
+        ' Border codes: 0 move, 1 left, 2 right, 4 top, 8 bottom, added up in the corners. A
+        ' border stops where the window would fall below its minimum size.
         If iSelectedBorder = 0 Then
             r.Offset(dx, dy)
         Else
-            If (iSelectedBorder And 1) <> 0 Then r = Rectangle.FromLTRB(Math.Min(r.Left + dx, r.Right - iForm_Width_Min), r.Top, r.Right, r.Bottom)
-            If (iSelectedBorder And 2) <> 0 Then r.Width = Math.Max(r.Width + dx, iForm_Width_Min)
-            If (iSelectedBorder And 4) <> 0 Then r = Rectangle.FromLTRB(r.Left, Math.Min(r.Top + dy, r.Bottom - iForm_Height_Min), r.Right, r.Bottom)
-            If (iSelectedBorder And 8) <> 0 Then r.Height = Math.Max(r.Height + dy, iForm_Height_Min)
+            If (iSelectedBorder And 1) <> 0 And r.Width - dx < iForm_Width_Min Then dx = r.Width - iForm_Width_Min
+            If (iSelectedBorder And 2) <> 0 And r.Width + dx < iForm_Width_Min Then dx = iForm_Width_Min - r.Width
+            If (iSelectedBorder And 4) <> 0 And r.Height - dy < iForm_Height_Min Then dy = r.Height - iForm_Height_Min
+            If (iSelectedBorder And 8) <> 0 And r.Height + dy < iForm_Height_Min Then dy = iForm_Height_Min - r.Height
+            If (iSelectedBorder And 1) <> 0 Then r = Rectangle.FromLTRB(r.Left + dx, r.Top, r.Right, r.Bottom)
+            If (iSelectedBorder And 2) <> 0 Then r.Width = r.Width + dx
+            If (iSelectedBorder And 4) <> 0 Then r = Rectangle.FromLTRB(r.Left, r.Top + dy, r.Right, r.Bottom)
+            If (iSelectedBorder And 8) <> 0 Then r.Height = r.Height + dy
         End If
         Me.Bounds = r
     End Sub
@@ -216,7 +235,7 @@ Partial Public Class frm_sysalio_main
         ComboBox_W_Pos.Location = New Point(Label_W_Pos.Left, 0)
         ComboBox_W_Pos.SendToBack()
         Label_W_Expand.Location = New Point(w - Label_W_Expand.Width, Panel_TB_Top.Top)
-        Label_W_Expand.Visible = (Me.WindowState = FormWindowState.Normal)
+        Label_W_Expand.Visible = Not bMainWindow_maximized
         Panel_TB_Top.Width = Label_W_Expand.Left - Panel_TB_Top.Left
 
         iTop = Panel_Top.Bottom + 1
@@ -229,7 +248,8 @@ Partial Public Class frm_sysalio_main
         Label_SB_DateTime.Left = w - Label_SB_DateTime.Width
         PictureBox_TrafficLight.Left = Label_SB_DateTime.Left - PictureBox_TrafficLight.Width - 2
 
-        Dim h As Integer = Math.Max(Panel_SB.Top - 1 - iTop, 20)
+        Dim h As Integer = Panel_SB.Top - 1 - iTop
+        If h < 20 Then h = 20
         For Each pnl As Panel In {Panel_DataGridView_PartList, Panel_DataGridView_CutList, Panel_DataGridView_OffcutList, Panel_DataGridView_OrderList}
             pnl.SetBounds(b, iTop, w, h)
             pnl.Controls(0).SetBounds(6, 6, w - 12, h - 12)
@@ -238,13 +258,18 @@ Partial Public Class frm_sysalio_main
         PictureBox_Bar.Width = w - 12
         ' The row above the bar keeps within the window: the Halbzeug panel (its text and buttons)
         ' gives up what the sum view's row lacks, and the panels right of it move along.
-        Dim dx As Integer = Math.Min(Math.Max(w - Panel_HZ.Left - 6 - Panel_ActualBar_Sum.Width - Panel_Actual_Scheme.Width - Panel_Schemes.Width - Panel_Cuttings.Width - 40, 200), 500) - Panel_HZ.Width
+        Dim dx As Integer = w - Panel_HZ.Left - 6 - Panel_ActualBar_Sum.Width - Panel_Actual_Scheme.Width - Panel_Schemes.Width - Panel_Cuttings.Width - 40
+        If dx < 200 Then dx = 200
+        If dx > 500 Then dx = 500
+        dx = dx - Panel_HZ.Width
         For Each c As Control In Panel_CutListBar.Controls
             If c.Top = Panel_HZ.Top And c.Left > Panel_HZ.Left Then c.Left += dx
         Next
         Panel_HZ.Width += dx : Label_HZ_Text.Width += dx : ComboBox_HZ.Width += dx
         Button_Combo_HZ.Left += dx : Button_CopyHZ.Left += dx
-        Panel_DataGridView_CutListBar.SetBounds(b, Panel_CutListBar.Bottom + 1, w, Math.Max(Panel_SB.Top - 2 - Panel_CutListBar.Bottom, 20))
+        h = Panel_SB.Top - 2 - Panel_CutListBar.Bottom
+        If h < 20 Then h = 20
+        Panel_DataGridView_CutListBar.SetBounds(b, Panel_CutListBar.Bottom + 1, w, h)
         ' The bar's figures stand in one row under the grid, as in the designer; each caption is
         ' as wide as its text, and the value and unit beside it move with it.
         iTop = Panel_DataGridView_CutListBar.Height - Panel_BarLength.Height - 10
@@ -456,7 +481,8 @@ Partial Public Class frm_sysalio_main
     ''' </summary>
     Private Sub Bitmap_Loader_C()
         Dim sIconFile As String
-        For i As Integer = 1 To Math.Min(iCProfil_Anz, 40)
+        For i As Integer = 1 To iCProfil_Anz
+            If i > 40 Then Exit For
             If sCProfil_IconFile(i) = "-" Or sCProfil_IconFile(i) = "" Then
                 sIconFile = Application.StartupPath & "\gfx\user_icons\user_" & i.ToString("00") & "_32x32.png"
             Else

@@ -55,4 +55,19 @@ Module Test_Project
         bStBar_UseProjectSettings = False
     End Sub
 
+    Public Sub Test_Project_Maximize_Restore()
+        Dim m As New frm_sysalio_main
+        Dim rWork As Rectangle = Screen.FromControl(m).WorkingArea
+        bMainWindow_maximized = False
+        m.Bounds = New Rectangle(rWork.Left + 50, rWork.Top + 40, 900, 600)
+        Run(m, "Label_W_Max_Click")
+        Check(bMainWindow_maximized And m.Bounds = rWork, "maximised to the working area")
+        Run(m, "Label_W_Max_Click")
+        Check(Not bMainWindow_maximized And m.Bounds = New Rectangle(rWork.Left + 50, rWork.Top + 40, 900, 600), "second click restores")
+        Run(m, "Label_W_Max_Click")
+        Run(m, "Label_W_Expand_Click")
+        Check(Not bMainWindow_maximized And m.Left = rWork.Left + 50 And m.Width = 900 And m.Top = rWork.Top And m.Height = rWork.Height, "Expand restores, then stretches")
+        m.Dispose()
+    End Sub
+
 End Module

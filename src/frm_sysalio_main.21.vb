@@ -65,7 +65,10 @@ Partial Public Class frm_sysalio_main
     End Sub
 
     Private Sub frm_sysalio_main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Project_SaveQuestion()
+        If Not Project_SaveQuestion() Then
+            e.Cancel = True
+            Exit Sub
+        End If
         If bMainWindow_maximized Then
             iMainWindow_width = rBoundsRestore.Width
             iMainWindow_height = rBoundsRestore.Height

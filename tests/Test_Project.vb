@@ -55,6 +55,45 @@ Module Test_Project
         bStBar_UseProjectSettings = False
     End Sub
 
+    'Issue 17: the main window's handlers; tAnswer answers their dialogs as a user would.
+    Private WithEvents tAnswer As Windows.Forms.Timer
+    Private sMsgCaption As String
+
+    'A message box is noted and answered Yes (or OK), the intro is closed, a file dialog is cancelled.
+    Private Sub tAnswer_Tick(sender As Object, e As EventArgs) Handles tAnswer.Tick
+        For Each f As Form In Application.OpenForms
+            If f.GetType().Name.Contains("MessageBox") Then
+                sMsgCaption = f.Text
+                If Click_Button(f, "Yes") Or Click_Button(f, "OK") Then Exit Sub
+            ElseIf TypeOf f Is frm_sysalio_intro Then
+                f.Close()
+                Exit Sub
+            ElseIf f.GetType().Name = "DialogForm" Then
+                If Click_Button(f, "Cancel") Then Exit Sub
+            End If
+        Next
+    End Sub
+
+    Private Function Click_Button(ByVal c As Control, ByVal sText As String) As Boolean
+        For Each k As Control In c.Controls
+            If TypeOf k Is Button And k.Text.Replace("&", "") = sText Then
+                CType(k, Button).PerformClick()
+                Return True
+            End If
+            If Click_Button(k, sText) Then Return True
+        Next
+        Return False
+    End Function
+
+    Private Function Main_Form(ByVal sName As String) As frm_sysalio_main
+        Fresh_Folders(sName)
+        Start_Init()
+        sMsgCaption = ""
+        If tAnswer Is Nothing Then tAnswer = New Windows.Forms.Timer With {.Interval = 200}
+        tAnswer.Start()
+        Return New frm_sysalio_main
+    End Function
+
     Public Sub Test_Project_Maximize_Restore()
         Dim m As New frm_sysalio_main
         Dim rWork As Rectangle = Screen.FromControl(m).WorkingArea
@@ -67,6 +106,27 @@ Module Test_Project
         Run(m, "Label_W_Max_Click")
         Run(m, "Label_W_Expand_Click")
         Check(Not bMainWindow_maximized And m.Left = rWork.Left + 50 And m.Width = 900 And m.Top = rWork.Top And m.Height = rWork.Height, "Expand restores, then stretches")
+        m.Dispose()
+    End Sub
+
+    Public Sub Test_Project_SaveQuestion_Cancelled()
+        Dim m As frm_sysalio_main = Main_Form("savequestion")
+        Dim sFile As String = IO.Path.Combine(sAppDataFolder, "one.sysalio")
+        iPartsList_Count = 1
+        Project_Save(sFile)
+        iPartsList_Count = 2
+        bProjectChanged_Save = True
+        Run(m, "Button_NewProject_Click")
+        Check(sMsgCaption = sLX_MSG(120, 1), "save question asked")
+        Check(iPartsList_Count = 2 And bProjectChanged_Save, "New stops")
+        m.Project_Open(sFile)
+        Check(iPartsList_Count = 2 And bProjectChanged_Save And Not bProjectLoaded, "Open stops")
+        Dim eClose As New FormClosingEventArgs(CloseReason.UserClosing, False)
+        Run(m, "frm_sysalio_main_FormClosing", m, eClose)
+        Check(eClose.Cancel And iPartsList_Count = 2, "closing stops")
+        tAnswer.Stop()
+        bProjectChanged_Save = False
+        iPartsList_Count = 0
         m.Dispose()
     End Sub
 

@@ -47,11 +47,16 @@ Partial Module mdl_basic_io
     ''' <summary>
     ''' Reads a project written by Project_Save into the parts list, the project description, the
     ''' project's standard-bar settings (made the active set when the project uses them) and the AS
-    ''' project data. A file without the tag is no project: False, and nothing is changed.
+    ''' project data. A file without the tag, or one DB_Load cannot split (a text file with LF line
+    ''' ends and more than 99 tabs), is no project: False, and nothing is changed.
     ''' </summary>
     Public Function Project_Load(ByVal sFName As String) As Boolean
         ' A missing file: DB_Load shows its message and leaves sDB_Field as it was.
-        DB_Load(sFName, vbTab)
+        Try
+            DB_Load(sFName, vbTab)
+        Catch
+            Return False
+        End Try
         If Not FileExists(sFName) OrElse Trim(sDB_Field(0, 0)) <> "SYSALIO046-PartsList" Then Return False
 
         iPartsList_Count = Val(sDB_Field(0, 1))

@@ -130,4 +130,19 @@ Module Test_Project
         m.Dispose()
     End Sub
 
+    Public Sub Test_Project_Open_LF_Text()
+        Dim m As frm_sysalio_main = Main_Form("open_lf")
+        Dim sFile As String = IO.Path.Combine(sAppDataFolder, "list.txt")
+        Dim sText As String = ""
+        For i As Integer = 1 To 60
+            sText = sText & "part " & i & vbTab & "2" & vbTab & "1000" & vbLf
+        Next
+        IO.File.WriteAllText(sFile, sText)
+        m.Project_Open(sFile)
+        Check(sMsgCaption = sLX_MSG(105, 1), "message 105, got '" & sMsgCaption & "'")
+        Check(Not bProjectLoaded, "nothing opened")
+        tAnswer.Stop()
+        m.Dispose()
+    End Sub
+
 End Module

@@ -145,4 +145,24 @@ Module Test_Project
         m.Dispose()
     End Sub
 
+    Public Sub Test_Project_New_DefaultBar()
+        Dim m As frm_sysalio_main = Main_Form("new_bar")
+        Dim sFile As String = IO.Path.Combine(sAppDataFolder, "bar.sysalio")
+        Dim dDefault As Double = dStdBar_Length
+        For i As Integer = 0 To 18
+            sStBar_Project(i) = sStBar_Default(i)
+        Next
+        sStBar_Project(18) = (dDefault + 500).ToString
+        bStBar_UseProjectSettings = True
+        iPartsList_Count = 0
+        Project_Save(sFile)
+        bStBar_UseProjectSettings = False
+        m.Project_Open(sFile)
+        Check(dStdBar_Length = dDefault + 500, "the project's bar is active")
+        Run(m, "Button_NewProject_Click")
+        Check(Not bStBar_UseProjectSettings And dStdBar_Length = dDefault And sStBar_Project(18) = "", "New starts with the default bar")
+        tAnswer.Stop()
+        m.Dispose()
+    End Sub
+
 End Module

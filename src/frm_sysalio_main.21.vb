@@ -62,6 +62,13 @@ Partial Public Class frm_sysalio_main
                 Fill_DGV_PartsList()
             End If
         End If
+        ' "Check for a new version at program start": the Help tab's check, which here reports
+        ' only a newer version (bUpdateCheck_manuell False).
+        If bSetAutoUpdateCheck Then
+            bUpdateCheck_manuell = False
+            bUpdateCheck_ShowMessage = True
+            WebBrowser1.Navigate("https://www.lormelin.example/version/sysalio4.php?v=" & sVC_Content)
+        End If
     End Sub
 
     Private Sub frm_sysalio_main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing

@@ -165,4 +165,18 @@ Module Test_Project
         m.Dispose()
     End Sub
 
+    Public Sub Test_Project_Start_UpdateCheck()
+        Dim m As frm_sysalio_main = Main_Form("update_check")
+        bLoadLast = False
+        bUpdate_ExchangeRates = False
+        bSetAutoUpdateCheck = True
+        bUpdateCheck_manuell = True
+        bUpdateCheck_ShowMessage = False
+        Run(m, "frm_sysalio_main_Shown")
+        Check(bUpdateCheck_ShowMessage And Not bUpdateCheck_manuell, "the start's update check")
+        bSetAutoUpdateCheck = False
+        tAnswer.Stop()
+        m.Dispose()
+    End Sub
+
 End Module

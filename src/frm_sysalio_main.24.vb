@@ -68,21 +68,24 @@ Partial Public Class frm_sysalio_main
         If ComboBox_HZ.SelectedIndex < 0 Then Exit Sub
         Dim n, b, k As Integer
         Dim iMaxPos As Integer = 0
-        Dim dicBar As New Dictionary(Of String, Integer)
         iCutListBar_HZ_Pointer = ComboBox_HZ.SelectedIndex + 1
         ReDim sSYSALIO_CutListBars(iCutList_Count)
         iCutListBars_StangenAnz = 0
+        ' Names of one group differ only in the zero-padded bar number, so text order is bar order:
+        ' b stops at the first bar not before the name, where a new name goes in.
         For n = 1 To iCutList_Count
-            If iSYSALIO_CutList(n, 0) = iCutListBar_HZ_Pointer AndAlso Not dicBar.ContainsKey(sSYSALIO_CutList(n, 1)) Then
-                dicBar.Add(sSYSALIO_CutList(n, 1), 0)
-                iCutListBars_StangenAnz = iCutListBars_StangenAnz + 1
-                sSYSALIO_CutListBars(iCutListBars_StangenAnz) = sSYSALIO_CutList(n, 1)
+            If iSYSALIO_CutList(n, 0) = iCutListBar_HZ_Pointer Then
+                For b = 1 To iCutListBars_StangenAnz
+                    If sSYSALIO_CutListBars(b) >= sSYSALIO_CutList(n, 1) Then Exit For
+                Next
+                If sSYSALIO_CutListBars(b) <> sSYSALIO_CutList(n, 1) Then
+                    For k = iCutListBars_StangenAnz To b Step -1
+                        sSYSALIO_CutListBars(k + 1) = sSYSALIO_CutListBars(k)
+                    Next
+                    sSYSALIO_CutListBars(b) = sSYSALIO_CutList(n, 1)
+                    iCutListBars_StangenAnz = iCutListBars_StangenAnz + 1
+                End If
             End If
-        Next
-        ' Names of one group differ only in the zero-padded bar number, so text order is bar order.
-        Array.Sort(sSYSALIO_CutListBars, 1, iCutListBars_StangenAnz)
-        For b = 1 To iCutListBars_StangenAnz
-            dicBar(sSYSALIO_CutListBars(b)) = b
         Next
 
         Dim sScheme(iCutListBars_StangenAnz) As String
@@ -92,7 +95,9 @@ Partial Public Class frm_sysalio_main
         Dim iFirst(iCutListBars_StangenAnz) As Integer
         For n = 1 To iCutList_Count
             If iSYSALIO_CutList(n, 0) = iCutListBar_HZ_Pointer Then
-                b = dicBar(sSYSALIO_CutList(n, 1))
+                For b = 1 To iCutListBars_StangenAnz
+                    If sSYSALIO_CutListBars(b) = sSYSALIO_CutList(n, 1) Then Exit For
+                Next
                 iCutPosAnzahl(b) = iCutPosAnzahl(b) + 1
                 If iCutPosAnzahl(b) > iMaxPos Then iMaxPos = iCutPosAnzahl(b)
                 sScheme(b) = sScheme(b) & sSYSALIO_CutList(n, 11) & "|" & sSYSALIO_CutList(n, 12) & "|" & sSYSALIO_CutList(n, 15) & "|" & sSYSALIO_CutList(n, 17) & "|" & sSYSALIO_CutList(n, 18) & ";"
@@ -119,7 +124,9 @@ Partial Public Class frm_sysalio_main
         Dim iRow(iCutListBars_StangenAnz) As Integer
         For n = 1 To iCutList_Count
             If iSYSALIO_CutList(n, 0) = iCutListBar_HZ_Pointer Then
-                b = dicBar(sSYSALIO_CutList(n, 1))
+                For b = 1 To iCutListBars_StangenAnz
+                    If sSYSALIO_CutListBars(b) = sSYSALIO_CutList(n, 1) Then Exit For
+                Next
                 iRow(b) = iRow(b) + 1
                 If sCLB_dyn_lfd_Nr(iFirst(b), iRow(b)) = "" Then
                     sCLB_dyn_lfd_Nr(iFirst(b), iRow(b)) = sSYSALIO_CutList(n, 0)

@@ -604,9 +604,10 @@ Partial Public Class Form_SYSALIO_Import
                     iFi = 0
                 End If
 
-            Else
+            ElseIf iFi <= iFA Then
 
                 ' wenn das Array != ";" dann übertragen ins sImport_ClipboardField
+                ' Fields beyond the array, which row 1 sizes, are dropped.
                 sImport_ClipboardField(iZi, iFi) &= CV.Substring(i - 1, 1)
             End If
 
@@ -632,24 +633,24 @@ Partial Public Class Form_SYSALIO_Import
                 ' not imported has 0 and is skipped.
                 If iSeq(ii + 1) < 1 Then
                     sSYSALIO_ImportPartsList(i, ii) = "-"
-                    Continue For
+                Else
+                    Try
+                        ' wenn Feld-Nummer leer war setzte - dann min-Wert
+                        If sImport_ClipboardField(i, iSeq(ii + 1) - 1) = Nothing Then
+                            sImport_ClipboardField(i, iSeq(ii + 1) - 1) = "-"
+                        End If
+
+                        sSYSALIO_ImportPartsList(i, ii) = sImport_ClipboardField(i, iSeq(ii + 1) - 1)
+
+                    Catch ex As Exception
+
+                        ' Any index outside the clipboard array ends here. The cell becomes "-"
+                        ' and the warning flag is set, while the import still goes on.
+                        sSYSALIO_ImportPartsList(i, ii) = "-"
+                        iErrCnt = 1
+
+                    End Try
                 End If
-                Try
-                    ' wenn Feld-Nummer leer war setzte - dann min-Wert
-                    If sImport_ClipboardField(i, iSeq(ii + 1) - 1) = Nothing Then
-                        sImport_ClipboardField(i, iSeq(ii + 1) - 1) = "-"
-                    End If
-
-                    sSYSALIO_ImportPartsList(i, ii) = sImport_ClipboardField(i, iSeq(ii + 1) - 1)
-
-                Catch ex As Exception
-
-                    ' Any index outside the clipboard array ends here. The cell becomes "-"
-                    ' and the warning flag is set, while the import still goes on.
-                    sSYSALIO_ImportPartsList(i, ii) = "-"
-                    iErrCnt = 1
-
-                End Try
             Next
         Next
 

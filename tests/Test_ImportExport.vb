@@ -146,4 +146,18 @@ Module Test_ImportExport
         Check(sRows(0) = "01;1;Z,1;100,5" And sRows(2) = "03;3;Z,3;300,5", "rows: " & sRows(0))
     End Sub
 
+    'Issue 19.1: clipboard rows with two and three fields more than the first row; the extra fields are dropped.
+    Public Sub Test_Import_Clipboard_LongRows()
+        Dim f As Form_SYSALIO_Import = Import_Form("import_long")
+        f.CheckBox_DeleteColumnHeader.Checked = False
+        Clipboard.SetText("1" & vbTab & "1" & vbTab & "A" & vbTab & "Rail" & vbTab & "100" & vbLf &
+                          "2" & vbTab & "2" & vbTab & "B" & vbTab & "Post" & vbTab & "200" & vbTab & "x" & vbTab & "y" & vbLf &
+                          "3" & vbTab & "3" & vbTab & "C" & vbTab & "Bar" & vbTab & "300" & vbTab & "x" & vbTab & "y" & vbTab & "z")
+
+        Run(f, "Button_Import_Clipboard_Click")
+
+        Check(iPartsList_Count = 3, "three parts: " & iPartsList_Count)
+        Check(sSYSALIO_PartsList(2, 4) = "Post" And sSYSALIO_PartsList(3, 4) = "Bar" And sSYSALIO_PartsList(3, 11) = "300", "long rows")
+    End Sub
+
 End Module

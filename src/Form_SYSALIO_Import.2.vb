@@ -418,6 +418,12 @@ Partial Public Class Form_SYSALIO_Import
         Button_Imp_Save.Enabled = RadioButton_ImpConfig.Checked
     End Sub
 
+    ' Sortiermodus gewechselt: Spaltennummern und ihre Eingabefelder neu setzen
+    Private Sub RadioButton_SortMode_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton_SortModeFixed.CheckedChanged, RadioButton_SortModeManual.CheckedChanged
+        Init_Import()
+        Button_Imp_Save.Enabled = RadioButton_ImpConfig.Checked
+    End Sub
+
     ' Trennzeichen für Importdatei
     Private Sub Get_Import_Separator()
         ' If none of the three is checked, the previous separator code stays.

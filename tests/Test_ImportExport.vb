@@ -160,4 +160,15 @@ Module Test_ImportExport
         Check(sSYSALIO_PartsList(2, 4) = "Post" And sSYSALIO_PartsList(3, 4) = "Bar" And sSYSALIO_PartsList(3, 11) = "300", "long rows")
     End Sub
 
+    'Issue 19.3: switching the sort mode sets the column-number boxes at once (manual: those of the checked columns).
+    Public Sub Test_Import_SortMode()
+        Dim f As Form_SYSALIO_Import = Import_Form("import_sort")
+
+        f.RadioButton_SortModeFixed.Checked = True
+        Check(f.TextBox_Pos.Enabled = False And f.TextBox_Length.Text = "5", "fixed: boxes locked, numbered in order")
+        f.RadioButton_SortModeManual.Checked = True
+
+        Check(f.TextBox_Pos.Enabled And f.TextBox_Length.Enabled And f.TextBox_HZ.Enabled = False, "manual: boxes of checked columns open")
+    End Sub
+
 End Module

@@ -196,7 +196,8 @@ Partial Public Class Form_SYSALIO_Import
     End Sub
 
     ''' <summary>
-    ''' Opens the save dialog with no name. If no file was chosen, it falls back to standard mode.
+    ''' Opens the save dialog with no name. If no file was chosen, it falls back to standard mode;
+    ''' otherwise the file is loaded, which enables its controls.
     ''' </summary>
     Private Sub Init_NewConfig()
         Panel_ImportConfig2.Visible = True
@@ -206,6 +207,8 @@ Partial Public Class Form_SYSALIO_Import
         SYSALIO_ImportSaveFileDialog("")
         If sImp_Config_FileNameFull.Length < 8 Then
             RadioButton_ImpStandard.Checked = True
+        Else
+            SYSALIO_ImportConfig_Load(sImp_Config_FileNameFull)
         End If
     End Sub
 

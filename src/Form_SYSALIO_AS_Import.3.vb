@@ -423,7 +423,7 @@ Tol_Error:
         SYSALIO_Import_AS(sAS_LastImportedFileNameFull)
     End Sub
 
-    Friend Sub SYSALIO_Import_AS(ByVal sSYSALIO_FName As String)
+    Private Sub SYSALIO_Import_AS(ByVal sSYSALIO_FName As String)
         Dim X As Integer, Y As Integer
 
         bImp_Config_AutoExtend = CheckBox_Config_AutoExtend.Checked

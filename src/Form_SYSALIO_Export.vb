@@ -424,7 +424,7 @@ Public Class Form_SYSALIO_Export
         End Using
     End Sub
 
-    Friend Sub SYSALIO_Export(sSYSALIO_FName As String)
+    Private Sub SYSALIO_Export(sSYSALIO_FName As String)
         ' Exporting first copies the checkboxes into the shared flags and writes the settings
         ' file. Everything below reads those flags, not the checkboxes, so an export also keeps
         ' unsaved dialog changes.

@@ -268,7 +268,7 @@ Ende:
 
 	End Sub
 
-	Friend Sub SYSALIO_ImportConfig_Load(ByVal sSYSALIO_FName As String)
+	Private Sub SYSALIO_ImportConfig_Load(ByVal sSYSALIO_FName As String)
 
 		Label_IMP_FileName.Text = sLX_Import(55)
 		DB_Load(sSYSALIO_FName, vbTab)

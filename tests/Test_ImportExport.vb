@@ -88,7 +88,7 @@ Module Test_ImportExport
         f.SYSALIO_ImportConfig_Save(sFile)
         sImp_Config_Field(0, 1) = "" : sImp_Config_Field(20, 1) = ""
 
-        f.SYSALIO_ImportConfig_Load(sFile)
+        Run(f, "SYSALIO_ImportConfig_Load", sFile)
 
         Check(sImp_Config_Field(0, 1) = "Workshop" And sImp_Config_Field(4, 3) = "1" And sImp_Config_Field(10, 3) = "5", "configuration rows loaded")
         Check(f.SYSALIO_Auto_Assign(" KVH60x120 ", "C24") = 20 And f.SYSALIO_Auto_Assign("KVH60x120", "C30") = 0, "assignment found")
@@ -108,7 +108,7 @@ Module Test_ImportExport
             "A2;1;Post;KVH60x120;C30;1800;0;0;0;0" & vbCrLf &
             "A3;4;Strut;FL10x100;GL24;950;0;0;0;0" & vbCrLf, System.Text.Encoding.UTF8)
 
-        f.SYSALIO_Import_AS(sFile)
+        Run(f, "SYSALIO_Import_AS", sFile)
 
         Check(iPartsList_Count = 3, "three parts: " & iPartsList_Count)
         Check(sASteel_Import_PD(1) = "Hall 3" And sASteel_Import_PD(10) = "Drafter" And sPDescr(1) = "P-0815", "project data")
@@ -139,7 +139,7 @@ Module Test_ImportExport
         iSYSALIO_ExportMode = 2
         Dim sFile As String = IO.Path.Combine(sUserDataFolder, "parts.csv")
 
-        f.SYSALIO_Export(sFile)
+        Run(f, "SYSALIO_Export", sFile)
 
         Dim sRows() As String = IO.File.ReadAllText(sFile).Split({vbCrLf, vbCr}, StringSplitOptions.RemoveEmptyEntries)
         Check(sRows.Length = 3, "three rows: " & sRows.Length)

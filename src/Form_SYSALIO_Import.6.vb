@@ -40,7 +40,7 @@ Partial Public Class Form_SYSALIO_Import
                 End If
             Next
 
-            'positions-nummer (also number / key)
+            'positions-nummer (auch Nummer / Schlüssel)
             sSYSALIO_PartsList2(i, 0) = i.ToString
             If sField(0) <> "-" Then
                 sSYSALIO_PartsList2(i, 1) = sField(0)
@@ -76,7 +76,7 @@ Partial Public Class Form_SYSALIO_Import
             sSYSALIO_PartsList2(i, 9) = "0"
             sSYSALIO_PartsList2(i, 10) = sStBar_Profil_Typ(1)
 
-            ' Importkonfiguration: a matching assignment of Halbzeug and material sets columns 5 to 10.
+            ' Import configuration: a matching assignment of semi-finished part and material sets columns 5 to 10.
             If RadioButton_ImpConfig.Checked = True Then
                 iProfilCatPos = SYSALIO_Auto_Assign(sField(4), sField(5))
                 If iProfilCatPos > 0 Then
@@ -109,7 +109,7 @@ Partial Public Class Form_SYSALIO_Import
                 sSYSALIO_PartsList2(i, ii) = "0"
             Next
 
-            ' Halbzeug + Werkstoff werden zur Bemerkung, so part edit recognises the imported row.
+            ' Halbzeug + Werkstoff werden zur Bemerkung, an der die Teilebearbeitung die importierte Zeile erkennt.
             If bCol(4) = True Or bCol(5) = True Then
                 sSYSALIO_PartsList2(i, 23) = sField(4) & " · " & sField(5) & " · (imported)"
             Else
@@ -129,10 +129,10 @@ Partial Public Class Form_SYSALIO_Import
     ''' <summary>
     ''' Returns the row (20 to 19 + iImp_Config_Anz) of sImp_Config_Field whose assignment matches
     ''' the imported Halbzeug and material, or 0. Columns 3 to 8 of that row hold HA-ID, A-ID,
-    ''' GFX-ID, DIM-ID, MAT-ID and the description. It reads only globals, because the AS import
-    ''' calls it on a form that was never shown.
+    ''' GFX-ID, DIM-ID, MAT-ID and the description. It is Shared and reads only globals, so the AS
+    ''' import calls it without creating the import form (whose designer would set iLTol1_Mode).
     ''' </summary>
-    Public Function SYSALIO_Auto_Assign(ByVal sImp_HZ As String, ByVal sImp_Mat As String) As Integer
+    Public Shared Function SYSALIO_Auto_Assign(ByVal sImp_HZ As String, ByVal sImp_Mat As String) As Integer
         For iRow As Integer = 20 To 19 + iImp_Config_Anz
             If Trim(sImp_Config_Field(iRow, 1)) = Trim(sImp_HZ) And Trim(sImp_Config_Field(iRow, 2)) = Trim(sImp_Mat) Then
                 Return iRow

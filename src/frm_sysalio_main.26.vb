@@ -1,8 +1,8 @@
 Partial Public Class frm_sysalio_main
     Inherits System.Windows.Forms.Form
 
-    ' The import and export forms are opened as default instances: the AS import calls
-    ' Form_SYSALIO_Import.SYSALIO_Auto_Assign and the assignments dialog reads both import forms.
+    ' The import and export forms are opened as default instances: the assignments dialog reads
+    ' both import forms.
 
     'Button Import
     Private Sub Button_Import_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Import.Click

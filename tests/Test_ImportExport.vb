@@ -91,7 +91,7 @@ Module Test_ImportExport
         Run(f, "SYSALIO_ImportConfig_Load", sFile)
 
         Check(sImp_Config_Field(0, 1) = "Workshop" And sImp_Config_Field(4, 3) = "1" And sImp_Config_Field(10, 3) = "5", "configuration rows loaded")
-        Check(f.SYSALIO_Auto_Assign(" KVH60x120 ", "C24") = 20 And f.SYSALIO_Auto_Assign("KVH60x120", "C30") = 0, "assignment found")
+        Check(Form_SYSALIO_Import.SYSALIO_Auto_Assign(" KVH60x120 ", "C24") = 20 And Form_SYSALIO_Import.SYSALIO_Auto_Assign("KVH60x120", "C30") = 0, "assignment found")
     End Sub
 
     'An Advance Steel CSV: ten project data rows, then three parts of grades the converter does not map.
@@ -169,6 +169,27 @@ Module Test_ImportExport
         f.RadioButton_SortModeManual.Checked = True
 
         Check(f.TextBox_Pos.Enabled And f.TextBox_Length.Enabled And f.TextBox_HZ.Enabled = False, "manual: boxes of checked columns open")
+    End Sub
+
+    'Issue 19.4: the AS import with the manual default tolerance +0/-1, run twice ("import again") with no import form made
+    'before: the parts get "0 / - 1" and the default tolerance stays 3 1 0 -1.
+    Public Sub Test_Import_AS_ManualTolerance()
+        Fresh_PartsList("import_as_tol")
+        Forms.Form_SYSALIO_Import = Nothing
+        Forms.Form_SYSALIO_AS_Import = Nothing
+        Dim f As Form_SYSALIO_AS_Import = Forms.Form_SYSALIO_AS_Import
+        Run(f, "Form_SYSALIO_AS_Import_Load")
+        sAS_LastImportedFileNameFull = IO.Path.Combine(sUserDataFolder, "as.csv")
+        IO.File.WriteAllText(sAS_LastImportedFileNameFull, "Hall 3" & vbCrLf & "P-1" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf &
+            "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "A1;2;Rafter;KVH60x120;C24;2400;0;0;0;0" & vbCrLf)
+
+        For i As Integer = 1 To 2
+            iPartsList_Count = 0
+            Run(f, "Button_Import_AS_again_Click")
+        Next
+
+        Check(sSYSALIO_PartsList(1, 14) = "0 / - 1" And sSYSALIO_PartsList(1, 13) = "-1", "part tolerance: " & sSYSALIO_PartsList(1, 14))
+        Check(sPE_Tol_Default(1) = "3" And sPE_Tol_Default(3) = "0" And sPE_Tol_Default(4) = "-1", "default tolerance: " & String.Join(" ", sPE_Tol_Default))
     End Sub
 
 End Module

@@ -88,10 +88,10 @@ Module Test_ImportExport
         f.SYSALIO_ImportConfig_Save(sFile)
         sImp_Config_Field(0, 1) = "" : sImp_Config_Field(20, 1) = ""
 
-        f.SYSALIO_ImportConfig_Load(sFile)
+        Run(f, "SYSALIO_ImportConfig_Load", sFile)
 
         Check(sImp_Config_Field(0, 1) = "Workshop" And sImp_Config_Field(4, 3) = "1" And sImp_Config_Field(10, 3) = "5", "configuration rows loaded")
-        Check(f.SYSALIO_Auto_Assign(" KVH60x120 ", "C24") = 20 And f.SYSALIO_Auto_Assign("KVH60x120", "C30") = 0, "assignment found")
+        Check(Form_SYSALIO_Import.SYSALIO_Auto_Assign(" KVH60x120 ", "C24") = 20 And Form_SYSALIO_Import.SYSALIO_Auto_Assign("KVH60x120", "C30") = 0, "assignment found")
     End Sub
 
     'An Advance Steel CSV: ten project data rows, then three parts of grades the converter does not map.
@@ -108,7 +108,7 @@ Module Test_ImportExport
             "A2;1;Post;KVH60x120;C30;1800;0;0;0;0" & vbCrLf &
             "A3;4;Strut;FL10x100;GL24;950;0;0;0;0" & vbCrLf, System.Text.Encoding.UTF8)
 
-        f.SYSALIO_Import_AS(sFile)
+        Run(f, "SYSALIO_Import_AS", sFile)
 
         Check(iPartsList_Count = 3, "three parts: " & iPartsList_Count)
         Check(sASteel_Import_PD(1) = "Hall 3" And sASteel_Import_PD(10) = "Drafter" And sPDescr(1) = "P-0815", "project data")
@@ -139,11 +139,57 @@ Module Test_ImportExport
         iSYSALIO_ExportMode = 2
         Dim sFile As String = IO.Path.Combine(sUserDataFolder, "parts.csv")
 
-        f.SYSALIO_Export(sFile)
+        Run(f, "SYSALIO_Export", sFile)
 
         Dim sRows() As String = IO.File.ReadAllText(sFile).Split({vbCrLf, vbCr}, StringSplitOptions.RemoveEmptyEntries)
         Check(sRows.Length = 3, "three rows: " & sRows.Length)
         Check(sRows(0) = "01;1;Z,1;100,5" And sRows(2) = "03;3;Z,3;300,5", "rows: " & sRows(0))
+    End Sub
+
+    'Issue 19.1: clipboard rows with two and three fields more than the first row; the extra fields are dropped.
+    Public Sub Test_Import_Clipboard_LongRows()
+        Dim f As Form_SYSALIO_Import = Import_Form("import_long")
+        f.CheckBox_DeleteColumnHeader.Checked = False
+        Clipboard.SetText("1" & vbTab & "1" & vbTab & "A" & vbTab & "Rail" & vbTab & "100" & vbLf &
+                          "2" & vbTab & "2" & vbTab & "B" & vbTab & "Post" & vbTab & "200" & vbTab & "x" & vbTab & "y" & vbLf &
+                          "3" & vbTab & "3" & vbTab & "C" & vbTab & "Bar" & vbTab & "300" & vbTab & "x" & vbTab & "y" & vbTab & "z")
+
+        Run(f, "Button_Import_Clipboard_Click")
+
+        Check(iPartsList_Count = 3, "three parts: " & iPartsList_Count)
+        Check(sSYSALIO_PartsList(2, 4) = "Post" And sSYSALIO_PartsList(3, 4) = "Bar" And sSYSALIO_PartsList(3, 11) = "300", "long rows")
+    End Sub
+
+    'Issue 19.3: switching the sort mode sets the column-number boxes at once (manual: those of the checked columns).
+    Public Sub Test_Import_SortMode()
+        Dim f As Form_SYSALIO_Import = Import_Form("import_sort")
+
+        f.RadioButton_SortModeFixed.Checked = True
+        Check(f.TextBox_Pos.Enabled = False And f.TextBox_Length.Text = "5", "fixed: boxes locked, numbered in order")
+        f.RadioButton_SortModeManual.Checked = True
+
+        Check(f.TextBox_Pos.Enabled And f.TextBox_Length.Enabled And f.TextBox_HZ.Enabled = False, "manual: boxes of checked columns open")
+    End Sub
+
+    'Issue 19.4: the AS import with the manual default tolerance +0/-1, run twice ("import again") with no import form made
+    'before: the parts get "0 / - 1" and the default tolerance stays 3 1 0 -1.
+    Public Sub Test_Import_AS_ManualTolerance()
+        Fresh_PartsList("import_as_tol")
+        Forms.Form_SYSALIO_Import = Nothing
+        Forms.Form_SYSALIO_AS_Import = Nothing
+        Dim f As Form_SYSALIO_AS_Import = Forms.Form_SYSALIO_AS_Import
+        Run(f, "Form_SYSALIO_AS_Import_Load")
+        sAS_LastImportedFileNameFull = IO.Path.Combine(sUserDataFolder, "as.csv")
+        IO.File.WriteAllText(sAS_LastImportedFileNameFull, "Hall 3" & vbCrLf & "P-1" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf &
+            "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "A1;2;Rafter;KVH60x120;C24;2400;0;0;0;0" & vbCrLf)
+
+        For i As Integer = 1 To 2
+            iPartsList_Count = 0
+            Run(f, "Button_Import_AS_again_Click")
+        Next
+
+        Check(sSYSALIO_PartsList(1, 14) = "0 / - 1" And sSYSALIO_PartsList(1, 13) = "-1", "part tolerance: " & sSYSALIO_PartsList(1, 14))
+        Check(sPE_Tol_Default(1) = "3" And sPE_Tol_Default(3) = "0" And sPE_Tol_Default(4) = "-1", "default tolerance: " & String.Join(" ", sPE_Tol_Default))
     End Sub
 
 End Module

@@ -50,7 +50,8 @@ Partial Public Class Form_SYSALIO_Import
             ' Positionsnummern ausrichten: mit Nullen auf die Breite der Zeilenzahl (mindestens 2)
             ' auffüllen, wie beim AS-Import ("1" wird "01", bei 250 Zeilen "001").
             If CheckBox_Pos_Adjusting.Checked = True Or sField(0) = "-" Then
-                Dim iWidth As Integer = Math.Max(2, iCount.ToString.Length)
+                Dim iWidth As Integer = iCount.ToString.Length
+                If iWidth < 2 Then iWidth = 2
                 sSYSALIO_PartsList2(i, 1) = sSYSALIO_PartsList2(i, 1).PadLeft(iWidth, "0"c)
             End If
             'anzahl

@@ -23,6 +23,21 @@ Module TestRunner
         Next
     End Sub
 
+    'Answers an open message box with its first button (OK); True when there was one.
+    Public Function MsgBox_OK() As Boolean
+        For Each f As Form In Application.OpenForms
+            If f.GetType().Name.Contains("MessageBox") Then
+                For Each c As Control In f.Controls
+                    If TypeOf c Is Button Then
+                        CType(c, Button).PerformClick()
+                        Return True
+                    End If
+                Next
+            End If
+        Next
+        Return False
+    End Function
+
     'A fresh user folder for a test: the program's data folders point into it.
     Public Function Fresh_Folders(ByVal sName As String) As String
         Dim sRoot As String = IO.Path.Combine(IO.Path.GetTempPath(), "sysalio_tests", sName)

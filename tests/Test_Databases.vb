@@ -108,13 +108,7 @@ Module Test_Databases
     End Sub
 
     Private Sub tDW_Msg_Tick(sender As Object, e As EventArgs) Handles tDW_Msg.Tick
-        For Each f As Form In Application.OpenForms
-            If f.GetType().Name.Contains("MessageBox") Then
-                For Each c As Control In f.Controls
-                    If TypeOf c Is Button Then CType(c, Button).PerformClick() : Exit Sub
-                Next
-            End If
-        Next
+        MsgBox_OK()
     End Sub
 
     'A size named like the selected row is refused on Add; a user material's type rows carry its own name.

@@ -6,12 +6,9 @@ Module Test_Editors
 
     'Answers the program's modal dialogs: message boxes get their first button (OK), the size dialog gets the next size name and Apply.
     Private Sub tDriver_Tick(sender As Object, e As EventArgs) Handles tDriver.Tick
+        If MsgBox_OK() Then Exit Sub
         For Each f As Form In Application.OpenForms
-            If f.GetType().Name.Contains("MessageBox") Then
-                For Each c As Control In f.Controls
-                    If TypeOf c Is Button Then CType(c, Button).PerformClick() : Exit Sub
-                Next
-            ElseIf TypeOf f Is frm_sysalio_datawizard_dim AndAlso f.Visible AndAlso qSizes.Count > 0 Then
+            If TypeOf f Is frm_sysalio_datawizard_dim AndAlso f.Visible AndAlso qSizes.Count > 0 Then
                 CType(f, frm_sysalio_datawizard_dim).TextBox_Bez.Text = qSizes.Dequeue()
                 Run(f, "Button_OK_Click")
                 Exit Sub

@@ -138,13 +138,7 @@ Module Test_Settings
 
     'Answers the program's message boxes with their first button (OK).
     Private Sub tMsgOK_Tick(sender As Object, e As EventArgs) Handles tMsgOK.Tick
-        For Each f As Form In Application.OpenForms
-            If f.GetType().Name.Contains("MessageBox") Then
-                For Each c As Control In f.Controls
-                    If TypeOf c Is Button Then CType(c, Button).PerformClick() : Exit Sub
-                Next
-            End If
-        Next
+        MsgBox_OK()
     End Sub
 
     'Cancel after a refused Apply (message 89: manual tolerance -0.5 / -0.2) keeps the tolerance default.

@@ -16,12 +16,12 @@ Module Test_ValueFinder
         Dim f As New frm_sysalio_valuefinder
         bVF_Search_Steel = True : bVF_Search_Stainless = True : bVF_Search_Alu = True : bVF_Search_Brass = True : bVF_Search_User = True
 
-        ' Aq 22 cm² ± 5 %: HEA 100 (21.236) and A 45 (22.1) in the steel catalogue.
+        ' Aq 22 cm² ± 5 %: HEA 100 (21.236) and KS A 45 (22.1) in the steel catalogue.
         iVF_Typ = 1 : dVF_Value = 22 : iVF_CalcMode = 1 : dVF_Tol_Percent = 5
         f.Calc_Tol()
         Check(dVF_Tol_Value = 1.1D, "5 % of 22")
         f.VF_Search()
-        Check(bVF_SearchSuccessful And iVF_HitsCount = 2 And Hits(f) = "HEA 100;A 45;", "two sizes: " & Hits(f))
+        Check(bVF_SearchSuccessful And iVF_HitsCount = 2 And Hits(f) = "HEA 100;KS A 45;", "two sizes: " & Hits(f))
         Check(iVF_HAuswahl = 2 And sVF_Profil_Bez = sSProfil_Bez(iVF_Auswahl, iLanguage) And sVF_GFX_File = sSProfil_GFX(iVF_Auswahl), "first hit chosen")
         Check(f.PictureBox_GFX.Image IsNot Nothing, "profile picture shown")
 
@@ -33,7 +33,7 @@ Module Test_ValueFinder
         Check(iVF_HitsCount = 2, "± 1: two")
         dVF_Tol_Value = 0.5D
         f.VF_Search()
-        Check(iVF_HitsCount = 1 And Hits(f) = "A 45;", "± 0.5: one")
+        Check(iVF_HitsCount = 1 And Hits(f) = "KS A 45;", "± 0.5: one")
 
         ' Steel not ticked: neither.
         bVF_Search_Steel = False
@@ -56,7 +56,7 @@ Module Test_ValueFinder
         Dim f As New frm_sysalio_valuefinder
         f.Show()
         Run(f, "Button_Search_Click")
-        Check(f.Label_Hits.Text = sLX_ValueFinder(16) & " 2" And Hits(f) = "60x5 - S235JR;60x5 - S355J2;", "SHS 60x5 in both steels: " & Hits(f))
+        Check(f.Label_Hits.Text = sLX_ValueFinder(16) & " 2" And Hits(f) = "QRO warm 60x5 - S235JR;QRO warm 60x5 - S355J2;", "SHS 60x5 in both steels: " & Hits(f))
         f.Close()
     End Sub
 

@@ -147,9 +147,9 @@ Module Test_CutCalc
         Start_Init()
         CutCalc_Input(1)
         bUse_EndAdd = False : bUse_CutAdd_General = False
-        'part 1: steel profile 1, size 1, material 1 of the shipped sfp-01 (QRO warm 40x4 - S235JR, cut allowance 1.5)
+        'part 1: steel profile 1, size 1, material 1 of the shipped sfp-01 (QRO warm 40x40x4 - S235JR, cut allowance 1.5)
         sSYSALIO_PartsList(1, 5) = "2" : sSYSALIO_PartsList(1, 6) = "1" : sSYSALIO_PartsList(1, 7) = "1"
-        sSYSALIO_PartsList(1, 8) = "1" : sSYSALIO_PartsList(1, 9) = "1" : sSYSALIO_PartsList(1, 10) = "QRO warm 40x4 - S235JR"
+        sSYSALIO_PartsList(1, 8) = "1" : sSYSALIO_PartsList(1, 9) = "1" : sSYSALIO_PartsList(1, 10) = "QRO warm 40x40x4 - S235JR"
         iCutListViewMode = 4
         Dim f As frm_sysalio_main = sysalio.My.MyProject.Forms.frm_sysalio_main
         f.Fill_DGV_PartsList()

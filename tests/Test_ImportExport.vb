@@ -192,8 +192,9 @@ Module Test_ImportExport
         Check(sPE_Tol_Default(1) = "3" And sPE_Tol_Default(3) = "0" And sPE_Tol_Default(4) = "-1", "default tolerance: " & String.Join(" ", sPE_Tol_Default))
     End Sub
 
-    'The AS import finds a shipped steel size: the size names start with the short designation, which the
-    'match cuts off (RHS100x50x5 is "RRO warm 100x50x5", 10.99 kg/m); a size not in the catalogue stays unresolved.
+    'The AS import finds shipped steel sizes: the size names start with the short designation, which the
+    'match cuts off (RHS100x50x5 is "RRO warm 100x50x5", 10.99 kg/m; QRO60x5 is looked up as 60x60x5); a size
+    'not in the catalogue stays unresolved.
     Public Sub Test_Import_AS_ShippedSize()
         Fresh_PartsList("import_as_shipped")
         iImp_Config_Anz = 0
@@ -202,7 +203,7 @@ Module Test_ImportExport
         Dim sFile As String = IO.Path.Combine(sUserDataFolder, "as.csv")
         IO.File.WriteAllText(sFile, "Hall 3" & vbCrLf & "P-1" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf &
             "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "A1;2;Frame;RHS100x50x5;S235JR;1000;0;0;0;0" & vbCrLf &
-            "A2;1;Post;RHS100x50x4;S235JR;500;0;0;0;0" & vbCrLf, System.Text.Encoding.UTF8)
+            "A2;1;Post;RHS100x50x4;S235JR;500;0;0;0;0" & vbCrLf & "A3;1;Rail;QRO60x5;S235JR;500;0;0;0;0" & vbCrLf, System.Text.Encoding.UTF8)
 
         Run(f, "SYSALIO_Import_AS", sFile)
         Dim m As New frm_sysalio_main
@@ -210,7 +211,8 @@ Module Test_ImportExport
 
         Check(sSYSALIO_PartsList(1, 5) = "2" And sSYSALIO_PartsList(1, 6) = "2" And sSYSALIO_PartsList(1, 8) = "2" And sSYSALIO_PartsList(1, 10) = "RRO warm 100x50x5 - S235JR", "RHS 100x50x5 found: " & sSYSALIO_PartsList(1, 10))
         Check(Val(sSYSALIO_PartsList(1, 26)) = 21.98, "mass of two 1 m bars 21.98 kg, got " & sSYSALIO_PartsList(1, 26))
-        Check(iPartsList_Count = 2 And sSYSALIO_PartsList(2, 5) = "-1", "100x50x4 unresolved")
+        Check(iPartsList_Count = 3 And sSYSALIO_PartsList(2, 5) = "-1", "100x50x4 unresolved")
+        Check(sSYSALIO_PartsList(3, 10) = "QRO warm 60x60x5 - S235JR", "QRO 60x5 found: " & sSYSALIO_PartsList(3, 10))
     End Sub
 
 End Module

@@ -56,7 +56,7 @@ Module Test_ValueFinder
         Dim f As New frm_sysalio_valuefinder
         f.Show()
         Run(f, "Button_Search_Click")
-        Check(f.Label_Hits.Text = sLX_ValueFinder(16) & " 2" And Hits(f) = "QRO warm 60x5 - S235JR;QRO warm 60x5 - S355J2;", "SHS 60x5 in both steels: " & Hits(f))
+        Check(f.Label_Hits.Text = sLX_ValueFinder(16) & " 2" And Hits(f) = "QRO warm 60x60x5 - S235JR;QRO warm 60x60x5 - S355J2;", "SHS 60x5 in both steels: " & Hits(f))
         f.Close()
     End Sub
 

@@ -119,7 +119,7 @@ Module Test_PartsList
     End Sub
 
     'Price from the type row's rate (column 4, unit code 1 = mass x length x rate); a profile without an
-    'area column (code 12/60) gets no area from its designation text (shipped layout: "50x5" in column 0).
+    'area column (code 12/60) gets no area from its designation text ("50x5" in column 0).
     Public Sub Test_PartsList_Mass_Price()
         Setup_Catalogue()
         iSProfil_GeoAnz(1) = 2

@@ -47,17 +47,23 @@ Module Test_Print
         Return Global.sysalio.My.MyProject.Forms.frm_sysalio_main
     End Function
 
-    Public Sub Test_Print_PartsList()
+    'iCount parts in the main window's parts list, the parts list chosen for printing.
+    Private Function PartsList_Printed(ByVal iCount As Integer) As frm_sysalio_main
         Dim fMain As frm_sysalio_main = Main_Form()
-        Check(bShareware, "unregistered program")
-        For i As Integer = 1 To 30
+        For i As Integer = 1 To iCount
             Part_Set(i, 2, "1", (1000 + i).ToString)
         Next
-        iPartsList_Count = 30
+        iPartsList_Count = iCount
         fMain.Fill_DGV_PartsList()
+        iPrintListType = 1
+        Return fMain
+    End Function
+
+    Public Sub Test_Print_PartsList()
+        Dim fMain As frm_sysalio_main = PartsList_Printed(30)
+        Check(bShareware, "unregistered program")
         Check(fMain.DataGridView_PartList.Rows.Count = 30, "30 parts in the grid")
 
-        iPrintListType = 1
         bPartsList_PrintProjectDescription = False
         iPartsList_PrintFont = 1
         iPartsList_GFX_PrintSize = 0
@@ -151,13 +157,7 @@ Module Test_Print
 
     'Issue 21: the preview of the parts list (landscape) shows the whole page; Mono's preview pages are portrait.
     Public Sub Test_Print_Preview_Landscape()
-        Dim fMain As frm_sysalio_main = Main_Form()
-        For i As Integer = 1 To 4
-            Part_Set(i, 2, "1", (1000 + i).ToString)
-        Next
-        iPartsList_Count = 4
-        fMain.Fill_DGV_PartsList()
-        iPrintListType = 1
+        PartsList_Printed(4)
         Dim f As New frm_sysalio_print
         Run(f, "Init_ZH")
         f.PrintDocument1.DefaultPageSettings.Landscape = True
@@ -174,11 +174,7 @@ Module Test_Print
 
     'Issue 21: shortened column headings stay inside their columns (measured bold, with the "...").
     Public Sub Test_Print_Headings_Fit()
-        Dim fMain As frm_sysalio_main = Main_Form()
-        Part_Set(1, 2, "1", "1001")
-        iPartsList_Count = 1
-        fMain.Fill_DGV_PartsList()
-        iPrintListType = 1
+        PartsList_Printed(1)
         bPartsList_PrintProjectDescription = False
         Dim bmp As Drawing.Bitmap
         Dim bShareware_Old As Boolean = bShareware
@@ -201,11 +197,7 @@ Module Test_Print
     'Issue 19: with the AS project data in place of the description, the list page prints the fields switched on
     'in sAS_PD_Print in slot order (landscape: slot 7 is row 1 of the third column, value at 140 + 714).
     Public Sub Test_Print_ASProjectData()
-        Dim fMain As frm_sysalio_main = Main_Form()
-        Part_Set(1, 2, "1", "1001")
-        iPartsList_Count = 1
-        fMain.Fill_DGV_PartsList()
-        iPrintListType = 1
+        PartsList_Printed(1)
         bPartsList_PrintProjectDescription = True
         For i As Integer = 1 To 10
             sASteel_Import_PD(i) = "Feld " & i & " mit langem Inhalt"

@@ -28,7 +28,7 @@ Partial Module mdl_sysalio_calc
     ''' (1 .. dims), then the result slots that the Calc_* routine fills (dims+1 .. iDW_Standard_End).
     ''' Codes as in technical_values_&lt;lang&gt;.txt (e.g. 11 Aq cm², 12 Am', 14 Iy = Iz, 15 Iy, 16 Iz,
     ''' 22 Wel,y = Wel,z, 23 Wel,y, 24 Wel,z, 56 Wel,y min, 32 It, 33 Wt, 39/40 Wpl); 136 inner Am',
-    ''' 137/138 ez1/ez2 and 139 v were added for slots that had no row.
+    ''' 137/138 ez1/ez2, 139 v and 140 ys were added for slots that had no row.
     ''' </summary>
     Public Function Template_TechnicalValues(iAqTyp As Integer) As Integer()
         Dim sCodes As String
@@ -39,7 +39,7 @@ Partial Module mdl_sysalio_calc
             Case 6 : sCodes = "4,5,18,68,67,6,47,48,11,12,30,31,15,16,19,20,62,53,23,24,39,40,32,33" 'Calc_Fl_hohl
             Case 9 : sCodes = "9,7,46,11,12,14,17,62,53,22,39,32,33" 'Calc_Rd
             Case 12 : sCodes = "9,7,78,46,11,12,30,54,55,15,16,23,57,56,32,33,17,62,53,40" 'Calc_Halbrund
-            Case 13 : sCodes = "5,4,9,7,78,79,46,11,12,30,55,54,115,15,16,62,53,23,24" 'Calc_Flachhalbrund
+            Case 13 : sCodes = "5,4,9,7,78,79,46,11,12,30,55,54,140,15,16,62,53,23,24" 'Calc_Flachhalbrund
             Case 10 : sCodes = "66,18,64,59,58,47,48,11,12,136,14,17,62,53,22,39,32,33" 'Calc_Rohr
             Case 14 : sCodes = "66,64,18,59,58,47,48,11,12,136,14,17,62,53,22,39,32,33" 'Calc_Hohlrundstab
             Case 11 : sCodes = "45,133,65,46,11,12,111,112,14,17,62,53,24,23,32,33" 'Calc_Skt

@@ -32,7 +32,7 @@ Module Test_Language
         Units_BasicPrice_Load()
         Check(iUnit_BasicPrice_Count = 30 And sUnit_BasicPrice(1, 4) = "SYSALIO" And sUnit_BasicPrice(4, 4) = "-", "basic price units")
         Technical_Values_Load()
-        Check(iTechnical_Values_Count = 139 And sTechnical_Values(113, 3) = "mm" And sTechnical_Values(102, 3) = "°", "technical values")
+        Check(iTechnical_Values_Count = 140 And sTechnical_Values(113, 3) = "mm" And sTechnical_Values(102, 3) = "°", "technical values")
         VF_Types_Load()
         Check(iVF_Types_Count = 9, "value finder types")
         AreaCalc_Types_Load()

@@ -11,7 +11,13 @@ Module TestRunner
     'with oArgs or, if none are given, as its control would (sender Nothing, EventArgs.Empty).
     Public Sub Run(ByVal f As Object, ByVal sName As String, ByVal ParamArray oArgs() As Object)
         Dim m As MethodInfo = f.GetType().GetMethod(sName, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public)
-        If m.GetParameters().Length = 0 Then m.Invoke(f, Nothing) Else m.Invoke(f, If(oArgs.Length > 0, oArgs, New Object() {Nothing, EventArgs.Empty}))
+        If m.GetParameters().Length = 0 Then
+            m.Invoke(f, Nothing)
+        ElseIf oArgs.Length > 0 Then
+            m.Invoke(f, oArgs)
+        Else
+            m.Invoke(f, New Object() {Nothing, EventArgs.Empty})
+        End If
     End Sub
 
     'Sets every column width of the given grids (the ini gives them in the program) to iWidth.
@@ -68,6 +74,7 @@ Module TestRunner
             Next
         Next
         Console.WriteLine(iPassed & " passed, " & iFailed & " failed")
-        Return If(iFailed = 0, 0, 1)
+        If iFailed > 0 Then Return 1
+        Return 0
     End Function
 End Module

@@ -178,10 +178,10 @@ Public Class Form_SYSALIO_AS_ProjectData
             Try
                 ' Datum 
                 Dim ddate = CDate(sASteel_Import_PD(7))
-                DateTimePicker_Auftrag.Checked = True
                 ' Rebuilding the value from year, month and day drops any time part. A stored date
                 ' of today then stays within MaxDate, which is today at midnight.
                 DateTimePicker_Auftrag.Value = New Date(ddate.Year, ddate.Month, ddate.Day)
+                DateTimePicker_Auftrag.Checked = True
             Catch ex As Exception
                 '
             End Try
@@ -196,9 +196,9 @@ Public Class Form_SYSALIO_AS_ProjectData
             Try
                 ' Datum 
                 Dim ddate = CDate(sASteel_Import_PD(9))
-                DateTimePicker_Konstruktion.Checked = True
                 ' The time part is dropped here for the same reason as for the order date.
                 DateTimePicker_Konstruktion.Value = New Date(ddate.Year, ddate.Month, ddate.Day)
+                DateTimePicker_Konstruktion.Checked = True
             Catch ex As Exception
                 '
             End Try
@@ -361,16 +361,16 @@ Public Class Form_SYSALIO_AS_ProjectData
     '******************************************************************************
     Private Sub DateTimePicker_Auftrag_Leave(sender As Object, e As EventArgs) Handles DateTimePicker_Auftrag.Leave
         '
-        TextBox_Datum_Auftrag.Text = DateTimePicker_Auftrag.Text
+        If DateTimePicker_Auftrag.Checked Then TextBox_Datum_Auftrag.Text = DateTimePicker_Auftrag.Text
         '
     End Sub
     ''' <summary>
     ''' Apply saves the hidden text box, not the picker, and that box is refreshed only when the
-    ''' picker loses focus. The same holds for the order date.
+    ''' picker loses focus while it is checked. The same holds for the order date.
     ''' </summary>
     Private Sub DateTimePicker_Konstruktion_Leave(sender As Object, e As EventArgs) Handles DateTimePicker_Konstruktion.Leave
         '
-        TextBox_Datum_Konstruktion.Text = DateTimePicker_Konstruktion.Text
+        If DateTimePicker_Konstruktion.Checked Then TextBox_Datum_Konstruktion.Text = DateTimePicker_Konstruktion.Text
         '
     End Sub
 

@@ -192,6 +192,17 @@ Module Test_ImportExport
         Check(sPE_Tol_Default(1) = "3" And sPE_Tol_Default(3) = "0" And sPE_Tol_Default(4) = "-1", "default tolerance: " & String.Join(" ", sPE_Tol_Default))
     End Sub
 
+    'Issue 31: an order date after today leaves the picker unticked, and leaving the picker keeps the stored date.
+    Public Sub Test_AS_ProjectData_FutureDate()
+        For i As Integer = 1 To 10 : sASteel_Import_PD(i) = "-" : Next
+        sASteel_Import_PD(7) = Date.Today.AddDays(3).ToShortDateString : sAS_PD_Print = "1111111111"
+        Dim f As New Form_SYSALIO_AS_ProjectData
+        Run(f, "Form_SYSALIO_AS_ProjectData_Load")
+        Run(f, "DateTimePicker_Auftrag_Leave")
+        Check(Not f.DateTimePicker_Auftrag.Checked And f.TextBox_Datum_Auftrag.Text = sASteel_Import_PD(7), "order date kept: " & f.TextBox_Datum_Auftrag.Text)
+        f.Dispose()
+    End Sub
+
     'The AS import finds shipped steel sizes: the size names start with the short designation, which the
     'match cuts off (RHS100x50x5 is "RRO warm 100x50x5", 10.99 kg/m; QRO60x5 is looked up as 60x60x5); a size
     'not in the catalogue stays unresolved.

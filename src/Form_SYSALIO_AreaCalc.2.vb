@@ -441,7 +441,7 @@ Partial Public Class Form_SYSALIO_AreaCalc
 
                     c = a - (b / 2)
                     ac = b / 2
-                    ah = (((c / 2) * c * b) + ((((((4 * ac) / 3) / Math.PI) + c) * Math.PI / 4) * ac ^ 2)) / ((c * b) + (0.7853981633974483 * ac ^ 2))
+                    ah = (((c / 2) * c * b) + ((((((4 * ac) / 3) / Math.PI) + c) * Math.PI / 2) * ac ^ 2)) / ((c * b) + (1.5707963267948966 * ac ^ 2))
                     ad = a - ah
                     al = b / 2
                     at = (2 * c + b) + ((Math.PI * b) / 2)
@@ -697,6 +697,12 @@ Partial Public Class Form_SYSALIO_AreaCalc
                         GoTo label_ERROR
                     ElseIf c = 0 Or c >= (a + b) Then
                         varError = 3
+                        GoTo label_ERROR
+                    ElseIf a >= (b + c) Then
+                        varError = 1
+                        GoTo label_ERROR
+                    ElseIf b >= (a + c) Then
+                        varError = 2
                         GoTo label_ERROR
                     End If
 

@@ -21,7 +21,29 @@ Module Test_Calculators
         f.TextBox_Anz.Text = "3"
         Run(f, "Calc_Area")
         Check(f.Label_Ages.Text = "6", "three pieces")
+        'Issue 31: the half round of the one-end-round rectangle weighs its full area; a kite whose side a is longer
+        'than b + c is refused with the message instead of crashing.
+        f.RadioButton_Area6.Checked = True
+        f.TextBox_Inp1.Text = "100" : f.TextBox_Inp2.Text = "40"
+        Run(f, "Calc_Area")
+        Check(Cell(f.DataGridView_Results, 2) = "48" And Cell(f.DataGridView_Results, 3) = "52", "l1, l2 of 100 x 40, was " & Cell(f.DataGridView_Results, 2))
+        f.RadioButton_Area11.Checked = True
+        f.TextBox_Inp1.Text = "5000" : f.TextBox_Inp2.Text = "5000" : f.TextBox_Inp3.Text = "6000"
+        Run(f, "Calc_Area")
+        Check(f.Label_A.Text = "24", "kite 5, 5, 6 m")
+        If tMsgOK Is Nothing Then tMsgOK = New Windows.Forms.Timer With {.Interval = 100}
+        tMsgOK.Start()
+        f.TextBox_Inp1.Text = "20000"
+        Run(f, "Calc_Area")
+        tMsgOK.Stop()
+        Check(f.Label_A.Text = "24", "side a too long is refused")
         f.Close()
+    End Sub
+
+    Private WithEvents tMsgOK As Windows.Forms.Timer
+
+    Private Sub tMsgOK_Tick(sender As Object, e As EventArgs) Handles tMsgOK.Tick
+        MsgBox_OK()
     End Sub
 
     Public Sub Test_BendingCalc_Example()

@@ -256,7 +256,7 @@ Partial Public Class Form_SYSALIO_AreaCalc
                             ' A separator typed into an empty box becomes "0.", so the text never
                             ' starts with a bare ".".
                             If .Text.Length = 0 Then : .AppendText("0.") : e.Handled = True
-                            Else : .AppendText(".") : e.Handled = True
+                            Else : .SelectedText = "." : e.Handled = True
                             End If
                     End Select
 
@@ -283,7 +283,7 @@ Partial Public Class Form_SYSALIO_AreaCalc
         With TextBox_Inp1
             ' Val reads only the leading number, so text that does not start with one counts as
             ' zero and is reset to "0".
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then : .Text = "0"
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then : .Text = "0"
             Else
                 If Mid(.Text, 1, 1) = "." Then : .Text = "0" & .Text
                 Else
@@ -310,7 +310,7 @@ Partial Public Class Form_SYSALIO_AreaCalc
                 Case 44, 46
                     If .Text.IndexOf(".") > -1 Then e.Handled = True : Exit Sub
                     If .Text.Length = 0 Then : .AppendText("0.") : e.Handled = True
-                    Else : .AppendText(".") : e.Handled = True
+                    Else : .SelectedText = "." : e.Handled = True
                     End If
                 Case 48
                     If .Text.IndexOf("0") = 0 And .Text.Length = 1 Then e.Handled = True : Exit Sub
@@ -326,7 +326,7 @@ Partial Public Class Form_SYSALIO_AreaCalc
     ''' </summary>
     Private Sub TextBox_Inp2_Leave(sender As Object, e As EventArgs) Handles TextBox_Inp2.Leave
         With TextBox_Inp2
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then : .Text = "0"
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then : .Text = "0"
             Else
                 If Mid(.Text, 1, 1) = "." Then : .Text = "0" & .Text
                 Else
@@ -349,7 +349,7 @@ Partial Public Class Form_SYSALIO_AreaCalc
                 Case 44, 46
                     If .Text.IndexOf(".") > -1 Then e.Handled = True : Exit Sub
                     If .Text.Length = 0 Then : .AppendText("0.") : e.Handled = True
-                    Else : .AppendText(".") : e.Handled = True
+                    Else : .SelectedText = "." : e.Handled = True
                     End If
                 Case 48
                     If .Text.IndexOf("0") = 0 And .Text.Length = 1 Then e.Handled = True : Exit Sub
@@ -365,7 +365,7 @@ Partial Public Class Form_SYSALIO_AreaCalc
     ''' </summary>
     Private Sub TextBox_Inp3_Leave(sender As Object, e As EventArgs) Handles TextBox_Inp3.Leave
         With TextBox_Inp3
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then : .Text = "0"
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then : .Text = "0"
             Else
                 If Mid(.Text, 1, 1) = "." Then : .Text = "0" & .Text
                 Else
@@ -388,7 +388,7 @@ Partial Public Class Form_SYSALIO_AreaCalc
                 Case 44, 46
                     If .Text.IndexOf(".") > -1 Then e.Handled = True : Exit Sub
                     If .Text.Length = 0 Then : .AppendText("0.") : e.Handled = True
-                    Else : .AppendText(".") : e.Handled = True
+                    Else : .SelectedText = "." : e.Handled = True
                     End If
                 Case 48
                     If .Text.IndexOf("0") = 0 And .Text.Length = 1 Then e.Handled = True : Exit Sub
@@ -404,7 +404,7 @@ Partial Public Class Form_SYSALIO_AreaCalc
     ''' </summary>
     Private Sub TextBox_Inp4_Leave(sender As Object, e As EventArgs) Handles TextBox_Inp4.Leave
         With TextBox_Inp4
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then : .Text = "0"
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then : .Text = "0"
             Else
                 If Mid(.Text, 1, 1) = "." Then : .Text = "0" & .Text
                 Else
@@ -471,6 +471,7 @@ Partial Public Class Form_SYSALIO_AreaCalc
     ''' </summary>
     Private Sub ComboBox_Unit_A_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_Unit_A.DrawItem
 
+        If e.Index < 0 Then Exit Sub
         Dim Text = CStr(ComboBox_Unit_A.Items(e.Index))
 
         ' Either state flag is enough to draw the highlight background.
@@ -480,10 +481,14 @@ Partial Public Class Form_SYSALIO_AreaCalc
             Dim bkcolor As Color
             If e.Index Mod 2 = 0 Then bkcolor = Color.FromArgb(225, 228, 232) _
                 Else bkcolor = Color.WhiteSmoke
-            e.Graphics.FillRectangle(New SolidBrush(bkcolor), e.Bounds)
+            Using bkBrush As New SolidBrush(bkcolor)
+                e.Graphics.FillRectangle(bkBrush, e.Bounds)
+            End Using
         End If
 
-        e.Graphics.DrawString(Text, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using textBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(Text, e.Font, textBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
     ''' <summary>
     ''' The area unit's short name also becomes the label text before the recalculation.
@@ -523,6 +528,7 @@ Partial Public Class Form_SYSALIO_AreaCalc
     ''' </summary>
     Private Sub ComboBox_Unit_Ages_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_Unit_Ages.DrawItem
 
+        If e.Index < 0 Then Exit Sub
         Dim Text = CStr(ComboBox_Unit_Ages.Items(e.Index))
 
         If ((e.State And DrawItemState.HotLight) Or ((e.State And DrawItemState.Selected))) <> 0 Then
@@ -531,10 +537,14 @@ Partial Public Class Form_SYSALIO_AreaCalc
             Dim bkcolor As Color
             If e.Index Mod 2 = 0 Then bkcolor = Color.FromArgb(225, 228, 232) _
                 Else bkcolor = Color.WhiteSmoke
-            e.Graphics.FillRectangle(New SolidBrush(bkcolor), e.Bounds)
+            Using bkBrush As New SolidBrush(bkcolor)
+                e.Graphics.FillRectangle(bkBrush, e.Bounds)
+            End Using
         End If
 
-        e.Graphics.DrawString(Text, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using textBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(Text, e.Font, textBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
     ''' <summary>
     ''' Same index-to-pointer mapping as the other area unit combo.
@@ -570,6 +580,7 @@ Partial Public Class Form_SYSALIO_AreaCalc
     ''' </summary>
     Private Sub ComboBox_Unit_L_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_Unit_L.DrawItem
 
+        If e.Index < 0 Then Exit Sub
         Dim Text = CStr(ComboBox_Unit_L.Items(e.Index))
 
         If ((e.State And DrawItemState.HotLight) Or ((e.State And DrawItemState.Selected))) <> 0 Then
@@ -578,10 +589,14 @@ Partial Public Class Form_SYSALIO_AreaCalc
             Dim bkcolor As Color
             If e.Index Mod 2 = 0 Then bkcolor = Color.FromArgb(225, 228, 232) _
                 Else bkcolor = Color.WhiteSmoke
-            e.Graphics.FillRectangle(New SolidBrush(bkcolor), e.Bounds)
+            Using bkBrush As New SolidBrush(bkcolor)
+                e.Graphics.FillRectangle(bkBrush, e.Bounds)
+            End Using
         End If
 
-        e.Graphics.DrawString(Text, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using textBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(Text, e.Font, textBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
     Private Sub ComboBox_Unit_L_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_Unit_L.SelectedIndexChanged
 

@@ -440,6 +440,8 @@ Partial Public Class Form_SYSALIO_AreaCalc
     ' _Show - AreaCalc_GFX.
     Private Sub Show_AreaCalc_GFX(sAreaCalc_GFX_FullFileName As String)
 
+        Dim oldImage As Image = PictureBox_GFX.Image
+
         Try
 
             ' Image.FromFile keeps the file open for as long as the image exists.
@@ -456,6 +458,10 @@ Partial Public Class Form_SYSALIO_AreaCalc
 
         ' _For ZoomWindow.
         Form_SYSALIO_ZoomWindow_GFX.PictureBox_GFX.Image = PictureBox_GFX.Image
+
+        If oldImage IsNot Nothing AndAlso oldImage IsNot PictureBox_GFX.Image Then
+            oldImage.Dispose()
+        End If
 
     End Sub
 

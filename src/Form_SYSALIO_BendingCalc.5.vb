@@ -16,8 +16,8 @@ Partial Public Class Form_SYSALIO_BendingCalc
         ' which also keeps the value non-negative.
         Dim tbInput As System.Windows.Forms.TextBox = TextBox_I
         Select Case Asc(e.KeyChar)
-            ' Comma and period both become a "." appended at the end of the text, not at the
-            ' caret. The typed key itself is suppressed, so a comma never reaches the field.
+            ' Comma and period both become a "." inserted at the caret, replacing any selection.
+            ' The typed key itself is suppressed, so a comma never reaches the field.
             Case 44, 46 ' =, und .
                 Dim str As String
                 str = tbInput.Text
@@ -32,7 +32,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
                         tbInput.AppendText("0" & ".")
                         e.Handled = True
                     Else
-                        tbInput.AppendText(".")
+                        tbInput.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -59,7 +59,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
         With TextBox_I
             ' Val reads "" as 0, so an empty field and any zero value such as "0.00" both become
             ' "0".
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace$(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -100,7 +100,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
                         tbInput.AppendText("0" & ".")
                         e.Handled = True
                     Else
-                        tbInput.AppendText(".")
+                        tbInput.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -122,7 +122,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
     ''' </summary>
     Private Sub TextBox_W_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_W.Leave
         With TextBox_W
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace$(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -158,7 +158,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
                         tbInput.AppendText("0" & ".")
                         e.Handled = True
                     Else
-                        tbInput.AppendText(".")
+                        tbInput.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -180,7 +180,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
     ''' </summary>
     Private Sub TextBox_kgm_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_kgm.Leave
         With TextBox_kgm
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace$(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -215,7 +215,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
                         tbInput.AppendText("0" & ".")
                         e.Handled = True
                     Else
-                        tbInput.AppendText(".")
+                        tbInput.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -237,7 +237,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
     ''' </summary>
     Private Sub TextBox_EModul_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_EModul.Leave
         With TextBox_EModul
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace$(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -272,7 +272,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
                         tbInput.AppendText("0" & ".")
                         e.Handled = True
                     Else
-                        tbInput.AppendText(".")
+                        tbInput.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -294,7 +294,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
     ''' </summary>
     Private Sub TextBox_SigmaBzul_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_SigmaBzul.Leave
         With TextBox_SigmaBzul
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace$(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -329,7 +329,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
                         tbInput.AppendText("0" & ".")
                         e.Handled = True
                     Else
-                        tbInput.AppendText(".")
+                        tbInput.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -351,7 +351,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
     ''' </summary>
     Private Sub TextBox_q_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_q.Leave
         With TextBox_q
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace$(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -387,7 +387,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
                         tbInput.AppendText("0" & ".")
                         e.Handled = True
                     Else
-                        tbInput.AppendText(".")
+                        tbInput.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -409,7 +409,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
     ''' </summary>
     Private Sub TextBox_XPos_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_XPos.Leave
         With TextBox_XPos
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace$(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -444,7 +444,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
                         tbInput.AppendText("0" & ".")
                         e.Handled = True
                     Else
-                        tbInput.AppendText(".")
+                        tbInput.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -467,7 +467,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
     ''' </summary>
     Private Sub TextBox_Dzul_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Dzul.Leave
         With TextBox_Dzul
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace$(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text

@@ -100,7 +100,9 @@ Partial Public Class Form_SYSALIO_Import
             End If
 
             sDB_Field(2, 6) = "-"
-            sDB_Field(2, 7) = "x"
+            sDB_Field(2, 7) = "-"
+            sDB_Field(2, 8) = "-"
+            sDB_Field(2, 9) = "x"
 
 
             sDB_Field(3, 0) = "srtmod:"
@@ -531,9 +533,8 @@ Label_Error:
             Select Case Asc(e.KeyChar)
                 Case 44, 46 '. and , keys
                     Dim currentText As String = .Text
-                    ' A comma is always turned into a dot, and only one dot is allowed. AppendText
-                    ' adds it at the end regardless of the caret, so an empty box and "," give
-                    ' "0.".
+                    ' A comma is always turned into a dot, and only one dot is allowed. The dot
+                    ' goes in at the caret; an empty box and "," give "0.".
                     If currentText.IndexOf(".") > -1 = True Then
                         e.Handled = True
                         Exit Sub
@@ -544,8 +545,8 @@ Label_Error:
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            'Append String:
-                            .AppendText(".")
+                            'Insert at the caret:
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -575,7 +576,7 @@ Label_Error:
         With TextBox_LTol1
 
             'Check minimum Length:
-            If Len(.Text) = 0 Or Val(.Text) = 0.0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0.0 Then
                 ' An empty or zero entry becomes "0".
                 .Text = "0"
             Else
@@ -624,8 +625,8 @@ Label_Error:
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            'Append String:
-                            .AppendText(".")
+                            'Insert at the caret:
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -652,7 +653,7 @@ Label_Error:
         With TextBox_LTol2
 
             'Check minimum Length:
-            If Len(.Text) = 0 Or Val(.Text) = 0.0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0.0 Then
                 .Text = "0"
             Else
 

@@ -169,8 +169,8 @@ Partial Public Class Form_SYSALIO_Import
                 Panel_Config_AutoExtend.Enabled = True
                 ' Auto-extend confirmation only matters when auto-extend is on.
                 Panel_AutoExtend_Confirmation.Enabled = CheckBox_Config_AutoExtend.Checked
-                Button_SFP_Assignments.Enabled = True
-                TextBox_Descr.Enabled = True
+                Button_SFP_Assignments.Enabled = (iImp_Config_Anz > 0)
+                TextBox_Descr.Enabled = (Trim(sImp_Config_Field(0, 1)) <> "Advance Steel - Import")
                 Init_Import()
                 Button_Apply.Enabled = True
                 Button_Import_Text.Enabled = True

@@ -30,6 +30,9 @@ Public Class Form_SYSALIO_Import_Assignments
 
         Language_Set()
         Fill_DGV_Import_Assignments()
+        ' The fill can select the first row while bFillMode hides it from SelectionChanged, so the
+        ' index is read once here: Delete then sees the row shown as selected, and 0 if none is.
+        DataGridView_Import_Assignments_SelectionChanged(Nothing, EventArgs.Empty)
 
         ' Nothing has changed yet. A delete enables saving.
         Button_Apply.Enabled = False
@@ -275,7 +278,7 @@ Public Class Form_SYSALIO_Import_Assignments
         Button_Focus.Focus()
         Dim iAnswer As MsgBoxResult
 
-        If iImp_Config_Anz_Tmp >= 1 Then
+        If iImp_Config_Anz_Tmp >= 1 AndAlso iImp_Assignments_Index >= 1 Then
 
             If bDelQuest = True Then
                 iAnswer = MsgBox(sLX_MSG(136, 2), MsgBoxStyle.Question + MsgBoxStyle.YesNo, sLX_MSG(136, 1))

@@ -94,6 +94,21 @@ Module Test_ImportExport
         Check(Form_SYSALIO_Import.SYSALIO_Auto_Assign(" KVH60x120 ", "C24") = 20 And Form_SYSALIO_Import.SYSALIO_Auto_Assign("KVH60x120", "C30") = 0, "assignment found")
     End Sub
 
+    'Issue 31: the assignments dialog deletes the row shown selected at the start, and nothing with no row selected.
+    Public Sub Test_ImportAssignments_Delete()
+        Import_Form("import_asg").TextBox_Descr.Text = "Workshop"
+        iImp_Config_Anz = 2 : bDelQuest = False
+        sImp_Config_Field(20, 1) = "KVH60x120" : sImp_Config_Field(21, 1) = "KVH80x160"
+        Dim a As Form_SYSALIO_Import_Assignments = Forms.Form_SYSALIO_Import_Assignments
+        a.Show()
+        Run(a, "Button_Del_Assignment_Click")
+        Check(iImp_Config_Anz_Tmp = 1 And sImp_Config_Field_Tmp(20, 1) = "KVH80x160", "first row deleted: " & iImp_Config_Anz_Tmp)
+        a.DataGridView_Import_Assignments.ClearSelection()
+        Run(a, "Button_Del_Assignment_Click")
+        Check(iImp_Config_Anz_Tmp = 1, "no row selected, nothing deleted: " & iImp_Config_Anz_Tmp)
+        a.Close()
+    End Sub
+
     'An Advance Steel CSV: ten project data rows, then three parts of grades the converter does not map.
     Public Sub Test_Import_AS()
         Fresh_PartsList("import_as")

@@ -1188,9 +1188,10 @@ Public Class Form_SYSALIO_Print_Reports
                                     ' 168). Either match prints the value in bold red instead of
                                     ' black.
                                     If .Rows(i - 1).Cells(1).Style.BackColor = Color.Red Or .Rows(i - 1).Cells(1).Style.BackColor = Color.FromArgb(249, 164, 168) Then
-                                        Dim f3 As New Font("Arial", 9, FontStyle.Bold)
-                                        iStringLength = gr.MeasureString(iRowText, f3).Width
-                                        gr.DrawString(iRowText, f3, Brushes.Red, iPosX2 - iStringLength - 5, iTopPos)
+                                        Using f3 As New Font("Arial", 9, FontStyle.Bold)
+                                            iStringLength = gr.MeasureString(iRowText, f3).Width
+                                            gr.DrawString(iRowText, f3, Brushes.Red, iPosX2 - iStringLength - 5, iTopPos)
+                                        End Using
                                     Else
                                         iStringLength = gr.MeasureString(iRowText, f2).Width
                                         gr.DrawString(iRowText, f2, Brushes.Black, iPosX2 - iStringLength - 5, iTopPos)

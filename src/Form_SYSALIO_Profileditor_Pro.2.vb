@@ -58,8 +58,8 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
     Private Sub TextBox_LL_User_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_LL_User.KeyPress
         With TextBox_LL_User
             Select Case Asc(e.KeyChar)
-                ' Comma and period both insert ".". AppendText adds it at the end of the text, not
-                ' at the caret, and an empty field gets "0.". A second separator is rejected.
+                ' Comma and period both insert "." at the caret, in place of any selected text, and
+                ' an empty field gets "0.". A second separator is rejected.
                 Case 44, 46
                     'Komma und . werden zu . umgewandelt
                     Dim s As String = .Text
@@ -72,7 +72,7 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -103,7 +103,7 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
         With TextBox_LL_User
             ' On leaving, an empty or zero field becomes "0", a leading "." gets a "0" in front,
             ' and a trailing "." is removed.
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -113,8 +113,11 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
             ' The round trip through Decimal removes leading zeros and trailing fraction zeros, so
             ' "05.50" becomes "5.5". ToString follows the current culture, so any comma it
             ' produces is turned back into ".".
-            Dim dVal As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(dVal.ToString, ",", ".")
+            Try
+                Dim dVal As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(dVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -149,6 +152,7 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
     End Sub
 
     Private Sub ComboBox_Unit_BasicPrice_DrawItem(sender As Object, e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox_Unit_BasicPrice.DrawItem
+        If e.Index < 0 Then Exit Sub
         Dim str As String = CStr(ComboBox_Unit_BasicPrice.Items.Item(e.Index))
         If ((e.State And DrawItemState.HotLight) = DrawItemState.HotLight) OrElse ((e.State And DrawItemState.Selected) = DrawItemState.Selected) Then
             e.DrawBackground()
@@ -161,10 +165,13 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
             Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color))
 
             e.Graphics.FillRectangle(brush, e.Bounds)
+            brush.Dispose()
         End If
         ' The text is drawn in the item's fore colour at the top-left corner of its bounds, in
         ' every state.
-        e.Graphics.DrawString(str, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using textBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(str, e.Font, textBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_Unit_BasicPrice_Click(sender As Object, e As System.EventArgs) Handles Button_Combo_Unit_BasicPrice.Click
@@ -220,7 +227,7 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -247,15 +254,18 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
     ''' </summary>
     Private Sub TextBox_BasicPrice_Leave(sender As Object, e As System.EventArgs) Handles TextBox_BasicPrice.Leave
         With TextBox_BasicPrice
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
             ElseIf Len(.Text) > 1 Then
                 If Mid(.Text, Len(.Text), 1) = "." Then .Text = Mid(.Text, 1, Len(.Text) - 1)
             End If
-            Dim dVal As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(dVal.ToString, ",", ".")
+            Try
+                Dim dVal As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(dVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -281,7 +291,7 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -308,15 +318,18 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
     ''' </summary>
     Private Sub TextBox_LLmin_Leave(sender As Object, e As System.EventArgs) Handles TextBox_LLmin.Leave
         With TextBox_LLmin
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
             ElseIf Len(.Text) > 1 Then
                 If Mid(.Text, Len(.Text), 1) = "." Then .Text = Mid(.Text, 1, Len(.Text) - 1)
             End If
-            Dim dVal As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(dVal.ToString, ",", ".")
+            Try
+                Dim dVal As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(dVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -338,7 +351,7 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -365,15 +378,18 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
     ''' </summary>
     Private Sub TextBox_CutAdd_Leave(sender As Object, e As System.EventArgs) Handles TextBox_CutAdd.Leave
         With TextBox_CutAdd
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
             ElseIf Len(.Text) > 1 Then
                 If Mid(.Text, Len(.Text), 1) = "." Then .Text = Mid(.Text, 1, Len(.Text) - 1)
             End If
-            Dim dVal As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(dVal.ToString, ",", ".")
+            Try
+                Dim dVal As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(dVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -395,7 +411,7 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -422,15 +438,18 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
     ''' </summary>
     Private Sub TextBox_EndAdd_Leave(sender As Object, e As System.EventArgs) Handles TextBox_EndAdd.Leave
         With TextBox_EndAdd
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
             ElseIf Len(.Text) > 1 Then
                 If Mid(.Text, Len(.Text), 1) = "." Then .Text = Mid(.Text, 1, Len(.Text) - 1)
             End If
-            Dim dVal As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(dVal.ToString, ",", ".")
+            Try
+                Dim dVal As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(dVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -452,7 +471,7 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -479,15 +498,18 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
     ''' </summary>
     Private Sub TextBox_HGW_Leave(sender As Object, e As System.EventArgs) Handles TextBox_HGW.Leave
         With TextBox_HGW
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
             ElseIf Len(.Text) > 1 Then
                 If Mid(.Text, Len(.Text), 1) = "." Then .Text = Mid(.Text, 1, Len(.Text) - 1)
             End If
-            Dim dVal As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(dVal.ToString, ",", ".")
+            Try
+                Dim dVal As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(dVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -513,7 +535,7 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -540,15 +562,18 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
     ''' </summary>
     Private Sub TextBox_KGM_Leave(sender As Object, e As System.EventArgs) Handles TextBox_KGM.Leave
         With TextBox_KGM
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
             ElseIf Len(.Text) > 1 Then
                 If Mid(.Text, Len(.Text), 1) = "." Then .Text = Mid(.Text, 1, Len(.Text) - 1)
             End If
-            Dim dVal As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(dVal.ToString, ",", ".")
+            Try
+                Dim dVal As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(dVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 

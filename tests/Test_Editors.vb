@@ -215,6 +215,9 @@ Module Test_Editors
         Dim f As New Form_SYSALIO_Profileditor_Pro
         f.Show()
         Check(Not f.Button_Apply.Enabled, "shareware: Apply locked")
+        Using g As Graphics = f.CreateGraphics()   'no unit selected: the combo draws index -1
+            Run(f, "ComboBox_Unit_BasicPrice_DrawItem", f.ComboBox_Unit_BasicPrice, New DrawItemEventArgs(g, f.Font, New Rectangle(0, 0, 80, 16), -1, DrawItemState.None))
+        End Using
         f.Dispose()
         bShareware = False
         Try

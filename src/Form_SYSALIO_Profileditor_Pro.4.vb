@@ -21,6 +21,7 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
         End With
     End Sub
     Private Sub ComboBox_CurrencyBaseUnit_DrawItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox_CurrencyBaseUnit.DrawItem
+        If e.Index < 0 Then Exit Sub
         Dim sText As String = CType(ComboBox_CurrencyBaseUnit.Items(e.Index), String)
         ' The enum And yields a non-zero value, treated as True, when either flag is set.
         ' Highlighted or selected items get the system background, and the others alternate
@@ -29,9 +30,13 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
             e.DrawBackground()
         Else
             Dim cBackColor As Color = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            e.Graphics.FillRectangle(New SolidBrush(cBackColor), e.Bounds)
+            Using oBackBrush As New SolidBrush(cBackColor)
+                e.Graphics.FillRectangle(oBackBrush, e.Bounds)
+            End Using
         End If
-        e.Graphics.DrawString(sText, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using oTextBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(sText, e.Font, oTextBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
     Private Sub Button_Combo_CurrencyBaseUnit_Click(sender As Object, e As EventArgs) Handles Button_Combo_CurrencyBaseUnit.Click
         With ComboBox_CurrencyBaseUnit
@@ -228,14 +233,19 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
         Button_Focus.Focus()
     End Sub
     Private Sub ComboBox_Equate_LL_DrawItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox_Equate_LL.DrawItem
+        If e.Index < 0 Then Exit Sub
         Dim sText As String = CType(ComboBox_Equate_LL.Items(e.Index), String)
         If (e.State And DrawItemState.HotLight) Or (e.State And DrawItemState.Selected) Then
             e.DrawBackground()
         Else
             Dim cBackColor As Color = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            e.Graphics.FillRectangle(New SolidBrush(cBackColor), e.Bounds)
+            Using oBackBrush As New SolidBrush(cBackColor)
+                e.Graphics.FillRectangle(oBackBrush, e.Bounds)
+            End Using
         End If
-        e.Graphics.DrawString(sText, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using oTextBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(sText, e.Font, oTextBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
     Private Sub ComboBox_Equate_LL_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_Equate_LL.SelectedIndexChanged
         iEquate_LL_Pointer = ComboBox_Equate_LL.SelectedIndex + 1
@@ -254,13 +264,13 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
                         e.Handled = True
                     Else
                         If sAktuellePreis.Length = 0 Then
-                            ' A comma or a point is always stored as ".", and it is appended at
-                            ' the end of the text wherever the caret is. An empty box becomes "0."
+                            ' A comma or a point is always stored as ".", and it goes in at the
+                            ' caret, in place of any selected text. An empty box becomes "0."
                             ' so the value never starts with a separator.
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -289,7 +299,7 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
     Private Sub TextBox_ClampAdd_Leave(sender As Object, e As System.EventArgs) Handles TextBox_ClampAdd.Leave
         With TextBox_ClampAdd
             ' Empty, zero or unparsable text becomes "0".
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             Else
                 ' ".5" becomes "0.5". A trailing point is cut, so "7." becomes "7".
@@ -306,8 +316,11 @@ Partial Public Class Form_SYSALIO_Profileditor_Pro
             End If
             ' The Decimal round trip drops leading zeros, so "07" becomes "7" and "1.50" becomes
             ' "1.5". ToString follows the current culture, so a comma is turned back into ".".
-            Dim dHeight As Decimal = CDec(Val(Replace(.Text, ",", ".")))
-            .Text = Replace(dHeight.ToString, ",", ".")
+            Try
+                Dim dHeight As Decimal = CDec(Val(Replace(.Text, ",", ".")))
+                .Text = Replace(dHeight.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
     Private Sub CheckBox_LL_1000_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_LL_1000.CheckedChanged

@@ -85,7 +85,9 @@ Public Class Form_SYSALIO_ShortDesignation
                 ' stays. Loading continues.
                 Try
                     'load custompart icon
-                    PictureBox_SFP.Image = System.Drawing.Image.FromFile(sCProfil_IconFile(iAuswahl))
+                    Using imgIcon As System.Drawing.Image = System.Drawing.Image.FromFile(sCProfil_IconFile(iAuswahl))
+                        PictureBox_SFP.Image = New System.Drawing.Bitmap(imgIcon)
+                    End Using
                 Catch ex As Exception
                     MsgBox(sLX_MSG(60, 2), MsgBoxStyle.Exclamation, sLX_MSG(60, 1))
                 End Try

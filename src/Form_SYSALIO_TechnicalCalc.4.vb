@@ -21,9 +21,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
         If m > 0 Then
             Button_Copy.Enabled = True
             Button_Print.Enabled = True
-            If Val(Replace(Label_Rho_Text.Text, ",", ".")) > 0 Then
-                Button_DeflectionCalc.Enabled = True
-            End If
+            Button_DeflectionCalc.Enabled = Val(Replace(Label_Rho_Text.Text, ",", ".")) > 0
         Else
             Button_Copy.Enabled = False
             Button_Print.Enabled = False
@@ -217,16 +215,20 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
                 backColor = Color.WhiteSmoke
             End If
             ' Box als Hintergrund
-            e.Graphics.FillRectangle(
-                                New SolidBrush(backColor),
-                                e.Bounds
-                                    )
+            Using backBrush As New SolidBrush(backColor)
+                e.Graphics.FillRectangle(
+                                    backBrush,
+                                    e.Bounds
+                                        )
+            End Using
         End If
         ' Text darstellen
-        e.Graphics.DrawString(
-                        txt,
-                        e.Font,
-                        New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using foreBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(
+                            txt,
+                            e.Font,
+                            foreBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     '251229

@@ -95,6 +95,11 @@ Module Test_Calculators
         Check(f.Label_Aq_Text.Text = "100" And f.Label_Aoa_Text.Text = "0,040" And f.Label_Vol_Text.Text = "100" And f.Label_Mass_Text.Text = "0,785", "Aq, Aoa, V, m")
         Check(f.DataGridView_Results.RowCount = 17 And Cell(f.DataGridView_Results, 0) = "14,142" And Cell(f.DataGridView_Results, 16) = "0,785", "results grid")
         Check(f.Button_DeflectionCalc.Enabled, "deflection enabled")
+        f.Label_Rho_Text.Text = "0"
+        Run(f, "Calc_Technical")
+        Check(Not f.Button_DeflectionCalc.Enabled, "no deflection without a density")
+        f.Label_Rho_Text.Text = "7,85"
+        Run(f, "Calc_Technical")
         f.Close()
         iDefCalc_DataMode = 3 'as the deflection button hands the template on
         Dim fb As New Form_SYSALIO_BendingCalc

@@ -45,8 +45,8 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
     Private Sub TextBox_Dim1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_Dim1.KeyPress
         With TextBox_Dim1
             Select Case Asc(e.KeyChar)
-                ' The typed key itself is always suppressed and a "." is appended at the end of
-                ' the text, not at the caret. Once the text holds a ".", further separators are
+                ' The typed key itself is always suppressed and a "." is inserted at the caret,
+                ' replacing any selection. Once the text holds a ".", further separators are
                 ' dropped. An empty field gets "0." so the value never starts with the separator.
                 Case 44, 46
                     ' Behandeln von , oder . als Dezimalzeichen.
@@ -57,7 +57,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 ' Blocks a second zero only when the text is exactly "0", so "00" cannot arise.
@@ -90,7 +90,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
         With TextBox_Dim1
             ' Empty text, "0", "." and "0.000" all end up as "0". Val on an empty string gives 0,
             ' so the Or needs no short-circuit.
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" + .Text
@@ -126,7 +126,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -151,7 +151,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
     ''' </summary>
     Private Sub TextBox_Dim2_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim2.Leave
         With TextBox_Dim2
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" + .Text
@@ -177,7 +177,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -199,7 +199,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
 
     Private Sub TextBox_Dim3_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim3.Leave
         With TextBox_Dim3
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" + .Text
@@ -225,7 +225,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -247,7 +247,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
 
     Private Sub TextBox_Dim4_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim4.Leave
         With TextBox_Dim4
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" + .Text
@@ -273,7 +273,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -295,7 +295,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
 
     Private Sub TextBox_Dim5_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim5.Leave
         With TextBox_Dim5
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" + .Text
@@ -321,7 +321,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -343,7 +343,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
 
     Private Sub TextBox_Dim6_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim6.Leave
         With TextBox_Dim6
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" + .Text
@@ -369,7 +369,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -391,7 +391,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
 
     Private Sub TextBox_Dim7_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim7.Leave
         With TextBox_Dim7
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" + .Text
@@ -467,6 +467,7 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
     ''' odd ones. The text is drawn in e.ForeColor at the item's top-left corner.
     ''' </summary>
     Private Sub ComboBox_Unit_Aq_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_Unit_Aq.DrawItem
+        If e.Index < 0 Then Return
         Dim StrSource As String = CType(ComboBox_Unit_Aq.Items(e.Index), String)
 
         ' A flag test gives a non-zero value when the flag is set, which counts as True.
@@ -474,12 +475,14 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
             e.DrawBackground()
         Else
             Dim brushColor As Color = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            Dim cellBrush As SolidBrush = New SolidBrush(brushColor)
-            e.Graphics.FillRectangle(cellBrush, e.Bounds)
+            Using cellBrush As SolidBrush = New SolidBrush(brushColor)
+                e.Graphics.FillRectangle(cellBrush, e.Bounds)
+            End Using
         End If
 
-        Dim sBrush As SolidBrush = New SolidBrush(e.ForeColor)
-        e.Graphics.DrawString(StrSource, e.Font, sBrush, e.Bounds.X, e.Bounds.Y)
+        Using sBrush As SolidBrush = New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(StrSource, e.Font, sBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     ''' <summary>
@@ -521,18 +524,21 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
     End Sub
 
     Private Sub ComboBox_Unit_Aoa_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_Unit_Aoa.DrawItem
+        If e.Index < 0 Then Return
         Dim StrSource As String = CType(ComboBox_Unit_Aoa.Items(e.Index), String)
 
         If (e.State And DrawItemState.HotLight) Or (e.State And DrawItemState.Selected) Then
             e.DrawBackground()
         Else
             Dim brushColor As Color = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            Dim cellBrush As SolidBrush = New SolidBrush(brushColor)
-            e.Graphics.FillRectangle(cellBrush, e.Bounds)
+            Using cellBrush As SolidBrush = New SolidBrush(brushColor)
+                e.Graphics.FillRectangle(cellBrush, e.Bounds)
+            End Using
         End If
 
-        Dim sBrush As SolidBrush = New SolidBrush(e.ForeColor)
-        e.Graphics.DrawString(StrSource, e.Font, sBrush, e.Bounds.X, e.Bounds.Y)
+        Using sBrush As SolidBrush = New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(StrSource, e.Font, sBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_Unit_Aoa_Click(sender As Object, e As EventArgs) Handles Button_Combo_Unit_Aoa.Click
@@ -569,18 +575,21 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
     End Sub
 
     Private Sub ComboBox_Unit_Vol_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_Unit_Vol.DrawItem
+        If e.Index < 0 Then Return
         Dim StrSource As String = CType(ComboBox_Unit_Vol.Items(e.Index), String)
 
         If (e.State And DrawItemState.HotLight) Or (e.State And DrawItemState.Selected) Then
             e.DrawBackground()
         Else
             Dim brushColor As Color = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            Dim cellBrush As SolidBrush = New SolidBrush(brushColor)
-            e.Graphics.FillRectangle(cellBrush, e.Bounds)
+            Using cellBrush As SolidBrush = New SolidBrush(brushColor)
+                e.Graphics.FillRectangle(cellBrush, e.Bounds)
+            End Using
         End If
 
-        Dim sBrush As SolidBrush = New SolidBrush(e.ForeColor)
-        e.Graphics.DrawString(StrSource, e.Font, sBrush, e.Bounds.X, e.Bounds.Y)
+        Using sBrush As SolidBrush = New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(StrSource, e.Font, sBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_Unit_Vol_Click(sender As Object, e As EventArgs) Handles Button_Combo_Unit_Vol.Click
@@ -617,18 +626,21 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
     End Sub
 
     Private Sub ComboBox_Unit_Mass_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_Unit_Mass.DrawItem
+        If e.Index < 0 Then Return
         Dim StrSource As String = CType(ComboBox_Unit_Mass.Items(e.Index), String)
 
         If (e.State And DrawItemState.HotLight) Or (e.State And DrawItemState.Selected) Then
             e.DrawBackground()
         Else
             Dim brushColor As Color = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            Dim cellBrush As SolidBrush = New SolidBrush(brushColor)
-            e.Graphics.FillRectangle(cellBrush, e.Bounds)
+            Using cellBrush As SolidBrush = New SolidBrush(brushColor)
+                e.Graphics.FillRectangle(cellBrush, e.Bounds)
+            End Using
         End If
 
-        Dim sBrush As SolidBrush = New SolidBrush(e.ForeColor)
-        e.Graphics.DrawString(StrSource, e.Font, sBrush, e.Bounds.X, e.Bounds.Y)
+        Using sBrush As SolidBrush = New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(StrSource, e.Font, sBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_Unit_Mass_Click(sender As Object, e As EventArgs) Handles Button_Combo_Unit_Mass.Click

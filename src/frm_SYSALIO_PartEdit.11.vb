@@ -17,7 +17,7 @@ Partial Public Class frm_sysalio_partedit
                 iSProfil_MatPointer(iAuswahl) = ComboBox_Mat.SelectedIndex + 1
                 If iSProfil_GeoPointer(iAuswahl) < 1 Then iSProfil_GeoPointer(iAuswahl) = 1
                 If iSProfil_MatPointer(iAuswahl) < 1 Then iSProfil_MatPointer(iAuswahl) = 1
-                MatString = " " & ComboBox_Mat.SelectedItem.ToString
+                MatString = " " & Convert.ToString(ComboBox_Mat.SelectedItem)
                 ' Text longer than 43 characters, counting the leading space, is cut to 42 and
                 ' gets "..." added, so it shows as 45 characters.
                 If MatString.Length > 43 Then MatString = MatString.Substring(0, 42) & "..."
@@ -32,7 +32,7 @@ Partial Public Class frm_sysalio_partedit
                 iCProfil_MatPointer(iAuswahl) = ComboBox_Mat.SelectedIndex + 1
                 If iCProfil_GeoPointer(iAuswahl) < 1 Then iCProfil_GeoPointer(iAuswahl) = 1
                 If iCProfil_MatPointer(iAuswahl) < 1 Then iCProfil_MatPointer(iAuswahl) = 1
-                MatString = " " & ComboBox_Mat.SelectedItem.ToString
+                MatString = " " & Convert.ToString(ComboBox_Mat.SelectedItem)
                 If MatString.Length > 43 Then MatString = MatString.Substring(0, 42) & "..."
                 Label_MatText.Text = MatString
                 MatID = sCProfil_Typ(iAuswahl, CInt(Int((iCProfil_GeoPointer(iAuswahl) - 1) * iCProfil_MatAnz(iAuswahl)) + iCProfil_MatPointer(iAuswahl)), 1)
@@ -42,7 +42,7 @@ Partial Public Class frm_sysalio_partedit
                 iVAProfil_MatPointer(iAuswahl) = ComboBox_Mat.SelectedIndex + 1
                 If iVAProfil_GeoPointer(iAuswahl) < 1 Then iVAProfil_GeoPointer(iAuswahl) = 1
                 If iVAProfil_MatPointer(iAuswahl) < 1 Then iVAProfil_MatPointer(iAuswahl) = 1
-                MatString = " " & ComboBox_Mat.SelectedItem.ToString
+                MatString = " " & Convert.ToString(ComboBox_Mat.SelectedItem)
                 If MatString.Length > 43 Then MatString = MatString.Substring(0, 42) & "..."
                 Label_MatText.Text = MatString
                 MatID = sVAProfil_Typ(iAuswahl, CInt(Int((iVAProfil_GeoPointer(iAuswahl) - 1) * iVAProfil_MatAnz(iAuswahl)) + iVAProfil_MatPointer(iAuswahl)), 1)
@@ -52,7 +52,7 @@ Partial Public Class frm_sysalio_partedit
                 iAluProfil_MatPointer(iAuswahl) = ComboBox_Mat.SelectedIndex + 1
                 If iAluProfil_GeoPointer(iAuswahl) < 1 Then iAluProfil_GeoPointer(iAuswahl) = 1
                 If iAluProfil_MatPointer(iAuswahl) < 1 Then iAluProfil_MatPointer(iAuswahl) = 1
-                MatString = " " & ComboBox_Mat.SelectedItem.ToString
+                MatString = " " & Convert.ToString(ComboBox_Mat.SelectedItem)
                 If MatString.Length > 43 Then MatString = MatString.Substring(0, 42) & "..."
                 Label_MatText.Text = MatString
                 MatID = sAluProfil_Typ(iAuswahl, CInt(Int((iAluProfil_GeoPointer(iAuswahl) - 1) * iAluProfil_MatAnz(iAuswahl)) + iAluProfil_MatPointer(iAuswahl)), 1)
@@ -62,7 +62,7 @@ Partial Public Class frm_sysalio_partedit
                 iBrassProfil_MatPointer(iAuswahl) = ComboBox_Mat.SelectedIndex + 1
                 If iBrassProfil_GeoPointer(iAuswahl) < 1 Then iBrassProfil_GeoPointer(iAuswahl) = 1
                 If iBrassProfil_MatPointer(iAuswahl) < 1 Then iBrassProfil_MatPointer(iAuswahl) = 1
-                MatString = " " & ComboBox_Mat.SelectedItem.ToString
+                MatString = " " & Convert.ToString(ComboBox_Mat.SelectedItem)
                 If MatString.Length > 43 Then MatString = MatString.Substring(0, 42) & "..."
                 Label_MatText.Text = MatString
                 MatID = sBrassProfil_Typ(iAuswahl, CInt(Int((iBrassProfil_GeoPointer(iAuswahl) - 1) * iBrassProfil_MatAnz(iAuswahl)) + iBrassProfil_MatPointer(iAuswahl)), 1)

@@ -660,7 +660,7 @@ Partial Public Class frm_sysalio_main
                 If dParts(iPos, 5) = 0 And Val(Replace(sSYSALIO_PartsList(iPos, 11), ",", ".")) + dCL_EndAdd(dParts(iPos, 3)) >= dCL_Lieferlaenge(iPartsTyp) Then
                     dParts(iPos, 5) = 2
                 End If
-                If Not bIgnoreClampAdd AndAlso (dParts(iPos, 5) = 0 And Val(Replace(sSYSALIO_PartsList(iPos, 11), ",", ".")) + dCL_EndAdd(dParts(iPos, 3)) + dLL_ClampAdd >= dCL_Lieferlaenge(iPartsTyp)) Then
+                If Not bIgnoreClampAdd AndAlso (dParts(iPos, 5) = 0 And Val(Replace(sSYSALIO_PartsList(iPos, 11), ",", ".")) + dCL_EndAdd(dParts(iPos, 3)) + dCL_ClampAdd(iPartsTyp) >= dCL_Lieferlaenge(iPartsTyp)) Then
                     dParts(iPos, 5) = 3
                 End If
                 ' This pass fills 20 to 40 % of the progress bar. Example: 50 parts, part 25 gives
@@ -849,9 +849,15 @@ Partial Public Class frm_sysalio_main
                 Loop
 
                 dEfficiency = 0
-                ' Averages the used share of each bar over bars 1 to iCL_LL_Pos, the bar chosen by
-                ' this group's last pass; it stays zero when that pass found no bar. Example:
+                ' Averages the used share of each bar over bars 1 to iCL_LL_Pos, the last used bar
+                ' of this group; it stays zero when no bar was used. Example:
                 ' delivery 6000, rest 830, clamp 150 gives (6000 − 830 − 150) / 6000 ≈ 0.837.
+                iCL_LL_Pos = 0
+                For iBar = 1 To Int(iPartsList_CutsTotal * iPartsList_Faktor)
+                    If dBarRest(iTyp, iBar) + dCL_EndAdd(iTyp) + dCL_ClampAdd(iTyp) < dCL_Lieferlaenge(iTyp) Then
+                        iCL_LL_Pos = iBar
+                    End If
+                Next
                 For iBar = 1 To iCL_LL_Pos
                     If bUse_ClampAdd Then
                         dEfficiency = dEfficiency + (dCL_Lieferlaenge(iTyp) - dBarRest(iTyp, iBar) - dCL_ClampAdd(iTyp)) / dCL_Lieferlaenge(iTyp)
@@ -885,6 +891,20 @@ Partial Public Class frm_sysalio_main
             For iTyp = 1 To iCL_ProfilTyp_Anz
                 iOCL_StangenAnz(iTyp) = 0
                 iOL_StangenAnz(iTyp) = 0
+                Select Case iCL_ProfilTyp_Field(iTyp, 0)
+                    Case 2
+                        dWeightPerMeter = Val(Trim(Replace(sSProfil_Typ(Val(iCL_ProfilTyp_Field(iTyp, 1)), Int((iCL_ProfilTyp_Field(iTyp, 2) - 1) * iSProfil_MatAnz(iCL_ProfilTyp_Field(iTyp, 1)) + iCL_ProfilTyp_Field(iTyp, 3)), 6), ",", ".")))
+                    Case 4
+                        dWeightPerMeter = Val(Trim(Replace(sCProfil_Typ(Val(iCL_ProfilTyp_Field(iTyp, 1)), Int((iCL_ProfilTyp_Field(iTyp, 2) - 1) * iCProfil_MatAnz(iCL_ProfilTyp_Field(iTyp, 1)) + iCL_ProfilTyp_Field(iTyp, 3)), 6), ",", ".")))
+                    Case 7
+                        dWeightPerMeter = Val(Trim(Replace(sVAProfil_Typ(Val(iCL_ProfilTyp_Field(iTyp, 1)), Int((iCL_ProfilTyp_Field(iTyp, 2) - 1) * iVAProfil_MatAnz(iCL_ProfilTyp_Field(iTyp, 1)) + iCL_ProfilTyp_Field(iTyp, 3)), 6), ",", ".")))
+                    Case 8
+                        dWeightPerMeter = Val(Trim(Replace(sAluProfil_Typ(Val(iCL_ProfilTyp_Field(iTyp, 1)), Int((iCL_ProfilTyp_Field(iTyp, 2) - 1) * iAluProfil_MatAnz(iCL_ProfilTyp_Field(iTyp, 1)) + iCL_ProfilTyp_Field(iTyp, 3)), 6), ",", ".")))
+                    Case 9
+                        dWeightPerMeter = Val(Trim(Replace(sBrassProfil_Typ(Val(iCL_ProfilTyp_Field(iTyp, 1)), Int((iCL_ProfilTyp_Field(iTyp, 2) - 1) * iBrassProfil_MatAnz(iCL_ProfilTyp_Field(iTyp, 1)) + iCL_ProfilTyp_Field(iTyp, 3)), 6), ",", ".")))
+                    Case Else
+                        dWeightPerMeter = Val(Trim(Replace(sStBar_Profil_Typ(6), ",", ".")))
+                End Select
                 For iBar = 1 To Int(iPartsList_CutsTotal * iPartsList_Faktor)
                     ' A bar counts as used when its rest plus the end and clamp allowances falls
                     ' short of the delivery length. An untouched bar was filled with exactly the
@@ -931,20 +951,6 @@ Partial Public Class frm_sysalio_main
                             Else
                                 sSYSALIO_OffCutList(iOffCutList_Count, 8) = dBarRest(iTyp, iBar).ToString("f2")
                             End If
-                            Select Case iCL_ProfilTyp_Field(iTyp, 0)
-                                Case 2
-                                    dWeightPerMeter = Val(Trim(Replace(sSProfil_Typ(Val(iCL_ProfilTyp_Field(iTyp, 1)), Int((iCL_ProfilTyp_Field(iTyp, 2) - 1) * iSProfil_MatAnz(iCL_ProfilTyp_Field(iTyp, 1)) + iCL_ProfilTyp_Field(iTyp, 3)), 6), ",", ".")))
-                                Case 4
-                                    dWeightPerMeter = Val(Trim(Replace(sCProfil_Typ(Val(iCL_ProfilTyp_Field(iTyp, 1)), Int((iCL_ProfilTyp_Field(iTyp, 2) - 1) * iCProfil_MatAnz(iCL_ProfilTyp_Field(iTyp, 1)) + iCL_ProfilTyp_Field(iTyp, 3)), 6), ",", ".")))
-                                Case 7
-                                    dWeightPerMeter = Val(Trim(Replace(sVAProfil_Typ(Val(iCL_ProfilTyp_Field(iTyp, 1)), Int((iCL_ProfilTyp_Field(iTyp, 2) - 1) * iVAProfil_MatAnz(iCL_ProfilTyp_Field(iTyp, 1)) + iCL_ProfilTyp_Field(iTyp, 3)), 6), ",", ".")))
-                                Case 8
-                                    dWeightPerMeter = Val(Trim(Replace(sAluProfil_Typ(Val(iCL_ProfilTyp_Field(iTyp, 1)), Int((iCL_ProfilTyp_Field(iTyp, 2) - 1) * iAluProfil_MatAnz(iCL_ProfilTyp_Field(iTyp, 1)) + iCL_ProfilTyp_Field(iTyp, 3)), 6), ",", ".")))
-                                Case 9
-                                    dWeightPerMeter = Val(Trim(Replace(sBrassProfil_Typ(Val(iCL_ProfilTyp_Field(iTyp, 1)), Int((iCL_ProfilTyp_Field(iTyp, 2) - 1) * iBrassProfil_MatAnz(iCL_ProfilTyp_Field(iTyp, 1)) + iCL_ProfilTyp_Field(iTyp, 3)), 6), ",", ".")))
-                                Case Else
-                                    dWeightPerMeter = Val(Trim(Replace(sStBar_Profil_Typ(6), ",", ".")))
-                            End Select
                             ' Weight uses the rest plus the end allowance, converted from mm to m.
                             ' Example: rest 830, end allowance 20, 1.5 per metre gives 0.85 × 1.5
                             ' = 1.275.

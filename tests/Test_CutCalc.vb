@@ -161,4 +161,29 @@ Module Test_CutCalc
         Check(f.Label_HZ_Text.Text.Contains("40x4") And Num(f.Label_CutAdd_Text.Text) = 1.5, "cut allowance 1.5 for 40x4, got " & f.Label_CutAdd_Text.Text)
     End Sub
 
+    'Two profile groups with their own clamp allowances: the standard bar (none) and a steel profile (300).
+    'The standard group's last piece goes into the first of its two bars.
+    Public Sub Test_CutCalc_Groups()
+        For Each iMode As Integer In {1}
+            Fresh_Folders("cutcalc_groups")
+            Start_Init()
+            CutCalc_Input(iMode)
+            bUse_EndAdd = True : bUse_ClampAdd = True
+            Part_Set(1, 1, "1", "5800") : Part_Set(2, 1, "1", "5500") : Part_Set(3, 1, "1", "100")
+            'part 4: QRO warm 40x40x4 of the shipped sfp-01 (6000 bars, end allowance 10, clamp allowance 300)
+            Part_Set(4, 1, "1", "3000")
+            sSYSALIO_PartsList(4, 5) = "2" : sSYSALIO_PartsList(4, 6) = "1" : sSYSALIO_PartsList(4, 7) = "1"
+            sSYSALIO_PartsList(4, 10) = "QRO warm 40x40x4 - S235JR"
+            iPartsList_Count = 4
+            Dim f As frm_sysalio_main = sysalio.My.MyProject.Forms.frm_sysalio_main
+            f.Fill_DGV_PartsList()
+            f.TextBox_Stck_PL.Text = "1"
+            Run(f, "Button_Calc_Click")
+            'the 5800 part fits a bar without any clamp allowance: no order row of its own
+            Check(iOrderList_Count = 2, "mode " & iMode & ": one order row per group, got " & iOrderList_Count)
+            'bars used 6000 - 74 and 6000 - 482
+            Check(Math.Abs(dEffizienzField(1, 1) - 11444D / 12000D) < 0.0001D, "mode " & iMode & ": efficiency " & dEffizienzField(1, 1))
+        Next
+    End Sub
+
 End Module

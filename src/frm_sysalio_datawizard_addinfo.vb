@@ -131,7 +131,9 @@ Public Class frm_sysalio_datawizard_addinfo
         Else
             ' Even indexes get the grey-blue fill and odd indexes get WhiteSmoke.
             crBrush = IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke)
-            e.Graphics.FillRectangle(New SolidBrush(crBrush), e.Bounds)
+            Using brFill As New SolidBrush(crBrush)
+                e.Graphics.FillRectangle(brFill, e.Bounds)
+            End Using
         End If
 
         ' Every item has at least one leading marker character, so Substring never meets an empty
@@ -143,7 +145,9 @@ Public Class frm_sysalio_datawizard_addinfo
 
         End Select
         crText = crText.Substring(1)
-        e.Graphics.DrawString(crText, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using brText As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(crText, e.Font, brText, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_Typ_Click(sender As Object, e As EventArgs) Handles Button_Combo_Typ.Click
@@ -285,13 +289,14 @@ Public Class frm_sysalio_datawizard_addinfo
                     Me.Close()
 
                 Case Else
+                    Exit Sub
             End Select
         Else
             bDW_AddInfo_Changed = True
             Me.Close()
         End If
 
-        ' Close does not leave this handler, so the steps below run after every branch above.
+        ' Close does not leave this handler, so the steps below run after every branch above that closes the dialog.
         If iDW_MatAnz = 0 Or iDW_TypAnz = 0 Then Exit Sub
 
         My.Forms.frm_sysalio_datawizard_edit.Button_SaveDB.Enabled = True

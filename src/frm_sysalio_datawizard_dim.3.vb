@@ -244,8 +244,8 @@ Partial Class frm_sysalio_datawizard_dim
                 i = Asc(e.KeyChar)
                 Select Case i
                     ' Both comma (44) and period (46) insert a period. The key itself is
-                    ' suppressed, and the period is appended at the end of the text, not at the
-                    ' caret.
+                    ' suppressed, and the period is put in at the caret, replacing any selected
+                    ' text.
                     Case 44, 46
                         j = .Text
                         ' A second decimal point is rejected.
@@ -256,7 +256,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     ' Only stops a second zero when the whole text is "0". Zeros after other
@@ -292,7 +292,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim1
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     ' ".5" becomes "0.5".
@@ -306,10 +306,13 @@ Partial Class frm_sysalio_datawizard_dim
 
                 ' Parsing and printing the value drops extra zeros: "007.50" becomes "7.5". Val
                 ' returns a Double, so digits beyond its precision are lost.
-                d = CDec(Val(Replace(.Text, ",", ".")))
-                ' Decimal.ToString follows the current culture, so a comma is turned back into a
-                ' period.
-                .Text = Replace(d.ToString, ",", ".")
+                Try
+                    d = CDec(Val(Replace(.Text, ",", ".")))
+                    ' Decimal.ToString follows the current culture, so a comma is turned back into a
+                    ' period.
+                    .Text = Replace(d.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -337,7 +340,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -366,7 +369,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim2
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     .Text = "0" & .Text
@@ -376,8 +379,11 @@ Partial Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                d = CDec(Val(Replace(.Text, ",", ".")))
-                .Text = Replace(d.ToString, ",", ".")
+                Try
+                    d = CDec(Val(Replace(.Text, ",", ".")))
+                    .Text = Replace(d.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -405,7 +411,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -434,7 +440,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim3
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     .Text = "0" & .Text
@@ -444,8 +450,11 @@ Partial Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                d = CDec(Val(Replace(.Text, ",", ".")))
-                .Text = Replace(d.ToString, ",", ".")
+                Try
+                    d = CDec(Val(Replace(.Text, ",", ".")))
+                    .Text = Replace(d.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -474,7 +483,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -503,7 +512,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim4
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     .Text = "0" & .Text
@@ -513,8 +522,11 @@ Partial Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                d = CDec(Val(Replace(.Text, ",", ".")))
-                .Text = Replace(d.ToString, ",", ".")
+                Try
+                    d = CDec(Val(Replace(.Text, ",", ".")))
+                    .Text = Replace(d.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -543,7 +555,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -572,7 +584,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim5
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     .Text = "0" & .Text
@@ -582,8 +594,11 @@ Partial Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                d = CDec(Val(Replace(.Text, ",", ".")))
-                .Text = Replace(d.ToString, ",", ".")
+                Try
+                    d = CDec(Val(Replace(.Text, ",", ".")))
+                    .Text = Replace(d.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -611,7 +626,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -640,7 +655,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim6
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     .Text = "0" & .Text
@@ -650,8 +665,11 @@ Partial Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                d = CDec(Val(Replace(.Text, ",", ".")))
-                .Text = Replace(d.ToString, ",", ".")
+                Try
+                    d = CDec(Val(Replace(.Text, ",", ".")))
+                    .Text = Replace(d.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -680,7 +698,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48

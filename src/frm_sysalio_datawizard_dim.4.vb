@@ -17,7 +17,7 @@ Partial Class frm_sysalio_datawizard_dim
                 ' Val returns 0 for empty text and for text that does not start with a number, so
                 ' "", "0.", "." and "abc" all end up as "0". Or evaluates both sides, which is
                 ' harmless here because Val("") is 0.
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     ' Only reached when Val is not zero, e.g. ".5" becomes "0.5".
@@ -33,10 +33,13 @@ Partial Class frm_sysalio_datawizard_dim
                 ' Val reads only a period as the decimal separator and stops at the first
                 ' character it cannot read, so pasted "12,5" would give 12; the comma is swapped
                 ' first. Val returns a Double, which is converted to Decimal here.
-                Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                ' Decimal.ToString follows the current culture, which may write a comma; swapping
-                ' it back keeps the stored text point-based in every locale.
-                .Text = Replace(curDblBreite.ToString, ",", ".")
+                Try
+                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
+                    ' Decimal.ToString follows the current culture, which may write a comma; swapping
+                    ' it back keeps the stored text point-based in every locale.
+                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -75,9 +78,9 @@ Partial Class frm_sysalio_datawizard_dim
                             ' reaches the text; only the appended point does.
                             e.Handled = True
                         Else
-                            ' AppendText always adds at the end of the text, not at the caret, so
-                            ' a point typed mid-number lands after the last digit.
-                            .AppendText(".")
+                            ' SelectedText puts the point at the caret, replacing any selected
+                            ' text, so a point typed mid-number lands where it was typed.
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -113,7 +116,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim8
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     .Text = "0" & .Text
@@ -124,9 +127,12 @@ Partial Class frm_sysalio_datawizard_dim
                 End If
 
                 ' Comma swapped before Val, which only knows the period.
-                Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                ' Culture may format with a comma; it is turned back into a point.
-                .Text = Replace(curDblBreite.ToString, ",", ".")
+                Try
+                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
+                    ' Culture may format with a comma; it is turned back into a point.
+                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -154,7 +160,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -185,7 +191,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim9
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     .Text = "0" & .Text
@@ -195,8 +201,11 @@ Partial Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(curDblBreite.ToString, ",", ".")
+                Try
+                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -224,7 +233,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -255,7 +264,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim10
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     .Text = "0" & .Text
@@ -265,8 +274,11 @@ Partial Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(curDblBreite.ToString, ",", ".")
+                Try
+                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -294,7 +306,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -325,7 +337,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim11
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     .Text = "0" & .Text
@@ -335,8 +347,11 @@ Partial Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(curDblBreite.ToString, ",", ".")
+                Try
+                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -364,7 +379,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -395,7 +410,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim12
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     .Text = "0" & .Text
@@ -405,8 +420,11 @@ Partial Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(curDblBreite.ToString, ",", ".")
+                Try
+                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -434,7 +452,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -465,7 +483,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim13
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     .Text = "0" & .Text
@@ -475,8 +493,11 @@ Partial Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(curDblBreite.ToString, ",", ".")
+                Try
+                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -504,7 +525,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -535,7 +556,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim14
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     .Text = "0" & .Text
@@ -545,8 +566,11 @@ Partial Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(curDblBreite.ToString, ",", ".")
+                Try
+                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -574,7 +598,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -605,7 +629,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim15
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     .Text = "0" & .Text
@@ -615,8 +639,11 @@ Partial Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(curDblBreite.ToString, ",", ".")
+                Try
+                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -644,7 +671,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -675,7 +702,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim16
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     .Text = "0" & .Text
@@ -685,8 +712,11 @@ Partial Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(curDblBreite.ToString, ",", ".")
+                Try
+                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -714,7 +744,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -745,7 +775,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim17
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     .Text = "0" & .Text
@@ -755,8 +785,11 @@ Partial Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(curDblBreite.ToString, ",", ".")
+                Try
+                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -784,7 +817,7 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -815,7 +848,7 @@ Partial Class frm_sysalio_datawizard_dim
 
             With TextBox_Dim18
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 ElseIf Mid(.Text, 1, 1) = "." Then
                     .Text = "0" & .Text
@@ -825,8 +858,11 @@ Partial Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(curDblBreite.ToString, ",", ".")
+                Try
+                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
 
@@ -854,8 +890,8 @@ Partial Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            ' Appends at the end, not at the caret, just as in the other fields.
-                            .AppendText(".")
+                            ' Puts the point in at the caret, just as in the other fields.
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48

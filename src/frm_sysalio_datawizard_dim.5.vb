@@ -20,7 +20,7 @@ Partial Public Class frm_sysalio_datawizard_dim
                 ' Empty text, a lone ".", "0." and "0.000" all give Val 0 and end up as "0".
                 ' Val("") is 0, so the non-short-circuiting Or gives the same result on empty
                 ' text.
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 Else
                     ' A leading period gets a zero in front, so ".5" becomes "0.5".
@@ -41,11 +41,15 @@ Partial Public Class frm_sysalio_datawizard_dim
                 ' implicit conversion to Decimal keeps at most 15 significant digits, so "0.1"
                 ' stays 0.1 and "007.50" becomes 7.5. A value beyond Decimal's range, such as a
                 ' run of thirty nines, makes this conversion throw OverflowException.
-                Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
-                ' Decimal.ToString follows the current culture, so under a comma-decimal culture
-                ' 12.5 comes out as "12,5". The Replace turns it back into "12.5", so the box
-                ' always ends up with a period as separator, whatever the machine's settings.
-                .Text = Replace(dDummy.ToString, ",", ".")
+                Try
+                    Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
+                    ' Decimal.ToString follows the current culture, so under a comma-decimal culture
+                    ' 12.5 comes out as "12,5". The Replace turns it back into "12.5", so the box
+                    ' always ends up with a period as separator, whatever the machine's settings.
+                    .Text = Replace(dDummy.ToString, ",", ".")
+                Catch ex As OverflowException
+                    ' The text then stays as entered.
+                End Try
 
             End With
         End If
@@ -64,7 +68,7 @@ Partial Public Class frm_sysalio_datawizard_dim
                 ' swallow comma, period and zero.
                 Select Case Asc(e.KeyChar)
                     ' Comma and period are both accepted, but the keystroke itself is always
-                    ' marked handled and a period is appended instead. So a comma never reaches
+                    ' marked handled and a period is inserted instead. So a comma never reaches
                     ' the text by typing, and only one separator is allowed.
                     Case 44, 46
                         Dim sTempStr As String = .Text
@@ -77,15 +81,13 @@ Partial Public Class frm_sysalio_datawizard_dim
                         ' On an empty box the separator becomes "0.", so typed text never starts
                         ' with a bare period.
                         If sTempStr.Length = 0 Then
-                            ' AppendText adds at the end of the text, not at the caret. A
-                            ' separator typed in the middle of the digits therefore lands after
-                            ' the last digit.
+                            ' The box is empty, so the end of the text is where the caret is.
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            ' Both separator keys append a period here, since the keystroke itself
+                            ' Both separator keys put a period in at the caret, since the keystroke itself
                             ' is suppressed.
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -121,7 +123,7 @@ Partial Public Class frm_sysalio_datawizard_dim
         If iDW_Dim_Typ(20) <> 2 Then
             With TextBox_Dim20
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 Else
                     If Mid(.Text, 1, 1) = "." Then
@@ -133,10 +135,13 @@ Partial Public Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
-                ' The period is restored after a culture-dependent ToString, the same as for field
-                ' 19.
-                .Text = Replace(dDummy.ToString, ",", ".")
+                Try
+                    Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
+                    ' The period is restored after a culture-dependent ToString, the same as for field
+                    ' 19.
+                    .Text = Replace(dDummy.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
         End If
@@ -160,7 +165,7 @@ Partial Public Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -188,7 +193,7 @@ Partial Public Class frm_sysalio_datawizard_dim
         If iDW_Dim_Typ(21) <> 2 Then
             With TextBox_Dim21
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 Else
                     If Mid(.Text, 1, 1) = "." Then
@@ -200,8 +205,11 @@ Partial Public Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(dDummy.ToString, ",", ".")
+                Try
+                    Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dDummy.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
         End If
@@ -225,7 +233,7 @@ Partial Public Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -253,7 +261,7 @@ Partial Public Class frm_sysalio_datawizard_dim
         If iDW_Dim_Typ(22) <> 2 Then
             With TextBox_Dim22
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 Else
                     If Mid(.Text, 1, 1) = "." Then
@@ -266,8 +274,11 @@ Partial Public Class frm_sysalio_datawizard_dim
                 End If
 
 
-                Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(dDummy.ToString, ",", ".")
+                Try
+                    Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dDummy.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
         End If
@@ -291,7 +302,7 @@ Partial Public Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -319,7 +330,7 @@ Partial Public Class frm_sysalio_datawizard_dim
         If iDW_Dim_Typ(23) <> 2 Then
             With TextBox_Dim23
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 Else
                     If Mid(.Text, 1, 1) = "." Then
@@ -332,8 +343,11 @@ Partial Public Class frm_sysalio_datawizard_dim
                 End If
 
 
-                Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(dDummy.ToString, ",", ".")
+                Try
+                    Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dDummy.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
         End If
@@ -357,7 +371,7 @@ Partial Public Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -385,7 +399,7 @@ Partial Public Class frm_sysalio_datawizard_dim
         If iDW_Dim_Typ(24) <> 2 Then
             With TextBox_Dim24
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 Else
                     If Mid(.Text, 1, 1) = "." Then
@@ -398,8 +412,11 @@ Partial Public Class frm_sysalio_datawizard_dim
                 End If
 
 
-                Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(dDummy.ToString, ",", ".")
+                Try
+                    Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dDummy.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
         End If
@@ -423,7 +440,7 @@ Partial Public Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -451,7 +468,7 @@ Partial Public Class frm_sysalio_datawizard_dim
         If iDW_Dim_Typ(25) <> 2 Then
             With TextBox_Dim25
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 Else
                     If Mid(.Text, 1, 1) = "." Then
@@ -463,8 +480,11 @@ Partial Public Class frm_sysalio_datawizard_dim
                     End If
                 End If
 
-                Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(dDummy.ToString, ",", ".")
+                Try
+                    Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dDummy.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
         End If
@@ -488,7 +508,7 @@ Partial Public Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -516,7 +536,7 @@ Partial Public Class frm_sysalio_datawizard_dim
         If iDW_Dim_Typ(26) <> 2 Then
             With TextBox_Dim26
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 Else
                     If Mid(.Text, 1, 1) = "." Then
@@ -529,8 +549,11 @@ Partial Public Class frm_sysalio_datawizard_dim
                 End If
 
 
-                Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(dDummy.ToString, ",", ".")
+                Try
+                    Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dDummy.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
         End If
@@ -554,7 +577,7 @@ Partial Public Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -582,7 +605,7 @@ Partial Public Class frm_sysalio_datawizard_dim
         If iDW_Dim_Typ(27) <> 2 Then
             With TextBox_Dim27
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 Else
                     If Mid(.Text, 1, 1) = "." Then
@@ -595,8 +618,11 @@ Partial Public Class frm_sysalio_datawizard_dim
                 End If
 
 
-                Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(dDummy.ToString, ",", ".")
+                Try
+                    Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dDummy.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
         End If
@@ -620,7 +646,7 @@ Partial Public Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -648,7 +674,7 @@ Partial Public Class frm_sysalio_datawizard_dim
         If iDW_Dim_Typ(28) <> 2 Then
             With TextBox_Dim28
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 Else
                     If Mid(.Text, 1, 1) = "." Then
@@ -661,8 +687,11 @@ Partial Public Class frm_sysalio_datawizard_dim
                 End If
 
 
-                Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(dDummy.ToString, ",", ".")
+                Try
+                    Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dDummy.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
         End If
@@ -686,7 +715,7 @@ Partial Public Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -714,7 +743,7 @@ Partial Public Class frm_sysalio_datawizard_dim
         If iDW_Dim_Typ(29) <> 2 Then
             With TextBox_Dim29
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 Else
                     If Mid(.Text, 1, 1) = "." Then
@@ -727,8 +756,11 @@ Partial Public Class frm_sysalio_datawizard_dim
                 End If
 
 
-                Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(dDummy.ToString, ",", ".")
+                Try
+                    Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dDummy.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
         End If
@@ -752,7 +784,7 @@ Partial Public Class frm_sysalio_datawizard_dim
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     Case 48
@@ -780,7 +812,7 @@ Partial Public Class frm_sysalio_datawizard_dim
         If iDW_Dim_Typ(30) <> 2 Then
             With TextBox_Dim30
 
-                If Len(.Text) = 0 Or Val(.Text) = 0 Then
+                If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                     .Text = "0"
                 Else
                     If Mid(.Text, 1, 1) = "." Then
@@ -793,8 +825,11 @@ Partial Public Class frm_sysalio_datawizard_dim
                 End If
 
 
-                Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(dDummy.ToString, ",", ".")
+                Try
+                    Dim dDummy As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dDummy.ToString, ",", ".")
+                Catch ex As OverflowException
+                End Try
 
             End With
         End If

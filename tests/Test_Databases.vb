@@ -131,6 +131,11 @@ Module Test_Databases
         Run(w, "Button_Dim_Insert_Click")
         Check(sDW_Typ(1, 1) = "48.3x4 - S235JR" And sDW_Typ(2, 1) = "48.3x4 - Eigenwerkstoff" And sDW_Typ(4, 1) = "60.3x4 - Eigenwerkstoff", "type rows: " & sDW_Typ(2, 1) & " / " & sDW_Typ(4, 1))
         w.Dispose()
+        'Issue 31: thirty digits left in a size box stay as typed instead of crashing the dialog.
+        Dim d As New frm_sysalio_datawizard_dim
+        d.TextBox_Dim19.Text = New String("9"c, 30) : Run(d, "TextBox_Dim19_Leave")
+        Check(d.TextBox_Dim19.Text = New String("9"c, 30), "thirty digits")
+        d.Dispose()
         tDW_Size.Stop() : tDW_Msg.Stop()
     End Sub
 End Module

@@ -66,6 +66,7 @@ Partial Public Class frm_sysalio_datawizard_edit
 
         ' Column 16 holds the flag shown in C_Icon: "1" favourite, "5" disabled, "0" none. A row
         ' must be selected (iDW_HZ_Index >= 1), and grid row iDW_HZ_Index - 1 is the same entry.
+        If iDW_HZ_Index < 1 Then Exit Sub
         sDW_Typ(iDW_HZ_Index, 16) = "1"
         DataGridView_HZ.Rows(iDW_HZ_Index - 1).Cells("C_Icon").Value = "1"
         DataGridView_HZ.Refresh()
@@ -77,6 +78,7 @@ Partial Public Class frm_sysalio_datawizard_edit
 
         Button_Focus.Focus()
 
+        If iDW_HZ_Index < 1 Then Exit Sub
         sDW_Typ(iDW_HZ_Index, 16) = "5"
         DataGridView_HZ.Rows(iDW_HZ_Index - 1).Cells("C_Icon").Value = "5"
         DataGridView_HZ.Refresh()
@@ -88,6 +90,7 @@ Partial Public Class frm_sysalio_datawizard_edit
 
         Button_Focus.Focus()
 
+        If iDW_HZ_Index < 1 Then Exit Sub
         sDW_Typ(iDW_HZ_Index, 16) = "0"
         DataGridView_HZ.Rows(iDW_HZ_Index - 1).Cells("C_Icon").Value = "0"
         DataGridView_HZ.Refresh()

@@ -67,7 +67,7 @@ Partial Public Class frm_sysalio_datawizard_edit
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -96,7 +96,7 @@ Partial Public Class frm_sysalio_datawizard_edit
         With TextBox_ClampAdd
             ' Empty text or a zero value becomes "0"; otherwise a leading "." gets a zero (".5" to
             ' "0.5") and a trailing one is dropped ("12." to "12").
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             Else
                 If Mid(.Text, 1, 1) = "." Then
@@ -110,8 +110,12 @@ Partial Public Class frm_sysalio_datawizard_edit
 
             ' Val reads "." as separator; the Decimal round trip drops trailing zeros ("2.50" to
             ' "2.5") and the Replace undoes a culture comma from ToString.
-            Dim dVal As Decimal = CDec(Val(Replace(.Text, ",", ".", , , CompareMethod.Binary)))
-            .Text = Replace(dVal.ToString, ",", ".", , , CompareMethod.Binary)
+            Try
+                Dim dVal As Decimal = CDec(Val(Replace(.Text, ",", ".", , , CompareMethod.Binary)))
+                .Text = Replace(dVal.ToString, ",", ".", , , CompareMethod.Binary)
+            Catch ex As OverflowException
+            End Try
+            sDW_Default_ClampAdd = .Text
 
         End With
 

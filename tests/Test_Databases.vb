@@ -130,6 +130,11 @@ Module Test_Databases
         Check(iDW_TypAnz = 1 And iDW_Answer = 3, "a second 60.3x4 is refused")
         Run(w, "Button_Dim_Insert_Click")
         Check(sDW_Typ(1, 1) = "48.3x4 - S235JR" And sDW_Typ(2, 1) = "48.3x4 - Eigenwerkstoff" And sDW_Typ(4, 1) = "60.3x4 - Eigenwerkstoff", "type rows: " & sDW_Typ(2, 1) & " / " & sDW_Typ(4, 1))
+        'Issue 31: the clamp allowance set on all rows is the tidied box, not the keys as typed.
+        w.TextBox_ClampAdd.Text = "12."
+        Run(w, "TextBox_ClampAdd_KeyUp", Nothing, New KeyEventArgs(Keys.OemPeriod)) : Run(w, "TextBox_ClampAdd_Leave")
+        Run(w, "Button_SetAll_ClampAdd_Click")
+        Check(sDW_Typ(1, 11) = "12" And sDW_Typ(6, 11) = "12", "clamp allowance: " & sDW_Typ(1, 11))
         w.Dispose()
         'Issue 31: thirty digits left in a size box stay as typed instead of crashing the dialog.
         Dim d As New frm_sysalio_datawizard_dim

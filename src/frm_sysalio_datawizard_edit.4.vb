@@ -1,6 +1,17 @@
 Partial Public Class frm_sysalio_datawizard_edit
     Inherits System.Windows.Forms.Form
 
+    ' Images this form loaded from files, kept so each can be released once it is replaced. The
+    ' icon button may also show a start-form button's image, which is never released here.
+    Private imgDW_IconLoaded As Image
+    Private imgDW_GFXLoaded As Image
+    Private imgDW_MCLoaded As Image
+
+    Private Sub Replace_LoadedImage(ByRef imgLoaded As Image, ByVal imgNew As Image)
+        If imgLoaded IsNot Nothing AndAlso Not imgLoaded Is imgNew Then imgLoaded.Dispose()
+        imgLoaded = imgNew
+    End Sub
+
 #Region "Icon"
     ''' <summary>
     ''' Restores the icon shown for slot iDataWizard_Auswahl from the matching radio button on the
@@ -71,6 +82,7 @@ Partial Public Class frm_sysalio_datawizard_edit
                     sDW_IconFile = .FileName
                     ' Image.FromFile keeps the file open for as long as the image exists.
                     Button_CusTest.Image = Image.FromFile(sDW_IconFile)
+                    Replace_LoadedImage(imgDW_IconLoaded, Button_CusTest.Image)
                     Label_FileName_Icon.Text = sDW_IconFile
                     Button_Reset_Icon.Enabled = True
                     ' Saving follows the field updates so the stored record holds the new file
@@ -97,6 +109,7 @@ Partial Public Class frm_sysalio_datawizard_edit
                 If .ShowDialog = Windows.Forms.DialogResult.OK Then
                     sDW_GFXFile = .FileName
                     PictureBox_GFX.Image = Image.FromFile(sDW_GFXFile)
+                    Replace_LoadedImage(imgDW_GFXLoaded, PictureBox_GFX.Image)
                     Label_FileName_GFX.Text = sDW_GFXFile
                     Button_Reset_GFX.Enabled = True
                     Button_Manager_SaveDB()
@@ -120,6 +133,7 @@ Partial Public Class frm_sysalio_datawizard_edit
         ' below.
         Try
             Button_CusTest.Image = Image.FromFile(sCProfil_IconFullFileName)
+            Replace_LoadedImage(imgDW_IconLoaded, Button_CusTest.Image)
         Catch ex As Exception
             MsgBox(sLX_MSG(60, 2), MsgBoxStyle.Exclamation, sLX_MSG(60, 1))
         End Try
@@ -137,6 +151,7 @@ Partial Public Class frm_sysalio_datawizard_edit
         sGFX_File = (Application.StartupPath & "\gfx\p_gfx\background.png").Replace("\", IO.Path.DirectorySeparatorChar)
         Try
             PictureBox_GFX.Image = Image.FromFile(sGFX_File)
+            Replace_LoadedImage(imgDW_GFXLoaded, PictureBox_GFX.Image)
             PictureBox_GFX.Refresh()
         Catch ex As Exception
             MsgBox(sLX_MSG(60, 2), MsgBoxStyle.Exclamation, sLX_MSG(60, 1))
@@ -166,6 +181,7 @@ Partial Public Class frm_sysalio_datawizard_edit
     End Sub
 
     Private Sub ComboBox_MC_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_MC.DrawItem
+        If e.Index < 0 Then Exit Sub
         Dim txt As String = ComboBox_MC.Items(e.Index)
         ' Hot or selected items use the system highlight; others alternate by index, even rows
         ' light grey-blue and odd rows WhiteSmoke.
@@ -174,9 +190,13 @@ Partial Public Class frm_sysalio_datawizard_edit
         Else
             Dim bgcolor = IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke)
             Dim bgbrush As Color = bgcolor
-            e.Graphics.FillRectangle(New SolidBrush(bgbrush), e.Bounds)
+            Using bgFill As New SolidBrush(bgbrush)
+                e.Graphics.FillRectangle(bgFill, e.Bounds)
+            End Using
         End If
-        e.Graphics.DrawString(txt, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using txtBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(txt, e.Font, txtBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_MC_Click(sender As Object, e As EventArgs) Handles Button_Combo_MC.Click
@@ -198,6 +218,7 @@ Partial Public Class frm_sysalio_datawizard_edit
         Button_Manager_SaveDB()
         Try
             PictureBox_MC.Image = Image.FromFile(sMC_Set_FullFileName)
+            Replace_LoadedImage(imgDW_MCLoaded, PictureBox_MC.Image)
             PictureBox_MC.Refresh()
         Catch ex As Exception
             MsgBox(sLX_MSG(60, 2), MsgBoxStyle.Exclamation, sLX_MSG(60, 1))
@@ -257,15 +278,20 @@ Partial Public Class frm_sysalio_datawizard_edit
     End Sub
 
     Private Sub ComboBox_Templates_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_Templates.DrawItem
+        If e.Index < 0 Then Exit Sub
         Dim txt As String = ComboBox_Templates.Items(e.Index)
         If (e.State And DrawItemState.HotLight) Or (e.State And DrawItemState.Selected) Then
             e.DrawBackground()
         Else
             Dim bgcolor = IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke)
             Dim bgbrush As Color = bgcolor
-            e.Graphics.FillRectangle(New SolidBrush(bgbrush), e.Bounds)
+            Using bgFill As New SolidBrush(bgbrush)
+                e.Graphics.FillRectangle(bgFill, e.Bounds)
+            End Using
         End If
-        e.Graphics.DrawString(txt, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using txtBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(txt, e.Font, txtBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_Templates_Click(sender As Object, e As EventArgs) Handles Button_Combo_Templates.Click

@@ -351,6 +351,7 @@ Partial Public Class frm_sysalio_datawizard_edit
                 ' exists.
                 Try
                     Button_CusTest.Image = Image.FromFile(sCProfil_IconFullFileName)
+                    Replace_LoadedImage(imgDW_IconLoaded, Button_CusTest.Image)
                 Catch ex As Exception
                     MsgBox(sLX_MSG(60, 2), MsgBoxStyle.Exclamation, sLX_MSG(60, 1)) '## Konnte Datei nicht laden##
                 End Try
@@ -382,6 +383,7 @@ Partial Public Class frm_sysalio_datawizard_edit
 
         Try
             PictureBox_GFX.Image = Image.FromFile(sGFX_File)
+            Replace_LoadedImage(imgDW_GFXLoaded, PictureBox_GFX.Image)
             PictureBox_GFX.Refresh()
         Catch ex As Exception
             MsgBox(sLX_MSG(60, 2), MsgBoxStyle.Exclamation, sLX_MSG(60, 1)) '## Konnte Datei nicht laden##

@@ -172,6 +172,7 @@ Partial Public Class frm_sysalio_datawizard_edit
                 ' all others are looked up in sCMat, with sDW_Mat column 8 used when there is no
                 ' match.
                 Dim sIdent As String = Trim(sDW_Mat(m, 1)).Substring(0, 1)
+                bSizeLookUp = True
 
                 If sIdent = "M" Then
                     For i = 1 To iMatAnz
@@ -317,6 +318,7 @@ Partial Public Class frm_sysalio_datawizard_edit
                         End If
                     Next i
                 Else
+                    bSizeLookUp = True
                     For i = 1 To iCMatAnz
                         If Trim(sCMat(i, 0)) = Trim(sDW_Mat(m, 1)) Then
                             sName = sCMat(i, CInt(Val(sCMat(i, 4))))
@@ -442,6 +444,7 @@ Partial Public Class frm_sysalio_datawizard_edit
                         End If
                     Next i
                 Else
+                    bSizeLookUp = True
                     For i = 1 To iCMatAnz
                         If Trim(sCMat(i, 0)) = Trim(sDW_Mat(m, 1)) Then
                             sName = sCMat(i, 7)
@@ -524,7 +527,7 @@ Partial Public Class frm_sysalio_datawizard_edit
 
             For i = 1 To iDW_MatAnz
                 For j = 0 To 20
-                    sDW_Typ(iDW_TypAnz * iDW_MatAnz + i, j) = "-"
+                    sDW_Typ((iDW_TypAnz - 1) * iDW_MatAnz + i, j) = "-"
                 Next j
             Next i
 

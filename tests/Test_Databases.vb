@@ -130,6 +130,13 @@ Module Test_Databases
         Check(iDW_TypAnz = 1 And iDW_Answer = 3, "a second 60.3x4 is refused")
         Run(w, "Button_Dim_Insert_Click")
         Check(sDW_Typ(1, 1) = "48.3x4 - S235JR" And sDW_Typ(2, 1) = "48.3x4 - Eigenwerkstoff" And sDW_Typ(4, 1) = "60.3x4 - Eigenwerkstoff", "type rows: " & sDW_Typ(2, 1) & " / " & sDW_Typ(4, 1))
+        'Issue 31: a user material no longer in c_material weighs with its own stored size, not the one before it.
+        iCMatAnz = 2 : sCMat(2, 0) = "C_2" : sCMat(2, 1) = "Alu" : sCMat(2, 4) = "1" : sCMat(2, 7) = "2.7"
+        iDW_MatAddTableNo = 2 : iDW_MatAddIndex = 2 : Run(w, "Material_Add")
+        iCMatAnz = 1 : iDW_AutoCalc(0) = 1 : iDW_GeoAnz = 2 : sDW_GeoTypUnit(0, 1) = "11" : sDW_GeoData(1, 1) = "10"
+        sDW_Answers = New String() {"48.3x4"} : iDW_Answer = 0 : iDW_Dim_Index = 1
+        Run(w, "Dim_Edit")
+        Check(Val(sDW_Typ(2, 6)) = 7.85 And Val(sDW_Typ(3, 6)) = 2.7, "weights: " & sDW_Typ(2, 6) & " / " & sDW_Typ(3, 6))
         'Issue 31: the clamp allowance set on all rows is the tidied box, not the keys as typed.
         w.TextBox_ClampAdd.Text = "12."
         Run(w, "TextBox_ClampAdd_KeyUp", Nothing, New KeyEventArgs(Keys.OemPeriod)) : Run(w, "TextBox_ClampAdd_Leave")

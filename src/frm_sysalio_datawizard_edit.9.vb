@@ -1,6 +1,8 @@
 Partial Public Class frm_sysalio_datawizard_edit
     Inherits System.Windows.Forms.Form
 
+    Private oFontHZ As Font
+
 #Region "Methods frm_sysalio_datawizard_edit"
     ''' <summary>
     ''' Fills DataGridView_HZ from sDW_Typ in one of three ways. Mode 2 appends the rows of the last
@@ -24,7 +26,8 @@ Partial Public Class frm_sysalio_datawizard_edit
         Dim sLengths As String = ""
         Dim iItemWidth As Integer = 0    ' alte Breite der Spalte 2 
 
-        Dim fontHZ = New Font("Arial", 12, FontStyle.Regular)
+        If oFontHZ Is Nothing Then oFontHZ = New Font("Arial", 12, FontStyle.Regular)
+        Dim fontHZ = oFontHZ
         Dim styleHZ As New DataGridViewCellStyle
 
         styleHZ.Font = fontHZ

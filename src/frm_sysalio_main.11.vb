@@ -18,14 +18,14 @@ Partial Public Class frm_sysalio_main
 
         ' Total cuts are the list's cuts times the factor. For example, 4000 × 3 = 12000 exceeds
         ' 10000, so the run is refused, the factor reset to 1 and nothing is calculated.
-        If iPartsList_CutsTotal * iPartsList_Faktor > 10000 Then
+        If CLng(iPartsList_CutsTotal) * iPartsList_Faktor > 10000 Then
             'MsgBox
             Select Case iPartsList_Faktor
 
                 Case 1
-                    MsgBox(sLX_MSG(94, 2) & vbCrLf & sLX_MSG(94, 3) & CStr(iPartsList_CutsTotal * iPartsList_Faktor) & vbCrLf & sLX_MSG(94, 5), vbCritical, sLX_MSG(94, 1))
+                    MsgBox(sLX_MSG(94, 2) & vbCrLf & sLX_MSG(94, 3) & CStr(CLng(iPartsList_CutsTotal) * iPartsList_Faktor) & vbCrLf & sLX_MSG(94, 5), vbCritical, sLX_MSG(94, 1))
                 Case Else
-                    MsgBox(sLX_MSG(94, 2) & vbCrLf & sLX_MSG(94, 3) & CStr(iPartsList_CutsTotal * iPartsList_Faktor) & vbCrLf & sLX_MSG(94, 4), vbCritical, sLX_MSG(94, 1))
+                    MsgBox(sLX_MSG(94, 2) & vbCrLf & sLX_MSG(94, 3) & CStr(CLng(iPartsList_CutsTotal) * iPartsList_Faktor) & vbCrLf & sLX_MSG(94, 4), vbCritical, sLX_MSG(94, 1))
             End Select
 
             ' StockPiling Faktor auf 1 zurückstellen

@@ -265,9 +265,9 @@ Partial Public Class frm_sysalio_main
                 For iCount = 1 To DataGridView_CutListBar.RowCount
                     For jCount = 0 To DataGridView_CutListBar.ColumnCount - 1
                         If DataGridView_CutListBar.Columns(jCount).Visible = True And jCount <> 4 And jCount <> 13 Then
-                            ' Unlike the other lists, blank cells are not substituted here. Every
-                            ' cell in a copied column must hold a value before ToString.
-                            sClip = sClip & DataGridView_CutListBar.Rows(iCount - 1).Cells(jCount).Value.ToString & vbTab
+                            ' Unlike the other lists, blank cells are not written back into the
+                            ' grid here; they are copied as empty text.
+                            sClip = sClip & Convert.ToString(DataGridView_CutListBar.Rows(iCount - 1).Cells(jCount).Value) & vbTab
                         End If
                     Next jCount
                     sClip = sClip & vbCrLf

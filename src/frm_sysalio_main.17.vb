@@ -323,7 +323,7 @@ UpdateCheck_Failed:
             DGV_OffCutList_ShowSum()
         End If
 
-        bOffCutList_DGVColHeadClick = True
+        bOffCutList_DGVColHeadClick = False
 
     End Sub
     Private Sub DataGridView_OrderList_ColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridView_OrderList.ColumnHeaderMouseClick

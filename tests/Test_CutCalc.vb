@@ -141,6 +141,21 @@ Module Test_CutCalc
         Check(Math.Abs(dSumMass - dMass) < 0.01 And Math.Abs(dSumPrice - dPrice) < 0.01, "sum row " & dSumMass & " / " & dSumPrice & ", rows add up to " & dMass & " / " & dPrice)
     End Sub
 
+    'A click on a heading of the offcut list sorts it; the list's next fill still ends with its sum row.
+    Public Sub Test_CutCalc_OffcutSum_AfterSort()
+        Fresh_Folders("cutcalc_offsum")
+        Start_Init()
+        CutCalc_Input(1)
+        bOffCutList_ShowSum = True
+        Dim f As frm_sysalio_main = sysalio.My.MyProject.Forms.frm_sysalio_main
+        f.Fill_DGV_PartsList()
+        f.TextBox_Stck_PL.Text = "1"
+        Run(f, "Button_Calc_Click")
+        Run(f, "DataGridView_OffcutList_ColumnHeaderMouseClick", Nothing, New DataGridViewCellMouseEventArgs(8, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+        f.Fill_DGV_OffCutList()
+        Check(iOffCutList_Count > 0 And f.DataGridView_OffcutList.Rows.Count = iOffCutList_Count + 1, "sum row after the offcuts, rows " & f.DataGridView_OffcutList.Rows.Count)
+    End Sub
+
     'Without the bar-end allowance the per-bar view still shows the profile's cut allowance (1.5 mm).
     Public Sub Test_CutCalc_CutAdd_NoEndAdd()
         Fresh_Folders("cutcalc_cutadd")

@@ -387,6 +387,8 @@ Partial Public Class frm_sysalio_main
     ' ----------------- Blocks/Lines --------------------------------------------------
     ' -------------------------------------------------------------------------------------
 
+    Dim labelFont As New System.Drawing.Font("Arial", 7)
+
     For i = 2 To iHALineNum - 1 Step 3
 
       ' Each pass draws one cut. i is its alpha slot, i + 1 its piece, and i + 2 its beta slot and
@@ -687,6 +689,8 @@ Partial Public Class frm_sysalio_main
 
         rightside = Int(iCuttingLoss_Sum(i + 1) * scale)
 
+        If rightside < pX Then rightside = pX
+
         rectBorderWidth = rightside - pX + 1
 
         Dim rectBorder_Outer As New Rectangle(pX, rectBorderErrorX, rectBorderWidth, rectBorderErrorY)
@@ -702,6 +706,8 @@ Partial Public Class frm_sysalio_main
 
         rightside_H = Int(iCuttingLoss_Sum(i + 1) * scale_H)
 
+        If rightside_H < pX_H Then rightside_H = pX_H
+
         rectBorderWidth_H = rightside_H - pX_H + 1
 
         Dim rectBorder_Outer_H As New Rectangle(pX_H, rectBorderErrorX_H, rectBorderWidth_H, rectBorderErrorY_H)
@@ -714,6 +720,8 @@ Partial Public Class frm_sysalio_main
         iBlockEndPoint_Q = pX_Q + 1
 
         rightside_Q = Int(iCuttingLoss_Sum(i + 1) * scale_Q)
+
+        If rightside_Q < pX_Q Then rightside_Q = pX_Q
 
         rectBorderWidth_Q = rightside_Q - pX_Q + 1
 
@@ -864,29 +872,29 @@ Partial Public Class frm_sysalio_main
         Case 2
           ' DrawString with a point does not clip, so a label longer than its piece runs over the
           ' following segments. The y of 10 is the same in all three previews.
-          g.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.White, iBlockEndPoint, 10)
-          g_H.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.White, iBlockEndPoint_H, 10)
-          g_Q.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.White, iBlockEndPoint_Q, 10)
+          g.DrawString(sHALineText(i + 2), labelFont, Brushes.White, iBlockEndPoint, 10)
+          g_H.DrawString(sHALineText(i + 2), labelFont, Brushes.White, iBlockEndPoint_H, 10)
+          g_Q.DrawString(sHALineText(i + 2), labelFont, Brushes.White, iBlockEndPoint_Q, 10)
         Case 4
-          g.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.White, iBlockEndPoint, 10)
-          g_H.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.White, iBlockEndPoint_H, 10)
-          g_Q.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.White, iBlockEndPoint_Q, 10)
+          g.DrawString(sHALineText(i + 2), labelFont, Brushes.White, iBlockEndPoint, 10)
+          g_H.DrawString(sHALineText(i + 2), labelFont, Brushes.White, iBlockEndPoint_H, 10)
+          g_Q.DrawString(sHALineText(i + 2), labelFont, Brushes.White, iBlockEndPoint_Q, 10)
         Case 7
-          g.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.Black, iBlockEndPoint, 10)
-          g_H.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.Black, iBlockEndPoint_H, 10)
-          g_Q.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.Black, iBlockEndPoint_Q, 10)
+          g.DrawString(sHALineText(i + 2), labelFont, Brushes.Black, iBlockEndPoint, 10)
+          g_H.DrawString(sHALineText(i + 2), labelFont, Brushes.Black, iBlockEndPoint_H, 10)
+          g_Q.DrawString(sHALineText(i + 2), labelFont, Brushes.Black, iBlockEndPoint_Q, 10)
         Case 8
-          g.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.Black, iBlockEndPoint, 10)
-          g_H.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.Black, iBlockEndPoint_H, 10)
-          g_Q.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.Black, iBlockEndPoint_Q, 10)
+          g.DrawString(sHALineText(i + 2), labelFont, Brushes.Black, iBlockEndPoint, 10)
+          g_H.DrawString(sHALineText(i + 2), labelFont, Brushes.Black, iBlockEndPoint_H, 10)
+          g_Q.DrawString(sHALineText(i + 2), labelFont, Brushes.Black, iBlockEndPoint_Q, 10)
         Case 9
-          g.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.Black, iBlockEndPoint, 10)
-          g_H.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.Black, iBlockEndPoint_H, 10)
-          g_Q.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.Black, iBlockEndPoint_Q, 10)
+          g.DrawString(sHALineText(i + 2), labelFont, Brushes.Black, iBlockEndPoint, 10)
+          g_H.DrawString(sHALineText(i + 2), labelFont, Brushes.Black, iBlockEndPoint_H, 10)
+          g_Q.DrawString(sHALineText(i + 2), labelFont, Brushes.Black, iBlockEndPoint_Q, 10)
         Case Else
-          g.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.White, iBlockEndPoint, 10)
-          g_H.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.White, iBlockEndPoint_H, 10)
-          g_Q.DrawString(sHALineText(i + 2), New System.Drawing.Font("Arial", 7), Brushes.White, iBlockEndPoint_Q, 10)
+          g.DrawString(sHALineText(i + 2), labelFont, Brushes.White, iBlockEndPoint, 10)
+          g_H.DrawString(sHALineText(i + 2), labelFont, Brushes.White, iBlockEndPoint_H, 10)
+          g_Q.DrawString(sHALineText(i + 2), labelFont, Brushes.White, iBlockEndPoint_Q, 10)
       End Select
 
     Next
@@ -1238,9 +1246,19 @@ Partial Public Class frm_sysalio_main
         ToolTip_Menu.SetToolTip(PictureBox_Warning_Clamping, sLX_Main_CutList(30) & vbCrLf & sLX_Main_CutList(31))
       End If
 
+      hatch1.Dispose()
+      pen1.Dispose()
+      redBrush.Dispose()
+      pen2.Dispose()
+
     End If
 
     ' -------------------------------------------------------------------------------------
+
+    labelFont.Dispose()
+    g.Dispose()
+    g_H.Dispose()
+    g_Q.Dispose()
 
     PictureBox_Bar.Image = theBitmap
     PictureBox_Bar_H.Image = theBitmap_H

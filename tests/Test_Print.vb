@@ -128,6 +128,23 @@ Module Test_Print
         Check(Ink_Rows(bmp2, 60, 1110, 160, 700) > 20, "summary page: rows drawn")
     End Sub
 
+    'Bar view left to right: a 3 mm part is narrower than a pixel of the bar picture, the bar is still drawn
+    'and printed (type 5).
+    Public Sub Test_Print_Bar_TinyPiece()
+        Dim fMain As frm_sysalio_main = Main_Form()
+        CutCalc_Input(1)
+        Part_Set(2, 1, "1", "3")
+        fMain.Fill_DGV_PartsList()
+        iCutListViewMode = 4 : bBar_GFX_RL = False
+        fMain.TextBox_Stck_PL.Text = "1"
+        Run(fMain, "Button_Calc_Click")
+        iPrintListType = 5
+        Dim f As New frm_sysalio_print
+        f.RadioButton1.Checked = True
+        Run(f, "PrintDocument1_BeginPrint", Nothing, New PrintEventArgs())
+        Check(Ink_Rows(Print_Page(f, False), 60, 1110, 160, 700) > 20, "bar with a 3 mm part printed")
+    End Sub
+
     'A calculator report (area calculator, rectangle of D_calc.md) as its print button prints it.
     Public Sub Test_Print_Report_Area()
         Fresh_Folders("print_report")

@@ -237,7 +237,7 @@ Partial Public Class frm_sysalio_main
                         ' Substring needs lVL and lVLCount in 0..11 and curr_Profil at least 12
                         ' characters long. A length is only taken when the profile itself offers
                         ' that position, and otherwise stays 0.
-                        If curr_Profil.Substring(lVL, 1) = "1" Then
+                        If lVL >= 0 AndAlso curr_Profil.Substring(lVL, 1) = "1" Then
                             Select Case lVL
                                 Case 0
                                     dZuschnittL1 = 1000
@@ -266,7 +266,7 @@ Partial Public Class frm_sysalio_main
                                     dZuschnittL1 = dStangenL2
                             End Select
                         End If
-                        If curr_Profil.Substring(lVLCount, 1) = "1" Then
+                        If lVLCount >= 0 AndAlso curr_Profil.Substring(lVLCount, 1) = "1" Then
                             Select Case lVLCount
                                 Case 0
                                     dZuschnittL2 = 1000
@@ -393,7 +393,7 @@ Partial Public Class frm_sysalio_main
                         dStangenL2 = Val(Trim(Replace(sCProfil_Typ(t2, Int((t3 - 1) * iCProfil_MatAnz(t2)) + iCL_ProfilTyp_Field(t1, 3), 18), ",", ".")))
                         dZuschnittL1 = 0
                         dZuschnittL2 = 0
-                        If curr_Profil.Substring(lVL, 1) = "1" Then
+                        If lVL >= 0 AndAlso curr_Profil.Substring(lVL, 1) = "1" Then
                             Select Case lVL
                                 Case 0
                                     dZuschnittL1 = 1000
@@ -421,7 +421,7 @@ Partial Public Class frm_sysalio_main
                                     dZuschnittL1 = dStangenL2
                             End Select
                         End If
-                        If curr_Profil.Substring(lVLCount, 1) = "1" Then
+                        If lVLCount >= 0 AndAlso curr_Profil.Substring(lVLCount, 1) = "1" Then
                             Select Case lVLCount
                                 Case 0
                                     dZuschnittL2 = 1000
@@ -538,7 +538,7 @@ Partial Public Class frm_sysalio_main
                         dStangenL2 = Val(Trim(Replace(sVAProfil_Typ(t2, Int((t3 - 1) * iVAProfil_MatAnz(t2)) + iCL_ProfilTyp_Field(t1, 3), 18), ",", ".")))
                         dZuschnittL1 = 0
                         dZuschnittL2 = 0
-                        If curr_Profil.Substring(lVL, 1) = "1" Then
+                        If lVL >= 0 AndAlso curr_Profil.Substring(lVL, 1) = "1" Then
                             Select Case lVL
                                 Case 0
                                     dZuschnittL1 = 1000
@@ -566,7 +566,7 @@ Partial Public Class frm_sysalio_main
                                     dZuschnittL1 = dStangenL2
                             End Select
                         End If
-                        If curr_Profil.Substring(lVLCount, 1) = "1" Then
+                        If lVLCount >= 0 AndAlso curr_Profil.Substring(lVLCount, 1) = "1" Then
                             Select Case lVLCount
                                 Case 0
                                     dZuschnittL2 = 1000
@@ -683,7 +683,7 @@ Partial Public Class frm_sysalio_main
                         dStangenL2 = Val(Trim(Replace(sAluProfil_Typ(t2, Int((t3 - 1) * iAluProfil_MatAnz(t2)) + iCL_ProfilTyp_Field(t1, 3), 18), ",", ".")))
                         dZuschnittL1 = 0
                         dZuschnittL2 = 0
-                        If curr_Profil.Substring(lVL, 1) = "1" Then
+                        If lVL >= 0 AndAlso curr_Profil.Substring(lVL, 1) = "1" Then
                             Select Case lVL
                                 Case 0
                                     dZuschnittL1 = 1000
@@ -711,7 +711,7 @@ Partial Public Class frm_sysalio_main
                                     dZuschnittL1 = dStangenL2
                             End Select
                         End If
-                        If curr_Profil.Substring(lVLCount, 1) = "1" Then
+                        If lVLCount >= 0 AndAlso curr_Profil.Substring(lVLCount, 1) = "1" Then
                             Select Case lVLCount
                                 Case 0
                                     dZuschnittL2 = 1000
@@ -828,7 +828,7 @@ Partial Public Class frm_sysalio_main
                         dStangenL2 = Val(Trim(Replace(sBrassProfil_Typ(t2, Int((t3 - 1) * iBrassProfil_MatAnz(t2)) + iCL_ProfilTyp_Field(t1, 3), 18), ",", ".")))
                         dZuschnittL1 = 0
                         dZuschnittL2 = 0
-                        If curr_Profil.Substring(lVL, 1) = "1" Then
+                        If lVL >= 0 AndAlso curr_Profil.Substring(lVL, 1) = "1" Then
                             Select Case lVL
                                 Case 0
                                     dZuschnittL1 = 1000
@@ -856,7 +856,7 @@ Partial Public Class frm_sysalio_main
                                     dZuschnittL1 = dStangenL2
                             End Select
                         End If
-                        If curr_Profil.Substring(lVLCount, 1) = "1" Then
+                        If lVLCount >= 0 AndAlso curr_Profil.Substring(lVLCount, 1) = "1" Then
                             Select Case lVLCount
                                 Case 0
                                     dZuschnittL2 = 1000
@@ -954,6 +954,7 @@ Partial Public Class frm_sysalio_main
 
                     dCL_CutAdd(t1) = dCutLossBeta
                     dZuschnittL1 = dZuschnittL1 - dClampAdd
+                    dZuschnittL2 = dZuschnittL1
             End Select
 
             'ClampAdd je Profil merken
@@ -1043,7 +1044,7 @@ Partial Public Class frm_sysalio_main
             If bIgnoreClampAdd = False Then
                 ' When the clamp allowance may be ignored, state 3 is never set, because the fit
                 ' below may drop the clamp.
-                If partsList_field(k, 5) = 0 And Val(Replace(sSYSALIO_PartsList(k, 11), ",", ".")) + CDbl(dCL_EndAdd(CInt(partsList_field(k, 3)))) + CDbl(dClampAdd) >= CDbl(dCL_Lieferlaenge(j)) Then
+                If partsList_field(k, 5) = 0 And Val(Replace(sSYSALIO_PartsList(k, 11), ",", ".")) + CDbl(dCL_EndAdd(CInt(partsList_field(k, 3)))) + CDbl(dCL_ClampAdd(j)) >= CDbl(dCL_Lieferlaenge(j)) Then
 
                     partsList_field(k, 5) = 3
                 End If
@@ -1061,7 +1062,7 @@ Partial Public Class frm_sysalio_main
             End If
             'bIgnoreClampAdd
             If bIgnoreClampAdd = False Then
-                If partsList_field2(k, 5) = 0 And Val(Replace(sSYSALIO_PartsList(k, 11), ",", ".")) + CDbl(dCL_EndAdd(CInt(partsList_field2(k, 3)))) + CDbl(dClampAdd) >= CDbl(dCL_Lieferlaenge2(j)) Then
+                If partsList_field2(k, 5) = 0 And Val(Replace(sSYSALIO_PartsList(k, 11), ",", ".")) + CDbl(dCL_EndAdd(CInt(partsList_field2(k, 3)))) + CDbl(dCL_ClampAdd(j)) >= CDbl(dCL_Lieferlaenge2(j)) Then
                     partsList_field2(k, 5) = 3
                 End If
             End If
@@ -1346,10 +1347,15 @@ Partial Public Class frm_sysalio_main
                         If partsList_field2(l, 1) > dMinAmount_L2 Then
                             dMinAmount_L2 = partsList_field2(l, 1)
                             iPList_ID = l
+                            dAngleCutLoss_Alpha = partsList_field2(l, 6)
+                            dAngleCutLoss_Beta = partsList_field2(l, 7)
                         End If
                     End If
                 Next l
                 If dMinAmount_L2 = 0 Then Exit Do
+
+                dCutLossAlpha = CDec(CDbl(dCL_CutAdd(k)) / (Math.Cos(CDbl(dAngleCutLoss_Alpha) * Math.PI / 180)))
+                dCutLossBeta = CDec(CDbl(dCL_CutAdd(k)) / (Math.Cos(CDbl(dAngleCutLoss_Beta) * Math.PI / 180)))
 
                 'Schnittverluste zur Teilelänge addieren
                 dMinAmount_L2 = dMinAmount_L2 + dCutLossAlpha + dCutLossBeta
@@ -1653,6 +1659,28 @@ Partial Public Class frm_sysalio_main
             iOCL_StangenAnz(k) = 0
             iOL_StangenAnz(k) = 0
 
+            ' Column 6 is taken as weight per 1000 mm of profile, for its off-cut and order rows.
+            Select Case iCL_ProfilTyp_Field(k, 0)
+                Case 2  'Sortierleiste
+                    t3 = Int((iCL_ProfilTyp_Field(k, 2) - 1) * iSProfil_MatAnz(iCL_ProfilTyp_Field(k, 1)) + iCL_ProfilTyp_Field(k, 3))
+                    span_OrderList_WeightLength = Val(Trim(Replace(sSProfil_Typ(CInt(Val(iCL_ProfilTyp_Field(k, 1))), t3, 6), ",", ".")))
+                Case 4  'CombiProfil
+                    t3 = Int((iCL_ProfilTyp_Field(k, 2) - 1) * iCProfil_MatAnz(iCL_ProfilTyp_Field(k, 1)) + iCL_ProfilTyp_Field(k, 3))
+                    span_OrderList_WeightLength = Val(Trim(Replace(sCProfil_Typ(CInt(Val(iCL_ProfilTyp_Field(k, 1))), t3, 6), ",", ".")))
+                Case 7  'Alu-Verbinder
+                    t3 = Int((iCL_ProfilTyp_Field(k, 2) - 1) * iVAProfil_MatAnz(iCL_ProfilTyp_Field(k, 1)) + iCL_ProfilTyp_Field(k, 3))
+                    span_OrderList_WeightLength = Val(Trim(Replace(sVAProfil_Typ(CInt(Val(iCL_ProfilTyp_Field(k, 1))), t3, 6), ",", ".")))
+                Case 8  'Alu-Profil
+                    t3 = Int((iCL_ProfilTyp_Field(k, 2) - 1) * iAluProfil_MatAnz(iCL_ProfilTyp_Field(k, 1)) + iCL_ProfilTyp_Field(k, 3))
+                    span_OrderList_WeightLength = Val(Trim(Replace(sAluProfil_Typ(CInt(Val(iCL_ProfilTyp_Field(k, 1))), t3, 6), ",", ".")))
+                Case 9  'Brass-Profil
+                    t3 = Int((iCL_ProfilTyp_Field(k, 2) - 1) * iBrassProfil_MatAnz(iCL_ProfilTyp_Field(k, 1)) + iCL_ProfilTyp_Field(k, 3))
+                    span_OrderList_WeightLength = Val(Trim(Replace(sBrassProfil_Typ(CInt(Val(iCL_ProfilTyp_Field(k, 1))), t3, 6), ",", ".")))
+                Case Else
+                    'Bodenleiste
+                    span_OrderList_WeightLength = Val(Trim(Replace(sStBar_Profil_Typ(6), ",", ".")))
+            End Select
+
             ' Bars are scanned in slot order. A bar is cut when its remaining length plus end and
             ' clamp allowance is below the stock length. An untouched bar adds back to exactly the
             ' stock length. Since used bars form a run from slot 1, the first untouched slot ends
@@ -1709,28 +1737,6 @@ Partial Public Class frm_sysalio_main
                         Else
                             sSYSALIO_OffCutList(iOffCutList_Count, 8) = (dStangenL_field(k, l)).ToString("f2")
                         End If
-
-                        Select Case iCL_ProfilTyp_Field(k, 0)
-                            Case 2  'Sortierleiste
-                                t3 = Int((iCL_ProfilTyp_Field(k, 2) - 1) * iSProfil_MatAnz(iCL_ProfilTyp_Field(k, 1)) + iCL_ProfilTyp_Field(k, 3))
-                                ' Column 6 is taken as weight per 1000 mm of profile.
-                                span_OrderList_WeightLength = Val(Trim(Replace(sSProfil_Typ(CInt(Val(iCL_ProfilTyp_Field(k, 1))), t3, 6), ",", ".")))
-                            Case 4  'CombiProfil
-                                t3 = Int((iCL_ProfilTyp_Field(k, 2) - 1) * iCProfil_MatAnz(iCL_ProfilTyp_Field(k, 1)) + iCL_ProfilTyp_Field(k, 3))
-                                span_OrderList_WeightLength = Val(Trim(Replace(sCProfil_Typ(CInt(Val(iCL_ProfilTyp_Field(k, 1))), t3, 6), ",", ".")))
-                            Case 7  'Alu-Verbinder
-                                t3 = Int((iCL_ProfilTyp_Field(k, 2) - 1) * iVAProfil_MatAnz(iCL_ProfilTyp_Field(k, 1)) + iCL_ProfilTyp_Field(k, 3))
-                                span_OrderList_WeightLength = Val(Trim(Replace(sVAProfil_Typ(CInt(Val(iCL_ProfilTyp_Field(k, 1))), t3, 6), ",", ".")))
-                            Case 8  'Alu-Profil
-                                t3 = Int((iCL_ProfilTyp_Field(k, 2) - 1) * iAluProfil_MatAnz(iCL_ProfilTyp_Field(k, 1)) + iCL_ProfilTyp_Field(k, 3))
-                                span_OrderList_WeightLength = Val(Trim(Replace(sAluProfil_Typ(CInt(Val(iCL_ProfilTyp_Field(k, 1))), t3, 6), ",", ".")))
-                            Case 9  'Brass-Profil
-                                t3 = Int((iCL_ProfilTyp_Field(k, 2) - 1) * iBrassProfil_MatAnz(iCL_ProfilTyp_Field(k, 1)) + iCL_ProfilTyp_Field(k, 3))
-                                span_OrderList_WeightLength = Val(Trim(Replace(sBrassProfil_Typ(CInt(Val(iCL_ProfilTyp_Field(k, 1))), t3, 6), ",", ".")))
-                            Case Else
-                                'Bodenleiste
-                                span_OrderList_WeightLength = Val(Trim(Replace(sStBar_Profil_Typ(6), ",", ".")))
-                        End Select
 
                         ' The scrap weight counts the remainder plus the end allowance. For
                         ' example, (830 + 20) / 1000 × 1.2 = 1.02.
@@ -1953,7 +1959,7 @@ Partial Public Class frm_sysalio_main
                     ' State 2 and 3 rows order the stock length. Column 17 notes the part's bare
                     ' length next to it.
                     sSYSALIO_OrderList(iOrderList_Count, 9) = dCL_Lieferlaenge(k).ToString       '"LL1"
-                    span_OrderList_PartLength = Math.Round(span_OrderList_WeightLength * (partsList_field2(l, 1) - Val(sSYSALIO_PartsList(l, 12))) / 1000, 3)
+                    span_OrderList_PartLength = Math.Round(span_OrderList_WeightLength * (partsList_field2(l, 1) - Val(Replace(sSYSALIO_PartsList(l, 12), ",", "."))) / 1000, 3)
                     sSYSALIO_OrderList(iOrderList_Count, 10) = span_OrderList_PartLength.ToString    '"ScrapKg I."
                     sSYSALIO_OrderList(iOrderList_Count, 11) = "YYYYY"                               '"GUI Color (n/a)"
                     sSYSALIO_OrderList(iOrderList_Count, 16) = "L1 = " & sSYSALIO_OrderList(iOrderList_Count, 9) & " mm / (E = 100,00 %)"
@@ -1994,7 +2000,7 @@ Partial Public Class frm_sysalio_main
                     End Select
 
                     sSYSALIO_OrderList(iOrderList_Count, 9) = dCL_Lieferlaenge(k).ToString       '"LL1"
-                    span_OrderList_PartLength = Math.Round(span_OrderList_WeightLength * (partsList_field(l, 1) - Val(sSYSALIO_PartsList(l, 12))) / 1000, 3)
+                    span_OrderList_PartLength = Math.Round(span_OrderList_WeightLength * (partsList_field(l, 1) - Val(Replace(sSYSALIO_PartsList(l, 12), ",", "."))) / 1000, 3)
                     sSYSALIO_OrderList(iOrderList_Count, 10) = span_OrderList_PartLength.ToString    '"ScrapKg I."
                     sSYSALIO_OrderList(iOrderList_Count, 11) = "YYYYY"                               '"GUI Color (n/a)"
                     sSYSALIO_OrderList(iOrderList_Count, 16) = "L = " & sSYSALIO_OrderList(iOrderList_Count, 9) & " mm / (E = 100,00 %)"

@@ -177,13 +177,14 @@ Module Test_CutCalc
     End Sub
 
     'Two profile groups with their own clamp allowances: the standard bar (none) and a steel profile (300).
-    'The standard group's last piece goes into the first of its two bars.
+    'The standard group's last piece goes into the first of its two bars. CutCalcPro (mode 4) gets a single
+    'length to choose.
     Public Sub Test_CutCalc_Groups()
-        For Each iMode As Integer In {1}
+        For Each iMode As Integer In {1, 4}
             Fresh_Folders("cutcalc_groups")
             Start_Init()
             CutCalc_Input(iMode)
-            bUse_EndAdd = True : bUse_ClampAdd = True
+            bUse_EndAdd = True : bUse_ClampAdd = True : sLL_Check = "000001000000"
             Part_Set(1, 1, "1", "5800") : Part_Set(2, 1, "1", "5500") : Part_Set(3, 1, "1", "100")
             'part 4: QRO warm 40x40x4 of the shipped sfp-01 (6000 bars, end allowance 10, clamp allowance 300)
             Part_Set(4, 1, "1", "3000")
@@ -199,6 +200,22 @@ Module Test_CutCalc
             'bars used 6000 - 74 and 6000 - 482
             Check(Math.Abs(dEffizienzField(1, 1) - 11444D / 12000D) < 0.0001D, "mode " & iMode & ": efficiency " & dEffizienzField(1, 1))
         Next
+    End Sub
+
+    'CutCalcPro on standard bars (6000, end allowance 10, cut allowance 4): four 1482 pieces cut at 60 degrees
+    '(16 mm loss each) and a 20 mm piece need two bars, and so do two 2992 pieces.
+    Public Sub Test_CutCalcPro_L2()
+        Fresh_Folders("cutcalcpro_l2")
+        Start_Init()
+        CutCalc_Input(4)
+        Part_Set(1, 4, "1", "1482") : Part_Set(2, 1, "1", "20") : Part_Set(3, 2, "2", "2992")
+        sSYSALIO_PartsList(1, 17) = "60" : sSYSALIO_PartsList(1, 18) = "60"
+        iPartsList_Count = 3
+        Dim f As frm_sysalio_main = sysalio.My.MyProject.Forms.frm_sysalio_main
+        f.Fill_DGV_PartsList()
+        f.TextBox_Stck_PL.Text = "1"
+        Run(f, "Button_Calc_Click")
+        Check(iOL_StangenAnz(1) = 2 And iOL_StangenAnz(2) = 2, "two bars each, got " & iOL_StangenAnz(1) & " and " & iOL_StangenAnz(2))
     End Sub
 
 End Module

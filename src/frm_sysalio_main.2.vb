@@ -5,8 +5,8 @@ Partial Public Class frm_sysalio_main
         ' The first tick uses the designer interval; every later tick comes once a second.
         Timer1.Interval = 1000
 
-        Dim today As Date = Now.ToLongDateString
-        Dim timeofday As Date = Now.ToLongTimeString
+        Dim today As String = Now.ToShortDateString
+        Dim timeofday As String = Now.ToLongTimeString
 
         Label_SB_DateTime.Text = "|  " & today & "  |  " & timeofday & "  |"
 

@@ -44,9 +44,9 @@ Partial Public Class frm_sysalio_main
         m_Colors_G(2, 0) = 40
         m_Colors_B(2, 0) = 105
         'White
-        m_Colors_R(1, 1) = 220
-        m_Colors_G(1, 1) = 220
-        m_Colors_B(1, 1) = 220
+        m_Colors_R(2, 1) = 220
+        m_Colors_G(2, 1) = 220
+        m_Colors_B(2, 1) = 220
 
 
         '東

@@ -73,13 +73,12 @@ Partial Public Class frm_sysalio_main
                 'Hole die Length des Artikels
                 dLength = Val(Replace(sSYSALIO_OffCutList(iSYSALIO_ListPos, 8), ",", "."))
 
-            ' Unlike the other lists, the quantity here is converted implicitly rather than
-            ' through Val. The conversion follows the current culture, and an empty or non-numeric
-            ' cell throws instead of giving 0.
+            ' As in the parts list, the quantity here is read through Val, so an empty or
+            ' non-numeric cell gives 0.
             Case 4
                 'OrderList
                 'Hole die Quantify des Artikels
-                dFactor = sSYSALIO_OrderList(iSYSALIO_ListPos, 2)
+                dFactor = Val(Trim(sSYSALIO_OrderList(iSYSALIO_ListPos, 2)))
                 'Mat Art Kz
                 sMatArtKz = sSYSALIO_OrderList(iSYSALIO_ListPos, 3)
                 iSYSALIO_SProfile_Pointer = Val(Trim(sSYSALIO_OrderList(iSYSALIO_ListPos, 4)))

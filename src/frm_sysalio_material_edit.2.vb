@@ -445,6 +445,7 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub ComboBox_Typ_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_Typ.DrawItem
         ' draw the text into the combo box
+        If e.Index < 0 Then Return
         Dim s As String = CStr(ComboBox_Typ.Items(e.Index))
         Dim c As Color
         ' Either state flag is enough to draw the row highlighted.
@@ -454,9 +455,13 @@ Partial Public Class frm_sysalio_material_edit
         Else
             'unselected row
             c = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            e.Graphics.FillRectangle(New SolidBrush(c), e.Bounds)
+            Using br As New SolidBrush(c)
+                e.Graphics.FillRectangle(br, e.Bounds)
+            End Using
         End If
-        e.Graphics.DrawString(s, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using br As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(s, e.Font, br, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_Typ_Click(sender As Object, e As EventArgs) Handles Button_Combo_Typ.Click
@@ -493,7 +498,7 @@ Partial Public Class frm_sysalio_material_edit
                             e.Handled = True
                         Else
                             'add decimal point
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If

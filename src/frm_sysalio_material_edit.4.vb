@@ -12,7 +12,7 @@ Partial Public Class frm_sysalio_material_edit
         With TextBox_Dim14
             ' Val reads up to the first character it cannot use, so "", "0.", "0.0" and a lone "."
             ' all give 0 here and become "0".
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 ' ".5" becomes "0.5".
@@ -26,13 +26,16 @@ Partial Public Class frm_sysalio_material_edit
             ' Val reads only a point as the decimal separator and stops at a comma, so without the
             ' Replace "1,5" would read as 1. The Double that Val returns is converted to Decimal,
             ' which keeps at most 15 significant digits and throws OverflowException past the
-            ' Decimal range.
-            Dim d As Decimal = Val(Replace(.Text, ",", "."))
-            ' Decimal.ToString follows the current culture, which may write a comma as the
-            ' separator. The Replace turns it back into the point that KeyPress allows and Val
-            ' reads. This round trip sets the final text: "05" becomes "5" and "1.50" becomes
-            ' "1.5".
-            .Text = Replace(d.ToString, ",", ".")
+            ' Decimal range; the text is then left as it is.
+            Try
+                Dim d As Decimal = Val(Replace(.Text, ",", "."))
+                ' Decimal.ToString follows the current culture, which may write a comma as the
+                ' separator. The Replace turns it back into the point that KeyPress allows and Val
+                ' reads. This round trip sets the final text: "05" becomes "5" and "1.50" becomes
+                ' "1.5".
+                .Text = Replace(d.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -59,8 +62,8 @@ Partial Public Class frm_sysalio_material_edit
                         ' the appended text; without it the field would get "0.," or "..".
                         e.Handled = True
                     Else
-                        ' AppendText puts the point at the end of the text, wherever the caret is.
-                        .AppendText(".")
+                        ' The point goes in at the caret, in place of any selected text.
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -88,7 +91,7 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim15_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim15.Leave
         With TextBox_Dim15
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -97,8 +100,11 @@ Partial Public Class frm_sysalio_material_edit
                     .Text = Mid(.Text, 1, Len(.Text) - 1)
                 End If
             End If
-            Dim d As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(d.ToString, ",", ".")
+            Try
+                Dim d As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(d.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -117,7 +123,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -139,7 +145,7 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim16_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim16.Leave
         With TextBox_Dim16
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -148,8 +154,11 @@ Partial Public Class frm_sysalio_material_edit
                     .Text = Mid(.Text, 1, Len(.Text) - 1)
                 End If
             End If
-            Dim d As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(d.ToString, ",", ".")
+            Try
+                Dim d As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(d.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -168,7 +177,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -190,7 +199,7 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim17_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim17.Leave
         With TextBox_Dim17
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -199,8 +208,11 @@ Partial Public Class frm_sysalio_material_edit
                     .Text = Mid(.Text, 1, Len(.Text) - 1)
                 End If
             End If
-            Dim d As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(d.ToString, ",", ".")
+            Try
+                Dim d As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(d.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -219,7 +231,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -241,7 +253,7 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim18_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim18.Leave
         With TextBox_Dim18
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -250,8 +262,11 @@ Partial Public Class frm_sysalio_material_edit
                     .Text = Mid(.Text, 1, Len(.Text) - 1)
                 End If
             End If
-            Dim d As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(d.ToString, ",", ".")
+            Try
+                Dim d As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(d.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -270,7 +285,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -292,7 +307,7 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim19_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim19.Leave
         With TextBox_Dim19
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -301,8 +316,11 @@ Partial Public Class frm_sysalio_material_edit
                     .Text = Mid(.Text, 1, Len(.Text) - 1)
                 End If
             End If
-            Dim d As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(d.ToString, ",", ".")
+            Try
+                Dim d As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(d.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -321,7 +339,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -343,7 +361,7 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim20_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim20.Leave
         With TextBox_Dim20
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -352,8 +370,11 @@ Partial Public Class frm_sysalio_material_edit
                     .Text = Mid(.Text, 1, Len(.Text) - 1)
                 End If
             End If
-            Dim d As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(d.ToString, ",", ".")
+            Try
+                Dim d As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(d.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -372,7 +393,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -394,7 +415,7 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim21_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim21.Leave
         With TextBox_Dim21
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -403,8 +424,11 @@ Partial Public Class frm_sysalio_material_edit
                     .Text = Mid(.Text, 1, Len(.Text) - 1)
                 End If
             End If
-            Dim d As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(d.ToString, ",", ".")
+            Try
+                Dim d As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(d.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -423,7 +447,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -445,7 +469,7 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim22_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim22.Leave
         With TextBox_Dim22
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -454,8 +478,11 @@ Partial Public Class frm_sysalio_material_edit
                     .Text = Mid(.Text, 1, Len(.Text) - 1)
                 End If
             End If
-            Dim d As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(d.ToString, ",", ".")
+            Try
+                Dim d As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(d.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -474,7 +501,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -496,7 +523,7 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim23_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim23.Leave
         With TextBox_Dim23
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -505,8 +532,11 @@ Partial Public Class frm_sysalio_material_edit
                     .Text = Mid(.Text, 1, Len(.Text) - 1)
                 End If
             End If
-            Dim d As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(d.ToString, ",", ".")
+            Try
+                Dim d As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(d.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -525,7 +555,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -547,7 +577,7 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim24_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim24.Leave
         With TextBox_Dim24
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -556,8 +586,11 @@ Partial Public Class frm_sysalio_material_edit
                     .Text = Mid(.Text, 1, Len(.Text) - 1)
                 End If
             End If
-            Dim d As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(d.ToString, ",", ".")
+            Try
+                Dim d As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(d.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -576,7 +609,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -598,7 +631,7 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim25_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim25.Leave
         With TextBox_Dim25
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -607,8 +640,11 @@ Partial Public Class frm_sysalio_material_edit
                     .Text = Mid(.Text, 1, Len(.Text) - 1)
                 End If
             End If
-            Dim d As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(d.ToString, ",", ".")
+            Try
+                Dim d As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(d.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -627,7 +663,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -649,7 +685,7 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim26_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim26.Leave
         With TextBox_Dim26
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -658,8 +694,11 @@ Partial Public Class frm_sysalio_material_edit
                     .Text = Mid(.Text, 1, Len(.Text) - 1)
                 End If
             End If
-            Dim d As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(d.ToString, ",", ".")
+            Try
+                Dim d As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(d.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -678,7 +717,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48

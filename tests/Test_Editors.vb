@@ -76,6 +76,30 @@ Module Test_Editors
         tDriver.Stop()
     End Sub
 
+    'Issue 31: a point typed inside a number goes in at the caret; leaving a box with a comma value below one
+    'keeps it, and leaving one with a number past the Decimal range does not throw.
+    Public Sub Test_Material_Editor_Input()
+        Fresh_Folders("material_input")
+        Language_Stub()
+        iMatAnz = 0 : iCMatAnz = 0 : iCMat_Last_ID = 0 : iCMatColAnz = 40
+        iMaterialEditor_EditMode = 1
+        Dim f As New frm_sysalio_material_edit
+        f.Show()
+        f.TextBox_Dim15.Text = "15" : f.TextBox_Dim15.SelectionStart = 1
+        Run(f, "TextBox_Dim15_KeyPress", f.TextBox_Dim15, New KeyPressEventArgs("."c))
+        Check(f.TextBox_Dim15.Text = "1.5", "point typed at the caret")
+        f.TextBox_Dim14.Text = "0,5"
+        Run(f, "TextBox_Dim14_Leave")
+        Check(f.TextBox_Dim14.Text = "0.5", "comma value below one kept on leaving")
+        f.TextBox_Dim14.Text = New String("9"c, 30)
+        Try
+            Run(f, "TextBox_Dim14_Leave")
+        Catch ex As Exception
+            Check(False, "leaving a box with 30 digits")
+        End Try
+        f.Dispose()
+    End Sub
+
     Public Sub Test_DataWizard_Custom_Profile()
         Fresh_Folders("datawizard")
         Language_Stub()

@@ -453,11 +453,11 @@ Public Class frm_sysalio_material_select
         If Result = MsgBoxResult.Ok Then
 
 
-            ' Later entries move down one slot over fields 0 to 40. Example: with 5 materials,
+            ' Later entries move down one slot over fields 0 to 41. Example: with 5 materials,
             ' removing 2 moves 3, 4 and 5 to 2, 3 and 4, and the count becomes 4.
             If iMaterialEditor_Index <> iCMatAnz Then
                 For i As Integer = iMaterialEditor_Index To iCMatAnz - 1
-                    For ii = 0 To 40
+                    For ii = 0 To 41
                         sCMat(i, ii) = sCMat(i + 1, ii)
                     Next
                 Next

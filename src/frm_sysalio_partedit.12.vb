@@ -13,11 +13,15 @@ Partial Public Class frm_sysalio_partedit
         Dim ControlCntr As Control
         ' Every button is hidden first because the sets show different counts: one button in set
         ' 14, up to seventeen in set 10. Without this, buttons left over from a larger set would
-        ' stay visible with their old images and tags. Images and tags are not cleared, only
-        ' hidden.
+        ' stay visible with their old images and tags. Their images are released and their tags
+        ' cleared as well.
         For Each ControlCntr In Panel_MiterCut.Controls
             If TypeOf ControlCntr Is RadioButton Then
                 CType(ControlCntr, RadioButton).Visible = False
+                CType(ControlCntr, RadioButton).Tag = Nothing
+                Dim imgOld As Image = CType(ControlCntr, RadioButton).Image
+                CType(ControlCntr, RadioButton).Image = Nothing
+                If imgOld IsNot Nothing Then imgOld.Dispose()
             End If
         Next
 
@@ -77,6 +81,7 @@ Partial Public Class frm_sysalio_partedit
                 ' iGNr stays 0 when sHAuswahl is none of the five codes above. Neither 0 nor any
                 ' number outside 1 to 17 matches a Case. Then only G00 is shown and sG_Index is
                 ' neither tested nor reset.
+                Dim sG_Prev As String = sG_Index
                 Select Case iGNr
                     Case 1
                         ' Set 1 shows six tags, 050 to 055, on G01 to G06. Its accepted range, 50
@@ -109,8 +114,8 @@ Partial Public Class frm_sysalio_partedit
 
                             ' Val reads the leading digits, so "054" gives 54 and is kept, while
                             ' "060" gives 60 and falls back to "050". Val("000") is 0, which is
-                            ' below the lower bound of every set in this Select, so the G00 choice
-                            ' never survives in mode 1 when a set is found. Text with no leading
+                            ' below the lower bound of every set in this Select, so the range test
+                            ' resets it; the G00 choice is put back after this Select. Text with no leading
                             ' digits also reads as 0 and is reset the same way.
                             If (Val(sG_Index) < 50 Or Val(sG_Index) > 59) = True Then
                                 sG_Index = "050"
@@ -327,8 +332,8 @@ Partial Public Class frm_sysalio_partedit
                             MsgBox(sLX_MSG(60, 2), MsgBoxStyle.Exclamation, sLX_MSG(60, 1))
                         End Try
                     Case 6
-                        ' Set 6 shows fifteen buttons, G01 to G15. G16 and G17 stay hidden but
-                        ' keep any tag given earlier.
+                        ' Set 6 shows fifteen buttons, G01 to G15. G16 and G17 stay hidden with
+                        ' no tag.
                         Try
                             ' B_'C_UG28>    C_UG95 (für Einfache Minimalcut)
                             Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\080.png")).Replace("\", IO.Path.DirectorySeparatorChar))
@@ -450,8 +455,8 @@ Partial Public Class frm_sysalio_partedit
                             MsgBox(sLX_MSG(60, 2), MsgBoxStyle.Exclamation, sLX_MSG(60, 1))
                         End Try
                     Case 8
-                        ' Set 8 offers four shapes. G05 and higher stay hidden, but their tags
-                        ' from earlier sets are still seen by the final check loop.
+                        ' Set 8 offers four shapes. G05 and higher stay hidden, and their tags
+                        ' are cleared, so the final check loop never matches them.
                         Try
                             ' C_KL95Kl
                             Me.RadioButton_G01.Image = Image.FromFile((Application.StartupPath & ("\gfx\miter_cut\120.png")).Replace("\", IO.Path.DirectorySeparatorChar))
@@ -861,6 +866,7 @@ Partial Public Class frm_sysalio_partedit
                             MsgBox(sLX_MSG(60, 2), MsgBoxStyle.Exclamation, sLX_MSG(60, 1))
                         End Try
                 End Select
+                If sG_Prev = "000" Then sG_Index = "000"
         End Select
 
         'check selections
@@ -869,9 +875,8 @@ Partial Public Class frm_sysalio_partedit
                 ' Tag holds a String, so this compares text, not numbers. sG_Index must match the
                 ' three-digit form exactly. "050" checks the first button of set 1, but "50"
                 ' passes the Val range test above as 50 and then matches no tag. Hidden buttons
-                ' are tested as well, and a hidden button's Tag still holds whatever an earlier
-                ' call gave it.
-                If CType(ControlCntr, RadioButton).Tag = sG_Index Then
+                ' have no Tag and are skipped.
+                If CType(ControlCntr, RadioButton).Tag IsNot Nothing AndAlso CType(ControlCntr, RadioButton).Tag = sG_Index Then
                     ' A match only sets Checked to True; this loop never unchecks a button. When
                     ' no tag matches, any earlier check is left as it was, whether that button is
                     ' visible or hidden.

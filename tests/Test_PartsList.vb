@@ -205,6 +205,24 @@ Module Test_PartsList
         f.Dispose()
     End Sub
 
+    'Miter cut "none" (000) stored for a profile with a cut set (050 to 059): editing the part keeps it.
+    Public Sub Test_PartEdit_Miter_None_Kept()
+        Setup_Catalogue()
+        iSProfil_MiterCutSet(1) = 1
+        iPartEditMode = 1
+        Dim f As New frm_sysalio_partedit
+        Run(f, "frm_sysalio_partedit_Load")
+        Run(f, "Button_Advanced_Click")
+        f.RadioButton1.Checked = True
+        Run(f, "Button_Apply_Click")
+        sSYSALIO_PartsList(1, 15) = "000"
+        iPartEditMode = 3 : iDB_Index = 1
+        Dim f2 As New frm_sysalio_partedit
+        Run(f2, "frm_sysalio_partedit_Load")
+        Run(f2, "Button_Apply_Click")
+        Check(sSYSALIO_PartsList(1, 15) = "000", "miter cut none kept, got " & sSYSALIO_PartsList(1, 15))
+    End Sub
+
     'The properties grid shows a material value under its caption as the language file gives it.
     Public Sub Test_PartEdit_Properties_Caption()
         Setup_Catalogue()

@@ -61,52 +61,57 @@ Partial Public Class frm_sysalio_partedit
                     Case "2" ' Profil kann jedes Profil sein
                         ' Profil aus Stamm Profile (Shearing Profile, Channel Profile, VA-Profile, Aluminum & Brass Profile)
 
-                        If Int(iSProfil_GeoPointer(iAuswahl)) <= 0 Then Exit Sub
-                        ' The flat row index is (geo pointer - 1) * material count + material
-                        ' pointer. For example, geo 3, four materials and material 2 give 2 * 4 +
-                        ' 2 = 10. A geo pointer of 0 or less leaves through Exit Sub above, so
-                        ' labels, module fields and warnings keep the values from the previous
-                        ' call.
-                        Dim ipMetricMeterWeightArray As Integer = Int(iSProfil_GeoPointer(iAuswahl) - 1) * Int(iSProfil_MatAnz(iAuswahl)) + Int(iSProfil_MatPointer(iAuswahl))
-                        dMetricMeterWeight = Val(sSProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 4))
-                        ipMetricMeterWeight = Val(sSProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 5))
-                        dMass_kg = Val(sSProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 6))
-                        dMass_kg_HGW = Val(sSProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 7))
-                        dCutLoss = Val(sSProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 9))
+                        If Int(iSProfil_GeoPointer(iAuswahl)) > 0 Then
+                            ' The flat row index is (geo pointer - 1) * material count + material
+                            ' pointer. For example, geo 3, four materials and material 2 give 2 * 4 +
+                            ' 2 = 10. A geo pointer of 0 or less skips this lookup, so the figures
+                            ' stay at their zero start and labels, module fields and warnings are
+                            ' still updated.
+                            Dim ipMetricMeterWeightArray As Integer = Int(iSProfil_GeoPointer(iAuswahl) - 1) * Int(iSProfil_MatAnz(iAuswahl)) + Int(iSProfil_MatPointer(iAuswahl))
+                            dMetricMeterWeight = Val(sSProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 4))
+                            ipMetricMeterWeight = Val(sSProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 5))
+                            dMass_kg = Val(sSProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 6))
+                            dMass_kg_HGW = Val(sSProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 7))
+                            dCutLoss = Val(sSProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 9))
+                        End If
 
                     Case "4"
-                        If Int(iCProfil_GeoPointer(iAuswahl)) <= 0 Then Exit Sub
-                        Dim ipMetricMeterWeightArray As Integer = Int(iCProfil_GeoPointer(iAuswahl) - 1) * Int(iCProfil_MatAnz(iAuswahl)) + Int(iCProfil_MatPointer(iAuswahl))
-                        dMetricMeterWeight = Val(sCProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 4))
-                        ipMetricMeterWeight = Val(sCProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 5))
-                        dMass_kg = Val(sCProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 6))
-                        dMass_kg_HGW = Val(sCProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 7))
-                        dCutLoss = Val(sCProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 9))
+                        If Int(iCProfil_GeoPointer(iAuswahl)) > 0 Then
+                            Dim ipMetricMeterWeightArray As Integer = Int(iCProfil_GeoPointer(iAuswahl) - 1) * Int(iCProfil_MatAnz(iAuswahl)) + Int(iCProfil_MatPointer(iAuswahl))
+                            dMetricMeterWeight = Val(sCProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 4))
+                            ipMetricMeterWeight = Val(sCProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 5))
+                            dMass_kg = Val(sCProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 6))
+                            dMass_kg_HGW = Val(sCProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 7))
+                            dCutLoss = Val(sCProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 9))
+                        End If
 
                     Case "7"
-                        If Int(iVAProfil_GeoPointer(iAuswahl)) <= 0 Then Exit Sub
-                        Dim ipMetricMeterWeightArray As Integer = Int(iVAProfil_GeoPointer(iAuswahl) - 1) * Int(iVAProfil_MatAnz(iAuswahl)) + Int(iVAProfil_MatPointer(iAuswahl))
-                        dMetricMeterWeight = Val(sVAProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 4))
-                        ipMetricMeterWeight = Val(sVAProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 5))
-                        dMass_kg = Val(sVAProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 6))
-                        dMass_kg_HGW = Val(sVAProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 7))
-                        dCutLoss = Val(sVAProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 9))
+                        If Int(iVAProfil_GeoPointer(iAuswahl)) > 0 Then
+                            Dim ipMetricMeterWeightArray As Integer = Int(iVAProfil_GeoPointer(iAuswahl) - 1) * Int(iVAProfil_MatAnz(iAuswahl)) + Int(iVAProfil_MatPointer(iAuswahl))
+                            dMetricMeterWeight = Val(sVAProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 4))
+                            ipMetricMeterWeight = Val(sVAProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 5))
+                            dMass_kg = Val(sVAProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 6))
+                            dMass_kg_HGW = Val(sVAProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 7))
+                            dCutLoss = Val(sVAProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 9))
+                        End If
                     Case "8"
-                        If Int(iAluProfil_GeoPointer(iAuswahl)) <= 0 Then Exit Sub
-                        Dim ipMetricMeterWeightArray As Integer = Int(iAluProfil_GeoPointer(iAuswahl) - 1) * Int(iAluProfil_MatAnz(iAuswahl)) + Int(iAluProfil_MatPointer(iAuswahl))
-                        dMetricMeterWeight = Val(sAluProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 4))
-                        ipMetricMeterWeight = Val(sAluProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 5))
-                        dMass_kg = Val(sAluProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 6))
-                        dMass_kg_HGW = Val(sAluProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 7))
-                        dCutLoss = Val(sAluProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 9))
+                        If Int(iAluProfil_GeoPointer(iAuswahl)) > 0 Then
+                            Dim ipMetricMeterWeightArray As Integer = Int(iAluProfil_GeoPointer(iAuswahl) - 1) * Int(iAluProfil_MatAnz(iAuswahl)) + Int(iAluProfil_MatPointer(iAuswahl))
+                            dMetricMeterWeight = Val(sAluProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 4))
+                            ipMetricMeterWeight = Val(sAluProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 5))
+                            dMass_kg = Val(sAluProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 6))
+                            dMass_kg_HGW = Val(sAluProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 7))
+                            dCutLoss = Val(sAluProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 9))
+                        End If
                     Case "9"
-                        If Int(iBrassProfil_GeoPointer(iAuswahl)) <= 0 Then Exit Sub
-                        Dim ipMetricMeterWeightArray As Integer = Int(iBrassProfil_GeoPointer(iAuswahl) - 1) * Int(iBrassProfil_MatAnz(iAuswahl)) + Int(iBrassProfil_MatPointer(iAuswahl))
-                        dMetricMeterWeight = Val(sBrassProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 4))
-                        ipMetricMeterWeight = Val(sBrassProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 5))
-                        dMass_kg = Val(sBrassProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 6))
-                        dMass_kg_HGW = Val(sBrassProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 7))
-                        dCutLoss = Val(sBrassProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 9))
+                        If Int(iBrassProfil_GeoPointer(iAuswahl)) > 0 Then
+                            Dim ipMetricMeterWeightArray As Integer = Int(iBrassProfil_GeoPointer(iAuswahl) - 1) * Int(iBrassProfil_MatAnz(iAuswahl)) + Int(iBrassProfil_MatPointer(iAuswahl))
+                            dMetricMeterWeight = Val(sBrassProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 4))
+                            ipMetricMeterWeight = Val(sBrassProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 5))
+                            dMass_kg = Val(sBrassProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 6))
+                            dMass_kg_HGW = Val(sBrassProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 7))
+                            dCutLoss = Val(sBrassProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 9))
+                        End If
 
                 End Select
                 ' When set, this replaces the profile's own cut loss for every profile table.

@@ -491,11 +491,17 @@ Partial Public Class frm_sysalio_partedit
                             Else
                                 RadioButtonTol1_Plus.Checked = True
                             End If
+                            ' After the first sign, whose plus and minus handlers reset this one to minus.
+                            If Val(Replace(sSYSALIO_PartsList(iDB_Index, 13), ",", ".")) < 0.0 Then
+                                RadioButtonTol2_Minus.Checked = True
+                            ElseIf Val(Replace(sSYSALIO_PartsList(iDB_Index, 13), ",", ".")) > 0.0 Then
+                                RadioButtonTol2_Plus.Checked = True
+                            End If
                         Else
                             RadioButtonTol1.Checked = True
                             ComboBox_TolClass.SelectedIndex = CInt(Val(sPE_Tol_Default(2)))
-                            TextBox_LTol1.Text = Replace(Math.Abs(Val(sPE_Tol_Default(3))).ToString, ",", ".")
-                            TextBox_LTol2.Text = Replace(Math.Abs(Val(sPE_Tol_Default(4))).ToString, ",", ".")
+                            TextBox_LTol1.Text = Replace(Math.Abs(Val(Replace(sPE_Tol_Default(3), ",", "."))).ToString, ",", ".")
+                            TextBox_LTol2.Text = Replace(Math.Abs(Val(Replace(sPE_Tol_Default(4), ",", "."))).ToString, ",", ".")
                         End If
                     Case "["
                         RadioButtonTol2.Checked = True
@@ -525,6 +531,12 @@ Partial Public Class frm_sysalio_partedit
                             RadioButtonTol1_PlusMinus.Checked = True
                         Else
                             RadioButtonTol1_Plus.Checked = True
+                        End If
+                        ' After the first sign, whose plus and minus handlers reset this one to minus.
+                        If Val(Replace(sSYSALIO_PartsList(iDB_Index, 13), ",", ".")) < 0.0 Then
+                            RadioButtonTol2_Minus.Checked = True
+                        ElseIf Val(Replace(sSYSALIO_PartsList(iDB_Index, 13), ",", ".")) > 0.0 Then
+                            RadioButtonTol2_Plus.Checked = True
                         End If
                 End Select
                 ' Runs after all three column 14 branches, so it sees the tolerance state loaded
@@ -647,51 +659,55 @@ Partial Public Class frm_sysalio_partedit
                 sCProfil_IconFullFileName = sCProfil_IconFile(i)
             End If
             ' A failed load shows the message once for that profile and the loop carries on,
-            ' leaving that radio button's image unchanged. Image.FromFile keeps the file open
-            ' while the image is in use.
+            ' leaving that radio button's image unchanged. The button gets a copy, so the file is
+            ' closed again at once.
             Try
+                Dim imgIcon As System.Drawing.Image
+                Using imgFile As System.Drawing.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
+                    imgIcon = New System.Drawing.Bitmap(imgFile)
+                End Using
                 ' Only indices 1 to 40 have a radio button. A profile above 40 is loaded into no
                 ' control.
-                If i = 1 Then RadioButtonCus1.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 2 Then RadioButtonCus2.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 3 Then RadioButtonCus3.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 4 Then RadioButtonCus4.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 5 Then RadioButtonCus5.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 6 Then RadioButtonCus6.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 7 Then RadioButtonCus7.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 8 Then RadioButtonCus8.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 9 Then RadioButtonCus9.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 10 Then RadioButtonCus10.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 11 Then RadioButtonCus11.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 12 Then RadioButtonCus12.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 13 Then RadioButtonCus13.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 14 Then RadioButtonCus14.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 15 Then RadioButtonCus15.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 16 Then RadioButtonCus16.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 17 Then RadioButtonCus17.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 18 Then RadioButtonCus18.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 19 Then RadioButtonCus19.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 20 Then RadioButtonCus20.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 21 Then RadioButtonCus21.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 22 Then RadioButtonCus22.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 23 Then RadioButtonCus23.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 24 Then RadioButtonCus24.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 25 Then RadioButtonCus25.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 26 Then RadioButtonCus26.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 27 Then RadioButtonCus27.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 28 Then RadioButtonCus28.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 29 Then RadioButtonCus29.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 30 Then RadioButtonCus30.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 31 Then RadioButtonCus31.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 32 Then RadioButtonCus32.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 33 Then RadioButtonCus33.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 34 Then RadioButtonCus34.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 35 Then RadioButtonCus35.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 36 Then RadioButtonCus36.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 37 Then RadioButtonCus37.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 38 Then RadioButtonCus38.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 39 Then RadioButtonCus39.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                If i = 40 Then RadioButtonCus40.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
+                If i = 1 Then RadioButtonCus1.Image = imgIcon
+                If i = 2 Then RadioButtonCus2.Image = imgIcon
+                If i = 3 Then RadioButtonCus3.Image = imgIcon
+                If i = 4 Then RadioButtonCus4.Image = imgIcon
+                If i = 5 Then RadioButtonCus5.Image = imgIcon
+                If i = 6 Then RadioButtonCus6.Image = imgIcon
+                If i = 7 Then RadioButtonCus7.Image = imgIcon
+                If i = 8 Then RadioButtonCus8.Image = imgIcon
+                If i = 9 Then RadioButtonCus9.Image = imgIcon
+                If i = 10 Then RadioButtonCus10.Image = imgIcon
+                If i = 11 Then RadioButtonCus11.Image = imgIcon
+                If i = 12 Then RadioButtonCus12.Image = imgIcon
+                If i = 13 Then RadioButtonCus13.Image = imgIcon
+                If i = 14 Then RadioButtonCus14.Image = imgIcon
+                If i = 15 Then RadioButtonCus15.Image = imgIcon
+                If i = 16 Then RadioButtonCus16.Image = imgIcon
+                If i = 17 Then RadioButtonCus17.Image = imgIcon
+                If i = 18 Then RadioButtonCus18.Image = imgIcon
+                If i = 19 Then RadioButtonCus19.Image = imgIcon
+                If i = 20 Then RadioButtonCus20.Image = imgIcon
+                If i = 21 Then RadioButtonCus21.Image = imgIcon
+                If i = 22 Then RadioButtonCus22.Image = imgIcon
+                If i = 23 Then RadioButtonCus23.Image = imgIcon
+                If i = 24 Then RadioButtonCus24.Image = imgIcon
+                If i = 25 Then RadioButtonCus25.Image = imgIcon
+                If i = 26 Then RadioButtonCus26.Image = imgIcon
+                If i = 27 Then RadioButtonCus27.Image = imgIcon
+                If i = 28 Then RadioButtonCus28.Image = imgIcon
+                If i = 29 Then RadioButtonCus29.Image = imgIcon
+                If i = 30 Then RadioButtonCus30.Image = imgIcon
+                If i = 31 Then RadioButtonCus31.Image = imgIcon
+                If i = 32 Then RadioButtonCus32.Image = imgIcon
+                If i = 33 Then RadioButtonCus33.Image = imgIcon
+                If i = 34 Then RadioButtonCus34.Image = imgIcon
+                If i = 35 Then RadioButtonCus35.Image = imgIcon
+                If i = 36 Then RadioButtonCus36.Image = imgIcon
+                If i = 37 Then RadioButtonCus37.Image = imgIcon
+                If i = 38 Then RadioButtonCus38.Image = imgIcon
+                If i = 39 Then RadioButtonCus39.Image = imgIcon
+                If i = 40 Then RadioButtonCus40.Image = imgIcon
             Catch ex As Exception
                 MsgBox(sLX_MSG(60, 2), MsgBoxStyle.Exclamation, sLX_MSG(60, 1))
             End Try

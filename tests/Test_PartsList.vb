@@ -80,6 +80,14 @@ Module Test_PartsList
         Check(sSYSALIO_PartsList(1, 10) = "FL 50x5 S355J2", "edit keeps the profile, got " & sSYSALIO_PartsList(1, 10))
         Check(sSYSALIO_PartsList(1, 12) = "0.5" And sSYSALIO_PartsList(1, 13) = "-0.5" And sSYSALIO_PartsList(1, 14) = "± 0.5", "manual tolerance, got " & sSYSALIO_PartsList(1, 14))
 
+        ' A plus second tolerance, edited on a shown form (its sign buttons uncheck each other), is kept.
+        sSYSALIO_PartsList(1, 13) = "0.2" : sSYSALIO_PartsList(1, 14) = "+ 0.5 / + 0.2"
+        Dim f4 As New frm_sysalio_partedit
+        f4.Show()
+        Run(f4, "Button_Apply_Click")
+        Check(sSYSALIO_PartsList(1, 13) = "0.2" And sSYSALIO_PartsList(1, 14) = "+ 0.5 / + 0.2", "plus second tolerance kept, got " & sSYSALIO_PartsList(1, 14))
+        f4.Dispose()
+
         ' Cancel leaves the list unchanged.
         iPartEditMode = 2
         Dim f3 As New frm_sysalio_partedit

@@ -650,7 +650,9 @@ Partial Public Class frm_sysalio_partedit
         ' is then also passed to the zoom window below. Image.FromFile holds the file open for as
         ' long as the image is in use.
         Try
+            Dim imgOld As Image = PictureBox_GFX.Image
             PictureBox_GFX.Image = Image.FromFile(sGFX_FullFileName)
+            If imgOld IsNot Nothing Then imgOld.Dispose()
             PictureBox_GFX.Refresh()
         Catch ex As Exception
             MsgBox(sLX_MSG(60, 2), MsgBoxStyle.Exclamation, sLX_MSG(60, 1))

@@ -154,7 +154,7 @@ Partial Public Class frm_sysalio_partedit
                         .Refresh()
 
                     ElseIf Val(sSProfil_Typ(iAuswahl, iTypIndexActual, 16)) < 2 Then
-                        For n = 1 To iSProfil_TypAnz(iAuswahl) 'MaxTypes
+                        For n = 1 To GeoDaten_AnzInAuswahl
                             If iComboBoxIndexField(n) = iSProfil_GeoPointer(iAuswahl) Then
                                 .SelectedIndex = n - 1
                                 Exit For
@@ -247,7 +247,7 @@ Partial Public Class frm_sysalio_partedit
                         .Refresh()
 
                     ElseIf Val(sCProfil_Typ(iAuswahl, iTypIndexActual, 16)) < 2 Then
-                        For n = 1 To iCProfil_TypAnz(iAuswahl) 'MaxTypes
+                        For n = 1 To GeoDaten_AnzInAuswahl
                             If iComboBoxIndexField(n) = iCProfil_GeoPointer(iAuswahl) Then
                                 .SelectedIndex = n - 1
                                 Exit For
@@ -335,7 +335,7 @@ Partial Public Class frm_sysalio_partedit
                         .Refresh()
 
                     ElseIf Val(sVAProfil_Typ(iAuswahl, iTypIndexActual, 16)) < 2 Then
-                        For n = 1 To iVAProfil_TypAnz(iAuswahl) 'MaxTypes
+                        For n = 1 To GeoDaten_AnzInAuswahl
                             If iComboBoxIndexField(n) = iVAProfil_GeoPointer(iAuswahl) Then
                                 .SelectedIndex = n - 1
                                 Exit For
@@ -423,7 +423,7 @@ Partial Public Class frm_sysalio_partedit
                         .Refresh()
 
                     ElseIf Val(sAluProfil_Typ(iAuswahl, iTypIndexActual, 16)) < 2 Then
-                        For n = 1 To iAluProfil_TypAnz(iAuswahl) 'MaxTypes
+                        For n = 1 To GeoDaten_AnzInAuswahl
                             If iComboBoxIndexField(n) = iAluProfil_GeoPointer(iAuswahl) Then
                                 .SelectedIndex = n - 1
                                 Exit For
@@ -511,7 +511,7 @@ Partial Public Class frm_sysalio_partedit
                         .Refresh()
 
                     ElseIf Val(sBrassProfil_Typ(iAuswahl, iTypIndexActual, 16)) < 2 Then
-                        For n = 1 To iBrassProfil_TypAnz(iAuswahl) 'MaxTypes
+                        For n = 1 To GeoDaten_AnzInAuswahl
                             If iComboBoxIndexField(n) = iBrassProfil_GeoPointer(iAuswahl) Then
                                 .SelectedIndex = n - 1
                                 Exit For

@@ -213,6 +213,24 @@ Module Test_PartsList
         f.Dispose()
     End Sub
 
+    'Favourites-only view (registered version): the shown favourite (size 2) is unmarked; the refilled list is empty.
+    Public Sub Test_PartEdit_FavsOnly_Unset()
+        Setup_Catalogue()
+        sSProfil_Typ(1, 3, 16) = "1"
+        Dim bOld As Boolean = bShareware
+        bShareware = False
+        iPartEditMode = 1
+        Dim f As New frm_sysalio_partedit
+        Run(f, "frm_sysalio_partedit_Load")
+        Run(f, "Button_Advanced_Click")
+        f.RadioButton1.Checked = True
+        f.ComboBox_Auswahl.SelectedIndex = 1
+        Run(f, "Button_ShowFavsOnly_Click")
+        Run(f, "Button_SetFav_Click")
+        bShareware = bOld
+        Check(f.ComboBox_Auswahl.Items.Count = 0 And sSProfil_Typ(1, 3, 16) = "0", "no favourite left, got " & f.ComboBox_Auswahl.Items.Count)
+    End Sub
+
     'Miter cut "none" (000) stored for a profile with a cut set (050 to 059): editing the part keeps it.
     Public Sub Test_PartEdit_Miter_None_Kept()
         Setup_Catalogue()

@@ -12,7 +12,9 @@ Partial Public Class frm_sysalio_partedit
             ' Unselected rows alternate: even rows get a light grey-blue and odd rows WhiteSmoke.
             ' Hot or selected rows use the system background instead.
             Dim c As Color = IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke)
-            e.Graphics.FillRectangle(New SolidBrush(c), e.Bounds)
+            Using br As New SolidBrush(c)
+                e.Graphics.FillRectangle(br, e.Bounds)
+            End Using
         End If
 
         'Kennzeichnungen:
@@ -26,7 +28,9 @@ Partial Public Class frm_sysalio_partedit
         ' Drop the marker so only the name is drawn.
         item = item.Substring(1)
 
-        e.Graphics.DrawString(item, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using brText As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(item, e.Font, brText, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_Auswahl_Click(sender As Object, e As EventArgs) Handles Button_Combo_Auswahl.Click

@@ -107,7 +107,9 @@ Partial Public Class frm_sysalio_print
         ' or unreadable file never stops the print.
         Try
             'max. Breite  100 pixel, max. Höhe 48 pixel - wie autoResize, jedoch links/rechts versatz mit fehler-Bitmap
-            ImageLogo = mdl_basic_ini.AutoSizeImage(Image.FromFile(mdl_sysalio_dim.sLogoFileName), 100, 48, False)
+            Using imgFile As Image = Image.FromFile(mdl_sysalio_dim.sLogoFileName)
+                ImageLogo = mdl_basic_ini.AutoSizeImage(imgFile, 100, 48, False)
+            End Using
 
         Catch ex As Exception
             If mdl_sysalio_dim.bASteel_Pro Then
@@ -658,7 +660,9 @@ Partial Public Class frm_sysalio_print
                         ' If scaling fails, the unscaled copy is drawn instead. The target width
                         ' is 1025 px in landscape and 649 px in portrait, with a height of one
                         ' row.
+                        Dim iBildQ_Src As Bitmap = iBildQ
                         iBildQ = mdl_basic_ini.AutoStretchImage_Bar(iBildQ, 1025, mdl_sysalio_dim.iZH)
+                        If iBildQ IsNot iBildQ_Src Then iBildQ_Src.Dispose()
                     Catch ex As Exception
                     End Try
                     Using myFont As New Font("Arial", 8, FontStyle.Regular)
@@ -742,7 +746,9 @@ Partial Public Class frm_sysalio_print
 
                 Case Else ' ==> Hochformat
                     Try
+                        Dim iBildH_Src As Bitmap = iBildH
                         iBildH = mdl_basic_ini.AutoStretchImage_Bar(iBildH, 649, mdl_sysalio_dim.iZH)
+                        If iBildH IsNot iBildH_Src Then iBildH_Src.Dispose()
                     Catch ex As Exception
                     End Try
                     Using myFont As New Font("Arial", 8, FontStyle.Regular)
@@ -835,6 +841,8 @@ Partial Public Class frm_sysalio_print
                 Case Else 'Hochformat
                     .DrawImage(iBildH, e.MarginBounds.Left - i_PageOffset_H + 1, e.MarginBounds.Top + iLinepos - 3)
             End Select
+            iBildQ.Dispose()
+            iBildH.Dispose()
 
             'Trennlinie Grafik_Stange
             .DrawLine(Pens.Black,
@@ -916,7 +924,6 @@ Partial Public Class frm_sysalio_print
                     Else
                         sTemp = sLX_DGV_CutList_Columns(23)
                     End If
-                    sTemp = sLX_DGV_CutList_Columns(23)
                     .DrawString(sTemp, myFont, Brushes.Black, e.MarginBounds.Left + iPositSums(6), e.MarginBounds.Top + iLinepos + iOffset_ZH)
                 End If
 
@@ -1045,15 +1052,20 @@ Partial Public Class frm_sysalio_print
                         If iCutList_SPvisible(2) = 1 Then
                             ' Cell 3 holds the index into P_Bitmap. Print size 1 scales to 48 px
                             ' and size 2 to 64 px; anything else draws the bitmap at its own size.
-                            Dim Zeichen_bmp As New Bitmap(P_Bitmap(CInt(frm_sysalio_main.DataGridView_CutListBar.Rows(iPrintResultCounter - 1).Cells(3).Value)))
-                            Select Case iCutList_GFX_PrintSize
-                                Case = 1
-                                    e.Graphics.DrawImage(mdl_basic_ini.AutoStretchImage(Zeichen_bmp, 48), e.MarginBounds.Left + iPositSums(2), y_cf + 3)
-                                Case = 2
-                                    e.Graphics.DrawImage(mdl_basic_ini.AutoStretchImage(Zeichen_bmp, 64), e.MarginBounds.Left + iPositSums(2), y_cf + 3) '64*64
-                                Case Else
-                                    e.Graphics.DrawImage(Zeichen_bmp, e.MarginBounds.Left + iPositSums(2), y_cf + 3) '32*32
-                            End Select
+                            Using Zeichen_bmp As New Bitmap(P_Bitmap(CInt(frm_sysalio_main.DataGridView_CutListBar.Rows(iPrintResultCounter - 1).Cells(3).Value)))
+                                Select Case iCutList_GFX_PrintSize
+                                    Case = 1
+                                        Using bmpScaled As Image = mdl_basic_ini.AutoStretchImage(Zeichen_bmp, 48)
+                                            e.Graphics.DrawImage(bmpScaled, e.MarginBounds.Left + iPositSums(2), y_cf + 3)
+                                        End Using
+                                    Case = 2
+                                        Using bmpScaled As Image = mdl_basic_ini.AutoStretchImage(Zeichen_bmp, 64)
+                                            e.Graphics.DrawImage(bmpScaled, e.MarginBounds.Left + iPositSums(2), y_cf + 3) '64*64
+                                        End Using
+                                    Case Else
+                                        e.Graphics.DrawImage(Zeichen_bmp, e.MarginBounds.Left + iPositSums(2), y_cf + 3) '32*32
+                                End Select
+                            End Using
                         End If
 
                         '4. spalte
@@ -1087,15 +1099,20 @@ Partial Public Class frm_sysalio_print
 
                         '8. Spalte 17 Grafik
                         If iCutList_SPvisible(7) = 1 Then
-                            Dim Zeichen_bmp As New Bitmap(G_Bitmap(CInt(frm_sysalio_main.DataGridView_CutListBar.Rows(iPrintResultCounter - 1).Cells(14).Value)))
-                            Select Case iCutList_GFX_PrintSize
-                                Case = 1
-                                    e.Graphics.DrawImage(mdl_basic_ini.AutoStretchImage(Zeichen_bmp, 64), e.MarginBounds.Left + iPositSums(7) + 1, y_cf + 3) '64*64
-                                Case = 2
-                                    e.Graphics.DrawImage(mdl_basic_ini.AutoStretchImage(Zeichen_bmp, 96), e.MarginBounds.Left + iPositSums(7) + 1, y_cf + 3) '96*96
-                                Case Else
-                                    e.Graphics.DrawImage(Zeichen_bmp, e.MarginBounds.Left + iPositSums(7) + 1, y_cf + 3) '32*32
-                            End Select
+                            Using Zeichen_bmp As New Bitmap(G_Bitmap(CInt(frm_sysalio_main.DataGridView_CutListBar.Rows(iPrintResultCounter - 1).Cells(14).Value)))
+                                Select Case iCutList_GFX_PrintSize
+                                    Case = 1
+                                        Using bmpScaled As Image = mdl_basic_ini.AutoStretchImage(Zeichen_bmp, 64)
+                                            e.Graphics.DrawImage(bmpScaled, e.MarginBounds.Left + iPositSums(7) + 1, y_cf + 3) '64*64
+                                        End Using
+                                    Case = 2
+                                        Using bmpScaled As Image = mdl_basic_ini.AutoStretchImage(Zeichen_bmp, 96)
+                                            e.Graphics.DrawImage(bmpScaled, e.MarginBounds.Left + iPositSums(7) + 1, y_cf + 3) '96*96
+                                        End Using
+                                    Case Else
+                                        e.Graphics.DrawImage(Zeichen_bmp, e.MarginBounds.Left + iPositSums(7) + 1, y_cf + 3) '32*32
+                                End Select
+                            End Using
                         End If
 
                         '9. Spalte 15 X Right-aligned
@@ -1169,7 +1186,7 @@ Partial Public Class frm_sysalio_print
                                 ' The flag handling below runs either way.
                                 Using myFontSum As New Font("Arial", iFontSize, FontStyle.Bold)
                                     sTemp = Trim(frm_sysalio_main.DataGridView_CutListBar.Rows(iPrintResultCounter).Cells(20).Value.ToString)
-                                    e.Graphics.DrawString(sTemp, myFontSum, Brushes.Black, e.MarginBounds.Left + iPositSums(13) + iCutList_SPGB(13) - CInt(e.Graphics.MeasureString(sTemp, myFont).Width) - 5, y_start + i * mdl_sysalio_dim.iZH + iOffset_ZH)
+                                    e.Graphics.DrawString(sTemp, myFontSum, Brushes.Black, e.MarginBounds.Left + iPositSums(13) + iCutList_SPGB(13) - CInt(e.Graphics.MeasureString(sTemp, myFontSum).Width) - 5, y_start + i * mdl_sysalio_dim.iZH + iOffset_ZH)
 
                                     'Summenzeichen am Anfang der Zeile
                                     sTemp = "∑:"

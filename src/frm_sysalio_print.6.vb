@@ -104,7 +104,9 @@ Partial Public Class frm_sysalio_print
         ' Logo Rightaligned, max. 100 x 48
         If bPrintLogo Then
             Try
-                ImageLogo = mdl_basic_ini.AutoSizeImage(Image.FromFile(sLogoFileName), 100, 48, False)
+                Using imgFile As Image = Image.FromFile(sLogoFileName)
+                    ImageLogo = mdl_basic_ini.AutoSizeImage(imgFile, 100, 48, False)
+                End Using
             Catch ex As Exception
                 If bASteel_Pro Then ImageLogo = My.Resources.calnovia_white_40x34 Else ImageLogo = My.Resources.lormelin_white_40x29
             End Try
@@ -281,6 +283,8 @@ Partial Public Class frm_sysalio_print
                 If bCutShape Then Zeichen_bmp = mdl_basic_ini.AutoStretchImage(Zeichen_bmp, 96) Else Zeichen_bmp = mdl_basic_ini.AutoStretchImage(Zeichen_bmp, 64)
         End Select
         g.DrawImage(Zeichen_bmp, x, y)
+        ' Only the stretched copy of sizes 1 and 2 belongs to this row; P_Bitmap and G_Bitmap stay.
+        If iGFX_PrintSize = 1 Or iGFX_PrintSize = 2 Then Zeichen_bmp.Dispose()
     End Sub
 
     ''' <summary>

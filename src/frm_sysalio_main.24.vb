@@ -267,9 +267,13 @@ Partial Public Class frm_sysalio_main
             e.DrawBackground()
         Else
             Dim BackColor As Color = IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke)
-            e.Graphics.FillRectangle(New SolidBrush(BackColor), e.Bounds)
+            Using oBackBrush As New SolidBrush(BackColor)
+                e.Graphics.FillRectangle(oBackBrush, e.Bounds)
+            End Using
         End If
-        e.Graphics.DrawString(text, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using oTextBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(text, e.Font, oTextBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
 #End Region

@@ -3,12 +3,12 @@ Partial Public Class frm_sysalio_partedit
 
     ''' <summary>
     ''' Keeps the field to digits, backspace and at most one period. The comma and period keys both
-    ''' add a period at the end of the text, wherever the caret is.
+    ''' put a period at the caret, in place of any selected text.
     ''' </summary>
     Private Sub TextBox_Length_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_Length.KeyPress
         With TextBox_Length
             Select Case Asc(e.KeyChar)
-                ' The key itself is always suppressed and AppendText writes the separator, so a
+                ' The key itself is always suppressed and the separator is written by code, so a
                 ' comma key yields "." and an empty field gets "0." instead of a bare ".".
                 Case 44, 46 ' , \ .
                     Dim zeiche3 As String = .Text
@@ -19,7 +19,7 @@ Partial Public Class frm_sysalio_partedit
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -44,7 +44,7 @@ Partial Public Class frm_sysalio_partedit
     ''' </summary>
     Private Sub TextBox_Length_Leave(sender As Object, e As EventArgs) Handles TextBox_Length.Leave
         With TextBox_Length
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" + .Text
@@ -83,7 +83,7 @@ Partial Public Class frm_sysalio_partedit
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -102,7 +102,7 @@ Partial Public Class frm_sysalio_partedit
     ''' </summary>
     Private Sub TextBox_Alpha_Leave(sender As Object, e As EventArgs) Handles TextBox_Alpha.Leave
         With TextBox_Alpha
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" + .Text
@@ -139,7 +139,7 @@ Partial Public Class frm_sysalio_partedit
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -158,7 +158,7 @@ Partial Public Class frm_sysalio_partedit
     ''' </summary>
     Private Sub TextBox_Beta_Leave(sender As Object, e As EventArgs) Handles TextBox_Beta.Leave
         With TextBox_Beta
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" + .Text
@@ -194,7 +194,7 @@ Partial Public Class frm_sysalio_partedit
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -213,7 +213,7 @@ Partial Public Class frm_sysalio_partedit
     ''' </summary>
     Private Sub TextBox_LTol1_Leave(sender As Object, e As EventArgs) Handles TextBox_LTol1.Leave
         With TextBox_LTol1
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" + .Text
@@ -242,7 +242,7 @@ Partial Public Class frm_sysalio_partedit
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -261,7 +261,7 @@ Partial Public Class frm_sysalio_partedit
     ''' </summary>
     Private Sub TextBox_LTol2_Leave(sender As Object, e As EventArgs) Handles TextBox_LTol2.Leave
         With TextBox_LTol2
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" + .Text

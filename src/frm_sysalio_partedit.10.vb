@@ -285,12 +285,16 @@ Partial Public Class frm_sysalio_partedit
             ' Even indices get the light grey-blue and odd indices get WhiteSmoke, so the stripes
             ' stay fixed to item positions rather than screen rows.
             Dim itemBackColor As System.Drawing.Color = CType(IIf(e.Index Mod 2 = 0, System.Drawing.Color.FromArgb(225, 228, 232), System.Drawing.Color.WhiteSmoke), System.Drawing.Color)
-            e.Graphics.FillRectangle(New SolidBrush(itemBackColor), e.Bounds)
+            Using br As New SolidBrush(itemBackColor)
+                e.Graphics.FillRectangle(br, e.Bounds)
+            End Using
         End If
 
         ' e.ForeColor already reflects the selected state, which keeps the text readable on both
         ' the highlight and the stripes.
-        e.Graphics.DrawString(itemText, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using brText As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(itemText, e.Font, brText, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     ''' <summary>

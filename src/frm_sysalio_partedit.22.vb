@@ -378,9 +378,13 @@ Partial Public Class frm_sysalio_partedit
             e.DrawBackground()
         Else
             Dim BackColor As System.Drawing.Color = IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke)
-            e.Graphics.FillRectangle(New SolidBrush(BackColor), e.Bounds)
+            Using br As New SolidBrush(BackColor)
+                e.Graphics.FillRectangle(br, e.Bounds)
+            End Using
         End If
-        e.Graphics.DrawString(text, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using brText As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(text, e.Font, brText, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
 #End Region

@@ -205,7 +205,7 @@ Mark02:
 
     Private Sub TextBox_LL_User_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_LL_User.KeyPress
         With TextBox_LL_User
-            ' Both comma and point insert "." at the end of the text, so the box only ever holds a
+            ' Both comma and point insert "." at the caret, so the box only ever holds a
             ' point as separator. A second separator is ignored, and an empty box gets "0."
             ' instead.
             Select Case Asc(e.KeyChar)
@@ -219,7 +219,7 @@ Mark02:
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -244,7 +244,7 @@ Mark02:
         With TextBox_LL_User
             ' Empty text, "0", "0." or anything Val reads as zero becomes "0". For example, ".50"
             ' becomes "0.50" and then "0.5" after the Decimal round trip, and "12." becomes "12".
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -253,16 +253,19 @@ Mark02:
                     .Text = Mid(.Text, 1, Len(.Text) - 1)
                 End If
             End If
-            Dim sValue1 As Decimal = Val(Replace(.Text, ",", "."))
-            ' Decimal.ToString follows the current culture and may produce a comma, so it is
-            ' turned back into a point.
-            .Text = Replace(sValue1.ToString, ",", ".")
+            Try
+                Dim sValue1 As Decimal = Val(Replace(.Text, ",", "."))
+                ' Decimal.ToString follows the current culture and may produce a comma, so it is
+                ' turned back into a point.
+                .Text = Replace(sValue1.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
+            sDW_Default_LL_mm = .Text
         End With
     End Sub
 
     Private Sub TextBox_LL_User_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox_LL_User.KeyUp
-        ' The shared value follows the text after each key release. The Leave clean-up does not
-        ' copy into it, so a trailing "." typed last stays here.
+        ' The shared value follows the text after each key release and takes the Leave clean-up.
         sDW_Default_LL_mm = Replace(TextBox_LL_User.Text, ",", ".")
     End Sub
 
@@ -286,7 +289,7 @@ Mark02:
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -308,7 +311,7 @@ Mark02:
     ''' </summary>
     Private Sub TextBox_LLmin_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_LLmin.Leave
         With TextBox_LLmin
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -317,8 +320,12 @@ Mark02:
                     .Text = Mid(.Text, 1, Len(.Text) - 1)
                 End If
             End If
-            Dim sValue1 As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(sValue1.ToString, ",", ".")
+            Try
+                Dim sValue1 As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(sValue1.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
+            sDW_Default_LLmin = .Text
         End With
     End Sub
 
@@ -347,7 +354,7 @@ Mark02:
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -369,7 +376,7 @@ Mark02:
     ''' </summary>
     Private Sub TextBox_CutAdd_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_CutAdd.Leave
         With TextBox_CutAdd
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -378,8 +385,12 @@ Mark02:
                     .Text = Mid(.Text, 1, Len(.Text) - 1)
                 End If
             End If
-            Dim sValue1 As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(sValue1.ToString, ",", ".")
+            Try
+                Dim sValue1 As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(sValue1.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
+            sDW_Default_CutAdd = .Text
         End With
     End Sub
 
@@ -407,7 +418,7 @@ Mark02:
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -429,7 +440,7 @@ Mark02:
     ''' </summary>
     Private Sub TextBox_EndAdd_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_EndAdd.Leave
         With TextBox_EndAdd
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -438,8 +449,12 @@ Mark02:
                     .Text = Mid(.Text, 1, Len(.Text) - 1)
                 End If
             End If
-            Dim sValue1 As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(sValue1.ToString, ",", ".")
+            Try
+                Dim sValue1 As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(sValue1.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
+            sDW_Default_EndAdd = .Text
         End With
     End Sub
 

@@ -21,7 +21,9 @@ Partial Public Class frm_sysalio_datawizard_start
         sGFX_File = (Application.StartupPath & "\gfx\p_gfx\background.png").Replace("\", IO.Path.DirectorySeparatorChar)
 
         Try
+            Dim oOldGFX As Image = PictureBox_GFX.Image
             PictureBox_GFX.Image = Image.FromFile(sGFX_File)
+            If oOldGFX IsNot Nothing Then oOldGFX.Dispose()
             PictureBox_GFX.Refresh()
         Catch ex As Exception
             MsgBox(sLX_MSG(60, 2), MsgBoxStyle.Exclamation, sLX_MSG(60, 1))
@@ -134,7 +136,9 @@ Partial Public Class frm_sysalio_datawizard_start
         End If
 
         Try
+            Dim oOldGFX As Image = PictureBox_GFX.Image
             PictureBox_GFX.Image = Image.FromFile(sGFX_File)
+            If oOldGFX IsNot Nothing Then oOldGFX.Dispose()
             PictureBox_GFX.Refresh()
         Catch ex As Exception
             MsgBox(sLX_MSG(60, 2), MsgBoxStyle.Exclamation, sLX_MSG(60, 1))

@@ -229,13 +229,13 @@ Partial Public Class Form_SYSALIO_AS_Import
     With TextBox_LTol1
       Select Case Asc(e.KeyChar)
         ' Comma and period both insert ".", and at most one separator is allowed. On empty text
-        ' "0." is inserted, so the value never starts with the separator. The separator is always
-        ' appended at the end of the text.
+        ' "0." is inserted, so the value never starts with the separator. Otherwise the separator
+        ' is inserted at the caret, replacing any selection.
         Case 44, 46 : aktString = .Text
           If aktString.IndexOf(".") > -1 Then : e.Handled = True : Exit Sub
           End If
           If aktString.Length = 0 Then : .AppendText("0.") : e.Handled = True
-          Else : .AppendText(".") : e.Handled = True
+          Else : .SelectedText = "." : e.Handled = True
           End If
         ' A second zero is refused while the text is exactly "0", so "00" cannot be typed.
         Case 48 : aktString = .Text
@@ -254,7 +254,7 @@ Partial Public Class Form_SYSALIO_AS_Import
     With TextBox_LTol1
       ' Empty, zero-valued or "0." text becomes "0", a leading "." gets a "0", and a trailing "."
       ' is dropped.
-      If Len(.Text) = 0 Or Val(.Text) = 0 Then : .Text = "0"
+      If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then : .Text = "0"
       ElseIf Mid(.Text, 1, 1) = "." Then : .Text = "0" & .Text
       ElseIf Len(.Text) > 1 Then
         If Mid(.Text, Len(.Text), 1) = "." Then : .Text = Mid(.Text, 1, Len(.Text) - 1)
@@ -275,7 +275,7 @@ Partial Public Class Form_SYSALIO_AS_Import
           If aktString.IndexOf(".") > -1 Then : e.Handled = True : Exit Sub
           End If
           If aktString.Length = 0 Then : .AppendText("0.") : e.Handled = True
-          Else : .AppendText(".") : e.Handled = True
+          Else : .SelectedText = "." : e.Handled = True
           End If
         Case 48 : aktString = .Text
           If aktString.IndexOf("0") = 0 And aktString.Length = 1 Then : e.Handled = True : Exit Sub
@@ -289,7 +289,7 @@ Partial Public Class Form_SYSALIO_AS_Import
 
   Private Sub TextBox_LTol2_Leave(sender As Object, e As EventArgs) Handles TextBox_LTol2.Leave
     With TextBox_LTol2
-      If Len(.Text) = 0 Or Val(.Text) = 0 Then : .Text = "0"
+      If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then : .Text = "0"
       ElseIf Mid(.Text, 1, 1) = "." Then : .Text = "0" & .Text
       ElseIf Len(.Text) > 1 Then
         If Mid(.Text, Len(.Text), 1) = "." Then : .Text = Mid(.Text, 1, Len(.Text) - 1)
@@ -375,14 +375,19 @@ Partial Public Class Form_SYSALIO_AS_Import
 #End Region
 
   Private Sub ComboBox_TolClass_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_TolClass.DrawItem
+    If e.Index < 0 Then Exit Sub
     Dim text As String = CStr(ComboBox_TolClass.Items(e.Index))
     ' Hot or selected items use the system highlight. The others alternate two backgrounds, even
     ' indices grey-blue and odd ones WhiteSmoke.
     If (e.State And DrawItemState.HotLight) <> 0 Or (e.State And DrawItemState.Selected) <> 0 Then : e.DrawBackground()
     Else : Dim BackColor As System.Drawing.Color = IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke)
-      e.Graphics.FillRectangle(New SolidBrush(BackColor), e.Bounds)
+      Using backBrush As New SolidBrush(BackColor)
+        e.Graphics.FillRectangle(backBrush, e.Bounds)
+      End Using
     End If
-    e.Graphics.DrawString(text, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+    Using textBrush As New SolidBrush(e.ForeColor)
+      e.Graphics.DrawString(text, e.Font, textBrush, e.Bounds.X, e.Bounds.Y)
+    End Using
   End Sub
 
   Private Sub Button_Combo_TolClass_Click(sender As Object, e As EventArgs) Handles Button_Combo_TolClass.Click

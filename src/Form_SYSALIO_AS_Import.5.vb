@@ -243,8 +243,8 @@ Partial Public Class Form_SYSALIO_AS_Import
         With TextBox_MiterLimitAngle
             Dim sString As String
             Select Case Asc(e.KeyChar)
-                ' Comma and dot both insert a dot, at most once. Empty text gets "0.". AppendText
-                ' adds at the end, not at the caret.
+                ' Comma and dot both insert a dot at the caret, at most once. Empty text gets
+                ' "0.".
                 Case 44, 46 ', --> one point allowed
                     sString = .Text
                     If sString.IndexOf(".") > -1 Then
@@ -254,7 +254,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -276,7 +276,7 @@ Partial Public Class Form_SYSALIO_AS_Import
     Private Sub TextBox_MiterLimitAngle_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_MiterLimitAngle.Leave
         With TextBox_MiterLimitAngle
             ' Empty or zero text becomes "0", ".5" becomes "0.5", and "12." becomes "12".
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text

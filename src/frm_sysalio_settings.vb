@@ -283,9 +283,8 @@ Public Class frm_sysalio_settings
         Dim _Text As String
 
         With TextBox_LTol1
-            ' Both comma (44) and period (46) insert a single "." at the end of the text. The
-            ' keystroke itself is swallowed, and a second separator is refused. Empty text becomes
-            ' "0.".
+            ' Both comma (44) and period (46) insert a single "." at the caret. The keystroke
+            ' itself is swallowed, and a second separator is refused. Empty text becomes "0.".
             Select Case Asc(e.KeyChar)
                 Case 44, 46 'Komma erkennen
                     _Text = .Text
@@ -297,7 +296,7 @@ Public Class frm_sysalio_settings
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 ' A lone "0" refuses a second zero, so the text cannot start "00".
@@ -322,7 +321,7 @@ Public Class frm_sysalio_settings
         With TextBox_LTol1
             ' Empty or zero text becomes "0". A leading "." gets a "0" in front and a trailing "."
             ' is dropped: ".5" becomes "0.5" and "3." becomes "3".
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -353,7 +352,7 @@ Public Class frm_sysalio_settings
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48  '0 erkennen
@@ -372,7 +371,7 @@ Public Class frm_sysalio_settings
     Private Sub TextBox_LTol2_Leave(sender As System.Object, e As System.EventArgs) Handles TextBox_LTol2.Leave
         Dim d As Decimal
         With TextBox_LTol2
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -569,6 +568,7 @@ Weiter:
     End Sub
 
     Private Sub ComboBox_Language_DrawItem(sender As System.Object, e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox_Language.DrawItem
+        If e.Index < 0 Then Exit Sub
         Dim s As String = CStr(ComboBox_Language.Items(e.Index))
         If ((e.State And DrawItemState.HotLight) = DrawItemState.HotLight) Or ((e.State And DrawItemState.Selected) = DrawItemState.Selected) Then
             e.DrawBackground()
@@ -576,12 +576,14 @@ Weiter:
             ' Unselected rows alternate colours: even indexes (225,228,232), odd indexes
             ' WhiteSmoke.
             Dim colorBack As Color = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            Dim brushBack As SolidBrush = New SolidBrush(colorBack)
-            e.Graphics.FillRectangle(brushBack, e.Bounds)
+            Using brushBack As SolidBrush = New SolidBrush(colorBack)
+                e.Graphics.FillRectangle(brushBack, e.Bounds)
+            End Using
         End If
 
-        Dim brush As SolidBrush = New SolidBrush(e.ForeColor)
-        e.Graphics.DrawString(s, e.Font, brush, e.Bounds.X, e.Bounds.Y)
+        Using brush As SolidBrush = New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(s, e.Font, brush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     ''' <summary>
@@ -634,17 +636,20 @@ Weiter:
     End Sub
 
     Private Sub ComboBox_CurrencyBaseUnit_DrawItem(sender As System.Object, e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox_CurrencyBaseUnit.DrawItem
+        If e.Index < 0 Then Exit Sub
         Dim s As String = CStr(ComboBox_CurrencyBaseUnit.Items(e.Index))
         If ((e.State And DrawItemState.HotLight) = DrawItemState.HotLight) Or ((e.State And DrawItemState.Selected) = DrawItemState.Selected) Then
             e.DrawBackground()
         Else
             Dim colorBack As Color = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            Dim brushBack As SolidBrush = New SolidBrush(colorBack)
-            e.Graphics.FillRectangle(brushBack, e.Bounds)
+            Using brushBack As SolidBrush = New SolidBrush(colorBack)
+                e.Graphics.FillRectangle(brushBack, e.Bounds)
+            End Using
         End If
 
-        Dim brush As SolidBrush = New SolidBrush(e.ForeColor)
-        e.Graphics.DrawString(s, e.Font, brush, e.Bounds.X, e.Bounds.Y)
+        Using brush As SolidBrush = New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(s, e.Font, brush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_CurrencyBaseUnit_Click(sender As System.Object, e As System.EventArgs) Handles Button_Combo_CurrencyBaseUnit.Click
@@ -717,17 +722,20 @@ Weiter:
     End Sub
 
     Private Sub ComboBox_TolClass_DrawItem(sender As System.Object, e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox_TolClass.DrawItem
+        If e.Index < 0 Then Exit Sub
         Dim s As String = CStr(ComboBox_TolClass.Items(e.Index))
         If ((e.State And DrawItemState.HotLight) = DrawItemState.HotLight) Or ((e.State And DrawItemState.Selected) = DrawItemState.Selected) Then
             e.DrawBackground()
         Else
             Dim colorBack As Color = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            Dim brushBack As SolidBrush = New SolidBrush(colorBack)
-            e.Graphics.FillRectangle(brushBack, e.Bounds)
+            Using brushBack As SolidBrush = New SolidBrush(colorBack)
+                e.Graphics.FillRectangle(brushBack, e.Bounds)
+            End Using
         End If
 
-        Dim brush As SolidBrush = New SolidBrush(e.ForeColor)
-        e.Graphics.DrawString(s, e.Font, brush, e.Bounds.X, e.Bounds.Y)
+        Using brush As SolidBrush = New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(s, e.Font, brush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
     Private Sub Button_Combo_TolClass_Click(sender As System.Object, e As System.EventArgs) Handles Button_Combo_TolClass.Click
         With ComboBox_TolClass

@@ -500,11 +500,11 @@ Public Class frm_sysalio_settings_sfp
                     e.Handled = True
                 Else ' --- Komma finden
                     If oCHK.Length = 0 Then
-                        ' AppendText adds at the end of the text, not at the caret. A separator
-                        ' typed into an empty box gives "0.".
+                        ' A separator typed into an empty box gives "0."; otherwise the point
+                        ' goes in at the caret.
                         oTXB.AppendText("0.") : e.Handled = True
                     Else
-                        oTXB.AppendText(".") : e.Handled = True
+                        oTXB.SelectedText = "." : e.Handled = True
                     End If
                 End If
             Case 48 ' --- Führungsnull verhindern 
@@ -529,7 +529,7 @@ Public Class frm_sysalio_settings_sfp
     Private Sub TextBox_CutAdd_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_CutAdd.Leave
         Dim oTXB As TextBox = TextBox_CutAdd
         ' Empty text or a value of 0, including a lone ".", becomes "0".
-        If Len(oTXB.Text) = 0 Or Val(oTXB.Text) = 0 Then
+        If Len(oTXB.Text) = 0 Or Val(Replace(oTXB.Text, ",", ".")) = 0 Then
             oTXB.Text = "0" ' --- Pufferwert 
         ElseIf Mid(oTXB.Text, 1, 1) = "." Then
             ' ".5" becomes "0.5".
@@ -540,8 +540,12 @@ Public Class frm_sysalio_settings_sfp
         End If
         ' The round trip through Decimal normalizes the text, so "05" becomes "5" and "7.50"
         ' becomes "7.5". The comma replace undoes culture formatting.
-        Dim dConverter As Decimal = CDec(Val(Replace(oTXB.Text, ",", ".")))
-        oTXB.Text = Replace(dConverter.ToString, ",", ".")
+        Try
+            Dim dConverter As Decimal = CDec(Val(Replace(oTXB.Text, ",", ".")))
+            oTXB.Text = Replace(dConverter.ToString, ",", ".")
+        Catch ex As OverflowException
+            ' A number beyond the Decimal range stays as entered.
+        End Try
         oTXB = Nothing
     End Sub
 
@@ -787,7 +791,7 @@ Public Class frm_sysalio_settings_sfp
                     If oCHK.Length = 0 Then
                         oTXB.AppendText("0.") : e.Handled = True
                     Else
-                        oTXB.AppendText(".") : e.Handled = True
+                        oTXB.SelectedText = "." : e.Handled = True
                     End If
                 End If
             Case 48 ' --- Führungsnull verhindern 
@@ -809,15 +813,18 @@ Public Class frm_sysalio_settings_sfp
     Private Sub TextBox_EndAdd_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_EndAdd.Leave
         Dim oTXB As TextBox = TextBox_EndAdd
         ' Same normalization as TextBox_CutAdd_Leave.
-        If Len(oTXB.Text) = 0 Or Val(oTXB.Text) = 0 Then
+        If Len(oTXB.Text) = 0 Or Val(Replace(oTXB.Text, ",", ".")) = 0 Then
             oTXB.Text = "0" ' --- Pufferwert 
         ElseIf Mid(oTXB.Text, 1, 1) = "." Then
             oTXB.Text = "0" & oTXB.Text
         ElseIf Len(oTXB.Text) > 1 Then
             If Mid(oTXB.Text, Len(oTXB.Text), 1) = "." Then oTXB.Text = Mid(oTXB.Text, 1, Len(oTXB.Text) - 1)
         End If
-        Dim dConverter As Decimal = CDec(Val(Replace(oTXB.Text, ",", ".")))
-        oTXB.Text = Replace(dConverter.ToString, ",", ".")
+        Try
+            Dim dConverter As Decimal = CDec(Val(Replace(oTXB.Text, ",", ".")))
+            oTXB.Text = Replace(dConverter.ToString, ",", ".")
+        Catch ex As OverflowException
+        End Try
         oTXB = Nothing
     End Sub
 
@@ -881,7 +888,7 @@ Public Class frm_sysalio_settings_sfp
                     If oCHK.Length = 0 Then
                         oTXB.AppendText("0.") : e.Handled = True
                     Else
-                        oTXB.AppendText(".") : e.Handled = True
+                        oTXB.SelectedText = "." : e.Handled = True
                     End If
                 End If
             Case 48 ' --- Führungsnull verhindern 
@@ -903,15 +910,18 @@ Public Class frm_sysalio_settings_sfp
     Private Sub TextBox_ClampAdd_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_ClampAdd.Leave
         Dim oTXB As TextBox = TextBox_ClampAdd
         ' Same normalization as TextBox_CutAdd_Leave.
-        If Len(oTXB.Text) = 0 Or Val(oTXB.Text) = 0 Then
+        If Len(oTXB.Text) = 0 Or Val(Replace(oTXB.Text, ",", ".")) = 0 Then
             oTXB.Text = "0" ' --- Pufferwert 
         ElseIf Mid(oTXB.Text, 1, 1) = "." Then
             oTXB.Text = "0" & oTXB.Text
         ElseIf Len(oTXB.Text) > 1 Then
             If Mid(oTXB.Text, Len(oTXB.Text), 1) = "." Then oTXB.Text = Mid(oTXB.Text, 1, Len(oTXB.Text) - 1)
         End If
-        Dim dConverter As Decimal = CDec(Val(Replace(oTXB.Text, ",", ".")))
-        oTXB.Text = Replace(dConverter.ToString, ",", ".")
+        Try
+            Dim dConverter As Decimal = CDec(Val(Replace(oTXB.Text, ",", ".")))
+            oTXB.Text = Replace(dConverter.ToString, ",", ".")
+        Catch ex As OverflowException
+        End Try
         oTXB = Nothing
     End Sub
 

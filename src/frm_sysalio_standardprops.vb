@@ -338,10 +338,14 @@ Err1:
         Else
             'normal...
             Dim backColor = CType(IIf((e.Index Mod 2) = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            e.Graphics.FillRectangle(New SolidBrush(backColor), e.Bounds)
+            Using backBrush As New SolidBrush(backColor)
+                e.Graphics.FillRectangle(backBrush, e.Bounds)
+            End Using
         End If
         ' The text is drawn at the bounds origin in the state's fore colour.
-        e.Graphics.DrawString(txt, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using foreBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(txt, e.Font, foreBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_Unit_BasicPrice_Click(sender As Object, e As EventArgs) Handles Button_Combo_Unit_BasicPrice.Click

@@ -14,10 +14,10 @@ Partial Public Class frm_sysalio_standardprops
                     ' ACCEPT ONE COMMA OR POINT, NOT MORE
                     s1 = .Text
                     ' Only a point is looked for because a typed comma is never stored: both keys
-                    ' append a point, which Val in the Leave handler can read. An empty field gets
-                    ' "0.", so typing never starts the text with the separator. AppendText always
-                    ' writes at the end of the text, wherever the caret is, and e.Handled keeps
-                    ' the original key from being inserted too.
+                    ' insert a point, which Val in the Leave handler can read. An empty field gets
+                    ' "0.", so typing never starts the text with the separator. Otherwise the
+                    ' point goes in at the caret, and e.Handled keeps the original key from being
+                    ' inserted too.
                     If s1.IndexOf(".") > -1 Then
                         e.Handled = True
                         Return
@@ -26,7 +26,7 @@ Partial Public Class frm_sysalio_standardprops
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -61,7 +61,7 @@ Partial Public Class frm_sysalio_standardprops
         With Me.TextBox_BasicPrice
             ' Val stops at the first character it cannot read, so an empty field, "0." and "0.000"
             ' all end up as "0".
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             Else
                 ' A leading point can still appear when backspace removes the zero of "0.5"; it
@@ -77,7 +77,14 @@ Partial Public Class frm_sysalio_standardprops
             ' Decimal.ToString uses the current culture. The Replace pair keeps the field in point
             ' form. Example: "007.50" gives 7.5 and is shown as "7.5", even where the culture
             ' would write "7,5". Leading zeros and zeros after the last digit are dropped here.
-            Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Try
+                Try
+                Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
+            Catch ex As OverflowException
+                ' A number beyond the Decimal range stays as entered.
+            End Try
         End With
     End Sub
 
@@ -102,7 +109,7 @@ Partial Public Class frm_sysalio_standardprops
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -133,7 +140,7 @@ Partial Public Class frm_sysalio_standardprops
         With Me.TextBox_kgm
             ' Same normalising as TextBox_BasicPrice_Leave: empty or zero becomes "0", ".5"
             ' becomes "0.5", "12." becomes "12".
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             Else
                 If Mid(.Text, 1, 1) = "." Then
@@ -143,7 +150,10 @@ Partial Public Class frm_sysalio_standardprops
                 End If
             End If
 
-            Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Try
+                Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -167,7 +177,7 @@ Partial Public Class frm_sysalio_standardprops
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -197,7 +207,7 @@ Partial Public Class frm_sysalio_standardprops
         ' ###################################################
         With Me.TextBox_Length
             ' Same normalising as TextBox_BasicPrice_Leave, ending in point form.
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             Else
                 If Mid(.Text, 1, 1) = "." Then
@@ -207,7 +217,10 @@ Partial Public Class frm_sysalio_standardprops
                 End If
             End If
 
-            Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Try
+                Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -231,7 +244,7 @@ Partial Public Class frm_sysalio_standardprops
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -261,7 +274,7 @@ Partial Public Class frm_sysalio_standardprops
         ' ###################################################
         With Me.TextBox_LLmin
             ' Same normalising as TextBox_BasicPrice_Leave, ending in point form.
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             Else
                 If Mid(.Text, 1, 1) = "." Then
@@ -271,7 +284,10 @@ Partial Public Class frm_sysalio_standardprops
                 End If
             End If
 
-            Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Try
+                Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -295,7 +311,7 @@ Partial Public Class frm_sysalio_standardprops
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -325,7 +341,7 @@ Partial Public Class frm_sysalio_standardprops
         ' ###################################################
         With Me.TextBox_CutAdd
             ' Same normalising as TextBox_BasicPrice_Leave, ending in point form.
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             Else
                 If Mid(.Text, 1, 1) = "." Then
@@ -335,7 +351,10 @@ Partial Public Class frm_sysalio_standardprops
                 End If
             End If
 
-            Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Try
+                Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -359,7 +378,7 @@ Partial Public Class frm_sysalio_standardprops
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -389,7 +408,7 @@ Partial Public Class frm_sysalio_standardprops
         ' ###################################################
         With Me.TextBox_EndAdd
             ' Same normalising as TextBox_BasicPrice_Leave, ending in point form.
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             Else
                 If Mid(.Text, 1, 1) = "." Then
@@ -399,7 +418,10 @@ Partial Public Class frm_sysalio_standardprops
                 End If
             End If
 
-            Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Try
+                Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -464,10 +486,14 @@ Partial Public Class frm_sysalio_standardprops
             ' Unselected rows alternate: even indexes get RGB 225, 228, 232 and odd ones get
             ' WhiteSmoke.
             Dim bC As Color = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            e.Graphics.FillRectangle(New SolidBrush(bC), e.Bounds)
+            Using oBrush As New SolidBrush(bC)
+                e.Graphics.FillRectangle(oBrush, e.Bounds)
+            End Using
         End If
 
-        e.Graphics.DrawString(CStr(myText), e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using oBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(CStr(myText), e.Font, oBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     ' .............  Button: Button_Combo_Unit_BasicPrice_P: Click ................................
@@ -570,7 +596,7 @@ Partial Public Class frm_sysalio_standardprops
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -601,7 +627,7 @@ Partial Public Class frm_sysalio_standardprops
         With Me.TextBox_BasicPrice_P
             ' Same normalising as TextBox_BasicPrice_Leave: empty or zero becomes "0", otherwise
             ' the value is rewritten in point form.
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             Else
                 If Mid(.Text, 1, 1) = "." Then
@@ -611,7 +637,10 @@ Partial Public Class frm_sysalio_standardprops
                 End If
             End If
 
-            Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Try
+                Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -635,7 +664,7 @@ Partial Public Class frm_sysalio_standardprops
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -665,7 +694,7 @@ Partial Public Class frm_sysalio_standardprops
         ' ###################################################
         With Me.TextBox_kgm_P
             ' Same normalising as TextBox_BasicPrice_Leave, ending in point form.
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             Else
                 If Mid(.Text, 1, 1) = "." Then
@@ -675,7 +704,10 @@ Partial Public Class frm_sysalio_standardprops
                 End If
             End If
 
-            Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Try
+                Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -699,7 +731,7 @@ Partial Public Class frm_sysalio_standardprops
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -729,7 +761,7 @@ Partial Public Class frm_sysalio_standardprops
         ' ###################################################
         With Me.TextBox_Length_P
             ' Same normalising as TextBox_BasicPrice_Leave, ending in point form.
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             Else
                 If Mid(.Text, 1, 1) = "." Then
@@ -739,7 +771,10 @@ Partial Public Class frm_sysalio_standardprops
                 End If
             End If
 
-            Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Try
+                Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -763,7 +798,7 @@ Partial Public Class frm_sysalio_standardprops
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -793,7 +828,7 @@ Partial Public Class frm_sysalio_standardprops
         ' ###################################################
         With Me.TextBox_LLmin_P
             ' Same normalising as TextBox_BasicPrice_Leave, ending in point form.
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             Else
                 If Mid(.Text, 1, 1) = "." Then
@@ -803,7 +838,10 @@ Partial Public Class frm_sysalio_standardprops
                 End If
             End If
 
-            Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Try
+                Dim cVal As Decimal = Val(Replace(.Text, ",", ".")) : .Text = Replace(cVal.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -827,7 +865,7 @@ Partial Public Class frm_sysalio_standardprops
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If

@@ -3,13 +3,13 @@ Partial Public Class frm_sysalio_standardprops
 
     ''' <summary>
     ''' Normalises the entry on losing focus. Example: ".5" becomes "0.5". A number beyond the
-    ''' Decimal range makes the conversion from Val's Double throw.
+    ''' Decimal range is left as entered.
     ''' </summary>
     Private Sub TextBox_CutAdd_P_Leave(sender As Object, e As System.EventArgs) Handles TextBox_CutAdd_P.Leave
         With TextBox_CutAdd_P   ' je nach Textbox
             ' Empty text, "0", "0.0" or anything Val reads as zero all end up as "0". Or evaluates
             ' both sides, which is harmless here because Val("") is 0.
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then 'keine Eingabe = 0 oder 0 eingegeben
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then 'keine Eingabe = 0 oder 0 eingegeben
                 TextBox_CutAdd_P.Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then 'erste Eingabe einer Dezimalzahl
                 TextBox_CutAdd_P.Text = "0" & TextBox_CutAdd_P.Text
@@ -21,11 +21,15 @@ Partial Public Class frm_sysalio_standardprops
 
             ' Val reads only a period as decimal point and stops at the first other character, so
             ' commas are turned into periods first. Example: "1,5" becomes "1.5" and gives 1.5.
-            Dim WertA As Decimal = Val(Replace(.Text, ",", "."))
-            ' Decimal.ToString follows the current culture and may write a comma, so it is
-            ' switched back to a period to keep the period-only format the KeyPress filter
-            ' enforces.
-            .Text = Replace(WertA.ToString, ",", ".")
+            Try
+                Dim WertA As Decimal = Val(Replace(.Text, ",", "."))
+                ' Decimal.ToString follows the current culture and may write a comma, so it is
+                ' switched back to a period to keep the period-only format the KeyPress filter
+                ' enforces.
+                .Text = Replace(WertA.ToString, ",", ".")
+            Catch ex As OverflowException
+                ' A number beyond the Decimal range stays as entered.
+            End Try
         End With
     End Sub
 
@@ -38,8 +42,8 @@ Partial Public Class frm_sysalio_standardprops
         txtboxa = TextBox_EndAdd_P
         Select Case Asc(e.KeyChar)
             ' Comma and period both insert a period, so the stored text never holds a comma.
-            ' AppendText adds it at the end whatever the caret position, and Handled stops the
-            ' typed key itself from being added as well.
+            ' It goes in at the caret, and Handled stops the typed key itself from being added
+            ' as well.
             Case 44, 46
                 Dim nf As String = txtboxa.Text
                 If nf.IndexOf(".") > -1 Then
@@ -52,7 +56,7 @@ Partial Public Class frm_sysalio_standardprops
                     txtboxa.AppendText("0.")
                     e.Handled = True
                 Else
-                    txtboxa.AppendText(".")
+                    txtboxa.SelectedText = "."
                     e.Handled = True
                 End If
 
@@ -73,7 +77,7 @@ Partial Public Class frm_sysalio_standardprops
 
     Private Sub TextBox_EndAdd_P_Leave(sender As Object, e As System.EventArgs) Handles TextBox_EndAdd_P.Leave
         With TextBox_EndAdd_P   ' je nach Textbox
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then 'keine Eingabe = 0 oder 0 eingegeben
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then 'keine Eingabe = 0 oder 0 eingegeben
                 TextBox_EndAdd_P.Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then 'erste Eingabe einer Dezimalzahl
                 TextBox_EndAdd_P.Text = "0" & TextBox_EndAdd_P.Text
@@ -81,8 +85,11 @@ Partial Public Class frm_sysalio_standardprops
                 If Mid(.Text, Len(.Text), 1) = "." Then .Text = Mid(.Text, 1, Len(.Text) - 1)
             End If
 
-            Dim WertA As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(WertA.ToString, ",", ".")
+            Try
+                Dim WertA As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(WertA.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -183,7 +190,7 @@ Partial Public Class frm_sysalio_standardprops
                     txtboxa.AppendText("0.")
                     e.Handled = True
                 Else
-                    txtboxa.AppendText(".")
+                    txtboxa.SelectedText = "."
                     e.Handled = True
                 End If
 
@@ -203,7 +210,7 @@ Partial Public Class frm_sysalio_standardprops
     ''' </summary>
     Private Sub TextBox_ClampAdd_Leave(sender As Object, e As System.EventArgs) Handles TextBox_ClampAdd.Leave
         With TextBox_ClampAdd   ' je nach Textbox
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then 'keine Eingabe = 0 oder 0 eingegeben
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then 'keine Eingabe = 0 oder 0 eingegeben
                 TextBox_ClampAdd.Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then 'erste Eingabe einer Dezimalzahl
                 TextBox_ClampAdd.Text = "0" & TextBox_ClampAdd.Text
@@ -211,8 +218,11 @@ Partial Public Class frm_sysalio_standardprops
                 If Mid(.Text, Len(.Text), 1) = "." Then .Text = Mid(.Text, 1, Len(.Text) - 1)
             End If
 
-            Dim WertA As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(WertA.ToString, ",", ".")
+            Try
+                Dim WertA As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(WertA.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 
@@ -234,7 +244,7 @@ Partial Public Class frm_sysalio_standardprops
                     txtboxa.AppendText("0.")
                     e.Handled = True
                 Else
-                    txtboxa.AppendText(".")
+                    txtboxa.SelectedText = "."
                     e.Handled = True
                 End If
 
@@ -256,7 +266,7 @@ Partial Public Class frm_sysalio_standardprops
     ''' </summary>
     Private Sub TextBox_ClampAdd_P_Leave(sender As Object, e As System.EventArgs) Handles TextBox_ClampAdd_P.Leave
         With TextBox_ClampAdd_P   ' je nach Textbox
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then 'keine Eingabe = 0 oder 0 eingegeben
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then 'keine Eingabe = 0 oder 0 eingegeben
 
                 TextBox_ClampAdd_P.Text = "0"
 
@@ -267,8 +277,11 @@ Partial Public Class frm_sysalio_standardprops
 
             End If
 
-            Dim WertA As Decimal = Val(Replace(.Text, ",", "."))
-            .Text = Replace(WertA.ToString, ",", ".")
+            Try
+                Dim WertA As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(WertA.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
     End Sub
 

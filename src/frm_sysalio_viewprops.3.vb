@@ -200,12 +200,14 @@ Partial Public Class frm_sysalio_viewprops
             e.DrawBackground()
         Else
             Dim brushColor As Color = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            Dim cellBrush As SolidBrush = New SolidBrush(brushColor)
-            e.Graphics.FillRectangle(cellBrush, e.Bounds)
+            Using cellBrush As SolidBrush = New SolidBrush(brushColor)
+                e.Graphics.FillRectangle(cellBrush, e.Bounds)
+            End Using
         End If
 
-        Dim sBrush As SolidBrush = New SolidBrush(e.ForeColor)
-        e.Graphics.DrawString(StrSource, e.Font, sBrush, e.Bounds.X, e.Bounds.Y)
+        Using sBrush As SolidBrush = New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(StrSource, e.Font, sBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_Unit_Ao_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_Combo_Unit_Ao.Click

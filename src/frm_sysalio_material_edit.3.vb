@@ -13,7 +13,7 @@ Partial Public Class frm_sysalio_material_edit
         Dim tb As TextBox = Me.TextBox_Dim1
         ' Val of an empty string is 0, so an empty field and any text that reads as zero, such as
         ' "0.", "0.000" or ".", all collapse to "0".
-        If Len(tb.Text) = 0 Or Val(tb.Text) = 0 Then
+        If Len(tb.Text) = 0 Or Val(Replace(tb.Text, ",", ".")) = 0 Then
             tb.Text = "0"
         ElseIf Mid$(tb.Text, 1, 1) = "." Then
             tb.Text = "0" & tb.Text
@@ -27,12 +27,16 @@ Partial Public Class frm_sysalio_material_edit
         ' Val reads only the leading number and always takes '.' as the decimal point whatever the
         ' culture, which is why a comma is turned into a point first. Its Double result is
         ' converted to Decimal, so "007.50" ends up as 7.5. Digits beyond about 15 significant
-        ' ones are rounded away, and a value beyond the Decimal range makes the conversion throw.
-        Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
-        ' Decimal.ToString follows the current culture, so on a system with a comma separator 7.5
-        ' would come out as "7,5". The Replace puts the point back, so the field keeps the '.'
-        ' form that the KeyPress handlers look for.
-        tb.Text = Replace(d.ToString, ",", ".")
+        ' ones are rounded away, and a value beyond the Decimal range makes the conversion throw;
+        ' the text is then left as it is.
+        Try
+            Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
+            ' Decimal.ToString follows the current culture, so on a system with a comma separator 7.5
+            ' would come out as "7,5". The Replace puts the point back, so the field keeps the '.'
+            ' form that the KeyPress handlers look for.
+            tb.Text = Replace(d.ToString, ",", ".")
+        Catch ex As OverflowException
+        End Try
 
         tb = Nothing
 
@@ -50,7 +54,7 @@ Partial Public Class frm_sysalio_material_edit
         Select Case Asc(e.KeyChar)
             Case 44, 46
                 Dim aktText As String = tb.Text
-                ' Only '.' is searched for, because typed separators are replaced by an appended
+                ' Only '.' is searched for, because typed separators are replaced by an inserted
                 ' point. A second separator is ignored.
                 pos = aktText.IndexOf(".")
                 If pos > -1 Then
@@ -62,9 +66,9 @@ Partial Public Class frm_sysalio_material_edit
                         tb.AppendText("0.")
                         e.Handled = True
                     Else
-                        ' AppendText adds the point at the end of the text, not at the caret. The
+                        ' The point goes in at the caret, in place of any selected text. The
                         ' typed key is then swallowed, so a typed comma never lands in the box.
-                        tb.AppendText(".")
+                        tb.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -95,7 +99,7 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Dim2.Leave
 
         Dim tb As TextBox = Me.TextBox_Dim2
-        If Len(tb.Text) = 0 Or Val(tb.Text) = 0 Then
+        If Len(tb.Text) = 0 Or Val(Replace(tb.Text, ",", ".")) = 0 Then
             tb.Text = "0"
         ElseIf Mid$(tb.Text, 1, 1) = "." Then
             tb.Text = "0" & tb.Text
@@ -105,15 +109,18 @@ Partial Public Class frm_sysalio_material_edit
             End If
         End If
 
-        Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
-        tb.Text = Replace(d.ToString, ",", ".")
+        Try
+            Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
+            tb.Text = Replace(d.ToString, ",", ".")
+        Catch ex As OverflowException
+        End Try
 
         tb = Nothing
 
     End Sub
     ''' <summary>
-    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator is always
-    ''' appended at the end.
+    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator goes in at
+    ''' the caret.
     ''' </summary>
     Private Sub TextBox_Dim3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Dim3.KeyPress
 
@@ -130,7 +137,7 @@ Partial Public Class frm_sysalio_material_edit
                         tb.AppendText("0.")
                         e.Handled = True
                     Else
-                        tb.AppendText(".")
+                        tb.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -155,7 +162,7 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Dim3.Leave
 
         Dim tb As TextBox = Me.TextBox_Dim3
-        If Len(tb.Text) = 0 Or Val(tb.Text) = 0 Then
+        If Len(tb.Text) = 0 Or Val(Replace(tb.Text, ",", ".")) = 0 Then
             tb.Text = "0"
         ElseIf Mid$(tb.Text, 1, 1) = "." Then
             tb.Text = "0" & tb.Text
@@ -165,15 +172,18 @@ Partial Public Class frm_sysalio_material_edit
             End If
         End If
 
-        Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
-        tb.Text = Replace(d.ToString, ",", ".")
+        Try
+            Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
+            tb.Text = Replace(d.ToString, ",", ".")
+        Catch ex As OverflowException
+        End Try
 
         tb = Nothing
 
     End Sub
     ''' <summary>
-    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator is always
-    ''' appended at the end.
+    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator goes in at
+    ''' the caret.
     ''' </summary>
     Private Sub TextBox_Dim4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Dim4.KeyPress
 
@@ -190,7 +200,7 @@ Partial Public Class frm_sysalio_material_edit
                         tb.AppendText("0.")
                         e.Handled = True
                     Else
-                        tb.AppendText(".")
+                        tb.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -215,7 +225,7 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Dim4.Leave
 
         Dim tb As TextBox = Me.TextBox_Dim4
-        If Len(tb.Text) = 0 Or Val(tb.Text) = 0 Then
+        If Len(tb.Text) = 0 Or Val(Replace(tb.Text, ",", ".")) = 0 Then
             tb.Text = "0"
         ElseIf Mid$(tb.Text, 1, 1) = "." Then
             tb.Text = "0" & tb.Text
@@ -225,15 +235,18 @@ Partial Public Class frm_sysalio_material_edit
             End If
         End If
 
-        Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
-        tb.Text = Replace(d.ToString, ",", ".")
+        Try
+            Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
+            tb.Text = Replace(d.ToString, ",", ".")
+        Catch ex As OverflowException
+        End Try
 
         tb = Nothing
 
     End Sub
     ''' <summary>
-    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator is always
-    ''' appended at the end.
+    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator goes in at
+    ''' the caret.
     ''' </summary>
     Private Sub TextBox_Dim5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Dim5.KeyPress
 
@@ -250,7 +263,7 @@ Partial Public Class frm_sysalio_material_edit
                         tb.AppendText("0.")
                         e.Handled = True
                     Else
-                        tb.AppendText(".")
+                        tb.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -275,7 +288,7 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Dim5.Leave
 
         Dim tb As TextBox = Me.TextBox_Dim5
-        If Len(tb.Text) = 0 Or Val(tb.Text) = 0 Then
+        If Len(tb.Text) = 0 Or Val(Replace(tb.Text, ",", ".")) = 0 Then
             tb.Text = "0"
         ElseIf Mid$(tb.Text, 1, 1) = "." Then
             tb.Text = "0" & tb.Text
@@ -285,16 +298,19 @@ Partial Public Class frm_sysalio_material_edit
             End If
         End If
 
-        Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
-        tb.Text = Replace(d.ToString, ",", ".")
+        Try
+            Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
+            tb.Text = Replace(d.ToString, ",", ".")
+        Catch ex As OverflowException
+        End Try
 
         tb = Nothing
 
     End Sub
 
     ''' <summary>
-    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator is always
-    ''' appended at the end.
+    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator goes in at
+    ''' the caret.
     ''' </summary>
     Private Sub TextBox_Dim6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Dim6.KeyPress
 
@@ -311,7 +327,7 @@ Partial Public Class frm_sysalio_material_edit
                         tb.AppendText("0.")
                         e.Handled = True
                     Else
-                        tb.AppendText(".")
+                        tb.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -336,7 +352,7 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Dim6.Leave
 
         Dim tb As TextBox = Me.TextBox_Dim6
-        If Len(tb.Text) = 0 Or Val(tb.Text) = 0 Then
+        If Len(tb.Text) = 0 Or Val(Replace(tb.Text, ",", ".")) = 0 Then
             tb.Text = "0"
         ElseIf Mid$(tb.Text, 1, 1) = "." Then
             tb.Text = "0" & tb.Text
@@ -346,16 +362,19 @@ Partial Public Class frm_sysalio_material_edit
             End If
         End If
 
-        Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
-        tb.Text = Replace(d.ToString, ",", ".")
+        Try
+            Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
+            tb.Text = Replace(d.ToString, ",", ".")
+        Catch ex As OverflowException
+        End Try
 
         tb = Nothing
 
     End Sub
 
     ''' <summary>
-    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator is always
-    ''' appended at the end.
+    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator goes in at
+    ''' the caret.
     ''' </summary>
     Private Sub TextBox_Dim7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Dim7.KeyPress
 
@@ -372,7 +391,7 @@ Partial Public Class frm_sysalio_material_edit
                         tb.AppendText("0.")
                         e.Handled = True
                     Else
-                        tb.AppendText(".")
+                        tb.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -397,7 +416,7 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Dim7.Leave
 
         Dim tb As TextBox = Me.TextBox_Dim7
-        If Len(tb.Text) = 0 Or Val(tb.Text) = 0 Then
+        If Len(tb.Text) = 0 Or Val(Replace(tb.Text, ",", ".")) = 0 Then
             tb.Text = "0"
         ElseIf Mid$(tb.Text, 1, 1) = "." Then
             tb.Text = "0" & tb.Text
@@ -407,16 +426,19 @@ Partial Public Class frm_sysalio_material_edit
             End If
         End If
 
-        Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
-        tb.Text = Replace(d.ToString, ",", ".")
+        Try
+            Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
+            tb.Text = Replace(d.ToString, ",", ".")
+        Catch ex As OverflowException
+        End Try
 
         tb = Nothing
 
     End Sub
 
     ''' <summary>
-    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator is always
-    ''' appended at the end.
+    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator goes in at
+    ''' the caret.
     ''' </summary>
     Private Sub TextBox_Dim8_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Dim8.KeyPress
 
@@ -433,7 +455,7 @@ Partial Public Class frm_sysalio_material_edit
                         tb.AppendText("0.")
                         e.Handled = True
                     Else
-                        tb.AppendText(".")
+                        tb.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -458,7 +480,7 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Dim8.Leave
 
         Dim tb As TextBox = Me.TextBox_Dim8
-        If Len(tb.Text) = 0 Or Val(tb.Text) = 0 Then
+        If Len(tb.Text) = 0 Or Val(Replace(tb.Text, ",", ".")) = 0 Then
             tb.Text = "0"
         ElseIf Mid$(tb.Text, 1, 1) = "." Then
             tb.Text = "0" & tb.Text
@@ -468,16 +490,19 @@ Partial Public Class frm_sysalio_material_edit
             End If
         End If
 
-        Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
-        tb.Text = Replace(d.ToString, ",", ".")
+        Try
+            Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
+            tb.Text = Replace(d.ToString, ",", ".")
+        Catch ex As OverflowException
+        End Try
 
         tb = Nothing
 
     End Sub
 
     ''' <summary>
-    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator is always
-    ''' appended at the end.
+    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator goes in at
+    ''' the caret.
     ''' </summary>
     Private Sub TextBox_Dim9_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Dim9.KeyPress
 
@@ -494,7 +519,7 @@ Partial Public Class frm_sysalio_material_edit
                         tb.AppendText("0.")
                         e.Handled = True
                     Else
-                        tb.AppendText(".")
+                        tb.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -519,7 +544,7 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim9_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Dim9.Leave
 
         Dim tb As TextBox = Me.TextBox_Dim9
-        If Len(tb.Text) = 0 Or Val(tb.Text) = 0 Then
+        If Len(tb.Text) = 0 Or Val(Replace(tb.Text, ",", ".")) = 0 Then
             tb.Text = "0"
         ElseIf Mid$(tb.Text, 1, 1) = "." Then
             tb.Text = "0" & tb.Text
@@ -529,15 +554,18 @@ Partial Public Class frm_sysalio_material_edit
             End If
         End If
 
-        Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
-        tb.Text = Replace(d.ToString, ",", ".")
+        Try
+            Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
+            tb.Text = Replace(d.ToString, ",", ".")
+        Catch ex As OverflowException
+        End Try
 
         tb = Nothing
 
     End Sub
     ''' <summary>
-    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator is always
-    ''' appended at the end.
+    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator goes in at
+    ''' the caret.
     ''' </summary>
     Private Sub TextBox_Dim10_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Dim10.KeyPress
 
@@ -554,7 +582,7 @@ Partial Public Class frm_sysalio_material_edit
                         tb.AppendText("0.")
                         e.Handled = True
                     Else
-                        tb.AppendText(".")
+                        tb.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -579,7 +607,7 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim10_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Dim10.Leave
 
         Dim tb As TextBox = Me.TextBox_Dim10
-        If Len(tb.Text) = 0 Or Val(tb.Text) = 0 Then
+        If Len(tb.Text) = 0 Or Val(Replace(tb.Text, ",", ".")) = 0 Then
             tb.Text = "0"
         ElseIf Mid$(tb.Text, 1, 1) = "." Then
             tb.Text = "0" & tb.Text
@@ -589,15 +617,18 @@ Partial Public Class frm_sysalio_material_edit
             End If
         End If
 
-        Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
-        tb.Text = Replace(d.ToString, ",", ".")
+        Try
+            Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
+            tb.Text = Replace(d.ToString, ",", ".")
+        Catch ex As OverflowException
+        End Try
 
         tb = Nothing
 
     End Sub
     ''' <summary>
-    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator is always
-    ''' appended at the end.
+    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator goes in at
+    ''' the caret.
     ''' </summary>
     Private Sub TextBox_Dim11_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Dim11.KeyPress
 
@@ -614,7 +645,7 @@ Partial Public Class frm_sysalio_material_edit
                         tb.AppendText("0.")
                         e.Handled = True
                     Else
-                        tb.AppendText(".")
+                        tb.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -639,7 +670,7 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim11_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Dim11.Leave
 
         Dim tb As TextBox = Me.TextBox_Dim11
-        If Len(tb.Text) = 0 Or Val(tb.Text) = 0 Then
+        If Len(tb.Text) = 0 Or Val(Replace(tb.Text, ",", ".")) = 0 Then
             tb.Text = "0"
         ElseIf Mid$(tb.Text, 1, 1) = "." Then
             tb.Text = "0" & tb.Text
@@ -649,15 +680,18 @@ Partial Public Class frm_sysalio_material_edit
             End If
         End If
 
-        Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
-        tb.Text = Replace(d.ToString, ",", ".")
+        Try
+            Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
+            tb.Text = Replace(d.ToString, ",", ".")
+        Catch ex As OverflowException
+        End Try
 
         tb = Nothing
 
     End Sub
     ''' <summary>
-    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator is always
-    ''' appended at the end.
+    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator goes in at
+    ''' the caret.
     ''' </summary>
     Private Sub TextBox_Dim12_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Dim12.KeyPress
 
@@ -674,7 +708,7 @@ Partial Public Class frm_sysalio_material_edit
                         tb.AppendText("0.")
                         e.Handled = True
                     Else
-                        tb.AppendText(".")
+                        tb.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -699,7 +733,7 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim12_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Dim12.Leave
 
         Dim tb As TextBox = Me.TextBox_Dim12
-        If Len(tb.Text) = 0 Or Val(tb.Text) = 0 Then
+        If Len(tb.Text) = 0 Or Val(Replace(tb.Text, ",", ".")) = 0 Then
             tb.Text = "0"
         ElseIf Mid$(tb.Text, 1, 1) = "." Then
             tb.Text = "0" & tb.Text
@@ -709,15 +743,18 @@ Partial Public Class frm_sysalio_material_edit
             End If
         End If
 
-        Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
-        tb.Text = Replace(d.ToString, ",", ".")
+        Try
+            Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
+            tb.Text = Replace(d.ToString, ",", ".")
+        Catch ex As OverflowException
+        End Try
 
         tb = Nothing
 
     End Sub
     ''' <summary>
-    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator is always
-    ''' appended at the end.
+    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator goes in at
+    ''' the caret.
     ''' </summary>
     Private Sub TextBox_Dim13_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Dim13.KeyPress
 
@@ -734,7 +771,7 @@ Partial Public Class frm_sysalio_material_edit
                         tb.AppendText("0.")
                         e.Handled = True
                     Else
-                        tb.AppendText(".")
+                        tb.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -759,7 +796,7 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim13_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Dim13.Leave
 
         Dim tb As TextBox = Me.TextBox_Dim13
-        If Len(tb.Text) = 0 Or Val(tb.Text) = 0 Then
+        If Len(tb.Text) = 0 Or Val(Replace(tb.Text, ",", ".")) = 0 Then
             tb.Text = "0"
         ElseIf Mid$(tb.Text, 1, 1) = "." Then
             tb.Text = "0" & tb.Text
@@ -769,15 +806,18 @@ Partial Public Class frm_sysalio_material_edit
             End If
         End If
 
-        Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
-        tb.Text = Replace(d.ToString, ",", ".")
+        Try
+            Dim d As Decimal = Val(Replace(tb.Text, ",", "."))
+            tb.Text = Replace(d.ToString, ",", ".")
+        Catch ex As OverflowException
+        End Try
 
         tb = Nothing
 
     End Sub
     ''' <summary>
-    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator is always
-    ''' appended at the end.
+    ''' This uses the same keystroke filter as TextBox_Dim2_KeyPress, and the separator goes in at
+    ''' the caret.
     ''' </summary>
     Private Sub TextBox_Dim14_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Dim14.KeyPress
 
@@ -794,7 +834,7 @@ Partial Public Class frm_sysalio_material_edit
                         tb.AppendText("0.")
                         e.Handled = True
                     Else
-                        tb.AppendText(".")
+                        tb.SelectedText = "."
                         e.Handled = True
                     End If
                 End If

@@ -7,21 +7,24 @@ Partial Public Class frm_sysalio_material_edit
             ' An empty box or any text worth zero becomes "0", so the field is never left blank. A
             ' leading period gets a zero in front (".5" becomes "0.5"), and a trailing period is
             ' cut ("12." becomes "12").
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
             ElseIf Len(.Text) > 1 Then
                 If Mid(.Text, Len(.Text), 1) = "." Then .Text = Mid(.Text, 1, Len(.Text) - 1)
             End If
-            Dim db_tmp As Decimal
-            ' Going through Val and back through Decimal drops leading and trailing zeros, so
-            ' "007.50" becomes "7.5". Val reads only a period as the separator, which is why
-            ' commas are swapped first.
-            db_tmp = Val(Replace(.Text, ",", "."))
-            ' Decimal.ToString follows the current culture and may write a comma. Swapping it back
-            ' keeps the stored text period-separated.
-            .Text = Replace(db_tmp.ToString, ",", ".")
+            Try
+                Dim db_tmp As Decimal
+                ' Going through Val and back through Decimal drops leading and trailing zeros, so
+                ' "007.50" becomes "7.5". Val reads only a period as the separator, which is why
+                ' commas are swapped first.
+                db_tmp = Val(Replace(.Text, ",", "."))
+                ' Decimal.ToString follows the current culture and may write a comma. Swapping it back
+                ' keeps the stored text period-separated.
+                .Text = Replace(db_tmp.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
 
     End Sub
@@ -34,8 +37,8 @@ Partial Public Class frm_sysalio_material_edit
         Dim s_KA5 As String
         With Me.TextBox_Dim28
             i_KA5 = Asc(e.KeyChar)
-            ' Comma and period are both taken as the decimal separator. Either key appends a
-            ' period at the end of the text and the typed key itself is dropped, so the text holds
+            ' Comma and period are both taken as the decimal separator. Either key puts a
+            ' period in at the caret and the typed key itself is dropped, so the text holds
             ' at most one period. In an empty box "0." is written, so typing "," then "5" gives
             ' "0.5".
             If i_KA5 = 44 Or i_KA5 = 46 Then
@@ -47,7 +50,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -76,16 +79,19 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim28_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim28.Leave
 
         With Me.TextBox_Dim28
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
             ElseIf Len(.Text) > 1 Then
                 If Mid(.Text, Len(.Text), 1) = "." Then .Text = Mid(.Text, 1, Len(.Text) - 1)
             End If
-            Dim db_tmp As Decimal
-            db_tmp = Val(Replace(.Text, ",", "."))
-            .Text = Replace(db_tmp.ToString, ",", ".")
+            Try
+                Dim db_tmp As Decimal
+                db_tmp = Val(Replace(.Text, ",", "."))
+                .Text = Replace(db_tmp.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
 
     End Sub
@@ -108,7 +114,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -133,16 +139,19 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim29_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim29.Leave
 
         With Me.TextBox_Dim29
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
             ElseIf Len(.Text) > 1 Then
                 If Mid(.Text, Len(.Text), 1) = "." Then .Text = Mid(.Text, 1, Len(.Text) - 1)
             End If
-            Dim db_tmp As Decimal
-            db_tmp = Val(Replace(.Text, ",", "."))
-            .Text = Replace(db_tmp.ToString, ",", ".")
+            Try
+                Dim db_tmp As Decimal
+                db_tmp = Val(Replace(.Text, ",", "."))
+                .Text = Replace(db_tmp.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
 
     End Sub
@@ -165,7 +174,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -190,16 +199,19 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim30_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim30.Leave
 
         With Me.TextBox_Dim30
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
             ElseIf Len(.Text) > 1 Then
                 If Mid(.Text, Len(.Text), 1) = "." Then .Text = Mid(.Text, 1, Len(.Text) - 1)
             End If
-            Dim db_tmp As Decimal
-            db_tmp = Val(Replace(.Text, ",", "."))
-            .Text = Replace(db_tmp.ToString, ",", ".")
+            Try
+                Dim db_tmp As Decimal
+                db_tmp = Val(Replace(.Text, ",", "."))
+                .Text = Replace(db_tmp.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
 
     End Sub
@@ -222,7 +234,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -247,16 +259,19 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim31_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim31.Leave
 
         With Me.TextBox_Dim31
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
             ElseIf Len(.Text) > 1 Then
                 If Mid(.Text, Len(.Text), 1) = "." Then .Text = Mid(.Text, 1, Len(.Text) - 1)
             End If
-            Dim db_tmp As Decimal
-            db_tmp = Val(Replace(.Text, ",", "."))
-            .Text = Replace(db_tmp.ToString, ",", ".")
+            Try
+                Dim db_tmp As Decimal
+                db_tmp = Val(Replace(.Text, ",", "."))
+                .Text = Replace(db_tmp.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
 
     End Sub
@@ -279,7 +294,7 @@ Partial Public Class frm_sysalio_material_edit
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -304,16 +319,19 @@ Partial Public Class frm_sysalio_material_edit
     Private Sub TextBox_Dim32_Leave(sender As Object, e As EventArgs) Handles TextBox_Dim32.Leave
 
         With Me.TextBox_Dim32
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
             ElseIf Len(.Text) > 1 Then
                 If Mid(.Text, Len(.Text), 1) = "." Then .Text = Mid(.Text, 1, Len(.Text) - 1)
             End If
-            Dim db_tmp As Decimal
-            db_tmp = Val(Replace(.Text, ",", "."))
-            .Text = Replace(db_tmp.ToString, ",", ".")
+            Try
+                Dim db_tmp As Decimal
+                db_tmp = Val(Replace(.Text, ",", "."))
+                .Text = Replace(db_tmp.ToString, ",", ".")
+            Catch ex As OverflowException
+            End Try
         End With
 
     End Sub

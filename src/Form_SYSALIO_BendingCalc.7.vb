@@ -189,7 +189,9 @@ Partial Public Class Form_SYSALIO_BendingCalc
         e.DrawBackground()
         Dim img As Image = TypeOfStress_Image(e.Index)
         If img IsNot Nothing Then e.Graphics.DrawImage(img, e.Bounds.X + 1, e.Bounds.Y + 1)
-        e.Graphics.DrawString(CStr(ComboBox_TypeOfStress.Items(e.Index)), e.Font, New SolidBrush(e.ForeColor), e.Bounds.X + 2, e.Bounds.Y + 2)
+        Using textBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(CStr(ComboBox_TypeOfStress.Items(e.Index)), e.Font, textBrush, e.Bounds.X + 2, e.Bounds.Y + 2)
+        End Using
         e.DrawFocusRectangle()
     End Sub
 
@@ -288,7 +290,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
         Select Case Asc(e.KeyChar)
             Case 44, 46 ' =, und .
                 If tbInput.Text.Length = 0 Then tbInput.AppendText("0")
-                If tbInput.Text.IndexOf(".") = -1 Then tbInput.AppendText(".")
+                If tbInput.Text.IndexOf(".") = -1 Then tbInput.SelectedText = "."
                 e.Handled = True
             Case 48 ' und 0
                 If tbInput.Text = "0" Then e.Handled = True
@@ -300,7 +302,7 @@ Partial Public Class Form_SYSALIO_BendingCalc
 
     Private Sub TextBox_Length_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Length.Leave, TextBox_Force.Leave, TextBox_ForcePos.Leave
         With CType(sender, System.Windows.Forms.TextBox)
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace$(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, Len(.Text), 1) = "." Then
                 .Text = Mid(.Text, 1, Len(.Text) - 1)

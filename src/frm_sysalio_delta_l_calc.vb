@@ -255,8 +255,8 @@ Public Class frm_sysalio_delta_l_calc
             Dim TempAsc As Integer = Asc(e.KeyChar)
             Dim TempString As String
             Select Case TempAsc
-                ' A comma is stored as a point and only one is allowed. It is appended at the end
-                ' of the text regardless of the caret, and an empty box gets "0.". The designer
+                ' A comma is stored as a point and only one is allowed. It is inserted at the
+                ' caret, replacing any selection, and an empty box gets "0.". The designer
                 ' turns shortcuts off, so text cannot be pasted past this filter.
                 Case 44, 46 'Komma, Punkt
                     TempString = .Text
@@ -267,7 +267,7 @@ Public Class frm_sysalio_delta_l_calc
                             .AppendText("0.")
                             e.Handled = True
                         Else 'Dies ist der erste Punkt
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -295,7 +295,7 @@ Public Class frm_sysalio_delta_l_calc
         With TempTextBox
             ' Empty text or anything Val reads as 0 becomes "0". A leading point gets a 0 in
             ' front, and a trailing point is dropped.
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -325,7 +325,7 @@ Public Class frm_sysalio_delta_l_calc
                             .AppendText("0.")
                             e.Handled = True
                         Else 'Dies ist der erste Punkt
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -371,7 +371,7 @@ Public Class frm_sysalio_delta_l_calc
         Dim TempTextBox As TextBox = TextBox_Dim2
         With TempTextBox
             ' "-" alone reads as 0 and becomes "0". "-.5" becomes "-0.5".
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -401,7 +401,7 @@ Public Class frm_sysalio_delta_l_calc
                             .AppendText("0.")
                             e.Handled = True
                         Else 'Dies ist der erste Punkt
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -443,7 +443,7 @@ Public Class frm_sysalio_delta_l_calc
              ByVal e As System.EventArgs) Handles TextBox_Dim3.Leave
         Dim TempTextBox As TextBox = TextBox_Dim3
         With TempTextBox
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -473,7 +473,7 @@ Public Class frm_sysalio_delta_l_calc
                             .AppendText("0.")
                             e.Handled = True
                         Else 'Dies ist der erste Punkt
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -515,7 +515,7 @@ Public Class frm_sysalio_delta_l_calc
              ByVal e As System.EventArgs) Handles TextBox_Dim4.Leave
         Dim TempTextBox As TextBox = TextBox_Dim4
         With TempTextBox
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -548,7 +548,7 @@ Public Class frm_sysalio_delta_l_calc
                             .AppendText("0.")
                             e.Handled = True
                         Else 'Dies ist der erste Punkt
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -572,7 +572,7 @@ Public Class frm_sysalio_delta_l_calc
              ByVal e As System.EventArgs) Handles TextBox_Dim5.Leave
         Dim TempTextBox As TextBox = TextBox_Dim5
         With TempTextBox
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -603,7 +603,7 @@ Public Class frm_sysalio_delta_l_calc
                             .AppendText("0.")
                             e.Handled = True
                         Else 'Dies ist der erste Punkt
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -627,7 +627,7 @@ Public Class frm_sysalio_delta_l_calc
              ByVal e As System.EventArgs) Handles TextBox_Dim6.Leave
         Dim TempTextBox As TextBox = TextBox_Dim6
         With TempTextBox
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text

@@ -90,7 +90,7 @@ Public Class frm_sysalio_tolerance_calc
 
     'Comboxboxdesign anpassen:
     Private Sub ComboBox_TolClass_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox_TolClass.DrawItem
-        Dim cTextBrush As Brush
+        If e.Index < 0 Then Exit Sub
         Dim c_txt As String = CType(ComboBox_TolClass.Items(e.Index), String)
         ' Selected or hot items use the system highlight; the others get alternating stripes, gray
         ' on even indices.
@@ -98,12 +98,14 @@ Public Class frm_sysalio_tolerance_calc
             e.DrawBackground()
         Else
             Dim BG_Color As Color = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            e.Graphics.FillRectangle(New SolidBrush(BG_Color), e.Bounds)
+            Using BG_Brush As New SolidBrush(BG_Color)
+                e.Graphics.FillRectangle(BG_Brush, e.Bounds)
+            End Using
         End If
 
-        cTextBrush = New SolidBrush(e.ForeColor)
-
-        e.Graphics.DrawString(c_txt, e.Font, cTextBrush, e.Bounds.X, e.Bounds.Y)
+        Using cTextBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(c_txt, e.Font, cTextBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_TolClass_Click(sender As System.Object, e As System.EventArgs) Handles Button_Combo_TolClass.Click
@@ -428,8 +430,8 @@ Public Class frm_sysalio_tolerance_calc
         With TextBox_Dim1
             Select Case Asc(e.KeyChar)
                 ' Comma and period both become ".", because Val parses only "." as the decimal
-                ' separator. It is added only once and always at the end of the text, and an empty
-                ' box gets "0.".
+                ' separator. It is added only once, at the caret in place of any selection, and an
+                ' empty box gets "0.".
                 Case 44, 46 ',/. check whether the user has typed a '.'
                     Dim strTest As String = .Text
                     If strTest.IndexOf(".") > -1 Then
@@ -440,7 +442,7 @@ Public Class frm_sysalio_tolerance_calc
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -467,7 +469,7 @@ Public Class frm_sysalio_tolerance_calc
         With TextBox_Dim1
             ' Empty, unparsable or zero text becomes "0"; a leading "." gets a "0" and a trailing
             ' "." is dropped, e.g. ".5" becomes "0.5" and "12." becomes "12".
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -498,7 +500,7 @@ Public Class frm_sysalio_tolerance_calc
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -522,7 +524,7 @@ Public Class frm_sysalio_tolerance_calc
     ''' </summary>
     Private Sub TextBox_Dim2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Dim2.Leave
         With TextBox_Dim2
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text

@@ -662,12 +662,14 @@ Partial Public Class frm_sysalio_partedit
             ' leaving that radio button's image unchanged. The button gets a copy, so the file is
             ' closed again at once.
             Try
-                Dim imgIcon As System.Drawing.Image
-                Using imgFile As System.Drawing.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
-                    imgIcon = New System.Drawing.Bitmap(imgFile)
-                End Using
                 ' Only indices 1 to 40 have a radio button. A profile above 40 is loaded into no
-                ' control.
+                ' control, and its file is not opened.
+                Dim imgIcon As System.Drawing.Image = Nothing
+                If i <= 40 Then
+                    Using imgFile As System.Drawing.Image = System.Drawing.Image.FromFile(sCProfil_IconFullFileName)
+                        imgIcon = New System.Drawing.Bitmap(imgFile)
+                    End Using
+                End If
                 If i = 1 Then RadioButtonCus1.Image = imgIcon
                 If i = 2 Then RadioButtonCus2.Image = imgIcon
                 If i = 3 Then RadioButtonCus3.Image = imgIcon

@@ -54,7 +54,9 @@ Public Class frm_sysalio_sfp_editor
 
         '--- CheckBox ShowFavs
 
+        RemoveHandler CheckBox_ShowFavs.CheckedChanged, AddressOf CheckBox_ShowFavs_CheckedChanged
         CheckBox_ShowFavs.Checked = bSFP_ShowFavs
+        AddHandler CheckBox_ShowFavs.CheckedChanged, AddressOf CheckBox_ShowFavs_CheckedChanged
         ' The button look follows the saved setting; the change handler applies the same rule.
         CheckBox_ShowFavs.UseVisualStyleBackColor = Not bSFP_ShowFavs
 

@@ -26,8 +26,9 @@ Partial Public Class frm_sysalio_viewprops
                         Get_PartsList_ColVisible()
                         ' Mirrored pairs count twice. For example, CheckBox1 to CheckBox4 plus
                         ' CheckBox10 set indices 1 to 4, 17 and 18, giving 6 with no warning. One
-                        ' more tick gives 7 and shows it.
-                        For X As Integer = 0 To 25
+                        ' more tick gives 7 and shows it. The loop ends at 30, the last index the
+                        ' getter writes (the Ao/AoG and VE/VG pairs are 27/28 and 29/30).
+                        For X As Integer = 0 To 30
                             If bPartsList_ColVisible(X) Then iVC = iVC + 1
                         Next
                         If iVC > 6 Then PictureBox_Warning.Visible = True
@@ -50,7 +51,8 @@ Partial Public Class frm_sysalio_viewprops
 
                     Case 4
                         Get_OrderList_ColVisible()
-                        For X As Integer = 0 To 16
+                        ' Ends at 17, so the pair 16/17 that CheckBox11 sets counts twice.
+                        For X As Integer = 0 To 17
                             If bOrderList_ColVisible(X) Then iVC = iVC + 1
                         Next
                         If iVC > 6 Then PictureBox_Warning.Visible = True

@@ -109,6 +109,20 @@ Module Test_Settings
         Check(Ini_Cell(28, 3) = "0" And Ini_Cell(62, 4).StartsWith("2") And Ini_Cell(13, 1) = "3" And Ini_Cell(62, 2) = "1", "ini written")
         Start_Init()
         Check(Not bPartsList_ColVisible(3) And iPartsList_PrintColAlignment(1) = 2 And iUnit_Area_Pointer_PartsList = 3, "read back")
+        ' Portrait warning: mE/mG, Ao/AoG and VE/VG are two columns each.
+        For X As Integer = 0 To 32
+            bPartsList_ColVisible(X) = False
+        Next
+        bViewProps_Start = True
+        f = New frm_sysalio_viewprops
+        f.Show()
+        f.RadioButton3.Checked = True
+        f.CheckBox_Ao_AoG.Checked = True
+        f.CheckBox_VE_VG.Checked = True
+        Check(Not f.PictureBox_Warning.Visible, "quantity plus Ao/AoG and VE/VG: 5 columns, no warning")
+        f.CheckBox_mE_mG.Checked = True
+        Check(f.PictureBox_Warning.Visible, "plus mE/mG: 7 columns, warning")
+        f.Dispose()
     End Sub
 
     'A standard-bar price in "US $/m" is converted with the US dollar rate: 2.5 US$/m x 1200 mm shown in US$ is 3.00.

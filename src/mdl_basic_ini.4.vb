@@ -161,7 +161,7 @@ Partial Module mdl_basic_ini
         For i1 = 1 To iMatAnz
             For i2 = 0 To iMatColAnz
                 sMat(i1, i2) = sDB_Field(i1, i2)
-                If (Asc(sMat(i1, i2).Substring(0, 1)) = 10) Then
+                If (Len(sMat(i1, i2)) > 0) AndAlso (Asc(sMat(i1, i2).Substring(0, 1)) = 10) Then
                     sMat(i1, i2) = sMat(i1, i2).Substring(1, sMat(i1, i2).Length - 1)
                 End If
             Next
@@ -201,7 +201,7 @@ Partial Module mdl_basic_ini
         For i1 = 1 To iCMatAnz
             For i2 = 0 To iCMatColAnz
                 sCMat(i1, i2) = sDB_Field(i1, i2)
-                If (Asc(sCMat(i1, i2).Substring(0, 1)) = 10) Then
+                If (Len(sCMat(i1, i2)) > 0) AndAlso (Asc(sCMat(i1, i2).Substring(0, 1)) = 10) Then
                     sCMat(i1, i2) = sCMat(i1, i2).Substring(1, sCMat(i1, i2).Length - 1)
                 End If
             Next
@@ -337,7 +337,7 @@ Partial Module mdl_basic_ini
             For k2 = 1 To iTmpProfil_TypAnz(i1)
                 k1 = k1 + 1
                 sTmpProfil_GeoData(i1, k2, 0) = sDB_Field(k1, 0)
-                If (Asc(sTmpProfil_GeoData(i1, k2, 0).Substring(0, 1)) = 10) Then
+                If (Len(sTmpProfil_GeoData(i1, k2, 0)) > 0) AndAlso (Asc(sTmpProfil_GeoData(i1, k2, 0).Substring(0, 1)) = 10) Then
                     sTmpProfil_GeoData(i1, k2, 0) = sTmpProfil_GeoData(i1, k2, 0).Substring(1, sTmpProfil_GeoData(i1, k2, 0).Length - 1)
                 End If
 
@@ -368,6 +368,7 @@ Partial Module mdl_basic_ini
         ' Only this tag is read here. Any other header goes to S_Profile_Update without reading
         ' rows, and the flag stays False.
         If Trim(sDB_Field(0, 0)) = "SYSALIO045-SProfile" Then
+            bSProfil_CorrectVersion = True
 
             iSProfil_Anz = Val(sDB_Field(0, 2))
             iSProfil_UniqueIDCounter = Val(sDB_Field(0, 4))
@@ -465,7 +466,7 @@ Partial Module mdl_basic_ini
                 For k2 = 1 To iSProfil_TypAnz(i1)
                     k1 = k1 + 1
                     sSProfil_GeoData(i1, k2, 0) = sDB_Field(k1, 0)
-                    If (Asc(sSProfil_GeoData(i1, k2, 0).Substring(0, 1)) = 10) Then
+                    If (Len(sSProfil_GeoData(i1, k2, 0)) > 0) AndAlso (Asc(sSProfil_GeoData(i1, k2, 0).Substring(0, 1)) = 10) Then
                         sSProfil_GeoData(i1, k2, 0) = sSProfil_GeoData(i1, k2, 0).Substring(1, sSProfil_GeoData(i1, k2, 0).Length - 1)
 
                     End If

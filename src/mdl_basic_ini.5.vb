@@ -23,6 +23,7 @@ Partial Module mdl_basic_ini
 		' UID counter. Only the SYSALIO045 tag is parsed here; any other tag goes to
 		' VA_Profile_Update.
 		If Trim(sDB_Field(0, 0)) = "SYSALIO045-VAProfile" Then
+			bVAProfil_CorrectVersion = True
 			iVAProfil_Anz = Val(sDB_Field(0, 2))
 			iVAProfil_UniqueIDCounter = Val(sDB_Field(0, 4))
 
@@ -119,7 +120,7 @@ Partial Module mdl_basic_ini
 					sVAProfil_GeoData(iProfilCnt, iGeoCnt, 0) = sDB_Field(iLine, 0)
 					' A leading line-feed (code 10) in the first geometry column is removed before
 					' the value is stored.
-					If Asc(sVAProfil_GeoData(iProfilCnt, iGeoCnt, 0).Substring(0, 1)) = 10 Then sVAProfil_GeoData(iProfilCnt, iGeoCnt, 0) = sVAProfil_GeoData(iProfilCnt, iGeoCnt, 0).Substring(1, sVAProfil_GeoData(iProfilCnt, iGeoCnt, 0).Length - 1)
+					If Len(sVAProfil_GeoData(iProfilCnt, iGeoCnt, 0)) > 0 AndAlso Asc(sVAProfil_GeoData(iProfilCnt, iGeoCnt, 0).Substring(0, 1)) = 10 Then sVAProfil_GeoData(iProfilCnt, iGeoCnt, 0) = sVAProfil_GeoData(iProfilCnt, iGeoCnt, 0).Substring(1, sVAProfil_GeoData(iProfilCnt, iGeoCnt, 0).Length - 1)
 					For iTypCnt = 1 To 30
 						sVAProfil_GeoData(iProfilCnt, iGeoCnt, iTypCnt) = sDB_Field(iLine, iTypCnt)
 					Next
@@ -205,7 +206,9 @@ Partial Module mdl_basic_ini
 					For iCnt_Mat_Tmp = 1 To iTmpProfil_TypAnz(iCnt_Tmp) * iTmpProfil_MatAnz(iCnt_Tmp)
 						' Only column 17 is reconverted for SYSALIO042 files; all other columns are
 						' kept.
-						sVAProfil_Typ(iCnt_Tmp, iCnt_Mat, 17) = LL_Converter_V45(sTmpProfil_Typ(iCnt_Tmp, iCnt_Mat_Tmp, 17)) 'SQBasisValue
+						If (Trim(sVAProfil_Typ(iCnt_Tmp, iCnt_Mat, 1)) = Trim(Replace(sTmpProfil_Typ(iCnt_Tmp, iCnt_Mat_Tmp, 1), ".", ","))) Or (Trim(sVAProfil_Typ(iCnt_Tmp, iCnt_Mat, 1)) = Trim(sTmpProfil_Typ(iCnt_Tmp, iCnt_Mat_Tmp, 1))) Then
+							sVAProfil_Typ(iCnt_Tmp, iCnt_Mat, 17) = LL_Converter_V45(sTmpProfil_Typ(iCnt_Tmp, iCnt_Mat_Tmp, 17)) 'SQBasisValue
+						End If
 					Next
 
 				Next
@@ -374,6 +377,7 @@ Partial Module mdl_basic_ini
 		bAluProfil_CorrectVersion = False
 		' Any tag other than SYSALIO045-AluProfile is handed to Alu_Profile_Update.
 		If Trim(sDB_Field(0, 0)) = "SYSALIO045-AluProfile" Then
+			bAluProfil_CorrectVersion = True
 			iAluProfil_Anz = Val(sDB_Field(0, 2))
 			iAluProfil_UniqueIDCounter = Val(sDB_Field(0, 4))
 
@@ -457,7 +461,7 @@ Partial Module mdl_basic_ini
 					iLine = iLine + 1
 					sAluProfil_GeoData(iProfilCnt, iGeoCnt, 0) = sDB_Field(iLine, 0)
 					' A leading line-feed (code 10) in the first geometry column is removed.
-					If Asc(sAluProfil_GeoData(iProfilCnt, iGeoCnt, 0).Substring(0, 1)) = 10 Then sAluProfil_GeoData(iProfilCnt, iGeoCnt, 0) = sAluProfil_GeoData(iProfilCnt, iGeoCnt, 0).Substring(1, sAluProfil_GeoData(iProfilCnt, iGeoCnt, 0).Length - 1)
+					If Len(sAluProfil_GeoData(iProfilCnt, iGeoCnt, 0)) > 0 AndAlso Asc(sAluProfil_GeoData(iProfilCnt, iGeoCnt, 0).Substring(0, 1)) = 10 Then sAluProfil_GeoData(iProfilCnt, iGeoCnt, 0) = sAluProfil_GeoData(iProfilCnt, iGeoCnt, 0).Substring(1, sAluProfil_GeoData(iProfilCnt, iGeoCnt, 0).Length - 1)
 					For iTypCnt = 1 To 30
 						sAluProfil_GeoData(iProfilCnt, iGeoCnt, iTypCnt) = sDB_Field(iLine, iTypCnt)
 					Next

@@ -98,7 +98,12 @@ Partial Module mdl_basic_ini
                     For iIDX_TMP = 1 To (iTmpProfil_TypAnz(iAPID) * iTmpProfil_MatAnz(iAPID))
 
                         'scale table velocity value(17), if match than conv
-                        sAluProfil_Typ(iAPID, iIDX_ALU, 17) = LL_Converter_V45(sTmpProfil_Typ(iAPID, iIDX_TMP, 17))
+                        If Trim(sAluProfil_Typ(iAPID, iIDX_ALU, 1)) =
+                                Trim(Replace(sTmpProfil_Typ(iAPID, iIDX_TMP, 1), ".", ",")) Or
+                                Trim(sAluProfil_Typ(iAPID, iIDX_ALU, 1)) =
+                                Trim(sTmpProfil_Typ(iAPID, iIDX_TMP, 1)) Then
+                            sAluProfil_Typ(iAPID, iIDX_ALU, 17) = LL_Converter_V45(sTmpProfil_Typ(iAPID, iIDX_TMP, 17))
+                        End If
 
                     Next
 
@@ -300,6 +305,7 @@ Partial Module mdl_basic_ini
 
         ' Any other header, even an unknown one, goes to Brass_Profile_Update.
         If Trim(sDB_Field(0, 0)) = "SYSALIO045-BrassProfile" Then
+            bBrassProfil_CorrectVersion = True
 
             iBrassProfil_Anz = Val(sDB_Field(0, 2))
             ' Count and UID counter sit in columns 2 and 4, where the save writes them.
@@ -403,9 +409,8 @@ Partial Module mdl_basic_ini
                     iRowCount += 1
                     sBrassProfil_GeoData(iIDCN, iGEOCN, 0) = sDB_Field(iRowCount, 0)
                     ' Strips one leading line feed (character 10) from the first cell, so a line
-                    ' feed followed by "AB" becomes "AB". The cell must hold at least one
-                    ' character, because Substring(0, 1) throws on an empty string.
-                    If Asc(sBrassProfil_GeoData(iIDCN, iGEOCN, 0).Substring(0, 1)) = 10 Then
+                    ' feed followed by "AB" becomes "AB". An empty cell is kept as it is.
+                    If Len(sBrassProfil_GeoData(iIDCN, iGEOCN, 0)) > 0 AndAlso Asc(sBrassProfil_GeoData(iIDCN, iGEOCN, 0).Substring(0, 1)) = 10 Then
                         sBrassProfil_GeoData(iIDCN, iGEOCN, 0) = sBrassProfil_GeoData(iIDCN, iGEOCN, 0).Substring(1, sBrassProfil_GeoData(iIDCN, iGEOCN, 0).Length - 1)
                     End If
                     For iX = 1 To 30
@@ -511,7 +516,12 @@ Partial Module mdl_basic_ini
                     For iIDX_TMP = 1 To (iTmpProfil_TypAnz(iAPID) * iTmpProfil_MatAnz(iAPID))
 
                         'scale table velocity value(17), if match than conv
-                        sBrassProfil_Typ(iAPID, iIDX_ALU, 17) = LL_Converter_V45(sTmpProfil_Typ(iAPID, iIDX_TMP, 17))
+                        If Trim(sBrassProfil_Typ(iAPID, iIDX_ALU, 1)) =
+                                Trim(Replace(sTmpProfil_Typ(iAPID, iIDX_TMP, 1), ".", ",")) Or
+                                Trim(sBrassProfil_Typ(iAPID, iIDX_ALU, 1)) =
+                                Trim(sTmpProfil_Typ(iAPID, iIDX_TMP, 1)) Then
+                            sBrassProfil_Typ(iAPID, iIDX_ALU, 17) = LL_Converter_V45(sTmpProfil_Typ(iAPID, iIDX_TMP, 17))
+                        End If
 
                     Next
 

@@ -41,12 +41,12 @@ Module mdl_basic_io
         '   SplitString soll immer gleiche Größe belegen --> leere Strings auch in Stringarray übernehmen
 
         If Not FileExists(sFName) Then
-            ' Only names longer than nine characters are checked for a "sysalio.ini" ending. Any
+            ' Only names longer than ten characters are checked for a "sysalio.ini" ending. Any
             ' other missing file shows the error and returns, leaving sDB_Field as it was.
             Dim len As Integer = sFName.Length
             Dim right As String = "nothing"
-            If Not len <= 9 Then
-                right = sFName.Substring(len - 7, 7)
+            If Not len <= 10 Then
+                right = sFName.Substring(len - 11, 11)
             End If
             If Not right = "sysalio.ini" Then
                 ' German fallback text for when the language table has no entry 110.
@@ -144,8 +144,7 @@ Module mdl_basic_io
         Dim sLine As String
         Dim srTextFile As System.IO.StreamWriter = Nothing
 
-        ' Any exception ends the write without a message, and the file keeps the lines written
-        ' so far.
+        ' Any exception ends the write, and the file keeps the lines written so far.
         Try
             ' Overwrites the file as UTF-16 (Encoding.Unicode) with a byte order mark.
             srTextFile = New System.IO.StreamWriter(sFName, False, System.Text.Encoding.Unicode) 'mit .Unicode wird dem I/O die ChrW(40xx) Strings berücksichtigt (speziell Kyrillisch)
@@ -164,6 +163,12 @@ Module mdl_basic_io
                 srTextFile.Write(sLine)
             Next iZ
         Catch ex As Exception
+            ' DB_Load's I/O message and that nothing was saved; the caller goes on. The settings
+            ' file, written at every start, calculation, export and end and replaced by the
+            ' program's copy when missing (see DB_Load), fails without a message.
+            If Not sFName.EndsWith("sysalio.ini") Then
+                MsgBox(sLX_MSG(110, 2) & sFName & sLX_MSG(110, 3) & vbCrLf & sLX_MSG(150, 2), MsgBoxStyle.Critical, sLX_MSG(110, 1))
+            End If
         Finally
             If Not IsNothing(srTextFile) Then
                 srTextFile.Close()
@@ -216,6 +221,8 @@ Module mdl_basic_io
                 srTextFile.Write(sLine)
             Next iZ
         Catch ex As Exception
+            ' As in DB_Save: DB_Load's I/O message and that nothing was saved.
+            MsgBox(sLX_MSG(110, 2) & sFName & sLX_MSG(110, 3) & vbCrLf & sLX_MSG(150, 2), MsgBoxStyle.Critical, sLX_MSG(110, 1))
         Finally
             If Not IsNothing(srTextFile) Then
                 srTextFile.Close()

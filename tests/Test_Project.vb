@@ -130,6 +130,19 @@ Module Test_Project
         m.Dispose()
     End Sub
 
+    'A save that fails (here: the folder is gone) is reported, not passed over or thrown.
+    Public Sub Test_Project_Save_Failed()
+        Dim m As frm_sysalio_main = Main_Form("save_failed")
+        sSYSALIO_FileNameFull = IO.Path.Combine(sAppDataFolder, "gone", "one.sysalio")
+        iPartsList_Count = 1
+        Run(m, "Button_SaveFile_Click")
+        Check(sMsgCaption = sLX_MSG(110, 1), "I/O message, got '" & sMsgCaption & "'")
+        tAnswer.Stop()
+        sSYSALIO_FileNameFull = ""
+        iPartsList_Count = 0
+        m.Dispose()
+    End Sub
+
     Public Sub Test_Project_Open_LF_Text()
         Dim m As frm_sysalio_main = Main_Form("open_lf")
         Dim sFile As String = IO.Path.Combine(sAppDataFolder, "list.txt")

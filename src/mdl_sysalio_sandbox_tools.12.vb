@@ -197,7 +197,13 @@ Module mdl_sysalio_sandbox_tools
             sysalio.sVAProfil_GeoData(iAuswahl, lz, iStartGeoCol + iZ) = Math.Round(dSpalteNeu_8, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             iZ = 8
-            dSpalteNeu_9 = (Math.PI * (ToDouble(_Wert1) ^ 4 - ToDouble(_Wert2) ^ 4)) / 32 / ToDouble(_Wert1) / 1000
+            ' An outer diameter of 0 would give 0/0, a NaN that a Decimal cannot hold, so Wel
+            ' and Wt are then stored as 0.
+            If _Wert1 = 0 Then
+                dSpalteNeu_9 = 0
+            Else
+                dSpalteNeu_9 = (Math.PI * (ToDouble(_Wert1) ^ 4 - ToDouble(_Wert2) ^ 4)) / 32 / ToDouble(_Wert1) / 1000
+            End If
             sysalio.sVAProfil_GeoData(iAuswahl, lz, iStartGeoCol + iZ) = Math.Round(dSpalteNeu_9, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             iZ = 9
@@ -207,14 +213,22 @@ Module mdl_sysalio_sandbox_tools
 
             iZ = 10
             ' It divided by ra, in cm³: 40 x 36 → 4.3216.
-            dSpalteNeu_11 = (Math.PI * (ToDouble(_Wert1) ^ 4 - ToDouble(_Wert2) ^ 4)) / 16 / ToDouble(_Wert1) / 1000
+            If _Wert1 = 0 Then
+                dSpalteNeu_11 = 0
+            Else
+                dSpalteNeu_11 = (Math.PI * (ToDouble(_Wert1) ^ 4 - ToDouble(_Wert2) ^ 4)) / 16 / ToDouble(_Wert1) / 1000
+            End If
             sysalio.sVAProfil_GeoData(iAuswahl, lz, iStartGeoCol + iZ) = Math.Round(dSpalteNeu_11, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             iZ = 11
             ' Ratio of the unrounded I (cm^4) and area (cm²) gives cm². The root gives cm, and
-            ' times 10 gives mm: 4.3216 / 2.388 → 13.45 mm. Equal diameters make the area 0, so
-            ' the Decimal division throws and the run ends before the save.
-            dSpalteNeu_12 = Math.Sqrt(ToDouble(dSpalteNeu_8 / dSpalteNeu_6)) * 10
+            ' times 10 gives mm: 4.3216 / 2.388 → 13.45 mm. Equal diameters (or an empty row)
+            ' make the area 0, and i is then stored as 0.
+            If dSpalteNeu_6 = 0 Then
+                dSpalteNeu_12 = 0
+            Else
+                dSpalteNeu_12 = Math.Sqrt(ToDouble(dSpalteNeu_8 / dSpalteNeu_6)) * 10
+            End If
             sysalio.sVAProfil_GeoData(iAuswahl, lz, iStartGeoCol + iZ) = Math.Round(dSpalteNeu_12, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             'PA und PR (PR = 8 €/kg)
@@ -361,8 +375,8 @@ Module mdl_sysalio_sandbox_tools
         'Zeilenweise die Geometrien erstellen und fortschreiben
         For lz As Integer = 1 To sysalio.iSProfil_TypAnz(iAuswahl)
             _Wert1 = Val(Trim(Replace(sysalio.sSProfil_GeoData(iAuswahl, lz, 1), ",", ".")))
-            ' Unlike column 1, commas are not converted here, so "12,5" reads as 12.
-            _Wert2 = Val(sysalio.sSProfil_GeoData(iAuswahl, lz, 2))
+            ' As in column 1, commas are converted here, so "12,5" reads as 12.5.
+            _Wert2 = Val(Trim(Replace(sysalio.sSProfil_GeoData(iAuswahl, lz, 2), ",", ".")))
 
             iZ = 0
             ' Diagonal of the two sides: 40 x 10 → 41.231 mm.

@@ -383,8 +383,8 @@ Partial Module mdl_sysalio_sandbox_tools
 
         For y As Integer = 1 To iSProfil_TypAnz(p_sel)
 
-            ' Column 1 holds the full-circle diameter d. A value of 0 makes ey2 zero, and the
-            ' Decimal division for Wel,y min then throws DivideByZeroException.
+            ' Column 1 holds the full-circle diameter d. A value of 0 makes ey1 and ey2 zero, and
+            ' Wel,y min and Wel,y max are then set to 0.
             rr = Val(Trim(Replace(sSProfil_GeoData(p_sel, y, 1), ",", ".")))  'strip diameter from typ
 
             TypZaehler = 0
@@ -447,12 +447,20 @@ Partial Module mdl_sysalio_sandbox_tools
             TypZaehler = 10
             ' Iy in cm⁴ times 10 over a distance in mm gives cm³. The result is stored negative,
             ' e.g. −0.1907 for d = 20.
-            Wely_min = 10 * Iy / ey2 * -1 'calc geo := Wely min
+            If ey2 = 0 Then
+                Wely_min = 0
+            Else
+                Wely_min = 10 * Iy / ey2 * -1 'calc geo := Wely min
+            End If
             sSProfil_GeoData(p_sel, y, g_pos + TypZaehler) = Math.Round(Wely_min, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             TypZaehler = 11
             ' The smaller distance ey1 gives the larger modulus, e.g. 0.2586 for d = 20.
-            Wely_max = 10 * Iy / ey1 'calc geo := Wely max
+            If ey1 = 0 Then
+                Wely_max = 0
+            Else
+                Wely_max = 10 * Iy / ey1 'calc geo := Wely max
+            End If
             sSProfil_GeoData(p_sel, y, g_pos + TypZaehler) = Math.Round(Wely_max, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             TypZaehler = 12

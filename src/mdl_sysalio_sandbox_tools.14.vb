@@ -46,10 +46,10 @@ Partial Module mdl_sysalio_sandbox_tools
 
         'Anzahl der Vorspalten für Nummererierung, Art, Größe.
         '  (Spalten die vor die Geometrie-Spalten kommen)
-        Dim NoCols_Pre As Integer = 2
+        Dim NoCols_Pre As Integer = 3
 
-        ' The count includes the two leading columns: 2 + 6 = 8, so geometry occupies indices 2 to
-        ' 7.
+        ' The count includes the three leading columns: 3 + 6 = 9, so geometry occupies indices 3 to
+        ' 8.
         iSProfil_GeoAnz(i) = NoCols_Pre + 6
         i_geo = 0
 
@@ -110,9 +110,9 @@ Partial Module mdl_sysalio_sandbox_tools
 
             'Geometrie-Parameter zuweisen.
             p1 = Val(Trim(Replace(sSProfil_GeoData(i, j, 1), ",", ".")))
-            ' p2 comes from column 2, the same cell that receives r below, so this read has to
-            ' stay ahead of that write. The comma is replaced because Val only reads a period as
-            ' decimal separator and returns 0 for text that does not start with a number.
+            ' p2 comes from column 2, the height, which lies before the geometry columns. The
+            ' comma is replaced because Val only reads a period as decimal separator and returns
+            ' 0 for text that does not start with a number.
             p2 = Val(Trim(Replace(sSProfil_GeoData(i, j, 2), ",", ".")))
 
             'Geometrie-Berechnungen (Kreis).
@@ -129,9 +129,13 @@ Partial Module mdl_sysalio_sandbox_tools
             'Geometrie-Berechnungen (FlachHalbRund).
             i_geo = 0
             ' Radius of the circle from chord p1 and height p2 of the segment: r = h/2 + c²/(8h).
-            ' For p1 = 20 and p2 = 5 this gives r = 2.5 + 10 = 12.5 mm. The division is in
-            ' Decimal, so p2 = 0 throws DivideByZeroException.
-            r = (p2 / 2) + ((p1 * p1 / 8) / p2)
+            ' For p1 = 20 and p2 = 5 this gives r = 2.5 + 10 = 12.5 mm. An empty or zero height
+            ' p2 gives r = 0 and α = 0 below, so lb and Aq are 0 too.
+            If p2 = 0 Then
+                r = 0
+            Else
+                r = (p2 / 2) + ((p1 * p1 / 8) / p2)
+            End If
             ' Math.Round rounds midpoints to even. The invariant culture makes the stored text
             ' always use a period, which the Replace/Val read above expects.
             sSProfil_GeoData(i, j, NoCols_Pre + i_geo) = Math.Round(r, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -140,7 +144,11 @@ Partial Module mdl_sysalio_sandbox_tools
             ' Full centre angle in degrees, from cos(α/2) = (r − h)/r. For 20 × 5: (12.5 − 5)/12.5
             ' = 0.6, so α = 2 × 53.13 = 106.26°, and then lb = π × 12.5 × 106.26 / 180 ≈ 23.18 mm.
             ' With p1 = 0 the ratio is −1 and α becomes 360°, a full circle.
-            A = CDec(2 * (Math.Acos((r - p2) / r) * 180 / Math.PI))
+            If r = 0 Then
+                A = 0
+            Else
+                A = CDec(2 * (Math.Acos((r - p2) / r) * 180 / Math.PI))
+            End If
             lb = CDec(Math.PI * r * A / 180)
             sSProfil_GeoData(i, j, NoCols_Pre + i_geo) = Math.Round(lb, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
@@ -411,9 +419,13 @@ Partial Module mdl_sysalio_sandbox_tools
 
             i_geo = 12
             ' Iy in cm⁴ over Aq in cm² gives cm². The root is in cm, and ×10 turns it into mm. For
-            ' a = 10: √(0.0833 / 1) × 10 ≈ 2.887 mm. Size 0 makes Aq zero, and this Decimal
-            ' division throws.
-            Massentraegheitsradius = Math.Sqrt(Iy / Aq) * 10
+            ' a = 10: √(0.0833 / 1) × 10 ≈ 2.887 mm. Size 0 makes Aq zero, and i is then stored
+            ' as 0.
+            If Aq = 0 Then
+                Massentraegheitsradius = 0
+            Else
+                Massentraegheitsradius = Math.Sqrt(Iy / Aq) * 10
+            End If
             sSProfil_GeoData(i, j, NoCols_Pre + i_geo) = Math.Round(Massentraegheitsradius, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             sSProfil_GeoData(i, j, NoCols_Pre + i_geo + 1) = "-"

@@ -159,10 +159,14 @@ Partial Module mdl_sysalio_sandbox_tools
 
             '----------------------------------------------------------
             'Lage des Schwerpunktes ey = ez
-            sngEy = (sngTi * sngBi * sngBi + sngBiInnen * sngTi * sngTi) / (sngTi * sngBi + sngBiInnen * sngTi) / 2
+            If sngTi * sngBi + sngBiInnen * sngTi = 0 Then
+                sngEy = 0
+            Else
+                sngEy = (sngTi * sngBi * sngBi + sngBiInnen * sngTi * sngTi) / (sngTi * sngBi + sngBiInnen * sngTi) / 2
+            End If
             ' ey above is the first moment of both legs divided by their area. Its denominator
-            ' t(2b - t) equals the area in mm², and it becomes zero when t = 0, which throws
-            ' DivideByZeroException. For b = 40 and t = 4: 6976 / 304 / 2 ≈ 11.47 mm. ey1 is the
+            ' t(2b - t) equals the area in mm², and it becomes zero when t = 0; ey is then 0 (and
+            ' Wel too if ey1 is 0). For b = 40 and t = 4: 6976 / 304 / 2 ≈ 11.47 mm. ey1 is the
             ' distance from the centroid to the leg tip.
             sngEy1 = sngBi - sngEy
             ' Distance from the centroid to the inner face of the other leg.
@@ -179,9 +183,13 @@ Partial Module mdl_sysalio_sandbox_tools
 
             'Widerstandsmoment Wel,y = Wel,z   cm³
             z = 6
-            ' Dividing by ey in mm and multiplying by 10 turns it into cm. In the example, 4.6081
-            ' / 11.47 × 10 ≈ 4.016 cm³.
-            sngWel = sngIy / sngEy * 10
+            ' Dividing by ey1 in mm and multiplying by 10 turns it into cm. In the example, 4.6081
+            ' / 28.53 × 10 ≈ 1.615 cm³.
+            If sngEy1 = 0 Then
+                sngWel = 0
+            Else
+                sngWel = sngIy / sngEy1 * 10
+            End If
             mdl_sysalio_dim.sVAProfil_GeoData(iPrevious, j, iOffsetz + z) = Math.Round(sngWel, 4).ToString("G", CultureInfo.InvariantCulture)
 
             'QUOTEN
@@ -401,14 +409,22 @@ Partial Module mdl_sysalio_sandbox_tools
             '----------------------------------------------------------
             ' Bestimmung der Lage des Schwerpunktes ey, ez
             '----------------------------------------------------------
-            sngEy = (sngTi * sngAi * sngAi + sngBiInnen * sngTi * sngTi) / (sngTi * sngAi + sngBiInnen * sngTi) / 2
+            If sngTi * sngAi + sngBiInnen * sngTi = 0 Then
+                sngEy = 0
+            Else
+                sngEy = (sngTi * sngAi * sngAi + sngBiInnen * sngTi * sngTi) / (sngTi * sngAi + sngBiInnen * sngTi) / 2
+            End If
             ' ey above is measured along the a leg. Its denominator t·a + (b - t)·t is the area in
             ' mm² (475 in the example), so ey = 18875 / 475 / 2 ≈ 19.87 mm. A zero thickness makes
-            ' the denominator zero and throws.
+            ' the denominator zero, and ey and ez are then 0.
             sngEy1 = sngAi - sngEy
             sngEy2 = sngEy - sngTi
             ' The same formula with a and b swapped gives 9375 / 475 / 2 ≈ 9.87 mm.
-            sngEz = (sngTi * sngBi * sngBi + sngAiInnen * sngTi * sngTi) / (sngTi * sngBi + sngAiInnen * sngTi) / 2
+            If sngTi * sngBi + sngAiInnen * sngTi = 0 Then
+                sngEz = 0
+            Else
+                sngEz = (sngTi * sngBi * sngBi + sngAiInnen * sngTi * sngTi) / (sngTi * sngBi + sngAiInnen * sngTi) / 2
+            End If
             sngEz1 = sngBi - sngEz
             sngEz2 = sngEz - sngTi
 
@@ -436,12 +452,20 @@ Partial Module mdl_sysalio_sandbox_tools
             z = 9
             ' Dividing by a distance in mm and multiplying by 10 turns it into cm, which gives
             ' cm³.
-            sngWel_y = sngIy / sngEy * 10
+            If sngEy1 = 0 Then
+                sngWel_y = 0
+            Else
+                sngWel_y = sngIy / sngEy1 * 10
+            End If
             mdl_sysalio_dim.sVAProfil_GeoData(iPrevious, j, iOffsetz + z) = Math.Round(sngWel_y, 4).ToString("G", CultureInfo.InvariantCulture)
 
             '10 Elastisches Widerstandsmoment   Wel,z   cm³
             z = 10
-            sngWel_z = sngIz / sngEz * 10
+            If sngEz1 = 0 Then
+                sngWel_z = 0
+            Else
+                sngWel_z = sngIz / sngEz1 * 10
+            End If
             mdl_sysalio_dim.sVAProfil_GeoData(iPrevious, j, iOffsetz + z) = Math.Round(sngWel_z, 4).ToString("G", CultureInfo.InvariantCulture)
 
 

@@ -153,11 +153,15 @@ Partial Module mdl_sysalio_sandbox_tools
             Math.Round(Geo107, 3).ToString("G", CultureInfo.InvariantCulture)
 
             ' Abstand des Flächenschwerpunktes ey, ez
-            Geo108 = (Geo102 * Geo101 * Geo101 + Geo104 * Geo102 * Geo102) / (Geo102 * Geo101 + Geo104 * Geo102) / 2
+            If Geo102 * Geo101 + Geo104 * Geo102 = 0 Then
+                Geo108 = 0
+            Else
+                Geo108 = (Geo102 * Geo101 * Geo101 + Geo104 * Geo102 * Geo102) / (Geo102 * Geo101 + Geo104 * Geo102) / 2
+            End If
             ' Geo108 is the centroid's distance from the outer face of a leg: the first moment of
             ' the rectangles a·t and (a−t)·t over their area. For a = 50, t = 5 it is 13625 / 475
-            ' / 2 = 14.342 mm. A thickness of 0 makes the divisor zero and the Decimal division
-            ' throws. An empty or unreadable entry counts, since Val turns it into 0.
+            ' / 2 = 14.342 mm. A thickness of 0 makes the divisor zero, and Geo108 is then 0. An
+            ' empty or unreadable entry counts, since Val turns it into 0.
             geo108z = Geo101 - Geo108
             geo108y = Geo108 - Geo102
             s = 4
@@ -173,7 +177,11 @@ Partial Module mdl_sysalio_sandbox_tools
 
             '--- Widerstandsmoment
             s = 6
-            Geo112 = (Geo111 / Geo108) * 10
+            If geo108z = 0 Then
+                Geo112 = 0
+            Else
+                Geo112 = (Geo111 / geo108z) * 10
+            End If
             mdl_sysalio_dim.sSProfil_GeoData(iTypStahl, iR, W + s) = Math.Round(Geo112, 4).ToString("G", CultureInfo.InvariantCulture)
 
             '****   Leistungswert Berechnung der Masseeinheit kg/m
@@ -391,7 +399,11 @@ Partial Module mdl_sysalio_sandbox_tools
             Math.Round(Geo111, 3).ToString("G", CultureInfo.InvariantCulture)
 
             ' Abstand des Flächenschwerpunktes ey, ez
-            Geo113y = (Geo103 * Geo101 * Geo101 + Geo1041 * Geo103 * Geo103) / (Geo103 * Geo101 + Geo1041 * Geo103) / 2
+            If Geo103 * Geo101 + Geo1041 * Geo103 = 0 Then
+                Geo113y = 0
+            Else
+                Geo113y = (Geo103 * Geo101 * Geo101 + Geo1041 * Geo103 * Geo103) / (Geo103 * Geo101 + Geo1041 * Geo103) / 2
+            End If
             ' Geo113y is the centroid's distance along a, and Geo113z below is the same along b,
             ' with a and b swapped. For 60 × 40 × 5 they are 19.868 and 9.868 mm. The thickness
             ' rule from the equal angle applies here too.
@@ -399,7 +411,11 @@ Partial Module mdl_sysalio_sandbox_tools
             ' Distances from the centroid to the far edge and to the inner face, used in the
             ' moment sums below.
             geo109z = Geo113y - Geo103
-            Geo113z = (Geo103 * Geo102 * Geo102 + Geo104 * Geo103 * Geo103) / (Geo103 * Geo102 + Geo104 * Geo103) / 2
+            If Geo103 * Geo102 + Geo104 * Geo103 = 0 Then
+                Geo113z = 0
+            Else
+                Geo113z = (Geo103 * Geo102 * Geo102 + Geo104 * Geo103 * Geo103) / (Geo103 * Geo102 + Geo104 * Geo103) / 2
+            End If
             geo108y = Geo102 - Geo113z
             geo109y = Geo113z - Geo103
 
@@ -423,13 +439,21 @@ Partial Module mdl_sysalio_sandbox_tools
 
             '--- Widerstandsmoment
             s = 9
-            ' Each modulus divides by the centroid distance in its own direction, times 10 for mm
-            ' to cm.
-            Geo112 = (Geo115 / Geo113y) * 10
+            ' Each modulus divides by the distance from the centroid to the far edge in its own
+            ' direction, times 10 for mm to cm.
+            If geo108z = 0 Then
+                Geo112 = 0
+            Else
+                Geo112 = (Geo115 / geo108z) * 10
+            End If
             mdl_sysalio_dim.sSProfil_GeoData(iTypStahl, iR, W + s) = Math.Round(Geo112, 4).ToString("G", CultureInfo.InvariantCulture)
             '--- Widerstandsmoment
             s = 10
-            Geo1121 = (Geo115z / Geo113z) * 10
+            If geo108y = 0 Then
+                Geo1121 = 0
+            Else
+                Geo1121 = (Geo115z / geo108y) * 10
+            End If
             mdl_sysalio_dim.sSProfil_GeoData(iTypStahl, iR, W + s) = Math.Round(Geo1121, 4).ToString("G", CultureInfo.InvariantCulture)
 
             '****   Leistungswert Berechnung der Masseeinheit kg/m

@@ -139,7 +139,7 @@ Partial Module mdl_sysalio_sandbox_tools
 
             '--- Hier erfolgt die Berechnung...
             decSeite1_s = CDec(Val(Trim(Replace(sBrassProfil_GeoData(i, zz, 1), ",", "."))))   'Seite 1 Kantenlängen
-            decSeite2_s = CDec(Val(sBrassProfil_GeoData(i, zz, 2)))   'Seite 2 Kantenlängen....Format für decimal-werte
+            decSeite2_s = CDec(Val(Trim(Replace(sBrassProfil_GeoData(i, zz, 2), ",", "."))))   'Seite 2 Kantenlängen....Format für decimal-werte
 
             '--- 1
             intGeo = 0
@@ -452,8 +452,12 @@ Partial Module mdl_sysalio_sandbox_tools
             intGeo = 12
             ' sqrt(I/A) in cm, times 10 for mm, taken from unrounded values: a = 10 mm gives
             ' sqrt(0.0833/1) = 0.2887 cm = 2.887 mm. An empty or zero edge length makes Aq 0, and
-            ' this Decimal division then throws DivideByZeroException before anything is saved.
-            dec_16 = Math.Sqrt(CDec(dec_Ja) / CDec(dec_Aq)) * 10
+            ' i is then stored as 0.
+            If dec_Aq = 0 Then
+                dec_16 = 0
+            Else
+                dec_16 = Math.Sqrt(CDec(dec_Ja) / CDec(dec_Aq)) * 10
+            End If
             sBrassProfil_GeoData(i, zz, intGeoAnzReal + intGeo) = Math.Round(dec_16, 3).ToString("G", CultureInfo.InvariantCulture)
             ' These placeholders keep data columns 15 to 17 in step with the "-" header entries.
             sBrassProfil_GeoData(i, zz, intGeoAnzReal + intGeo + 1) = "-"

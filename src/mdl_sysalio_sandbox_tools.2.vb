@@ -314,7 +314,8 @@ Partial Module mdl_sysalio_sandbox_tools
 
         iGeoID = 3
         ' Columns 3 to 14 are the twelve derived values. With this layout the Aq lookup in the
-        ' material extender finds code 11 at column 5.
+        ' material extender finds code 11 at column 5. The count includes column 0, as readers
+        ' go from 1 to GeoAnz - 1, so 3 + 12 = 15 covers column 14.
         iAluProfil_GeoAnz(iAuswahl) = iGeoID + 12
 
         iZeiger = 0
@@ -408,7 +409,7 @@ Partial Module mdl_sysalio_sandbox_tools
 
             ' Val reads only a period as decimal separator, hence the Replace.
             b = CDec(Val(Trim(Replace(sAluProfil_GeoData(iAuswahl, i, 1), ",", "."))))
-            d = CDec(Val(sAluProfil_GeoData(iAuswahl, i, 2)))
+            d = CDec(Val(Trim(Replace(sAluProfil_GeoData(iAuswahl, i, 2), ",", "."))))
 
 
             ' Worked example with b=40 and d=10: e=41.231, u=100, Aq=4, Am'=0.1, ey=5, ez=20,
@@ -482,7 +483,7 @@ Partial Module mdl_sysalio_sandbox_tools
 
             ' Weight per metre in kg/m: Aq in cm² / 10 × density. Example: 4 / 10 × 2.7 = 1.08.
             pPreisKg = i2 / 10 * pPreisMat              ' column factor is Aq (10*cm²)
-            sAluProfil_Typ(iAuswahl, i, 6) = Math.Round(pPreisKg, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+            sAluProfil_Typ(iAuswahl, (i - 1) * iAluProfil_MatAnz(iAuswahl) + 1, 6) = Math.Round(pPreisKg, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
         Next
 

@@ -216,7 +216,13 @@ Partial Module mdl_sysalio_sandbox_tools
 
             '--- Rohr area moment of resistance
             i_GeoAnz = 8
-            dGeo9 = Math.PI * (dVal0 ^ 4 - dGeo1 ^ 4) / 32 / dVal0 / 1000
+            ' An outer diameter of 0 (empty row) would make this 0/0, a NaN that a Decimal cannot
+            ' hold, so Wel and Wt are then stored as 0.
+            If dVal0 = 0 Then
+                dGeo9 = 0
+            Else
+                dGeo9 = Math.PI * (dVal0 ^ 4 - dGeo1 ^ 4) / 32 / dVal0 / 1000
+            End If
             sBrassProfil_GeoData(dAuswahl, a, i_CntType + 0 + i_GeoAnz) = Math.Round(dGeo9, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             '--- Rohr torsion moment of inertia
@@ -227,15 +233,24 @@ Partial Module mdl_sysalio_sandbox_tools
 
             '--- Rohr torsion moment of resistance
             i_GeoAnz = 10
-            ' Twice the elastic section modulus, under the same non-zero diameter rule.
-            dGeo11 = Math.PI * (dVal0 ^ 4 - dGeo1 ^ 4) / 16 / dVal0 / 1000
+            ' Twice the elastic section modulus, and 0 like it for an outer diameter of 0.
+            If dVal0 = 0 Then
+                dGeo11 = 0
+            Else
+                dGeo11 = Math.PI * (dVal0 ^ 4 - dGeo1 ^ 4) / 16 / dVal0 / 1000
+            End If
             sBrassProfil_GeoData(dAuswahl, a, i_CntType + 0 + i_GeoAnz) = Math.Round(dGeo11, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             '--- Rohr radius of inertia
             i_GeoAnz = 11
-            ' sqrt(cm⁴/cm²) gives cm, and ×10 gives mm: sqrt(0.4637/1.131)·10 = 6.403 mm. Decimal
-            ' division throws when the area is zero, for example on an empty row.
-            dGeo12 = Math.Sqrt(dGeo8 / dGeo6) * 10
+            ' sqrt(cm⁴/cm²) gives cm, and ×10 gives mm: sqrt(0.4637/1.131)·10 = 6.403 mm. A zero
+            ' area (for example an empty row) would make this Decimal division throw, so i is
+            ' then 0.
+            If dGeo6 = 0 Then
+                dGeo12 = 0
+            Else
+                dGeo12 = Math.Sqrt(dGeo8 / dGeo6) * 10
+            End If
             sBrassProfil_GeoData(dAuswahl, a, i_CntType + 0 + i_GeoAnz) = Math.Round(dGeo12, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
 
@@ -459,11 +474,15 @@ Partial Module mdl_sysalio_sandbox_tools
             dGeo8 = dVal0 / 2
 
             '--- height of cross-section area centre of gravity
-            dGeo9 = ((dGeo4 * dVal1 * dVal1) + (dGeo1 * dVal2 * dVal2)) / ((dGeo4 * dVal1) + (dGeo1 * dVal2)) / 2
+            If (dGeo4 * dVal1) + (dGeo1 * dVal2) = 0 Then
+                dGeo9 = 0
+            Else
+                dGeo9 = ((dGeo4 * dVal1 * dVal1) + (dGeo1 * dVal2 * dVal2)) / ((dGeo4 * dVal1) + (dGeo1 * dVal2)) / 2
+            End If
             ' dGeo9 is the centroid distance from the outer face of the back. It combines two
             ' full-width flanges of b·t with the web between them, hi·t: (4·100 + 16·4)/(40 +
             ' 32)/2 = 3.222 mm. dGeo10 is the remaining distance to the flange tips, 6.778 mm. The
-            ' divisor is zero when the wall thickness is zero.
+            ' divisor is zero when the wall thickness is zero, and dGeo9 is then 0.
             dGeo10 = dVal1 - dGeo9
             ' Distance from the centroid to the inner face of the back, 1.222 mm in the same
             ' example.
@@ -496,16 +515,23 @@ Partial Module mdl_sysalio_sandbox_tools
 
             '--- U cross section area moment of resistance (y)
             i_GeoAnz = 9
-            ' Iy divided by h/2, in mm³, then /1000 for cm³: 0.3936 cm³. The height must be
-            ' non-zero.
-            dGeo14 = ((dVal1 * dVal0 * dVal0 * dVal0) - (dGeo2 * dGeo1 * dGeo1 * dGeo1)) / 6 / dVal0 / 1000
+            ' Iy divided by h/2, in mm³, then /1000 for cm³: 0.3936 cm³. A zero height gives 0.
+            If dVal0 = 0 Then
+                dGeo14 = 0
+            Else
+                dGeo14 = ((dVal1 * dVal0 * dVal0 * dVal0) - (dGeo2 * dGeo1 * dGeo1 * dGeo1)) / 6 / dVal0 / 1000
+            End If
             sBrassProfil_GeoData(dAuswahl, a, i_CntType + 0 + i_GeoAnz) = Math.Round(dGeo14, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             '--- U cross section area moment of resistance (z)
             i_GeoAnz = 10
-            ' Iz in cm⁴ divided by ez in mm, times 10, gives cm³: 0.0628/3.222·10 = 0.195. ez must
-            ' be non-zero.
-            dGeo15 = (dGeo12 / dGeo9) * 10
+            ' Iz in cm⁴ divided by the larger distance b − ez in mm, times 10, gives cm³:
+            ' 0.0628/6.778·10 = 0.093. b − ez = 0 gives 0.
+            If dGeo10 = 0 Then
+                dGeo15 = 0
+            Else
+                dGeo15 = (dGeo12 / dGeo10) * 10
+            End If
             sBrassProfil_GeoData(dAuswahl, a, i_CntType + 0 + i_GeoAnz) = Math.Round(dGeo15, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
 

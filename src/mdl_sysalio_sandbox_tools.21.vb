@@ -113,7 +113,7 @@ Partial Module mdl_sysalio_sandbox_tools
         Dim dWt As Decimal = 0
         Dim ez As Decimal = 0
         ' The comma is replaced because Val only accepts "." as decimal point. An empty height
-        ' reads as 0, and the later division by sHe then throws DivideByZeroException.
+        ' reads as 0, and the section modulus is then stored as 0.
         For i1 = 1 To sysalio.iBrassProfil_TypAnz(iAuswahl)
             ' Gewicht/Beizusatz eintragen
             sHe = Val(Trim$(Replace(sysalio.sBrassProfil_GeoData(iAuswahl, i1, 1), ",", ".")))
@@ -178,7 +178,11 @@ Partial Module mdl_sysalio_sandbox_tools
             iArray_offset = 8
             ' The moment of inertia divided by half the height, giving cm³ after / 1000. For 20 x
             ' 2 this is 0.7872, the same number as Iy only by coincidence.
-            dWz = (((sHe * sHe * sHe * sHe) - (dBi * dBi * dBi * dBi)) / sHe / 6) / 1000
+            If sHe = 0 Then
+                dWz = 0
+            Else
+                dWz = (((sHe * sHe * sHe * sHe) - (dBi * dBi * dBi * dBi)) / sHe / 6) / 1000
+            End If
             sysalio.sBrassProfil_GeoData(iAuswahl, i1, iOffset + iArray_offset) = Math.Round(dWz, 4).ToString("G", CultureInfo.InvariantCulture)
 
             ' Torsions Widerstandsmoment 
@@ -338,8 +342,8 @@ Partial Module mdl_sysalio_sandbox_tools
         Dim dWt As Decimal = 0
         Dim ey As Decimal = 0
         Dim ez As Decimal = 0
-        ' An empty height or width reads as 0, and the division by sHö or sBr further down then
-        ' throws DivideByZeroException.
+        ' An empty height or width reads as 0, and the matching section modulus further down is
+        ' then stored as 0.
         For i1 = 1 To sysalio.iBrassProfil_TypAnz(iAuswahl)
             ' Gewicht/Beizusatz eintragen
             sHö = Val(Trim$(Replace(sysalio.sBrassProfil_GeoData(iAuswahl, i1, 1), ",", ".")))
@@ -418,11 +422,19 @@ Partial Module mdl_sysalio_sandbox_tools
             iArray_offset = 11
             ' Wy divides by the height and Wz divides by the width, giving 2.2229 and 1.4379 cm³
             ' for 40 x 20 x 2.
-            dWy = (((sBr * sHö * sHö * sHö) - (dBi * dHi * dHi * dHi)) / sHö / 6) / 1000
+            If sHö = 0 Then
+                dWy = 0
+            Else
+                dWy = (((sBr * sHö * sHö * sHö) - (dBi * dHi * dHi * dHi)) / sHö / 6) / 1000
+            End If
             sysalio.sBrassProfil_GeoData(iAuswahl, i1, iOffset + iArray_offset) = Math.Round(dWy, 4).ToString("G", CultureInfo.InvariantCulture)
 
             iArray_offset = 12
-            dWz = (((sHö * sBr * sBr * sBr) - (dHi * dBi * dBi * dBi)) / sBr / 6) / 1000
+            If sBr = 0 Then
+                dWz = 0
+            Else
+                dWz = (((sHö * sBr * sBr * sBr) - (dHi * dBi * dBi * dBi)) / sBr / 6) / 1000
+            End If
             sysalio.sBrassProfil_GeoData(iAuswahl, i1, iOffset + iArray_offset) = Math.Round(dWz, 4).ToString("G", CultureInfo.InvariantCulture)
 
             ' Torsions Widerstandsmoment 

@@ -127,8 +127,13 @@ Partial Module mdl_sysalio_sandbox_tools
             ' Centroid distance from the outer leg face is the first moments of the two leg
             ' rectangles (a×t and (a−t)×t) over their total area, halved. For a=20, t=3:
             ' (1200+153)/(60+51)/2 ≈ 6.095 mm. A thickness of 0 makes the divisor zero and the
-            ' Decimal division throws; empty or unreadable text also gives 0 through Val.
-            geo7 = ((geo2 * geo1 * geo1) + (geo3 * geo2 * geo2)) / ((geo2 * geo1) + (geo3 * geo2)) / 2
+            ' Decimal division would throw, so the distance is then 0 (and the modulus too if
+            ' geo9 is 0); empty or unreadable text also gives 0 through Val.
+            If (geo2 * geo1) + (geo3 * geo2) = 0 Then
+                geo7 = 0
+            Else
+                geo7 = ((geo2 * geo1 * geo1) + (geo3 * geo2 * geo2)) / ((geo2 * geo1) + (geo3 * geo2)) / 2
+            End If
             geo9 = geo1 - geo7
             geo10 = geo7 - geo2
             e = 4
@@ -140,9 +145,13 @@ Partial Module mdl_sysalio_sandbox_tools
             geo8 = ((geo1 * geo7 * geo7 * geo7) - (geo3 * geo10 * geo10 * geo10) + (geo2 * geo9 * geo9 * geo9)) / 3 / 10000
             sBrassProfil_GeoData(g, ig, gz + e) = Math.Round(geo8, 4).ToString("G", CultureInfo.InvariantCulture)
             e = 6
-            ' Divides by geo7, the centroid distance, with the factor 10 turning mm into cm. For
-            ' a=20, t=3 this gives about 0.661 cm³.
-            geo11 = (geo8 / geo7) * 10
+            ' Divides by geo9, the distance from the centroid to the farthest fibre, with the factor
+            ' 10 turning mm into cm. For a=20, t=3 this gives about 0.29 cm³.
+            If geo9 = 0 Then
+                geo11 = 0
+            Else
+                geo11 = (geo8 / geo9) * 10
+            End If
             sBrassProfil_GeoData(g, ig, gz + e) = Math.Round(geo11, 4).ToString("G", CultureInfo.InvariantCulture)
 
             'Gewicht pro Typ:
@@ -331,14 +340,22 @@ Partial Module mdl_sysalio_sandbox_tools
             sBrassProfil_GeoData(g, ig, gz + e) = Math.Round(geo8, 3).ToString("G", CultureInfo.InvariantCulture)
 
             ' ey is built the same way as the equal-angle centroid, using height a. For a=30,
-            ' b=20, t=3: 2853/141/2 ≈ 10.12 mm. A zero thickness makes the divisor zero and
-            ' throws.
-            geo9 = ((geo3 * geo1 * geo1) + (geo5 * geo3 * geo3)) / ((geo3 * geo1) + (geo5 * geo3)) / 2
+            ' b=20, t=3: 2853/141/2 ≈ 10.12 mm. A zero thickness makes the divisor zero, and ey
+            ' and ez are then 0.
+            If (geo3 * geo1) + (geo5 * geo3) = 0 Then
+                geo9 = 0
+            Else
+                geo9 = ((geo3 * geo1 * geo1) + (geo5 * geo3 * geo3)) / ((geo3 * geo1) + (geo5 * geo3)) / 2
+            End If
             geo10 = geo1 - geo9
             geo19 = geo9 - geo3
 
             ' ez mirrors ey with a and b swapped.
-            geo11 = ((geo3 * geo2 * geo2) + (geo4 * geo3 * geo3)) / ((geo3 * geo2) + (geo4 * geo3)) / 2
+            If (geo3 * geo2) + (geo4 * geo3) = 0 Then
+                geo11 = 0
+            Else
+                geo11 = ((geo3 * geo2 * geo2) + (geo4 * geo3 * geo3)) / ((geo3 * geo2) + (geo4 * geo3)) / 2
+            End If
             geo12 = geo2 - geo11
             geo20 = geo11 - geo3
 
@@ -357,11 +374,20 @@ Partial Module mdl_sysalio_sandbox_tools
             sBrassProfil_GeoData(g, ig, gz + e) = Math.Round(geo14, 4).ToString("G", CultureInfo.InvariantCulture)
 
             e = 9
-            ' Each modulus divides by its own centroid distance, converted to cm.
-            geo16 = (geo13 / geo9) * 10
+            ' Each modulus divides by its own distance from the centroid to the farthest fibre,
+            ' converted to cm.
+            If geo10 = 0 Then
+                geo16 = 0
+            Else
+                geo16 = (geo13 / geo10) * 10
+            End If
             sBrassProfil_GeoData(g, ig, gz + e) = Math.Round(geo16, 4).ToString("G", CultureInfo.InvariantCulture)
             e = 10
-            geo17 = (geo14 / geo11) * 10
+            If geo12 = 0 Then
+                geo17 = 0
+            Else
+                geo17 = (geo14 / geo12) * 10
+            End If
             sBrassProfil_GeoData(g, ig, gz + e) = Math.Round(geo17, 4).ToString("G", CultureInfo.InvariantCulture)
 
             'Gewicht pro Typ:

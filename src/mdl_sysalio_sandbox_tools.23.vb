@@ -167,11 +167,15 @@ Partial Module mdl_sysalio_sandbox_tools
             hix = bi - s1
             ' Centroid distance from the two strip moments, (s1·hi² + hix·s2²) / (s1·hi + hix·s2)
             ' / 2. Example: hi=20, bi=20, s1=3, s2=3 gives hix=17, 1353/111/2 ≈ 6.095 mm and
-            ' eysbar ≈ 13.905 mm. Decimal division throws if the denominator is zero, for instance
-            ' when all inputs are blank.
-            ezstrich = ((s1 * hi * hi) + (hix * s2 * s2)) / ((s1 * hi) + (hix * s2)) / 2
+            ' eysbar ≈ 13.905 mm. If the denominator is zero, for instance when all inputs are
+            ' blank, the Decimal division would throw, so the distance is then 0.
+            If (s1 * hi) + (hix * s2) = 0 Then
+                ezstrich = 0
+            Else
+                ezstrich = ((s1 * hi * hi) + (hix * s2 * s2)) / ((s1 * hi) + (hix * s2)) / 2
+            End If
             eysbar = hi - ezstrich
-            ezs = ezstrich - s1
+            ezs = ezstrich - s2
             ezk = bi / 2
 
             ' Siehe DIN 1024, Formeln im Bild 7 (a) , d.h. nur Werte für die Verstärkten Winkel
@@ -196,11 +200,19 @@ Partial Module mdl_sysalio_sandbox_tools
 
             z = 9
             ' Iy is in cm⁴ and eysbar in mm, so the factor 10 turns mm into cm and gives cm³.
-            Wely = (Iy / eysbar) * 10
+            If eysbar = 0 Then
+                Wely = 0
+            Else
+                Wely = (Iy / eysbar) * 10
+            End If
             sBrassProfil_GeoData(i, iTyp, k + z) = Math.Round(Wely, 4).ToString("G", Globalization.CultureInfo.InvariantCulture)
 
             z = 10
-            Welz = (Iz / ezk) * 10
+            If ezk = 0 Then
+                Welz = 0
+            Else
+                Welz = (Iz / ezk) * 10
+            End If
             sBrassProfil_GeoData(i, iTyp, k + z) = Math.Round(Welz, 4).ToString("G", Globalization.CultureInfo.InvariantCulture)
 
             ' Materialdaten

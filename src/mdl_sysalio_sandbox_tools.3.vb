@@ -9,7 +9,8 @@ Partial Module mdl_sysalio_sandbox_tools
         Dim k As Integer = 0              'Zähler für Zieldaten 
         Dim z As Integer = iAuswahl
         ' Val stops at the first character it cannot read, so this per-kg value must use a point
-        ' as the decimal separator. Only material row 1 is used for every profile.
+        ' as the decimal separator. Only material row 1 is used for every profile, and the prices
+        ' go to that material's row of each type: (type - 1) × material count + 1.
         Dim dAlu_kg As Decimal = Val(sysalio.sAluProfil_Mat(z, 1, 3))
 
         Dim dEP_AluTyp As Decimal = 0
@@ -215,8 +216,12 @@ Partial Module mdl_sysalio_sandbox_tools
 
             k = 12
             ' cm^4 / cm² gives cm², the root gives cm, and ×10 gives mm. If the dimension is 0, Aq
-            ' is 0 and this Decimal division throws, so nothing is saved.
-            dGeo_i = Math.Sqrt(dGeo_Iy / dGeo_Aq) * 10
+            ' is 0 and i is stored as 0.
+            If dGeo_Aq = 0 Then
+                dGeo_i = 0
+            Else
+                dGeo_i = Math.Sqrt(dGeo_Iy / dGeo_Aq) * 10
+            End If
             sysalio.sAluProfil_GeoData(z, i, sA_Geo_Z1 + k) = Math.Round(dGeo_i, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)  'Zahlenformat nicht punkt-stellen-getrennt
 
             sysalio.sAluProfil_GeoData(z, i, sA_Geo_Z1 + k + 1) = "-"
@@ -228,12 +233,12 @@ Partial Module mdl_sysalio_sandbox_tools
             ' Cost price is Aq/10 times the per-kg value. For Aq = 4 and a value of 3 this gives
             ' 1.2.
             dEP_AluTyp = ((dGeo_Aq / 10) * dAlu_kg)
-            sysalio.sAluProfil_Typ(z, i, 6) = Math.Round(dEP_AluTyp, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+            sysalio.sAluProfil_Typ(z, (i - 1) * sysalio.iAluProfil_MatAnz(z) + 1, 6) = Math.Round(dEP_AluTyp, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             ' Sale price adds 0.05 to the per-kg value first. For the same profile this gives 4/10
             ' × 3.05 = 1.22.
             dVK_AluTyp = (dGeo_Aq / 10) * (dAlu_kg + 0.05)
-            sysalio.sAluProfil_Typ(z, i, 7) = Math.Round(dVK_AluTyp, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+            sysalio.sAluProfil_Typ(z, (i - 1) * sysalio.iAluProfil_MatAnz(z) + 1, 7) = Math.Round(dVK_AluTyp, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
         Next i
 
@@ -253,7 +258,8 @@ Partial Module mdl_sysalio_sandbox_tools
         Dim k As Integer = 0              'Zähler für Zieldaten 
         Dim z As Integer = iAuswahl
         ' Val stops at the first character it cannot read, so this per-kg value must use a point
-        ' as the decimal separator.
+        ' as the decimal separator. As in Calc_Vkt_Alu, the prices go to material 1's row of
+        ' each type.
         Dim dAlu_kg As Decimal = Val(sysalio.sAluProfil_Mat(z, 1, 3))
 
         Dim dEP_AluTyp As Decimal = 0
@@ -441,17 +447,21 @@ Partial Module mdl_sysalio_sandbox_tools
 
             k = 11
             ' cm^4 / cm² gives cm², the root gives cm, and ×10 gives mm. A zero dimension makes Aq
-            ' 0, and this Decimal division throws before the save.
-            dGeo_i = Math.Sqrt(dGeo_Iy / dGeo_Aq) * 10
+            ' 0, and i is then stored as 0.
+            If dGeo_Aq = 0 Then
+                dGeo_i = 0
+            Else
+                dGeo_i = Math.Sqrt(dGeo_Iy / dGeo_Aq) * 10
+            End If
             sysalio.sAluProfil_GeoData(z, i, sA_Geo_Z1 + k) = Math.Round(dGeo_i, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)  'Zahlenformat nicht punkt-stellen-getrennt
 
             ' Cost price is Aq/10 times the per-kg value.
             dEP_AluTyp = ((dGeo_Aq / 10) * dAlu_kg)
-            sysalio.sAluProfil_Typ(z, i, 6) = Math.Round(dEP_AluTyp, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+            sysalio.sAluProfil_Typ(z, (i - 1) * sysalio.iAluProfil_MatAnz(z) + 1, 6) = Math.Round(dEP_AluTyp, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             ' Sale price adds 0.05 to the per-kg value before scaling.
             dVK_AluTyp = ((dGeo_Aq / 10) * (dAlu_kg + 0.05))
-            sysalio.sAluProfil_Typ(z, i, 7) = Math.Round(dVK_AluTyp, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+            sysalio.sAluProfil_Typ(z, (i - 1) * sysalio.iAluProfil_MatAnz(z) + 1, 7) = Math.Round(dVK_AluTyp, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
         Next i
 

@@ -253,14 +253,22 @@ Partial Module mdl_sysalio_sandbox_tools
             ' elastisches Widerstandsmoment 1 = Wy
             n_Geo = 11
             ' Dividing Iy by da / 2 gives Wel,y. For the 60 x 40 x 3 example this is 3286224 / 60
-            ' / 6 / 1000 = 9.1284 cm³. A row with da = 0 makes this Decimal division throw, and
-            ' the rows that follow are not processed.
-            dWy = ((db * da * da * da) - (dyi * dei * dei * dei)) / da / 6 / 1000
+            ' / 6 / 1000 = 9.1284 cm³. A row with da = 0 (or db = 0 for Wz below) would make this
+            ' Decimal division throw, so the modulus is then stored as 0.
+            If da = 0 Then
+                dWy = 0
+            Else
+                dWy = ((db * da * da * da) - (dyi * dei * dei * dei)) / da / 6 / 1000
+            End If
             mdl_sysalio_dim.sAluProfil_GeoData(mdl_sysalio_dim.iAuswahl, k0, k + n_Geo) = Math.Round(dWy, 4).ToString("G", Globalization.CultureInfo.InvariantCulture)
 
             ' elastisches Widerstandsmoment 2 = Wz
             n_Geo = 12
-            dWz = ((da * db * db * db) - (dei * dyi * dyi * dyi)) / db / 6 / 1000
+            If db = 0 Then
+                dWz = 0
+            Else
+                dWz = ((da * db * db * db) - (dei * dyi * dyi * dyi)) / db / 6 / 1000
+            End If
             mdl_sysalio_dim.sAluProfil_GeoData(mdl_sysalio_dim.iAuswahl, k0, k + n_Geo) = Math.Round(dWz, 4).ToString("G", Globalization.CultureInfo.InvariantCulture)
 
             ' elastisches Torsions-Widerstandsmoment = Wt
@@ -270,16 +278,20 @@ Partial Module mdl_sysalio_sandbox_tools
             dWt = t1 * (da + dei) * (db + dyi) / 2 / 1000
             mdl_sysalio_dim.sAluProfil_GeoData(mdl_sysalio_dim.iAuswahl, k0, k + n_Geo) = Math.Round(dWt, 4).ToString("G", Globalization.CultureInfo.InvariantCulture)
 
-            ' RRO
-            dMasseTraeger = dck / 10 * dSpecGewicht
-            ' Dividing the area in cm² by 10 and multiplying by the specific weight gives the
-            ' weight per metre. With a specific weight of 2.7, 5.64 cm² gives 1.523. Only row k0
-            ' is written.
-            mdl_sysalio_dim.sAluProfil_Typ(mdl_sysalio_dim.iAuswahl, k0, 6) = Math.Round(dMasseTraeger, 3).ToString("G", Globalization.CultureInfo.InvariantCulture)
+            For i As Integer = 1 To mdl_sysalio_dim.iAluProfil_MatAnz(mdl_sysalio_dim.iAuswahl)
+                ' RRO
+                dSpecGewicht = Val(mdl_sysalio_dim.sAluProfil_Mat(mdl_sysalio_dim.iAuswahl, i, 3))
+                dMasseTraeger = dck / 10 * dSpecGewicht
+                ' Dividing the area in cm² by 10 and multiplying by the specific weight gives the
+                ' weight per metre. With a specific weight of 2.7, 5.64 cm² gives 1.523. Type rows
+                ' are grouped by geometry, with one row per material.
+                Dim qi As Integer = (k0 - 1) * mdl_sysalio_dim.iAluProfil_MatAnz(mdl_sysalio_dim.iAuswahl) + i
+                mdl_sysalio_dim.sAluProfil_Typ(mdl_sysalio_dim.iAuswahl, qi, 6) = Math.Round(dMasseTraeger, 3).ToString("G", Globalization.CultureInfo.InvariantCulture)
 
-            ' Kons_oW
-            dMasseKonsOwn = dck / 10 * (dSpecGewicht + 0.05)
-            mdl_sysalio_dim.sAluProfil_Typ(mdl_sysalio_dim.iAuswahl, k0, 7) = Math.Round(dMasseKonsOwn, 3).ToString("G", Globalization.CultureInfo.InvariantCulture)
+                ' Kons_oW
+                dMasseKonsOwn = dck / 10 * (dSpecGewicht + 0.05)
+                mdl_sysalio_dim.sAluProfil_Typ(mdl_sysalio_dim.iAuswahl, qi, 7) = Math.Round(dMasseKonsOwn, 3).ToString("G", Globalization.CultureInfo.InvariantCulture)
+            Next
 
         Next k0
 
@@ -441,7 +453,13 @@ Partial Module mdl_sysalio_sandbox_tools
             mdl_sysalio_dim.sAluProfil_GeoData(mdl_sysalio_dim.iAuswahl, k0, k + n_Geo) = Math.Round(dbk, 3).ToString("G", Globalization.CultureInfo.InvariantCulture)
 
             ' Abstand Flaechenschwerpunkt
-            dez2 = ((db * da * da) + (dey * db * db)) / ((db * da) + (dey * db)) / 2
+            ' An empty or zero thickness would make this Decimal division by zero throw, so the
+            ' distance is then 0.
+            If db = 0 Then
+                dez2 = 0
+            Else
+                dez2 = ((db * da * da) + (dey * db * db)) / ((db * da) + (dey * db)) / 2
+            End If
             ' dez2 above is the centroid distance from the outer face of a leg. It is the leg (da
             ' x db) plus the remaining flange (dey x db), each weighted by half its length. For da
             ' = 40, db = 4: (6400 + 576) / 304 / 2 = 11.474 mm. dyi is the distance to the leg tip
@@ -461,9 +479,14 @@ Partial Module mdl_sysalio_sandbox_tools
 
             ' elastischer Widerstandsmoment
             n_Geo = 6
-            ' Here Wel is Iy over dez2, the distance to the outer face. The factor 10 turns cm⁴ /
-            ' mm into cm³. For the example: 4.608 / 11.474 * 10 = 4.016 cm³.
-            dWy = dIy / dez2 * 10
+            ' Here Wel is Iy over dyi, the distance to the leg tip. The factor 10 turns cm⁴ /
+            ' mm into cm³. For the example: 4.608 / 28.526 * 10 = 1.615 cm³. An empty row makes
+            ' dyi 0, and Wel is then stored as 0.
+            If dyi = 0 Then
+                dWy = 0
+            Else
+                dWy = dIy / dyi * 10
+            End If
             mdl_sysalio_dim.sAluProfil_GeoData(mdl_sysalio_dim.iAuswahl, k0, k + n_Geo) = Math.Round(dWy, 4).ToString("G", Globalization.CultureInfo.InvariantCulture)
 
             ' Each material gets its own weight from the same area, with one row per material.

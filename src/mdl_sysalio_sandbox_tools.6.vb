@@ -127,7 +127,8 @@ Partial Module mdl_sysalio_sandbox_tools
 
             ' Columns 1 to 3 hold outer height, outer width and wall thickness. Commas become dots
             ' because Val reads only a dot as decimal point. Text it cannot read yields 0, and a
-            ' zero thickness makes the centroid divisions throw DivideByZeroException.
+            ' zero thickness would make the centroid divisions divide by zero, so the values
+            ' that divide by zero are then stored as 0.
             ai = CDec(Val(Trim(Replace(sAluProfil_GeoData(lAuswahl, i, 0 + 1), ",", "."))))
             bi = CDec(Val(Trim(Replace(sAluProfil_GeoData(lAuswahl, i, 1 + 1), ",", "."))))
             s1 = CDec(Val(Trim(Replace(sAluProfil_GeoData(lAuswahl, i, 2 + 1), ",", "."))))
@@ -177,13 +178,21 @@ Partial Module mdl_sysalio_sandbox_tools
             ' Centroid distance along the height, measured from the outer face of the horizontal
             ' leg: the first moment of the two legs divided by their area, then halved. For
             ' 40×40×4, (4·1600 + 36·16) / 304 / 2 = 11.474 mm.
-            ay30 = ((s1 * ai * ai) + (u46 * s1 * s1)) / ((s1 * ai) + (u46 * s1)) / 2
+            If (s1 * ai) + (u46 * s1) = 0 Then
+                ay30 = 0
+            Else
+                ay30 = ((s1 * ai * ai) + (u46 * s1 * s1)) / ((s1 * ai) + (u46 * s1)) / 2
+            End If
             azm = ai - ay30
             ays = ay30 - s1
 
             ' Same centroid, measured along the width from the outer face of the height leg. azn
             ' reaches the far end and azs the inner face.
-            az31 = ((s1 * bi * bi) + (t1 * s1 * s1)) / ((s1 * bi) + (t1 * s1)) / 2
+            If (s1 * bi) + (t1 * s1) = 0 Then
+                az31 = 0
+            Else
+                az31 = ((s1 * bi * bi) + (t1 * s1 * s1)) / ((s1 * bi) + (t1 * s1)) / 2
+            End If
             azn = bi - az31
             azs = az31 - s1
 
@@ -203,11 +212,19 @@ Partial Module mdl_sysalio_sandbox_tools
             l1 = 8
             sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(Iz16), 4).ToString("G", CultureInfo.InvariantCulture)
 
-            ' Iy is in cm⁴ and ay30 in mm, so × 10 turns the edge distance into cm and gives cm³.
-            Wy23 = Iy15 / ay30 * 10
+            ' Iy is in cm⁴ and azm in mm, so × 10 turns the edge distance into cm and gives cm³.
+            If azm = 0 Then
+                Wy23 = 0
+            Else
+                Wy23 = Iy15 / azm * 10
+            End If
             l1 = 9
             sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(Wy23), 4).ToString("G", CultureInfo.InvariantCulture)
-            Wz24 = Iz16 / az31 * 10
+            If azn = 0 Then
+                Wz24 = 0
+            Else
+                Wz24 = Iz16 / azn * 10
+            End If
             l1 = 10
             sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(Wz24), 4).ToString("G", CultureInfo.InvariantCulture)
 
@@ -383,7 +400,11 @@ Partial Module mdl_sysalio_sandbox_tools
             a2 = hi / 2
             ' Centroid distance across the width from the outer web face; a1 is both flanges'
             ' thickness together. For 40×20×2, (4·400 + 36·4) / 152 / 2 = 5.737 mm.
-            ay30 = ((a1 * bi * bi) + (t1 * s1 * s1)) / ((a1 * bi) + (t1 * s1)) / 2
+            If (a1 * bi) + (t1 * s1) = 0 Then
+                ay30 = 0
+            Else
+                ay30 = ((a1 * bi * bi) + (t1 * s1 * s1)) / ((a1 * bi) + (t1 * s1)) / 2
+            End If
             az31 = bi - ay30
             ays = ay30 - s1
 
@@ -407,20 +428,31 @@ Partial Module mdl_sysalio_sandbox_tools
 
             ' Holds Wel,y as I / (hi / 2) = (bi·hi³ − u46·t1³) / (6·hi), with / 1000 turning mm³
             ' into cm³. 40×20×2 gives 1.834 cm³.
-            Wz25 = (((bi * hi * hi * hi) - (u46 * t1 * t1 * t1))) / 6 / hi / 1000
+            If hi = 0 Then
+                Wz25 = 0
+            Else
+                Wz25 = (((bi * hi * hi * hi) - (u46 * t1 * t1 * t1))) / 6 / hi / 1000
+            End If
             l1 = 9
             sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(Wz25), 4).ToString("G", CultureInfo.InvariantCulture)
 
-            Wz24 = Iz16 / ay30 * 10
+            If az31 = 0 Then
+                Wz24 = 0
+            Else
+                Wz24 = Iz16 / az31 * 10
+            End If
             l1 = 10
             sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(Wz24), 4).ToString("G", CultureInfo.InvariantCulture)
 
-            ' Writes type row i with material 1's factor only. Rows are not expanded per material
-            ' as they are in Calc_Ls_UG_Alu.
-            lukg_dkD = (fa11 / 10) * aiD
-            sAluProfil_Typ(lAuswahl, i, 6) = Math.Round(CDec(lukg_dkD), 3).ToString("G", CultureInfo.InvariantCulture)
-            lukg_lhD = ((fa11 / 10) * (aiD + 0.05)) 'darin sind die kleber schon drin. (was eigentlich falsch ist!) 
-            sAluProfil_Typ(lAuswahl, i, 7) = Math.Round(CDec(lukg_lhD), 3).ToString("G", CultureInfo.InvariantCulture)
+            ' Writes one type row per profile and material, grouped by profile, as in
+            ' Calc_Ls_UG_Alu.
+            For c As Integer = 1 To iAluProfil_MatAnz(lAuswahl)
+                aiD = CDec(Val(sAluProfil_Mat(lAuswahl, c, 3)))
+                lukg_dkD = (fa11 / 10) * aiD
+                sAluProfil_Typ(lAuswahl, (i - 1) * iAluProfil_MatAnz(lAuswahl) + c, 6) = Math.Round(CDec(lukg_dkD), 3).ToString("G", CultureInfo.InvariantCulture)
+                lukg_lhD = ((fa11 / 10) * (aiD + 0.05)) 'darin sind die kleber schon drin. (was eigentlich falsch ist!) 
+                sAluProfil_Typ(lAuswahl, (i - 1) * iAluProfil_MatAnz(lAuswahl) + c, 7) = Math.Round(CDec(lukg_lhD), 3).ToString("G", CultureInfo.InvariantCulture)
+            Next
 
         Next
 

@@ -175,10 +175,14 @@ Partial Module mdl_sysalio_sandbox_tools
             ' Centroid distance as the area-weighted mean of two rectangles, web bic×hi at hi/2
             ' and flange remainder b_Schenkel×s at s/2. Example hi=50, bi=40, bic=4, s=5:
             ' (10000+900)/380/2 = 14.342 mm. A zero denominator, e.g. an empty row read as 0 by
-            ' Val, throws DivideByZeroException for Decimal and aborts the run before the save.
-            z1 = ((((bic * hi) * hi) + ((b_Schenkel * s) * s)) / ((bic * hi) + (b_Schenkel * s))) / 2
+            ' Val, would make this Decimal division throw, so z1 is then 0.
+            If (bic * hi) + (b_Schenkel * s) = 0 Then
+                z1 = 0
+            Else
+                z1 = ((((bic * hi) * hi) + ((b_Schenkel * s) * s)) / ((bic * hi) + (b_Schenkel * s))) / 2
+            End If
             z2 = hi - z1
-            z3 = z1 - bic
+            z3 = z1 - s
             ey = (bi / 2)
             obj_count = 5
             sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(z1, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -198,13 +202,21 @@ Partial Module mdl_sysalio_sandbox_tools
 
             obj_count = 9
             ' Iy is in cm⁴ and z2 in mm; multiplying by 10 turns z2 into cm, giving cm³. z2 = 0
-            ' throws DivideByZeroException.
-            Wy = ((Iy / z2) * 10)
+            ' gives Wy = 0.
+            If z2 = 0 Then
+                Wy = 0
+            Else
+                Wy = ((Iy / z2) * 10)
+            End If
             sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(Wy, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             obj_count = 10
-            ' ey = bi/2, so bi = 0 throws DivideByZeroException here.
-            Wz = ((Iz / ey) * 10)
+            ' ey = bi/2, so bi = 0 gives Wz = 0 here.
+            If ey = 0 Then
+                Wz = 0
+            Else
+                Wz = ((Iz / ey) * 10)
+            End If
             sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(Wz, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             'counter Typ
@@ -243,9 +255,9 @@ Partial Module mdl_sysalio_sandbox_tools
 
         Dim i_Auswahl = iAuswahl        'Aufruf aus PC-Objektfunktion
 
-        ' Only the density of material 1 is read, and results below go to type row i directly
-        ' rather than one row per material.
-        Dim dRoh_MatDichte As Decimal = CDec(Val(sAluProfil_Mat(i_Auswahl, 1, 3)))
+        ' The density is read per material in the loop below, one type row per material.
+        Dim dRoh_MatDichte As Decimal = 0.0
+        Dim Count_Typ As Integer = 0
 
         Dim dRoh_Typ_MassrahmenProLaufenderMeter As Decimal = 0.0
         Dim dRoh_Typ_MassrahmenProTyp As Decimal = 0.0
@@ -410,27 +422,40 @@ Partial Module mdl_sysalio_sandbox_tools
             sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(Iz, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             obj_count = 10
-            ' ba = 0 makes ey zero and throws DivideByZeroException before the save.
-            Wy = ((Iy / ey) * 10)
+            ' ba = 0 makes ey zero, and Wy is then stored as 0.
+            If ey = 0 Then
+                Wy = 0
+            Else
+                Wy = ((Iy / ey) * 10)
+            End If
             sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(Wy, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             obj_count = 11
-            ' ez = s/2 is zero when 2·hi equals bi, which throws DivideByZeroException.
-            Wz = ((Iz / ez) * 10)
+            ' ez = s/2 is zero when 2·hi equals bi, and Wz is then stored as 0.
+            If ez = 0 Then
+                Wz = 0
+            Else
+                Wz = ((Iz / ez) * 10)
+            End If
             sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(Wz, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
 
             'counter Typ
             'Strings nach Geo Daten
 
-            dRoh_Typ_MassrahmenProLaufenderMeter = (Aq / 10) * dRoh_MatDichte '' in kg/m
-            mdl_sysalio_dim.sAluProfil_Typ(i_Auswahl, i, 6) = Math.Round(dRoh_Typ_MassrahmenProLaufenderMeter, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+            For ii = 1 To iAluProfil_MatAnz(i_Auswahl)
+                dRoh_MatDichte = CDec(Val(sAluProfil_Mat(i_Auswahl, ii, 3)))
+                dRoh_Typ_MassrahmenProLaufenderMeter = (Aq / 10) * dRoh_MatDichte '' in kg/m
+                ' Same row layout as in Calc_TS_Alu: row = (i - 1) * MatAnz + ii.
+                Count_Typ = (i - 1) * iAluProfil_MatAnz(i_Auswahl) + ii
+                mdl_sysalio_dim.sAluProfil_Typ(i_Auswahl, Count_Typ, 6) = Math.Round(dRoh_Typ_MassrahmenProLaufenderMeter, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
-            ' Column 7 uses the density raised by 0.05, so it exceeds column 6 by Aq/200 kg/m; Aq
-            ' 6.5 gives 0.0325 more.
-            dRoh_Typ_MassrahmenProTyp = (Aq / 10) * (dRoh_MatDichte + 0.05)
+                ' Column 7 uses the density raised by 0.05, so it exceeds column 6 by Aq/200 kg/m; Aq
+                ' 6.5 gives 0.0325 more.
+                dRoh_Typ_MassrahmenProTyp = (Aq / 10) * (dRoh_MatDichte + 0.05)
 
-            mdl_sysalio_dim.sAluProfil_Typ(i_Auswahl, i, 7) = Math.Round(dRoh_Typ_MassrahmenProTyp, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+                mdl_sysalio_dim.sAluProfil_Typ(i_Auswahl, Count_Typ, 7) = Math.Round(dRoh_Typ_MassrahmenProTyp, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+            Next ii
 
         Next i
 

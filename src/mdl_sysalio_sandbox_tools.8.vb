@@ -211,9 +211,13 @@ Partial Module mdl_sysalio_sandbox_tools
 
             icc = 8
             ' Equals 2·I/D, with mm³ divided by 1000 for cm³: 2 · 43215.8 / 40 = 2160.8 mm³,
-            ' stored as 2.1608. An outer diameter of 0 makes this 0/0, and the NaN result cannot
-            ' be held in a Decimal, so an OverflowException is thrown.
-            dD11 = (3.141592653589793 * ((dD1 ^ 4) - (dD3 ^ 4)) / 32) / Convert.ToDouble(dD1) / 1000
+            ' stored as 2.1608. An outer diameter of 0 would make this 0/0, a NaN that a Decimal
+            ' cannot hold, so Wel and Wt are then stored as 0.
+            If dD1 = 0 Then
+                dD11 = 0
+            Else
+                dD11 = (3.141592653589793 * ((dD1 ^ 4) - (dD3 ^ 4)) / 32) / Convert.ToDouble(dD1) / 1000
+            End If
             mdl_sysalio_dim.sAluProfil_GeoData(iAuswahl, i, iStartIndex + icc) = Math.Round(dD11, 4).ToString("G",
                                                                                          System.Globalization.CultureInfo.InvariantCulture)
 
@@ -225,12 +229,21 @@ Partial Module mdl_sysalio_sandbox_tools
 
             icc = 10
             ' Twice Wel, so 4.3216 cm³ for 40/36.
-            dD13 = (3.141592653589793 * ((dD1 ^ 4) - (dD3 ^ 4)) / 16) / Convert.ToDouble(dD1) / 1000
+            If dD1 = 0 Then
+                dD13 = 0
+            Else
+                dD13 = (3.141592653589793 * ((dD1 ^ 4) - (dD3 ^ 4)) / 16) / Convert.ToDouble(dD1) / 1000
+            End If
             mdl_sysalio_dim.sAluProfil_GeoData(iAuswahl, i, iStartIndex + icc) = Math.Round(dD13, 4).ToString("G",
                                                                                          System.Globalization.CultureInfo.InvariantCulture)
 
             icc = 11
-            dD14 = Math.Sqrt(Convert.ToDouble(dD10 / dD8)) * 10
+            ' A zero area (empty row) would make this Decimal division throw, so i is then 0.
+            If dD8 = 0 Then
+                dD14 = 0
+            Else
+                dD14 = Math.Sqrt(Convert.ToDouble(dD10 / dD8)) * 10
+            End If
             mdl_sysalio_dim.sAluProfil_GeoData(iAuswahl, i, iStartIndex + icc) = Math.Round(dD14, 3).ToString("G",
                                                                                          System.Globalization.CultureInfo.InvariantCulture)
 
@@ -374,7 +387,7 @@ Partial Module mdl_sysalio_sandbox_tools
 
         For i = 1 To mdl_sysalio_dim.iVAProfil_TypAnz(iAuswahl)
             dD1 = CDec(Val(Trim(Replace(mdl_sysalio_dim.sVAProfil_GeoData(iAuswahl, i, 1), ",", "."))))
-            dD2 = CDec(Val(mdl_sysalio_dim.sVAProfil_GeoData(iAuswahl, i, 2)))
+            dD2 = CDec(Val(Trim(Replace(mdl_sysalio_dim.sVAProfil_GeoData(iAuswahl, i, 2), ",", "."))))
 
             icc = 0
             ' Diagonal sqrt(b² + h²), for example 40 × 10 gives 41.231.

@@ -400,13 +400,21 @@ Partial Module mdl_sysalio_sandbox_tools
 			sVAProfil_GeoData(iVaProfil, jjcounter, lDataStartIndexAt + iDbg_Cnt) = System.Math.Round(ldummy_Elem_Iz, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 			iDbg_Cnt = 10
 			' This needs Iy and ey2 from above. The factor 10 turns cm⁴ divided by mm into cm³. A
-			' zero in column 1 makes ey2 zero, and this Decimal division then throws
-			' DivideByZeroException.
-			ldummy_Elem_Wel_y = (10 * ldummy_Elem_Iy / ldummy_Elem_ey2) * -1
+			' zero in column 1 makes ey2 zero, and the value is then set to 0 like the other
+			' derived values.
+			If ldummy_Elem_ey2 = 0 Then
+				ldummy_Elem_Wel_y = 0
+			Else
+				ldummy_Elem_Wel_y = (10 * ldummy_Elem_Iy / ldummy_Elem_ey2) * -1
+			End If
 			sVAProfil_GeoData(iVaProfil, jjcounter, lDataStartIndexAt + iDbg_Cnt) = System.Math.Round(ldummy_Elem_Wel_y, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 			iDbg_Cnt = 11
 			' For column 1 = 20: 10 × 1.0976 / 4.244 = 2.586 cm³.
-			ldummy_Elem_Wel = 10 * ldummy_Elem_Iy / ldummy_Elem_ey1
+			If ldummy_Elem_ey1 = 0 Then
+				ldummy_Elem_Wel = 0
+			Else
+				ldummy_Elem_Wel = 10 * ldummy_Elem_Iy / ldummy_Elem_ey1
+			End If
 			sVAProfil_GeoData(iVaProfil, jjcounter, lDataStartIndexAt + iDbg_Cnt) = System.Math.Round(ldummy_Elem_Wel, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 			iDbg_Cnt = 12
 			sVAProfil_GeoData(iVaProfil, jjcounter, lDataStartIndexAt + iDbg_Cnt) = System.Math.Round(ldummy_Elem_Wel_z, 4).ToString("G", System.Globalization.CultureInfo.InvariantCulture)

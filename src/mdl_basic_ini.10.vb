@@ -58,7 +58,9 @@ Partial Module mdl_basic_ini
 			For iCnt_Tmp = 1 To iSProfil_Anz
 				For iCnt_Mat = 1 To iSProfil_TypAnz(iCnt_Tmp) * iSProfil_MatAnz(iCnt_Tmp)
 					For iCnt_Mat_Tmp = 1 To iTmpProfil_TypAnz(iCnt_Tmp) * iTmpProfil_MatAnz(iCnt_Tmp)
-						sSProfil_Typ(iCnt_Tmp, iCnt_Mat, 17) = LL_Converter_V45(sTmpProfil_Typ(iCnt_Tmp, iCnt_Mat_Tmp, 17)) 'SQBasisValue
+						If (Trim(sSProfil_Typ(iCnt_Tmp, iCnt_Mat, 1)) = Trim(Replace(sTmpProfil_Typ(iCnt_Tmp, iCnt_Mat_Tmp, 1), ".", ","))) Or (Trim(sSProfil_Typ(iCnt_Tmp, iCnt_Mat, 1)) = Trim(sTmpProfil_Typ(iCnt_Tmp, iCnt_Mat_Tmp, 1))) Then
+							sSProfil_Typ(iCnt_Tmp, iCnt_Mat, 17) = LL_Converter_V45(sTmpProfil_Typ(iCnt_Tmp, iCnt_Mat_Tmp, 17)) 'SQBasisValue
+						End If
 					Next
 
 				Next

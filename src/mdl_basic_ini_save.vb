@@ -397,9 +397,8 @@ Partial Module mdl_basic_ini
             For iTypCounter = 1 To iCProfil_TypAnz(iProfilCounter)
                 iDB_ReihenZahl = iDB_ReihenZahl + 1
                 sCProfil_GeoData(iProfilCounter, iTypCounter, 0) = sDB_Field(iDB_ReihenZahl, 0)
-                ' This strip runs for every version, so column 0 of every GeoData row must hold at
-                ' least one character.
-                If Asc(sCProfil_GeoData(iProfilCounter, iTypCounter, 0).Substring(0, 1)) = 10 Then
+                ' This strip runs for every version; an empty column 0 is kept as it is.
+                If Len(sCProfil_GeoData(iProfilCounter, iTypCounter, 0)) > 0 AndAlso Asc(sCProfil_GeoData(iProfilCounter, iTypCounter, 0).Substring(0, 1)) = 10 Then
                     sCProfil_GeoData(iProfilCounter, iTypCounter, 0) = sCProfil_GeoData(iProfilCounter, iTypCounter, 0).Substring(1, sCProfil_GeoData(iProfilCounter, iTypCounter, 0).Length - 1)
                 End If
                 For iField = 1 To 30

@@ -85,6 +85,37 @@ Module Test_Databases
         End Try
     End Sub
 
+    'Issue 33: a SYSALIO042 profile file met with the profiles loaded (a new data folder) gives each type row the scale
+    'value (column 17) of its own row, not that of the last row.
+    Public Sub Test_Databases_Profile042_Update()
+        Fresh_Folders("db_042")
+        tDW_Msg = New Timer With {.Interval = 100}
+        tDW_Msg.Start()
+        Try
+            S_Profile_Load(Shipped("sfp-01.rdb"))
+            VA_Profile_Load(Shipped("sfp-07.rdb"))
+            For t As Integer = 1 To 6
+                sSProfil_Typ(1, t, 17) = "000000" : sVAProfil_Typ(1, t, 17) = "000000"
+            Next
+            sSProfil_Typ(1, 1, 17) = "100000" : sVAProfil_Typ(1, 1, 17) = "100000"
+            S_Profile_Save(sUserDataFolder & "\sfp-01.rdb") : To_042(sUserDataFolder & "\sfp-01.rdb", "SProfile")
+            VA_Profile_Save(sUserDataFolder & "\sfp-07.rdb") : To_042(sUserDataFolder & "\sfp-07.rdb", "VAProfile")
+            S_Profile_Load(Shipped("sfp-01.rdb"))
+            VA_Profile_Load(Shipped("sfp-07.rdb"))
+            S_Profile_Load(sUserDataFolder & "\sfp-01.rdb")
+            VA_Profile_Load(sUserDataFolder & "\sfp-07.rdb")
+            Check(sSProfil_Typ(1, 1, 17) = "1000000000000" And sSProfil_Typ(1, 2, 17) = "0000000000000", "steel 042: " & sSProfil_Typ(1, 1, 17))
+            Check(sVAProfil_Typ(1, 1, 17) = "1000000000000" And sVAProfil_Typ(1, 2, 17) = "0000000000000", "stainless 042: " & sVAProfil_Typ(1, 1, 17))
+        Finally
+            tDW_Msg.Stop()
+        End Try
+    End Sub
+
+    Sub To_042(ByVal sFile As String, ByVal sKind As String)
+        sFile = sFile.Replace("\", IO.Path.DirectorySeparatorChar)
+        IO.File.WriteAllText(sFile, IO.File.ReadAllText(sFile).Replace("SYSALIO045-" & sKind, "SYSALIO042-" & sKind), Text.Encoding.Unicode)
+    End Sub
+
     'Issue 20.8/20.9: sizes in the data wizard. Two timers answer its modal dialogs, so one still runs while the
     'other waits in a message box: the size dialog gets the next name and Apply ("" cancels it).
     Private WithEvents tDW_Size As Timer

@@ -195,9 +195,10 @@ Partial Module mdl_sysalio_sandbox_tools
 
         Dim idf As Integer = 0
         Dim Auswahl = iAuswahl
-        ' Only material 1 is read, and row i of sAluProfil_Typ is written directly below, so each
-        ' profile is expected to have a single material row.
-        Dim M As Decimal = Val(sAluProfil_Mat(Auswahl, 1, 3))  '-- Masse in kg/m
+        ' M is read per material below, and each profile gets one row per material, as in
+        ' Calc_Rd_Alu.
+        Dim M As Decimal = 0.0  '-- Masse in kg/m
+        Dim idx As Integer
         Dim Gewicht As Decimal = 0.0
         Dim KGewicht As Decimal = 0.0
 
@@ -340,7 +341,13 @@ Partial Module mdl_sysalio_sandbox_tools
             sAluProfil_GeoData(Auswahl, i, ix_ref + idf) = Math.Round(Iyz, 4).ToString(System.Globalization.CultureInfo.InvariantCulture)
 
             idf = 8
-            Wel = ((ea * ea * ea * ea) - (bi * bi * bi * bi)) / ea / 6 / 1000
+            ' An empty or zero outer width would make this Decimal division throw, so Wel is then
+            ' stored as 0.
+            If ea = 0 Then
+                Wel = 0
+            Else
+                Wel = ((ea * ea * ea * ea) - (bi * bi * bi * bi)) / ea / 6 / 1000
+            End If
             sAluProfil_GeoData(Auswahl, i, ix_ref + idf) = Math.Round(Wel, 4).ToString(System.Globalization.CultureInfo.InvariantCulture)
 
             idf = 9
@@ -351,12 +358,16 @@ Partial Module mdl_sysalio_sandbox_tools
 
             ' -- update sAluProfil_Typ
 
-            Gewicht = (Aq / 10) * M
-            sAluProfil_Typ(Auswahl, i, 6) = Math.Round(Gewicht, 3).ToString(System.Globalization.CultureInfo.InvariantCulture)
+            For k = 1 To iAluProfil_MatAnz(Auswahl)
+                M = Val(sAluProfil_Mat(Auswahl, k, 3))
+                Gewicht = (Aq / 10) * M
+                idx = ((i - 1) * iAluProfil_MatAnz(Auswahl)) + k
+                sAluProfil_Typ(Auswahl, idx, 6) = Math.Round(Gewicht, 3).ToString(System.Globalization.CultureInfo.InvariantCulture)
 
-            'zur Bestimmung der KuVerbrauch spez f1, sowohl KupferLeiter und Rohr
-            KGewicht = (Aq / 10) * (M + 0.05)
-            sAluProfil_Typ(Auswahl, i, 7) = Math.Round(KGewicht, 3).ToString(System.Globalization.CultureInfo.InvariantCulture)
+                'zur Bestimmung der KuVerbrauch spez f1, sowohl KupferLeiter und Rohr
+                KGewicht = (Aq / 10) * (M + 0.05)
+                sAluProfil_Typ(Auswahl, idx, 7) = Math.Round(KGewicht, 3).ToString(System.Globalization.CultureInfo.InvariantCulture)
+            Next
 
         Next
 

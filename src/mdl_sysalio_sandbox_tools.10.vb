@@ -2,7 +2,7 @@ Partial Module mdl_sysalio_sandbox_tools
 
     ''' <summary>
     ''' Calculates flat half-round geometry for the profile currently selected in
-    ''' mdl_sysalio_dim.iAuswahl. It fills the unit headers and geometry columns from index 2 on, writes
+    ''' mdl_sysalio_dim.iAuswahl. It fills the unit headers and geometry columns from index 3 on, writes
     ''' a weight for each material to column 6, saves the profile file once, and then shows a
     ''' message.
     ''' </summary>
@@ -83,12 +83,13 @@ Partial Module mdl_sysalio_sandbox_tools
         'Berechnung Anschnitte def: iVA_prf_mit_set
 
 
-        iGeoPos = 2
+        iGeoPos = 3
         iVAProfil_GeoAnz(iAuswahl) = iGeoPos + 6    'Feldzähler ab 0 !
 
         iGeo = 0
         ' Header rows per column: 0 is the code, 1 the name, 2 the symbol and 3 the unit. Columns
-        ' 0 and 1 of the geometry data hold the inputs, so computed fields start at iGeoPos = 2.
+        ' 1 and 2 of the geometry data hold the inputs h and b, so computed fields start at
+        ' iGeoPos = 3.
         sVAProfil_GeoTypUnit(iAuswahl, 0, iGeoPos + iGeo) = "1" 'Radius des Rundkreises
         sVAProfil_GeoTypUnit(iAuswahl, 1, iGeoPos + iGeo) = "Radius"
         sVAProfil_GeoTypUnit(iAuswahl, 2, iGeoPos + iGeo) = "r"
@@ -140,9 +141,13 @@ Partial Module mdl_sysalio_sandbox_tools
 
             iGeo = 0 'Radius 
             ' Radius of the circle from chord h (dE) and segment height b (dD): r = b/2 + h²/(8b).
-            ' For example, h = 20, b = 10 gives r = 5 + 400/80 = 10. A b of 0 throws a Decimal
-            ' division by zero.
-            dAp = ((dD / 2) + ((dE * dE) / 8) / dD)   'Radius
+            ' For example, h = 20, b = 10 gives r = 5 + 400/80 = 10. An empty or zero b gives
+            ' r = 0 and α = 0 below, so lb and Aq are 0 too.
+            If dD = 0 Then
+                dAp = 0
+            Else
+                dAp = ((dD / 2) + ((dE * dE) / 8) / dD)   'Radius
+            End If
             ' Math.Round on a Decimal rounds midpoints to even. InvariantCulture writes a period,
             ' so Val can read the value back later.
             sVAProfil_GeoData(iAuswahl, j, iGeoPos + iGeo) = Math.Round(dAp, 3).ToString(Globalization.CultureInfo.InvariantCulture)
@@ -150,7 +155,11 @@ Partial Module mdl_sysalio_sandbox_tools
             ' Centre angle in degrees, 2·acos((r − b)/r). Because r ≥ b/2, the argument stays
             ' within −1…1 for b > 0. With r = 10, b = 10 it is 2·acos(0) = 180°, and with h = 0 it
             ' reaches 360°.
-            dAx = (2 * (Math.Acos((dAp - dD) / dAp) * 180 / Math.PI))
+            If dAp = 0 Then
+                dAx = 0
+            Else
+                dAx = (2 * (Math.Acos((dAp - dD) / dAp) * 180 / Math.PI))
+            End If
             dAm = (Math.PI * dAp * dAx / 180)
             sVAProfil_GeoData(iAuswahl, j, iGeoPos + iGeo) = Math.Round(dAm, 3).ToString(Globalization.CultureInfo.InvariantCulture)
             iGeo = 2 'Mittelpunktswinkel
@@ -428,8 +437,12 @@ Partial Module mdl_sysalio_sandbox_tools
             sVAProfil_GeoData(iAuswahl, j, iGeoPos + iGeo) = Math.Round(dIpwiderst, 4).ToString(Globalization.CultureInfo.InvariantCulture)
             iGeo = 12 '17 iyi 
             ' Radius of gyration √(I/A), with cm converted to mm by ×10. For a = 10 this is
-            ' √(0.0833/1)·10 = 2.887 mm. A side of 0 throws a Decimal division by zero.
-            dIpwiderst = Math.Sqrt(dIy / dB) * 10
+            ' √(0.0833/1)·10 = 2.887 mm. A side of 0 makes Aq zero, and iyi is then stored as 0.
+            If dB = 0 Then
+                dIpwiderst = 0
+            Else
+                dIpwiderst = Math.Sqrt(dIy / dB) * 10
+            End If
             sVAProfil_GeoData(iAuswahl, j, iGeoPos + iGeo) = Math.Round(dIpwiderst, 3).ToString(Globalization.CultureInfo.InvariantCulture)
             ' These three placeholders line up with the "-" headers set after index 12.
             sVAProfil_GeoData(iAuswahl, j, iGeoPos + iGeo + 1) = "-"

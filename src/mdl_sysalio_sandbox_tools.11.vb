@@ -180,9 +180,12 @@ Partial Module mdl_sysalio_sandbox_tools
 
             sp = 11
             ' cm^4 / cm² leaves cm², so the root is in cm and ×10 gives mm. A zero or blank width
-            ' makes Aq zero, and this Decimal division throws before anything is saved, with
-            ' earlier sizes already overwritten in memory.
-            iRad = Math.Sqrt(Iy / Aq) * 10 'Ergebnis in "mm"
+            ' makes Aq zero, and i is then stored as 0.
+            If Aq = 0 Then
+                iRad = 0
+            Else
+                iRad = Math.Sqrt(Iy / Aq) * 10 'Ergebnis in "mm"
+            End If
             sVAProfil_GeoData(i, t, infoGeo + sp) = Math.Round(iRad, 3).ToString(format:="G", provider:=CultureInfo.InvariantCulture)
 
             'Fülle "Typ-Array" mit Profiltyp, Material und Profilgeometrie
@@ -390,7 +393,13 @@ Partial Module mdl_sysalio_sandbox_tools
             sVAProfil_GeoData(i, t, infoGeo + sp) = Math.Round(Iy, 4).ToString(format:="G", provider:=CultureInfo.InvariantCulture)
 
             sp = 8
-            Wely = Math.PI * ((do_ ^ 4) - (d_ ^ 4)) / 32 / do_ / 1000  'Ergebnis in "cm³"
+            ' An outer diameter of 0 would make this 0/0 (or an infinity), which a Decimal cannot
+            ' hold, so Wel and Wt are then stored as 0.
+            If do_ = 0 Then
+                Wely = 0
+            Else
+                Wely = Math.PI * ((do_ ^ 4) - (d_ ^ 4)) / 32 / do_ / 1000  'Ergebnis in "cm³"
+            End If
             sVAProfil_GeoData(i, t, infoGeo + sp) = Math.Round(Wely, 4).ToString(format:="G", provider:=CultureInfo.InvariantCulture)
 
             sp = 9
@@ -400,12 +409,21 @@ Partial Module mdl_sysalio_sandbox_tools
 
             sp = 10
             ' It divided by the outer radius, which is twice Wel.
-            Wt = Math.PI * ((do_ ^ 4) - (d_ ^ 4)) / 16 / do_ / 1000
+            If do_ = 0 Then
+                Wt = 0
+            Else
+                Wt = Math.PI * ((do_ ^ 4) - (d_ ^ 4)) / 16 / do_ / 1000
+            End If
             sVAProfil_GeoData(i, t, infoGeo + sp) = Math.Round(Wt, 4).ToString(format:="G", provider:=CultureInfo.InvariantCulture)
 
             sp = 11
-            ' For 20 and 16 this gives 6.403 mm, equal to √(do² + di²)/4.
-            iRad = Math.Sqrt((Iy / Aq)) * 10 'Ergebnis in "mm"
+            ' For 20 and 16 this gives 6.403 mm, equal to √(do² + di²)/4. A zero area (empty row)
+            ' would make this Decimal division throw, so i is then 0.
+            If Aq = 0 Then
+                iRad = 0
+            Else
+                iRad = Math.Sqrt((Iy / Aq)) * 10 'Ergebnis in "mm"
+            End If
             sVAProfil_GeoData(i, t, infoGeo + sp) = Math.Round(iRad, 3).ToString(format:="G", provider:=CultureInfo.InvariantCulture)
 
             'Fülle "Typ-Array" mit Profiltyp, Material und Profilgeometrie

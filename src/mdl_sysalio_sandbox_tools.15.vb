@@ -298,11 +298,15 @@ Partial Module mdl_sysalio_sandbox_tools
             ' Trägheitsradius
 
             Zaehler = 11
-            ' Iy_z and Am are both Decimal, so a diameter of 0 throws DivideByZeroException here
-            ' and the profile file is not saved. Val turns an empty or non-numeric cell into that
-            ' 0. cm^4 over cm² gives cm², the root is in cm, and *10 gives mm. For d = 20:
+            ' Iy_z and Am are both Decimal, so a diameter of 0 (Val turns an empty or non-numeric
+            ' cell into that 0) would make this division throw; i is then stored as 0. cm^4 over
+            ' cm² gives cm², the root is in cm, and *10 gives mm. For d = 20:
             ' sqrt(0.9623 / 3.464) * 10 = 5.27.
-            Quadrat = (Math.Sqrt((Iy_z / Am)) * 10)
+            If Am = 0 Then
+                Quadrat = 0
+            Else
+                Quadrat = (Math.Sqrt((Iy_z / Am)) * 10)
+            End If
             sSProfil_GeoData(i_clcProfil, i, x_Zaehler_Start + Zaehler) = Math.Round(Quadrat, 3).ToString("G", CultureInfo.InvariantCulture)
 
 
@@ -620,10 +624,15 @@ Partial Module mdl_sysalio_sandbox_tools
             '8  Wel
 
             Zaehler = 8
-            ' Math.PI makes this a Double expression. With Da = 0 it yields NaN, and the implicit
-            ' conversion to Decimal throws, so the loop stops before saving. Otherwise this is I /
-            ' (Da/2), with /1000 for mm³ to cm³. Da = 60, ri = 50 gives 10.979.
-            Dim Wel As Decimal = ((Math.PI) * ((Da ^ 4) - (ri ^ 4)) / 32 / Da) / 1000
+            ' Math.PI makes this a Double expression. With Da = 0 it would yield NaN, which the
+            ' conversion to Decimal cannot take, so Wel and Wt are then stored as 0. Otherwise
+            ' this is I / (Da/2), with /1000 for mm³ to cm³. Da = 60, ri = 50 gives 10.979.
+            Dim Wel As Decimal
+            If Da = 0 Then
+                Wel = 0
+            Else
+                Wel = ((Math.PI) * ((Da ^ 4) - (ri ^ 4)) / 32 / Da) / 1000
+            End If
             sSProfil_GeoData(i_clcProfil, i, x_Zaehler_Start + Zaehler) = Math.Round(Wel, 4).ToString("G", CultureInfo.InvariantCulture)
 
 
@@ -639,15 +648,25 @@ Partial Module mdl_sysalio_sandbox_tools
 
             Zaehler = 10
             ' Twice Wel: 21.958 cm³ for 60/50.
-            Dim Wt As Decimal = ((Math.PI) * ((Da ^ 4) - (ri ^ 4)) / 16 / Da) / 1000
+            Dim Wt As Decimal
+            If Da = 0 Then
+                Wt = 0
+            Else
+                Wt = ((Math.PI) * ((Da ^ 4) - (ri ^ 4)) / 16 / Da) / 1000
+            End If
             sSProfil_GeoData(i_clcProfil, i, x_Zaehler_Start + Zaehler) = Math.Round(Wt, 4).ToString("G", CultureInfo.InvariantCulture)
 
 
             ' Trägheitsradius
 
             Zaehler = 11
-            ' For 60/50: sqrt(32.938 / 8.639) * 10 = 19.53 mm.
-            Quadrat = (Math.Sqrt((Iy_z / q_Cm)) * 10)
+            ' For 60/50: sqrt(32.938 / 8.639) * 10 = 19.53 mm. A zero area (empty row) would make
+            ' this Decimal division throw, so i is then 0.
+            If q_Cm = 0 Then
+                Quadrat = 0
+            Else
+                Quadrat = (Math.Sqrt((Iy_z / q_Cm)) * 10)
+            End If
             sSProfil_GeoData(i_clcProfil, i, x_Zaehler_Start + Zaehler) = Math.Round(Quadrat, 3).ToString("G", CultureInfo.InvariantCulture)
 
 

@@ -259,9 +259,13 @@ Partial Module mdl_sysalio_sandbox_tools
 
             ' Trägheitsradien
             '  i = √(Iy/A)
-            iy_rad = CDec(Math.Sqrt(Iyz / Tw) * 10)
+            If Tw = 0 Then
+                iy_rad = 0
+            Else
+                iy_rad = CDec(Math.Sqrt(Iyz / Tw) * 10)
+            End If
             ' cm⁴ / cm² gives cm², the root gives cm, and ×10 gives mm: 2.635 mm. If Tw is 0 from
-            ' a zero or unreadable size, the Decimal division throws.
+            ' a zero or unreadable size, the Decimal division would throw, so i is then 0.
             sBrassProfil_GeoData(iMat_ID, ii, iYStart + intCorr + 11) = Math.Round(iy_rad, 3).ToString("G", CultureInfo.InvariantCulture)
 
             ' Gewicht / Kosten

@@ -1,4 +1,4 @@
-'Issue 2: the program's forms find their icons and images.
+'The program's forms find their icons and images.
 Module Test_Build
 
     Public Sub Test_Form_Resources()

@@ -1,4 +1,4 @@
-'Issue 10: the calculators, each driven through its own calculation code with the worked example of D_calc.md.
+'The calculators, each driven through its own calculation code with a worked example.
 Module Test_Calculators
 
     Private Function Cell(ByVal dgv As DataGridView, ByVal iRow As Integer) As String
@@ -21,7 +21,7 @@ Module Test_Calculators
         f.TextBox_Anz.Text = "3"
         Run(f, "Calc_Area")
         Check(f.Label_Ages.Text = "6", "three pieces")
-        'Issue 31: the half round of the one-end-round rectangle weighs its full area; a kite whose side a is longer
+        'The half round of the one-end-round rectangle weighs its full area; a kite whose side a is longer
         'than b + c is refused with the message instead of crashing.
         f.RadioButton_Area6.Checked = True
         f.TextBox_Inp1.Text = "100" : f.TextBox_Inp2.Text = "40"

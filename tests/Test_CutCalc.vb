@@ -1,4 +1,4 @@
-'Issue 7: the cut calculation and the per-bar view of its result.
+'The cut calculation and the per-bar view of its result.
 Module Test_CutCalc
 
     'Writes part i of the parts list (position i as "01", "02", ...) as the part editor's Apply does

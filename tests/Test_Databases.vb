@@ -1,4 +1,4 @@
-'Issue 4: the shipped material and profile databases load through the program's loaders and save back unchanged.
+'The shipped material and profile databases load through the program's loaders and save back unchanged.
 Module Test_Databases
 
     Function Shipped(ByVal sName As String) As String
@@ -85,7 +85,7 @@ Module Test_Databases
         End Try
     End Sub
 
-    'Issue 33: a SYSALIO042 profile file met with the profiles loaded (a new data folder) gives each type row the scale
+    'A SYSALIO042 profile file met with the profiles loaded (a new data folder) gives each type row the scale
     'value (column 17) of its own row, not that of the last row.
     Public Sub Test_Databases_Profile042_Update()
         Fresh_Folders("db_042")
@@ -116,7 +116,7 @@ Module Test_Databases
         IO.File.WriteAllText(sFile, IO.File.ReadAllText(sFile).Replace("SYSALIO045-" & sKind, "SYSALIO042-" & sKind), Text.Encoding.Unicode)
     End Sub
 
-    'Issue 20.8/20.9: sizes in the data wizard. Two timers answer its modal dialogs, so one still runs while the
+    'Sizes in the data wizard. Two timers answer its modal dialogs, so one still runs while the
     'other waits in a message box: the size dialog gets the next name and Apply ("" cancels it).
     Private WithEvents tDW_Size As Timer
     Private WithEvents tDW_Msg As Timer
@@ -161,20 +161,20 @@ Module Test_Databases
         Check(iDW_TypAnz = 1 And iDW_Answer = 3, "a second 60.3x4 is refused")
         Run(w, "Button_Dim_Insert_Click")
         Check(sDW_Typ(1, 1) = "48.3x4 - S235JR" And sDW_Typ(2, 1) = "48.3x4 - Eigenwerkstoff" And sDW_Typ(4, 1) = "60.3x4 - Eigenwerkstoff", "type rows: " & sDW_Typ(2, 1) & " / " & sDW_Typ(4, 1))
-        'Issue 31: a user material no longer in c_material weighs with its own stored size, not the one before it.
+        'A user material no longer in c_material weighs with its own stored size, not the one before it.
         iCMatAnz = 2 : sCMat(2, 0) = "C_2" : sCMat(2, 1) = "Alu" : sCMat(2, 4) = "1" : sCMat(2, 7) = "2.7"
         iDW_MatAddTableNo = 2 : iDW_MatAddIndex = 2 : Run(w, "Material_Add")
         iCMatAnz = 1 : iDW_AutoCalc(0) = 1 : iDW_GeoAnz = 2 : sDW_GeoTypUnit(0, 1) = "11" : sDW_GeoData(1, 1) = "10"
         sDW_Answers = New String() {"48.3x4"} : iDW_Answer = 0 : iDW_Dim_Index = 1
         Run(w, "Dim_Edit")
         Check(Val(sDW_Typ(2, 6)) = 7.85 And Val(sDW_Typ(3, 6)) = 2.7, "weights: " & sDW_Typ(2, 6) & " / " & sDW_Typ(3, 6))
-        'Issue 31: the clamp allowance set on all rows is the tidied box, not the keys as typed.
+        'The clamp allowance set on all rows is the tidied box, not the keys as typed.
         w.TextBox_ClampAdd.Text = "12."
         Run(w, "TextBox_ClampAdd_KeyUp", Nothing, New KeyEventArgs(Keys.OemPeriod)) : Run(w, "TextBox_ClampAdd_Leave")
         Run(w, "Button_SetAll_ClampAdd_Click")
         Check(sDW_Typ(1, 11) = "12" And sDW_Typ(6, 11) = "12", "clamp allowance: " & sDW_Typ(1, 11))
         w.Dispose()
-        'Issue 31: thirty digits left in a size box stay as typed instead of crashing the dialog.
+        'Thirty digits left in a size box stay as typed instead of crashing the dialog.
         Dim d As New frm_sysalio_datawizard_dim
         d.TextBox_Dim19.Text = New String("9"c, 30) : Run(d, "TextBox_Dim19_Leave")
         Check(d.TextBox_Dim19.Text = New String("9"c, 30), "thirty digits")

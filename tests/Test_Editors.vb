@@ -1,4 +1,4 @@
-'Issue 11: the material editor and the data wizard save through the program's own savers and read back.
+'The material editor and the data wizard save through the program's own savers and read back.
 Module Test_Editors
 
     Private WithEvents tDriver As Windows.Forms.Timer
@@ -76,7 +76,7 @@ Module Test_Editors
         tDriver.Stop()
     End Sub
 
-    'Issue 31: a point typed inside a number goes in at the caret; leaving a box with a comma value below one
+    'A point typed inside a number goes in at the caret; leaving a box with a comma value below one
     'keeps it, and leaving one with a number past the Decimal range does not throw.
     Public Sub Test_Material_Editor_Input()
         Fresh_Folders("material_input")

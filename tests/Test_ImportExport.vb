@@ -1,4 +1,4 @@
-'Issue 9: import of parts lists (text file, clipboard, AS CSV), import configurations, export.
+'Import of parts lists (text file, clipboard, AS CSV), import configurations, export.
 Module Test_ImportExport
 
     Private Function Forms() As Global.sysalio.My.MyProject.MyForms
@@ -94,7 +94,7 @@ Module Test_ImportExport
         Check(Form_SYSALIO_Import.SYSALIO_Auto_Assign(" KVH60x120 ", "C24") = 20 And Form_SYSALIO_Import.SYSALIO_Auto_Assign("KVH60x120", "C30") = 0, "assignment found")
     End Sub
 
-    'Issue 31: the assignments dialog deletes the row shown selected at the start, and nothing with no row selected.
+    'The assignments dialog deletes the row shown selected at the start, and nothing with no row selected.
     Public Sub Test_ImportAssignments_Delete()
         Import_Form("import_asg").TextBox_Descr.Text = "Workshop"
         iImp_Config_Anz = 2 : bDelQuest = False
@@ -161,7 +161,7 @@ Module Test_ImportExport
         Check(sRows(0) = "01;1;Z,1;100,5" And sRows(2) = "03;3;Z,3;300,5", "rows: " & sRows(0))
     End Sub
 
-    'Issue 19.1: clipboard rows with two and three fields more than the first row; the extra fields are dropped.
+    'Clipboard rows with two and three fields more than the first row; the extra fields are dropped.
     Public Sub Test_Import_Clipboard_LongRows()
         Dim f As Form_SYSALIO_Import = Import_Form("import_long")
         f.CheckBox_DeleteColumnHeader.Checked = False
@@ -175,7 +175,7 @@ Module Test_ImportExport
         Check(sSYSALIO_PartsList(2, 4) = "Post" And sSYSALIO_PartsList(3, 4) = "Bar" And sSYSALIO_PartsList(3, 11) = "300", "long rows")
     End Sub
 
-    'Issue 19.3: switching the sort mode sets the column-number boxes at once (manual: those of the checked columns).
+    'Switching the sort mode sets the column-number boxes at once (manual: those of the checked columns).
     Public Sub Test_Import_SortMode()
         Dim f As Form_SYSALIO_Import = Import_Form("import_sort")
 
@@ -186,7 +186,7 @@ Module Test_ImportExport
         Check(f.TextBox_Pos.Enabled And f.TextBox_Length.Enabled And f.TextBox_HZ.Enabled = False, "manual: boxes of checked columns open")
     End Sub
 
-    'Issue 19.4: the AS import with the manual default tolerance +0/-1, run twice ("import again") with no import form made
+    'The AS import with the manual default tolerance +0/-1, run twice ("import again") with no import form made
     'before: the parts get "0 / - 1" and the default tolerance stays 3 1 0 -1.
     Public Sub Test_Import_AS_ManualTolerance()
         Fresh_PartsList("import_as_tol")
@@ -207,7 +207,7 @@ Module Test_ImportExport
         Check(sPE_Tol_Default(1) = "3" And sPE_Tol_Default(3) = "0" And sPE_Tol_Default(4) = "-1", "default tolerance: " & String.Join(" ", sPE_Tol_Default))
     End Sub
 
-    'Issue 31: an order date after today leaves the picker unticked, and leaving the picker keeps the stored date.
+    'An order date after today leaves the picker unticked, and leaving the picker keeps the stored date.
     Public Sub Test_AS_ProjectData_FutureDate()
         For i As Integer = 1 To 10 : sASteel_Import_PD(i) = "-" : Next
         sASteel_Import_PD(7) = Date.Today.AddDays(3).ToShortDateString : sAS_PD_Print = "1111111111"

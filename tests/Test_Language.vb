@@ -1,4 +1,4 @@
-'Issue 3: the language files and the lookup tables the start loads.
+'The language files and the lookup tables the start loads.
 Module Test_Language
 
     Public Sub Test_LanguageFile_Load()

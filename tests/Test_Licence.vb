@@ -1,4 +1,4 @@
-'Issue 13: registration, order form.
+'Registration, order form.
 Module Test_Licence
 
     Private sMsgBoxCaption As String

@@ -1,6 +1,6 @@
 Imports System.Drawing.Printing
 
-'Issue 8: lists are printed through frm_sysalio_print's PrintPage code onto a bitmap page.
+'Lists are printed through frm_sysalio_print's PrintPage code onto a bitmap page.
 Module Test_Print
 
     'Prints one page of the list iPrintListType (A4 landscape, 100 dpi) and returns it.
@@ -145,7 +145,7 @@ Module Test_Print
         Check(Ink_Rows(Print_Page(f, False), 60, 1110, 160, 700) > 20, "bar with a 3 mm part printed")
     End Sub
 
-    'A calculator report (area calculator, rectangle of D_calc.md) as its print button prints it.
+    'A calculator report (area calculator, a rectangle) as its print button prints it.
     Public Sub Test_Print_Report_Area()
         Fresh_Folders("print_report")
         Start_Init()
@@ -172,7 +172,7 @@ Module Test_Print
         fArea.Close()
     End Sub
 
-    'Issue 21: the preview of the parts list (landscape) shows the whole page; Mono's preview pages are portrait.
+    'The preview of the parts list (landscape) shows the whole page; Mono's preview pages are portrait.
     Public Sub Test_Print_Preview_Landscape()
         PartsList_Printed(4)
         Dim f As New frm_sysalio_print
@@ -189,7 +189,7 @@ Module Test_Print
         Check(iInk > bmp.Width / 2, "the frame's right edge on the preview page, ink rows " & iInk & " of " & bmp.Width & "x" & bmp.Height)
     End Sub
 
-    'Issue 21: shortened column headings stay inside their columns (measured bold, with the "...").
+    'Shortened column headings stay inside their columns (measured bold, with the "...").
     Public Sub Test_Print_Headings_Fit()
         PartsList_Printed(1)
         bPartsList_PrintProjectDescription = False
@@ -211,7 +211,7 @@ Module Test_Print
         Next
     End Sub
 
-    'Issue 19: with the AS project data in place of the description, the list page prints the fields switched on
+    'With the AS project data in place of the description, the list page prints the fields switched on
     'in sAS_PD_Print in slot order (landscape: slot 7 is row 1 of the third column, value at 140 + 714).
     Public Sub Test_Print_ASProjectData()
         PartsList_Printed(1)

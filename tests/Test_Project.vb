@@ -1,4 +1,4 @@
-'Issue 6: the project file (parts list) written by Project_Save and read back by Project_Load.
+'The project file (parts list) written by Project_Save and read back by Project_Load.
 Module Test_Project
 
     Public Sub Test_Project_SaveLoad()
@@ -55,7 +55,7 @@ Module Test_Project
         bStBar_UseProjectSettings = False
     End Sub
 
-    'Issue 17: the main window's handlers; tAnswer answers their dialogs as a user would.
+    'The main window's handlers; tAnswer answers their dialogs as a user would.
     Private WithEvents tAnswer As Windows.Forms.Timer
     Private sMsgCaption As String
 

@@ -1,4 +1,4 @@
-'Issue 12: general settings, exchange rates (ECB stand-in), standard and view properties.
+'General settings, exchange rates (ECB stand-in), standard and view properties.
 Module Test_Settings
 
     'The stand-in of the ECB's daily file as a file:// URL.

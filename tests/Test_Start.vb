@@ -1,4 +1,4 @@
-'Issue 3: the start on a fresh user folder, the settings ini and the licence state.
+'The start on a fresh user folder, the settings ini and the licence state.
 Module Test_Start
 
     Public Sub Test_Start_Fresh()

@@ -1,4 +1,4 @@
-'Issue 14: the value finder searches the catalogues the start loads for sizes within the tolerance.
+'The value finder searches the catalogues the start loads for sizes within the tolerance.
 Module Test_ValueFinder
 
     Function Hits(ByVal f As frm_sysalio_valuefinder) As String
@@ -47,7 +47,7 @@ Module Test_ValueFinder
         Check(Not bVF_SearchSuccessful And f.DataGridView_Hits.RowCount = 0 And f.Label_Hits.Text = sLX_ValueFinder(17) And sLX_ValueFinder(17) <> "", "no hit")
     End Sub
 
-    'Issue 20.6: m' (kg/m) stands in column 6 of the type rows, one per size and material.
+    'M' (kg/m) stands in column 6 of the type rows, one per size and material.
     Public Sub Test_ValueFinder_KgPerMetre()
         Fresh_Folders("valuefinder_kgm")
         Start_Init()

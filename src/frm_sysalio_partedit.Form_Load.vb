@@ -18,8 +18,8 @@ Partial Public Class frm_sysalio_partedit
         ' dialog.
         bPartsListPos_was_imported = False
         bPartEdit_Canceled = False
-        ' The button bar sits 1 pixel below the edit panel. The form height at 160 and 203 is
-        ' derived from this Top, so the order matters.
+        ' The button bar sits 1 pixel below the edit panel. The form height set below is derived
+        ' from this Top, so the order matters.
         Panel_PartEdit.Top = 39
         Panel_Buttonbar.Top = Panel_PartEdit.Top + Panel_PartEdit.Height + 1
 
@@ -159,7 +159,7 @@ Partial Public Class frm_sysalio_partedit
             End If
         Next
 
-        ' Stays True from here until after the display managers and combo fills at 506, covering
+        ' Stays True from here until after the display managers and combo fills below, covering
         ' every control change made in between.
         bPartEdit_Start = True
 
@@ -444,9 +444,9 @@ Partial Public Class frm_sysalio_partedit
                 End Select
                 sBezK_Tmp = ""
                 iBezK_Tmp_Auswahl = CInt(Val(sSYSALIO_PartsList(iDB_Index, 6)))
-                ' This branch compares the numeric value of column 5, while 356 and 440 compare
-                ' its text. They agree only when column 5 holds the plain digit, such as "2"
-                ' rather than "02".
+                ' This branch compares the numeric value of column 5, while the Selects on
+                ' sHAuswahl compare its text. They agree only when column 5 holds the plain
+                ' digit, such as "2" rather than "02".
                 Select Case Val(sSYSALIO_PartsList(iDB_Index, 5))
                     Case 2
                         ' Replaces the first entry of this profile's BezK table in the column 10
@@ -465,7 +465,7 @@ Partial Public Class frm_sysalio_partedit
                         sBezK_Tmp = sSYSALIO_PartsList(iDB_Index, 10)
                 End Select
                 Label_HZ_Text.Text = " " & sBezK_Tmp
-                ' The length is shown with a dot, while the tolerance label at 387 converts dots
+                ' The length is shown with a dot, while the tolerance label below converts dots
                 ' to commas.
                 TextBox_Length.Text = Replace(sSYSALIO_PartsList(iDB_Index, 11), ",", ".")
                 Label_Length_Tol.Text = " " & Replace(sSYSALIO_PartsList(iDB_Index, 14), ".", ",")

@@ -15,7 +15,7 @@ Partial Public Class frm_sysalio_partedit
 
         ' Every value starts at zero, so any branch that does not assign one leaves that mass,
         ' price or cut loss at zero rather than carrying over a value from an earlier call.
-        Dim dMass_kg As Decimal = 0, dMass_kg_HGW As Decimal = 0, dMetricMeterWeight As Decimal = 0, ipMetricMeterWeight As Integer = 0, dPrice_pMT As Decimal = 0, dCutLoss As Decimal = 0, dEPreis_Wert As Decimal = 0
+        Dim dMass_kg As Decimal = 0, dMass_kg_HGW As Decimal = 0, dBasicPrice As Decimal = 0, ipPriceUnit As Integer = 0, dPrice_pMT As Decimal = 0, dCutLoss As Decimal = 0, dEPreis_Wert As Decimal = 0
 
         ' Val reads only the leading number and uses '.' as the decimal mark, so "12,5" gives 12
         ' and empty or non-numeric text gives 0, which makes every length-based result zero.
@@ -38,11 +38,11 @@ Partial Public Class frm_sysalio_partedit
 
 
                 ' Profil aus allgemeine Stamm.
-                dMetricMeterWeight = Val(sStBar_Profil_Typ(4))
-                ipMetricMeterWeight = iStdBar_PriceUnitPointerSYSALIO
+                dBasicPrice = Val(sStBar_Profil_Typ(4))
+                ipPriceUnit = iStdBar_PriceUnitPointerSYSALIO
                 ' Field 5 picks the price formula in the Select below, and field 4 is the rate it
                 ' multiplies by.
-                ipMetricMeterWeight = Val(sStBar_Profil_Typ(5))
+                ipPriceUnit = Val(sStBar_Profil_Typ(5))
                 dMass_kg_HGW = Val(sStBar_Profil_Typ(6))
                 ' This mode keeps the stored cut loss from field 9; the general cut addition below
                 ' applies only in edit mode.
@@ -67,50 +67,50 @@ Partial Public Class frm_sysalio_partedit
                             ' 2 = 10. A geo pointer of 0 or less skips this lookup, so the figures
                             ' stay at their zero start and labels, module fields and warnings are
                             ' still updated.
-                            Dim ipMetricMeterWeightArray As Integer = Int(iSProfil_GeoPointer(iAuswahl) - 1) * Int(iSProfil_MatAnz(iAuswahl)) + Int(iSProfil_MatPointer(iAuswahl))
-                            dMetricMeterWeight = Val(sSProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 4))
-                            ipMetricMeterWeight = Val(sSProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 5))
-                            dMass_kg = Val(sSProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 6))
-                            dMass_kg_HGW = Val(sSProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 7))
-                            dCutLoss = Val(sSProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 9))
+                            Dim iTypRow As Integer = Int(iSProfil_GeoPointer(iAuswahl) - 1) * Int(iSProfil_MatAnz(iAuswahl)) + Int(iSProfil_MatPointer(iAuswahl))
+                            dBasicPrice = Val(sSProfil_Typ(iAuswahl, iTypRow, 4))
+                            ipPriceUnit = Val(sSProfil_Typ(iAuswahl, iTypRow, 5))
+                            dMass_kg = Val(sSProfil_Typ(iAuswahl, iTypRow, 6))
+                            dMass_kg_HGW = Val(sSProfil_Typ(iAuswahl, iTypRow, 7))
+                            dCutLoss = Val(sSProfil_Typ(iAuswahl, iTypRow, 9))
                         End If
 
                     Case "4"
                         If Int(iCProfil_GeoPointer(iAuswahl)) > 0 Then
-                            Dim ipMetricMeterWeightArray As Integer = Int(iCProfil_GeoPointer(iAuswahl) - 1) * Int(iCProfil_MatAnz(iAuswahl)) + Int(iCProfil_MatPointer(iAuswahl))
-                            dMetricMeterWeight = Val(sCProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 4))
-                            ipMetricMeterWeight = Val(sCProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 5))
-                            dMass_kg = Val(sCProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 6))
-                            dMass_kg_HGW = Val(sCProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 7))
-                            dCutLoss = Val(sCProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 9))
+                            Dim iTypRow As Integer = Int(iCProfil_GeoPointer(iAuswahl) - 1) * Int(iCProfil_MatAnz(iAuswahl)) + Int(iCProfil_MatPointer(iAuswahl))
+                            dBasicPrice = Val(sCProfil_Typ(iAuswahl, iTypRow, 4))
+                            ipPriceUnit = Val(sCProfil_Typ(iAuswahl, iTypRow, 5))
+                            dMass_kg = Val(sCProfil_Typ(iAuswahl, iTypRow, 6))
+                            dMass_kg_HGW = Val(sCProfil_Typ(iAuswahl, iTypRow, 7))
+                            dCutLoss = Val(sCProfil_Typ(iAuswahl, iTypRow, 9))
                         End If
 
                     Case "7"
                         If Int(iVAProfil_GeoPointer(iAuswahl)) > 0 Then
-                            Dim ipMetricMeterWeightArray As Integer = Int(iVAProfil_GeoPointer(iAuswahl) - 1) * Int(iVAProfil_MatAnz(iAuswahl)) + Int(iVAProfil_MatPointer(iAuswahl))
-                            dMetricMeterWeight = Val(sVAProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 4))
-                            ipMetricMeterWeight = Val(sVAProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 5))
-                            dMass_kg = Val(sVAProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 6))
-                            dMass_kg_HGW = Val(sVAProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 7))
-                            dCutLoss = Val(sVAProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 9))
+                            Dim iTypRow As Integer = Int(iVAProfil_GeoPointer(iAuswahl) - 1) * Int(iVAProfil_MatAnz(iAuswahl)) + Int(iVAProfil_MatPointer(iAuswahl))
+                            dBasicPrice = Val(sVAProfil_Typ(iAuswahl, iTypRow, 4))
+                            ipPriceUnit = Val(sVAProfil_Typ(iAuswahl, iTypRow, 5))
+                            dMass_kg = Val(sVAProfil_Typ(iAuswahl, iTypRow, 6))
+                            dMass_kg_HGW = Val(sVAProfil_Typ(iAuswahl, iTypRow, 7))
+                            dCutLoss = Val(sVAProfil_Typ(iAuswahl, iTypRow, 9))
                         End If
                     Case "8"
                         If Int(iAluProfil_GeoPointer(iAuswahl)) > 0 Then
-                            Dim ipMetricMeterWeightArray As Integer = Int(iAluProfil_GeoPointer(iAuswahl) - 1) * Int(iAluProfil_MatAnz(iAuswahl)) + Int(iAluProfil_MatPointer(iAuswahl))
-                            dMetricMeterWeight = Val(sAluProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 4))
-                            ipMetricMeterWeight = Val(sAluProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 5))
-                            dMass_kg = Val(sAluProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 6))
-                            dMass_kg_HGW = Val(sAluProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 7))
-                            dCutLoss = Val(sAluProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 9))
+                            Dim iTypRow As Integer = Int(iAluProfil_GeoPointer(iAuswahl) - 1) * Int(iAluProfil_MatAnz(iAuswahl)) + Int(iAluProfil_MatPointer(iAuswahl))
+                            dBasicPrice = Val(sAluProfil_Typ(iAuswahl, iTypRow, 4))
+                            ipPriceUnit = Val(sAluProfil_Typ(iAuswahl, iTypRow, 5))
+                            dMass_kg = Val(sAluProfil_Typ(iAuswahl, iTypRow, 6))
+                            dMass_kg_HGW = Val(sAluProfil_Typ(iAuswahl, iTypRow, 7))
+                            dCutLoss = Val(sAluProfil_Typ(iAuswahl, iTypRow, 9))
                         End If
                     Case "9"
                         If Int(iBrassProfil_GeoPointer(iAuswahl)) > 0 Then
-                            Dim ipMetricMeterWeightArray As Integer = Int(iBrassProfil_GeoPointer(iAuswahl) - 1) * Int(iBrassProfil_MatAnz(iAuswahl)) + Int(iBrassProfil_MatPointer(iAuswahl))
-                            dMetricMeterWeight = Val(sBrassProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 4))
-                            ipMetricMeterWeight = Val(sBrassProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 5))
-                            dMass_kg = Val(sBrassProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 6))
-                            dMass_kg_HGW = Val(sBrassProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 7))
-                            dCutLoss = Val(sBrassProfil_Typ(iAuswahl, ipMetricMeterWeightArray, 9))
+                            Dim iTypRow As Integer = Int(iBrassProfil_GeoPointer(iAuswahl) - 1) * Int(iBrassProfil_MatAnz(iAuswahl)) + Int(iBrassProfil_MatPointer(iAuswahl))
+                            dBasicPrice = Val(sBrassProfil_Typ(iAuswahl, iTypRow, 4))
+                            ipPriceUnit = Val(sBrassProfil_Typ(iAuswahl, iTypRow, 5))
+                            dMass_kg = Val(sBrassProfil_Typ(iAuswahl, iTypRow, 6))
+                            dMass_kg_HGW = Val(sBrassProfil_Typ(iAuswahl, iTypRow, 7))
+                            dCutLoss = Val(sBrassProfil_Typ(iAuswahl, iTypRow, 9))
                         End If
 
                 End Select
@@ -135,8 +135,8 @@ Partial Public Class frm_sysalio_partedit
 
         dPrice_pMT = 0
         ' A rate of zero or less, or a unit code not listed, leaves the price at 0.
-        If dMetricMeterWeight > 0 Then
-            Select Case ipMetricMeterWeight
+        If dBasicPrice > 0 Then
+            Select Case ipPriceUnit
 
                 ' Codes step by six per currency row. Codes 1 to 3 use no factor, while 7 to 9, 13
                 ' to 15, 19 to 21 and 25 to 27 divide by the factor in rows 2 to 5 of
@@ -145,43 +145,43 @@ Partial Public Class frm_sysalio_partedit
                 ' metres times rate with no mass. For example, 2 kg per metre, 1500 mm and rate 4
                 ' give 12, 0.012 and 6.
                 Case 1 ' per Kilogram
-                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dMetricMeterWeight
+                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dBasicPrice
 
                 Case 2 ' per Metre
-                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dMetricMeterWeight / 1000
+                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dBasicPrice / 1000
 
                 Case 3 ' per Piece
-                    dPrice_pMT = dPE_Length_mm / 1000 * dMetricMeterWeight
+                    dPrice_pMT = dPE_Length_mm / 1000 * dBasicPrice
 
                 Case 7 ' per Kilogram
                     ' A zero or non-numeric factor in the currency row makes this division fail
                     ' with an exception instead of giving a price.
-                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dMetricMeterWeight / Val(sCurrencyField(2, 2))
+                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dBasicPrice / Val(sCurrencyField(2, 2))
 
                 Case 8 ' per Metre
-                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dMetricMeterWeight / 1000 / Val(sCurrencyField(2, 2))
+                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dBasicPrice / 1000 / Val(sCurrencyField(2, 2))
 
                 Case 9 ' per Piece
-                    dPrice_pMT = dPE_Length_mm / 1000 * dMetricMeterWeight / Val(sCurrencyField(2, 2))
+                    dPrice_pMT = dPE_Length_mm / 1000 * dBasicPrice / Val(sCurrencyField(2, 2))
 
                 Case 13 ' per Kilogram
-                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dMetricMeterWeight / Val(sCurrencyField(3, 2))
+                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dBasicPrice / Val(sCurrencyField(3, 2))
                 Case 14 ' per Metre
-                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dMetricMeterWeight / 1000 / Val(sCurrencyField(3, 2))
+                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dBasicPrice / 1000 / Val(sCurrencyField(3, 2))
                 Case 15 ' per Piece
-                    dPrice_pMT = dPE_Length_mm / 1000 * dMetricMeterWeight / Val(sCurrencyField(3, 2))
+                    dPrice_pMT = dPE_Length_mm / 1000 * dBasicPrice / Val(sCurrencyField(3, 2))
                 Case 19 ' per Kilogram
-                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dMetricMeterWeight / Val(sCurrencyField(4, 2))
+                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dBasicPrice / Val(sCurrencyField(4, 2))
                 Case 20 ' per Metre
-                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dMetricMeterWeight / 1000 / Val(sCurrencyField(4, 2))
+                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dBasicPrice / 1000 / Val(sCurrencyField(4, 2))
                 Case 21 ' per Piece
-                    dPrice_pMT = dPE_Length_mm / 1000 * dMetricMeterWeight / Val(sCurrencyField(4, 2))
+                    dPrice_pMT = dPE_Length_mm / 1000 * dBasicPrice / Val(sCurrencyField(4, 2))
                 Case 25 ' per Kilogram
-                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dMetricMeterWeight / Val(sCurrencyField(5, 2))
+                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dBasicPrice / Val(sCurrencyField(5, 2))
                 Case 26 ' per Metre
-                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dMetricMeterWeight / 1000 / Val(sCurrencyField(5, 2))
+                    dPrice_pMT = dMass_kg_HGW * dPE_Length_mm / 1000 * dBasicPrice / 1000 / Val(sCurrencyField(5, 2))
                 Case 27 ' per Piece
-                    dPrice_pMT = dPE_Length_mm / 1000 * dMetricMeterWeight / Val(sCurrencyField(5, 2))
+                    dPrice_pMT = dPE_Length_mm / 1000 * dBasicPrice / Val(sCurrencyField(5, 2))
             End Select
         End If
 

@@ -125,31 +125,31 @@ Partial Public Class frm_sysalio_partedit
 
         If RadioButtonTol2.Checked = True Then
             Dim dLength As Decimal = Val(Replace(TextBox_Length.Text, ",", "."))
-            Dim X As Integer = ComboBox_TolClass.SelectedIndex + 1
-            If X < 1 Then X = 1
+            Dim iClass As Integer = ComboBox_TolClass.SelectedIndex + 1
+            If iClass < 1 Then iClass = 1
             Dim sFStep(5) As String
             sFStep(1) = "(f)"
             sFStep(2) = "(m)"
             sFStep(3) = "(c)"
             sFStep(4) = "(v)"
-            Dim Y As Integer = 0
-            If dLength >= 0.5 Then Y = 1
-            If dLength > 3 Then Y = 2
-            If dLength > 6 Then Y = 3
-            If dLength > 30 Then Y = 4
-            If dLength > 120 Then Y = 5
-            If dLength > 400 Then Y = 6
-            If dLength > 1000 Then Y = 7
-            If dLength > 2000 Then Y = 8
-            If dLength > 4000 Then Y = 9
-            If dLength > 8000 Then Y = 0
-            dPE_TolC_Length_Tol = dLTol_LengthField(X, Y)
+            Dim iLengthRange As Integer = 0
+            If dLength >= 0.5 Then iLengthRange = 1
+            If dLength > 3 Then iLengthRange = 2
+            If dLength > 6 Then iLengthRange = 3
+            If dLength > 30 Then iLengthRange = 4
+            If dLength > 120 Then iLengthRange = 5
+            If dLength > 400 Then iLengthRange = 6
+            If dLength > 1000 Then iLengthRange = 7
+            If dLength > 2000 Then iLengthRange = 8
+            If dLength > 4000 Then iLengthRange = 9
+            If dLength > 8000 Then iLengthRange = 0
+            dPE_TolC_Length_Tol = dLTol_LengthField(iClass, iLengthRange)
             If dPE_TolC_Length_Tol = 0 Then
-                sPE_Tol_String_Tmp = "[± n/a  " & sFStep(X) & "]"
+                sPE_Tol_String_Tmp = "[± n/a  " & sFStep(iClass) & "]"
             Else
                 sPE_Tol_String_12_OT = Replace(dPE_TolC_Length_Tol.ToString, ",", ".")
                 sPE_Tol_String_13_UT = "-" & Replace(dPE_TolC_Length_Tol.ToString, ",", ".")
-                sPE_Tol_String_Tmp = "[± " & Replace(dPE_TolC_Length_Tol.ToString, ",", ".") & "  " & sFStep(X) & "]"
+                sPE_Tol_String_Tmp = "[± " & Replace(dPE_TolC_Length_Tol.ToString, ",", ".") & "  " & sFStep(iClass) & "]"
             End If
         End If
 

@@ -11,11 +11,11 @@ Partial Public Class frm_sysalio_partedit
                 ' The key itself is always suppressed and the separator is written by code, so a
                 ' comma key yields "." and an empty field gets "0." instead of a bare ".".
                 Case 44, 46 ' , \ .
-                    Dim zeiche3 As String = .Text
-                    If zeiche3.IndexOf(".") > -1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf(".") > -1 Then
                         e.Handled = True
                     Else
-                        If zeiche3.Length = 0 Then
+                        If sText.Length = 0 Then
                             .AppendText("0.")
                             e.Handled = True
                         Else
@@ -24,10 +24,10 @@ Partial Public Class frm_sysalio_partedit
                         End If
                     End If
                 Case 48
-                    Dim zeiche2 As String = .Text
+                    Dim sText As String = .Text
                     ' Blocks a second zero only when the text is exactly "0", so "00" cannot be
                     ' typed. Zeros after other digits still pass.
-                    If zeiche2.IndexOf("0") = 0 And zeiche2.Length = 1 Then e.Handled = True
+                    If sText.IndexOf("0") = 0 And sText.Length = 1 Then e.Handled = True
                 Case 49 To 57, 8
                 ' Every other key is dropped, including letters, the minus sign and control keys
                 ' other than backspace.
@@ -75,11 +75,11 @@ Partial Public Class frm_sysalio_partedit
         With TextBox_Alpha
             Select Case Asc(e.KeyChar)
                 Case 44, 46 ' , \ .
-                    Dim zeiche3 As String = .Text
-                    If zeiche3.IndexOf(".") > -1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf(".") > -1 Then
                         e.Handled = True
                     Else
-                        If zeiche3.Length = 0 Then
+                        If sText.Length = 0 Then
                             .AppendText("0.")
                             e.Handled = True
                         Else
@@ -88,8 +88,8 @@ Partial Public Class frm_sysalio_partedit
                         End If
                     End If
                 Case 48
-                    Dim zeiche2 As String = .Text
-                    If zeiche2.IndexOf("0") = 0 And zeiche2.Length = 1 Then e.Handled = True
+                    Dim sText As String = .Text
+                    If sText.IndexOf("0") = 0 And sText.Length = 1 Then e.Handled = True
                 Case 49 To 57, 8
                 Case Else
                     e.Handled = True
@@ -131,11 +131,11 @@ Partial Public Class frm_sysalio_partedit
         With TextBox_Beta
             Select Case Asc(e.KeyChar)
                 Case 44, 46 ' , \ .
-                    Dim zeiche3 As String = .Text
-                    If zeiche3.IndexOf(".") > -1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf(".") > -1 Then
                         e.Handled = True
                     Else
-                        If zeiche3.Length = 0 Then
+                        If sText.Length = 0 Then
                             .AppendText("0.")
                             e.Handled = True
                         Else
@@ -144,8 +144,8 @@ Partial Public Class frm_sysalio_partedit
                         End If
                     End If
                 Case 48
-                    Dim zeiche2 As String = .Text
-                    If zeiche2.IndexOf("0") = 0 And zeiche2.Length = 1 Then e.Handled = True
+                    Dim sText As String = .Text
+                    If sText.IndexOf("0") = 0 And sText.Length = 1 Then e.Handled = True
                 Case 49 To 57, 8
                 Case Else
                     e.Handled = True
@@ -186,11 +186,11 @@ Partial Public Class frm_sysalio_partedit
         With TextBox_LTol1
             Select Case Asc(e.KeyChar)
                 Case 44, 46 ' , \ .
-                    Dim zeiche3 As String = .Text
-                    If zeiche3.IndexOf(".") > -1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf(".") > -1 Then
                         e.Handled = True
                     Else
-                        If zeiche3.Length = 0 Then
+                        If sText.Length = 0 Then
                             .AppendText("0.")
                             e.Handled = True
                         Else
@@ -199,8 +199,8 @@ Partial Public Class frm_sysalio_partedit
                         End If
                     End If
                 Case 48
-                    Dim zeiche2 As String = .Text
-                    If zeiche2.IndexOf("0") = 0 And zeiche2.Length = 1 Then e.Handled = True
+                    Dim sText As String = .Text
+                    If sText.IndexOf("0") = 0 And sText.Length = 1 Then e.Handled = True
                 Case 49 To 57, 8
                 Case Else
                     e.Handled = True
@@ -234,11 +234,11 @@ Partial Public Class frm_sysalio_partedit
         With TextBox_LTol2
             Select Case Asc(e.KeyChar)
                 Case 44, 46 ' , \ .
-                    Dim zeiche3 As String = .Text
-                    If zeiche3.IndexOf(".") > -1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf(".") > -1 Then
                         e.Handled = True
                     Else
-                        If zeiche3.Length = 0 Then
+                        If sText.Length = 0 Then
                             .AppendText("0.")
                             e.Handled = True
                         Else
@@ -247,8 +247,8 @@ Partial Public Class frm_sysalio_partedit
                         End If
                     End If
                 Case 48
-                    Dim zeiche2 As String = .Text
-                    If zeiche2.IndexOf("0") = 0 And zeiche2.Length = 1 Then e.Handled = True
+                    Dim sText As String = .Text
+                    If sText.IndexOf("0") = 0 And sText.Length = 1 Then e.Handled = True
                 Case 49 To 57, 8
                 Case Else
                     e.Handled = True

@@ -230,7 +230,7 @@ Partial Public Class frm_sysalio_partedit
 #End Region
 
 
-#Region "Profil Üszeim"
+#Region "Form - Profiles"
     ''' <summary>
     ''' CheckedChanged fires for the button losing its check as well as the one gaining it. The
     ''' Checked test makes only the newly selected button set iAuswahl and run Show_ProfilData.

@@ -5,7 +5,7 @@ Partial Public Class frm_sysalio_partedit
 
     Private Sub ComboBox_Mat_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_Mat.SelectedIndexChanged
         Dim MatString As String = ""
-        Dim MatID As String
+        Dim sType As String
 
 
         ' Only the profile types 2, 4, 7, 8 and 9 are handled here. For any other value the labels
@@ -25,9 +25,9 @@ Partial Public Class frm_sysalio_partedit
                 ' The table is flat, with MatAnz entries per geometry. For example, geo 3, MatAnz
                 ' 4 and mat 2 gives (3-1)*4+2 = 10. Column 1 of that row is shown as the article
                 ' code.
-                MatID = sSProfil_Typ(iAuswahl, CInt(Int((iSProfil_GeoPointer(iAuswahl) - 1) * iSProfil_MatAnz(iAuswahl)) + iSProfil_MatPointer(iAuswahl)), 1)
+                sType = sSProfil_Typ(iAuswahl, CInt(Int((iSProfil_GeoPointer(iAuswahl) - 1) * iSProfil_MatAnz(iAuswahl)) + iSProfil_MatPointer(iAuswahl)), 1)
 
-                Label_HZ_Text.Text = " " & MatID
+                Label_HZ_Text.Text = " " & sType
             Case "4" 'Hülsenprofil
                 iCProfil_MatPointer(iAuswahl) = ComboBox_Mat.SelectedIndex + 1
                 If iCProfil_GeoPointer(iAuswahl) < 1 Then iCProfil_GeoPointer(iAuswahl) = 1
@@ -35,9 +35,9 @@ Partial Public Class frm_sysalio_partedit
                 MatString = " " & Convert.ToString(ComboBox_Mat.SelectedItem)
                 If MatString.Length > 43 Then MatString = MatString.Substring(0, 42) & "..."
                 Label_MatText.Text = MatString
-                MatID = sCProfil_Typ(iAuswahl, CInt(Int((iCProfil_GeoPointer(iAuswahl) - 1) * iCProfil_MatAnz(iAuswahl)) + iCProfil_MatPointer(iAuswahl)), 1)
+                sType = sCProfil_Typ(iAuswahl, CInt(Int((iCProfil_GeoPointer(iAuswahl) - 1) * iCProfil_MatAnz(iAuswahl)) + iCProfil_MatPointer(iAuswahl)), 1)
 
-                Label_HZ_Text.Text = " " & MatID
+                Label_HZ_Text.Text = " " & sType
             Case "7" 'VA Profil
                 iVAProfil_MatPointer(iAuswahl) = ComboBox_Mat.SelectedIndex + 1
                 If iVAProfil_GeoPointer(iAuswahl) < 1 Then iVAProfil_GeoPointer(iAuswahl) = 1
@@ -45,9 +45,9 @@ Partial Public Class frm_sysalio_partedit
                 MatString = " " & Convert.ToString(ComboBox_Mat.SelectedItem)
                 If MatString.Length > 43 Then MatString = MatString.Substring(0, 42) & "..."
                 Label_MatText.Text = MatString
-                MatID = sVAProfil_Typ(iAuswahl, CInt(Int((iVAProfil_GeoPointer(iAuswahl) - 1) * iVAProfil_MatAnz(iAuswahl)) + iVAProfil_MatPointer(iAuswahl)), 1)
+                sType = sVAProfil_Typ(iAuswahl, CInt(Int((iVAProfil_GeoPointer(iAuswahl) - 1) * iVAProfil_MatAnz(iAuswahl)) + iVAProfil_MatPointer(iAuswahl)), 1)
 
-                Label_HZ_Text.Text = " " & MatID
+                Label_HZ_Text.Text = " " & sType
             Case "8" 'Alu Profil
                 iAluProfil_MatPointer(iAuswahl) = ComboBox_Mat.SelectedIndex + 1
                 If iAluProfil_GeoPointer(iAuswahl) < 1 Then iAluProfil_GeoPointer(iAuswahl) = 1
@@ -55,9 +55,9 @@ Partial Public Class frm_sysalio_partedit
                 MatString = " " & Convert.ToString(ComboBox_Mat.SelectedItem)
                 If MatString.Length > 43 Then MatString = MatString.Substring(0, 42) & "..."
                 Label_MatText.Text = MatString
-                MatID = sAluProfil_Typ(iAuswahl, CInt(Int((iAluProfil_GeoPointer(iAuswahl) - 1) * iAluProfil_MatAnz(iAuswahl)) + iAluProfil_MatPointer(iAuswahl)), 1)
+                sType = sAluProfil_Typ(iAuswahl, CInt(Int((iAluProfil_GeoPointer(iAuswahl) - 1) * iAluProfil_MatAnz(iAuswahl)) + iAluProfil_MatPointer(iAuswahl)), 1)
 
-                Label_HZ_Text.Text = " " & MatID
+                Label_HZ_Text.Text = " " & sType
             Case "9" 'Brass Profil
                 iBrassProfil_MatPointer(iAuswahl) = ComboBox_Mat.SelectedIndex + 1
                 If iBrassProfil_GeoPointer(iAuswahl) < 1 Then iBrassProfil_GeoPointer(iAuswahl) = 1
@@ -65,9 +65,9 @@ Partial Public Class frm_sysalio_partedit
                 MatString = " " & Convert.ToString(ComboBox_Mat.SelectedItem)
                 If MatString.Length > 43 Then MatString = MatString.Substring(0, 42) & "..."
                 Label_MatText.Text = MatString
-                MatID = sBrassProfil_Typ(iAuswahl, CInt(Int((iBrassProfil_GeoPointer(iAuswahl) - 1) * iBrassProfil_MatAnz(iAuswahl)) + iBrassProfil_MatPointer(iAuswahl)), 1)
+                sType = sBrassProfil_Typ(iAuswahl, CInt(Int((iBrassProfil_GeoPointer(iAuswahl) - 1) * iBrassProfil_MatAnz(iAuswahl)) + iBrassProfil_MatPointer(iAuswahl)), 1)
 
-                Label_HZ_Text.Text = " " & MatID
+                Label_HZ_Text.Text = " " & sType
         End Select
 
         ' The flag is True only while the filter is reset, and it is False again before the lists

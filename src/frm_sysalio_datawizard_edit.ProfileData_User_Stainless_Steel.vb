@@ -6,7 +6,7 @@ Partial Public Class frm_sysalio_datawizard_edit
     ''' and then shows it in the controls.
     ''' </summary>
     Private Sub Set_CProfileData_Tmp()
-        Dim music_temp, music_temp2, music_LoopEnd, music_CharPos As Integer
+        Dim i, iRow, j, k As Integer
 
         ' Any mode other than 1 or 2 loads nothing. The controls below then show whatever the sDW
         ' values already hold.
@@ -46,9 +46,9 @@ Partial Public Class frm_sysalio_datawizard_edit
                 sDW_Default_CutAdd = "1.5"
                 sDW_Default_EndAdd = "10"
                 sDW_Default_ClampAdd = "300"
-                For music_temp = 0 To 2
-                    iDW_AutoCalc(music_temp) = 0
-                Next music_temp
+                For i = 0 To 2
+                    iDW_AutoCalc(i) = 0
+                Next i
                 sDW_Typ = Nothing : ReDim sDW_Typ(12000, 20)
                 ' Column 0 is the header entry that every new profile starts with.
                 sDW_GeoTypUnit(0, 0) = "0"
@@ -74,38 +74,38 @@ Partial Public Class frm_sysalio_datawizard_edit
                 iDW_MatAnz = iCProfil_MatAnz(iDataWizard_Auswahl)
                 ' The material pointer starts at the first entry in both modes.
                 iDW_MatPointer = 0
-                For music_LoopEnd = 1 To iDW_MatAnz
-                    For music_CharPos = 0 To 40
-                        sDW_Mat(music_LoopEnd, music_CharPos) = sCProfil_Mat(iDataWizard_Auswahl, music_LoopEnd, music_CharPos)
-                    Next music_CharPos
-                Next music_LoopEnd
+                For j = 1 To iDW_MatAnz
+                    For k = 0 To 40
+                        sDW_Mat(j, k) = sCProfil_Mat(iDataWizard_Auswahl, j, k)
+                    Next k
+                Next j
                 iDW_TypAnz = iCProfil_TypAnz(iDataWizard_Auswahl)
-                music_temp2 = 0
-                For music_temp = 1 To iDW_TypAnz
-                    For music_LoopEnd = 1 To iDW_MatAnz
+                iRow = 0
+                For i = 1 To iDW_TypAnz
+                    For j = 1 To iDW_MatAnz
                         ' Type rows are stored type-major with one row per type and material, so
                         ' row = (type - 1) * MatAnz + material. With 3 materials, type 2 and
                         ' material 1 land in row 4.
-                        music_temp2 = music_temp2 + 1
-                        For music_CharPos = 0 To 20
-                            sDW_Typ(music_temp2, music_CharPos) = sCProfil_Typ(iDataWizard_Auswahl, music_temp2, music_CharPos)
-                        Next music_CharPos
-                    Next music_LoopEnd
-                Next music_temp
+                        iRow = iRow + 1
+                        For k = 0 To 20
+                            sDW_Typ(iRow, k) = sCProfil_Typ(iDataWizard_Auswahl, iRow, k)
+                        Next k
+                    Next j
+                Next i
                 iDW_GeoAnz = iCProfil_GeoAnz(iDataWizard_Auswahl)
                 ' GeoTypUnit is copied from column 1 up to GeoAnz, while GeoData below uses
                 ' columns 0 to GeoAnz - 1. Keep these two index bases apart when changing either
                 ' loop.
-                For music_LoopEnd = 0 To 3
-                    For music_temp = 1 To iDW_GeoAnz
-                        sDW_GeoTypUnit(music_LoopEnd, music_temp) = sCProfil_GeoTypUnit(iDataWizard_Auswahl, music_LoopEnd, music_temp)
-                    Next music_temp
-                Next music_LoopEnd
-                For music_temp = 1 To iDW_TypAnz
-                    For music_LoopEnd = 0 To iDW_GeoAnz - 1
-                        sDW_GeoData(music_temp, music_LoopEnd) = sCProfil_GeoData(iDataWizard_Auswahl, music_temp, music_LoopEnd)
-                    Next music_LoopEnd
-                Next music_temp
+                For j = 0 To 3
+                    For i = 1 To iDW_GeoAnz
+                        sDW_GeoTypUnit(j, i) = sCProfil_GeoTypUnit(iDataWizard_Auswahl, j, i)
+                    Next i
+                Next j
+                For i = 1 To iDW_TypAnz
+                    For j = 0 To iDW_GeoAnz - 1
+                        sDW_GeoData(i, j) = sCProfil_GeoData(iDataWizard_Auswahl, i, j)
+                    Next j
+                Next i
                 ' The stock-length flags and the length, cut, end and clamp defaults are read from
                 ' row 1, which is filled only when both TypAnz and MatAnz are at least 1.
                 sDW_DefaultChoice_LL = sDW_Typ(1, 17)
@@ -114,14 +114,14 @@ Partial Public Class frm_sysalio_datawizard_edit
                 sDW_Default_CutAdd = sDW_Typ(1, 9)
                 sDW_Default_EndAdd = sDW_Typ(1, 10)
                 sDW_Default_ClampAdd = sDW_Typ(1, 11)
-                For music_LoopEnd = 0 To 2
-                    iDW_AutoCalc(music_LoopEnd) = iCProfil_AutoCalc(iDataWizard_Auswahl, music_LoopEnd)
-                Next music_LoopEnd
-                For music_temp = 1 To iDW_TypAnz * iDW_MatAnz
-                    For music_LoopEnd = 0 To 20
-                        sDW_Typ(music_temp, music_LoopEnd) = sCProfil_Typ(iDataWizard_Auswahl, music_temp, music_LoopEnd)
-                    Next music_LoopEnd
-                Next music_temp
+                For j = 0 To 2
+                    iDW_AutoCalc(j) = iCProfil_AutoCalc(iDataWizard_Auswahl, j)
+                Next j
+                For i = 1 To iDW_TypAnz * iDW_MatAnz
+                    For j = 0 To 20
+                        sDW_Typ(i, j) = sCProfil_Typ(iDataWizard_Auswahl, i, j)
+                    Next j
+                Next i
 
         End Select
 
@@ -160,7 +160,7 @@ Partial Public Class frm_sysalio_datawizard_edit
     ''' the same change in the other, because both fill the same sDW fields and controls.
     ''' </summary>
     Private Sub Set_VAProfileData_Tmp()
-        Dim music_temp, music_temp2, music_LoopEnd, music_CharPos As Integer
+        Dim i, iRow, j, k As Integer
 
         Select Case iDataWizard_Mode
             Case 1
@@ -194,9 +194,9 @@ Partial Public Class frm_sysalio_datawizard_edit
                 sDW_Default_CutAdd = "1.5"
                 sDW_Default_EndAdd = "10"
                 sDW_Default_ClampAdd = "300"
-                For music_temp = 0 To 2
-                    iDW_AutoCalc(music_temp) = 0
-                Next music_temp
+                For i = 0 To 2
+                    iDW_AutoCalc(i) = 0
+                Next i
                 sDW_Typ = Nothing : ReDim sDW_Typ(12000, 20)
                 sDW_GeoTypUnit(0, 0) = "0"
                 sDW_GeoTypUnit(1, 0) = "Bez"
@@ -218,34 +218,34 @@ Partial Public Class frm_sysalio_datawizard_edit
                 iDW_Standard_Start = iVAProfil_Standard_Start(iDataWizard_Auswahl)
                 iDW_MatAnz = iVAProfil_MatAnz(iDataWizard_Auswahl)
                 iDW_MatPointer = 0
-                For music_LoopEnd = 1 To iDW_MatAnz
-                    For music_CharPos = 0 To 40
-                        sDW_Mat(music_LoopEnd, music_CharPos) = sVAProfil_Mat(iDataWizard_Auswahl, music_LoopEnd, music_CharPos)
-                    Next music_CharPos
-                Next music_LoopEnd
+                For j = 1 To iDW_MatAnz
+                    For k = 0 To 40
+                        sDW_Mat(j, k) = sVAProfil_Mat(iDataWizard_Auswahl, j, k)
+                    Next k
+                Next j
                 iDW_TypAnz = iVAProfil_TypAnz(iDataWizard_Auswahl)
-                music_temp2 = 0
-                For music_temp = 1 To iDW_TypAnz
-                    For music_LoopEnd = 1 To iDW_MatAnz
+                iRow = 0
+                For i = 1 To iDW_TypAnz
+                    For j = 1 To iDW_MatAnz
                         ' Type rows are stored type-major with one row per type and material, so
                         ' row = (type - 1) * MatAnz + material.
-                        music_temp2 = music_temp2 + 1
-                        For music_CharPos = 0 To 20
-                            sDW_Typ(music_temp2, music_CharPos) = sVAProfil_Typ(iDataWizard_Auswahl, music_temp2, music_CharPos)
-                        Next music_CharPos
-                    Next music_LoopEnd
-                Next music_temp
+                        iRow = iRow + 1
+                        For k = 0 To 20
+                            sDW_Typ(iRow, k) = sVAProfil_Typ(iDataWizard_Auswahl, iRow, k)
+                        Next k
+                    Next j
+                Next i
                 iDW_GeoAnz = iVAProfil_GeoAnz(iDataWizard_Auswahl)
-                For music_LoopEnd = 0 To 3
-                    For music_temp = 1 To iDW_GeoAnz
-                        sDW_GeoTypUnit(music_LoopEnd, music_temp) = sVAProfil_GeoTypUnit(iDataWizard_Auswahl, music_LoopEnd, music_temp)
-                    Next music_temp
-                Next music_LoopEnd
-                For music_temp = 1 To iDW_TypAnz
-                    For music_LoopEnd = 0 To iDW_GeoAnz - 1
-                        sDW_GeoData(music_temp, music_LoopEnd) = sVAProfil_GeoData(iDataWizard_Auswahl, music_temp, music_LoopEnd)
-                    Next music_LoopEnd
-                Next music_temp
+                For j = 0 To 3
+                    For i = 1 To iDW_GeoAnz
+                        sDW_GeoTypUnit(j, i) = sVAProfil_GeoTypUnit(iDataWizard_Auswahl, j, i)
+                    Next i
+                Next j
+                For i = 1 To iDW_TypAnz
+                    For j = 0 To iDW_GeoAnz - 1
+                        sDW_GeoData(i, j) = sVAProfil_GeoData(iDataWizard_Auswahl, i, j)
+                    Next j
+                Next i
                 ' These defaults come from row 1, which is filled only when both TypAnz and MatAnz
                 ' are at least 1.
                 sDW_DefaultChoice_LL = sDW_Typ(1, 17)
@@ -254,14 +254,14 @@ Partial Public Class frm_sysalio_datawizard_edit
                 sDW_Default_CutAdd = sDW_Typ(1, 9)
                 sDW_Default_EndAdd = sDW_Typ(1, 10)
                 sDW_Default_ClampAdd = sDW_Typ(1, 11)
-                For music_LoopEnd = 0 To 2
-                    iDW_AutoCalc(music_LoopEnd) = iVAProfil_AutoCalc(iDataWizard_Auswahl, music_LoopEnd)
-                Next music_LoopEnd
-                For music_temp = 1 To iDW_TypAnz * iDW_MatAnz
-                    For music_LoopEnd = 0 To 20
-                        sDW_Typ(music_temp, music_LoopEnd) = sVAProfil_Typ(iDataWizard_Auswahl, music_temp, music_LoopEnd)
-                    Next music_LoopEnd
-                Next music_temp
+                For j = 0 To 2
+                    iDW_AutoCalc(j) = iVAProfil_AutoCalc(iDataWizard_Auswahl, j)
+                Next j
+                For i = 1 To iDW_TypAnz * iDW_MatAnz
+                    For j = 0 To 20
+                        sDW_Typ(i, j) = sVAProfil_Typ(iDataWizard_Auswahl, i, j)
+                    Next j
+                Next i
 
         End Select
 
@@ -295,7 +295,7 @@ Partial Public Class frm_sysalio_datawizard_edit
     ''' Same as Set_VAProfileData_Tmp but reads the steel (S) profile tables.
     ''' </summary>
     Private Sub Set_SProfileData_Tmp()
-        Dim music_temp, music_temp2, music_LoopEnd, music_CharPos As Integer
+        Dim i, iRow, j, k As Integer
 
         Select Case iDataWizard_Mode
             Case 1
@@ -325,9 +325,9 @@ Partial Public Class frm_sysalio_datawizard_edit
                 sDW_Default_CutAdd = "1.5"
                 sDW_Default_EndAdd = "10"
                 sDW_Default_ClampAdd = "300"
-                For music_temp = 0 To 2
-                    iDW_AutoCalc(music_temp) = 0
-                Next music_temp
+                For i = 0 To 2
+                    iDW_AutoCalc(i) = 0
+                Next i
                 sDW_Typ = Nothing : ReDim sDW_Typ(12000, 20)
                 sDW_GeoTypUnit(0, 0) = "0"
                 sDW_GeoTypUnit(1, 0) = "Bez"
@@ -348,46 +348,46 @@ Partial Public Class frm_sysalio_datawizard_edit
                 iDW_Standard_Start = iSProfil_Standard_Start(iDataWizard_Auswahl)
                 iDW_MatAnz = iSProfil_MatAnz(iDataWizard_Auswahl)
                 iDW_MatPointer = 0
-                For music_LoopEnd = 1 To iDW_MatAnz
-                    For music_CharPos = 0 To 40
-                        sDW_Mat(music_LoopEnd, music_CharPos) = sSProfil_Mat(iDataWizard_Auswahl, music_LoopEnd, music_CharPos)
-                    Next music_CharPos
-                Next music_LoopEnd
+                For j = 1 To iDW_MatAnz
+                    For k = 0 To 40
+                        sDW_Mat(j, k) = sSProfil_Mat(iDataWizard_Auswahl, j, k)
+                    Next k
+                Next j
                 iDW_TypAnz = iSProfil_TypAnz(iDataWizard_Auswahl)
-                music_temp2 = 0
-                For music_temp = 1 To iDW_TypAnz
-                    For music_LoopEnd = 1 To iDW_MatAnz
-                        music_temp2 = music_temp2 + 1
-                        For music_CharPos = 0 To 20
-                            sDW_Typ(music_temp2, music_CharPos) = sSProfil_Typ(iDataWizard_Auswahl, music_temp2, music_CharPos)
-                        Next music_CharPos
-                    Next music_LoopEnd
-                Next music_temp
+                iRow = 0
+                For i = 1 To iDW_TypAnz
+                    For j = 1 To iDW_MatAnz
+                        iRow = iRow + 1
+                        For k = 0 To 20
+                            sDW_Typ(iRow, k) = sSProfil_Typ(iDataWizard_Auswahl, iRow, k)
+                        Next k
+                    Next j
+                Next i
                 iDW_GeoAnz = iSProfil_GeoAnz(iDataWizard_Auswahl)
-                For music_LoopEnd = 0 To 3
-                    For music_temp = 1 To iDW_GeoAnz
-                        sDW_GeoTypUnit(music_LoopEnd, music_temp) = sSProfil_GeoTypUnit(iDataWizard_Auswahl, music_LoopEnd, music_temp)
-                    Next music_temp
-                Next music_LoopEnd
-                For music_temp = 1 To iDW_TypAnz
-                    For music_LoopEnd = 0 To iDW_GeoAnz - 1
-                        sDW_GeoData(music_temp, music_LoopEnd) = sSProfil_GeoData(iDataWizard_Auswahl, music_temp, music_LoopEnd)
-                    Next music_LoopEnd
-                Next music_temp
+                For j = 0 To 3
+                    For i = 1 To iDW_GeoAnz
+                        sDW_GeoTypUnit(j, i) = sSProfil_GeoTypUnit(iDataWizard_Auswahl, j, i)
+                    Next i
+                Next j
+                For i = 1 To iDW_TypAnz
+                    For j = 0 To iDW_GeoAnz - 1
+                        sDW_GeoData(i, j) = sSProfil_GeoData(iDataWizard_Auswahl, i, j)
+                    Next j
+                Next i
                 sDW_DefaultChoice_LL = sDW_Typ(1, 17)
                 sDW_Default_LL_mm = sDW_Typ(1, 18)
                 sDW_Default_LLmin = sDW_Typ(1, 8)
                 sDW_Default_CutAdd = sDW_Typ(1, 9)
                 sDW_Default_EndAdd = sDW_Typ(1, 10)
                 sDW_Default_ClampAdd = sDW_Typ(1, 11)
-                For music_LoopEnd = 0 To 2
-                    iDW_AutoCalc(music_LoopEnd) = iSProfil_AutoCalc(iDataWizard_Auswahl, music_LoopEnd)
-                Next music_LoopEnd
-                For music_temp = 1 To iDW_TypAnz * iDW_MatAnz
-                    For music_LoopEnd = 0 To 20
-                        sDW_Typ(music_temp, music_LoopEnd) = sSProfil_Typ(iDataWizard_Auswahl, music_temp, music_LoopEnd)
-                    Next music_LoopEnd
-                Next music_temp
+                For j = 0 To 2
+                    iDW_AutoCalc(j) = iSProfil_AutoCalc(iDataWizard_Auswahl, j)
+                Next j
+                For i = 1 To iDW_TypAnz * iDW_MatAnz
+                    For j = 0 To 20
+                        sDW_Typ(i, j) = sSProfil_Typ(iDataWizard_Auswahl, i, j)
+                    Next j
+                Next i
 
         End Select
 

@@ -470,8 +470,8 @@ Mark02:
         Call Get_LL()
         ' Get_LL has already shown its own message on failure, so this only needs to exit.
         If iDW_Length_InputError > 0 Then Exit Sub
-        Dim ettworter As MsgBoxResult = MsgBox(sLX_MSG(156, 2).Replace("#1", "« " & sDW_Bez & " »"), MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sLX_MSG(156, 1))
-        If ettworter = MsgBoxResult.Ok Then
+        Dim mbResult As MsgBoxResult = MsgBox(sLX_MSG(156, 2).Replace("#1", "« " & sDW_Bez & " »"), MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sLX_MSG(156, 1))
+        If mbResult = MsgBoxResult.Ok Then
             ' The long date text is parsed back into a Date using the current culture, so the
             ' stamp holds the day only, with the time at midnight.
             Dim iDisDate As Date = Now.ToLongDateString
@@ -496,8 +496,8 @@ Mark02:
     End Sub
 
     Private Sub Button_SetAll_LLmin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SetAll_LLmin.Click
-        Dim ettworter As MsgBoxResult = MsgBox(sLX_MSG(158, 2).Replace("#1", "« " & sDW_Bez & " »"), MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sLX_MSG(158, 1))
-        If ettworter = MsgBoxResult.Ok Then
+        Dim mbResult As MsgBoxResult = MsgBox(sLX_MSG(158, 2).Replace("#1", "« " & sDW_Bez & " »"), MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sLX_MSG(158, 1))
+        If mbResult = MsgBoxResult.Ok Then
             Dim iDisDate As Date = Now.ToLongDateString
             For i = 1 To iDW_TypAnz * iDW_MatAnz
                 ' Writes the text as it was last copied on KeyUp, unchanged.
@@ -511,8 +511,8 @@ Mark02:
     End Sub
 
     Private Sub Button_SetAll_CutAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SetAll_CutAdd.Click
-        Dim ettworter As MsgBoxResult = MsgBox(sLX_MSG(159, 2).Replace("#1", "« " & sDW_Bez & " »"), MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sLX_MSG(159, 1))
-        If ettworter = MsgBoxResult.Ok Then
+        Dim mbResult As MsgBoxResult = MsgBox(sLX_MSG(159, 2).Replace("#1", "« " & sDW_Bez & " »"), MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sLX_MSG(159, 1))
+        If mbResult = MsgBoxResult.Ok Then
             Dim iDisDate As Date = Now.ToLongDateString
             For i = 1 To iDW_TypAnz * iDW_MatAnz
                 sDW_Typ(i, 9) = sDW_Default_CutAdd
@@ -525,8 +525,8 @@ Mark02:
     End Sub
 
     Private Sub Button_SetAll_EndAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SetAll_EndAdd.Click
-        Dim ettworter As MsgBoxResult = MsgBox(sLX_MSG(160, 2).Replace("#1", "« " & sDW_Bez & " »"), MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sLX_MSG(160, 1))
-        If ettworter = MsgBoxResult.Ok Then
+        Dim mbResult As MsgBoxResult = MsgBox(sLX_MSG(160, 2).Replace("#1", "« " & sDW_Bez & " »"), MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sLX_MSG(160, 1))
+        If mbResult = MsgBoxResult.Ok Then
             Dim iDisDate As Date = Now.ToLongDateString
             For i = 1 To iDW_TypAnz * iDW_MatAnz
                 sDW_Typ(i, 10) = sDW_Default_EndAdd
@@ -541,8 +541,8 @@ Mark02:
     Private Sub Button_SetAll_HZ_short_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SetAll_HZ_short.Click
         ' Kept so that Cancel can put the old short code back in the box.
         Dim sOld As String = sDW_BezK
-        Dim ettworter As MsgBoxResult = MsgBox(sLX_MSG(149, 2).Replace("#1", "« " & sDW_Bez & " »"), MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sLX_MSG(149, 1))
-        If ettworter = MsgBoxResult.Ok Then
+        Dim mbResult As MsgBoxResult = MsgBox(sLX_MSG(149, 2).Replace("#1", "« " & sDW_Bez & " »"), MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sLX_MSG(149, 1))
+        If mbResult = MsgBoxResult.Ok Then
             For i = 1 To iDW_TypAnz * iDW_MatAnz
                 ' Replace swaps every occurrence of the old short code inside the text, not only a
                 ' whole-name match.

@@ -474,7 +474,7 @@ Mark02:
         If mbResult = MsgBoxResult.Ok Then
             ' The long date text is parsed back into a Date using the current culture, so the
             ' stamp holds the day only, with the time at midnight.
-            Dim iDisDate As Date = Now.ToLongDateString
+            Dim dDate As Date = Now.ToLongDateString
             ' Entries are 1-based, one per type and material pair. If the count is zero, no entry
             ' changes, but the save and the success message still run.
             For i = 1 To iDW_TypAnz * iDW_MatAnz
@@ -487,7 +487,7 @@ Mark02:
                     sDW_Typ(i, 18) = "0"
                 End If
                 ' Column 15 holds the change date of each entry.
-                sDW_Typ(i, 15) = iDisDate
+                sDW_Typ(i, 15) = dDate
             Next i
             Call Fill_DGV_HZ()
             Call Button_Manager_SaveDB()
@@ -498,11 +498,11 @@ Mark02:
     Private Sub Button_SetAll_LLmin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SetAll_LLmin.Click
         Dim mbResult As MsgBoxResult = MsgBox(sLX_MSG(158, 2).Replace("#1", "« " & sDW_Bez & " »"), MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sLX_MSG(158, 1))
         If mbResult = MsgBoxResult.Ok Then
-            Dim iDisDate As Date = Now.ToLongDateString
+            Dim dDate As Date = Now.ToLongDateString
             For i = 1 To iDW_TypAnz * iDW_MatAnz
                 ' Writes the text as it was last copied on KeyUp, unchanged.
                 sDW_Typ(i, 8) = sDW_Default_LLmin
-                sDW_Typ(i, 15) = iDisDate
+                sDW_Typ(i, 15) = dDate
             Next i
             Call Fill_DGV_HZ()
             Call Button_Manager_SaveDB()
@@ -513,10 +513,10 @@ Mark02:
     Private Sub Button_SetAll_CutAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SetAll_CutAdd.Click
         Dim mbResult As MsgBoxResult = MsgBox(sLX_MSG(159, 2).Replace("#1", "« " & sDW_Bez & " »"), MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sLX_MSG(159, 1))
         If mbResult = MsgBoxResult.Ok Then
-            Dim iDisDate As Date = Now.ToLongDateString
+            Dim dDate As Date = Now.ToLongDateString
             For i = 1 To iDW_TypAnz * iDW_MatAnz
                 sDW_Typ(i, 9) = sDW_Default_CutAdd
-                sDW_Typ(i, 15) = iDisDate
+                sDW_Typ(i, 15) = dDate
             Next i
             Call Fill_DGV_HZ()
             Call Button_Manager_SaveDB()
@@ -527,10 +527,10 @@ Mark02:
     Private Sub Button_SetAll_EndAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SetAll_EndAdd.Click
         Dim mbResult As MsgBoxResult = MsgBox(sLX_MSG(160, 2).Replace("#1", "« " & sDW_Bez & " »"), MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sLX_MSG(160, 1))
         If mbResult = MsgBoxResult.Ok Then
-            Dim iDisDate As Date = Now.ToLongDateString
+            Dim dDate As Date = Now.ToLongDateString
             For i = 1 To iDW_TypAnz * iDW_MatAnz
                 sDW_Typ(i, 10) = sDW_Default_EndAdd
-                sDW_Typ(i, 15) = iDisDate
+                sDW_Typ(i, 15) = dDate
             Next i
             Call Fill_DGV_HZ()
             Call Button_Manager_SaveDB()

@@ -11,26 +11,26 @@ Partial Public Class frm_sysalio_datawizard_dim
 
         ' 0 means the input is valid, 1 means the name is empty or "-", and 2 means another type
         ' already uses the name.
-        Dim bDoBreak As Integer = 0
+        Dim iInputError As Integer = 0
 
         ' Fehler Typ Bez
         Get_Data()
         ' A lone "-" is rejected like an empty name.
         If TextBox_Bez.Text = "" Or TextBox_Bez.Text = "-" Then
-            bDoBreak = 1
+            iInputError = 1
         Else ' Doppelte Bezeichnung
             For i As Integer = 1 To iDW_TypAnz
                 ' When editing (mode 3), the type's own row is skipped, so saving without renaming is
                 ' not reported as a duplicate. The comparison is exact, so names differing only in
                 ' case or spaces count as distinct.
                 If TextBox_Bez.Text = sDW_GeoData(i, 0) And Not (i = iDW_Dim_Index And iDataWizard_Dim_Mode = 3) Then
-                    bDoBreak = 2
+                    iInputError = 2
                     Exit For
                 End If
             Next
         End If
 
-        If bDoBreak = 0 Then
+        If iInputError = 0 Then
             ' Übernahme der Masse in einen neuen Geometrietyp
             If iDataWizard_Dim_Mode = 3 Then ' Neuer Typ
                 ' Each type owns a block of iDW_MatAnz label rows. For example, with 3 materials
@@ -49,7 +49,7 @@ Partial Public Class frm_sysalio_datawizard_dim
             bDW_Dim_Changed = True
         End If
 
-        Select Case bDoBreak
+        Select Case iInputError
             Case 1
                 ' Focus and selection are set before the message box, so after it closes the user
                 ' can retype the name at once.

@@ -34,10 +34,10 @@ Partial Class frm_sysalio_datawizard_dim
                 ' character it cannot read, so pasted "12,5" would give 12; the comma is swapped
                 ' first. Val returns a Double, which is converted to Decimal here.
                 Try
-                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
+                    Dim dValue As Decimal = Val(Replace(.Text, ",", "."))
                     ' Decimal.ToString follows the current culture, which may write a comma; swapping
                     ' it back keeps the stored text point-based in every locale.
-                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                    .Text = Replace(dValue.ToString, ",", ".")
                 Catch ex As OverflowException
                 End Try
 
@@ -128,9 +128,9 @@ Partial Class frm_sysalio_datawizard_dim
 
                 ' Comma swapped before Val, which only knows the period.
                 Try
-                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
+                    Dim dValue As Decimal = Val(Replace(.Text, ",", "."))
                     ' Culture may format with a comma; it is turned back into a point.
-                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                    .Text = Replace(dValue.ToString, ",", ".")
                 Catch ex As OverflowException
                 End Try
 
@@ -202,8 +202,8 @@ Partial Class frm_sysalio_datawizard_dim
                 End If
 
                 Try
-                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                    Dim dValue As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dValue.ToString, ",", ".")
                 Catch ex As OverflowException
                 End Try
 
@@ -275,8 +275,8 @@ Partial Class frm_sysalio_datawizard_dim
                 End If
 
                 Try
-                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                    Dim dValue As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dValue.ToString, ",", ".")
                 Catch ex As OverflowException
                 End Try
 
@@ -348,8 +348,8 @@ Partial Class frm_sysalio_datawizard_dim
                 End If
 
                 Try
-                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                    Dim dValue As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dValue.ToString, ",", ".")
                 Catch ex As OverflowException
                 End Try
 
@@ -421,8 +421,8 @@ Partial Class frm_sysalio_datawizard_dim
                 End If
 
                 Try
-                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                    Dim dValue As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dValue.ToString, ",", ".")
                 Catch ex As OverflowException
                 End Try
 
@@ -494,8 +494,8 @@ Partial Class frm_sysalio_datawizard_dim
                 End If
 
                 Try
-                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                    Dim dValue As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dValue.ToString, ",", ".")
                 Catch ex As OverflowException
                 End Try
 
@@ -567,8 +567,8 @@ Partial Class frm_sysalio_datawizard_dim
                 End If
 
                 Try
-                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                    Dim dValue As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dValue.ToString, ",", ".")
                 Catch ex As OverflowException
                 End Try
 
@@ -640,8 +640,8 @@ Partial Class frm_sysalio_datawizard_dim
                 End If
 
                 Try
-                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                    Dim dValue As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dValue.ToString, ",", ".")
                 Catch ex As OverflowException
                 End Try
 
@@ -713,8 +713,8 @@ Partial Class frm_sysalio_datawizard_dim
                 End If
 
                 Try
-                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                    Dim dValue As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dValue.ToString, ",", ".")
                 Catch ex As OverflowException
                 End Try
 
@@ -786,8 +786,8 @@ Partial Class frm_sysalio_datawizard_dim
                 End If
 
                 Try
-                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                    Dim dValue As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dValue.ToString, ",", ".")
                 Catch ex As OverflowException
                 End Try
 
@@ -859,8 +859,8 @@ Partial Class frm_sysalio_datawizard_dim
                 End If
 
                 Try
-                    Dim curDblBreite As Decimal = Val(Replace(.Text, ",", "."))
-                    .Text = Replace(curDblBreite.ToString, ",", ".")
+                    Dim dValue As Decimal = Val(Replace(.Text, ",", "."))
+                    .Text = Replace(dValue.ToString, ",", ".")
                 Catch ex As OverflowException
                 End Try
 

@@ -254,10 +254,10 @@ Mark02:
                 End If
             End If
             Try
-                Dim sValue1 As Decimal = Val(Replace(.Text, ",", "."))
+                Dim dValue As Decimal = Val(Replace(.Text, ",", "."))
                 ' Decimal.ToString follows the current culture and may produce a comma, so it is
                 ' turned back into a point.
-                .Text = Replace(sValue1.ToString, ",", ".")
+                .Text = Replace(dValue.ToString, ",", ".")
             Catch ex As OverflowException
             End Try
             sDW_Default_LL_mm = .Text
@@ -321,8 +321,8 @@ Mark02:
                 End If
             End If
             Try
-                Dim sValue1 As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(sValue1.ToString, ",", ".")
+                Dim dValue As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(dValue.ToString, ",", ".")
             Catch ex As OverflowException
             End Try
             sDW_Default_LLmin = .Text
@@ -386,8 +386,8 @@ Mark02:
                 End If
             End If
             Try
-                Dim sValue1 As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(sValue1.ToString, ",", ".")
+                Dim dValue As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(dValue.ToString, ",", ".")
             Catch ex As OverflowException
             End Try
             sDW_Default_CutAdd = .Text
@@ -450,8 +450,8 @@ Mark02:
                 End If
             End If
             Try
-                Dim sValue1 As Decimal = Val(Replace(.Text, ",", "."))
-                .Text = Replace(sValue1.ToString, ",", ".")
+                Dim dValue As Decimal = Val(Replace(.Text, ",", "."))
+                .Text = Replace(dValue.ToString, ",", ".")
             Catch ex As OverflowException
             End Try
             sDW_Default_EndAdd = .Text

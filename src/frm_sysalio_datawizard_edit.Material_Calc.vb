@@ -101,8 +101,8 @@ Partial Public Class frm_sysalio_datawizard_edit
         Dim dPreisFaktor As Decimal = 0.0
         Dim dPreisFaktor2 As Decimal = 0.0
         Dim dPreis As Decimal = 0.0
-        Dim dTypTNr As Date
-        dTypTNr = Now().ToLongDateString
+        Dim dDate As Date
+        dDate = Now().ToLongDateString
 
         ' Snapshot of the type rows before iDW_MatAnz grows and the stride changes. sTemp is fixed
         ' at 12000 rows, so more type rows overflow it.
@@ -183,7 +183,7 @@ Partial Public Class frm_sysalio_datawizard_edit
                                 ' Column 6 is already set because z runs upward.
                                 sDW_Typ(i, 7) = sDW_Typ(i, 6)
                             End If
-                        Case 15 : sDW_Typ(i, 15) = dTypTNr
+                        Case 15 : sDW_Typ(i, 15) = dDate
                         ' Other columns come from the previous row, the last old material of the
                         ' same type.
                         Case Else : sDW_Typ(i, z) = sDW_Typ(i - 1, z)

@@ -136,9 +136,9 @@ Partial Public Class frm_sysalio_datawizard_edit
                         If sLengths.Length > 1 Then
                             ' Same custom length as in the rebuild branch: field 18 in millimetres
                             ' divided by 1000.
-                            sLengths = sLengths & "; " & Replace((CDbl(Val(sDW_Typ(j, 18)) / 1000)).ToString, ".", ",") & " m"
+                            sLengths = sLengths & "; " & Replace((Val(sDW_Typ(j, 18)) / 1000).ToString, ".", ",") & " m"
                         Else
-                            sLengths = Replace((CDbl(Val(sDW_Typ(j, 18)) / 1000)).ToString, ".", ",") & " m"
+                            sLengths = Replace((Val(sDW_Typ(j, 18)) / 1000).ToString, ".", ",") & " m"
                         End If
                     End If
 
@@ -263,9 +263,9 @@ Partial Public Class frm_sysalio_datawizard_edit
                     If sDW_Typ(iGridIndex, 17).Substring(11, 1) = "1" Then
 
                         If sLengths.Length > 1 Then
-                            sLengths = sLengths & "; " & Replace((CDbl(Val(sDW_Typ(iGridIndex, 18)) / 1000)).ToString, ".", ",") & " m"
+                            sLengths = sLengths & "; " & Replace((Val(sDW_Typ(iGridIndex, 18)) / 1000).ToString, ".", ",") & " m"
                         Else
-                            sLengths = Replace((CDbl(Val(sDW_Typ(iGridIndex, 18)) / 1000)).ToString, ".", ",") & " m"
+                            sLengths = Replace((Val(sDW_Typ(iGridIndex, 18)) / 1000).ToString, ".", ",") & " m"
                         End If
 
                     End If
@@ -524,9 +524,9 @@ Partial Public Class frm_sysalio_datawizard_edit
                     ' character and gives 0 for text without a number.
                     If sDW_Typ(i, 17).Substring(11, 1) = "1" Then
                         If sLengths.Length > 1 Then
-                            sLengths = sLengths & "; " & Replace((CDbl(Val(sDW_Typ(i, 18)) / 1000)).ToString, ".", ",") & " m"
+                            sLengths = sLengths & "; " & Replace((Val(sDW_Typ(i, 18)) / 1000).ToString, ".", ",") & " m"
                         Else
-                            sLengths = Replace((CDbl(Val(sDW_Typ(i, 18)) / 1000)).ToString, ".", ",") & " m"
+                            sLengths = Replace((Val(sDW_Typ(i, 18)) / 1000).ToString, ".", ",") & " m"
                         End If
                     End If
 

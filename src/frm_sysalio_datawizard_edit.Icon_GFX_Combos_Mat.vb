@@ -188,9 +188,8 @@ Partial Public Class frm_sysalio_datawizard_edit
         If (e.State And DrawItemState.HotLight) Or (e.State And DrawItemState.Selected) Then
             e.DrawBackground()
         Else
-            Dim bgcolor = IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke)
-            Dim bgbrush As Color = bgcolor
-            Using bgFill As New SolidBrush(bgbrush)
+            Dim bgcolor As Color = IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke)
+            Using bgFill As New SolidBrush(bgcolor)
                 e.Graphics.FillRectangle(bgFill, e.Bounds)
             End Using
         End If
@@ -283,9 +282,8 @@ Partial Public Class frm_sysalio_datawizard_edit
         If (e.State And DrawItemState.HotLight) Or (e.State And DrawItemState.Selected) Then
             e.DrawBackground()
         Else
-            Dim bgcolor = IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke)
-            Dim bgbrush As Color = bgcolor
-            Using bgFill As New SolidBrush(bgbrush)
+            Dim bgcolor As Color = IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke)
+            Using bgFill As New SolidBrush(bgcolor)
                 e.Graphics.FillRectangle(bgFill, e.Bounds)
             End Using
         End If

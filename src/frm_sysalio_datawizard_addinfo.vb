@@ -91,7 +91,7 @@ Public Class frm_sysalio_datawizard_addinfo
     End Sub
 
     Private Sub Fill_ComboBox_Typ()
-        Dim ExistingExistNot As Boolean = False
+        Dim bExists As Boolean = False
         With ComboBox_Typ
             .Items.Clear()
             .Items.Add("      " & sTechnical_Values(1, 1))
@@ -102,12 +102,12 @@ Public Class frm_sysalio_datawizard_addinfo
             iDW_AddInfo_Exists(2) = 0
 
             For i = 3 To iTechnical_Values_Count
-                ExistingExistNot = False
+                bExists = False
                 For x = 1 To iDW_GeoAnz - 1
-                    If sDW_GeoTypUnit(0, x) = i Then ExistingExistNot = True
+                    If sDW_GeoTypUnit(0, x) = i Then bExists = True
                 Next
 
-                If ExistingExistNot = False Then
+                If bExists = False Then
                     .Items.Add("      " & sTechnical_Values(i, 1) & " " & sTechnical_Values(i, 2))
                     iDW_AddInfo_Exists(i) = 0
                 Else

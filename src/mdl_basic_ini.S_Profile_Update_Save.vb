@@ -109,9 +109,9 @@ Partial Module mdl_basic_ini
 			sDB_Field(iLine, 4) = "MC-Set:"
 			sDB_Field(iLine, 5) = CType(iSProfil_MiterCutSet(iProfilCnt), String)
 			sDB_Field(iLine, 6) = "Icon:"
-			sDB_Field(iLine, 7) = CType(sSProfil_IconFile(iProfilCnt), String)
+			sDB_Field(iLine, 7) = sSProfil_IconFile(iProfilCnt)
 			sDB_Field(iLine, 8) = "GFX:"
-			sDB_Field(iLine, 9) = CType(sSProfil_GFX(iProfilCnt), String)
+			sDB_Field(iLine, 9) = sSProfil_GFX(iProfilCnt)
 			sDB_Field(iLine, 10) = "S-AqTyp:"
 			sDB_Field(iLine, 11) = CType(iSProfil_Standard_AqTyp(iProfilCnt), String)
 			sDB_Field(iLine, 12) = "S-Dec:"
@@ -124,8 +124,8 @@ Partial Module mdl_basic_ini
 			sDB_Field(iLine + 1, 0) = "A"
 
 			For iTypCnt = 1 To 28
-				sDB_Field(iLine, iTypCnt) = CType(sSProfil_Bez(iProfilCnt, iTypCnt), String)
-				sDB_Field(iLine + 1, iTypCnt) = CType(sSProfil_BezK(iProfilCnt, iTypCnt), String)
+				sDB_Field(iLine, iTypCnt) = sSProfil_Bez(iProfilCnt, iTypCnt)
+				sDB_Field(iLine + 1, iTypCnt) = sSProfil_BezK(iProfilCnt, iTypCnt)
 			Next
 			sDB_Field(iLine + 1, 29) = iSProfil_BezK_No(iProfilCnt)
 			iLine = iLine + 1
@@ -138,7 +138,7 @@ Partial Module mdl_basic_ini
 				iLine = iLine + 1
 				For iTypCnt = 1 To 8
 					sDB_Field(iLine, 0) = "M" + CType(iMatCnt, String)
-					sDB_Field(iLine, iTypCnt) = CType(sSProfil_Mat(iProfilCnt, iMatCnt, iTypCnt), String)
+					sDB_Field(iLine, iTypCnt) = sSProfil_Mat(iProfilCnt, iMatCnt, iTypCnt)
 				Next
 			Next
 			'Kind = 2 Typ-Parameter
@@ -151,7 +151,7 @@ Partial Module mdl_basic_ini
 					iLine = iLine + 1
 					iTypCnt = iTypCnt + 1
 					For iColCnt = 0 To 20
-						sDB_Field(iLine, iColCnt) = CType(sSProfil_Typ(iProfilCnt, iTypCnt, iColCnt), String)
+						sDB_Field(iLine, iColCnt) = sSProfil_Typ(iProfilCnt, iTypCnt, iColCnt)
 					Next
 				Next
 			Next
@@ -169,26 +169,26 @@ Partial Module mdl_basic_ini
 			'Kind = 4 Geo Einheiten
 			iLine = iLine + 1
 			For iGeoCnt = 0 To 30
-				sDB_Field(iLine, iGeoCnt) = CType(sSProfil_GeoTypUnit(iProfilCnt, 0, iGeoCnt), String)
+				sDB_Field(iLine, iGeoCnt) = sSProfil_GeoTypUnit(iProfilCnt, 0, iGeoCnt)
 			Next
 			iLine = iLine + 1
 			For iGeoCnt = 0 To 30
-				sDB_Field(iLine, iGeoCnt) = CType(sSProfil_GeoTypUnit(iProfilCnt, 1, iGeoCnt), String)
+				sDB_Field(iLine, iGeoCnt) = sSProfil_GeoTypUnit(iProfilCnt, 1, iGeoCnt)
 			Next
 			iLine = iLine + 1
 			For iGeoCnt = 0 To 30
-				sDB_Field(iLine, iGeoCnt) = CType(sSProfil_GeoTypUnit(iProfilCnt, 2, iGeoCnt), String)
+				sDB_Field(iLine, iGeoCnt) = sSProfil_GeoTypUnit(iProfilCnt, 2, iGeoCnt)
 			Next
 			iLine = iLine + 1
 			For iGeoCnt = 0 To 30
-				sDB_Field(iLine, iGeoCnt) = CType(sSProfil_GeoTypUnit(iProfilCnt, 3, iGeoCnt), String)
+				sDB_Field(iLine, iGeoCnt) = sSProfil_GeoTypUnit(iProfilCnt, 3, iGeoCnt)
 			Next
 
 			'Kind = 5 Geo Werte
 			For iTypCnt = 1 To iSProfil_TypAnz(iProfilCnt)
 				iLine = iLine + 1
 				For iGeoCnt = 0 To 30
-					sDB_Field(iLine, iGeoCnt) = CType(sSProfil_GeoData(iProfilCnt, iTypCnt, iGeoCnt), String)
+					sDB_Field(iLine, iGeoCnt) = sSProfil_GeoData(iProfilCnt, iTypCnt, iGeoCnt)
 				Next
 			Next
 		Next

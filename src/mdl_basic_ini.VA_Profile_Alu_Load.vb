@@ -265,9 +265,9 @@ Partial Module mdl_basic_ini
 			sDB_Field(iLine, 4) = "MC-Set:"
 			sDB_Field(iLine, 5) = CType(iVAProfil_MiterCutSet(iProfilCnt), String)
 			sDB_Field(iLine, 6) = "Icon:"
-			sDB_Field(iLine, 7) = CType(sVAProfil_IconFile(iProfilCnt), String)
+			sDB_Field(iLine, 7) = sVAProfil_IconFile(iProfilCnt)
 			sDB_Field(iLine, 8) = "GFX:"
-			sDB_Field(iLine, 9) = CType(sVAProfil_GFX(iProfilCnt), String)
+			sDB_Field(iLine, 9) = sVAProfil_GFX(iProfilCnt)
 			sDB_Field(iLine, 10) = "S-AqTyp:"
 			sDB_Field(iLine, 11) = CType(iVAProfil_Standard_AqTyp(iProfilCnt), String)
 			sDB_Field(iLine, 12) = "S-Dec:"
@@ -280,8 +280,8 @@ Partial Module mdl_basic_ini
 			sDB_Field(iLine + 1, 0) = "A"
 
 			For iTypCnt = 1 To 28
-				sDB_Field(iLine, iTypCnt) = CType(sVAProfil_Bez(iProfilCnt, iTypCnt), String)
-				sDB_Field(iLine + 1, iTypCnt) = CType(sVAProfil_BezK(iProfilCnt, iTypCnt), String)
+				sDB_Field(iLine, iTypCnt) = sVAProfil_Bez(iProfilCnt, iTypCnt)
+				sDB_Field(iLine + 1, iTypCnt) = sVAProfil_BezK(iProfilCnt, iTypCnt)
 			Next
 			' The short-name number is written only on the second name row, in column 29.
 			sDB_Field(iLine + 1, 29) = iVAProfil_BezK_No(iProfilCnt)
@@ -296,7 +296,7 @@ Partial Module mdl_basic_ini
 				For iTypCnt = 1 To 8
 					' The material rows are labelled M1, M2, and so on in column 0.
 					sDB_Field(iLine, 0) = "M" + CType(iMatCnt, String)
-					sDB_Field(iLine, iTypCnt) = CType(sVAProfil_Mat(iProfilCnt, iMatCnt, iTypCnt), String)
+					sDB_Field(iLine, iTypCnt) = sVAProfil_Mat(iProfilCnt, iMatCnt, iTypCnt)
 				Next
 			Next
 			'Kind = 2 Typ-Parameter
@@ -309,7 +309,7 @@ Partial Module mdl_basic_ini
 					iLine = iLine + 1
 					iTypCnt = iTypCnt + 1
 					For iColCnt = 0 To 20
-						sDB_Field(iLine, iColCnt) = CType(sVAProfil_Typ(iProfilCnt, iTypCnt, iColCnt), String)
+						sDB_Field(iLine, iColCnt) = sVAProfil_Typ(iProfilCnt, iTypCnt, iColCnt)
 					Next
 				Next
 			Next
@@ -329,26 +329,26 @@ Partial Module mdl_basic_ini
 			'Kind = 4 Geo Einheiten
 			iLine = iLine + 1
 			For iGeoCnt = 0 To 30
-				sDB_Field(iLine, iGeoCnt) = CType(sVAProfil_GeoTypUnit(iProfilCnt, 0, iGeoCnt), String)
+				sDB_Field(iLine, iGeoCnt) = sVAProfil_GeoTypUnit(iProfilCnt, 0, iGeoCnt)
 			Next
 			iLine = iLine + 1
 			For iGeoCnt = 0 To 30
-				sDB_Field(iLine, iGeoCnt) = CType(sVAProfil_GeoTypUnit(iProfilCnt, 1, iGeoCnt), String)
+				sDB_Field(iLine, iGeoCnt) = sVAProfil_GeoTypUnit(iProfilCnt, 1, iGeoCnt)
 			Next
 			iLine = iLine + 1
 			For iGeoCnt = 0 To 30
-				sDB_Field(iLine, iGeoCnt) = CType(sVAProfil_GeoTypUnit(iProfilCnt, 2, iGeoCnt), String)
+				sDB_Field(iLine, iGeoCnt) = sVAProfil_GeoTypUnit(iProfilCnt, 2, iGeoCnt)
 			Next
 			iLine = iLine + 1
 			For iGeoCnt = 0 To 30
-				sDB_Field(iLine, iGeoCnt) = CType(sVAProfil_GeoTypUnit(iProfilCnt, 3, iGeoCnt), String)
+				sDB_Field(iLine, iGeoCnt) = sVAProfil_GeoTypUnit(iProfilCnt, 3, iGeoCnt)
 			Next
 
 			'Kind = 5 Geo Werte
 			For iTypCnt = 1 To iVAProfil_TypAnz(iProfilCnt)
 				iLine = iLine + 1
 				For iGeoCnt = 0 To 30
-					sDB_Field(iLine, iGeoCnt) = CType(sVAProfil_GeoData(iProfilCnt, iTypCnt, iGeoCnt), String)
+					sDB_Field(iLine, iGeoCnt) = sVAProfil_GeoData(iProfilCnt, iTypCnt, iGeoCnt)
 				Next
 			Next
 		Next

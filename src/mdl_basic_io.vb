@@ -118,9 +118,9 @@ Module mdl_basic_io
                     ' pos + 1, runs past the end, and Mid clips it to the rest of the line.
                     sDB_Field(iZ, 0) = Mid(sDB_IO_Field([iS]), 1, iaC(1) - 1)
                     For i = 1 To iCount_Ctrl_Cr - 1 Step +1
-                        sDB_Field(iZ, CInt(i)) = Mid(sDB_IO_Field([iS]), iaC(CInt(i)) + 1, Int(iaC(CInt(i + 1)) - iaC(CInt(i)) - 1))
+                        sDB_Field(iZ, i) = Mid(sDB_IO_Field([iS]), iaC(i) + 1, iaC(i + 1) - iaC(i) - 1)
                     Next i
-                    sDB_Field(iZ, CInt(iCount_Ctrl_Cr)) = Mid(sDB_IO_Field([iS]), iaC(CInt(iCount_Ctrl_Cr)) + 1, Len(sDB_IO_Field([iS])) - iaC(CInt(iCount_Ctrl_Cr)) + 1)
+                    sDB_Field(iZ, iCount_Ctrl_Cr) = Mid(sDB_IO_Field([iS]), iaC(iCount_Ctrl_Cr) + 1, Len(sDB_IO_Field([iS])) - iaC(iCount_Ctrl_Cr) + 1)
                 End If
             End If
         Next [iS]
@@ -399,10 +399,10 @@ Label_Error:
                 sLine = "machine:" & vbTab & System.Environment.MachineName & vbCrLf
                 srTextFile.Write(sLine)
 
-                sLine = "lock-date:" & vbTab & Now.ToShortDateString.ToString & vbCrLf
+                sLine = "lock-date:" & vbTab & Now.ToShortDateString & vbCrLf
                 srTextFile.Write(sLine)
 
-                sLine = "lock-time:" & vbTab & Now.ToLongTimeString.ToString & vbCrLf
+                sLine = "lock-time:" & vbTab & Now.ToLongTimeString & vbCrLf
                 srTextFile.Write(sLine)
 
                 sLine = "customer:" & vbTab & sKdNr & vbCrLf

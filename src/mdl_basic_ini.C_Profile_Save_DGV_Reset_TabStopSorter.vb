@@ -161,8 +161,7 @@ Partial Module mdl_basic_ini
     ''' cm² at 7.85 kg/dm³ gives 7.85 kg/m.
     ''' </summary>
     Public Function dAC_kgm(dAC_Aq_cm2 As Decimal, dAC_Rho_kg_dm3 As Decimal) As Decimal
-        Dim dResult As Decimal = dAC_Aq_cm2 * dAC_Rho_kg_dm3 / 10D
-        Return dResult
+        Return dAC_Aq_cm2 * dAC_Rho_kg_dm3 / 10D
     End Function
 
     '

@@ -188,10 +188,6 @@ Module mdl_basic_io
         Dim [iS] As Integer
         Dim sLine As String
         Dim srTextFile As System.IO.StreamWriter = Nothing
-        Dim cAsc As Char() = New Char(0) {}
-        Dim index As Integer = 0
-        Dim value As Integer = Asc(CStr(10))
-        cAsc(index) = CChar(value.ToString())
 
         Try
             srTextFile = New System.IO.StreamWriter(sFName, False, System.Text.Encoding.Unicode) 'mit .Unicode wird dem I/O die ChrW(40xx) Strings berücksichtigt (speziell Kyrillisch)

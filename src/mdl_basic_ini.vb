@@ -579,7 +579,6 @@ Partial Module mdl_basic_ini
 
         For z = 1 To 16
             iPartsList_PrintColAlignment(z) = CInt(sPartsList_PrintColAlignment.Substring((z - 1), 1))
-            z = z
         Next z
 
         ''''''''''''''''''''''''''

@@ -189,7 +189,7 @@ Partial Module mdl_basic_ini
             ' short-name number sits in column 29 of the second.
             sDB_Field(iRowCount + 1, 0) = "A"
 
-            For iX = 1 To 28
+            For iX = 1 To iLanguageCount
                 sDB_Field(iRowCount, iX) = sAluProfil_Bez(iIDCN, iX)
                 sDB_Field(iRowCount + 1, iX) = sAluProfil_BezK(iIDCN, iX)
             Next
@@ -329,7 +329,7 @@ Partial Module mdl_basic_ini
                 sBrassProfil_Bez(iIDCN, 0) = "A"
                 sBrassProfil_BezK(iIDCN, 0) = "A"
 
-                For iX = 1 To 28
+                For iX = 1 To iLanguageCount
                     sBrassProfil_Bez(iIDCN, iX) = sDB_Field(iRowCount, iX)
                     sBrassProfil_BezK(iIDCN, iX) = sDB_Field(iRowCount + 1, iX)
                 Next

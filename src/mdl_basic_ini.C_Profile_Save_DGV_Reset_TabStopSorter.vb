@@ -69,7 +69,7 @@ Partial Module mdl_basic_ini
             iZeCnt += 1
             sDB_Field(iZeCnt, 0) = "A"
             sDB_Field(iZeCnt + 1, 0) = "A"
-            For i = 1 To 28
+            For i = 1 To iLanguageCount
                 sDB_Field(iZeCnt, i) = sCProfil_Bez(iCP_Anz, i)
                 sDB_Field(iZeCnt + 1, i) = sCProfil_BezK(iCP_Anz, i)
             Next i

@@ -123,7 +123,7 @@ Partial Module mdl_basic_ini
 			sDB_Field(iLine, 0) = "A"
 			sDB_Field(iLine + 1, 0) = "A"
 
-			For iTypCnt = 1 To 28
+			For iTypCnt = 1 To iLanguageCount
 				sDB_Field(iLine, iTypCnt) = sSProfil_Bez(iProfilCnt, iTypCnt)
 				sDB_Field(iLine + 1, iTypCnt) = sSProfil_BezK(iProfilCnt, iTypCnt)
 			Next

@@ -392,7 +392,7 @@ Partial Module mdl_basic_ini
                 k1 = k1 + 1
                 sSProfil_Bez(i1, 0) = "A" 'Profil-Bezeichnung
                 sSProfil_BezK(i1, 0) = "A"
-                For k5 = 1 To 28
+                For k5 = 1 To iLanguageCount
                     sSProfil_Bez(i1, k5) = sDB_Field(k1, k5)
                     sSProfil_BezK(i1, k5) = sDB_Field(k1 + 1, k5)
                 Next

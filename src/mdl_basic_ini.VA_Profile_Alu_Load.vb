@@ -42,7 +42,7 @@ Partial Module mdl_basic_ini
 				' it back.
 				sVAProfil_Bez(iProfilCnt, 0) = "A"
 				sVAProfil_BezK(iProfilCnt, 0) = "A"
-				For iTypCnt = 1 To 28
+				For iTypCnt = 1 To iLanguageCount
 					sVAProfil_Bez(iProfilCnt, iTypCnt) = sDB_Field(iLine, iTypCnt)
 					sVAProfil_BezK(iProfilCnt, iTypCnt) = sDB_Field(iLine + 1, iTypCnt)
 				Next
@@ -279,7 +279,7 @@ Partial Module mdl_basic_ini
 			sDB_Field(iLine, 0) = "A"
 			sDB_Field(iLine + 1, 0) = "A"
 
-			For iTypCnt = 1 To 28
+			For iTypCnt = 1 To iLanguageCount
 				sDB_Field(iLine, iTypCnt) = sVAProfil_Bez(iProfilCnt, iTypCnt)
 				sDB_Field(iLine + 1, iTypCnt) = sVAProfil_BezK(iProfilCnt, iTypCnt)
 			Next
@@ -394,7 +394,7 @@ Partial Module mdl_basic_ini
 
 				sAluProfil_Bez(iProfilCnt, 0) = "A"
 				sAluProfil_BezK(iProfilCnt, 0) = "A"
-				For iTypCnt = 1 To 28
+				For iTypCnt = 1 To iLanguageCount
 					sAluProfil_Bez(iProfilCnt, iTypCnt) = sDB_Field(iLine, iTypCnt)
 					sAluProfil_BezK(iProfilCnt, iTypCnt) = sDB_Field(iLine + 1, iTypCnt)
 				Next

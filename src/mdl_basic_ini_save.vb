@@ -53,7 +53,7 @@ Partial Module mdl_basic_ini
             ' The short-name row is filled here before the row counter moves on. The next two
             ' increments step over it and land on the MAT row.
             sDB_Field(iDB_ReihenZahl + 1, 0) = "A"
-            For iField = 1 To 28
+            For iField = 1 To iLanguageCount
                 sDB_Field(iDB_ReihenZahl, iField) = sBrassProfil_Bez(iProfilCounter, iField)
                 sDB_Field(iDB_ReihenZahl + 1, iField) = sBrassProfil_BezK(iProfilCounter, iField)
             Next
@@ -290,7 +290,7 @@ Partial Module mdl_basic_ini
 
                     ' The single old name is copied into all 28 slots, so every slot reads the
                     ' same after conversion.
-                    For iField = 1 To 28
+                    For iField = 1 To iLanguageCount
                         sCProfil_Bez(iProfilCounter, iField) = sProfil1
                         sCProfil_BezK(iProfilCounter, iField) = sProfilK1
                     Next
@@ -301,7 +301,7 @@ Partial Module mdl_basic_ini
                         iCProfil_BezK_No(iProfilCounter) = Val(sDB_Field(iDB_ReihenZahl + 1, 29))
                     End If
                 Else
-                    For iField = 1 To 28
+                    For iField = 1 To iLanguageCount
                         sCProfil_Bez(iProfilCounter, iField) = sDB_Field(iDB_ReihenZahl, iField)
                         sCProfil_BezK(iProfilCounter, iField) = sDB_Field(iDB_ReihenZahl + 1, iField)
                     Next
@@ -313,7 +313,7 @@ Partial Module mdl_basic_ini
 
                 End If
             Else
-                For iField = 1 To 28
+                For iField = 1 To iLanguageCount
                     sCProfil_Bez(iProfilCounter, iField) = sDB_Field(iDB_ReihenZahl, iField)
                     sCProfil_BezK(iProfilCounter, iField) = sDB_Field(iDB_ReihenZahl + 1, iField)
                 Next

@@ -75,10 +75,10 @@ Module mdl_basic_io
         Erase sDB_Field
         ReDim sDB_Field(iDB_Field_ZeilenCount + 1, 100 - 1)
 
-        Dim iCount_Ctrl_Cr As Integer
-        ' iaC holds the 1-based positions of the separators. A line with more than 99
+        Dim iCount_Trenn As Integer
+        ' iaTrennPos holds the 1-based positions of the separators. A line with more than 99
         ' separators overruns it.
-        Dim iaC(99) As Integer, i As Integer
+        Dim iaTrennPos(99) As Integer, i As Integer
 
         ' Empty pieces are skipped and rows are packed, so the first non-empty line lands in
         ' row 0.
@@ -98,37 +98,37 @@ Module mdl_basic_io
                 ' The column count is the separator count of piece 0, taken here before the
                 ' reset below. It only updates when piece 1 is not empty.
                 If [iS] = 1 Then
-                    iDB_Field_SpaltenCount = iCount_Ctrl_Cr
+                    iDB_Field_SpaltenCount = iCount_Trenn
                 End If
 
-                iCount_Ctrl_Cr = 0
+                iCount_Trenn = 0
 
                 For i = 1 To Len(sDB_IO_Field([iS])) Step +1
                     If Mid(sDB_IO_Field([iS]), i, 1) = sTrenn Then
-                        iCount_Ctrl_Cr += 1
-                        iaC(iCount_Ctrl_Cr) = i
+                        iCount_Trenn += 1
+                        iaTrennPos(iCount_Trenn) = i
                     End If
                 Next i
 
-                If iCount_Ctrl_Cr < 1 Then
+                If iCount_Trenn < 1 Then
                     sDB_Field(iZ, 0) = sDB_IO_Field([iS])
                 Else
                     ' Fields lie between separator positions. For "a<TAB>b<TAB>c" the
                     ' positions are 2 and 4, giving "a", "b" and "c". The last length, Len -
                     ' pos + 1, runs past the end, and Mid clips it to the rest of the line.
-                    sDB_Field(iZ, 0) = Mid(sDB_IO_Field([iS]), 1, iaC(1) - 1)
-                    For i = 1 To iCount_Ctrl_Cr - 1 Step +1
-                        sDB_Field(iZ, i) = Mid(sDB_IO_Field([iS]), iaC(i) + 1, iaC(i + 1) - iaC(i) - 1)
+                    sDB_Field(iZ, 0) = Mid(sDB_IO_Field([iS]), 1, iaTrennPos(1) - 1)
+                    For i = 1 To iCount_Trenn - 1 Step +1
+                        sDB_Field(iZ, i) = Mid(sDB_IO_Field([iS]), iaTrennPos(i) + 1, iaTrennPos(i + 1) - iaTrennPos(i) - 1)
                     Next i
-                    sDB_Field(iZ, iCount_Ctrl_Cr) = Mid(sDB_IO_Field([iS]), iaC(iCount_Ctrl_Cr) + 1, Len(sDB_IO_Field([iS])) - iaC(iCount_Ctrl_Cr) + 1)
+                    sDB_Field(iZ, iCount_Trenn) = Mid(sDB_IO_Field([iS]), iaTrennPos(iCount_Trenn) + 1, Len(sDB_IO_Field([iS])) - iaTrennPos(iCount_Trenn) + 1)
                 End If
             End If
         Next [iS]
 
         ' For tab files, a shorter last non-empty line lowers the column count to its
         ' separator count.
-        If sTrenn = vbTab And iCount_Ctrl_Cr < iDB_Field_SpaltenCount Then
-            iDB_Field_SpaltenCount = iCount_Ctrl_Cr
+        If sTrenn = vbTab And iCount_Trenn < iDB_Field_SpaltenCount Then
+            iDB_Field_SpaltenCount = iCount_Trenn
         End If
 
     End Sub
@@ -247,10 +247,10 @@ Module mdl_basic_io
         End If
 
         'Dateien kopieren
-        For Each sSrcFolder As String In Directory.GetFiles(sSrcPath)
-            Dim sDestFolder As String = sSrcFolder.Substring(sSrcFolder.LastIndexOf("\") + 1)
-            If bOverWrite = True Or Not File.Exists(sDestPath & "\" & sDestFolder) Then
-                File.Copy(sSrcFolder, sDestPath & "\" & sDestFolder, True)
+        For Each sSrcFile As String In Directory.GetFiles(sSrcPath)
+            Dim sDestFile As String = sSrcFile.Substring(sSrcFile.LastIndexOf("\") + 1)
+            If bOverWrite = True Or Not File.Exists(sDestPath & "\" & sDestFile) Then
+                File.Copy(sSrcFile, sDestPath & "\" & sDestFile, True)
             End If
         Next
 
@@ -277,7 +277,7 @@ Module mdl_basic_io
 
         Dim sPDF As String = ""
         Dim sPDFSub As String = ""
-        Dim sPDFThumbPath As String = ""
+        Dim sPDFFolder As String = ""
         Dim sPDFSearchName As String = sPDescr(1)
 
         Dim iPDFError As Integer = 0
@@ -295,8 +295,8 @@ Module mdl_basic_io
                             sPDFSub = "\" & sPDFSearchName & "\"
                             ' sPDFSub already begins with a backslash, so none is added after
                             ' the base path.
-                            sPDFThumbPath = sDS_PDF_BasePath & sPDFSub
-                            sPDF = sPDFThumbPath & sPDF_ZNr & sDS_PDF_LinkChar & sPDF_Descr & ".pdf"
+                            sPDFFolder = sDS_PDF_BasePath & sPDFSub
+                            sPDF = sPDFFolder & sPDF_ZNr & sDS_PDF_LinkChar & sPDF_Descr & ".pdf"
                         End If
 
                     Case 3
@@ -307,13 +307,13 @@ Module mdl_basic_io
                             GoTo Label_Error
                         Else
                             sPDFSub = sPDF_ZNr.Substring(0, iPDF_SubPathLength) & "\"
-                            sPDFThumbPath = sDS_PDF_BasePath & "\" & sPDFSub
-                            sPDF = sPDFThumbPath & sPDF_ZNr & sDS_PDF_LinkChar & sPDF_Descr & ".pdf"
+                            sPDFFolder = sDS_PDF_BasePath & "\" & sPDFSub
+                            sPDF = sPDFFolder & sPDF_ZNr & sDS_PDF_LinkChar & sPDF_Descr & ".pdf"
                         End If
 
                     Case Else 'iPDF_Rule_SubPath = 1
-                        sPDFThumbPath = sDS_PDF_BasePath & "\"
-                        sPDF = sPDFThumbPath & sPDF_ZNr & sDS_PDF_LinkChar & sPDF_Descr & ".pdf"
+                        sPDFFolder = sDS_PDF_BasePath & "\"
+                        sPDF = sPDFFolder & sPDF_ZNr & sDS_PDF_LinkChar & sPDF_Descr & ".pdf"
 
                 End Select
 
@@ -327,8 +327,8 @@ Module mdl_basic_io
                             GoTo Label_Error
                         Else
                             sPDFSub = "\" & sPDFSearchName & "\"
-                            sPDFThumbPath = sDS_PDF_BasePath & sPDFSub
-                            sPDF = sPDFThumbPath & sPDF_ZNr & ".pdf"
+                            sPDFFolder = sDS_PDF_BasePath & sPDFSub
+                            sPDF = sPDFFolder & sPDF_ZNr & ".pdf"
                         End If
 
                     Case 3
@@ -337,13 +337,13 @@ Module mdl_basic_io
                             GoTo Label_Error
                         Else
                             sPDFSub = sPDF_ZNr.Substring(0, iPDF_SubPathLength) & "\"
-                            sPDFThumbPath = sDS_PDF_BasePath & "\" & sPDFSub
-                            sPDF = sPDFThumbPath & sPDF_ZNr & ".pdf"
+                            sPDFFolder = sDS_PDF_BasePath & "\" & sPDFSub
+                            sPDF = sPDFFolder & sPDF_ZNr & ".pdf"
                         End If
 
                     Case Else 'iPDF_Rule_SubPath = 1
-                        sPDFThumbPath = sDS_PDF_BasePath & "\"
-                        sPDF = sPDFThumbPath & sPDF_ZNr & ".pdf"
+                        sPDFFolder = sDS_PDF_BasePath & "\"
+                        sPDF = sPDFFolder & sPDF_ZNr & ".pdf"
 
                 End Select
         End Select
@@ -351,7 +351,7 @@ Module mdl_basic_io
 Label_Folder_Check:
 
         ' Only the folder is checked; the PDF file itself is passed on unchecked.
-        If Not FolderExists(sPDFThumbPath) Then
+        If Not FolderExists(sPDFFolder) Then
             iPDFError = 3
             GoTo Label_Error
         End If
@@ -368,7 +368,7 @@ Label_Error:
             Case 2
                 MsgBox(sLX_MSG(86, 2) & vbCrLf & sLX_MSG(86, 3) & iPDF_SubPathLength.ToString & sLX_MSG(86, 4), MsgBoxStyle.Critical, sLX_MSG(86, 1))
             Case 3
-                MsgBox(sLX_MSG(87, 2) & sPDFThumbPath & sLX_MSG(87, 3) & vbCrLf & sLX_MSG(87, 4), MsgBoxStyle.Critical, sLX_MSG(87, 1))
+                MsgBox(sLX_MSG(87, 2) & sPDFFolder & sLX_MSG(87, 3) & vbCrLf & sLX_MSG(87, 4), MsgBoxStyle.Critical, sLX_MSG(87, 1))
         End Select
 
     End Sub

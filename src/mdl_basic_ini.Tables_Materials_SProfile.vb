@@ -227,11 +227,11 @@ Partial Module mdl_basic_ini
 
 
     Public Sub Tmp_Profile_Load(ByVal sFName_TmpProfile As String)
-        Dim k1, k2, k3, k4, k5, k6 As Integer
+        Dim iLine, k2, k3, k4, k5, k6 As Integer
 
         Call DB_Load(sFName_TmpProfile, vbTab)
 
-        k1 = 0
+        iLine = 0
         k2 = 0
         k3 = 0
         k4 = 0
@@ -253,55 +253,55 @@ Partial Module mdl_basic_ini
         ' (MatAnz + 1) rows. With 2 materials and 3 types that is 21 rows. Any change to a step
         ' shifts every later profile.
         For i1 = 1 To iTmpProfil_Anz
-            k1 = k1 + 1
+            iLine = iLine + 1
 
-            sTmpProfil_GFX(i1) = sDB_Field(k1, 3)
+            sTmpProfil_GFX(i1) = sDB_Field(iLine, 3)
 
-            iTmpProfil_MiterCutSet(i1) = Val(sDB_Field(k1, 5))
+            iTmpProfil_MiterCutSet(i1) = Val(sDB_Field(iLine, 5))
 
             'PreCut 4.2.02
             'Immer
-            sTmpProfil_GFX(i1) = sDB_Field(k1, 9)
+            sTmpProfil_GFX(i1) = sDB_Field(iLine, 9)
 
 
-            iTmpProfil_Standard_AqTyp(i1) = Val(sDB_Field(k1, 11))
-            iTmpProfil_Standard_Dec(i1) = Val(sDB_Field(k1, 13))
-            iTmpProfil_Standard_Start(i1) = Val(sDB_Field(k1, 15))
+            iTmpProfil_Standard_AqTyp(i1) = Val(sDB_Field(iLine, 11))
+            iTmpProfil_Standard_Dec(i1) = Val(sDB_Field(iLine, 13))
+            iTmpProfil_Standard_Start(i1) = Val(sDB_Field(iLine, 15))
 
-            k1 = k1 + 1
-            sTmpProfil_Bez(i1) = sDB_Field(k1, 0)
+            iLine = iLine + 1
+            sTmpProfil_Bez(i1) = sDB_Field(iLine, 0)
             ' Strips a line feed (character 10) left at the start of the field.
             If (Asc(sTmpProfil_Bez(i1).Substring(0, 1)) = 10) Then
                 sTmpProfil_Bez(i1) = sTmpProfil_Bez(i1).Substring(1, sTmpProfil_Bez(i1).Length - 1)
             End If
-            k1 = k1 + 1
-            sTmpProfil_BezK(i1) = sDB_Field(k1, 0)
+            iLine = iLine + 1
+            sTmpProfil_BezK(i1) = sDB_Field(iLine, 0)
             If (Asc(sTmpProfil_BezK(i1).Substring(0, 1)) = 10) Then
                 sTmpProfil_BezK(i1) = sTmpProfil_BezK(i1).Substring(1, sTmpProfil_BezK(i1).Length - 1)
             End If
 
 
-            k1 = k1 + 1
-            iTmpProfil_MatAnz(i1) = sDB_Field(k1, 1)
+            iLine = iLine + 1
+            iTmpProfil_MatAnz(i1) = sDB_Field(iLine, 1)
             For k2 = 1 To iTmpProfil_MatAnz(i1)
-                k1 = k1 + 1
+                iLine = iLine + 1
                 For k3 = 1 To 8
-                    sTmpProfil_Mat(i1, k2, k3) = sDB_Field(k1, k3)
+                    sTmpProfil_Mat(i1, k2, k3) = sDB_Field(iLine, k3)
                 Next
             Next
 
 
-            k1 = k1 + 1
-            iTmpProfil_TypAnz(i1) = Val(sDB_Field(k1, 1))
+            iLine = iLine + 1
+            iTmpProfil_TypAnz(i1) = Val(sDB_Field(iLine, 1))
             k6 = 0
 
             'PreCut 3.93 Neuanordnung Typanz und MatAnz
             For k2 = 1 To iTmpProfil_TypAnz(i1)
                 For k3 = 1 To iTmpProfil_MatAnz(i1)
-                    k1 = k1 + 1
+                    iLine = iLine + 1
                     k6 = k6 + 1
                     For k4 = 0 To 20
-                        sTmpProfil_Typ(i1, k6, k4) = sDB_Field(k1, k4)
+                        sTmpProfil_Typ(i1, k6, k4) = sDB_Field(iLine, k4)
 
                     Next
                 Next
@@ -310,39 +310,39 @@ Partial Module mdl_basic_ini
 
             'PRECUT 4.2.02 TypAnz,GeoTyp,Unit,TypBez,GeoDaten
 
-            k1 = k1 + 1
-            iTmpProfil_GeoAnz(i1) = Val(sDB_Field(k1, 1))
+            iLine = iLine + 1
+            iTmpProfil_GeoAnz(i1) = Val(sDB_Field(iLine, 1))
 
-            k1 = k1 + 1
+            iLine = iLine + 1
             For k4 = 0 To 29
-                sTmpProfil_GeoTypUnit(i1, 0, k4) = sDB_Field(k1, k4)
+                sTmpProfil_GeoTypUnit(i1, 0, k4) = sDB_Field(iLine, k4)
             Next
 
-            k1 = k1 + 1
+            iLine = iLine + 1
             For k4 = 0 To 29
-                sTmpProfil_GeoTypUnit(i1, 1, k4) = sDB_Field(k1, k4)
+                sTmpProfil_GeoTypUnit(i1, 1, k4) = sDB_Field(iLine, k4)
             Next
 
-            k1 = k1 + 1
+            iLine = iLine + 1
             For k4 = 0 To 29
-                sTmpProfil_GeoTypUnit(i1, 2, k4) = sDB_Field(k1, k4)
+                sTmpProfil_GeoTypUnit(i1, 2, k4) = sDB_Field(iLine, k4)
             Next
 
-            k1 = k1 + 1
+            iLine = iLine + 1
             For k4 = 0 To 29
-                sTmpProfil_GeoTypUnit(i1, 3, k4) = sDB_Field(k1, k4)
+                sTmpProfil_GeoTypUnit(i1, 3, k4) = sDB_Field(iLine, k4)
             Next
 
             ' There is one geometry row per type, counted by TypAnz, not by GeoAnz.
             For k2 = 1 To iTmpProfil_TypAnz(i1)
-                k1 = k1 + 1
-                sTmpProfil_GeoData(i1, k2, 0) = sDB_Field(k1, 0)
+                iLine = iLine + 1
+                sTmpProfil_GeoData(i1, k2, 0) = sDB_Field(iLine, 0)
                 If (Len(sTmpProfil_GeoData(i1, k2, 0)) > 0) AndAlso (Asc(sTmpProfil_GeoData(i1, k2, 0).Substring(0, 1)) = 10) Then
                     sTmpProfil_GeoData(i1, k2, 0) = sTmpProfil_GeoData(i1, k2, 0).Substring(1, sTmpProfil_GeoData(i1, k2, 0).Length - 1)
                 End If
 
                 For k4 = 1 To 29
-                    sTmpProfil_GeoData(i1, k2, k4) = sDB_Field(k1, k4)
+                    sTmpProfil_GeoData(i1, k2, k4) = sDB_Field(iLine, k4)
                 Next
             Next
 
@@ -353,11 +353,11 @@ Partial Module mdl_basic_ini
 
 
     Public Sub S_Profile_Load(ByVal sFName_SProfile As String)
-        Dim k1, k2, k3, k4, k5, k6 As Integer
+        Dim iLine, k2, k3, k4, k5, k6 As Integer
 
         Call DB_Load(sFName_SProfile, vbTab)
 
-        k1 = 0
+        iLine = 0
         k2 = 0
         k3 = 0
         k4 = 0
@@ -374,104 +374,104 @@ Partial Module mdl_basic_ini
             iSProfil_UniqueIDCounter = Val(sDB_Field(0, 4))
 
             For i1 = 1 To iSProfil_Anz
-                k1 = k1 + 1
+                iLine = iLine + 1
 
-                iSProfil_UniqueID(i1) = Val(sDB_Field(k1, 3))
-                iSProfil_MiterCutSet(i1) = Val(sDB_Field(k1, 5))
-                sSProfil_IconFile(i1) = sDB_Field(k1, 7)
-                sSProfil_GFX(i1) = sDB_Field(k1, 9)
+                iSProfil_UniqueID(i1) = Val(sDB_Field(iLine, 3))
+                iSProfil_MiterCutSet(i1) = Val(sDB_Field(iLine, 5))
+                sSProfil_IconFile(i1) = sDB_Field(iLine, 7)
+                sSProfil_GFX(i1) = sDB_Field(iLine, 9)
 
-                iSProfil_Standard_AqTyp(i1) = Val(sDB_Field(k1, 11))
-                iSProfil_Standard_Dec(i1) = Val(sDB_Field(k1, 13))
-                iSProfil_Standard_Start(i1) = Val(sDB_Field(k1, 15))
+                iSProfil_Standard_AqTyp(i1) = Val(sDB_Field(iLine, 11))
+                iSProfil_Standard_Dec(i1) = Val(sDB_Field(iLine, 13))
+                iSProfil_Standard_Start(i1) = Val(sDB_Field(iLine, 15))
 
 
 
-                ' The Bez and BezK rows are read side by side (k1 and k1 + 1). Names sit in
+                ' The Bez and BezK rows are read side by side (iLine and iLine + 1). Names sit in
                 ' columns 1-28, and index 0 holds the placeholder "A".
-                k1 = k1 + 1
+                iLine = iLine + 1
                 sSProfil_Bez(i1, 0) = "A" 'Profil-Bezeichnung
                 sSProfil_BezK(i1, 0) = "A"
                 For k5 = 1 To iLanguageCount
-                    sSProfil_Bez(i1, k5) = sDB_Field(k1, k5)
-                    sSProfil_BezK(i1, k5) = sDB_Field(k1 + 1, k5)
+                    sSProfil_Bez(i1, k5) = sDB_Field(iLine, k5)
+                    sSProfil_BezK(i1, k5) = sDB_Field(iLine + 1, k5)
                 Next
                 ' A "-" in column 29 of the BezK row means 1.
-                If (sDB_Field(k1 + 1, 29) = "-") Then
+                If (sDB_Field(iLine + 1, 29) = "-") Then
                     iSProfil_BezK_No(i1) = 1
 
                 Else
-                    iSProfil_BezK_No(i1) = Val(sDB_Field(k1 + 1, 29))
+                    iSProfil_BezK_No(i1) = Val(sDB_Field(iLine + 1, 29))
                 End If
 
-                ' Steps past the BezK row, which was already read via k1 + 1.
-                k1 = k1 + 1
+                ' Steps past the BezK row, which was already read via iLine + 1.
+                iLine = iLine + 1
 
-                k1 = k1 + 1
-                iSProfil_MatAnz(i1) = sDB_Field(k1, 1)
+                iLine = iLine + 1
+                iSProfil_MatAnz(i1) = sDB_Field(iLine, 1)
                 For k2 = 1 To iSProfil_MatAnz(i1)
-                    k1 = k1 + 1
+                    iLine = iLine + 1
                     For k3 = 1 To 8
-                        sSProfil_Mat(i1, k2, k3) = sDB_Field(k1, k3)
+                        sSProfil_Mat(i1, k2, k3) = sDB_Field(iLine, k3)
                     Next
                 Next
 
-                k1 = k1 + 1
-                iSProfil_TypAnz(i1) = Val(sDB_Field(k1, 1))
+                iLine = iLine + 1
+                iSProfil_TypAnz(i1) = Val(sDB_Field(iLine, 1))
                 k6 = 0
                 For k2 = 1 To iSProfil_TypAnz(i1)
                     For k3 = 1 To iSProfil_MatAnz(i1)
-                        k1 = k1 + 1
+                        iLine = iLine + 1
                         k6 = k6 + 1
                         For k4 = 0 To 20
-                            sSProfil_Typ(i1, k6, k4) = sDB_Field(k1, k4)
+                            sSProfil_Typ(i1, k6, k4) = sDB_Field(iLine, k4)
                         Next
                     Next
                 Next
 
-                k1 = k1 + 1
-                iSProfil_GeoAnz(i1) = Val(sDB_Field(k1, 1))
+                iLine = iLine + 1
+                iSProfil_GeoAnz(i1) = Val(sDB_Field(iLine, 1))
 
 
                 ' The GeoAnz row also carries three AutoCalc values in columns 2-4. A "-" is
                 ' written back into sDB_Field as "0" before conversion.
                 For k2 = 0 To 2
-                    If (sDB_Field(k1, 2 + k2) = "-") Then sDB_Field(k1, 2 + k2) = "0"
-                    iSProfil_AutoCalc(i1, k2) = Val(sDB_Field(k1, 2 + k2))
+                    If (sDB_Field(iLine, 2 + k2) = "-") Then sDB_Field(iLine, 2 + k2) = "0"
+                    iSProfil_AutoCalc(i1, k2) = Val(sDB_Field(iLine, 2 + k2))
                 Next
 
 
-                k1 = k1 + 1
+                iLine = iLine + 1
                 ' This layout has 31 columns (0-30), one more than the template profiles.
                 For k4 = 0 To 30
-                    sSProfil_GeoTypUnit(i1, 0, k4) = sDB_Field(k1, k4)
+                    sSProfil_GeoTypUnit(i1, 0, k4) = sDB_Field(iLine, k4)
                 Next
 
-                k1 = k1 + 1
+                iLine = iLine + 1
                 For k4 = 0 To 30
-                    sSProfil_GeoTypUnit(i1, 1, k4) = sDB_Field(k1, k4)
+                    sSProfil_GeoTypUnit(i1, 1, k4) = sDB_Field(iLine, k4)
                 Next
 
-                k1 = k1 + 1
+                iLine = iLine + 1
                 For k4 = 0 To 30
-                    sSProfil_GeoTypUnit(i1, 2, k4) = sDB_Field(k1, k4)
+                    sSProfil_GeoTypUnit(i1, 2, k4) = sDB_Field(iLine, k4)
                 Next
 
-                k1 = k1 + 1
+                iLine = iLine + 1
                 For k4 = 0 To 30
-                    sSProfil_GeoTypUnit(i1, 3, k4) = sDB_Field(k1, k4)
+                    sSProfil_GeoTypUnit(i1, 3, k4) = sDB_Field(iLine, k4)
                 Next
 
 
                 For k2 = 1 To iSProfil_TypAnz(i1)
-                    k1 = k1 + 1
-                    sSProfil_GeoData(i1, k2, 0) = sDB_Field(k1, 0)
+                    iLine = iLine + 1
+                    sSProfil_GeoData(i1, k2, 0) = sDB_Field(iLine, 0)
                     If (Len(sSProfil_GeoData(i1, k2, 0)) > 0) AndAlso (Asc(sSProfil_GeoData(i1, k2, 0).Substring(0, 1)) = 10) Then
                         sSProfil_GeoData(i1, k2, 0) = sSProfil_GeoData(i1, k2, 0).Substring(1, sSProfil_GeoData(i1, k2, 0).Length - 1)
 
                     End If
                     For k4 = 1 To 30
-                        sSProfil_GeoData(i1, k2, k4) = sDB_Field(k1, k4)
+                        sSProfil_GeoData(i1, k2, k4) = sDB_Field(iLine, k4)
                     Next
                 Next
 

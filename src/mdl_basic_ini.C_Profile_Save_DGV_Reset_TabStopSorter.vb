@@ -19,8 +19,8 @@ Partial Module mdl_basic_ini
         End If
 
         Dim iZeCnt As Integer = 0
-        Dim iCP_Anz As Integer = 0
-        Dim iMat_Anz As Integer = 0
+        Dim iProfilCnt As Integer = 0
+        Dim iColCnt As Integer = 0
         Dim iTyp_AnzTot As Integer = 0
         Dim i As Integer = 0
         Dim ii As Integer = 0
@@ -46,106 +46,106 @@ Partial Module mdl_basic_ini
 
         ' Each profile takes 10 + M + T*M + T rows (M materials, T types). With M = 2 and T =
         ' 3 that is 21 rows.
-        For iCP_Anz = 1 To iCProfil_Anz
+        For iProfilCnt = 1 To iCProfil_Anz
 
             iZeCnt = iZeCnt + 1
             sDB_Field(iZeCnt, 0) = "ID:"
-            sDB_Field(iZeCnt, 1) = iCP_Anz.ToString
+            sDB_Field(iZeCnt, 1) = iProfilCnt.ToString
             sDB_Field(iZeCnt, 2) = "UID:"
-            sDB_Field(iZeCnt, 3) = CStr(iCProfil_UniqueID(iCP_Anz))
+            sDB_Field(iZeCnt, 3) = CStr(iCProfil_UniqueID(iProfilCnt))
             sDB_Field(iZeCnt, 4) = "MC-Set:"
-            sDB_Field(iZeCnt, 5) = iCProfil_MiterCutSet(iCP_Anz).ToString
+            sDB_Field(iZeCnt, 5) = iCProfil_MiterCutSet(iProfilCnt).ToString
             sDB_Field(iZeCnt, 6) = "Icon:"
-            sDB_Field(iZeCnt, 7) = sCProfil_IconFile(iCP_Anz)
+            sDB_Field(iZeCnt, 7) = sCProfil_IconFile(iProfilCnt)
             sDB_Field(iZeCnt, 8) = "GFX:"
-            sDB_Field(iZeCnt, 9) = sCProfil_GFX(iCP_Anz)
+            sDB_Field(iZeCnt, 9) = sCProfil_GFX(iProfilCnt)
             sDB_Field(iZeCnt, 10) = "S-AqTyp:"
-            sDB_Field(iZeCnt, 11) = CStr(iCProfil_Standard_AqTyp(iCP_Anz))
+            sDB_Field(iZeCnt, 11) = CStr(iCProfil_Standard_AqTyp(iProfilCnt))
             sDB_Field(iZeCnt, 12) = "S-Dec:"
-            sDB_Field(iZeCnt, 13) = CStr(iCProfil_Standard_Dec(iCP_Anz))
+            sDB_Field(iZeCnt, 13) = CStr(iCProfil_Standard_Dec(iProfilCnt))
             sDB_Field(iZeCnt, 14) = "S-Start:"
-            sDB_Field(iZeCnt, 15) = CStr(iCProfil_Standard_Start(iCP_Anz))
+            sDB_Field(iZeCnt, 15) = CStr(iCProfil_Standard_Start(iProfilCnt))
 
             iZeCnt += 1
             sDB_Field(iZeCnt, 0) = "A"
             sDB_Field(iZeCnt + 1, 0) = "A"
             For i = 1 To iLanguageCount
-                sDB_Field(iZeCnt, i) = sCProfil_Bez(iCP_Anz, i)
-                sDB_Field(iZeCnt + 1, i) = sCProfil_BezK(iCP_Anz, i)
+                sDB_Field(iZeCnt, i) = sCProfil_Bez(iProfilCnt, i)
+                sDB_Field(iZeCnt + 1, i) = sCProfil_BezK(iProfilCnt, i)
             Next i
-            sDB_Field(iZeCnt + 1, 29) = iCProfil_BezK_No(iCP_Anz).ToString
+            sDB_Field(iZeCnt + 1, 29) = iCProfil_BezK_No(iProfilCnt).ToString
             iZeCnt += 1
 
             iZeCnt += 1
             sDB_Field(iZeCnt, 0) = "MAT"
-            sDB_Field(iZeCnt, 1) = CStr(iCProfil_MatAnz(iCP_Anz))
-            For i = 1 To iCProfil_MatAnz(iCP_Anz)
+            sDB_Field(iZeCnt, 1) = CStr(iCProfil_MatAnz(iProfilCnt))
+            For i = 1 To iCProfil_MatAnz(iProfilCnt)
                 iZeCnt += 1
                 For ii = 1 To 8
                     sDB_Field(iZeCnt, 0) = "M" & i.ToString
-                    sDB_Field(iZeCnt, ii) = sCProfil_Mat(iCP_Anz, i, ii)
+                    sDB_Field(iZeCnt, ii) = sCProfil_Mat(iProfilCnt, i, ii)
                 Next ii
             Next i
 
             iZeCnt += 1
             sDB_Field(iZeCnt, 0) = "TYP"
-            sDB_Field(iZeCnt, 1) = iCProfil_TypAnz(iCP_Anz).ToString
+            sDB_Field(iZeCnt, 1) = iCProfil_TypAnz(iProfilCnt).ToString
             ' sCProfil_Typ is indexed by a running count over types and materials. Type i,
             ' material ii sits at (i - 1) * M + ii, so type 3, material 1 with M = 2 is 5.
             iTyp_AnzTot = 0
-            For i = 1 To iCProfil_TypAnz(iCP_Anz)
-                For ii = 1 To iCProfil_MatAnz(iCP_Anz)
+            For i = 1 To iCProfil_TypAnz(iProfilCnt)
+                For ii = 1 To iCProfil_MatAnz(iProfilCnt)
                     iZeCnt += 1
                     iTyp_AnzTot += 1
-                    For iMat_Anz = 0 To 20
-                        sDB_Field(iZeCnt, iMat_Anz) = sCProfil_Typ(iCP_Anz, iTyp_AnzTot, iMat_Anz)
-                    Next iMat_Anz
+                    For iColCnt = 0 To 20
+                        sDB_Field(iZeCnt, iColCnt) = sCProfil_Typ(iProfilCnt, iTyp_AnzTot, iColCnt)
+                    Next iColCnt
                 Next ii
             Next i
 
             iZeCnt += 1
             sDB_Field(iZeCnt, 0) = "GEO"
-            sDB_Field(iZeCnt, 1) = iCProfil_GeoAnz(iCP_Anz).ToString
+            sDB_Field(iZeCnt, 1) = iCProfil_GeoAnz(iProfilCnt).ToString
             ' The AutoCalc flags 0 to 2 go into columns 2 to 4 of the GEO row.
             For i = 0 To 2 Step +1
-                sDB_Field(iZeCnt, 2 + i) = iCProfil_AutoCalc(iCP_Anz, i).ToString
+                sDB_Field(iZeCnt, 2 + i) = iCProfil_AutoCalc(iProfilCnt, i).ToString
             Next i
 
             'Typ, Bez, Unit
-            sCProfil_GeoTypUnit(iCP_Anz, 0, 0) = "0"
+            sCProfil_GeoTypUnit(iProfilCnt, 0, 0) = "0"
             ' These column-0 labels overwrite the catalogue array itself, not a copy, so they
             ' stay set after the save.
-            sCProfil_GeoTypUnit(iCP_Anz, 1, 0) = "Bez"
-            sCProfil_GeoTypUnit(iCP_Anz, 2, 0) = "0"
-            sCProfil_GeoTypUnit(iCP_Anz, 3, 0) = "-"
+            sCProfil_GeoTypUnit(iProfilCnt, 1, 0) = "Bez"
+            sCProfil_GeoTypUnit(iProfilCnt, 2, 0) = "0"
+            sCProfil_GeoTypUnit(iProfilCnt, 3, 0) = "-"
 
             iZeCnt += 1
             For i = 0 To 30
-                sDB_Field(iZeCnt, i) = sCProfil_GeoTypUnit(iCP_Anz, 0, i)
+                sDB_Field(iZeCnt, i) = sCProfil_GeoTypUnit(iProfilCnt, 0, i)
             Next i
             iZeCnt += 1
             For i = 0 To 30
-                sDB_Field(iZeCnt, i) = sCProfil_GeoTypUnit(iCP_Anz, 1, i)
+                sDB_Field(iZeCnt, i) = sCProfil_GeoTypUnit(iProfilCnt, 1, i)
             Next i
             iZeCnt += 1
             For i = 0 To 30
-                sDB_Field(iZeCnt, i) = sCProfil_GeoTypUnit(iCP_Anz, 2, i)
+                sDB_Field(iZeCnt, i) = sCProfil_GeoTypUnit(iProfilCnt, 2, i)
             Next i
             iZeCnt += 1
             For i = 0 To 30
-                sDB_Field(iZeCnt, i) = sCProfil_GeoTypUnit(iCP_Anz, 3, i)
+                sDB_Field(iZeCnt, i) = sCProfil_GeoTypUnit(iProfilCnt, 3, i)
             Next i
 
             'Daten
-            For i = 1 To iCProfil_TypAnz(iCP_Anz)
+            For i = 1 To iCProfil_TypAnz(iProfilCnt)
                 ' One data row per type, 31 columns each.
                 iZeCnt += 1
                 For ii = 0 To 30
-                    sDB_Field(iZeCnt, ii) = sCProfil_GeoData(iCP_Anz, i, ii)
+                    sDB_Field(iZeCnt, ii) = sCProfil_GeoData(iProfilCnt, i, ii)
                 Next ii
             Next i
 
-        Next iCP_Anz
+        Next iProfilCnt
 
         ' Rows 0 to iZeCnt are written. Only columns 0 to 29 reach the file, and each line
         ' ends with an "x" field in place of column 30.
@@ -246,7 +246,7 @@ Partial Module mdl_basic_ini
 
                 If ctrlControl.Controls.Count > 0 Then
                     ' Only the constructor's side effect matters; the object is not kept.
-                    Dim sizer As New TabStopSorter(ctrlControl)
+                    Dim subSorter As New TabStopSorter(ctrlControl)
                 End If
 
             Next

@@ -450,37 +450,37 @@ Partial Module mdl_basic_ini
             iBrassProfil_Anz = Val(sDB_Field(0, 1))
             iBrassProfil_UniqueIDCounter = iBrassProfil_Anz
 
-            For iAPID = 1 To iBrassProfil_Anz
+            For iBPID = 1 To iBrassProfil_Anz
 
                 'get & set setting from profile
-                For iIDX_ALU = 1 To (iBrassProfil_TypAnz(iAPID) * iBrassProfil_MatAnz(iAPID))
+                For iIDX_BRASS = 1 To (iBrassProfil_TypAnz(iBPID) * iBrassProfil_MatAnz(iBPID))
 
                     'get & set setting from profile
-                    For iIDX_TMP = 1 To (iTmpProfil_TypAnz(iAPID) * iTmpProfil_MatAnz(iAPID))
+                    For iIDX_TMP = 1 To (iTmpProfil_TypAnz(iBPID) * iTmpProfil_MatAnz(iBPID))
                         'scale table velocity value(17), if match than conv
-                        If Trim(sBrassProfil_Typ(iAPID, iIDX_ALU, 1)) =
-                                Trim(Replace(sTmpProfil_Typ(iAPID, iIDX_TMP, 1), ".", ",")) Or
-                                Trim(sBrassProfil_Typ(iAPID, iIDX_ALU, 1)) =
-                                Trim(sTmpProfil_Typ(iAPID, iIDX_TMP, 1)) Then
+                        If Trim(sBrassProfil_Typ(iBPID, iIDX_BRASS, 1)) =
+                                Trim(Replace(sTmpProfil_Typ(iBPID, iIDX_TMP, 1), ".", ",")) Or
+                                Trim(sBrassProfil_Typ(iBPID, iIDX_BRASS, 1)) =
+                                Trim(sTmpProfil_Typ(iBPID, iIDX_TMP, 1)) Then
 
-                            sBrassProfil_Typ(iAPID, iIDX_ALU, 2) = sTmpProfil_Typ(iAPID, iIDX_TMP, 2)
-                            sBrassProfil_Typ(iAPID, iIDX_ALU, 3) = sTmpProfil_Typ(iAPID, iIDX_TMP, 3)
-                            sBrassProfil_Typ(iAPID, iIDX_ALU, 4) = sTmpProfil_Typ(iAPID, iIDX_TMP, 4)
-                            sBrassProfil_Typ(iAPID, iIDX_ALU, 5) = sTmpProfil_Typ(iAPID, iIDX_TMP, 5)
+                            sBrassProfil_Typ(iBPID, iIDX_BRASS, 2) = sTmpProfil_Typ(iBPID, iIDX_TMP, 2)
+                            sBrassProfil_Typ(iBPID, iIDX_BRASS, 3) = sTmpProfil_Typ(iBPID, iIDX_TMP, 3)
+                            sBrassProfil_Typ(iBPID, iIDX_BRASS, 4) = sTmpProfil_Typ(iBPID, iIDX_TMP, 4)
+                            sBrassProfil_Typ(iBPID, iIDX_BRASS, 5) = sTmpProfil_Typ(iBPID, iIDX_TMP, 5)
 
-                            sBrassProfil_Typ(iAPID, iIDX_ALU, 7) = sTmpProfil_Typ(iAPID, iIDX_TMP, 7)
-                            sBrassProfil_Typ(iAPID, iIDX_ALU, 8) = sTmpProfil_Typ(iAPID, iIDX_TMP, 8)
-                            sBrassProfil_Typ(iAPID, iIDX_ALU, 9) = sTmpProfil_Typ(iAPID, iIDX_TMP, 9)
-                            sBrassProfil_Typ(iAPID, iIDX_ALU, 10) = sTmpProfil_Typ(iAPID, iIDX_TMP, 10)
+                            sBrassProfil_Typ(iBPID, iIDX_BRASS, 7) = sTmpProfil_Typ(iBPID, iIDX_TMP, 7)
+                            sBrassProfil_Typ(iBPID, iIDX_BRASS, 8) = sTmpProfil_Typ(iBPID, iIDX_TMP, 8)
+                            sBrassProfil_Typ(iBPID, iIDX_BRASS, 9) = sTmpProfil_Typ(iBPID, iIDX_TMP, 9)
+                            sBrassProfil_Typ(iBPID, iIDX_BRASS, 10) = sTmpProfil_Typ(iBPID, iIDX_TMP, 10)
 
-                            sBrassProfil_Typ(iAPID, iIDX_ALU, 13) = sTmpProfil_Typ(iAPID, iIDX_TMP, 13)
+                            sBrassProfil_Typ(iBPID, iIDX_BRASS, 13) = sTmpProfil_Typ(iBPID, iIDX_TMP, 13)
 
-                            sBrassProfil_Typ(iAPID, iIDX_ALU, 15) = sTmpProfil_Typ(iAPID, iIDX_TMP, 15)
-                            If sBrassProfil_Typ(iAPID, iIDX_ALU, 15) = "-" Then sBrassProfil_Typ(iAPID, iIDX_ALU, 15) = dToday
-                            sBrassProfil_Typ(iAPID, iIDX_ALU, 16) = sTmpProfil_Typ(iAPID, iIDX_TMP, 16)
-                            sBrassProfil_Typ(iAPID, iIDX_ALU, 17) = LL_Converter_V45(sTmpProfil_Typ(iAPID, iIDX_TMP, 17))
+                            sBrassProfil_Typ(iBPID, iIDX_BRASS, 15) = sTmpProfil_Typ(iBPID, iIDX_TMP, 15)
+                            If sBrassProfil_Typ(iBPID, iIDX_BRASS, 15) = "-" Then sBrassProfil_Typ(iBPID, iIDX_BRASS, 15) = dToday
+                            sBrassProfil_Typ(iBPID, iIDX_BRASS, 16) = sTmpProfil_Typ(iBPID, iIDX_TMP, 16)
+                            sBrassProfil_Typ(iBPID, iIDX_BRASS, 17) = LL_Converter_V45(sTmpProfil_Typ(iBPID, iIDX_TMP, 17))
                             'scale table velocity value(17), if match than conv
-                            sBrassProfil_Typ(iAPID, iIDX_ALU, 18) = sTmpProfil_Typ(iAPID, iIDX_TMP, 18)
+                            sBrassProfil_Typ(iBPID, iIDX_BRASS, 18) = sTmpProfil_Typ(iBPID, iIDX_TMP, 18)
 
                         End If
 
@@ -507,20 +507,20 @@ Partial Module mdl_basic_ini
             iBrassProfil_Anz = Val(sDB_Field(0, 2))
             iBrassProfil_UniqueIDCounter = iBrassProfil_Anz
 
-            For iAPID = 1 To iBrassProfil_Anz
+            For iBPID = 1 To iBrassProfil_Anz
 
                 'get & set setting from profile
-                For iIDX_ALU = 1 To (iBrassProfil_TypAnz(iAPID) * iBrassProfil_MatAnz(iAPID))
+                For iIDX_BRASS = 1 To (iBrassProfil_TypAnz(iBPID) * iBrassProfil_MatAnz(iBPID))
 
                     'get & set setting from profile
-                    For iIDX_TMP = 1 To (iTmpProfil_TypAnz(iAPID) * iTmpProfil_MatAnz(iAPID))
+                    For iIDX_TMP = 1 To (iTmpProfil_TypAnz(iBPID) * iTmpProfil_MatAnz(iBPID))
 
                         'scale table velocity value(17), if match than conv
-                        If Trim(sBrassProfil_Typ(iAPID, iIDX_ALU, 1)) =
-                                Trim(Replace(sTmpProfil_Typ(iAPID, iIDX_TMP, 1), ".", ",")) Or
-                                Trim(sBrassProfil_Typ(iAPID, iIDX_ALU, 1)) =
-                                Trim(sTmpProfil_Typ(iAPID, iIDX_TMP, 1)) Then
-                            sBrassProfil_Typ(iAPID, iIDX_ALU, 17) = LL_Converter_V45(sTmpProfil_Typ(iAPID, iIDX_TMP, 17))
+                        If Trim(sBrassProfil_Typ(iBPID, iIDX_BRASS, 1)) =
+                                Trim(Replace(sTmpProfil_Typ(iBPID, iIDX_TMP, 1), ".", ",")) Or
+                                Trim(sBrassProfil_Typ(iBPID, iIDX_BRASS, 1)) =
+                                Trim(sTmpProfil_Typ(iBPID, iIDX_TMP, 1)) Then
+                            sBrassProfil_Typ(iBPID, iIDX_BRASS, 17) = LL_Converter_V45(sTmpProfil_Typ(iBPID, iIDX_TMP, 17))
                         End If
 
                     Next

@@ -126,13 +126,13 @@ Friend Module mdl_sysalio_dim
 
     Public iCutListViewMode As Integer
 
-    Public bOverlength As Boolean 'Long
+    Public bOverlength As Boolean
     Public iCL_ProfilTyp_Anz As Integer 'TypAnz
-    Public bCalcSuccesfull As Boolean 'Integer
+    Public bCalcSuccesfull As Boolean
     Public bShowCalcTime As Boolean
 
-    Public bCalcExit As Boolean 'Integer
-    Public iCL_maxStck As Integer 'Long -> für den Durchlauf OptiScript
+    Public bCalcExit As Boolean
+    Public iCL_maxStck As Integer 'für den Durchlauf OptiScript
 
     Public bCutList_ShowSum As Boolean
     Public iCL_E As Integer 'Pointer
@@ -165,7 +165,7 @@ Friend Module mdl_sysalio_dim
     Public iOffCutList_Count As Integer 'Anzahl gültiger SL-Einträge 
     Public dOffCutList_Summe_mG As Decimal
     Public dOffCutList_Summe_GP As Decimal
-    Public bOffCutList_ShowSum As Boolean 'Anzahl gültiger SL-Einträge 
+    Public bOffCutList_ShowSum As Boolean
     Public iOCL_E As Integer 'Pointer
 
     Public bOffCutList_DGVColHeadClick As Boolean
@@ -181,7 +181,7 @@ Friend Module mdl_sysalio_dim
     Public iOrderList_Count As Integer 'Anzahl gültiger SL-Einträge 
     Public dOrderList_Summe_mG As Decimal 'GGewicht 
     Public dOrderList_Summe_GP As Decimal 'Gesamtpreis 
-    Public bOrderList_ShowSum As Boolean 'Anzahl gültiger SL-Einträge 
+    Public bOrderList_ShowSum As Boolean
     Public iOL_E As Integer 'Pointer
 
     Public bOrderList_DGVColHeadClick As Boolean
@@ -1432,7 +1432,7 @@ Friend Module mdl_sysalio_dim
 
     Public iPartsList_SPGB(17 - 1) As Integer 'Superiore Spaltengruppe; 0 = nicht anzeigen; 1 = anzeigen
     Public iPartsList_SPvisible(17 - 1) As Integer 'Superiore Spaltengruppe; 0 = nicht anzeigen; 1 = anzeigen
-    Public iPartsList_PrintColAlignment(17 - 1) As Integer 'Superiore Spaltengruppe; 0 = nicht anzeigen; 1 = anzeigen
+    Public iPartsList_PrintColAlignment(17 - 1) As Integer
 
     ''' <summary>
     ''' The column-group arrays of all four lists have 17 slots like the PartsList ones, so one

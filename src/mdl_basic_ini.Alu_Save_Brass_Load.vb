@@ -158,7 +158,7 @@ Partial Module mdl_basic_ini
 
         ' Each profile takes 1 ID row, 2 name rows, 1 MAT row plus one per material, 1 TYP row
         ' plus TypAnz*MatAnz rows, 1 GEO row, 4 caption rows and TypAnz data rows. With 2
-        ' materials and 3 types that is 21 rows. Brass_Profile_Load reads in this same order, so
+        ' materials and 3 types that is 21 rows. Alu_Profile_Load reads in this same order, so
         ' keep both in step.
         For iIDCN = 1 To iAluProfil_Anz
 

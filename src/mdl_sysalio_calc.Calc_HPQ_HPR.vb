@@ -43,14 +43,14 @@ Partial Module mdl_sysalio_calc
             ' Moment of the sharp-cornered tube. b=100, c=90 gives (10⁸ - 6.561·10⁷)/12 = 2865833
             ' mm⁴.
             Dim dC_Iy_Sum_mm4 As Decimal = ((dC_b_mm * dC_b_mm * dC_b_mm * dC_b_mm) - (dC_c_mm * dC_c_mm * dC_c_mm * dC_c_mm)) / 12
-            Dim dC_WoEPos_Ra As Decimal = 0.007545115642D * dC_Ra_mm * dC_Ra_mm * dC_Ra_mm * dC_Ra_mm
-            Dim dC_WoeNeg_Ri As Decimal = 0.007545115642D * dC_Ri_mm * dC_Ri_mm * dC_Ri_mm * dC_Ri_mm
+            Dim dC_WoEPos_Ra As Decimal = d_Faktor_I_Hohlkehle * dC_Ra_mm * dC_Ra_mm * dC_Ra_mm * dC_Ra_mm
+            Dim dC_WoeNeg_Ri As Decimal = d_Faktor_I_Hohlkehle * dC_Ri_mm * dC_Ri_mm * dC_Ri_mm * dC_Ri_mm
             ' One corner piece between the R×R square and the quarter circle, R²(1 - π/4). Ra=10
             ' gives 21.46 mm².
             Dim dC_x_Ra_upd As Decimal = ((4 * dC_Ra_mm * dC_Ra_mm) - (Math.PI * dC_Ra_mm * dC_Ra_mm)) / 4
             Dim dC_x_Ri_upd As Decimal = ((4 * dC_Ri_mm * dC_Ri_mm) - (Math.PI * dC_Ri_mm * dC_Ri_mm)) / 4
-            Dim dC_SPs_mm As Decimal = (dC_b_mm / 2) - (0.223367938945752D * dC_Ra_mm)
-            Dim dC_SPi_mm As Decimal = (dC_c_mm / 2) - (0.223367938945752D * dC_Ri_mm)
+            Dim dC_SPs_mm As Decimal = (dC_b_mm / 2) - (d_Faktor_e_Hohlkehle * dC_Ra_mm)
+            Dim dC_SPi_mm As Decimal = (dC_c_mm / 2) - (d_Faktor_e_Hohlkehle * dC_Ri_mm)
             Dim dC_Wop_Ra As Decimal = dC_x_Ra_upd * dC_SPs_mm * dC_SPs_mm
             Dim dC_Wop_Ri As Decimal = dC_x_Ri_upd * dC_SPi_mm * dC_SPi_mm
             ' Outer corner terms are taken off and inner corner terms added back, four corners
@@ -154,16 +154,16 @@ Partial Module mdl_sysalio_calc
             Dim dC_Zh_mm As Decimal = dC_h_mm / 2
             Dim dC_Iy_Sum_mm4 As Decimal = ((dC_h_mm * dC_h_mm * dC_h_mm * dC_b_mm) - (dC_c_mm * dC_c_mm * dC_c_mm * dC_d_mm)) / 12
             Dim dC_Iz_Sum_mm4 As Decimal = ((dC_b_mm * dC_b_mm * dC_b_mm * dC_h_mm) - (dC_d_mm * dC_d_mm * dC_d_mm * dC_c_mm)) / 12
-            Dim dC_WoEPos_Ra As Decimal = 0.007545115642D * dC_Ra_mm * dC_Ra_mm * dC_Ra_mm * dC_Ra_mm
-            Dim dC_WoEneg_Ri As Decimal = 0.007545115642D * dC_Ri_mm * dC_Ri_mm * dC_Ri_mm * dC_Ri_mm
+            Dim dC_WoEPos_Ra As Decimal = d_Faktor_I_Hohlkehle * dC_Ra_mm * dC_Ra_mm * dC_Ra_mm * dC_Ra_mm
+            Dim dC_WoEneg_Ri As Decimal = d_Faktor_I_Hohlkehle * dC_Ri_mm * dC_Ri_mm * dC_Ri_mm * dC_Ri_mm
             Dim dC_x_Ra_upd As Decimal = ((4 * dC_Ra_mm * dC_Ra_mm) - (Math.PI * dC_Ra_mm * dC_Ra_mm)) / 4
             Dim dC_x_Ri_upd As Decimal = ((4 * dC_Ri_mm * dC_Ri_mm) - (Math.PI * dC_Ri_mm * dC_Ri_mm)) / 4
-            Dim dC_SPs_z_mm As Decimal = (dC_h_mm / 2) - (0.223367938945752D * dC_Ra_mm)
-            Dim dC_SPi_z_mm As Decimal = (dC_c_mm / 2) - (0.223367938945752D * dC_Ri_mm)
+            Dim dC_SPs_z_mm As Decimal = (dC_h_mm / 2) - (d_Faktor_e_Hohlkehle * dC_Ra_mm)
+            Dim dC_SPi_z_mm As Decimal = (dC_c_mm / 2) - (d_Faktor_e_Hohlkehle * dC_Ri_mm)
             Dim dC_Wop_Ra_z As Decimal = dC_x_Ra_upd * dC_SPs_z_mm * dC_SPs_z_mm
             Dim dC_Wop_Ri_z As Decimal = dC_x_Ri_upd * dC_SPi_z_mm * dC_SPi_z_mm
-            Dim dC_SPs_y_mm As Decimal = (dC_b_mm / 2) - (0.223367938945752D * dC_Ra_mm)
-            Dim dC_SPi_y_mm As Decimal = (dC_d_mm / 2) - (0.223367938945752D * dC_Ri_mm)
+            Dim dC_SPs_y_mm As Decimal = (dC_b_mm / 2) - (d_Faktor_e_Hohlkehle * dC_Ra_mm)
+            Dim dC_SPi_y_mm As Decimal = (dC_d_mm / 2) - (d_Faktor_e_Hohlkehle * dC_Ri_mm)
             Dim dC_Wop_Ra_y As Decimal = dC_x_Ra_upd * dC_SPs_y_mm * dC_SPs_y_mm
             Dim dC_Wop_Ri_y As Decimal = dC_x_Ri_upd * dC_SPi_y_mm * dC_SPi_y_mm
             ' Iy takes the lever arms measured along h, and Iz those along b.

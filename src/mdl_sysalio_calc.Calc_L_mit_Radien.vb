@@ -63,12 +63,12 @@ Partial Module mdl_sysalio_calc
         ' The r1 area lies just beyond the inner corner, so its centroid sits past t by a fixed
         ' fraction of r1 on both axes. The r2 areas lie inside the leg ends, so their offsets are
         ' taken off b and t.
-        d22 = dC_t_mm + (0.223367938945752D * dC_r1_mm)
-        d23 = dC_t_mm + (0.223367938945752D * dC_r1_mm)
-        d24 = dC_b_mm - (0.223367938945752D * dC_r2_mm)
-        d25 = dC_t_mm - (0.223367938945752D * dC_r2_mm)
-        d26 = dC_t_mm - (0.223367938945752D * dC_r2_mm)
-        d27 = dC_b_mm - (0.223367938945752D * dC_r2_mm)
+        d22 = dC_t_mm + (d_Faktor_e_Hohlkehle * dC_r1_mm)
+        d23 = dC_t_mm + (d_Faktor_e_Hohlkehle * dC_r1_mm)
+        d24 = dC_b_mm - (d_Faktor_e_Hohlkehle * dC_r2_mm)
+        d25 = dC_t_mm - (d_Faktor_e_Hohlkehle * dC_r2_mm)
+        d26 = dC_t_mm - (d_Faktor_e_Hohlkehle * dC_r2_mm)
+        d27 = dC_b_mm - (d_Faktor_e_Hohlkehle * dC_r2_mm)
 
         d28 = d10 * d18
         d29 = d11 * d20
@@ -243,13 +243,13 @@ WriteError:
         d21 = dC_t_mm / 2
         d22 = dC_t_mm / 2
         d23 = (d7 / 2) + dC_t_mm
-        d24 = dC_t_mm + (0.223367938945752D * dC_r1_mm)
-        d25 = dC_t_mm + (0.223367938945752D * dC_r1_mm)
-        d26 = dC_b_mm - (0.223367938945752D * dC_r2_mm)
-        d27 = dC_t_mm - (0.223367938945752D * dC_r2_mm)
-        d28 = dC_t_mm - (0.223367938945752D * dC_r2_mm)
+        d24 = dC_t_mm + (d_Faktor_e_Hohlkehle * dC_r1_mm)
+        d25 = dC_t_mm + (d_Faktor_e_Hohlkehle * dC_r1_mm)
+        d26 = dC_b_mm - (d_Faktor_e_Hohlkehle * dC_r2_mm)
+        d27 = dC_t_mm - (d_Faktor_e_Hohlkehle * dC_r2_mm)
+        d28 = dC_t_mm - (d_Faktor_e_Hohlkehle * dC_r2_mm)
         ' The second end radius sits at the tip of the a leg, so its y position uses a, not b.
-        d29 = dC_a_mm - (0.223367938945752D * dC_r2_mm)
+        d29 = dC_a_mm - (d_Faktor_e_Hohlkehle * dC_r2_mm)
         d30 = d12 * d20
         d31 = d13 * d22
         d32 = d14 * d24

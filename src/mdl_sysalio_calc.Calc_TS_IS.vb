@@ -236,8 +236,8 @@ Partial Module mdl_sysalio_calc
 
         ' Both offsets use the same multiple of r: d1 reduces the distance to the y axis, and d2
         ' increases the distance to the z axis.
-        Dim d1 As Decimal = (dhi / 2) - (0.223367938945752D * dC_r_mm)
-        Dim d2 As Decimal = (dC_tw_mm / 2) + (0.223367938945752D * dC_r_mm)
+        Dim d1 As Decimal = (dhi / 2) - (d_Faktor_e_Hohlkehle * dC_r_mm)
+        Dim d2 As Decimal = (dC_tw_mm / 2) + (d_Faktor_e_Hohlkehle * dC_r_mm)
 
         Dim dF1 As Decimal = (dAr_cm2 * d1) * d1
         Dim dF2 As Decimal = (dAr_cm2 * d2) * d2

@@ -50,10 +50,10 @@ Partial Module mdl_sysalio_calc
         ' The same factor offsets all four fillet centroids from the web faces and the flange
         ' underside, so change it in all four lines together. dHP is the left web face and b-dHP
         ' the right one.
-        Dim dAy3 As Decimal = dHP - 0.223367938945752D * dC_r_mm
-        Dim dAx3 As Decimal = dH - 0.223367938945752D * dC_r_mm
-        Dim dAy4 As Decimal = dC_b_mm - dHP + 0.223367938945752D * dC_r_mm
-        Dim dAx4 As Decimal = dH - 0.223367938945752D * dC_r_mm
+        Dim dAy3 As Decimal = dHP - d_Faktor_e_Hohlkehle * dC_r_mm
+        Dim dAx3 As Decimal = dH - d_Faktor_e_Hohlkehle * dC_r_mm
+        Dim dAy4 As Decimal = dC_b_mm - dHP + d_Faktor_e_Hohlkehle * dC_r_mm
+        Dim dAx4 As Decimal = dH - d_Faktor_e_Hohlkehle * dC_r_mm
 
         Dim dSy1 As Decimal = dA1 * dCy
         Dim dSy2 As Decimal = dA2 * dAy2

@@ -123,13 +123,13 @@ Partial Module mdl_sysalio_calc
                                     Dim dY_TC_o_Radius As Decimal = dC_h_mm - dC_tf_mm / 2
 
                                     'X
-                                    Dim dX_TC_w As Decimal = dC_tw_mm + 0.223367938945752D * dC_r_mm
+                                    Dim dX_TC_w As Decimal = dC_tw_mm + d_Faktor_e_Hohlkehle * dC_r_mm
                                     ' Vertical positions of the two fillets: this one is beside
                                     ' the origin flange, and the next but one is mirrored from h −
                                     ' tf.
-                                    Dim dX_TC_f As Decimal = dC_tf_mm + 0.223367938945752D * dC_r_mm
-                                    Dim dX_TC_o As Decimal = dC_tw_mm + 0.223367938945752D * dC_r_mm
-                                    Dim dX_TC_u As Decimal = dC_h_mm - dC_tf_mm - 0.223367938945752D * dC_r_mm
+                                    Dim dX_TC_f As Decimal = dC_tf_mm + d_Faktor_e_Hohlkehle * dC_r_mm
+                                    Dim dX_TC_o As Decimal = dC_tw_mm + d_Faktor_e_Hohlkehle * dC_r_mm
+                                    Dim dX_TC_u As Decimal = dC_h_mm - dC_tf_mm - d_Faktor_e_Hohlkehle * dC_r_mm
 
 
                                     '######################################################################################################################

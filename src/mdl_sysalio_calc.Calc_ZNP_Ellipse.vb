@@ -56,14 +56,14 @@ Partial Module mdl_sysalio_calc
                     Dim dC_z2_mm As Decimal = dC_tf_mm / 2
                     Dim dC_y3_mm As Decimal = dC_u_mm / 2
                     Dim dC_z3_mm As Decimal = dC_h_mm - dC_tf_mm / 2
-                    Dim dC_y4_mm As Decimal = dC_bf_mm + 0.223367938945752D * dC_r1_mm
-                    Dim dC_z4_mm As Decimal = dC_tf_mm + 0.223367938945752D * dC_r1_mm
-                    Dim dC_y5_mm As Decimal = dC_u_mm - 0.223367938945752D * dC_r1_mm
-                    Dim dC_z5_mm As Decimal = (dC_h_mm - dC_tf_mm) - 0.223367938945752D * dC_r1_mm
-                    Dim dC_y6_mm As Decimal = dC_ha_mm - 0.223367938945752D * dC_r2_mm
-                    Dim dC_z6_mm As Decimal = dC_tf_mm - 0.223367938945752D * dC_r2_mm
-                    Dim dC_y7_mm As Decimal = 0.223367938945752D * dC_r2_mm
-                    Dim dC_z7_mm As Decimal = (dC_h_mm - dC_tf_mm) + 0.223367938945752D * dC_r2_mm
+                    Dim dC_y4_mm As Decimal = dC_bf_mm + d_Faktor_e_Hohlkehle * dC_r1_mm
+                    Dim dC_z4_mm As Decimal = dC_tf_mm + d_Faktor_e_Hohlkehle * dC_r1_mm
+                    Dim dC_y5_mm As Decimal = dC_u_mm - d_Faktor_e_Hohlkehle * dC_r1_mm
+                    Dim dC_z5_mm As Decimal = (dC_h_mm - dC_tf_mm) - d_Faktor_e_Hohlkehle * dC_r1_mm
+                    Dim dC_y6_mm As Decimal = dC_ha_mm - d_Faktor_e_Hohlkehle * dC_r2_mm
+                    Dim dC_z6_mm As Decimal = dC_tf_mm - d_Faktor_e_Hohlkehle * dC_r2_mm
+                    Dim dC_y7_mm As Decimal = d_Faktor_e_Hohlkehle * dC_r2_mm
+                    Dim dC_z7_mm As Decimal = (dC_h_mm - dC_tf_mm) + d_Faktor_e_Hohlkehle * dC_r2_mm
 
                     Dim dC_Ay1_mm3 As Decimal = dC_Aq_mm2 * dC_y1_mm
                     Dim dC_Ay2_mm3 As Decimal = dC_A2_mm2 * dC_y2_mm

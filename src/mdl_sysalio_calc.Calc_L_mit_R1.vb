@@ -157,8 +157,8 @@ Partial Module mdl_sysalio_calc
                 ' ---------------- Flächenträgheitsmoment
                 dTC_I1_XX_cm4 = CType((d_Faktor_I_Hohlkehle * (dTC_r1_mm ^ 4)), Decimal)
 
-                dTC_I_XX_cm4 = CType((dTC_I1_cm4 + dTC_I3_cm4 + dTC_I1_XX_cm4), Decimal)
-                dTC_I_YY_cm4 = CType((dTC_I2_cm4 + dTC_I4_cm4 + dTC_I1_XX_cm4), Decimal)
+                dTC_I_XX_cm4 = dTC_I1_cm4 + dTC_I3_cm4 + dTC_I1_XX_cm4
+                dTC_I_YY_cm4 = dTC_I2_cm4 + dTC_I4_cm4 + dTC_I1_XX_cm4
 
                 ' Ganze Köper ------------------------------
                 ' XX
@@ -171,8 +171,8 @@ Partial Module mdl_sysalio_calc
                 Dim dI_YY_2cm4 As Decimal = CType(dTC_A2_mm2 * (dTC_c7_mm ^ 2), Decimal)
                 Dim dI_YY_3cm4 As Decimal = CType(dTC_A3_mm2 * (dTC_c8_mm ^ 2), Decimal)
 
-                Dim dI_XX_cm4 As Decimal = CType((dI_XX_1cm4 + dI_XX_2cm4 + dI_XX_3cm4), Decimal)
-                Dim dI_YY_cm4 As Decimal = CType((dI_YY_1cm4 + dI_YY_2cm4 + dI_YY_3cm4), Decimal)
+                Dim dI_XX_cm4 As Decimal = dI_XX_1cm4 + dI_XX_2cm4 + dI_XX_3cm4
+                Dim dI_YY_cm4 As Decimal = dI_YY_1cm4 + dI_YY_2cm4 + dI_YY_3cm4
 
                 ' I1 and I3 are moments about horizontal axes. They pair with offsets c6 to c8,
                 ' which run in the cB direction. That is why the X total adds dI_YY_cm4 and the Y
@@ -382,8 +382,8 @@ Partial Module mdl_sysalio_calc
                     ' ---------------- Flächenträgheitsmoment
                     dTC_I1_XX_cm4 = CType((d_Faktor_I_Hohlkehle * (dTC_r1_mm ^ 4)), Decimal)
 
-                    dTC_I_XX_cm4 = CType((dTC_I1_cm4 + dTC_I3_cm4 + dTC_I1_XX_cm4), Decimal)
-                    dTC_I_YY_cm4 = CType((dTC_I2_cm4 + dTC_I4_cm4 + dTC_I1_XX_cm4), Decimal)
+                    dTC_I_XX_cm4 = dTC_I1_cm4 + dTC_I3_cm4 + dTC_I1_XX_cm4
+                    dTC_I_YY_cm4 = dTC_I2_cm4 + dTC_I4_cm4 + dTC_I1_XX_cm4
 
                     ' Ganze Köper ------------------------------
                     ' XX
@@ -396,8 +396,8 @@ Partial Module mdl_sysalio_calc
                     Dim dI_YY_2cm4 As Decimal = CType(dTC_A2_mm2 * (dTC_c7_mm ^ 2), Decimal)
                     Dim dI_YY_3cm4 As Decimal = CType(dTC_A3_mm2 * (dTC_c8_mm ^ 2), Decimal)
 
-                    Dim dI_XX_cm4 As Decimal = CType((dI_XX_1cm4 + dI_XX_2cm4 + dI_XX_3cm4), Decimal)
-                    Dim dI_YY_cm4 As Decimal = CType((dI_YY_1cm4 + dI_YY_2cm4 + dI_YY_3cm4), Decimal)
+                    Dim dI_XX_cm4 As Decimal = dI_XX_1cm4 + dI_XX_2cm4 + dI_XX_3cm4
+                    Dim dI_YY_cm4 As Decimal = dI_YY_1cm4 + dI_YY_2cm4 + dI_YY_3cm4
 
                     ' I1 and I3 pair with offsets c6 to c8 in the cB direction, so the X total
                     ' takes dI_YY_cm4 and the Y total takes dI_XX_cm4.

@@ -167,7 +167,7 @@ Partial Module mdl_sysalio_calc
             dC_Ui_mm = 4 * dC_a_mm
 
             dC_Aq_mm2 = dC_b_mm * dC_b_mm - dC_a_mm * dC_a_mm
-            dC_Aq_cm2 = CDec(dC_Aq_mm2 / 100)
+            dC_Aq_cm2 = dC_Aq_mm2 / 100
 
             dC_Up_m = dC_Ua_mm / 1000
 
@@ -454,7 +454,7 @@ Partial Module mdl_sysalio_calc
             Dim dC_A1_mm As Decimal = dC_h_mm - dC_t_mm
             Dim dC_A2_mm As Decimal = dC_b_mm - dC_t_mm
 
-            Dim dC_UA_m As Decimal = CDec(2) * dC_A1_mm + CDec(2) * dC_A2_mm
+            Dim dC_UA_m As Decimal = 2 * dC_A1_mm + 2 * dC_A2_mm
             Dim dC_FA_m As Decimal = dC_A1_mm * dC_A2_mm
 
             dC_K_mm = 2 * dC_FA_m * dC_t_mm / dC_UA_m

@@ -37,7 +37,7 @@ Partial Module mdl_sysalio_calc
             Dim cT0__x1 As Decimal = dT0_Lob_Ro - dT0_Lo_Ri - dT0_Lo_Ra
             Dim dC_Aq_mm2 As Decimal = dT0_Luh + cT0__x1
             ' Dividing by 100 turns mm² into cm², so 1835.62 mm² becomes 18.3562.
-            Dim dC_Aq_m2 As Decimal = dC_Aq_mm2 / 100
+            Dim dC_Aq_cm2 As Decimal = dC_Aq_mm2 / 100
             Dim dC_U_m As Decimal = dC_f_mm / 1000
             Dim dC_Zb_mm As Decimal = dC_b_mm / 2
             ' Moment of the sharp-cornered tube. b=100, c=90 gives (10⁸ - 6.561·10⁷)/12 = 2865833
@@ -55,10 +55,10 @@ Partial Module mdl_sysalio_calc
             Dim dC_Wop_Ri As Decimal = dC_x_Ri_upd * dC_SPi_mm * dC_SPi_mm
             ' Outer corner terms are taken off and inner corner terms added back, four corners
             ' each.
-            Dim dC_Iy_mm5 As Decimal = dC_Iy_Sum_mm4 - (4 * dC_WoEPos_Ra) + (4 * dC_WoeNeg_Ri) - (4 * dC_Wop_Ra) + (4 * dC_Wop_Ri)
+            Dim dC_Iy_mm4 As Decimal = dC_Iy_Sum_mm4 - (4 * dC_WoEPos_Ra) + (4 * dC_WoeNeg_Ri) - (4 * dC_Wop_Ra) + (4 * dC_Wop_Ri)
             ' Dividing by 10000 turns mm⁴ into cm⁴.
-            Dim dC_Iy_cm4 As Decimal = dC_Iy_mm5 / 10000
-            Dim dC_iy_mm As Decimal = Math.Sqrt(dC_Iy_mm5 / dC_Aq_mm2)
+            Dim dC_Iy_cm4 As Decimal = dC_Iy_mm4 / 10000
+            Dim dC_iy_mm As Decimal = Math.Sqrt(dC_Iy_mm4 / dC_Aq_mm2)
             ' Zb is in mm, so ×10 turns cm⁴/mm into cm³.
             Dim dC_Wy_cm3 As Decimal = (dC_Iy_cm4 / dC_Zb_mm) * 10
             Dim dC_Aeinzel_Ra_mm2 As Decimal = dC_x_Ra_upd
@@ -80,7 +80,7 @@ Partial Module mdl_sysalio_calc
             ' t is never zero here because the check rejects it.
             Dim dC_Wz_Cm3 As Decimal = 10 * (dC_Iz_Cm4 / (dC_t_mm + (dC_Zmiddle_mm / dC_t_mm)))
             Dim dC_IP_Cm4 As Decimal = dC_Iy_cm4 + dC_Iy_cm4
-            Dim dC_iz_mm As Decimal = Math.Sqrt(dC_IP_Cm4 / dC_Aq_m2) * 10
+            Dim dC_iz_mm As Decimal = Math.Sqrt(dC_IP_Cm4 / dC_Aq_cm2) * 10
             'Zuweisung der Berechnungsergebnisse
             sDW_Standard_Res(5) = System.Math.Round(dC_c_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             ' Math.Round on Decimal throws for iC_Dec outside 0 to 28 and rounds midpoints to
@@ -88,7 +88,7 @@ Partial Module mdl_sysalio_calc
             sDW_Standard_Res(6) = System.Math.Round(dC_e_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(7) = System.Math.Round(dC_f_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(8) = System.Math.Round(dC_g_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
-            sDW_Standard_Res(9) = System.Math.Round(dC_Aq_m2, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+            sDW_Standard_Res(9) = System.Math.Round(dC_Aq_cm2, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(10) = System.Math.Round(dC_U_m, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(11) = System.Math.Round(dC_Zb_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(12) = System.Math.Round(dC_Iy_cm4, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -104,7 +104,7 @@ Partial Module mdl_sysalio_calc
             dTC_Ua_mm = dC_f_mm
             ' Multiplying by 100 gives the mm² area back. It is written only when the check
             ' passes.
-            dTC_Aq_mm2 = dC_Aq_m2 * 100
+            dTC_Aq_mm2 = dC_Aq_cm2 * 100
         Else
             ' On failure only the flag is set. The result slots, the end index and the two shared
             ' values keep whatever they held before.
@@ -148,7 +148,7 @@ Partial Module mdl_sysalio_calc
             Dim dT0_Lo_Ra As Decimal = (4 * dC_Ra_mm * dC_Ra_mm) - System.Math.PI / 4 * (dC_Ra_mm + dC_Ra_mm) * (dC_Ra_mm + dC_Ra_mm)
             Dim cT0__x1 As Decimal = dT0_Lob_Ro - dT0_Lo_Ri - dT0_Lo_Ra
             Dim dC_Aq_mm2 As Decimal = dT0_Luh + dT0_Louh + cT0__x1
-            Dim dC_Aq_m2 As Decimal = dC_Aq_mm2 / 100
+            Dim dC_Aq_cm2 As Decimal = dC_Aq_mm2 / 100
             Dim dC_U_m As Decimal = dC_f_mm / 1000
             Dim dC_Zb_mm As Decimal = dC_b_mm / 2
             Dim dC_Zh_mm As Decimal = dC_h_mm / 2
@@ -190,14 +190,14 @@ Partial Module mdl_sysalio_calc
             Dim dC_It_Cm4 As Decimal = ((dC_t_mm ^ 3 * dC_t1_mm / 3) + (2 * dC_Zmiddle_mm * dC_bt_mm)) / 10000
             Dim dC_Wt_Cm3 As Decimal = 10 * (dC_It_Cm4 / (dC_t_mm + (dC_Zmiddle_mm / dC_t_mm)))
             Dim dC_IP_Cm4 As Decimal = dC_Iy_cm4 + dC_Iz_cm4
-            Dim dC_ip_mm As Decimal = Math.Sqrt(dC_IP_Cm4 / dC_Aq_m2) * 10
+            Dim dC_ip_mm As Decimal = Math.Sqrt(dC_IP_Cm4 / dC_Aq_cm2) * 10
             'Zuweisung der Berechnungsergebnisse
             sDW_Standard_Res(6) = System.Math.Round(dC_c_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(7) = System.Math.Round(dC_d_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(8) = System.Math.Round(dC_e_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(9) = System.Math.Round(dC_f_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(10) = System.Math.Round(dC_g_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
-            sDW_Standard_Res(11) = System.Math.Round(dC_Aq_m2, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+            sDW_Standard_Res(11) = System.Math.Round(dC_Aq_cm2, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(12) = System.Math.Round(dC_U_m, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(13) = System.Math.Round(dC_Zb_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(14) = System.Math.Round(dC_Zh_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -216,7 +216,7 @@ Partial Module mdl_sysalio_calc
             ' Slots 6 to 26 are filled, so 26 marks the last valid result.
             iDW_Standard_End = 26
             dTC_Ua_mm = dC_f_mm
-            dTC_Aq_mm2 = dC_Aq_m2 * 100
+            dTC_Aq_mm2 = dC_Aq_cm2 * 100
         Else
             bDW_AutoCalc_Error = True
         End If

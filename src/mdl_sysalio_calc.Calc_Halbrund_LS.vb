@@ -116,9 +116,8 @@ Partial Module mdl_sysalio_calc
             Dim J_y As Decimal = ((R ^ 4) / 4 * (phi2 - (2 / 3) * Math.Sin(2 * phi2) + (1 / 12) * Math.Sin(4 * phi2))) / 10000
             Dim J_z As Decimal = J_x + J_y
 
-            ' Despite its name, W_x is a radius of gyration in mm: J_z·10000 gives mm⁴ and Aq·100
-            ' gives mm².
-            Dim W_x As Decimal = Math.Sqrt((J_z * 10000) / (Aq * 100))
+            ' The polar radius of gyration in mm: J_z·10000 gives mm⁴ and Aq·100 gives mm².
+            Dim i_p As Decimal = Math.Sqrt((J_z * 10000) / (Aq * 100))
 
             Dim Sx_d_l As Decimal = R - (4 * R * Math.Sin(phi2) ^ 3 / (3 * (l_psi - Math.Sin(l_psi))))
 
@@ -143,7 +142,7 @@ Partial Module mdl_sysalio_calc
             sDW_Standard_Res(14) = Math.Round(J_x, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(15) = Math.Round(J_y, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(16) = Math.Round(J_z, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
-            sDW_Standard_Res(17) = Math.Round(W_x, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+            sDW_Standard_Res(17) = Math.Round(i_p, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(18) = Math.Round(W_xs, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(19) = Math.Round(W_ys, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 

@@ -62,8 +62,8 @@ Partial Module mdl_sysalio_calc
         Dim dTC_I_YY_cm4 As Decimal
 
         Dim dTC_i_XX_mm As Decimal
-        Dim dTC_Slenderness_X As Decimal
-        Dim dTC_Slenderness_high As Decimal
+        Dim dTC_ip_mm As Decimal
+        Dim dTC_W_XX_cm3 As Decimal
 
         ' Kontrolle
 
@@ -196,10 +196,10 @@ Partial Module mdl_sysalio_calc
 
                 '  ---------------- Schlankheitsgrad
 
-                dTC_Slenderness_X = CType(Math.Sqrt(dI_XY_mm4 / dTC_A_mm2), Decimal)
+                dTC_ip_mm = CType(Math.Sqrt(dI_XY_mm4 / dTC_A_mm2), Decimal)
                 ' Ix in cm⁴ divided by an edge distance in mm, times 10, gives cm³. For example
                 ' 11.0 cm⁴ / 35.83 mm * 10 = 3.07 cm³.
-                dTC_Slenderness_high = ((dI_XX_cm4a / dTC_cB_Waage) * 10) '* 10 = von dm zu mm -> * 100 danach wieder /10 weil nur 1 mal quadriert
+                dTC_W_XX_cm3 = ((dI_XX_cm4a / dTC_cB_Waage) * 10) '* 10 = von dm zu mm -> * 100 danach wieder /10 weil nur 1 mal quadriert
 
 #Region "StringOutput"
                 ' Math.Round on Decimal rounds halves to even, so 2.345 at two places gives 2.34.
@@ -219,8 +219,8 @@ Partial Module mdl_sysalio_calc
                 sDW_Standard_Res(15) = Math.Round(dI_XX_cm4a, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
                 sDW_Standard_Res(16) = Math.Round(dTC_i_XX_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
                 sDW_Standard_Res(17) = Math.Round(dI_XY_cmq4, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
-                sDW_Standard_Res(18) = Math.Round(dTC_Slenderness_X, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
-                sDW_Standard_Res(19) = Math.Round(dTC_Slenderness_high, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
+                sDW_Standard_Res(18) = Math.Round(dTC_ip_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
+                sDW_Standard_Res(19) = Math.Round(dTC_W_XX_cm3, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
 
                 ' This method fills slots 4 to 19, while Calc_Lu_mit_R1 fills 5 to 21. The same
                 ' index therefore holds different values depending on which profile ran.
@@ -293,9 +293,9 @@ Partial Module mdl_sysalio_calc
 
         Dim dTC_i_XX_mm As Decimal
         Dim dTC_i_YY_mm As Decimal
-        Dim dTC_Slenderness_X As Decimal
-        Dim dTC_Slenderness_high As Decimal
-        Dim dTC_Slenderness_long As Decimal
+        Dim dTC_ip_mm As Decimal
+        Dim dTC_W_XX_cm3 As Decimal
+        Dim dTC_W_YY_cm3 As Decimal
 
         ' Kontrolle
 
@@ -419,11 +419,11 @@ Partial Module mdl_sysalio_calc
 
                     '  ---------------- Schlankheitsgrad
 
-                    dTC_Slenderness_X = CType(Math.Sqrt(dI_XY_mm4 / dTC_A_mm2), Decimal)
-                    dTC_Slenderness_high = ((dI_XX_cm4a / dTC_cB_Waage) * 10) '* 10 = von dm zu mm -> * 100 danach wieder /10 weil nur 1 mal quadriert
+                    dTC_ip_mm = CType(Math.Sqrt(dI_XY_mm4 / dTC_A_mm2), Decimal)
+                    dTC_W_XX_cm3 = ((dI_XX_cm4a / dTC_cB_Waage) * 10) '* 10 = von dm zu mm -> * 100 danach wieder /10 weil nur 1 mal quadriert
                     ' The same cm⁴ / mm * 10 conversion, here for Iy against the distance to the
                     ' tip of leg b.
-                    dTC_Slenderness_long = ((dI_YY_cm4a / dTC_ceA_Waage) * 10)
+                    dTC_W_YY_cm3 = ((dI_YY_cm4a / dTC_ceA_Waage) * 10)
 
 #Region "StringOutput"
                     ' Slot 4 is not written here, and slot 6 holds e, so indices from
@@ -442,9 +442,9 @@ Partial Module mdl_sysalio_calc
                     sDW_Standard_Res(16) = Math.Round(dTC_i_XX_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
                     sDW_Standard_Res(17) = Math.Round(dTC_i_YY_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
                     sDW_Standard_Res(18) = Math.Round(dI_XY_cmq4, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
-                    sDW_Standard_Res(19) = Math.Round(dTC_Slenderness_X, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
-                    sDW_Standard_Res(20) = Math.Round(dTC_Slenderness_high, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
-                    sDW_Standard_Res(21) = Math.Round(dTC_Slenderness_long, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
+                    sDW_Standard_Res(19) = Math.Round(dTC_ip_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
+                    sDW_Standard_Res(20) = Math.Round(dTC_W_XX_cm3, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
+                    sDW_Standard_Res(21) = Math.Round(dTC_W_YY_cm3, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
 
                     iDW_Standard_End = 21
 #End Region

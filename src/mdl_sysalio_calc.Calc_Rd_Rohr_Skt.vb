@@ -14,7 +14,7 @@ Partial Module mdl_sysalio_calc
 
         Dim dC_r_mm As Decimal
         Dim dC_Ua_mm As Decimal
-        Dim dC_Aq_mm2 As Decimal
+        Dim dC_Aq_cm2 As Decimal
         Dim dC_u_m As Decimal
         Dim dC_wy_mm3 As Decimal
         Dim dC_Wz_mm3 As Decimal
@@ -30,7 +30,7 @@ Partial Module mdl_sysalio_calc
             dC_Ua_mm = Math.PI * dC_d_mm
             ' The division by 100 takes mm² to cm², and the division by 10000 below takes mm⁴ to
             ' cm⁴. For d = 20, π·d⁴/64 = 7853.98 mm⁴ is stored as 0.7854.
-            dC_Aq_mm2 = (Math.PI / 4 * dC_d_mm * dC_d_mm) / 100
+            dC_Aq_cm2 = (Math.PI / 4 * dC_d_mm * dC_d_mm) / 100
             dC_u_m = dC_Ua_mm / 1000
             dC_wy_mm3 = Math.PI * dC_d_mm * dC_d_mm * dC_d_mm * dC_d_mm / 64 / 10000
             dC_Wz_mm3 = Math.PI * dC_d_mm * dC_d_mm * dC_d_mm / 32 / 1000
@@ -47,7 +47,7 @@ Partial Module mdl_sysalio_calc
             ' InvariantCulture keeps '.' as the separator whatever the UI culture is.
             sDW_Standard_Res(2) = Math.Round(dC_r_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(3) = Math.Round(dC_Ua_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
-            sDW_Standard_Res(4) = Math.Round(dC_Aq_mm2, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
+            sDW_Standard_Res(4) = Math.Round(dC_Aq_cm2, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(5) = Math.Round(dC_u_m, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(6) = Math.Round(dC_wy_mm3, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(7) = Math.Round(dC_wp_mm3, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
@@ -61,7 +61,7 @@ Partial Module mdl_sysalio_calc
 
             dTC_Ua_mm = dC_Ua_mm
             ' Undoes the /100 above, so dTC_Aq_mm2 holds mm² again (314.16 for d = 20).
-            dTC_Aq_mm2 = dC_Aq_mm2 * 100
+            dTC_Aq_mm2 = dC_Aq_cm2 * 100
 
 
         Else
@@ -82,7 +82,7 @@ Partial Module mdl_sysalio_calc
         Dim dC_ri_mm As Decimal
         Dim dC_Ua_mm As Decimal
         Dim dC_Ui_mm As Decimal
-        Dim dC_Aq_mm2 As Decimal
+        Dim dC_Aq_cm2 As Decimal
         Dim dC_u_m As Decimal
         Dim dC_ui_m As Decimal
         Dim dC_wy_mm3 As Decimal
@@ -102,7 +102,7 @@ Partial Module mdl_sysalio_calc
 
             dC_Ua_mm = Math.PI * dC_da_mm
             dC_Ui_mm = Math.PI * dC_di_mm
-            dC_Aq_mm2 = ((Math.PI / 4 * dC_da_mm * dC_da_mm - Math.PI / 4 * dC_di_mm * dC_di_mm) / 100)
+            dC_Aq_cm2 = ((Math.PI / 4 * dC_da_mm * dC_da_mm - Math.PI / 4 * dC_di_mm * dC_di_mm) / 100)
             dC_u_m = dC_Ua_mm / 1000
             dC_ui_m = dC_Ui_mm / 1000
 
@@ -112,10 +112,10 @@ Partial Module mdl_sysalio_calc
             dC_iy_mm4 = Math.PI * (dC_da_mm ^ 4 - dC_di_mm ^ 4) / 32 / 10000
             dC_Iz_mm4 = Math.PI * (dC_da_mm ^ 4 - dC_di_mm ^ 4) / 16 / dC_da_mm / 1000
             ' sqrt(cm⁴ / cm²) gives cm, and the ×10 gives mm. For da = 40, di = 30 this is
-            ' sqrt(8.590 / 5.4978)·10 = 12.5. It needs dC_wy_mm3 and dC_Aq_mm2 computed first.
-            dC_ip_mm = CDec(Math.Sqrt(dC_wy_mm3 / dC_Aq_mm2) * 10)
+            ' sqrt(8.590 / 5.4978)·10 = 12.5. It needs dC_wy_mm3 and dC_Aq_cm2 computed first.
+            dC_ip_mm = CDec(Math.Sqrt(dC_wy_mm3 / dC_Aq_cm2) * 10)
             dC_s_mm = dC_wy_mm3 + dC_wy_mm3
-            dC_s_mm2 = CDec(Math.Sqrt(dC_s_mm / dC_Aq_mm2) * 10)
+            dC_s_mm2 = CDec(Math.Sqrt(dC_s_mm / dC_Aq_cm2) * 10)
             dC_Sy_mm3 = (dC_da_mm ^ 3 - dC_di_mm ^ 3) / 6 / 1000
 
             sDW_Standard_Res(3) = Math.Round(dC_di_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
@@ -123,7 +123,7 @@ Partial Module mdl_sysalio_calc
             sDW_Standard_Res(5) = Math.Round(dC_ri_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(6) = Math.Round(dC_Ua_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(7) = Math.Round(dC_Ui_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
-            sDW_Standard_Res(8) = Math.Round(dC_Aq_mm2, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
+            sDW_Standard_Res(8) = Math.Round(dC_Aq_cm2, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(9) = Math.Round(dC_u_m, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(10) = Math.Round(dC_ui_m, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(11) = Math.Round(dC_wy_mm3, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
@@ -137,7 +137,7 @@ Partial Module mdl_sysalio_calc
             iDW_Standard_End = 18
 
             dTC_Ua_mm = dC_Ua_mm
-            dTC_Aq_mm2 = dC_Aq_mm2 * 100
+            dTC_Aq_mm2 = dC_Aq_cm2 * 100
 
         Else
             bDW_AutoCalc_Error = True
@@ -158,7 +158,7 @@ Partial Module mdl_sysalio_calc
         Dim dC_ri_mm As Decimal
         Dim dC_Ua_mm As Decimal
         Dim dC_Ui_mm As Decimal
-        Dim dC_Aq_mm2 As Decimal
+        Dim dC_Aq_cm2 As Decimal
         Dim dC_u_m As Decimal
         Dim dC_ui_m As Decimal
         Dim dC_wy_mm3 As Decimal
@@ -178,7 +178,7 @@ Partial Module mdl_sysalio_calc
 
             dC_Ua_mm = Math.PI * dC_da_mm
             dC_Ui_mm = Math.PI * dC_di_mm
-            dC_Aq_mm2 = ((Math.PI / 4 * dC_da_mm * dC_da_mm - Math.PI / 4 * dC_di_mm * dC_di_mm) / 100)
+            dC_Aq_cm2 = ((Math.PI / 4 * dC_da_mm * dC_da_mm - Math.PI / 4 * dC_di_mm * dC_di_mm) / 100)
             dC_u_m = dC_Ua_mm / 1000
             dC_ui_m = dC_Ui_mm / 1000
 
@@ -186,9 +186,9 @@ Partial Module mdl_sysalio_calc
             dC_Wz_mm3 = Math.PI * (dC_da_mm ^ 4 - dC_di_mm ^ 4) / 32 / dC_da_mm / 1000
             dC_iy_mm4 = Math.PI * (dC_da_mm ^ 4 - dC_di_mm ^ 4) / 32 / 10000
             dC_Iz_mm4 = Math.PI * (dC_da_mm ^ 4 - dC_di_mm ^ 4) / 16 / dC_da_mm / 1000
-            dC_ip_mm = CDec(Math.Sqrt(dC_wy_mm3 / dC_Aq_mm2) * 10)
+            dC_ip_mm = CDec(Math.Sqrt(dC_wy_mm3 / dC_Aq_cm2) * 10)
             dC_s_mm = dC_wy_mm3 + dC_wy_mm3
-            dC_s_mm2 = CDec(Math.Sqrt(dC_s_mm / dC_Aq_mm2) * 10)
+            dC_s_mm2 = CDec(Math.Sqrt(dC_s_mm / dC_Aq_cm2) * 10)
             dC_Sy_mm3 = (dC_da_mm ^ 3 - dC_di_mm ^ 3) / 6 / 1000
 
             sDW_Standard_Res(3) = Math.Round(dC_t_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
@@ -196,7 +196,7 @@ Partial Module mdl_sysalio_calc
             sDW_Standard_Res(5) = Math.Round(dC_ri_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(6) = Math.Round(dC_Ua_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(7) = Math.Round(dC_Ui_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
-            sDW_Standard_Res(8) = Math.Round(dC_Aq_mm2, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
+            sDW_Standard_Res(8) = Math.Round(dC_Aq_cm2, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(9) = Math.Round(dC_u_m, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(10) = Math.Round(dC_ui_m, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(11) = Math.Round(dC_wy_mm3, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
@@ -210,7 +210,7 @@ Partial Module mdl_sysalio_calc
             iDW_Standard_End = 18
 
             dTC_Ua_mm = dC_Ua_mm
-            dTC_Aq_mm2 = dC_Aq_mm2 * 100
+            dTC_Aq_mm2 = dC_Aq_cm2 * 100
 
         Else
             bDW_AutoCalc_Error = True
@@ -229,7 +229,7 @@ Partial Module mdl_sysalio_calc
         Dim dC_h0_mm As Decimal
         Dim dC_Ua_mm As Decimal
         Dim dC_u_m As Decimal
-        Dim dC_Aq_mm2 As Decimal
+        Dim dC_Aq_cm2 As Decimal
         Dim dC_ra_mm As Decimal
         Dim dC_re_mm As Decimal
         Dim dC_iy_mm4 As Decimal
@@ -249,15 +249,15 @@ Partial Module mdl_sysalio_calc
             dC_Ua_mm = 6 * dC_h0_mm
             ' Perimeter·SW/4 equals √3/2·SW², the hexagon area. The /100 gives cm², as in the
             ' round sections.
-            dC_Aq_mm2 = dC_Ua_mm * dC_SW_mm / 4 / 100
+            dC_Aq_cm2 = dC_Ua_mm * dC_SW_mm / 4 / 100
             dC_u_m = dC_Ua_mm / 1000
             dC_ra_mm = dC_SW_mm / 2
             dC_re_mm = dC_r0_mm / 2
             dC_iy_mm4 = CDec(5 * Math.Sqrt(3) * dC_SW_mm * dC_SW_mm * dC_SW_mm * dC_SW_mm / 144 / 10000)
             ' sqrt(0.06014 / 0.866)·10 = 2.635 mm for SW = 10.
-            dC_ip_mm = CDec(Math.Sqrt(dC_iy_mm4 / dC_Aq_mm2) * 10)
+            dC_ip_mm = CDec(Math.Sqrt(dC_iy_mm4 / dC_Aq_cm2) * 10)
             dC_s_mm = dC_iy_mm4 + dC_iy_mm4
-            dC_s_mm2 = CDec(Math.Sqrt(dC_s_mm / dC_Aq_mm2) * 10)
+            dC_s_mm2 = CDec(Math.Sqrt(dC_s_mm / dC_Aq_cm2) * 10)
             dC_Sy_mm3 = 5 * dC_SW_mm * dC_SW_mm * dC_SW_mm / 48 / 1000
             dC_It_mm4 = CDec(5 * dC_SW_mm * dC_SW_mm * dC_SW_mm / 24 / Math.Sqrt(3) / 1000)
             ' Fixed factors times SW⁴ and SW³, using the same 10000 and 1000 scales as the other
@@ -268,7 +268,7 @@ Partial Module mdl_sysalio_calc
             sDW_Standard_Res(2) = Math.Round(dC_r0_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(3) = Math.Round(dC_h0_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(4) = Math.Round(dC_Ua_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
-            sDW_Standard_Res(5) = Math.Round(dC_Aq_mm2, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
+            sDW_Standard_Res(5) = Math.Round(dC_Aq_cm2, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(6) = Math.Round(dC_u_m, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(7) = Math.Round(dC_ra_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
             sDW_Standard_Res(8) = Math.Round(dC_re_mm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)
@@ -283,7 +283,7 @@ Partial Module mdl_sysalio_calc
             iDW_Standard_End = 16
 
             dTC_Ua_mm = dC_Ua_mm
-            dTC_Aq_mm2 = dC_Aq_mm2 * 100
+            dTC_Aq_mm2 = dC_Aq_cm2 * 100
 
         Else
             bDW_AutoCalc_Error = True

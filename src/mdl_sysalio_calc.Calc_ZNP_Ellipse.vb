@@ -26,29 +26,29 @@ Partial Module mdl_sysalio_calc
 
                     Dim dC_ki_mm As Decimal = ((dC_h_mm - 2 * dC_tf_mm) - 2 * dC_r1_mm)
                     Dim dC_z_mm As Decimal = (dC_u_mm - dC_r1_mm - dC_r2_mm)
-                    ' Despite the mm2 suffix, this is the fillet diameter 2·r1, not an area. The
-                    ' perimeter and corner-area formulas below are built on it.
-                    Dim dC_Ar1_mm2 As Decimal = 2 * dC_r1_mm
-                    Dim dC_Ar2_mm2 As Decimal = 2 * dC_r2_mm
+                    ' The fillet diameters 2·r1 and 2·r2. The perimeter and corner-area formulas
+                    ' below are built on them.
+                    Dim dC_dr1_mm As Decimal = 2 * dC_r1_mm
+                    Dim dC_dr2_mm As Decimal = 2 * dC_r2_mm
 
                     'Determine Section characteristics
-                    Dim dC_Aa_mm2 As Decimal = 2 * (dC_hi_mm - dC_r1_mm) + 2 * dC_bf_mm + 2 * (dC_tf_mm - dC_r2_mm) + 2 * dC_z_mm + Math.PI * dC_Ar1_mm2 / 2 + Math.PI * dC_Ar2_mm2 / 2
-                    Dim dC_Aq_mm2 As Decimal = dC_tw_mm * dC_h_mm
+                    Dim dC_Ua_mm As Decimal = 2 * (dC_hi_mm - dC_r1_mm) + 2 * dC_bf_mm + 2 * (dC_tf_mm - dC_r2_mm) + 2 * dC_z_mm + Math.PI * dC_dr1_mm / 2 + Math.PI * dC_dr2_mm / 2
+                    Dim dC_A1_mm2 As Decimal = dC_tw_mm * dC_h_mm
                     Dim dC_A2_mm2 As Decimal = dC_u_mm * dC_tf_mm
                     Dim dC_A3_mm2 As Decimal = dC_A2_mm2
                     ' With d = 2·r1 this gives (d² - PI/4·d²)/4 = r1²(1 - PI/4), the area one
                     ' inner fillet adds. For example, r1 = 10 gives about 21.46 mm².
-                    Dim dC_A4_mm2 As Decimal = (dC_Ar1_mm2 ^ 2 - Math.PI / 4 * dC_Ar1_mm2 ^ 2) / 4
+                    Dim dC_A4_mm2 As Decimal = (dC_dr1_mm ^ 2 - Math.PI / 4 * dC_dr1_mm ^ 2) / 4
                     Dim dC_A5_mm2 As Decimal = dC_A4_mm2
                     ' The sign is flipped so the two rounded outer corners (r2) reduce the total
                     ' area in the sum below.
-                    Dim dC_A6_mm2 As Decimal = (dC_Ar2_mm2 ^ 2 - Math.PI / 4 * dC_Ar2_mm2 ^ 2) / 4 * (-1)
+                    Dim dC_A6_mm2 As Decimal = (dC_dr2_mm ^ 2 - Math.PI / 4 * dC_dr2_mm ^ 2) / 4 * (-1)
                     Dim dC_A7_mm2 As Decimal = dC_A6_mm2
-                    Dim dC_A_mm2 As Decimal = dC_Aq_mm2 + dC_A2_mm2 + dC_A3_mm2 + dC_A4_mm2 + dC_A5_mm2 + dC_A6_mm2 + dC_A7_mm2
+                    Dim dC_A_mm2 As Decimal = dC_A1_mm2 + dC_A2_mm2 + dC_A3_mm2 + dC_A4_mm2 + dC_A5_mm2 + dC_A6_mm2 + dC_A7_mm2
                     ' Converts mm² to cm² (divide by 100). dTC_Aq_mm2 later multiplies by 100 to
                     ' get back to mm².
                     Dim dC_A_cm2 As Decimal = dC_A_mm2 / 100
-                    Dim dC_Aa_m2 As Decimal = dC_Aa_mm2 / 1000
+                    Dim dC_Aa_m2 As Decimal = dC_Ua_mm / 1000
 
                     Dim dC_y1_mm As Decimal = dC_ha_mm / 2
                     Dim dC_z1_mm As Decimal = dC_h_mm / 2
@@ -65,14 +65,14 @@ Partial Module mdl_sysalio_calc
                     Dim dC_y7_mm As Decimal = d_Faktor_e_Hohlkehle * dC_r2_mm
                     Dim dC_z7_mm As Decimal = (dC_h_mm - dC_tf_mm) + d_Faktor_e_Hohlkehle * dC_r2_mm
 
-                    Dim dC_Ay1_mm3 As Decimal = dC_Aq_mm2 * dC_y1_mm
+                    Dim dC_Ay1_mm3 As Decimal = dC_A1_mm2 * dC_y1_mm
                     Dim dC_Ay2_mm3 As Decimal = dC_A2_mm2 * dC_y2_mm
                     Dim dC_Ay3_mm3 As Decimal = dC_A3_mm2 * dC_y3_mm
                     Dim dC_Ay4_mm3 As Decimal = dC_A4_mm2 * dC_y4_mm
                     Dim dC_Ay5_mm3 As Decimal = dC_A5_mm2 * dC_y5_mm
                     Dim dC_Ay6_mm3 As Decimal = dC_A6_mm2 * dC_y6_mm
                     Dim dC_Ay7_mm3 As Decimal = dC_A7_mm2 * dC_y7_mm
-                    Dim dC_Az1_mm3 As Decimal = dC_Aq_mm2 * dC_z1_mm
+                    Dim dC_Az1_mm3 As Decimal = dC_A1_mm2 * dC_z1_mm
                     Dim dC_Az2_mm3 As Decimal = dC_A2_mm2 * dC_z2_mm
                     Dim dC_Az3_mm3 As Decimal = dC_A3_mm2 * dC_z3_mm
                     Dim dC_Az4_mm3 As Decimal = dC_A4_mm2 * dC_z4_mm
@@ -115,14 +115,14 @@ Partial Module mdl_sysalio_calc
                     Dim dC_Iy0_mm4 As Decimal = dC_Iy1_mm4 + dC_Iy2_mm4 + dC_Iy3_mm4 + 2 * dC_Ir1_mm4 - 2 * dC_Ir2_mm4
                     Dim dC_Iz0_mm4 As Decimal = dC_Iz1_mm4 + dC_Iz2_mm4 + dC_Iz3_mm4 + 2 * dC_Ir1_mm4 - 2 * dC_Ir2_mm4
 
-                    Dim dC_Sz1_mm4 As Decimal = dC_Aq_mm2 * dC_dy1_mm ^ 2
+                    Dim dC_Sz1_mm4 As Decimal = dC_A1_mm2 * dC_dy1_mm ^ 2
                     Dim dC_Sz2_mm4 As Decimal = dC_A2_mm2 * dC_dy2_mm ^ 2
                     Dim dC_Sz3_mm4 As Decimal = dC_A3_mm2 * dC_dy3_mm ^ 2
                     Dim dC_Sz4_mm4 As Decimal = dC_A4_mm2 * dC_dy4_mm ^ 2
                     Dim dC_Sz5_mm4 As Decimal = dC_A5_mm2 * dC_dy5_mm ^ 2
                     Dim dC_Sz6_mm4 As Decimal = dC_A6_mm2 * dC_dy6_mm ^ 2
                     Dim dC_Sz7_mm4 As Decimal = dC_A7_mm2 * dC_dy7_mm ^ 2
-                    Dim dC_Sy1_mm4 As Decimal = dC_Aq_mm2 * dC_dz1_mm ^ 2
+                    Dim dC_Sy1_mm4 As Decimal = dC_A1_mm2 * dC_dz1_mm ^ 2
                     Dim dC_Sy2_mm4 As Decimal = dC_A2_mm2 * dC_dz2_mm ^ 2
                     Dim dC_Sy3_mm4 As Decimal = dC_A3_mm2 * dC_dz3_mm ^ 2
                     Dim dC_Sy4_mm4 As Decimal = dC_A4_mm2 * dC_dz4_mm ^ 2
@@ -158,7 +158,7 @@ Partial Module mdl_sysalio_calc
                     sDW_Standard_Res(9) = Math.Round(dC_ki_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
                     sDW_Standard_Res(10) = Math.Round(dC_u_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
                     sDW_Standard_Res(11) = Math.Round(dC_z_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
-                    sDW_Standard_Res(12) = Math.Round(dC_Aa_mm2, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+                    sDW_Standard_Res(12) = Math.Round(dC_Ua_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
                     sDW_Standard_Res(13) = Math.Round(dC_A_cm2, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
                     sDW_Standard_Res(14) = Math.Round(dC_Aa_m2, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
                     sDW_Standard_Res(15) = Math.Round(dC_cB_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -176,7 +176,7 @@ Partial Module mdl_sysalio_calc
                     iDW_Standard_End = 24
 
                     ' This value and dTC_Aq_mm2 are set only when the calculation succeeds.
-                    dTC_Ua_mm = dC_Aa_mm2
+                    dTC_Ua_mm = dC_Ua_mm
                     dTC_Aq_mm2 = dC_A_cm2 * 100
                     Exit Sub
                 End If
@@ -199,7 +199,7 @@ Partial Module mdl_sysalio_calc
             Dim dC_a_mm As Decimal
             Dim dC_b2_mm As Decimal
             Dim dC_hb_mm As Decimal
-            Dim dC_Aq_mm2 As Decimal
+            Dim dC_Aq_cm2 As Decimal
             Dim dC_hb_m As Decimal
             Dim dC_ic_mm As Decimal
             Dim dC_ih_mm As Decimal
@@ -210,9 +210,8 @@ Partial Module mdl_sysalio_calc
             dC_b2_mm = dC_b_mm / 2
 
             dC_hb_mm = (2.356194490192345 * (dC_h_mm + dC_b_mm) - 1.5707963267948966 * Math.Sqrt(dC_h_mm * dC_b_mm))
-            ' The result is in cm², as the trailing note says, even though the name ends in mm2.
             ' For example, h = 100 and b = 50 gives 39.27 cm².
-            dC_Aq_mm2 = Math.PI / 4 * dC_h_mm * dC_b_mm / 100  '[cm^2]
+            dC_Aq_cm2 = Math.PI / 4 * dC_h_mm * dC_b_mm / 100  '[cm^2]
             dC_hb_m = dC_hb_mm / 1000
             dC_ic_mm = dC_b_mm / 2
             dC_ih_mm = dC_h_mm / 2
@@ -224,19 +223,19 @@ Partial Module mdl_sysalio_calc
 
             ' The square root of cm4/cm² is in cm, and ×10 turns it into mm. With the example
             ' above, sqrt(245.44 / 39.27) × 10 = 25 mm, which equals a/2.
-            Dim dC_iz_cm As Decimal = Math.Sqrt(dC_yzz_cm / dC_Aq_mm2) * 10
-            Dim dC_iy_cm As Decimal = Math.Sqrt(dC_zyz_cm / dC_Aq_mm2) * 10
+            Dim dC_iz_cm As Decimal = Math.Sqrt(dC_yzz_cm / dC_Aq_cm2) * 10
+            Dim dC_iy_cm As Decimal = Math.Sqrt(dC_zyz_cm / dC_Aq_cm2) * 10
 
             Dim dC_izz_cm As Decimal = dC_yzz_cm + dC_zyz_cm
             Dim dC_izz_mm4 As Decimal = dC_izz_cm * 10000
-            Dim dC_i_cm As Decimal = Math.Sqrt(dC_izz_cm / dC_Aq_mm2) * 10
+            Dim dC_i_cm As Decimal = Math.Sqrt(dC_izz_cm / dC_Aq_cm2) * 10
 
             Dim dC_Iz_mm4 As Decimal = Math.PI * dC_a_mm * dC_a_mm * dC_b2_mm / 4 / 1000
             Dim dC_Iy_mm4 As Decimal = Math.PI * dC_a_mm * dC_b2_mm * dC_b2_mm / 4 / 1000
 
             'Write Results
             sDW_Standard_Res(3) = Math.Round(dC_hb_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
-            sDW_Standard_Res(4) = Math.Round(dC_Aq_mm2, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+            sDW_Standard_Res(4) = Math.Round(dC_Aq_cm2, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(5) = Math.Round(dC_hb_m, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(6) = Math.Round(dC_ic_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             sDW_Standard_Res(7) = Math.Round(dC_ih_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -252,7 +251,7 @@ Partial Module mdl_sysalio_calc
 
             dTC_Ua_mm = dC_hb_mm
             ' Converts the cm² area back to mm² for the shared transfer value.
-            dTC_Aq_mm2 = dC_Aq_mm2 * 100
+            dTC_Aq_mm2 = dC_Aq_cm2 * 100
             Exit Sub
 
         Else
@@ -284,7 +283,7 @@ Partial Module mdl_sysalio_calc
                 Dim dC_Ui_mm As Decimal = 2.356194490192345 * (dC_hi_mm + dC_bi_mm) - 1.5707963267948966 * Math.Sqrt(dC_hi_mm * dC_bi_mm)
 
                 'Determine Basic Results
-                Dim dC_Aq_mm2 As Decimal = Math.PI / 4 * (dC_h_mm * dC_b_mm - (dC_h_mm - 2 * dC_t_mm) * (dC_b_mm - 2 * dC_t_mm)) / 100
+                Dim dC_Aq_cm2 As Decimal = Math.PI / 4 * (dC_h_mm * dC_b_mm - (dC_h_mm - 2 * dC_t_mm) * (dC_b_mm - 2 * dC_t_mm)) / 100
                 Dim dC_Ua_m As Decimal = dC_Ua_mm / 1000
                 Dim dC_ic_mm As Decimal = dC_b_mm / 2
                 Dim dC_ih_mm As Decimal = dC_h_mm / 2
@@ -292,11 +291,11 @@ Partial Module mdl_sysalio_calc
                 Dim dC_Iy_cm4 As Decimal = Math.PI / 64 * (dC_b_mm * dC_h_mm ^ 3 - (dC_b_mm - 2 * dC_t_mm) * (dC_h_mm - 2 * dC_t_mm) ^ 3) / 10000
                 Dim dC_Iz_cm4 As Decimal = Math.PI / 64 * (dC_h_mm * dC_b_mm ^ 3 - (dC_h_mm - 2 * dC_t_mm) * (dC_b_mm - 2 * dC_t_mm) ^ 3) / 10000
                 ' Dividing cm4 by cm² and taking the root gives cm, and ×10 turns it into mm.
-                Dim dC_iy_mm As Decimal = Math.Sqrt(dC_Iy_cm4 / dC_Aq_mm2) * 10
-                Dim dC_iz_mm As Decimal = Math.Sqrt(dC_Iz_cm4 / dC_Aq_mm2) * 10
+                Dim dC_iy_mm As Decimal = Math.Sqrt(dC_Iy_cm4 / dC_Aq_cm2) * 10
+                Dim dC_iz_mm As Decimal = Math.Sqrt(dC_Iz_cm4 / dC_Aq_cm2) * 10
                 Dim dC_Ip_cm4 As Decimal = dC_Iy_cm4 + dC_Iz_cm4
                 Dim dC_Ip_mm4 As Decimal = dC_Ip_cm4 * 10000
-                Dim dC_ip_mm As Decimal = Math.Sqrt(dC_Ip_cm4 / dC_Aq_mm2) * 10
+                Dim dC_ip_mm As Decimal = Math.Sqrt(dC_Ip_cm4 / dC_Aq_cm2) * 10
 
                 Dim dC_Wy_cm3 As Decimal = 20 * dC_Iy_cm4 / dC_h_mm
                 Dim dC_Wz_cm3 As Decimal = 20 * dC_Iz_cm4 / dC_b_mm
@@ -322,7 +321,7 @@ Partial Module mdl_sysalio_calc
                 sDW_Standard_Res(5) = Math.Round(dC_bi_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
                 sDW_Standard_Res(6) = Math.Round(dC_Ua_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
                 sDW_Standard_Res(7) = Math.Round(dC_Ui_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
-                sDW_Standard_Res(8) = Math.Round(dC_Aq_mm2, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+                sDW_Standard_Res(8) = Math.Round(dC_Aq_cm2, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
                 sDW_Standard_Res(9) = Math.Round(dC_Ua_m, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
                 sDW_Standard_Res(10) = Math.Round(dC_ic_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
                 sDW_Standard_Res(11) = Math.Round(dC_ih_mm, iC_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -341,7 +340,7 @@ Partial Module mdl_sysalio_calc
                 iDW_Standard_End = 23
 
                 dTC_Ua_mm = dC_Ua_mm
-                dTC_Aq_mm2 = dC_Aq_mm2 * 100
+                dTC_Aq_mm2 = dC_Aq_cm2 * 100
                 Exit Sub
 
             End If

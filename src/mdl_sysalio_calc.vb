@@ -454,10 +454,10 @@ Partial Module mdl_sysalio_calc
             Dim dC_A1_mm As Decimal = dC_h_mm - dC_t_mm
             Dim dC_A2_mm As Decimal = dC_b_mm - dC_t_mm
 
-            Dim dC_UA_m As Decimal = 2 * dC_A1_mm + 2 * dC_A2_mm
-            Dim dC_FA_m As Decimal = dC_A1_mm * dC_A2_mm
+            Dim dC_Um_mm As Decimal = 2 * dC_A1_mm + 2 * dC_A2_mm
+            Dim dC_Am_mm2 As Decimal = dC_A1_mm * dC_A2_mm
 
-            dC_K_mm = 2 * dC_FA_m * dC_t_mm / dC_UA_m
+            dC_K_mm = 2 * dC_Am_mm2 * dC_t_mm / dC_Um_mm
 
             ' ^ makes this a Double before it becomes Decimal. The same example gives 2 * 4275^2 /
             ' (9 + 19) / 10000 = 130.54.

@@ -111,17 +111,17 @@ Partial Module mdl_sysalio_calc
         Dim dIC1ws_mm4 As Decimal = dIC1_mm4 + dIC1A_mm4                       '-- Schwerpunkt-Achse X
         ' Dividing by 10^4 turns mm^4 into cm^4, the unit shown. dIpC1ws_mm4 multiplies back so
         ' that the radii stay in mm.
-        Dim dIE1ws_m4 As Decimal = dIE1ws_mm4 / 10000
-        Dim dIC1ws_m4 As Decimal = dIC1ws_mm4 / 10000
+        Dim dIE1ws_cm4 As Decimal = dIE1ws_mm4 / 10000
+        Dim dIC1ws_cm4 As Decimal = dIC1ws_mm4 / 10000
         Dim dIEy1_sw As Decimal = Sqrt(dIE1ws_mm4 / dA)
         Dim dICy1_sw As Decimal = Sqrt(dIC1ws_mm4 / dA)
-        Dim dIpC1ws_m4 As Decimal = dIE1ws_m4 + dIC1ws_m4
-        Dim dIpC1ws_mm4 As Decimal = dIpC1ws_m4 * 10000
+        Dim dIpC1ws_cm4 As Decimal = dIE1ws_cm4 + dIC1ws_cm4
+        Dim dIpC1ws_mm4 As Decimal = dIpC1ws_cm4 * 10000
         Dim dID1ws_sw As Decimal = Sqrt(dIpC1ws_mm4 / dA)
 
 
-        Dim dWw1_cm3 As Decimal = dIE1ws_m4 / dScxm * 10
-        Dim dWf1_cm3 As Decimal = dIC1ws_m4 / dScx * 10
+        Dim dWw1_cm3 As Decimal = dIE1ws_cm4 / dScxm * 10
+        Dim dWf1_cm3 As Decimal = dIC1ws_cm4 / dScx * 10
 
         ' Results fill slots 6 to 23, and iDW_Standard_End marks the last slot filled.
         sDW_Standard_Res(6) = Round(dH, iC_Dec).ToString("G", CultureInfo.InvariantCulture)                                '-- Steghöhe innen
@@ -134,11 +134,11 @@ Partial Module mdl_sysalio_calc
         sDW_Standard_Res(13) = Round(dScx, iC_Dec).ToString("G", CultureInfo.InvariantCulture)                             '-- Schwerpunkt
         sDW_Standard_Res(14) = Round(dScx_dScxm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)                       '-- Schwerpunkt
         sDW_Standard_Res(15) = Round(dScxm, iC_Dec).ToString("G", CultureInfo.InvariantCulture)                            '-- Schwerpunkt y Achse
-        sDW_Standard_Res(16) = Round(dIE1ws_m4, iC_Dec).ToString("G", CultureInfo.InvariantCulture)                        '-- Flächenträgheitsmoment
-        sDW_Standard_Res(17) = Round(dIC1ws_m4, iC_Dec).ToString("G", CultureInfo.InvariantCulture)                        '-- Flächenträgheitsmoment
+        sDW_Standard_Res(16) = Round(dIE1ws_cm4, iC_Dec).ToString("G", CultureInfo.InvariantCulture)                        '-- Flächenträgheitsmoment
+        sDW_Standard_Res(17) = Round(dIC1ws_cm4, iC_Dec).ToString("G", CultureInfo.InvariantCulture)                        '-- Flächenträgheitsmoment
         sDW_Standard_Res(18) = Round(dIEy1_sw, iC_Dec).ToString("G", CultureInfo.InvariantCulture)                         '-- Flächenträgheitsradius
         sDW_Standard_Res(19) = Round(dICy1_sw, iC_Dec).ToString("G", CultureInfo.InvariantCulture)                         '-- Flächenträgheitsradius
-        sDW_Standard_Res(20) = Round(dIpC1ws_m4, iC_Dec).ToString("G", CultureInfo.InvariantCulture)                       '-- Summe der Flächenträgheitsmomente
+        sDW_Standard_Res(20) = Round(dIpC1ws_cm4, iC_Dec).ToString("G", CultureInfo.InvariantCulture)                       '-- Summe der Flächenträgheitsmomente
         sDW_Standard_Res(21) = Round(dID1ws_sw, iC_Dec).ToString("G", CultureInfo.InvariantCulture)                        '-- Polarer (Summe) Trägheitsradius
         sDW_Standard_Res(22) = Round(dWw1_cm3, iC_Dec).ToString("G", CultureInfo.InvariantCulture)                         '-- Widerstandsmoment
         sDW_Standard_Res(23) = Round(dWf1_cm3, iC_Dec).ToString("G", CultureInfo.InvariantCulture)                         '-- Widerstandsmoment

@@ -96,7 +96,7 @@ Partial Module mdl_sysalio_calc
 
                                     '###########################################################################################
                                     'Aq in cm2
-                                    Dim dTC_Aq_mm As Decimal = dA_TC_i / 100
+                                    Dim dTC_Aq_cm2 As Decimal = dA_TC_i / 100
 
                                     '###########################################################################################
                                     'Ua in m
@@ -275,7 +275,7 @@ Partial Module mdl_sysalio_calc
                                     sDW_Standard_Res(8) = Math.Round(dCG2_b_tw, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
                                     sDW_Standard_Res(9) = Math.Round(dLN_FL_Gerade, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
                                     sDW_Standard_Res(10) = Math.Round(dTC_Un_mm, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
-                                    sDW_Standard_Res(11) = Math.Round(dTC_Aq_mm, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
+                                    sDW_Standard_Res(11) = Math.Round(dTC_Aq_cm2, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
                                     sDW_Standard_Res(12) = Math.Round(dTC_Ua_m, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
 
                                     sDW_Standard_Res(13) = Math.Round(dXsp_TC_summe, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
@@ -306,7 +306,7 @@ Partial Module mdl_sysalio_calc
 
                                     '###########################################################################################
                                     'Aq * 100
-                                    dTC_Aq_mm2 = dTC_Aq_mm * 100
+                                    dTC_Aq_mm2 = dTC_Aq_cm2 * 100
                                     ' Leaving here skips the error flag. This routine never sets
                                     ' the flag back to False.
                                     Exit Sub
@@ -360,7 +360,7 @@ Partial Module mdl_sysalio_calc
                                 ' 388 mm.
                                 Dim dU_TC_i_mm As Decimal = 2 * dC_h_mm + 2 * dCG1_b_tw
                                 ' Area in cm². With tf = 8 it is (100·6 + 2·44·8)/100 = 13.04.
-                                Dim dAq_TC_i_mm2 As Decimal = (dC_h_mm * dC_tw_mm + 2 * dCG3_bf_tw * dC_tf_mm) / 100
+                                Dim dAq_TC_i_cm2 As Decimal = (dC_h_mm * dC_tw_mm + 2 * dCG3_bf_tw * dC_tf_mm) / 100
 
                                 Dim dU_TC_i_m As Decimal = dU_TC_i_mm / 1000
                                 ' The Z section is point-symmetric, so its centroid lies at half
@@ -372,28 +372,28 @@ Partial Module mdl_sysalio_calc
 
                                 ' After dividing by 12 and by 10000 the value is in cm⁴. The
                                 ' example gives (50·100³ − 44·84³)/12/10000 ≈ 199.342.
-                                Dim dIy_TC_i_mm4 As Decimal = (dC_bf_mm * dC_h_mm ^ 3 - dCG3_bf_tw * (dh_2tf_mm) ^ 3) / 12 / 10000
-                                Dim dIz_TC_i_mm4 As Decimal = (dC_h_mm * dCG1_b_tw ^ 3 - 2 * dCG3_bf_tw ^ 3 * dCG2_h_tf - (6 * dCG3_bf_tw * dC_bf_mm ^ 2 * dCG2_h_tf)) / 12 / 10000
+                                Dim dIy_TC_i_cm4 As Decimal = (dC_bf_mm * dC_h_mm ^ 3 - dCG3_bf_tw * (dh_2tf_mm) ^ 3) / 12 / 10000
+                                Dim dIz_TC_i_cm4 As Decimal = (dC_h_mm * dCG1_b_tw ^ 3 - 2 * dCG3_bf_tw ^ 3 * dCG2_h_tf - (6 * dCG3_bf_tw * dC_bf_mm ^ 2 * dCG2_h_tf)) / 12 / 10000
 
 
                                 ' Area goes back to mm², and the next lines bring the moments back
                                 ' to mm⁴, so the radii of gyration come out in mm.
-                                Dim dAq_TC_i_mm As Decimal = dAq_TC_i_mm2 * 100
+                                Dim dAq_TC_i_mm2 As Decimal = dAq_TC_i_cm2 * 100
 
-                                Dim dIy_TC_i_mm4_10000 As Decimal = dIy_TC_i_mm4 * 10000
-                                Dim dIz_TC_i_mm4_10000 As Decimal = dIz_TC_i_mm4 * 10000
+                                Dim dIy_TC_i_mm4 As Decimal = dIy_TC_i_cm4 * 10000
+                                Dim dIz_TC_i_mm4 As Decimal = dIz_TC_i_cm4 * 10000
 
-                                Dim dEy_TC_i_mm As Decimal = Math.Sqrt(dIy_TC_i_mm4_10000 / dAq_TC_i_mm)
-                                Dim dEz_TC_i_mm As Decimal = Math.Sqrt(dIz_TC_i_mm4_10000 / dAq_TC_i_mm)
+                                Dim dEy_TC_i_mm As Decimal = Math.Sqrt(dIy_TC_i_mm4 / dAq_TC_i_mm2)
+                                Dim dEz_TC_i_mm As Decimal = Math.Sqrt(dIz_TC_i_mm4 / dAq_TC_i_mm2)
 
-                                Dim dIp_TC_i_mm4 As Decimal = (dIy_TC_i_mm4 + dIz_TC_i_mm4)
-                                Dim dIp_TC_i_mm4_10000 As Decimal = dIp_TC_i_mm4 * 10000
-                                Dim dEp_TC_i_mm As Decimal = Math.Sqrt(dIp_TC_i_mm4_10000 / dAq_TC_i_mm)
+                                Dim dIp_TC_i_cm4 As Decimal = (dIy_TC_i_cm4 + dIz_TC_i_cm4)
+                                Dim dIp_TC_i_mm4 As Decimal = dIp_TC_i_cm4 * 10000
+                                Dim dEp_TC_i_mm As Decimal = Math.Sqrt(dIp_TC_i_mm4 / dAq_TC_i_mm2)
 
                                 ' Wy divides by h/2 and Wz by half the overall width. cm⁴ / mm ·
                                 ' 10 gives cm³, e.g. 199.342/50·10 ≈ 39.868.
-                                Dim dWy_TC_i_mm3 As Decimal = (dIy_TC_i_mm4 / dxs_mm) * 10
-                                Dim dWz_TC_i_mm3 As Decimal = (dIz_TC_i_mm4 / dys_TC_i_mm) * 10
+                                Dim dWy_TC_i_cm3 As Decimal = (dIy_TC_i_cm4 / dxs_mm) * 10
+                                Dim dWz_TC_i_cm3 As Decimal = (dIz_TC_i_cm4 / dys_TC_i_mm) * 10
 
 
                                 ' Z results start at slot 5, one lower than the U layout, and end
@@ -402,18 +402,18 @@ Partial Module mdl_sysalio_calc
                                 sDW_Standard_Res(6) = Math.Round(dCG2_h_tf, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
                                 sDW_Standard_Res(7) = Math.Round(dCG3_bf_tw, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
                                 sDW_Standard_Res(8) = Math.Round(dU_TC_i_mm, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
-                                sDW_Standard_Res(9) = Math.Round(dAq_TC_i_mm2, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
+                                sDW_Standard_Res(9) = Math.Round(dAq_TC_i_cm2, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
                                 sDW_Standard_Res(10) = Math.Round(dU_TC_i_m, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
                                 sDW_Standard_Res(11) = Math.Round(dys_TC_i_mm, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
                                 sDW_Standard_Res(12) = Math.Round(dxs_mm, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
-                                sDW_Standard_Res(13) = Math.Round(dIy_TC_i_mm4, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
-                                sDW_Standard_Res(14) = Math.Round(dIz_TC_i_mm4, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
+                                sDW_Standard_Res(13) = Math.Round(dIy_TC_i_cm4, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
+                                sDW_Standard_Res(14) = Math.Round(dIz_TC_i_cm4, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
                                 sDW_Standard_Res(15) = Math.Round(dEy_TC_i_mm, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
                                 sDW_Standard_Res(16) = Math.Round(dEz_TC_i_mm, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
-                                sDW_Standard_Res(17) = Math.Round(dIp_TC_i_mm4, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
+                                sDW_Standard_Res(17) = Math.Round(dIp_TC_i_cm4, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
                                 sDW_Standard_Res(18) = Math.Round(dEp_TC_i_mm, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
-                                sDW_Standard_Res(19) = Math.Round(dWy_TC_i_mm3, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
-                                sDW_Standard_Res(20) = Math.Round(dWz_TC_i_mm3, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
+                                sDW_Standard_Res(19) = Math.Round(dWy_TC_i_cm3, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
+                                sDW_Standard_Res(20) = Math.Round(dWz_TC_i_cm3, iC_Dec).ToString("G", Globalization.CultureInfo.InvariantCulture)
 
                                 iDW_Standard_End = 20
 
@@ -421,7 +421,7 @@ Partial Module mdl_sysalio_calc
                                 ' fields alongside the text results.
                                 dTC_Ua_mm = dU_TC_i_mm
 
-                                dTC_Aq_mm2 = dAq_TC_i_mm2 * 100
+                                dTC_Aq_mm2 = dAq_TC_i_cm2 * 100
                                 Exit Sub
                             End If
                         End If

@@ -169,7 +169,7 @@ Partial Module mdl_sysalio_sandbox_tools
             i_geo = 5
             ' The perimeter in mm over 1000 mm of bar gives mm² per metre, and dividing by
             ' 1,000,000 gives m²/m. For example, u = 43.18 gives 0.04318, stored as 0.043.
-            Am = CDec(u * 1000 / 1000000)                                            '1000: m -> mm, 1000000: mm² -> m².
+            Am = u * 1000 / 1000000                                            '1000: m -> mm, 1000000: mm² -> m².
             sSProfil_GeoData(i, j, NoCols_Pre + i_geo) = Math.Round(Am, 3).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
 
             i_geo = 6

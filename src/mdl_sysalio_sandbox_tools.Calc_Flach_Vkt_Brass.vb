@@ -144,7 +144,7 @@ Partial Module mdl_sysalio_sandbox_tools
             '--- 1
             intGeo = 0
             ' For example, 20 x 5 mm gives sqrt(425) = 20.616 mm.
-            dec_e = Math.Sqrt(CDec(decSeite1_s * decSeite1_s + decSeite2_s * decSeite2_s))
+            dec_e = Math.Sqrt(decSeite1_s * decSeite1_s + decSeite2_s * decSeite2_s)
             ' Invariant culture always writes a dot as the decimal separator, which is the only
             ' separator Val reads back.
             sBrassProfil_GeoData(i, zz, intGeoAnzReal + intGeo) = Math.Round(dec_e, 3).ToString("G", CultureInfo.InvariantCulture)
@@ -382,7 +382,7 @@ Partial Module mdl_sysalio_sandbox_tools
             '--- 1
             intGeo = 0
             ' For example, a = 10 mm gives 14.142 mm.
-            dec_e = Math.Sqrt(2) * CDec(decSeite1_s)
+            dec_e = Math.Sqrt(2) * decSeite1_s
             sBrassProfil_GeoData(i, zz, intGeoAnzReal + intGeo) = Math.Round(dec_e, 3).ToString("G", CultureInfo.InvariantCulture)
             '--- 46
             intGeo = 1
@@ -456,7 +456,7 @@ Partial Module mdl_sysalio_sandbox_tools
             If dec_Aq = 0 Then
                 dec_16 = 0
             Else
-                dec_16 = Math.Sqrt(CDec(dec_Ja) / CDec(dec_Aq)) * 10
+                dec_16 = Math.Sqrt(dec_Ja / dec_Aq) * 10
             End If
             sBrassProfil_GeoData(i, zz, intGeoAnzReal + intGeo) = Math.Round(dec_16, 3).ToString("G", CultureInfo.InvariantCulture)
             ' These placeholders keep data columns 15 to 17 in step with the "-" header entries.

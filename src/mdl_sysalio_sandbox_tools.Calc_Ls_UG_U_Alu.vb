@@ -138,19 +138,19 @@ Partial Module mdl_sysalio_sandbox_tools
             If Int(t1) = t1 Then
                 ' "G" with the invariant culture always writes a dot as separator, whatever the
                 ' machine's locale.
-                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(t1), 0).ToString("G", CultureInfo.InvariantCulture)
+                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(t1, 0).ToString("G", CultureInfo.InvariantCulture)
             Else
                 ' Whole values are written without a decimal part. Math.Round on Decimal rounds
                 ' halves to even, so 36.25 becomes 36.2.
-                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(t1), 1).ToString("G", CultureInfo.InvariantCulture)
+                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(t1, 1).ToString("G", CultureInfo.InvariantCulture)
             End If
 
             l1 = 1
             u46 = bi - s1
             If Int(u46) = u46 Then
-                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(u46), 0).ToString("G", CultureInfo.InvariantCulture)
+                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(u46, 0).ToString("G", CultureInfo.InvariantCulture)
             Else
-                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(u46), 1).ToString("G", CultureInfo.InvariantCulture)
+                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(u46, 1).ToString("G", CultureInfo.InvariantCulture)
             End If
 
             l1 = 2
@@ -158,22 +158,22 @@ Partial Module mdl_sysalio_sandbox_tools
             ' perimeter.
             umf = (ai + ai + bi + bi)
             If Int(umf) = umf Then
-                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(umf), 0).ToString("G", CultureInfo.InvariantCulture)
+                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(umf, 0).ToString("G", CultureInfo.InvariantCulture)
             Else
-                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(umf), 1).ToString("G", CultureInfo.InvariantCulture)
+                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(umf, 1).ToString("G", CultureInfo.InvariantCulture)
             End If
 
             l1 = 3
             ' Outer rectangle minus the inner cavity, with mm² / 100 = cm². 40×40×4 gives (1600 −
             ' 1296) / 100 = 3.04 cm².
             fa11 = (ai * bi - t1 * u46) / 100
-            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(fa11), 3).ToString("G", CultureInfo.InvariantCulture)
+            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(fa11, 3).ToString("G", CultureInfo.InvariantCulture)
 
             l1 = 4
             ' umf in mm times 1000 mm of length, over 10⁶ mm² per m². A perimeter of 160 mm gives
             ' 0.16 m²/m.
             Am12 = (umf * 1000) / (1000 * 1000)
-            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(Am12), 3).ToString("G", CultureInfo.InvariantCulture)
+            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(Am12, 3).ToString("G", CultureInfo.InvariantCulture)
 
             ' Centroid distance along the height, measured from the outer face of the horizontal
             ' leg: the first moment of the two legs divided by their area, then halved. For
@@ -197,20 +197,20 @@ Partial Module mdl_sysalio_sandbox_tools
             azs = az31 - s1
 
             l1 = 5
-            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(ay30), 3).ToString("G", CultureInfo.InvariantCulture)
+            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(ay30, 3).ToString("G", CultureInfo.InvariantCulture)
             l1 = 6
-            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(az31), 3).ToString("G", CultureInfo.InvariantCulture)
+            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(az31, 3).ToString("G", CultureInfo.InvariantCulture)
 
             ' Sums three rectangles measured from the centroid axis: the full width out to ay30,
             ' less the cavity between the axis and the leg's inner face, plus the leg beyond the
             ' centroid. Dividing by 10000 turns mm⁴ into cm⁴.
             Iy15 = (((bi * ay30 * ay30 * ay30) - (u46 * ays * ays * ays)) + ((s1 * azm * azm * azm))) / 3 / 10000
             l1 = 7
-            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(Iy15), 4).ToString("G", CultureInfo.InvariantCulture)
+            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(Iy15, 4).ToString("G", CultureInfo.InvariantCulture)
 
             Iz16 = (((ai * az31 * az31 * az31) - (t1 * azs * azs * azs)) + ((s1 * azn * azn * azn))) / 3 / 10000
             l1 = 8
-            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(Iz16), 4).ToString("G", CultureInfo.InvariantCulture)
+            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(Iz16, 4).ToString("G", CultureInfo.InvariantCulture)
 
             ' Iy is in cm⁴ and azm in mm, so × 10 turns the edge distance into cm and gives cm³.
             If azm = 0 Then
@@ -219,14 +219,14 @@ Partial Module mdl_sysalio_sandbox_tools
                 Wy23 = Iy15 / azm * 10
             End If
             l1 = 9
-            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(Wy23), 4).ToString("G", CultureInfo.InvariantCulture)
+            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(Wy23, 4).ToString("G", CultureInfo.InvariantCulture)
             If azn = 0 Then
                 Wz24 = 0
             Else
                 Wz24 = Iz16 / azn * 10
             End If
             l1 = 10
-            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(Wz24), 4).ToString("G", CultureInfo.InvariantCulture)
+            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(Wz24, 4).ToString("G", CultureInfo.InvariantCulture)
 
 
             For c As Integer = 1 To iAluProfil_MatAnz(lAuswahl)
@@ -236,10 +236,10 @@ Partial Module mdl_sysalio_sandbox_tools
                 ' The type table holds one row per profile and material, grouped by profile. With
                 ' 3 materials, profile 2 and material 1 land in row 4.
                 icount = (i - 1) * iAluProfil_MatAnz(lAuswahl) + c
-                sAluProfil_Typ(lAuswahl, icount, 6) = Math.Round(CDec(ukgDK), 3).ToString("G", CultureInfo.InvariantCulture)
+                sAluProfil_Typ(lAuswahl, icount, 6) = Math.Round(ukgDK, 3).ToString("G", CultureInfo.InvariantCulture)
                 ' Same as ukgDK with 0.05 added to the factor, e.g. 0.304 × (2.7 + 0.05) = 0.836.
                 ukgLH = ((fa11 / 10) * (kappaD(c) + 0.05)) 'darin sind die kleber schon drin. (was eigentlich falsch ist!) 
-                sAluProfil_Typ(lAuswahl, icount, 7) = Math.Round(CDec(ukgLH), 3).ToString("G", CultureInfo.InvariantCulture)
+                sAluProfil_Typ(lAuswahl, icount, 7) = Math.Round(ukgLH, 3).ToString("G", CultureInfo.InvariantCulture)
             Next
 
         Next
@@ -364,17 +364,17 @@ Partial Module mdl_sysalio_sandbox_tools
             l1 = 0
             t1 = hi - s1 - s1
             If Int(t1) = t1 Then
-                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(t1), 0).ToString("G", CultureInfo.InvariantCulture)
+                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(t1, 0).ToString("G", CultureInfo.InvariantCulture)
             Else
-                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(t1), 1).ToString("G", CultureInfo.InvariantCulture)
+                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(t1, 1).ToString("G", CultureInfo.InvariantCulture)
             End If
 
             l1 = 1
             u46 = bi - s1
             If Int(u46) = u46 Then
-                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(u46), 0).ToString("G", CultureInfo.InvariantCulture)
+                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(u46, 0).ToString("G", CultureInfo.InvariantCulture)
             Else
-                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(u46), 1).ToString("G", CultureInfo.InvariantCulture)
+                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(u46, 1).ToString("G", CultureInfo.InvariantCulture)
             End If
 
             l1 = 2
@@ -383,18 +383,18 @@ Partial Module mdl_sysalio_sandbox_tools
             ' 2(bi − s).
             umf = (hi + hi + bi + bi + u46 + u46)
             If Int(umf) = umf Then
-                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(umf), 0).ToString("G", CultureInfo.InvariantCulture)
+                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(umf, 0).ToString("G", CultureInfo.InvariantCulture)
             Else
-                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(umf), 1).ToString("G", CultureInfo.InvariantCulture)
+                sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(umf, 1).ToString("G", CultureInfo.InvariantCulture)
             End If
 
             l1 = 3
             fa11 = (hi * bi - t1 * u46) / 100
-            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(fa11), 3).ToString("G", CultureInfo.InvariantCulture)
+            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(fa11, 3).ToString("G", CultureInfo.InvariantCulture)
 
             l1 = 4
             Am12 = (umf * 1000) / (1000 * 1000)
-            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(Am12), 3).ToString("G", CultureInfo.InvariantCulture)
+            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(Am12, 3).ToString("G", CultureInfo.InvariantCulture)
 
             a1 = s1 + s1
             a2 = hi / 2
@@ -411,20 +411,20 @@ Partial Module mdl_sysalio_sandbox_tools
             l1 = 5
             ' By symmetry the centroid sits at half the height. That value goes into the ey
             ' column, while ay30, measured across the width, goes into ez.
-            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(a2), 3).ToString("G", CultureInfo.InvariantCulture)
+            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(a2, 3).ToString("G", CultureInfo.InvariantCulture)
             l1 = 6
-            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(ay30), 3).ToString("G", CultureInfo.InvariantCulture)
+            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(ay30, 3).ToString("G", CultureInfo.InvariantCulture)
 
             ' Outer rectangle minus the cavity about the horizontal symmetry axis, with mm⁴ /
             ' 10000 = cm⁴. For 40×20×2, (20·64000 − 18·46656) / 12 = 36682.7 mm⁴, which is 3.6683
             ' cm⁴.
             Iy15 = ((bi * hi * hi * hi) - (u46 * t1 * t1 * t1)) / 12 / 10000
             l1 = 7
-            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(Iy15), 4).ToString("G", CultureInfo.InvariantCulture)
+            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(Iy15, 4).ToString("G", CultureInfo.InvariantCulture)
 
             Iz16 = (((hi * ay30 * ay30 * ay30) - (t1 * ays * ays * ays)) + ((a1 * az31 * az31 * az31))) / 3 / 10000
             l1 = 8
-            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(Iz16), 4).ToString("G", CultureInfo.InvariantCulture)
+            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(Iz16, 4).ToString("G", CultureInfo.InvariantCulture)
 
             ' Holds Wel,y as I / (hi / 2) = (bi·hi³ − u46·t1³) / (6·hi), with / 1000 turning mm³
             ' into cm³. 40×20×2 gives 1.834 cm³.
@@ -434,7 +434,7 @@ Partial Module mdl_sysalio_sandbox_tools
                 Wz25 = (((bi * hi * hi * hi) - (u46 * t1 * t1 * t1))) / 6 / hi / 1000
             End If
             l1 = 9
-            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(Wz25), 4).ToString("G", CultureInfo.InvariantCulture)
+            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(Wz25, 4).ToString("G", CultureInfo.InvariantCulture)
 
             If az31 = 0 Then
                 Wz24 = 0
@@ -442,16 +442,16 @@ Partial Module mdl_sysalio_sandbox_tools
                 Wz24 = Iz16 / az31 * 10
             End If
             l1 = 10
-            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(CDec(Wz24), 4).ToString("G", CultureInfo.InvariantCulture)
+            sAluProfil_GeoData(lAuswahl, i, id_col + l1) = Math.Round(Wz24, 4).ToString("G", CultureInfo.InvariantCulture)
 
             ' Writes one type row per profile and material, grouped by profile, as in
             ' Calc_Ls_UG_Alu.
             For c As Integer = 1 To iAluProfil_MatAnz(lAuswahl)
                 aiD = CDec(Val(sAluProfil_Mat(lAuswahl, c, 3)))
                 lukg_dkD = (fa11 / 10) * aiD
-                sAluProfil_Typ(lAuswahl, (i - 1) * iAluProfil_MatAnz(lAuswahl) + c, 6) = Math.Round(CDec(lukg_dkD), 3).ToString("G", CultureInfo.InvariantCulture)
+                sAluProfil_Typ(lAuswahl, (i - 1) * iAluProfil_MatAnz(lAuswahl) + c, 6) = Math.Round(lukg_dkD, 3).ToString("G", CultureInfo.InvariantCulture)
                 lukg_lhD = ((fa11 / 10) * (aiD + 0.05)) 'darin sind die kleber schon drin. (was eigentlich falsch ist!) 
-                sAluProfil_Typ(lAuswahl, (i - 1) * iAluProfil_MatAnz(lAuswahl) + c, 7) = Math.Round(CDec(lukg_lhD), 3).ToString("G", CultureInfo.InvariantCulture)
+                sAluProfil_Typ(lAuswahl, (i - 1) * iAluProfil_MatAnz(lAuswahl) + c, 7) = Math.Round(lukg_lhD, 3).ToString("G", CultureInfo.InvariantCulture)
             Next
 
         Next

@@ -209,29 +209,29 @@ Partial Module mdl_sysalio_sandbox_tools
             sBrassProfil_GeoData(iMat_ID, ii, iYStart + intCorr + 1) = Math.Round(Ae, 3).ToString("G", CultureInfo.InvariantCulture)
 
             ' 46 	Querschnitts-Umfang
-            Ue = CDec(6 * Ae)
+            Ue = 6 * Ae
             ' 6 × 5.774 = 34.641 mm.
             sBrassProfil_GeoData(iMat_ID, ii, iYStart + intCorr + 2) = Math.Round(Ue, 3).ToString("G", CultureInfo.InvariantCulture)
 
             ' 11 	Querschnittsfläche
-            Tw = CDec(Ue * Ltp / 4 / 100)
+            Tw = Ue * Ltp / 4 / 100
             ' Area is perimeter × apothem / 2 = 6a·SW/4 in mm², and /100 converts to cm²: 86.6 mm²
             ' becomes 0.866 cm². Tw holds this area for the radius and weight steps.
             sBrassProfil_GeoData(iMat_ID, ii, iYStart + intCorr + 3) = Math.Round(Tw, 3).ToString("G", CultureInfo.InvariantCulture)
 
             ' 12 	Längenbezogene Mantelfläche
-            Am = CDec(Ue * 1000 / 1000000)
+            Am = Ue * 1000 / 1000000
             ' Perimeter in mm × 1000 mm per metre gives mm²/m, and /1e6 gives m²/m: 0.0346, stored
             ' as 0.035.
             sBrassProfil_GeoData(iMat_ID, ii, iYStart + intCorr + 4) = Math.Round(Am, 3).ToString("G", CultureInfo.InvariantCulture)
 
             ' Hilffsgrößen
             ' ey 	
-            ey = CDec(RD_REF / 2)
+            ey = RD_REF / 2
             sBrassProfil_GeoData(iMat_ID, ii, iYStart + intCorr + 5) = Math.Round(ey, 3).ToString("G", CultureInfo.InvariantCulture)
 
             ' ez = SW/2
-            ez = CDec(Ltp / 2)
+            ez = Ltp / 2
             sBrassProfil_GeoData(iMat_ID, ii, iYStart + intCorr + 6) = Math.Round(ez, 3).ToString("G", CultureInfo.InvariantCulture)
 
             ' Flächenträgheitsmomente
@@ -273,7 +273,7 @@ Partial Module mdl_sysalio_sandbox_tools
 
                 ' With density in g/cm³, cm² × 100 cm × ρ / 1000 g per kg gives kg/m, hence /10.
                 ' 0.866 cm² at 8.5 gives 0.736.
-                kg_m = CDec(Tw / 10 * anz_mat(iMatAnz))
+                kg_m = Tw / 10 * anz_mat(iMatAnz)
 
                 ' Rows are ordered by size, then material. With 2 materials, size 3 and material 2
                 ' land on row 6.
@@ -465,7 +465,7 @@ Partial Module mdl_sysalio_sandbox_tools
             intCorr = 0
 
             ' r
-            D25 = CDec(D / 2)
+            D25 = D / 2
             sBrassProfil_GeoData(iMat_ID, ii, iYStart + intCorr) = Math.Round(D25, 3).ToString("G", CultureInfo.InvariantCulture)
 
             ' u
@@ -478,7 +478,7 @@ Partial Module mdl_sysalio_sandbox_tools
             sBrassProfil_GeoData(iMat_ID, ii, iYStart + intCorr + 2) = Math.Round(s, 3).ToString("G", CultureInfo.InvariantCulture)
 
             ' Am' 	Längenbezogene Mantelfläche
-            kgm = CDec(D225 * 1000 / 1000000)
+            kgm = D225 * 1000 / 1000000
             ' π·10 mm × 1000 / 1e6 gives 0.031 m²/m.
             sBrassProfil_GeoData(iMat_ID, ii, iYStart + intCorr + 3) = Math.Round(kgm, 3).ToString("G", CultureInfo.InvariantCulture)
 
@@ -497,7 +497,7 @@ Partial Module mdl_sysalio_sandbox_tools
             ' Wt = It / r = 0.1963 cm³.
             sBrassProfil_GeoData(iMat_ID, ii, iYStart + intCorr + 7) = Math.Round([ME], 4).ToString("G", CultureInfo.InvariantCulture)
 
-            iy_rad = CDec(D / 4)
+            iy_rad = D / 4
             ' √(I/A) reduces to D/4 = 2.5 mm.
             sBrassProfil_GeoData(iMat_ID, ii, iYStart + intCorr + 8) = Math.Round(iy_rad, 3).ToString("G", CultureInfo.InvariantCulture)
 
@@ -509,7 +509,7 @@ Partial Module mdl_sysalio_sandbox_tools
             For iMatAnz = 1 To iBrassProfil_MatAnz(iMat_ID)
 
                 ' Same kg/m rule as the hexagon: 0.785 / 10 × ρ.
-                kg_m = CDec(s / 10 * anz_mat(iMatAnz))
+                kg_m = s / 10 * anz_mat(iMatAnz)
 
                 iTyp = (ii - 1) * iBrassProfil_MatAnz(iMat_ID) + iMatAnz
 

@@ -136,7 +136,7 @@ Partial Module mdl_sysalio_sandbox_tools
             b_Gurt = (hi - s)
             ' Whole values are stored without decimals, others with one. Math.Round on Decimal
             ' rounds a midpoint to even, so 12.25 becomes "12.2" and 12.35 becomes "12.4".
-            If Int(b_Gurt) = CDec(b_Gurt) Then
+            If Int(b_Gurt) = b_Gurt Then
                 sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(b_Gurt, 0).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             Else
                 sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(b_Gurt, 1).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -144,7 +144,7 @@ Partial Module mdl_sysalio_sandbox_tools
 
             obj_count = 1
             ei = ((bi - bic) / 2)
-            If Int(ei) = CDec(ei) Then
+            If Int(ei) = ei Then
                 sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(ei, 0).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             Else
                 sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(ei, 1).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -152,7 +152,7 @@ Partial Module mdl_sysalio_sandbox_tools
 
             obj_count = 2
             u = ((hi + hi) + bi + bi)
-            If Int(u) = CDec(u) Then
+            If Int(u) = u Then
                 sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(u, 0).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             Else
                 sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(u, 1).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -364,7 +364,7 @@ Partial Module mdl_sysalio_sandbox_tools
             'Geometrie Werte auslesen
             obj_count = 0
             s = ((hi + hi) - bi)
-            If Int(s) = CDec(s) Then
+            If Int(s) = s Then
                 sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(s, 0).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             Else
                 sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(s, 1).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -372,7 +372,7 @@ Partial Module mdl_sysalio_sandbox_tools
 
             obj_count = 1
             b_Steg = (ba - bi)
-            If Int(b_Steg) = CDec(b_Steg) Then
+            If Int(b_Steg) = b_Steg Then
                 sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(b_Steg, 0).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             Else
                 sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(b_Steg, 1).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -380,7 +380,7 @@ Partial Module mdl_sysalio_sandbox_tools
 
             obj_count = 2
             ei = (hi - bi)
-            If Int(ei) = CDec(ei) Then
+            If Int(ei) = ei Then
                 sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(ei, 0).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             Else
                 sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(ei, 1).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -388,7 +388,7 @@ Partial Module mdl_sysalio_sandbox_tools
 
             obj_count = 3
             u = ((ba + ba) + s + s)
-            If Int(u) = CDec(u) Then
+            If Int(u) = u Then
                 sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(u, 0).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
             Else
                 sAluProfil_GeoData(i_Auswahl, i, iGeoDataOffset + obj_count) = Math.Round(u, 1).ToString("G", System.Globalization.CultureInfo.InvariantCulture)

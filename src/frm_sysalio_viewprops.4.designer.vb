@@ -1,4 +1,0 @@
-Partial Class frm_sysalio_viewprops
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frm_sysalio_standardprops
-    Inherits System.Windows.Forms.Form
-
-End Class

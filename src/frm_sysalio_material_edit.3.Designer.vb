@@ -1,4 +1,0 @@
-Partial Class frm_sysalio_material_edit
-    Inherits System.Windows.Forms.Form
-
-End Class

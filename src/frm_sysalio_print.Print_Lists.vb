@@ -23,7 +23,7 @@ Partial Public Class frm_sysalio_print
         If Print_Page_Mono(sender, e, AddressOf PrintDocument1_PrintPage) Then Exit Sub
 
         Dim bLandscape As Boolean = True
-        Dim i_April_Offset As Integer = 50
+        Dim i_PageOffset_Right As Integer = 50
         Dim i_PageOffset_H As Integer = 50
         Dim i_Logo_height As Integer = 43
         Dim sTemp As String
@@ -37,7 +37,7 @@ Partial Public Class frm_sysalio_print
         g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
 
         If e.PageSettings.Landscape <> bLandscape Then i_PageOffset_H = 0
-        iPrint_MaxBreite = e.MarginBounds.Width + i_PageOffset_H + i_April_Offset
+        iPrint_MaxBreite = e.MarginBounds.Width + i_PageOffset_H + i_PageOffset_Right
 
         ' Slot table of the list: grid column per print slot; image slots name "P:" (profile
         ' picture) or "G:" (cut shape) and the grid column holding the picture number.
@@ -89,7 +89,7 @@ Partial Public Class frm_sysalio_print
         End Select
 
         'Außenrahmen der Seite
-        Dim rectf As New Rectangle(e.MarginBounds.Left - i_PageOffset_H, e.MarginBounds.Top, e.MarginBounds.Width + i_April_Offset + i_PageOffset_H, e.MarginBounds.Height + i_Logo_height)
+        Dim rectf As New Rectangle(e.MarginBounds.Left - i_PageOffset_H, e.MarginBounds.Top, e.MarginBounds.Width + i_PageOffset_Right + i_PageOffset_H, e.MarginBounds.Height + i_Logo_height)
         g.DrawRectangle(Pens.Black, rectf)
 
         'Titel
@@ -97,7 +97,7 @@ Partial Public Class frm_sysalio_print
             If iPrintListType = 5 Then sTemp = sLX_PrintMenu(9) Else sTemp = sLX_PrintMenu(iPrintListType + 4)
             If e.PageSettings.Landscape Then sTemp = sLX_General(1) & " - " & sTemp
             g.DrawString(sTemp, myFont, Brushes.Black,
-                         e.MarginBounds.Left + CInt((e.MarginBounds.Width + i_April_Offset - g.MeasureString(sTemp, myFont).Width) / 2) - Int(i_PageOffset_H / 2),
+                         e.MarginBounds.Left + CInt((e.MarginBounds.Width + i_PageOffset_Right - g.MeasureString(sTemp, myFont).Width) / 2) - Int(i_PageOffset_H / 2),
                          e.MarginBounds.Top + 18)
         End Using
 
@@ -114,13 +114,13 @@ Partial Public Class frm_sysalio_print
         End If
 
         'Überschrift mit Logo Auschlusslinie
-        g.DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H, e.MarginBounds.Top + 54, e.MarginBounds.Right + i_April_Offset, e.MarginBounds.Top + 54)
+        g.DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H, e.MarginBounds.Top + 54, e.MarginBounds.Right + i_PageOffset_Right, e.MarginBounds.Top + 54)
         iLinepos = 58
 
-        If bPrintProjectDescription Then Print_ProjectDescription(e, iLinepos, i_PageOffset_H, i_April_Offset)
+        If bPrintProjectDescription Then Print_ProjectDescription(e, iLinepos, i_PageOffset_H, i_PageOffset_Right)
 
         'Stange: Kopfdaten und Grafik der im Hauptfenster gezeigten Stange
-        If iPrintListType = 5 Then Print_BarHead(e, iLinepos, i_PageOffset_H, i_April_Offset)
+        If iPrintListType = 5 Then Print_BarHead(e, iLinepos, i_PageOffset_H, i_PageOffset_Right)
 
         'Spaltenpositionen
         iPositSums(0) = 5 - i_PageOffset_H
@@ -136,7 +136,7 @@ Partial Public Class frm_sysalio_print
         End If
 
         'Kopfzeile
-        rectf = New Rectangle(e.MarginBounds.Left + 1 - i_PageOffset_H, e.MarginBounds.Top + iLinepos, e.MarginBounds.Width - 2 + i_April_Offset + i_PageOffset_H, iZH)
+        rectf = New Rectangle(e.MarginBounds.Left + 1 - i_PageOffset_H, e.MarginBounds.Top + iLinepos, e.MarginBounds.Width - 2 + i_PageOffset_Right + i_PageOffset_H, iZH)
         Using brushBackground As New Drawing2D.LinearGradientBrush(rectf, Color.White, Color.WhiteSmoke, Drawing2D.LinearGradientMode.Vertical)
             g.FillRectangle(brushBackground, rectf)
         End Using
@@ -159,7 +159,7 @@ Partial Public Class frm_sysalio_print
             If bColDone Then g.DrawString(sLX_DGV_CutList_Columns(27), myFont, Brushes.Black, e.MarginBounds.Left + iPositSums(15), e.MarginBounds.Top + iLinepos + iOffset_ZH)
         End Using
         iLinepos += iZH
-        g.DrawLine(Pens.Gainsboro, e.MarginBounds.Left + 1 - i_PageOffset_H, e.MarginBounds.Top + iLinepos, e.MarginBounds.Right - 1 + i_April_Offset, e.MarginBounds.Top + iLinepos)
+        g.DrawLine(Pens.Gainsboro, e.MarginBounds.Left + 1 - i_PageOffset_H, e.MarginBounds.Top + iLinepos, e.MarginBounds.Right - 1 + i_PageOffset_Right, e.MarginBounds.Top + iLinepos)
 
         'Zeilen
         Dim y_start As Integer = e.MarginBounds.Top + iLinepos
@@ -175,12 +175,12 @@ Partial Public Class frm_sysalio_print
             Dim bSum As Boolean = (dgvRow.Cells(0).Value & "" = "∑:") Or (dgvRow.Cells(1).Value & "" = "∑:")
 
             If iPrintResultCounter / 2 = Int(iPrintResultCounter / 2) Then
-                rectf = New Rectangle(e.MarginBounds.Left + 1 - i_PageOffset_H, y_cf, e.MarginBounds.Width - 2 + i_April_Offset + i_PageOffset_H, iZH)
+                rectf = New Rectangle(e.MarginBounds.Left + 1 - i_PageOffset_H, y_cf, e.MarginBounds.Width - 2 + i_PageOffset_Right + i_PageOffset_H, iZH)
                 Using brushBackground As New SolidBrush(Color.FromArgb(240, 241, 245))
                     g.FillRectangle(brushBackground, rectf)
                 End Using
             End If
-            If bSum Then g.DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H, y_cf, e.MarginBounds.Right + i_April_Offset, y_cf)
+            If bSum Then g.DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H, y_cf, e.MarginBounds.Right + i_PageOffset_Right, y_cf)
 
             Dim fsRow As FontStyle = FontStyle.Regular
             If bSum Then fsRow = FontStyle.Bold
@@ -214,7 +214,7 @@ Partial Public Class frm_sysalio_print
         Next
         If bColDone Then g.DrawLine(Pens.Gainsboro, e.MarginBounds.Left + iPositSums(0) - 4, y_start - iZH, e.MarginBounds.Left + iPositSums(0) - 4, i_Lastline)
 
-        Print_Footer(e, i_PageOffset_H, i_April_Offset, i_Logo_height)
+        Print_Footer(e, i_PageOffset_H, i_PageOffset_Right, i_Logo_height)
 
         If bShareware Then 'NETxxx
             Using myFont As New Font("Arial", 26, FontStyle.Bold)
@@ -294,10 +294,10 @@ Partial Public Class frm_sysalio_print
     ''' the fields switched on in sAS_PD_Print fill the slots in order (landscape three columns of
     ''' three, portrait six rows and three beside them).
     ''' </summary>
-    Private Sub Print_ProjectDescription(ByVal e As PrintPageEventArgs, ByRef iLinepos As Integer, ByVal i_PageOffset_H As Integer, ByVal i_April_Offset As Integer)
+    Private Sub Print_ProjectDescription(ByVal e As PrintPageEventArgs, ByRef iLinepos As Integer, ByVal i_PageOffset_H As Integer, ByVal i_PageOffset_Right As Integer)
         Dim g As Graphics = e.Graphics
         Dim x0 As Integer = e.MarginBounds.Left - i_PageOffset_H
-        Dim rectProjDesc As New Rectangle(x0 + 1, e.MarginBounds.Top + iLinepos - 3, e.MarginBounds.Width - 2 + i_April_Offset + i_PageOffset_H, 20)
+        Dim rectProjDesc As New Rectangle(x0 + 1, e.MarginBounds.Top + iLinepos - 3, e.MarginBounds.Width - 2 + i_PageOffset_Right + i_PageOffset_H, 20)
         Using brushBackground As New Drawing2D.LinearGradientBrush(rectProjDesc, Color.WhiteSmoke, Color.Gainsboro, Drawing2D.LinearGradientMode.Vertical)
             g.FillRectangle(brushBackground, rectProjDesc)
         End Using
@@ -363,7 +363,7 @@ Partial Public Class frm_sysalio_print
                 Next
             End If
         End Using
-        g.DrawLine(Pens.Black, x0, e.MarginBounds.Top + iLinepos + iHeight, e.MarginBounds.Right + i_April_Offset, e.MarginBounds.Top + iLinepos + iHeight)
+        g.DrawLine(Pens.Black, x0, e.MarginBounds.Top + iLinepos + iHeight, e.MarginBounds.Right + i_PageOffset_Right, e.MarginBounds.Top + iLinepos + iHeight)
         iLinepos += iHeight + 4
     End Sub
 
@@ -371,7 +371,7 @@ Partial Public Class frm_sysalio_print
     ''' Bar data (labels of the main window's bar panel) and the bar graphic stretched to the page
     ''' width, two rows as in PrintDocument2.
     ''' </summary>
-    Private Sub Print_BarHead(ByVal e As PrintPageEventArgs, ByRef iLinepos As Integer, ByVal i_PageOffset_H As Integer, ByVal i_April_Offset As Integer)
+    Private Sub Print_BarHead(ByVal e As PrintPageEventArgs, ByRef iLinepos As Integer, ByVal i_PageOffset_H As Integer, ByVal i_PageOffset_Right As Integer)
         Dim g As Graphics = e.Graphics
         Dim x0 As Integer = e.MarginBounds.Left - i_PageOffset_H
         With frm_sysalio_main
@@ -397,14 +397,14 @@ Partial Public Class frm_sysalio_print
                 Next
             End Using
             iLinepos += iZH
-            g.DrawLine(Pens.Black, x0, e.MarginBounds.Top + iLinepos + iZH - 4, e.MarginBounds.Right + i_April_Offset, e.MarginBounds.Top + iLinepos + iZH - 4)
+            g.DrawLine(Pens.Black, x0, e.MarginBounds.Top + iLinepos + iZH - 4, e.MarginBounds.Right + i_PageOffset_Right, e.MarginBounds.Top + iLinepos + iZH - 4)
             iLinepos += iZH
             Dim imgBar As Image
             If e.PageSettings.Landscape Then imgBar = .PictureBox_Bar_Q.Image Else imgBar = .PictureBox_Bar_H.Image
             If imgBar IsNot Nothing Then
-                g.DrawImage(mdl_basic_ini.AutoStretchImage_Bar(imgBar, e.MarginBounds.Width + i_April_Offset + i_PageOffset_H - 2, iZH), x0 + 1, e.MarginBounds.Top + iLinepos - 3)
+                g.DrawImage(mdl_basic_ini.AutoStretchImage_Bar(imgBar, e.MarginBounds.Width + i_PageOffset_Right + i_PageOffset_H - 2, iZH), x0 + 1, e.MarginBounds.Top + iLinepos - 3)
             End If
-            g.DrawLine(Pens.Black, x0, e.MarginBounds.Top + iLinepos + iZH - 2, e.MarginBounds.Right + i_April_Offset, e.MarginBounds.Top + iLinepos + iZH - 2)
+            g.DrawLine(Pens.Black, x0, e.MarginBounds.Top + iLinepos + iZH - 2, e.MarginBounds.Right + i_PageOffset_Right, e.MarginBounds.Top + iLinepos + iZH - 2)
             iLinepos += iZH
         End With
     End Sub
@@ -415,10 +415,10 @@ Partial Public Class frm_sysalio_print
     ''' i_Logo_height 43 the lines are at Top + Height + 7, + 19 and + 31, below the rule at
     ''' Top + Height + 3.
     ''' </summary>
-    Private Sub Print_Footer(ByVal e As PrintPageEventArgs, ByVal i_PageOffset_H As Integer, ByVal i_April_Offset As Integer, ByVal i_Logo_height As Integer)
+    Private Sub Print_Footer(ByVal e As PrintPageEventArgs, ByVal i_PageOffset_H As Integer, ByVal i_PageOffset_Right As Integer, ByVal i_Logo_height As Integer)
         Dim g As Graphics = e.Graphics
         Dim yF As Integer = e.MarginBounds.Top + e.MarginBounds.Height + i_Logo_height
-        g.DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H, yF - 40, e.MarginBounds.Right + i_April_Offset, yF - 40)
+        g.DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H, yF - 40, e.MarginBounds.Right + i_PageOffset_Right, yF - 40)
         Using myFont3 As New Font("Arial", 6, FontStyle.Regular)
             Dim sTemp As String
             g.DrawString(sLX_PrintProject(3) & Application.ProductVersion, myFont3, Brushes.Black, e.MarginBounds.Left + 10 - i_PageOffset_H, yF - 36)
@@ -428,13 +428,13 @@ Partial Public Class frm_sysalio_print
             ' Val returns 0 for a licence number that does not start with digits, so such a
             ' number also takes this first branch unless shareware is set.
             If (Val(mdl_basic_ini.sLicNr) < 71 And bShareware = False) Then
-                g.DrawString(sTemp, myFont3, Brushes.Black, e.MarginBounds.Left + 510 + i_April_Offset, yF - 24)
+                g.DrawString(sTemp, myFont3, Brushes.Black, e.MarginBounds.Left + 510 + i_PageOffset_Right, yF - 24)
             ElseIf bShareware Then
-                g.DrawString(sLX_General(20), myFont3, Brushes.Black, e.MarginBounds.Left + 450 + i_April_Offset - Int(i_PageOffset_H / 2), yF - 36)
-                g.DrawString(sTemp, myFont3, Brushes.Black, e.MarginBounds.Left + 450 + i_April_Offset - Int(i_PageOffset_H / 2), yF - 24)
+                g.DrawString(sLX_General(20), myFont3, Brushes.Black, e.MarginBounds.Left + 450 + i_PageOffset_Right - Int(i_PageOffset_H / 2), yF - 36)
+                g.DrawString(sTemp, myFont3, Brushes.Black, e.MarginBounds.Left + 450 + i_PageOffset_Right - Int(i_PageOffset_H / 2), yF - 24)
             Else
-                g.DrawString(sLX_General(16), myFont3, Brushes.Black, e.MarginBounds.Left + 480 + i_April_Offset - Int(i_PageOffset_H / 2), yF - 36)
-                g.DrawString(sTemp, myFont3, Brushes.Black, e.MarginBounds.Left + 480 + i_April_Offset - Int(i_PageOffset_H / 2), yF - 24)
+                g.DrawString(sLX_General(16), myFont3, Brushes.Black, e.MarginBounds.Left + 480 + i_PageOffset_Right - Int(i_PageOffset_H / 2), yF - 36)
+                g.DrawString(sTemp, myFont3, Brushes.Black, e.MarginBounds.Left + 480 + i_PageOffset_Right - Int(i_PageOffset_H / 2), yF - 24)
             End If
         End Using
     End Sub

@@ -36,7 +36,7 @@ Partial Public Class frm_sysalio_print
 
         ' Extends the printed area 50 px beyond the right margin; the logo and the right-hand
         ' footer text sit in this strip.
-        Dim i_April_Offset As Integer = 50
+        Dim i_PageOffset_Right As Integer = 50
         Dim i_PageOffset_H As Integer = 50
         Dim i_Logo_height As Integer = 43
         Dim sTemp As String
@@ -79,7 +79,7 @@ Partial Public Class frm_sysalio_print
 
         ' Example: landscape with margin width 969 gives 969 + 50 + 50 = 1069; portrait with
         ' margin width 627 gives 627 + 0 + 50 = 677.
-        mdl_sysalio_dim.iPrint_MaxBreite = e.MarginBounds.Width + i_PageOffset_H + i_April_Offset
+        mdl_sysalio_dim.iPrint_MaxBreite = e.MarginBounds.Width + i_PageOffset_H + i_PageOffset_Right
 
         mdl_sysalio_dim.bPrintProjectDescription = False
 
@@ -100,7 +100,7 @@ Partial Public Class frm_sysalio_print
         End Select
 
         'Außenrahmen der Seite
-        rectf = New Rectangle(e.MarginBounds.Left - i_PageOffset_H, e.MarginBounds.Top, e.MarginBounds.Width + i_April_Offset + i_PageOffset_H, e.MarginBounds.Height + i_Logo_height)
+        rectf = New Rectangle(e.MarginBounds.Left - i_PageOffset_H, e.MarginBounds.Top, e.MarginBounds.Width + i_PageOffset_Right + i_PageOffset_H, e.MarginBounds.Height + i_Logo_height)
         myPen = New Pen(System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(241, Byte), Integer), CType(CType(245, Byte), Integer)), 5)
 
         ' Any failure loading or scaling the logo file falls back to a built-in logo, so a missing
@@ -152,7 +152,7 @@ Partial Public Class frm_sysalio_print
                 ' Centred over the margin width plus the right strip, then shifted left by half
                 ' the left extension. Example: width 969, text 300, offset 50 → Left + 334 - 25.
                 .DrawString(sTemp, myFont, Brushes.Black,
-                            e.MarginBounds.Left + CInt((e.MarginBounds.Width + i_April_Offset - .MeasureString(sTemp, myFont).Width) / 2) - Int(i_PageOffset_H / 2),
+                            e.MarginBounds.Left + CInt((e.MarginBounds.Width + i_PageOffset_Right - .MeasureString(sTemp, myFont).Width) / 2) - Int(i_PageOffset_H / 2),
                             e.MarginBounds.Top + 18)
             End Using
 
@@ -164,7 +164,7 @@ Partial Public Class frm_sysalio_print
             End If
 
             'Überschrift mit Logo Auschlusslinie
-            .DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H, e.MarginBounds.Top + 54, CInt(e.MarginBounds.Width + e.MarginBounds.Left + i_April_Offset), e.MarginBounds.Top + 54)
+            .DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H, e.MarginBounds.Top + 54, CInt(e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right), e.MarginBounds.Top + 54)
 
             'Start der Detailliste Ergebnis
             iLinepos = 58
@@ -174,7 +174,7 @@ Partial Public Class frm_sysalio_print
 
                 'Bauteil-Beschreibung
                 Dim rectProjDesc As New Rectangle(
-                    e.MarginBounds.Left + 1 - i_PageOffset_H, e.MarginBounds.Top + iLinepos - 3, e.MarginBounds.Width - 2 + i_April_Offset + i_PageOffset_H, 20)
+                    e.MarginBounds.Left + 1 - i_PageOffset_H, e.MarginBounds.Top + iLinepos - 3, e.MarginBounds.Width - 2 + i_PageOffset_Right + i_PageOffset_H, 20)
 
                 Using brushBackground As New Drawing2D.LinearGradientBrush(
                     rectProjDesc, Color.WhiteSmoke, Color.Gainsboro, Drawing2D.LinearGradientMode.Vertical)
@@ -300,7 +300,7 @@ Partial Public Class frm_sysalio_print
                         Next
                     End Using
                     .DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H,
-                              e.MarginBounds.Top + iLinepos + 68, CInt(e.MarginBounds.Width + e.MarginBounds.Left + i_April_Offset), e.MarginBounds.Top + iLinepos + 68)
+                              e.MarginBounds.Top + iLinepos + 68, CInt(e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right), e.MarginBounds.Top + iLinepos + 68)
                     iLinepos += 68 + 4
 
                 Else
@@ -361,7 +361,7 @@ Partial Public Class frm_sysalio_print
                         Next
                     End Using
                     e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H,
-                              e.MarginBounds.Top + iLinepos + 114, CInt(e.MarginBounds.Width + e.MarginBounds.Left + i_April_Offset + i_PageOffset_H), e.MarginBounds.Top + iLinepos + 114)
+                              e.MarginBounds.Top + iLinepos + 114, CInt(e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right + i_PageOffset_H), e.MarginBounds.Top + iLinepos + 114)
                     iLinepos += 114 + 4
                 End If
 
@@ -369,7 +369,7 @@ Partial Public Class frm_sysalio_print
 
                 'Bauteil-Beschreibung
                 Dim rectProjDesc As New Rectangle(
-                    e.MarginBounds.Left + 1 - i_PageOffset_H, e.MarginBounds.Top + iLinepos - 3, e.MarginBounds.Width - 2 + i_April_Offset + i_PageOffset_H, 20)
+                    e.MarginBounds.Left + 1 - i_PageOffset_H, e.MarginBounds.Top + iLinepos - 3, e.MarginBounds.Width - 2 + i_PageOffset_Right + i_PageOffset_H, 20)
 
                 Using brushBackground As New Drawing2D.LinearGradientBrush(
                     rectProjDesc, Color.WhiteSmoke, Color.Gainsboro, Drawing2D.LinearGradientMode.Vertical)
@@ -483,7 +483,7 @@ Partial Public Class frm_sysalio_print
 
                     'Trennlinie zur Detailliste
                     .DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H,
-                              e.MarginBounds.Top + iLinepos + 68, CInt(e.MarginBounds.Width + e.MarginBounds.Left + i_April_Offset), e.MarginBounds.Top + iLinepos + 68)
+                              e.MarginBounds.Top + iLinepos + 68, CInt(e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right), e.MarginBounds.Top + iLinepos + 68)
 
                     iLinepos += 68 + 4
 
@@ -586,7 +586,7 @@ Partial Public Class frm_sysalio_print
 
                     'Trennlinie zur Detailliste
                     .DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H,
-                              e.MarginBounds.Top + iLinepos + 114, CInt(e.MarginBounds.Width + e.MarginBounds.Left + i_April_Offset + i_PageOffset_H), e.MarginBounds.Top + iLinepos + 114)
+                              e.MarginBounds.Top + iLinepos + 114, CInt(e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right + i_PageOffset_H), e.MarginBounds.Top + iLinepos + 114)
                     iLinepos += 114 + 4
 
                 End If
@@ -601,7 +601,7 @@ Partial Public Class frm_sysalio_print
             s_startLine += mdl_sysalio_dim.iZH + mdl_sysalio_dim.iZH + 2
 
             'Trennlinie und Footer für SYSALIO_Print
-            Print_Footer(e, i_PageOffset_H, i_April_Offset, i_Logo_height)
+            Print_Footer(e, i_PageOffset_H, i_PageOffset_Right, i_Logo_height)
 
             'Scope: Stangenbreite ZH und GrafikElement + iOffset_30
             iOffset_30 = 0
@@ -610,7 +610,7 @@ Partial Public Class frm_sysalio_print
             End If
 
             'Grau schattierung füt Kopfzeile
-            rectf = New Rectangle(e.MarginBounds.Left + 1 - i_PageOffset_H, e.MarginBounds.Top + iLinepos + iOffset_30, e.MarginBounds.Width - 2 + i_April_Offset + i_PageOffset_H, mdl_sysalio_dim.iZH)
+            rectf = New Rectangle(e.MarginBounds.Left + 1 - i_PageOffset_H, e.MarginBounds.Top + iLinepos + iOffset_30, e.MarginBounds.Width - 2 + i_PageOffset_Right + i_PageOffset_H, mdl_sysalio_dim.iZH)
             ' For list type 5 only this shaded band moves down by two rows; the header texts below
             ' stay at iLinepos.
             Using brushBackground As New Drawing2D.LinearGradientBrush(
@@ -830,7 +830,7 @@ Partial Public Class frm_sysalio_print
             'Trennlinie Grafik_Schnittliste
             .DrawLine(Pens.Black,
                       e.MarginBounds.Left - i_PageOffset_H, e.MarginBounds.Top + iLinepos + mdl_sysalio_dim.iZH - 4,
-                      e.MarginBounds.Width + e.MarginBounds.Left + i_April_Offset, e.MarginBounds.Top + iLinepos + mdl_sysalio_dim.iZH - 4)
+                      e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right, e.MarginBounds.Top + iLinepos + mdl_sysalio_dim.iZH - 4)
 
             ' Two rows are consumed here, one for the bar data line and one for the bar graphic.
             ' The graphic sits 3 px above its row so it meets the separator line.
@@ -847,7 +847,7 @@ Partial Public Class frm_sysalio_print
             'Trennlinie Grafik_Stange
             .DrawLine(Pens.Black,
                       e.MarginBounds.Left - i_PageOffset_H, e.MarginBounds.Top + iLinepos + mdl_sysalio_dim.iZH - 2,
-                      e.MarginBounds.Width + e.MarginBounds.Left + i_April_Offset, e.MarginBounds.Top + iLinepos + mdl_sysalio_dim.iZH - 2)
+                      e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right, e.MarginBounds.Top + iLinepos + mdl_sysalio_dim.iZH - 2)
             iLinepos += mdl_sysalio_dim.iZH
 
             'Falls erforderlich, Sortierreihenfolge der SPalten hier steuern
@@ -982,7 +982,7 @@ Partial Public Class frm_sysalio_print
 
             .DrawLine(Pens.Gainsboro, e.MarginBounds.Left + 1 - i_PageOffset_H,
                                                 e.MarginBounds.Top + iLinepos + mdl_sysalio_dim.iZH,
-                                                e.MarginBounds.Left + e.MarginBounds.Width - 1 + i_April_Offset,
+                                                e.MarginBounds.Left + e.MarginBounds.Width - 1 + i_PageOffset_Right,
                                                 e.MarginBounds.Top + iLinepos + mdl_sysalio_dim.iZH) ' grauer Unterstrich
 
             ' First data row sits directly under the grey heading underline.
@@ -1012,7 +1012,7 @@ Partial Public Class frm_sysalio_print
                             ' even position numbers shaded.
                             rectf = New Rectangle(e.MarginBounds.Left + 1 - i_PageOffset_H,
                                       y_cf,
-                                      e.MarginBounds.Width - 2 + i_April_Offset + i_PageOffset_H,
+                                      e.MarginBounds.Width - 2 + i_PageOffset_Right + i_PageOffset_H,
                                       mdl_sysalio_dim.iZH)
 
                             Using brushBackground As New Drawing2D.LinearGradientBrush(
@@ -1197,7 +1197,7 @@ Partial Public Class frm_sysalio_print
                                     e.Graphics.DrawString(sTemp, myFontSum, Brushes.Black, e.MarginBounds.Left + iCutList_begin + 5, y_start + i * mdl_sysalio_dim.iZH + iOffset_ZH)
 
                                     'Linien unter vorhandener Summe rechtsbündig
-                                    e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H, i_SumLine, e.MarginBounds.Width + e.MarginBounds.Left + i_April_Offset, i_SumLine)
+                                    e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H, i_SumLine, e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right, i_SumLine)
                                 End Using
 
                             End If

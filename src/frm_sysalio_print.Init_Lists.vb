@@ -11,7 +11,7 @@ Partial Public Class frm_sysalio_print
     Private Sub Init_PartsList()
 
         ' Reports bestimmen
-        Dim znr_x As Int32
+        Dim iSlot As Int32
 
 
         ' Print slots do not follow screen column numbers. The index on the left fixes the print
@@ -93,20 +93,20 @@ Partial Public Class frm_sysalio_print
         ' to 0 below.
         iPartsList_SPvisible(0) = 0
 
-        For znr_x = 14 To 16
-            iPartsList_SPvisible(znr_x) = 0
+        For iSlot = 14 To 16
+            iPartsList_SPvisible(iSlot) = 0
         Next
 
         Init_ZH()
 
-        Dim iTest As Int32
+        Dim iRestWidth As Int32
         Dim iWidth As Int32
         Dim dKorr As Decimal
-        iTest = iPrint_MaxBreite
+        iRestWidth = iPrint_MaxBreite
         iWidth = 0
         dKorr = 0
 
-        ' Image columns get a fixed width from the print size setting and are taken off iTest
+        ' Image columns get a fixed width from the print size setting and are taken off iRestWidth
         ' before scaling, so they stay out of iWidth and are never stretched. Only 1 and 2 pick
         ' larger sizes; 0 or any other value falls back to the standard size.
         If iPartsList_SPvisible(6) = 1 Then
@@ -121,7 +121,7 @@ Partial Public Class frm_sysalio_print
                     iPartsList_SPGB(6) = 40
             End Select
 
-            iTest = iTest - iPartsList_SPGB(6)
+            iRestWidth = iRestWidth - iPartsList_SPGB(6)
         End If
 
         ' No screen width is read for slot 10, so its print width is always one of these three
@@ -138,7 +138,7 @@ Partial Public Class frm_sysalio_print
                     iPartsList_SPGB(10) = 60
             End Select
 
-            iTest = iTest - iPartsList_SPGB(10)
+            iRestWidth = iRestWidth - iPartsList_SPGB(10)
         End If
 
         If iPartsList_SPvisible(1) = 1 Then
@@ -183,13 +183,13 @@ Partial Public Class frm_sysalio_print
 
         ' dKorr spreads the width left after the fixed image columns over the text columns, in
         ' proportion to their screen widths. Example: iPrint_MaxBreite 700 with a 40-wide image
-        ' column leaves iTest 660; screen widths summing to 330 give dKorr 2, so a 100-wide column
+        ' column leaves iRestWidth 660; screen widths summing to 330 give dKorr 2, so a 100-wide column
         ' prints 200 wide.
-        If iWidth > 0 Then dKorr = iTest / iWidth
+        If iWidth > 0 Then dKorr = iRestWidth / iWidth
 
 
         If iPartsList_SPvisible(1) = 1 Then
-            ' Int truncates each scaled width, so the printed columns can fall short of iTest by
+            ' Int truncates each scaled width, so the printed columns can fall short of iRestWidth by
             ' up to one unit per column. A slot whose flag is 0 is not written and keeps whatever
             ' width it last held, so an SPGB entry only counts where SPvisible is 1.
             iPartsList_SPGB(1) = Int(frm_sysalio_main.DataGridView_PartList.Columns.Item("C1").Width * dKorr)
@@ -230,8 +230,8 @@ Partial Public Class frm_sysalio_print
             iPartsList_SPGB(13) = Int(frm_sysalio_main.DataGridView_PartList.Columns.Item("C23").Width * dKorr)
         End If
 
-        For znr_x = 14 To 16
-            iPartsList_SPGB(znr_x) = 0
+        For iSlot = 14 To 16
+            iPartsList_SPGB(iSlot) = 0
         Next
 
     End Sub
@@ -350,11 +350,11 @@ Partial Public Class frm_sysalio_print
 
         Init_ZH()
 
-        Dim iTest As Int32
+        Dim iRestWidth As Int32
         Dim iWidth As Int32
         Dim dKorr As Decimal
 
-        iTest = iPrint_MaxBreite
+        iRestWidth = iPrint_MaxBreite
         iWidth = 0
         dKorr = 0
 
@@ -369,7 +369,7 @@ Partial Public Class frm_sysalio_print
                     iCutList_SPGB(15) = 30
             End Select
 
-            iTest = iTest - iCutList_SPGB(15)
+            iRestWidth = iRestWidth - iCutList_SPGB(15)
         End If
 
         ' The cut list uses the same size table as the parts list image columns (40/52/66 and
@@ -386,7 +386,7 @@ Partial Public Class frm_sysalio_print
                     iCutList_SPGB(2) = 40
             End Select
 
-            iTest = iTest - iCutList_SPGB(2)
+            iRestWidth = iRestWidth - iCutList_SPGB(2)
         End If
 
         If iCutList_SPvisible(7) = 1 Then
@@ -401,7 +401,7 @@ Partial Public Class frm_sysalio_print
                     iCutList_SPGB(7) = 60
             End Select
 
-            iTest = iTest - iCutList_SPGB(7)
+            iRestWidth = iRestWidth - iCutList_SPGB(7)
         End If
 
         If iCutList_SPvisible(0) = 1 Then
@@ -458,7 +458,7 @@ Partial Public Class frm_sysalio_print
             iWidth = iWidth + frm_sysalio_main.DataGridView_CutListBar.Columns.Item("C21").Width
         End If
 
-        If iWidth > 0 Then dKorr = iTest / iWidth
+        If iWidth > 0 Then dKorr = iRestWidth / iWidth
 
         If iCutList_SPvisible(0) = 1 Then
             iCutList_SPGB(0) = Int(frm_sysalio_main.DataGridView_CutListBar.Columns.Item("C0").Width * dKorr)
@@ -473,7 +473,7 @@ Partial Public Class frm_sysalio_print
         End If
 
         ' This must use the same condition as the sum above, or the scaled widths no longer add up
-        ' to iTest.
+        ' to iRestWidth.
         If (iPrintListType = 2) And (iCutList_SPvisible(4) = 1) Then
             iCutList_SPGB(4) = Int(frm_sysalio_main.DataGridView_CutListBar.Columns.Item("C1").Width * dKorr)
         End If
@@ -522,7 +522,7 @@ Partial Public Class frm_sysalio_print
     Private Sub Init_OffcutList()
 
         ' Reports bestimmen
-        Dim znr_x As Int32
+        Dim iSlot As Int32
 
 
         If bOffCutList_ColVisible(0) = True Then
@@ -578,23 +578,23 @@ Partial Public Class frm_sysalio_print
         End If
 
         ' Slots 9 to 16 are unused in the offcut list, and their widths are zeroed at the end.
-        For znr_x = 9 To 16
-            iOffCutList_SPvisible(znr_x) = 0
+        For iSlot = 9 To 16
+            iOffCutList_SPvisible(iSlot) = 0
         Next
 
 
         Init_ZH()
 
-        Dim iTest As Int32
+        Dim iRestWidth As Int32
         Dim iWidth As Int32
         Dim dKorr As Decimal
 
-        iTest = iPrint_MaxBreite
+        iRestWidth = iPrint_MaxBreite
         iWidth = 0
         dKorr = 0
 
         ' The offcut list has only this one image column, so at most one fixed width is taken off
-        ' iTest.
+        ' iRestWidth.
         If iOffCutList_SPvisible(2) = 1 Then
             ' Bildgröße
             Select Case iOffCutList_GFX_PrintSize
@@ -607,7 +607,7 @@ Partial Public Class frm_sysalio_print
                     iOffCutList_SPGB(2) = 40
             End Select
 
-            iTest = iTest - iOffCutList_SPGB(2)
+            iRestWidth = iRestWidth - iOffCutList_SPGB(2)
         End If
 
         If iOffCutList_SPvisible(0) = 1 Then
@@ -641,9 +641,9 @@ Partial Public Class frm_sysalio_print
             iWidth = iWidth + frm_sysalio_main.DataGridView_OffcutList.Columns.Item("C12").Width
         End If
 
-        ' Example: iPrint_MaxBreite 706 with the image column at size 2 (66) leaves iTest 640;
+        ' Example: iPrint_MaxBreite 706 with the image column at size 2 (66) leaves iRestWidth 640;
         ' text widths summing to 320 give dKorr 2.
-        If iWidth > 0 Then dKorr = iTest / iWidth
+        If iWidth > 0 Then dKorr = iRestWidth / iWidth
 
         If iOffCutList_SPvisible(0) = 1 Then
             iOffCutList_SPGB(0) = Int(frm_sysalio_main.DataGridView_OffcutList.Columns.Item("C0").Width * dKorr)
@@ -676,8 +676,8 @@ Partial Public Class frm_sysalio_print
             iOffCutList_SPGB(8) = Int(frm_sysalio_main.DataGridView_OffcutList.Columns.Item("C12").Width * dKorr)
         End If
 
-        For znr_x = 9 To 16
-            iOffCutList_SPGB(znr_x) = 0
+        For iSlot = 9 To 16
+            iOffCutList_SPGB(iSlot) = 0
         Next
 
 

@@ -53,7 +53,7 @@ Partial Public Class frm_sysalio_print
         ' pixel above the footer rule at Top + Height + 3.
         Dim i_Lastline As Integer
         Dim iPositSums(20) As Integer 'Array enthält die Spalten-Positionen der Listbox oder sortierten DataGrid Spalten
-        Dim iOffset_30 As Integer
+        Dim iOffset_BarRows As Integer
 
         ' The page frame runs from the left margin minus i_PageOffset_H to 50 px past the right
         ' margin, and 43 px below the bottom margin so the footer sits inside it.
@@ -138,8 +138,8 @@ Partial Public Class frm_sysalio_print
 
             ' Both orientations' bar images are copied, but only the one matching the page
             ' orientation is scaled and drawn.
-            Dim iBildH As New Bitmap(frm_sysalio_main.PictureBox_Bar_H.Image)
-            Dim iBildQ As New Bitmap(frm_sysalio_main.PictureBox_Bar_Q.Image)
+            Dim imgBar_H As New Bitmap(frm_sysalio_main.PictureBox_Bar_H.Image)
+            Dim imgBar_Q As New Bitmap(frm_sysalio_main.PictureBox_Bar_Q.Image)
             .DrawRectangle(Pens.Black, rectf)
 
             Using myFont As New Font("Arial", 14, FontStyle.Bold)
@@ -603,14 +603,14 @@ Partial Public Class frm_sysalio_print
             'Trennlinie und Footer für SYSALIO_Print
             Print_Footer(e, i_PageOffset_H, i_PageOffset_Right, i_Logo_height)
 
-            'Scope: Stangenbreite ZH und GrafikElement + iOffset_30
-            iOffset_30 = 0
+            'Scope: Stangenbreite ZH und GrafikElement + iOffset_BarRows
+            iOffset_BarRows = 0
             If mdl_sysalio_dim.iPrintListType = 5 Then
-                iOffset_30 = mdl_sysalio_dim.iZH + mdl_sysalio_dim.iZH 'Offcuts hinzufügen + ZH
+                iOffset_BarRows = mdl_sysalio_dim.iZH + mdl_sysalio_dim.iZH 'Offcuts hinzufügen + ZH
             End If
 
             'Grau schattierung füt Kopfzeile
-            rectf = New Rectangle(e.MarginBounds.Left + 1 - i_PageOffset_H, e.MarginBounds.Top + iLinepos + iOffset_30, e.MarginBounds.Width - 2 + i_PageOffset_Right + i_PageOffset_H, mdl_sysalio_dim.iZH)
+            rectf = New Rectangle(e.MarginBounds.Left + 1 - i_PageOffset_H, e.MarginBounds.Top + iLinepos + iOffset_BarRows, e.MarginBounds.Width - 2 + i_PageOffset_Right + i_PageOffset_H, mdl_sysalio_dim.iZH)
             ' For list type 5 only this shaded band moves down by two rows; the header texts below
             ' stay at iLinepos.
             Using brushBackground As New Drawing2D.LinearGradientBrush(
@@ -660,9 +660,9 @@ Partial Public Class frm_sysalio_print
                         ' If scaling fails, the unscaled copy is drawn instead. The target width
                         ' is 1025 px in landscape and 649 px in portrait, with a height of one
                         ' row.
-                        Dim iBildQ_Src As Bitmap = iBildQ
-                        iBildQ = mdl_basic_ini.AutoStretchImage_Bar(iBildQ, 1025, mdl_sysalio_dim.iZH)
-                        If iBildQ IsNot iBildQ_Src Then iBildQ_Src.Dispose()
+                        Dim imgBar_Q_Src As Bitmap = imgBar_Q
+                        imgBar_Q = mdl_basic_ini.AutoStretchImage_Bar(imgBar_Q, 1025, mdl_sysalio_dim.iZH)
+                        If imgBar_Q IsNot imgBar_Q_Src Then imgBar_Q_Src.Dispose()
                     Catch ex As Exception
                     End Try
                     Using myFont As New Font("Arial", 8, FontStyle.Regular)
@@ -746,9 +746,9 @@ Partial Public Class frm_sysalio_print
 
                 Case Else ' ==> Hochformat
                     Try
-                        Dim iBildH_Src As Bitmap = iBildH
-                        iBildH = mdl_basic_ini.AutoStretchImage_Bar(iBildH, 649, mdl_sysalio_dim.iZH)
-                        If iBildH IsNot iBildH_Src Then iBildH_Src.Dispose()
+                        Dim imgBar_H_Src As Bitmap = imgBar_H
+                        imgBar_H = mdl_basic_ini.AutoStretchImage_Bar(imgBar_H, 649, mdl_sysalio_dim.iZH)
+                        If imgBar_H IsNot imgBar_H_Src Then imgBar_H_Src.Dispose()
                     Catch ex As Exception
                     End Try
                     Using myFont As New Font("Arial", 8, FontStyle.Regular)
@@ -837,12 +837,12 @@ Partial Public Class frm_sysalio_print
             iLinepos += mdl_sysalio_dim.iZH
             Select Case e.PageSettings.Landscape
                 Case = bLandscape 'Querformat Hochformat
-                    .DrawImage(iBildQ, e.MarginBounds.Left - i_PageOffset_H + 1, e.MarginBounds.Top + iLinepos - 3)
+                    .DrawImage(imgBar_Q, e.MarginBounds.Left - i_PageOffset_H + 1, e.MarginBounds.Top + iLinepos - 3)
                 Case Else 'Hochformat
-                    .DrawImage(iBildH, e.MarginBounds.Left - i_PageOffset_H + 1, e.MarginBounds.Top + iLinepos - 3)
+                    .DrawImage(imgBar_H, e.MarginBounds.Left - i_PageOffset_H + 1, e.MarginBounds.Top + iLinepos - 3)
             End Select
-            iBildQ.Dispose()
-            iBildH.Dispose()
+            imgBar_Q.Dispose()
+            imgBar_H.Dispose()
 
             'Trennlinie Grafik_Stange
             .DrawLine(Pens.Black,

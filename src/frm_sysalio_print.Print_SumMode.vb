@@ -164,7 +164,7 @@ Partial Public Class frm_sysalio_print
             End If
 
             'Überschrift mit Logo Auschlusslinie
-            .DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H, e.MarginBounds.Top + 54, CInt(e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right), e.MarginBounds.Top + 54)
+            .DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H, e.MarginBounds.Top + 54, e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right, e.MarginBounds.Top + 54)
 
             'Start der Detailliste Ergebnis
             iLinepos = 58
@@ -300,7 +300,7 @@ Partial Public Class frm_sysalio_print
                         Next
                     End Using
                     .DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H,
-                              e.MarginBounds.Top + iLinepos + 68, CInt(e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right), e.MarginBounds.Top + iLinepos + 68)
+                              e.MarginBounds.Top + iLinepos + 68, e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right, e.MarginBounds.Top + iLinepos + 68)
                     iLinepos += 68 + 4
 
                 Else
@@ -361,7 +361,7 @@ Partial Public Class frm_sysalio_print
                         Next
                     End Using
                     e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H,
-                              e.MarginBounds.Top + iLinepos + 114, CInt(e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right + i_PageOffset_H), e.MarginBounds.Top + iLinepos + 114)
+                              e.MarginBounds.Top + iLinepos + 114, e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right + i_PageOffset_H, e.MarginBounds.Top + iLinepos + 114)
                     iLinepos += 114 + 4
                 End If
 
@@ -483,7 +483,7 @@ Partial Public Class frm_sysalio_print
 
                     'Trennlinie zur Detailliste
                     .DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H,
-                              e.MarginBounds.Top + iLinepos + 68, CInt(e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right), e.MarginBounds.Top + iLinepos + 68)
+                              e.MarginBounds.Top + iLinepos + 68, e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right, e.MarginBounds.Top + iLinepos + 68)
 
                     iLinepos += 68 + 4
 
@@ -586,7 +586,7 @@ Partial Public Class frm_sysalio_print
 
                     'Trennlinie zur Detailliste
                     .DrawLine(Pens.Black, e.MarginBounds.Left - i_PageOffset_H,
-                              e.MarginBounds.Top + iLinepos + 114, CInt(e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right + i_PageOffset_H), e.MarginBounds.Top + iLinepos + 114)
+                              e.MarginBounds.Top + iLinepos + 114, e.MarginBounds.Width + e.MarginBounds.Left + i_PageOffset_Right + i_PageOffset_H, e.MarginBounds.Top + iLinepos + 114)
                     iLinepos += 114 + 4
 
                 End If

@@ -492,7 +492,7 @@ Partial Public Class frm_sysalio_standardprops
         End If
 
         Using oBrush As New SolidBrush(e.ForeColor)
-            e.Graphics.DrawString(CStr(myText), e.Font, oBrush, e.Bounds.X, e.Bounds.Y)
+            e.Graphics.DrawString(myText, e.Font, oBrush, e.Bounds.X, e.Bounds.Y)
         End Using
     End Sub
 

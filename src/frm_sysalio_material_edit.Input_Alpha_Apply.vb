@@ -33,20 +33,20 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim28_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_Dim28.KeyPress
 
-        Dim i_KA5 As Integer
-        Dim s_KA5 As String
+        Dim iKeyAscii As Integer
+        Dim aktText As String
         With Me.TextBox_Dim28
-            i_KA5 = Asc(e.KeyChar)
+            iKeyAscii = Asc(e.KeyChar)
             ' Comma and period are both taken as the decimal separator. Either key puts a
             ' period in at the caret and the typed key itself is dropped, so the text holds
             ' at most one period. In an empty box "0." is written, so typing "," then "5" gives
             ' "0.5".
-            If i_KA5 = 44 Or i_KA5 = 46 Then
-                s_KA5 = .Text
-                If s_KA5.IndexOf(".") > -1 Then
+            If iKeyAscii = 44 Or iKeyAscii = 46 Then
+                aktText = .Text
+                If aktText.IndexOf(".") > -1 Then
                     e.Handled = True
                 Else
-                    If s_KA5.Length = 0 Then
+                    If aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -54,15 +54,15 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 End If
-            ElseIf i_KA5 = 48 Then ' 0
-                s_KA5 = .Text
+            ElseIf iKeyAscii = 48 Then ' 0
+                aktText = .Text
                 ' Blocks a second leading zero, so a lone "0" cannot become "00". Typing "0" then
                 ' "5" still gives "05", which the Leave handler turns into "5".
-                If s_KA5.IndexOf("0") = 0 And s_KA5.Length = 1 Then
+                If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                     e.Handled = True
                 End If
-            ElseIf i_KA5 >= 49 And i_KA5 <= 57 Then ' 1 - 9
-            ElseIf i_KA5 = 8 Then ' Backspace
+            ElseIf iKeyAscii >= 49 And iKeyAscii <= 57 Then ' 1 - 9
+            ElseIf iKeyAscii = 8 Then ' Backspace
             Else
                 ' Every other key is rejected, including minus and space, so typed values are
                 ' never negative. Digits 1 to 9 and Backspace pass through unchanged.
@@ -101,16 +101,16 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim29_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_Dim29.KeyPress
 
-        Dim i_KA5 As Integer
-        Dim s_KA5 As String
+        Dim iKeyAscii As Integer
+        Dim aktText As String
         With Me.TextBox_Dim29
-            i_KA5 = Asc(e.KeyChar)
-            If i_KA5 = 44 Or i_KA5 = 46 Then
-                s_KA5 = .Text
-                If s_KA5.IndexOf(".") > -1 Then
+            iKeyAscii = Asc(e.KeyChar)
+            If iKeyAscii = 44 Or iKeyAscii = 46 Then
+                aktText = .Text
+                If aktText.IndexOf(".") > -1 Then
                     e.Handled = True
                 Else
-                    If s_KA5.Length = 0 Then
+                    If aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -118,13 +118,13 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 End If
-            ElseIf i_KA5 = 48 Then ' 0
-                s_KA5 = .Text
-                If s_KA5.IndexOf("0") = 0 And s_KA5.Length = 1 Then
+            ElseIf iKeyAscii = 48 Then ' 0
+                aktText = .Text
+                If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                     e.Handled = True
                 End If
-            ElseIf i_KA5 >= 49 And i_KA5 <= 57 Then ' 1 - 9
-            ElseIf i_KA5 = 8 Then ' Backspace
+            ElseIf iKeyAscii >= 49 And iKeyAscii <= 57 Then ' 1 - 9
+            ElseIf iKeyAscii = 8 Then ' Backspace
             Else
                 e.Handled = True
             End If
@@ -161,16 +161,16 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim30_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_Dim30.KeyPress
 
-        Dim i_KA5 As Integer
-        Dim s_KA5 As String
+        Dim iKeyAscii As Integer
+        Dim aktText As String
         With Me.TextBox_Dim30
-            i_KA5 = Asc(e.KeyChar)
-            If i_KA5 = 44 Or i_KA5 = 46 Then
-                s_KA5 = .Text
-                If s_KA5.IndexOf(".") > -1 Then
+            iKeyAscii = Asc(e.KeyChar)
+            If iKeyAscii = 44 Or iKeyAscii = 46 Then
+                aktText = .Text
+                If aktText.IndexOf(".") > -1 Then
                     e.Handled = True
                 Else
-                    If s_KA5.Length = 0 Then
+                    If aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -178,13 +178,13 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 End If
-            ElseIf i_KA5 = 48 Then ' 0
-                s_KA5 = .Text
-                If s_KA5.IndexOf("0") = 0 And s_KA5.Length = 1 Then
+            ElseIf iKeyAscii = 48 Then ' 0
+                aktText = .Text
+                If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                     e.Handled = True
                 End If
-            ElseIf i_KA5 >= 49 And i_KA5 <= 57 Then ' 1 - 9
-            ElseIf i_KA5 = 8 Then ' Backspace
+            ElseIf iKeyAscii >= 49 And iKeyAscii <= 57 Then ' 1 - 9
+            ElseIf iKeyAscii = 8 Then ' Backspace
             Else
                 e.Handled = True
             End If
@@ -221,16 +221,16 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim31_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_Dim31.KeyPress
 
-        Dim i_KA5 As Integer
-        Dim s_KA5 As String
+        Dim iKeyAscii As Integer
+        Dim aktText As String
         With Me.TextBox_Dim31
-            i_KA5 = Asc(e.KeyChar)
-            If i_KA5 = 44 Or i_KA5 = 46 Then
-                s_KA5 = .Text
-                If s_KA5.IndexOf(".") > -1 Then
+            iKeyAscii = Asc(e.KeyChar)
+            If iKeyAscii = 44 Or iKeyAscii = 46 Then
+                aktText = .Text
+                If aktText.IndexOf(".") > -1 Then
                     e.Handled = True
                 Else
-                    If s_KA5.Length = 0 Then
+                    If aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -238,13 +238,13 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 End If
-            ElseIf i_KA5 = 48 Then ' 0
-                s_KA5 = .Text
-                If s_KA5.IndexOf("0") = 0 And s_KA5.Length = 1 Then
+            ElseIf iKeyAscii = 48 Then ' 0
+                aktText = .Text
+                If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                     e.Handled = True
                 End If
-            ElseIf i_KA5 >= 49 And i_KA5 <= 57 Then ' 1 - 9
-            ElseIf i_KA5 = 8 Then ' Backspace
+            ElseIf iKeyAscii >= 49 And iKeyAscii <= 57 Then ' 1 - 9
+            ElseIf iKeyAscii = 8 Then ' Backspace
             Else
                 e.Handled = True
             End If
@@ -281,16 +281,16 @@ Partial Public Class frm_sysalio_material_edit
     ''' </summary>
     Private Sub TextBox_Dim32_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_Dim32.KeyPress
 
-        Dim i_KA5 As Integer
-        Dim s_KA5 As String
+        Dim iKeyAscii As Integer
+        Dim aktText As String
         With Me.TextBox_Dim32
-            i_KA5 = Asc(e.KeyChar)
-            If i_KA5 = 44 Or i_KA5 = 46 Then
-                s_KA5 = .Text
-                If s_KA5.IndexOf(".") > -1 Then
+            iKeyAscii = Asc(e.KeyChar)
+            If iKeyAscii = 44 Or iKeyAscii = 46 Then
+                aktText = .Text
+                If aktText.IndexOf(".") > -1 Then
                     e.Handled = True
                 Else
-                    If s_KA5.Length = 0 Then
+                    If aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -298,13 +298,13 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 End If
-            ElseIf i_KA5 = 48 Then ' 0
-                s_KA5 = .Text
-                If s_KA5.IndexOf("0") = 0 And s_KA5.Length = 1 Then
+            ElseIf iKeyAscii = 48 Then ' 0
+                aktText = .Text
+                If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                     e.Handled = True
                 End If
-            ElseIf i_KA5 >= 49 And i_KA5 <= 57 Then ' 1 - 9
-            ElseIf i_KA5 = 8 Then ' Backspace
+            ElseIf iKeyAscii >= 49 And iKeyAscii <= 57 Then ' 1 - 9
+            ElseIf iKeyAscii = 8 Then ' Backspace
             Else
                 e.Handled = True
             End If

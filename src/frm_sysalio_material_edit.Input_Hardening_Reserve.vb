@@ -51,11 +51,11 @@ Partial Public Class frm_sysalio_material_edit
                 ' 44 is a comma and 46 a point. Both insert a point, and only while the text holds
                 ' no point yet.
                 Case 44, 46
-                    Dim d As String = .Text
-                    If (d.IndexOf(".") > -1) Then
+                    Dim aktText As String = .Text
+                    If (aktText.IndexOf(".") > -1) Then
                         e.Handled = True
                         Exit Sub
-                    ElseIf d.Length = 0 Then
+                    ElseIf aktText.Length = 0 Then
                         ' An empty field gets "0." so the text never starts with a bare point.
                         .AppendText("0.")
                         ' Setting Handled stops the typed comma or point from going in as well as
@@ -67,10 +67,10 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 Case 48
-                    Dim d As String = .Text
+                    Dim aktText As String = .Text
                     ' This only blocks a zero when the whole text is already "0", so "00" cannot
                     ' be typed. "05" can be typed, and Leave turns it into "5".
-                    If d.IndexOf("0") = 0 And d.Length = 1 Then
+                    If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                         e.Handled = True
                         Exit Sub
                     End If
@@ -115,11 +115,11 @@ Partial Public Class frm_sysalio_material_edit
         With TextBox_Dim16
             Select Case Asc(e.KeyChar)
                 Case 44, 46
-                    Dim d As String = .Text
-                    If (d.IndexOf(".") > -1) Then
+                    Dim aktText As String = .Text
+                    If (aktText.IndexOf(".") > -1) Then
                         e.Handled = True
                         Exit Sub
-                    ElseIf d.Length = 0 Then
+                    ElseIf aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -127,8 +127,8 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 Case 48
-                    Dim d As String = .Text
-                    If d.IndexOf("0") = 0 And d.Length = 1 Then
+                    Dim aktText As String = .Text
+                    If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                         e.Handled = True
                         Exit Sub
                     End If
@@ -169,11 +169,11 @@ Partial Public Class frm_sysalio_material_edit
         With TextBox_Dim17
             Select Case Asc(e.KeyChar)
                 Case 44, 46
-                    Dim d As String = .Text
-                    If (d.IndexOf(".") > -1) Then
+                    Dim aktText As String = .Text
+                    If (aktText.IndexOf(".") > -1) Then
                         e.Handled = True
                         Exit Sub
-                    ElseIf d.Length = 0 Then
+                    ElseIf aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -181,8 +181,8 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 Case 48
-                    Dim d As String = .Text
-                    If d.IndexOf("0") = 0 And d.Length = 1 Then
+                    Dim aktText As String = .Text
+                    If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                         e.Handled = True
                         Exit Sub
                     End If
@@ -223,11 +223,11 @@ Partial Public Class frm_sysalio_material_edit
         With TextBox_Dim18
             Select Case Asc(e.KeyChar)
                 Case 44, 46
-                    Dim d As String = .Text
-                    If (d.IndexOf(".") > -1) Then
+                    Dim aktText As String = .Text
+                    If (aktText.IndexOf(".") > -1) Then
                         e.Handled = True
                         Exit Sub
-                    ElseIf d.Length = 0 Then
+                    ElseIf aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -235,8 +235,8 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 Case 48
-                    Dim d As String = .Text
-                    If d.IndexOf("0") = 0 And d.Length = 1 Then
+                    Dim aktText As String = .Text
+                    If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                         e.Handled = True
                         Exit Sub
                     End If
@@ -277,11 +277,11 @@ Partial Public Class frm_sysalio_material_edit
         With TextBox_Dim19
             Select Case Asc(e.KeyChar)
                 Case 44, 46
-                    Dim d As String = .Text
-                    If (d.IndexOf(".") > -1) Then
+                    Dim aktText As String = .Text
+                    If (aktText.IndexOf(".") > -1) Then
                         e.Handled = True
                         Exit Sub
-                    ElseIf d.Length = 0 Then
+                    ElseIf aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -289,8 +289,8 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 Case 48
-                    Dim d As String = .Text
-                    If d.IndexOf("0") = 0 And d.Length = 1 Then
+                    Dim aktText As String = .Text
+                    If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                         e.Handled = True
                         Exit Sub
                     End If
@@ -331,11 +331,11 @@ Partial Public Class frm_sysalio_material_edit
         With TextBox_Dim20
             Select Case Asc(e.KeyChar)
                 Case 44, 46
-                    Dim d As String = .Text
-                    If (d.IndexOf(".") > -1) Then
+                    Dim aktText As String = .Text
+                    If (aktText.IndexOf(".") > -1) Then
                         e.Handled = True
                         Exit Sub
-                    ElseIf d.Length = 0 Then
+                    ElseIf aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -343,8 +343,8 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 Case 48
-                    Dim d As String = .Text
-                    If d.IndexOf("0") = 0 And d.Length = 1 Then
+                    Dim aktText As String = .Text
+                    If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                         e.Handled = True
                         Exit Sub
                     End If
@@ -385,11 +385,11 @@ Partial Public Class frm_sysalio_material_edit
         With TextBox_Dim21
             Select Case Asc(e.KeyChar)
                 Case 44, 46
-                    Dim d As String = .Text
-                    If (d.IndexOf(".") > -1) Then
+                    Dim aktText As String = .Text
+                    If (aktText.IndexOf(".") > -1) Then
                         e.Handled = True
                         Exit Sub
-                    ElseIf d.Length = 0 Then
+                    ElseIf aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -397,8 +397,8 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 Case 48
-                    Dim d As String = .Text
-                    If d.IndexOf("0") = 0 And d.Length = 1 Then
+                    Dim aktText As String = .Text
+                    If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                         e.Handled = True
                         Exit Sub
                     End If
@@ -439,11 +439,11 @@ Partial Public Class frm_sysalio_material_edit
         With TextBox_Dim22
             Select Case Asc(e.KeyChar)
                 Case 44, 46
-                    Dim d As String = .Text
-                    If (d.IndexOf(".") > -1) Then
+                    Dim aktText As String = .Text
+                    If (aktText.IndexOf(".") > -1) Then
                         e.Handled = True
                         Exit Sub
-                    ElseIf d.Length = 0 Then
+                    ElseIf aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -451,8 +451,8 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 Case 48
-                    Dim d As String = .Text
-                    If d.IndexOf("0") = 0 And d.Length = 1 Then
+                    Dim aktText As String = .Text
+                    If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                         e.Handled = True
                         Exit Sub
                     End If
@@ -493,11 +493,11 @@ Partial Public Class frm_sysalio_material_edit
         With TextBox_Dim23
             Select Case Asc(e.KeyChar)
                 Case 44, 46
-                    Dim d As String = .Text
-                    If (d.IndexOf(".") > -1) Then
+                    Dim aktText As String = .Text
+                    If (aktText.IndexOf(".") > -1) Then
                         e.Handled = True
                         Exit Sub
-                    ElseIf d.Length = 0 Then
+                    ElseIf aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -505,8 +505,8 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 Case 48
-                    Dim d As String = .Text
-                    If d.IndexOf("0") = 0 And d.Length = 1 Then
+                    Dim aktText As String = .Text
+                    If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                         e.Handled = True
                         Exit Sub
                     End If
@@ -547,11 +547,11 @@ Partial Public Class frm_sysalio_material_edit
         With TextBox_Dim24
             Select Case Asc(e.KeyChar)
                 Case 44, 46
-                    Dim d As String = .Text
-                    If (d.IndexOf(".") > -1) Then
+                    Dim aktText As String = .Text
+                    If (aktText.IndexOf(".") > -1) Then
                         e.Handled = True
                         Exit Sub
-                    ElseIf d.Length = 0 Then
+                    ElseIf aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -559,8 +559,8 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 Case 48
-                    Dim d As String = .Text
-                    If d.IndexOf("0") = 0 And d.Length = 1 Then
+                    Dim aktText As String = .Text
+                    If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                         e.Handled = True
                         Exit Sub
                     End If
@@ -601,11 +601,11 @@ Partial Public Class frm_sysalio_material_edit
         With TextBox_Dim25
             Select Case Asc(e.KeyChar)
                 Case 44, 46
-                    Dim d As String = .Text
-                    If (d.IndexOf(".") > -1) Then
+                    Dim aktText As String = .Text
+                    If (aktText.IndexOf(".") > -1) Then
                         e.Handled = True
                         Exit Sub
-                    ElseIf d.Length = 0 Then
+                    ElseIf aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -613,8 +613,8 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 Case 48
-                    Dim d As String = .Text
-                    If d.IndexOf("0") = 0 And d.Length = 1 Then
+                    Dim aktText As String = .Text
+                    If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                         e.Handled = True
                         Exit Sub
                     End If
@@ -655,11 +655,11 @@ Partial Public Class frm_sysalio_material_edit
         With TextBox_Dim26
             Select Case Asc(e.KeyChar)
                 Case 44, 46
-                    Dim d As String = .Text
-                    If (d.IndexOf(".") > -1) Then
+                    Dim aktText As String = .Text
+                    If (aktText.IndexOf(".") > -1) Then
                         e.Handled = True
                         Exit Sub
-                    ElseIf d.Length = 0 Then
+                    ElseIf aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -667,8 +667,8 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 Case 48
-                    Dim d As String = .Text
-                    If d.IndexOf("0") = 0 And d.Length = 1 Then
+                    Dim aktText As String = .Text
+                    If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                         e.Handled = True
                         Exit Sub
                     End If
@@ -709,11 +709,11 @@ Partial Public Class frm_sysalio_material_edit
         With TextBox_Dim27
             Select Case Asc(e.KeyChar)
                 Case 44, 46
-                    Dim d As String = .Text
-                    If (d.IndexOf(".") > -1) Then
+                    Dim aktText As String = .Text
+                    If (aktText.IndexOf(".") > -1) Then
                         e.Handled = True
                         Exit Sub
-                    ElseIf d.Length = 0 Then
+                    ElseIf aktText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -721,8 +721,8 @@ Partial Public Class frm_sysalio_material_edit
                         e.Handled = True
                     End If
                 Case 48
-                    Dim d As String = .Text
-                    If d.IndexOf("0") = 0 And d.Length = 1 Then
+                    Dim aktText As String = .Text
+                    If aktText.IndexOf("0") = 0 And aktText.Length = 1 Then
                         e.Handled = True
                         Exit Sub
                     End If

@@ -11,15 +11,15 @@ Partial Module mdl_basic_ini
 
         DB_Load(sFName, vbTab)
 
-        sXXX_Version = sDB_Field(0, 1)
+        sIni_Version = sDB_Field(0, 1)
 
         ' Files from 4.1 to 4.5 are used as they are. Any other version is migrated only when its
         ' major.minor differs from the running program's.
-        If sXXX_Version.Substring(0, 3) <> "4.1" AndAlso sXXX_Version.Substring(0, 3) <> "4.2" _
-            AndAlso sXXX_Version.Substring(0, 3) <> "4.3" AndAlso sXXX_Version.Substring(0, 3) <> "4.4" _
-            AndAlso sXXX_Version.Substring(0, 3) <> "4.5" Then
+        If sIni_Version.Substring(0, 3) <> "4.1" AndAlso sIni_Version.Substring(0, 3) <> "4.2" _
+            AndAlso sIni_Version.Substring(0, 3) <> "4.3" AndAlso sIni_Version.Substring(0, 3) <> "4.4" _
+            AndAlso sIni_Version.Substring(0, 3) <> "4.5" Then
 
-            If sPF_Temp <> sXXX_Version.Substring(0, 3) Then
+            If sPF_Temp <> sIni_Version.Substring(0, 3) Then
 
                 Dim iZE As Integer
                 Dim sDB_Field_2(,) As String
@@ -45,7 +45,7 @@ Partial Module mdl_basic_ini
                 DB_Load(Application.StartupPath & "\ini\PreCut\sysalio.ini", vbTab)
 
 
-                If sXXX_Version.Substring(0, 3) = "4.0" Then
+                If sIni_Version.Substring(0, 3) = "4.0" Then
 
                     ' The version is stamped with the running program's version, so the next start
                     ' finds matching major.minor values and skips migration.
@@ -138,7 +138,7 @@ Partial Module mdl_basic_ini
                         sDB_Field(8, 3) = sDB_Field_2(8, 3)
                         sDB_Field(8, 4) = sDB_Field_2(8, 4)
                     End If
-                    If sXXX_Version.Substring(0, 3) = "3.2" Or sXXX_Version.Substring(0, 3) = "3.3" Then
+                    If sIni_Version.Substring(0, 3) = "3.2" Or sIni_Version.Substring(0, 3) = "3.3" Then
                         sDB_Field(9, 1) = sDB_Field_2(9, 1)
                         sDB_Field(9, 2) = sDB_Field_2(9, 2)
                         sDB_Field(9, 3) = sDB_Field_2(9, 3)
@@ -151,7 +151,7 @@ Partial Module mdl_basic_ini
                     sDB_Field(11, 2) = sDB_Field_2(11, 2)
                     sDB_Field(11, 3) = sDB_Field_2(11, 3)
 
-                    If sXXX_Version.Substring(0, 3) = "3.3" Then
+                    If sIni_Version.Substring(0, 3) = "3.3" Then
                         sDB_Field(14, 1) = sDB_Field_2(14, 1)
                         sDB_Field(14, 2) = sDB_Field_2(14, 2)
                         sDB_Field(14, 3) = sDB_Field_2(14, 3)

@@ -1542,7 +1542,7 @@ Friend Module mdl_sysalio_dim
     Public bExpired As Boolean 'zeitlich begrenzte Lizenz abgelaufen (aus bLic_STE_Expired)
     Public iLanguage As Integer '1 -> de; 2 -> en; zugleich Spalte der Profilnamen
     Public iLanguageCount As Integer = 28 'Anzahl der Namensspalten in den Profildateien
-    Public sXXX_Version As String 'Version der ini-Datei
+    Public sIni_Version As String 'Version der ini-Datei
     Public sTStamp As String
     Public lRuns As Long
     Public bSetAutoUpdateCheck As Boolean

@@ -41,7 +41,7 @@ Partial Public Class frm_sysalio_main
         ' Basic edition always uses mode 1, so it always runs CutCalc and never shows the dialog.
         If bSYSALIO_BasicEdition = True Then iCutCalcMode = 1
         If bSYSALIO_BasicEdition = False Then
-            ' -------------------------------------------------------- V46223 bCutCalc_ShowSettingsSFP <> bViewProps_Apply ersetzt durch Loop kam öfter als eingestellt
+            ' -------------------------------------------------------- bCutCalc_ShowSettingsSFP <> bViewProps_Apply ersetzt durch Loop kam öfter als eingestellt
             If bCutCalc_ShowSettingsSFP = True And (bViewProps_Apply = False) Then frm_sysalio_settings_sfp.ShowDialog()
             ' Cleared so the dialog is skipped for this run only.
             bViewProps_Apply = False
@@ -60,7 +60,7 @@ Partial Public Class frm_sysalio_main
             Label_SB_Stopwatch.Refresh()
 
             oTime = New Stopwatch
-            oTime.Reset() 'V46357 
+            oTime.Reset()
             oTime.Start()
 
             ' Cleared so an earlier stop does not carry into this run.
@@ -80,7 +80,7 @@ Partial Public Class frm_sysalio_main
 
             If iCutCalcMode < 4 Then CutCalc() Else CutCalcPro()
 
-            Button_XCalc.Visible = False '32134 
+            Button_XCalc.Visible = False
             Button_Calc.Enabled = True
             PictureBox_TrafficLight.Image = My.Resources.trafficlight_green
             PictureBox_TrafficLight.Refresh()

@@ -17,7 +17,7 @@ Partial Public Class frm_sysalio_main
         ' Both totals are rebuilt from every entry on each fill, so they must start at zero here.
         dOrderList_Summe_mG = 0.0 'Teilmenge initialisieren
         dOrderList_Summe_GP = 0.0 'Gesamtpreis initialisieren
-        '2015_06_13 Part 15
+        '2015_06_13
         Dim DGC_CC1 As DataGridViewCellStyle = New DataGridViewCellStyle()
         DGC_CC1.BackColor = Color.FromArgb(249, 164, 168)
         DGC_CC1.SelectionBackColor = Color.Tomato
@@ -116,7 +116,7 @@ Partial Public Class frm_sysalio_main
             .Columns("C14").MinimumWidth = 50
             .Columns("C14").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
             If bOrderList_ColVisible(14) = False Then .Columns("C14").Visible = False
-            '2015_06_09 Part 01 Alternative für Profil- und Flächenberechnungsart Stückzahl mit Prozent Ausschuss
+            '2015_06_09 Alternative für Profil- und Flächenberechnungsart Stückzahl mit Prozent Ausschuss
             Select Case iCutCalcMode
                 ' Mode 4 takes headers 16 and 17, and every other mode takes 19 and 20. The column
                 ' names stay C16 and C17 either way, so no later code depends on the mode.
@@ -155,7 +155,7 @@ Partial Public Class frm_sysalio_main
                 ' becomes "00" & "7" = "007". This works for counts of up to 16 digits, the length
                 ' of sOrderList_C1.
                 sSYSALIO_OrderList(i, 1) = sOrderList_C1.Substring(0, iOrderList_Count.ToString.Length - i.ToString.Length) & i.ToString
-                '2015_06_10 Part 03 Call Price/Mass Actualizer
+                '2015_06_10 Call Price/Mass Actualizer
                 Mass_Price_Actualizer(4, i)
                 ' Val reads only "." as a decimal separator and stops at ",", so Val("1,5") would
                 ' give 1. The comma is replaced first so that the sum gets 1.5.
@@ -179,7 +179,7 @@ Partial Public Class frm_sysalio_main
                 dDummi = Floor(Val(sSYSALIO_OrderList(i, 14))) : sLen_Dummi = dDummi.ToString
                 sDummi_OL(14) = sDummi.Substring(0, iLen_Dummi - sLen_Dummi.Length) & sSYSALIO_OrderList(i, 14)
                 If bOrderList_ColUnitVisible(14) = True Then sDummi_OL(14) = sDummi_OL(14) & " " & sCurrencyField(iCurrencyPointer, 1)
-                '2015_06_17 Part 22 Bezeichnungsschlüssel
+                '2015_06_17 Bezeichnungsschlüssel
                 Select Case sSYSALIO_OrderList(i, 3)
                     Case Is = "2" 'Stahlprofil
                         sProf_Bez_K = sSProfil_BezK(Val(sSYSALIO_OrderList(i, 4)), 1)
@@ -216,7 +216,7 @@ Partial Public Class frm_sysalio_main
                 ' The marker in entry column 11 picks the colour: "XXXXX" gets the red style
                 ' DGC_CC1, "YYYYY" the yellow DGC_CC2. Only the visible cells of C9, C16 and C17
                 ' are coloured.
-                If sSYSALIO_OrderList(i, 11) = "XXXXX" Then 'Cuts - 2015_06_09 Part 01
+                If sSYSALIO_OrderList(i, 11) = "XXXXX" Then 'Cuts - 2015_06_09
                     ' On a single-line If, both statements joined by the colon run only when the
                     ' column is visible. Rows are 0-based here while order entries start at 1,
                     ' hence i - 1.
@@ -306,7 +306,7 @@ Partial Public Class frm_sysalio_main
             '2023-09-20
             Language_Set() 'Menüs neu aufbauen
             Units_BasicPrice_Load() 'Kosten, Preiseinheiten
-            '2023-11-23 Aufgabenstellung 1/A
+            '2023-11-23
             Units_Length_Load()
             Units_Area_Load()
             Units_Volume_Load()

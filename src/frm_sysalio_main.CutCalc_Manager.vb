@@ -10,7 +10,7 @@ Partial Public Class frm_sysalio_main
 
         ' Val reads the leading number and Int drops the fraction, so "2.7" gives 2. Text with no
         ' leading number gives 0, which is raised to 1 and written back.
-        iPartsList_Faktor = CInt(CInt(Int(Val(TextBox_Stck_PL.Text))))
+        iPartsList_Faktor = CInt(Int(Val(TextBox_Stck_PL.Text)))
         If (iPartsList_Faktor < 1) Then
             iPartsList_Faktor = 1
             TextBox_Stck_PL.Text = iPartsList_Faktor.ToString

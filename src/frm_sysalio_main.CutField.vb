@@ -59,10 +59,10 @@ Partial Public Class frm_sysalio_main
 
                 ' The first type matching columns 5, 6, 8 and numeric 9 wins.
                 For zi02 = 1 To iCL_ProfilTyp_Anz
-                    If CBool(sSYSALIO_PartsList(zi01, 5) = iCL_ProfilTyp_Field(zi02, 0)) Then
-                        If CBool(sSYSALIO_PartsList(zi01, 6) = iCL_ProfilTyp_Field(zi02, 1)) Then
-                            If CBool(sSYSALIO_PartsList(zi01, 8) = iCL_ProfilTyp_Field(zi02, 2)) Then
-                                If CBool(Val(sSYSALIO_PartsList(zi01, 9)) = iCL_ProfilTyp_Field(zi02, 3)) Then
+                    If sSYSALIO_PartsList(zi01, 5) = iCL_ProfilTyp_Field(zi02, 0) Then
+                        If sSYSALIO_PartsList(zi01, 6) = iCL_ProfilTyp_Field(zi02, 1) Then
+                            If sSYSALIO_PartsList(zi01, 8) = iCL_ProfilTyp_Field(zi02, 2) Then
+                                If Val(sSYSALIO_PartsList(zi01, 9)) = iCL_ProfilTyp_Field(zi02, 3) Then
                                     zi05 = zi02
                                     Exit For
                                 End If

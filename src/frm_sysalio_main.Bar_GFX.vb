@@ -8,10 +8,6 @@ Partial Public Class frm_sysalio_main
   ''' and _Q copies.
   ''' </summary>
   Public Sub Create_Bar_GFX_44()
-    ' This is used as the Case label so that Select Case bBar_GFX_RL picks the right-to-left
-    ' layout when the flag is True.
-    Dim bx As Boolean = True
-
     Dim clampx As Boolean
 
     Dim sLenHA As String
@@ -265,7 +261,7 @@ Partial Public Class frm_sysalio_main
     ' True lays the bar out from the right end leftwards; anything else lays it out from x 0
     ' rightwards. The loop and the clamp code below branch the same way.
     Select Case bBar_GFX_RL
-      Case bx
+      Case True
         If bUse_EndAdd = True Then
 
           ' The +1 keeps the zone at least one pixel wide. At 1/6 px per unit an allowance of 10
@@ -393,7 +389,7 @@ Partial Public Class frm_sysalio_main
 
       ' Each pass draws one cut. i is its alpha slot, i + 1 its piece, and i + 2 its beta slot and
       ' label text, in the order the collection loop filled them.
-      If bBar_GFX_RL = bx Then
+      If bBar_GFX_RL = True Then
         ' In right-to-left mode the target left edge is the cumulative length mirrored from the
         ' right end, and the width spans from there to leftside. Example: a 1000 px bar, stock
         ' 6000 and end allowance 10 (zone at x 998, leftside 997). An alpha of 3 gives Round(13 /
@@ -919,7 +915,7 @@ Partial Public Class frm_sysalio_main
       Dim pen2 As New Drawing.Pen(Color.Black, 1)
 
       Select Case bBar_GFX_RL
-        Case bx
+        Case True
           ' Example: a clamp allowance of 100 at 1/6 px per unit gives Int(16.7) + 1 = 17 px.
           rectBorderWidth = Int(dCL_ClampAdd(iCutListBar_HZ_Pointer) * scale) + 1
 

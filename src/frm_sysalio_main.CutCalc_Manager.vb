@@ -6,8 +6,6 @@ Partial Public Class frm_sysalio_main
     Inherits System.Windows.Forms.Form
 
     Private Sub CutCalc_Manager()
-        Dim bFree As Boolean = True
-
         ' Val reads the leading number and Int drops the fraction, so "2.7" gives 2. Text with no
         ' leading number gives 0, which is raised to 1 and written back.
         iPartsList_Faktor = CInt(Int(Val(TextBox_Stck_PL.Text)))
@@ -88,10 +86,10 @@ Partial Public Class frm_sysalio_main
             ProgressBar1.Visible = False
             oTime.Stop()
 
-            ' bFree is True, so a set bCalcExit shows message 8 without a time. Otherwise 2345 ms
+            ' A set bCalcExit shows message 8 without a time. Otherwise 2345 ms
             ' shows as 2.345 s in the current culture's format.
             Select Case bCalcExit
-                Case bFree
+                Case True
                     Label_SB_Stopwatch.Text = sLX_Main_StatusBar(8)
                 Case Else
                     bShowCalcTime = True

@@ -32,7 +32,7 @@ Partial Public Class frm_sysalio_main
     ' within 9999. More than 3332 cuts on one bar throws IndexOutOfRangeException. Slot 0 is never
     ' written.
     Dim sHALineText(9999) As String
-    Dim iCuttingLoss(9999) As Decimal
+    Dim dCuttingLoss(9999) As Decimal
     Dim iCuttingLoss_Sum(9999) As Integer
 
     ' -------------------- Main -----------------------
@@ -61,18 +61,18 @@ Partial Public Class frm_sysalio_main
     If bUse_EndAdd = True Then
       ' Slot 1 is always the end allowance or 0, so the cut slots and the running sums start from
       ' it.
-      iCuttingLoss(1) = dCL_EndAdd(iCutListBar_HZ_Pointer)
+      dCuttingLoss(1) = dCL_EndAdd(iCutListBar_HZ_Pointer)
     Else
-      iCuttingLoss(1) = 0
+      dCuttingLoss(1) = 0
     End If
 
-    dOffcut = dOffcut - iCuttingLoss(1)
+    dOffcut = dOffcut - dCuttingLoss(1)
 
     iHALineNum = 1
 
     ' Int floors, so an allowance below 1 unit gives a running sum of 0. The zone is still drawn
     ' at least 1 px wide further down.
-    iCuttingLoss_Sum(1) = Int(iCuttingLoss(1))
+    iCuttingLoss_Sum(1) = Int(dCuttingLoss(1))
 
     ' -----------------------------------------------------
 
@@ -104,32 +104,32 @@ Partial Public Class frm_sysalio_main
 
         ' The alpha loss comes before the piece and the beta loss after it. The drawing loop reads
         ' the three slots of each cut back in this order.
-        iCuttingLoss(iHALineNum) = dSYSALIO_CutList_CuttingLoss_Alpha(i)
+        dCuttingLoss(iHALineNum) = dSYSALIO_CutList_CuttingLoss_Alpha(i)
 
         ' Drawing positions come from these Integer running sums. Int floors each part before it
         ' is added, so the fractions are lost segment by segment. For example, alpha 2.5, piece
         ' 100.7 and beta 2.5 give sums 2, 102 and 104, while the exact total is 105.7. Over many
         ' cuts the drawing can therefore drift from the true lengths. The Rest and Eff figures use
         ' the exact Decimal slots instead.
-        iCuttingLoss_Sum(iHALineNum) = iCuttingLoss_Sum(iHALineNum - 1) + Int(iCuttingLoss(iHALineNum))
+        iCuttingLoss_Sum(iHALineNum) = iCuttingLoss_Sum(iHALineNum - 1) + Int(dCuttingLoss(iHALineNum))
 
         iHALineNum = iHALineNum + 1
 
         ' Val accepts only a period as the decimal separator, so commas are replaced first; "12,5"
         ' then reads as 12.5 instead of 12. The piece length is column 11 plus column 12.
-        iCuttingLoss(iHALineNum) = Val(Replace(sSYSALIO_CutList(i, 11), ",", ".")) + Val(Replace(sSYSALIO_CutList(i, 12), ",", "."))
+        dCuttingLoss(iHALineNum) = Val(Replace(sSYSALIO_CutList(i, 11), ",", ".")) + Val(Replace(sSYSALIO_CutList(i, 12), ",", "."))
 
-        iCuttingLoss_Sum(iHALineNum) = iCuttingLoss_Sum(iHALineNum - 1) + Int(iCuttingLoss(iHALineNum))
+        iCuttingLoss_Sum(iHALineNum) = iCuttingLoss_Sum(iHALineNum - 1) + Int(dCuttingLoss(iHALineNum))
 
         iHALineNum = iHALineNum + 1
 
-        iCuttingLoss(iHALineNum) = dSYSALIO_CutList_CuttingLoss_Beta(i)
+        dCuttingLoss(iHALineNum) = dSYSALIO_CutList_CuttingLoss_Beta(i)
 
-        iCuttingLoss_Sum(iHALineNum) = iCuttingLoss_Sum(iHALineNum - 1) + Int(iCuttingLoss(iHALineNum))
+        iCuttingLoss_Sum(iHALineNum) = iCuttingLoss_Sum(iHALineNum - 1) + Int(dCuttingLoss(iHALineNum))
 
         ' The offcut is reduced by the exact Decimal slot values, not by the floored sums.
         ' Example: stock 6000, end allowance 10 and one cut of 3 + 1000 + 3 leave 4984.
-        dOffcut = (dOffcut - iCuttingLoss(iHALineNum - 2) - iCuttingLoss(iHALineNum - 1)) - iCuttingLoss(iHALineNum)
+        dOffcut = (dOffcut - dCuttingLoss(iHALineNum - 2) - dCuttingLoss(iHALineNum - 1)) - dCuttingLoss(iHALineNum)
 
         ' -----------------------------------------------------
 
@@ -167,7 +167,7 @@ Partial Public Class frm_sysalio_main
     Label_CutListGFX.Visible = False
 
     ' This shows 0 when bUse_EndAdd is off, while the hidden summary shows the configured value.
-    Label_EndAdd_Text.Text = iCuttingLoss(1).ToString
+    Label_EndAdd_Text.Text = dCuttingLoss(1).ToString
     Label_ClampAdd_Text.Text = dCL_ClampAdd(iCutListBar_HZ_Pointer).ToString
     Label_Offcut_Text.Text = dOffcut.ToString("f2")
     Label_Efficiency_Text.Text = dOffcut_Percent.ToString("f2")
@@ -1234,7 +1234,7 @@ Partial Public Class frm_sysalio_main
       ' (column 11 + column 12). With three cuts that is slot 9. With no cuts it reads slot 0,
       ' which is zero. The longer tooltip appears only when the zone overflowed and that last
       ' piece is shorter than the clamp allowance.
-      If clampx And iCuttingLoss(iHALineNum - 2) < dCL_ClampAdd(iCutListBar_HZ_Pointer) Then
+      If clampx And dCuttingLoss(iHALineNum - 2) < dCL_ClampAdd(iCutListBar_HZ_Pointer) Then
         ' These are entries 30 to 33 of sLX_Main_CutList. Entries 32 and 33 are added only in the
         ' case above.
         ToolTip_Menu.SetToolTip(PictureBox_Warning_Clamping, sLX_Main_CutList(30) & vbCrLf & sLX_Main_CutList(31) & vbCrLf & vbCrLf & sLX_Main_CutList(32) & vbCrLf & sLX_Main_CutList(33))

@@ -13,8 +13,8 @@ Partial Public Class frm_sysalio_main
     ''' cancelled.
     ''' </summary>
     Private Sub CutCalc()
-        Dim iPP_CutAngle_A As Decimal
-        Dim iPP_CutAngle_B As Decimal
+        Dim dPP_CutAngle_A As Decimal
+        Dim dPP_CutAngle_B As Decimal
         ' Never changes, so every comparison against it is a plain test of the other flag.
         Dim bUse_CutAdd_First As Boolean = True
         Dim dCutAdd As Decimal = 0
@@ -699,8 +699,8 @@ Partial Public Class frm_sysalio_main
                         If dParts(iPos, 3) = iTyp And dParts(iPos, 2) > 0 AndAlso dParts(iPos, 1) > dPP_CutLength Then
                             dPP_CutLength = dParts(iPos, 1)
                             iPartsPos = iPos
-                            iPP_CutAngle_A = dParts(iPos, 6)
-                            iPP_CutAngle_B = dParts(iPos, 7)
+                            dPP_CutAngle_A = dParts(iPos, 6)
+                            dPP_CutAngle_B = dParts(iPos, 7)
                         End If
                     Next
                     ' No piece of this group is left to place.
@@ -725,8 +725,8 @@ Partial Public Class frm_sysalio_main
                             ' angle in degrees. Example: 4 mm at 45° gives 4 / 0.7071 ≈ 5.66 mm,
                             ' at 0° it stays 4 mm. The loss grows without bound as the angle nears
                             ' 90.
-                            dCuttingLoss_A = dCutAdd / Math.Cos(iPP_CutAngle_A * Math.PI / 180)
-                            dCuttingLoss_B = dCutAdd / Math.Cos(iPP_CutAngle_B * Math.PI / 180)
+                            dCuttingLoss_A = dCutAdd / Math.Cos(dPP_CutAngle_A * Math.PI / 180)
+                            dCuttingLoss_B = dCutAdd / Math.Cos(dPP_CutAngle_B * Math.PI / 180)
                         Case 4
                             iProfil_ID = iCL_ProfilTyp_Field(iTyp, 1)
                             iProfil_Var = iCL_ProfilTyp_Field(iTyp, 2)
@@ -735,8 +735,8 @@ Partial Public Class frm_sysalio_main
                             If bUse_CutAdd_General Then
                                 dCutAdd = dCutAdd_General
                             End If
-                            dCuttingLoss_A = dCutAdd / Math.Cos(iPP_CutAngle_A * Math.PI / 180)
-                            dCuttingLoss_B = dCutAdd / Math.Cos(iPP_CutAngle_B * Math.PI / 180)
+                            dCuttingLoss_A = dCutAdd / Math.Cos(dPP_CutAngle_A * Math.PI / 180)
+                            dCuttingLoss_B = dCutAdd / Math.Cos(dPP_CutAngle_B * Math.PI / 180)
                         Case 7
                             iProfil_ID = iCL_ProfilTyp_Field(iTyp, 1)
                             iProfil_Var = iCL_ProfilTyp_Field(iTyp, 2)
@@ -745,8 +745,8 @@ Partial Public Class frm_sysalio_main
                             If bUse_CutAdd_General Then
                                 dCutAdd = dCutAdd_General
                             End If
-                            dCuttingLoss_A = dCutAdd / Math.Cos(iPP_CutAngle_A * Math.PI / 180)
-                            dCuttingLoss_B = dCutAdd / Math.Cos(iPP_CutAngle_B * Math.PI / 180)
+                            dCuttingLoss_A = dCutAdd / Math.Cos(dPP_CutAngle_A * Math.PI / 180)
+                            dCuttingLoss_B = dCutAdd / Math.Cos(dPP_CutAngle_B * Math.PI / 180)
                         Case 8
                             iProfil_ID = iCL_ProfilTyp_Field(iTyp, 1)
                             iProfil_Var = iCL_ProfilTyp_Field(iTyp, 2)
@@ -755,8 +755,8 @@ Partial Public Class frm_sysalio_main
                             If bUse_CutAdd_General Then
                                 dCutAdd = dCutAdd_General
                             End If
-                            dCuttingLoss_A = dCutAdd / Math.Cos(iPP_CutAngle_A * Math.PI / 180)
-                            dCuttingLoss_B = dCutAdd / Math.Cos(iPP_CutAngle_B * Math.PI / 180)
+                            dCuttingLoss_A = dCutAdd / Math.Cos(dPP_CutAngle_A * Math.PI / 180)
+                            dCuttingLoss_B = dCutAdd / Math.Cos(dPP_CutAngle_B * Math.PI / 180)
                         Case 9
                             iProfil_ID = iCL_ProfilTyp_Field(iTyp, 1)
                             iProfil_Var = iCL_ProfilTyp_Field(iTyp, 2)
@@ -765,12 +765,12 @@ Partial Public Class frm_sysalio_main
                             If bUse_CutAdd_General Then
                                 dCutAdd = dCutAdd_General
                             End If
-                            dCuttingLoss_A = dCutAdd / Math.Cos(iPP_CutAngle_A * Math.PI / 180)
-                            dCuttingLoss_B = dCutAdd / Math.Cos(iPP_CutAngle_B * Math.PI / 180)
+                            dCuttingLoss_A = dCutAdd / Math.Cos(dPP_CutAngle_A * Math.PI / 180)
+                            dCuttingLoss_B = dCutAdd / Math.Cos(dPP_CutAngle_B * Math.PI / 180)
                         Case Else
                             dCutAdd = Val(Trim(Replace(sStBar_Profil_Typ(9), ",", ".")))
-                            dCuttingLoss_A = dCutAdd / Math.Cos(iPP_CutAngle_A * Math.PI / 180)
-                            dCuttingLoss_B = dCutAdd / Math.Cos(iPP_CutAngle_B * Math.PI / 180)
+                            dCuttingLoss_A = dCutAdd / Math.Cos(dPP_CutAngle_A * Math.PI / 180)
+                            dCuttingLoss_B = dCutAdd / Math.Cos(dPP_CutAngle_B * Math.PI / 180)
                     End Select
                     ' Example: a 1000 mm part with ends at 45° and 0° and a 4 mm allowance needs
                     ' 1000 + 5.66 + 4 = 1009.66 mm of bar.

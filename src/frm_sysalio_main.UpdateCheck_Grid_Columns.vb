@@ -313,9 +313,9 @@ UpdateCheck_Failed:
                 iOffCutList_SortField(iOCL_E) = 2
         End Select
 
-        For sOCL_Scan As Integer = 0 To DataGridView_OffcutList.Columns.Count - 1
-            If sOCL_Scan <> iOCL_E Then
-                iOffCutList_SortField(sOCL_Scan) = 0
+        For iOCL_Scan As Integer = 0 To DataGridView_OffcutList.Columns.Count - 1
+            If iOCL_Scan <> iOCL_E Then
+                iOffCutList_SortField(iOCL_Scan) = 0
             End If
         Next
 

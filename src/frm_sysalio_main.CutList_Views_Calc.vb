@@ -16,9 +16,9 @@ Partial Public Class frm_sysalio_main
             ReDim sCLB_PrintData(iCutList_Count, 24)
         End If
         Dim m, n, p As Integer
-        Dim s, v As String
-        ' v supplies the leading zeros that pad s back to four digits.
-        m = 0 : p = 0 : s = "" : v = "0000000000000000"
+        Dim sLastBarNo, sZeros As String
+        ' sZeros supplies the leading zeros that pad sLastBarNo back to four digits.
+        m = 0 : p = 0 : sLastBarNo = "" : sZeros = "0000000000000000"
         For n = 1 To iCutList_Count
             If (sSYSALIO_CutListBars(iCutListBar_Bar_Pointer) = sSYSALIO_CutList(n, 1)) Then
                 Mass_Price_Actualizer(2, n)
@@ -75,10 +75,10 @@ Partial Public Class frm_sysalio_main
                             ' Takes the last four characters of the bar name as a number and adds
                             ' the scheme count minus one to get the number of the last bar.
                             ' Example: "B0007" with p = 3 gives 7 + 3 - 1 = 9, shown as
-                            ' "B0007...0009". The name must have at least four characters, and s
-                            ' at most four digits, or Substring throws.
-                            s = (Val(Trim(sSYSALIO_CutListBars(iCutListBar_Bar_Pointer).Substring(sSYSALIO_CutListBars(iCutListBar_Bar_Pointer).Length - 4, 4))) + p - 1).ToString
-                            sCLB_AddInfo(1) = sSYSALIO_CutListBars(iCutListBar_Bar_Pointer) & "..." & v.Substring(0, 4 - s.Length) & s
+                            ' "B0007...0009". The name must have at least four characters, and
+                            ' sLastBarNo at most four digits, or Substring throws.
+                            sLastBarNo = (Val(Trim(sSYSALIO_CutListBars(iCutListBar_Bar_Pointer).Substring(sSYSALIO_CutListBars(iCutListBar_Bar_Pointer).Length - 4, 4))) + p - 1).ToString
+                            sCLB_AddInfo(1) = sSYSALIO_CutListBars(iCutListBar_Bar_Pointer) & "..." & sZeros.Substring(0, 4 - sLastBarNo.Length) & sLastBarNo
                             sCLB_AddInfo(8) = iSchnittschemaAnz(iCutListBar_Bar_Pointer).ToString & " x"
                         End If
                     End If

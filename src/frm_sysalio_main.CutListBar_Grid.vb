@@ -227,28 +227,28 @@ Partial Public Class frm_sysalio_main
                         ' needed for the padding width, so that is enough here.
                         Dim n1 As Double = Floor(Val(sSYSALIO_CutList(n, 11)))
                         sA = n1.ToString()
-                        sDummi_CL(11) = sLT.Substring(0, iLT - sA.Length) & sSYSALIO_CutList(n, 11)
+                        sCellText_CL(11) = sLT.Substring(0, iLT - sA.Length) & sSYSALIO_CutList(n, 11)
                         If bCutList_ColUnitVisible(11) Then
-                            sDummi_CL(11) = sDummi_CL(11) & " " & sUnit_Length
+                            sCellText_CL(11) = sCellText_CL(11) & " " & sUnit_Length
                         End If
 
-                        sDummi_CL(14) = sSYSALIO_CutList(n, 14)
+                        sCellText_CL(14) = sSYSALIO_CutList(n, 14)
                         If bCutList_ColUnitVisible(14) Then
-                            sDummi_CL(14) = sDummi_CL(14) & " " & sUnit_Length
+                            sCellText_CL(14) = sCellText_CL(14) & " " & sUnit_Length
                         End If
 
                         n1 = Floor(Val(sSYSALIO_CutList(n, 17)))
                         sA = n1.ToString()
-                        sDummi_CL(17) = sLT.Substring(0, iLT - sA.Length) & sSYSALIO_CutList(n, 17)
+                        sCellText_CL(17) = sLT.Substring(0, iLT - sA.Length) & sSYSALIO_CutList(n, 17)
                         If bCutList_ColUnitVisible(17) Then
-                            sDummi_CL(17) = sDummi_CL(17) & "°"
+                            sCellText_CL(17) = sCellText_CL(17) & "°"
                         End If
 
                         n1 = Floor(Val(sSYSALIO_CutList(n, 18)))
                         sA = n1.ToString()
-                        sDummi_CL(18) = sLT.Substring(0, iLT - sA.Length) & sSYSALIO_CutList(n, 18)
+                        sCellText_CL(18) = sLT.Substring(0, iLT - sA.Length) & sSYSALIO_CutList(n, 18)
                         If bCutList_ColUnitVisible(18) Then
-                            sDummi_CL(18) = sDummi_CL(18) & "°"
+                            sCellText_CL(18) = sCellText_CL(18) & "°"
                         End If
 
                         If bCutList_Show_AlphaBetaAlt Then
@@ -257,34 +257,34 @@ Partial Public Class frm_sysalio_main
                             ' replaced first. Example: alpha "45,5" gives 90 - 45.5 = 44.5;
                             ' without the replace it would give 45.
                             dAlphaAlt = 90.0 - Val(Replace(sSYSALIO_CutList(n, 17), ",", "."))
-                            sDummi_CL(17) = sDummi_CL(17) & "  [" & dAlphaAlt.ToString
+                            sCellText_CL(17) = sCellText_CL(17) & "  [" & dAlphaAlt.ToString
                             If bCutList_ColUnitVisible(17) Then
-                                sDummi_CL(17) = sDummi_CL(17) & "°]"
+                                sCellText_CL(17) = sCellText_CL(17) & "°]"
                             Else
-                                sDummi_CL(17) = sDummi_CL(17) & "]"
+                                sCellText_CL(17) = sCellText_CL(17) & "]"
                             End If
 
                             dBetaAlt = 0
                             dBetaAlt = 90.0 - Val(Replace(sSYSALIO_CutList(n, 18), ",", "."))
-                            sDummi_CL(18) = sDummi_CL(18) & "  [" & dBetaAlt.ToString
+                            sCellText_CL(18) = sCellText_CL(18) & "  [" & dBetaAlt.ToString
                             If bCutList_ColUnitVisible(18) Then
-                                sDummi_CL(18) = sDummi_CL(18) & "°]"
+                                sCellText_CL(18) = sCellText_CL(18) & "°]"
                             Else
-                                sDummi_CL(18) = sDummi_CL(18) & "]"
+                                sCellText_CL(18) = sCellText_CL(18) & "]"
                             End If
                         End If
 
                         ' Cuts coded "000" show "-" for both angles. This runs after the
                         ' complementary angles are appended, so it overwrites them as well.
                         If sSYSALIO_CutList(n, 15) = "000" Then
-                            sDummi_CL(17) = "-"
-                            sDummi_CL(18) = "-"
+                            sCellText_CL(17) = "-"
+                            sCellText_CL(18) = "-"
                         End If
                         n1 = Math.Floor(Val(sSYSALIO_CutList(n, 19)))
                         sA = n1.ToString()
-                        sDummi_CL(19) = sLT.Substring(0, iLT - sA.Length) & sSYSALIO_CutList(n, 19)
+                        sCellText_CL(19) = sLT.Substring(0, iLT - sA.Length) & sSYSALIO_CutList(n, 19)
                         If bCutList_ColUnitVisible(19) Then
-                            sDummi_CL(19) = sDummi_CL(19) & " " & sUnit_Mass
+                            sCellText_CL(19) = sCellText_CL(19) & " " & sUnit_Mass
                         End If
                         ' Commas are replaced so decimal values add up fully. Unreadable text
                         ' counts as 0 through Val.
@@ -292,9 +292,9 @@ Partial Public Class frm_sysalio_main
 
                         n1 = Math.Floor(Val(sSYSALIO_CutList(n, 20)))
                         sA = n1.ToString()
-                        sDummi_CL(20) = sLT.Substring(0, iLT - sA.Length) & sSYSALIO_CutList(n, 20)
+                        sCellText_CL(20) = sLT.Substring(0, iLT - sA.Length) & sSYSALIO_CutList(n, 20)
                         If bCutList_ColUnitVisible(20) Then
-                            sDummi_CL(20) = sDummi_CL(20) & " " & sCurrencyField(iCurrencyPointer, 1)
+                            sCellText_CL(20) = sCellText_CL(20) & " " & sCurrencyField(iCurrencyPointer, 1)
                         End If
                         dCutListBar_TotalPrice = dCutListBar_TotalPrice + Val(Replace(sSYSALIO_CutList(n, 20), ",", "."))
 
@@ -341,14 +341,14 @@ Partial Public Class frm_sysalio_main
                             ' C15, C17, C18, C2, C3, C4, C19, C20, C21, C23, C24. Adding or moving
                             ' a column means changing both Rows.Add calls.
                             .Rows.Add(sD0, sSYSALIO_CutList(n, 22), sSYSALIO_CutList(n, 5), sSYSALIO_CutList(n, 7), sSYSALIO_CutList(n, 8), sSYSALIO_CutList(n, 9), Dummy_PName1, sSYSALIO_CutList(n, 1),
-                                      sDummi_CL(11), sSYSALIO_CutList(n, 12), sSYSALIO_CutList(n, 13),
-                                      sDummi_CL(14), sSYSALIO_CutList(n, 15), sDummi_CL(17), sDummi_CL(18), sD15, sSYSALIO_CutList(n, 3),
-                                      sSYSALIO_CutList(n, 4), sDummi_CL(19), sDummi_CL(20), sSYSALIO_CutList(n, 21), sSYSALIO_CutList(n, 23), sSYSALIO_CutList(n, 24))
+                                      sCellText_CL(11), sSYSALIO_CutList(n, 12), sSYSALIO_CutList(n, 13),
+                                      sCellText_CL(14), sSYSALIO_CutList(n, 15), sCellText_CL(17), sCellText_CL(18), sD15, sSYSALIO_CutList(n, 3),
+                                      sSYSALIO_CutList(n, 4), sCellText_CL(19), sCellText_CL(20), sSYSALIO_CutList(n, 21), sSYSALIO_CutList(n, 23), sSYSALIO_CutList(n, 24))
                         Else
                             .Rows.Add(sSYSALIO_CutList(n, 0), sSYSALIO_CutList(n, 22), sSYSALIO_CutList(n, 5), sSYSALIO_CutList(n, 7), sSYSALIO_CutList(n, 8), sSYSALIO_CutList(n, 9), Dummy_PName1, sSYSALIO_CutList(n, 1),
-                                      sDummi_CL(11), sSYSALIO_CutList(n, 12), sSYSALIO_CutList(n, 13),
-                                      sDummi_CL(14), sSYSALIO_CutList(n, 15), sDummi_CL(17), sDummi_CL(18), sSYSALIO_CutList(n, 2), sSYSALIO_CutList(n, 3),
-                                      sSYSALIO_CutList(n, 4), sDummi_CL(19), sDummi_CL(20), sSYSALIO_CutList(n, 21), sSYSALIO_CutList(n, 23), sSYSALIO_CutList(n, 24))
+                                      sCellText_CL(11), sSYSALIO_CutList(n, 12), sSYSALIO_CutList(n, 13),
+                                      sCellText_CL(14), sSYSALIO_CutList(n, 15), sCellText_CL(17), sCellText_CL(18), sSYSALIO_CutList(n, 2), sSYSALIO_CutList(n, 3),
+                                      sSYSALIO_CutList(n, 4), sCellText_CL(19), sCellText_CL(20), sSYSALIO_CutList(n, 21), sSYSALIO_CutList(n, 23), sSYSALIO_CutList(n, 24))
                         End If
 
                         ' Entries whose bar field is "XXXXX" get their length cell highlighted
@@ -363,13 +363,13 @@ Partial Public Class frm_sysalio_main
                 If iCutListBar_Count >= 1 Then 'Add total
                     ' "f3" and "f2" round and use the current culture's decimal separator.
                     ' Example: 12.3456 becomes "12.346" with three decimals.
-                    sDummi_CLBar(19) = dCutListBar_TotalMass.ToString("f3")
+                    sCellText_CLBar(19) = dCutListBar_TotalMass.ToString("f3")
                     If bCutList_ColUnitVisible(19) Then
-                        sDummi_CLBar(19) = dCutListBar_TotalMass.ToString("f3") & " " & sUnit_Mass
+                        sCellText_CLBar(19) = dCutListBar_TotalMass.ToString("f3") & " " & sUnit_Mass
                     End If
-                    sDummi_CLBar(20) = dCutListBar_TotalPrice.ToString("f2")
+                    sCellText_CLBar(20) = dCutListBar_TotalPrice.ToString("f2")
                     If bCutList_ColUnitVisible(20) Then
-                        sDummi_CLBar(20) = dCutListBar_TotalPrice.ToString("f2") & " " & sCurrencyField(iCurrencyPointer, 1)
+                        sCellText_CLBar(20) = dCutListBar_TotalPrice.ToString("f2") & " " & sCurrencyField(iCurrencyPointer, 1)
                     End If
                     ' The image columns are inserted after the rows exist, so they are not part of
                     ' the positional Rows.Add values. Inserting them earlier would shift every

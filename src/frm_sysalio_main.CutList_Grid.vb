@@ -174,57 +174,57 @@ Partial Public Class frm_sysalio_main
                 ' Pads the integer part to iMaxLength characters so the values line up. For
                 ' example, "123.5" floors to "123", which gets 7 leading spaces. An integer
                 ' part longer than 10 characters (a minus sign counts) makes Substring throw.
-                sDummi_CL(11) = sFill.Substring(0, iMaxLength - sDummi.Length) & sSYSALIO_CutList(icounter, 11)
-                If bCutList_ColUnitVisible(11) = True Then sDummi_CL(11) = sDummi_CL(11) & " " & sUnit_Length
+                sCellText_CL(11) = sFill.Substring(0, iMaxLength - sDummi.Length) & sSYSALIO_CutList(icounter, 11)
+                If bCutList_ColUnitVisible(11) = True Then sCellText_CL(11) = sCellText_CL(11) & " " & sUnit_Length
 
-                sDummi_CL(14) = sSYSALIO_CutList(icounter, 14)
-                If bCutList_ColUnitVisible(14) = True Then sDummi_CL(14) = sDummi_CL(14) & " " & sUnit_Length
+                sCellText_CL(14) = sSYSALIO_CutList(icounter, 14)
+                If bCutList_ColUnitVisible(14) = True Then sCellText_CL(14) = sCellText_CL(14) & " " & sUnit_Length
 
                 temp = Math.Floor(Val(sSYSALIO_CutList(icounter, 17)))
                 sDummi = temp.ToString
-                sDummi_CL(17) = sFill.Substring(0, iMaxLength - sDummi.Length) & sSYSALIO_CutList(icounter, 17)
-                If bCutList_ColUnitVisible(17) = True Then sDummi_CL(17) = sDummi_CL(17) & "°"
+                sCellText_CL(17) = sFill.Substring(0, iMaxLength - sDummi.Length) & sSYSALIO_CutList(icounter, 17)
+                If bCutList_ColUnitVisible(17) = True Then sCellText_CL(17) = sCellText_CL(17) & "°"
                 temp = Math.Floor(Val(sSYSALIO_CutList(icounter, 18)))
                 sDummi = temp.ToString
-                sDummi_CL(18) = sFill.Substring(0, iMaxLength - sDummi.Length) & sSYSALIO_CutList(icounter, 18)
-                If bCutList_ColUnitVisible(18) = True Then sDummi_CL(18) = sDummi_CL(18) & "°"
+                sCellText_CL(18) = sFill.Substring(0, iMaxLength - sDummi.Length) & sSYSALIO_CutList(icounter, 18)
+                If bCutList_ColUnitVisible(18) = True Then sCellText_CL(18) = sCellText_CL(18) & "°"
                 If bCutList_Show_AlphaBetaAlt Then
                     dAlphaAlt = 0
                     ' The comma is replaced so Val reads the decimals. For example, "12,5"
                     ' gives 90 - 12.5 = 77.5.
                     dAlphaAlt = 90 - Val(Replace(sSYSALIO_CutList(icounter, 17), ",", "."))
-                    sDummi_CL(17) = sDummi_CL(17) & "  [" & dAlphaAlt.ToString
+                    sCellText_CL(17) = sCellText_CL(17) & "  [" & dAlphaAlt.ToString
                     If bCutList_ColUnitVisible(17) = True Then
-                        sDummi_CL(17) = sDummi_CL(17) & "°]"
+                        sCellText_CL(17) = sCellText_CL(17) & "°]"
                     Else
-                        sDummi_CL(17) = sDummi_CL(17) & "]"
+                        sCellText_CL(17) = sCellText_CL(17) & "]"
                     End If
 
                     dBetaAlt = 0
                     dBetaAlt = 90 - Val(Replace(sSYSALIO_CutList(icounter, 18), ",", "."))
-                    sDummi_CL(18) = sDummi_CL(18) & "  [" & dBetaAlt.ToString
+                    sCellText_CL(18) = sCellText_CL(18) & "  [" & dBetaAlt.ToString
                     If bCutList_ColUnitVisible(18) = True Then
-                        sDummi_CL(18) = sDummi_CL(18) & "°]"
+                        sCellText_CL(18) = sCellText_CL(18) & "°]"
                     Else
-                        sDummi_CL(18) = sDummi_CL(18) & "]"
+                        sCellText_CL(18) = sCellText_CL(18) & "]"
                     End If
                 End If
 
                 ' This comes after the alternative-angle block, so a "000" shape also replaces
                 ' the bracketed alternative with "-".
                 If sSYSALIO_CutList(icounter, 15) = "000" Then
-                    sDummi_CL(17) = "-"
-                    sDummi_CL(18) = "-"
+                    sCellText_CL(17) = "-"
+                    sCellText_CL(18) = "-"
                 End If
 
                 temp = Math.Floor(Val(sSYSALIO_CutList(icounter, 19)))
                 sDummi = temp.ToString
-                sDummi_CL(19) = sFill.Substring(0, iMaxLength - sDummi.Length) & sSYSALIO_CutList(icounter, 19)
-                If bCutList_ColUnitVisible(19) = True Then sDummi_CL(19) = sDummi_CL(19) & " " & sUnit_Mass
+                sCellText_CL(19) = sFill.Substring(0, iMaxLength - sDummi.Length) & sSYSALIO_CutList(icounter, 19)
+                If bCutList_ColUnitVisible(19) = True Then sCellText_CL(19) = sCellText_CL(19) & " " & sUnit_Mass
                 temp = Math.Floor(Val(sSYSALIO_CutList(icounter, 20)))
                 sDummi = temp.ToString
-                sDummi_CL(20) = sFill.Substring(0, iMaxLength - sDummi.Length) & sSYSALIO_CutList(icounter, 20)
-                If bCutList_ColUnitVisible(20) = True Then sDummi_CL(20) = sDummi_CL(20) & " " & sCurrencyField(iCurrencyPointer, 1)
+                sCellText_CL(20) = sFill.Substring(0, iMaxLength - sDummi.Length) & sSYSALIO_CutList(icounter, 20)
+                If bCutList_ColUnitVisible(20) = True Then sCellText_CL(20) = sCellText_CL(20) & " " & sCurrencyField(iCurrencyPointer, 1)
 
                 ' For profile kinds 2, 4, 7, 8 and 9, the name stored in the position text as
                 ' entry 1 is swapped for the entry chosen by that kind's _BezK_No. Other kinds
@@ -257,7 +257,7 @@ Partial Public Class frm_sysalio_main
                 ' These 23 values follow the exact order of the text columns added above. C6
                 ' receives field 7, not field 6, and that is the cell CellFormatting reads for
                 ' the profile icon.
-                .Rows.Add(sSYSALIO_CutList(icounter, 0), sSYSALIO_CutList(icounter, 22), sSYSALIO_CutList(icounter, 5), sSYSALIO_CutList(icounter, 7), sSYSALIO_CutList(icounter, 8), sSYSALIO_CutList(icounter, 9), sPos_old, sSYSALIO_CutList(icounter, 1), sDummi_CL(11), sSYSALIO_CutList(icounter, 12), sSYSALIO_CutList(icounter, 13), sDummi_CL(14), sSYSALIO_CutList(icounter, 15), sDummi_CL(17), sDummi_CL(18), sSYSALIO_CutList(icounter, 2), sSYSALIO_CutList(icounter, 3), sSYSALIO_CutList(icounter, 4), sDummi_CL(19), sDummi_CL(20), sSYSALIO_CutList(icounter, 21), sSYSALIO_CutList(icounter, 23), sSYSALIO_CutList(icounter, 24))
+                .Rows.Add(sSYSALIO_CutList(icounter, 0), sSYSALIO_CutList(icounter, 22), sSYSALIO_CutList(icounter, 5), sSYSALIO_CutList(icounter, 7), sSYSALIO_CutList(icounter, 8), sSYSALIO_CutList(icounter, 9), sPos_old, sSYSALIO_CutList(icounter, 1), sCellText_CL(11), sSYSALIO_CutList(icounter, 12), sSYSALIO_CutList(icounter, 13), sCellText_CL(14), sSYSALIO_CutList(icounter, 15), sCellText_CL(17), sCellText_CL(18), sSYSALIO_CutList(icounter, 2), sSYSALIO_CutList(icounter, 3), sSYSALIO_CutList(icounter, 4), sCellText_CL(19), sCellText_CL(20), sSYSALIO_CutList(icounter, 21), sSYSALIO_CutList(icounter, 23), sSYSALIO_CutList(icounter, 24))
                 ' Parts whose field 1 is "XXXXX" get the light red cls style.
                 If sSYSALIO_CutList(icounter, 1) = "XXXXX" Then
 
@@ -271,15 +271,15 @@ Partial Public Class frm_sysalio_main
 
             ' With an empty list, no image columns are inserted and no sum row is added.
             If iCutList_Count >= 1 Then
-                ' The totals are kept in sDummi_CL(19) and sDummi_CL(20) because
+                ' The totals are kept in sCellText_CL(19) and sCellText_CL(20) because
                 ' DGV_CutList_ShowSum reads them from there. They must be set before it runs.
                 ' The parts-list totals are for one set; the cut list holds iPartsList_Faktor sets.
-                sDummi_CL(19) = (dPartsList_TotalMass_kg_HGW * iPartsList_Faktor).ToString("f3")
-                If bCutList_ColUnitVisible(19) Then sDummi_CL(19) = (dPartsList_TotalMass_kg_HGW * iPartsList_Faktor).ToString("f3") & " " & sUnit_Mass
+                sCellText_CL(19) = (dPartsList_TotalMass_kg_HGW * iPartsList_Faktor).ToString("f3")
+                If bCutList_ColUnitVisible(19) Then sCellText_CL(19) = (dPartsList_TotalMass_kg_HGW * iPartsList_Faktor).ToString("f3") & " " & sUnit_Mass
 
-                sDummi_CL(20) = (dPartsList_TotalPrice * iPartsList_Faktor).ToString("f2")
+                sCellText_CL(20) = (dPartsList_TotalPrice * iPartsList_Faktor).ToString("f2")
 
-                If bCutList_ColUnitVisible(20) Then sDummi_CL(20) = (dPartsList_TotalPrice * iPartsList_Faktor).ToString("f2") & " " & sCurrencyField(iCurrencyPointer, 1)
+                If bCutList_ColUnitVisible(20) Then sCellText_CL(20) = (dPartsList_TotalPrice * iPartsList_Faktor).ToString("f2") & " " & sCurrencyField(iCurrencyPointer, 1)
 
                 ' Image columns are inserted only after all rows exist, so every Rows.Add
                 ' value list skips them. CellFormatting picks icons by the indexes 4 and 13,
@@ -318,7 +318,7 @@ Partial Public Class frm_sysalio_main
                 ' So index 3 is C6 ("201"), index 14 is C15 ("999"), and indexes 20 and 21 are
                 ' C19 and C20 (the totals). Index 4 falls on the C7 image cell, whose value
                 ' CellFormatting replaces.
-                .Rows.Add("∑:", " ", " ", "201", " ", " ", " ", " ", " ", " ", " ", " ", " ", " ", "999", " ", " ", " ", " ", " ", sDummi_CL(19), sDummi_CL(20), " ")
+                .Rows.Add("∑:", " ", " ", "201", " ", " ", " ", " ", " ", " ", " ", " ", " ", " ", "999", " ", " ", " ", " ", " ", sCellText_CL(19), sCellText_CL(20), " ")
 
                 If .Columns("C0").Visible = True Then
                     ' The bold style is set on the target cell itself: a grid that was never shown

@@ -106,7 +106,7 @@ Partial Public Class frm_sysalio_main
             Dim cellstyle = New DataGridViewCellStyle
             cellstyle.Font = New Font(DefaultFont, FontStyle.Bold)
             If (.Columns.Item("C19").Visible = True Or .Columns.Item("C20").Visible = True) Then
-                .Rows.Add(New Object() {"∑:", " ", " ", "201", " ", " ", " ", " ", " ", " ", " ", " ", " ", " ", "999", " ", " ", " ", " ", " ", sDummi_CLBar(19), sDummi_CLBar(20), " "})
+                .Rows.Add(New Object() {"∑:", " ", " ", "201", " ", " ", " ", " ", " ", " ", " ", " ", " ", " ", "999", " ", " ", " ", " ", " ", sCellText_CLBar(19), sCellText_CLBar(20), " "})
                 If (.Columns.Item("C0").Visible = True) Then
                     .Item("C0", iCutListBar_Count).Selected = True
                     .Item("C0", iCutListBar_Count).Style = cellstyle

@@ -193,9 +193,9 @@ Partial Public Class frm_sysalio_main
                 ' Pads by the width of the integer part, so decimal points line up in
                 ' right-aligned cells. For example, "12.5" gets 8 leading spaces. An integer part
                 ' longer than iStLen digits makes Substring throw.
-                sDummi_OCL(8) = s40BLANK.Substring(0, iStLen - sBuf.Length) & sSYSALIO_OffCutList(i, 8)
+                sCellText_OCL(8) = s40BLANK.Substring(0, iStLen - sBuf.Length) & sSYSALIO_OffCutList(i, 8)
                 If bOffCutList_ColUnitVisible(8) = True Then
-                    sDummi_OCL(8) += " " & sUnit_Length
+                    sCellText_OCL(8) += " " & sUnit_Length
                 End If
 
                 Dim dCL_Lieferlaenge As Decimal = mdl_sysalio_dim.dCL_Lieferlaenge(iPT)
@@ -262,22 +262,22 @@ Partial Public Class frm_sysalio_main
                 sSYSALIO_OffCutList(i, 12) = dDummi.ToString("f2")
 
                 sBuf = Math.Floor(Val(sSYSALIO_OffCutList(i, 12))).ToString
-                sDummi_OCL(12) = s40BLANK.Substring(0, iStLen - sBuf.Length) & sSYSALIO_OffCutList(i, 12)
+                sCellText_OCL(12) = s40BLANK.Substring(0, iStLen - sBuf.Length) & sSYSALIO_OffCutList(i, 12)
                 If bOffCutList_ColUnitVisible(12) = True Then
-                    sDummi_OCL(12) += " %"
+                    sCellText_OCL(12) += " %"
                 End If
 
 
                 sBuf = Math.Floor(Val(sSYSALIO_OffCutList(i, 9))).ToString
-                sDummi_OCL(9) = s40BLANK.Substring(0, iStLen - sBuf.Length) & sSYSALIO_OffCutList(i, 9)
+                sCellText_OCL(9) = s40BLANK.Substring(0, iStLen - sBuf.Length) & sSYSALIO_OffCutList(i, 9)
                 If bOffCutList_ColUnitVisible(9) = True Then
-                    sDummi_OCL(9) += " " & sUnit_Mass
+                    sCellText_OCL(9) += " " & sUnit_Mass
                 End If
 
                 sBuf = Math.Floor(Val(sSYSALIO_OffCutList(i, 10))).ToString
-                sDummi_OCL(10) = s40BLANK.Substring(0, iStLen - sBuf.Length) & sSYSALIO_OffCutList(i, 10)
+                sCellText_OCL(10) = s40BLANK.Substring(0, iStLen - sBuf.Length) & sSYSALIO_OffCutList(i, 10)
                 If bOffCutList_ColUnitVisible(10) = True Then
-                    sDummi_OCL(10) += " " & sCurrencyField(iCurrencyPointer, 1)
+                    sCellText_OCL(10) += " " & sCurrencyField(iCurrencyPointer, 1)
                 End If
 
                 ' The values fill the first twelve columns in creation order: C0, C11, C1, C2, C4,
@@ -285,7 +285,7 @@ Partial Public Class frm_sysalio_main
                 .Rows.Add(New Object() {sSYSALIO_OffCutList(i, 0), sSYSALIO_OffCutList(i, 11),
                                 sSYSALIO_OffCutList(i, 1), sSYSALIO_OffCutList(i, 3), sSYSALIO_OffCutList(i, 4), sSYSALIO_OffCutList(i, 5),
                                 joc_P, sSYSALIO_OffCutList(i, 7),
-                                sDummi_OCL(8), sDummi_OCL(9), sDummi_OCL(10), sDummi_OCL(12)})
+                                sCellText_OCL(8), sCellText_OCL(9), sCellText_OCL(10), sCellText_OCL(12)})
 
 
             Next
@@ -293,14 +293,14 @@ Partial Public Class frm_sysalio_main
             ' With no offcuts there is no sum row and no image column.
             If iOffCutList_Count >= 1 Then
 
-                sDummi_OCL(9) = dOffCutList_Summe_mG.ToString("f3")
+                sCellText_OCL(9) = dOffCutList_Summe_mG.ToString("f3")
                 If bOffCutList_ColUnitVisible(9) = True Then
-                    sDummi_OCL(9) = dOffCutList_Summe_mG.ToString("f3") & " " & sUnit_Mass
+                    sCellText_OCL(9) = dOffCutList_Summe_mG.ToString("f3") & " " & sUnit_Mass
                 End If
 
-                sDummi_OCL(10) = dOffCutList_Summe_GP.ToString("f2")
+                sCellText_OCL(10) = dOffCutList_Summe_GP.ToString("f2")
                 If bOffCutList_ColUnitVisible(10) = True Then
-                    sDummi_OCL(10) = dOffCutList_Summe_GP.ToString("f2") & " " & sCurrencyField(iCurrencyPointer, 1)
+                    sCellText_OCL(10) = dOffCutList_Summe_GP.ToString("f2") & " " & sCurrencyField(iCurrencyPointer, 1)
                 End If
 
                 ' The image column is inserted only now, after all rows exist, and must land at
@@ -335,7 +335,7 @@ Partial Public Class frm_sysalio_main
                 ' With C3 at index 3, this array fills C0 with "∑:", C2 with "201", C9 with the
                 ' mass total and C10 with the price total. "201" lies in the range CellFormatting
                 ' tests, so this row also gets a P_Bitmap picture.
-                .Rows.Add(New Object() {"∑:", " ", " ", " ", "201", " ", " ", " ", " ", " ", sDummi_OCL(9), sDummi_OCL(10)})
+                .Rows.Add(New Object() {"∑:", " ", " ", " ", "201", " ", " ", " ", " ", " ", sCellText_OCL(9), sCellText_OCL(10)})
 
                 If .Columns("C0").Visible = True Then
                     ' This relies on the sum row sitting at index iOffCutList_Count, directly

@@ -163,22 +163,22 @@ Partial Public Class frm_sysalio_main
                 dOrderList_Summe_GP += Val(Replace(sSYSALIO_OrderList(i, 14), ",", ".")) 'Gesamtpreis addieren
                 'Ab hier für Spaltenweise Rechtsbündigkeit
                 dDummi = Floor(Val(sSYSALIO_OrderList(i, 2))) : sLen_Dummi = dDummi.ToString
-                sDummi_OL(2) = sDummi.Substring(0, iLen_Dummi - sLen_Dummi.Length) & sSYSALIO_OrderList(i, 2)
+                sCellText_OL(2) = sDummi.Substring(0, iLen_Dummi - sLen_Dummi.Length) & sSYSALIO_OrderList(i, 2)
                 dDummi = Floor(Val(sSYSALIO_OrderList(i, 9))) : sLen_Dummi = dDummi.ToString
-                sDummi_OL(9) = sDummi.Substring(0, iLen_Dummi - sLen_Dummi.Length) & sSYSALIO_OrderList(i, 9)
-                If bOrderList_ColUnitVisible(9) = True Then sDummi_OL(9) = sDummi_OL(9) & " " & sUnit_Length
+                sCellText_OL(9) = sDummi.Substring(0, iLen_Dummi - sLen_Dummi.Length) & sSYSALIO_OrderList(i, 9)
+                If bOrderList_ColUnitVisible(9) = True Then sCellText_OL(9) = sCellText_OL(9) & " " & sUnit_Length
                 dDummi = Floor(Val(sSYSALIO_OrderList(i, 10))) : sLen_Dummi = dDummi.ToString
-                sDummi_OL(10) = sDummi.Substring(0, iLen_Dummi - sLen_Dummi.Length) & sSYSALIO_OrderList(i, 10)
-                If bOrderList_ColUnitVisible(10) = True Then sDummi_OL(10) = sDummi_OL(10) & " " & sUnit_Mass
+                sCellText_OL(10) = sDummi.Substring(0, iLen_Dummi - sLen_Dummi.Length) & sSYSALIO_OrderList(i, 10)
+                If bOrderList_ColUnitVisible(10) = True Then sCellText_OL(10) = sCellText_OL(10) & " " & sUnit_Mass
                 dDummi = Floor(Val(sSYSALIO_OrderList(i, 12))) : sLen_Dummi = dDummi.ToString
-                sDummi_OL(12) = sDummi.Substring(0, iLen_Dummi - sLen_Dummi.Length) & sSYSALIO_OrderList(i, 12)
-                If bOrderList_ColUnitVisible(12) = True Then sDummi_OL(12) = sDummi_OL(12) & " " & sUnit_Mass
+                sCellText_OL(12) = sDummi.Substring(0, iLen_Dummi - sLen_Dummi.Length) & sSYSALIO_OrderList(i, 12)
+                If bOrderList_ColUnitVisible(12) = True Then sCellText_OL(12) = sCellText_OL(12) & " " & sUnit_Mass
                 dDummi = Floor(Val(sSYSALIO_OrderList(i, 13))) : sLen_Dummi = dDummi.ToString
-                sDummi_OL(13) = sDummi.Substring(0, iLen_Dummi - sLen_Dummi.Length) & sSYSALIO_OrderList(i, 13)
-                If bOrderList_ColUnitVisible(13) = True Then sDummi_OL(13) = sDummi_OL(13) & " " & sCurrencyField(iCurrencyPointer, 1)
+                sCellText_OL(13) = sDummi.Substring(0, iLen_Dummi - sLen_Dummi.Length) & sSYSALIO_OrderList(i, 13)
+                If bOrderList_ColUnitVisible(13) = True Then sCellText_OL(13) = sCellText_OL(13) & " " & sCurrencyField(iCurrencyPointer, 1)
                 dDummi = Floor(Val(sSYSALIO_OrderList(i, 14))) : sLen_Dummi = dDummi.ToString
-                sDummi_OL(14) = sDummi.Substring(0, iLen_Dummi - sLen_Dummi.Length) & sSYSALIO_OrderList(i, 14)
-                If bOrderList_ColUnitVisible(14) = True Then sDummi_OL(14) = sDummi_OL(14) & " " & sCurrencyField(iCurrencyPointer, 1)
+                sCellText_OL(14) = sDummi.Substring(0, iLen_Dummi - sLen_Dummi.Length) & sSYSALIO_OrderList(i, 14)
+                If bOrderList_ColUnitVisible(14) = True Then sCellText_OL(14) = sCellText_OL(14) & " " & sCurrencyField(iCurrencyPointer, 1)
                 '2015_06_17 Bezeichnungsschlüssel
                 Select Case sSYSALIO_OrderList(i, 3)
                     Case Is = "2" 'Stahlprofil
@@ -212,7 +212,7 @@ Partial Public Class frm_sysalio_main
                 ' C2, C15, C3, C4, C6, C7, C8, C9 … C14, C16, C17, C18 in the order the columns
                 ' were added above. C15 sits fourth and so takes sSYSALIO_OrderList(i, 15); adding,
                 ' removing or reordering a column shifts every later value.
-                .Rows.Add(sSYSALIO_OrderList(i, 0), sSYSALIO_OrderList(i, 1), sDummi_OL(2), sSYSALIO_OrderList(i, 15), sSYSALIO_OrderList(i, 3), sSYSALIO_OrderList(i, 5), sSYSALIO_OrderList(i, 6), sSYSALIO_OrderList(i, 7), sProf_Bez, sDummi_OL(9), sDummi_OL(10), sSYSALIO_OrderList(i, 11), sDummi_OL(12), sDummi_OL(13), sDummi_OL(14), sSYSALIO_OrderList(i, 16), sSYSALIO_OrderList(i, 17), sSYSALIO_OrderList(i, 18))
+                .Rows.Add(sSYSALIO_OrderList(i, 0), sSYSALIO_OrderList(i, 1), sCellText_OL(2), sSYSALIO_OrderList(i, 15), sSYSALIO_OrderList(i, 3), sSYSALIO_OrderList(i, 5), sSYSALIO_OrderList(i, 6), sSYSALIO_OrderList(i, 7), sProf_Bez, sCellText_OL(9), sCellText_OL(10), sSYSALIO_OrderList(i, 11), sCellText_OL(12), sCellText_OL(13), sCellText_OL(14), sSYSALIO_OrderList(i, 16), sSYSALIO_OrderList(i, 17), sSYSALIO_OrderList(i, 18))
                 ' The marker in entry column 11 picks the colour: "XXXXX" gets the red style
                 ' DGC_CC1, "YYYYY" the yellow DGC_CC2. Only the visible cells of C9, C16 and C17
                 ' are coloured.
@@ -233,10 +233,10 @@ Partial Public Class frm_sysalio_main
             If iOrderList_Count >= 1 Then
                 ' "f3" always gives three decimals, for example 12.5 becomes "12.500", using the
                 ' current culture's decimal separator.
-                sDummi_OL(22) = dOrderList_Summe_mG.ToString("f3")
-                If bOrderList_ColUnitVisible(12) Then sDummi_OL(22) = dOrderList_Summe_mG.ToString("f3") & " " & sUnit_Mass
-                sDummi_OL(24) = dOrderList_Summe_GP.ToString("f2")
-                If bOrderList_ColUnitVisible(14) Then sDummi_OL(24) = dOrderList_Summe_GP.ToString("f2") & " " & sCurrencyField(iCurrencyPointer, 1)
+                sCellText_OL(22) = dOrderList_Summe_mG.ToString("f3")
+                If bOrderList_ColUnitVisible(12) Then sCellText_OL(22) = dOrderList_Summe_mG.ToString("f3") & " " & sUnit_Mass
+                sCellText_OL(24) = dOrderList_Summe_GP.ToString("f2")
+                If bOrderList_ColUnitVisible(14) Then sCellText_OL(24) = dOrderList_Summe_GP.ToString("f2") & " " & sCurrencyField(iCurrencyPointer, 1)
                 ' C5 is inserted only after all rows are added, so the positional Rows.Add above
                 ' does not have to supply it. CellFormatting finds the image column by index 5, so
                 ' this insert position and that check must stay in step.
@@ -255,7 +255,7 @@ Partial Public Class frm_sysalio_main
             Dim dgcs_Summe As New DataGridViewCellStyle()
             dgcs_Summe.Font = New Font(DefaultFont, FontStyle.Bold)
             If .Columns("C12").Visible Or .Columns("C14").Visible Then 'Zeige Summe
-                .Rows.Add(" ", "∑:", " ", " ", " ", " ", "201", " ", " ", " ", " ", " ", " ", sDummi_OL(22), " ", sDummi_OL(24), " ")
+                .Rows.Add(" ", "∑:", " ", " ", " ", " ", "201", " ", " ", " ", " ", " ", " ", sCellText_OL(22), " ", sCellText_OL(24), " ")
                 ' Entries occupy rows 0 to iOrderList_Count - 1, so the sum row just added has
                 ' index iOrderList_Count.
                 If .Columns("C1").Visible Then .Item("C1", iOrderList_Count).Selected = True : .Item("C1", iOrderList_Count).Style = dgcs_Summe

@@ -666,34 +666,34 @@ Partial Public Class frm_sysalio_main
                 ' part "12", so 8 spaces precede it. The integer part may have at most iPLA
                 ' digits, with a minus sign counting as one, or the length passed to Substring
                 ' turns negative.
-                sDummi_PL(2) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 2)
+                sCellText_PL(2) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 2)
 
                 sTmp_PosAnz = Int(Val(sSYSALIO_PartsList(lRowCounter, 11))).ToString
-                sDummi_PL(11) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 11)
+                sCellText_PL(11) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 11)
                 ' Dots become commas only in this cell, after the padding has been measured.
-                sDummi_PL(11) = Replace(sDummi_PL(11), ".", ",")
-                If bPartsList_ColUnitVisible(11) = True Then sDummi_PL(11) = sDummi_PL(11) & " " & sUnit_Length
+                sCellText_PL(11) = Replace(sCellText_PL(11), ".", ",")
+                If bPartsList_ColUnitVisible(11) = True Then sCellText_PL(11) = sCellText_PL(11) & " " & sUnit_Length
 
                 '-----------------------------------------------------------------------------------------------------------------------------
                 ' per m
                 '-----------------------------------------------------------------------------------------------------------------------------
-                sDummi_PL(14) = sSYSALIO_PartsList(lRowCounter, 14)
-                If sDummi_PL(14) = "" Then sDummi_PL(14) = " "
-                If Not sDummi_PL(14).Substring(0, 1) = " " Then sDummi_PL(14) = " " & sDummi_PL(14)
+                sCellText_PL(14) = sSYSALIO_PartsList(lRowCounter, 14)
+                If sCellText_PL(14) = "" Then sCellText_PL(14) = " "
+                If Not sCellText_PL(14).Substring(0, 1) = " " Then sCellText_PL(14) = " " & sCellText_PL(14)
                 If bPartsList_ColUnitVisible(14) = True Then
-                    sDummi_PL(14) = sSYSALIO_PartsList(lRowCounter, 14) & " " & sUnit_Length
+                    sCellText_PL(14) = sSYSALIO_PartsList(lRowCounter, 14) & " " & sUnit_Length
                 End If
 
                 '-----------------------------------------------------------------------------------------------------------------------------
                 ' Alpha and Beta
                 '-----------------------------------------------------------------------------------------------------------------------------
                 sTmp_PosAnz = Int(Val(sSYSALIO_PartsList(lRowCounter, 17))).ToString
-                sDummi_PL(17) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 17)
-                If bPartsList_ColUnitVisible(17) = True Then sDummi_PL(17) = sDummi_PL(17) & "°"
+                sCellText_PL(17) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 17)
+                If bPartsList_ColUnitVisible(17) = True Then sCellText_PL(17) = sCellText_PL(17) & "°"
 
                 sTmp_PosAnz = Int(Val(sSYSALIO_PartsList(lRowCounter, 18))).ToString
-                sDummi_PL(18) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 18)
-                If bPartsList_ColUnitVisible(18) = True Then sDummi_PL(18) = sDummi_PL(18) & "°"
+                sCellText_PL(18) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 18)
+                If bPartsList_ColUnitVisible(18) = True Then sCellText_PL(18) = sCellText_PL(18) & "°"
 
                 If bPartsList_Show_AlphaBetaAlt = True Then
 
@@ -702,20 +702,20 @@ Partial Public Class frm_sysalio_main
                     ' [60°]" with units in cells. ToString follows the current culture, so 22.5
                     ' gives 67.5 with the system's decimal separator.
                     dAlphaAlt = 90 - Val(Replace(sSYSALIO_PartsList(lRowCounter, 17), ",", "."))
-                    sDummi_PL(17) = sDummi_PL(17) & "  [" & dAlphaAlt.ToString
+                    sCellText_PL(17) = sCellText_PL(17) & "  [" & dAlphaAlt.ToString
                     If bPartsList_ColUnitVisible(17) = True Then
-                        sDummi_PL(17) = sDummi_PL(17) & "°]"
+                        sCellText_PL(17) = sCellText_PL(17) & "°]"
                     Else
-                        sDummi_PL(17) = sDummi_PL(17) & "]"
+                        sCellText_PL(17) = sCellText_PL(17) & "]"
                     End If
 
                     dBetaAlt = 0
                     dBetaAlt = 90 - Val(Replace(sSYSALIO_PartsList(lRowCounter, 18), ",", "."))
-                    sDummi_PL(18) = sDummi_PL(18) & "  [" & dBetaAlt.ToString
+                    sCellText_PL(18) = sCellText_PL(18) & "  [" & dBetaAlt.ToString
                     If bPartsList_ColUnitVisible(18) = True Then
-                        sDummi_PL(18) = sDummi_PL(18) & "°]"
+                        sCellText_PL(18) = sCellText_PL(18) & "°]"
                     Else
-                        sDummi_PL(18) = sDummi_PL(18) & "]"
+                        sCellText_PL(18) = sCellText_PL(18) & "]"
                     End If
 
                 End If
@@ -723,36 +723,36 @@ Partial Public Class frm_sysalio_main
                 ' Checked after the alternate angles, so "000" in field 15 replaces both angle
                 ' cells, brackets included, with "-".
                 If sSYSALIO_PartsList(lRowCounter, 15) = "000" Then
-                    sDummi_PL(17) = "-"
-                    sDummi_PL(18) = "-"
+                    sCellText_PL(17) = "-"
+                    sCellText_PL(18) = "-"
                 End If
 
                 '-----------------------------------------------------------------------------------------------------------------------------
                 ' Mass & Co.
                 '-----------------------------------------------------------------------------------------------------------------------------
                 sTmp_PosAnz = Int(Val(sSYSALIO_PartsList(lRowCounter, 19))).ToString
-                sDummi_PL(19) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 19)
-                If bPartsList_ColUnitVisible(19) = True Then sDummi_PL(19) = sDummi_PL(19) & " " & sUnit_Mass
+                sCellText_PL(19) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 19)
+                If bPartsList_ColUnitVisible(19) = True Then sCellText_PL(19) = sCellText_PL(19) & " " & sUnit_Mass
 
                 sTmp_PosAnz = Int(Val(sSYSALIO_PartsList(lRowCounter, 20))).ToString
-                sDummi_PL(20) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 20)
-                If bPartsList_ColUnitVisible(20) = True Then sDummi_PL(20) = sDummi_PL(20) & " " & sUnit_Mass
+                sCellText_PL(20) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 20)
+                If bPartsList_ColUnitVisible(20) = True Then sCellText_PL(20) = sCellText_PL(20) & " " & sUnit_Mass
 
                 sTmp_PosAnz = Int(Val(sSYSALIO_PartsList(lRowCounter, 21))).ToString
-                sDummi_PL(21) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 21)
-                If bPartsList_ColUnitVisible(21) = True Then sDummi_PL(21) = sDummi_PL(21) & " " & sCurrencyField(iCurrencyPointer, 1)
+                sCellText_PL(21) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 21)
+                If bPartsList_ColUnitVisible(21) = True Then sCellText_PL(21) = sCellText_PL(21) & " " & sCurrencyField(iCurrencyPointer, 1)
 
                 sTmp_PosAnz = Int(Val(sSYSALIO_PartsList(lRowCounter, 22))).ToString
-                sDummi_PL(22) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 22)
-                If bPartsList_ColUnitVisible(22) = True Then sDummi_PL(22) = sDummi_PL(22) & " " & sCurrencyField(iCurrencyPointer, 1)
+                sCellText_PL(22) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 22)
+                If bPartsList_ColUnitVisible(22) = True Then sCellText_PL(22) = sCellText_PL(22) & " " & sCurrencyField(iCurrencyPointer, 1)
 
                 sTmp_PosAnz = Int(Val(sSYSALIO_PartsList(lRowCounter, 25))).ToString
-                sDummi_PL(25) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 25)
-                If bPartsList_ColUnitVisible(25) = True Then sDummi_PL(25) = sDummi_PL(25) & " " & sUnit_Mass
+                sCellText_PL(25) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 25)
+                If bPartsList_ColUnitVisible(25) = True Then sCellText_PL(25) = sCellText_PL(25) & " " & sUnit_Mass
 
                 sTmp_PosAnz = Int(Val(sSYSALIO_PartsList(lRowCounter, 26))).ToString
-                sDummi_PL(26) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 26)
-                If bPartsList_ColUnitVisible(26) = True Then sDummi_PL(26) = sDummi_PL(26) & " " & sUnit_Mass
+                sCellText_PL(26) = sTmp_Lst.Substring(0, iPLA - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 26)
+                If bPartsList_ColUnitVisible(26) = True Then sCellText_PL(26) = sCellText_PL(26) & " " & sUnit_Mass
 
                 '-----------------------------------------------------------------------------------------------------------------------------
                 'fill profile BezK column
@@ -789,20 +789,20 @@ Partial Public Class frm_sysalio_main
                 ' area and volume
                 '-----------------------------------------------------------------------------------------------------------------------------
                 sTmp_PosAnz = Int(Val(sSYSALIO_PartsList(lRowCounter, 27))).ToString
-                sDummi_PL(27) = sTmp_Lst.Substring(0, iPLB_AT - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 27)
-                If bPartsList_ColUnitVisible(27) = True Then sDummi_PL(27) = sDummi_PL(27) & " " & sUnit_Area(iUnit_Area_Pointer_PartsList, 1)
+                sCellText_PL(27) = sTmp_Lst.Substring(0, iPLB_AT - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 27)
+                If bPartsList_ColUnitVisible(27) = True Then sCellText_PL(27) = sCellText_PL(27) & " " & sUnit_Area(iUnit_Area_Pointer_PartsList, 1)
 
                 sTmp_PosAnz = Int(Val(sSYSALIO_PartsList(lRowCounter, 28))).ToString
-                sDummi_PL(28) = sTmp_Lst.Substring(0, iPLB_AT - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 28)
-                If bPartsList_ColUnitVisible(28) = True Then sDummi_PL(28) = sDummi_PL(28) & " " & sUnit_Area(iUnit_Area_Pointer_PartsList, 1)
+                sCellText_PL(28) = sTmp_Lst.Substring(0, iPLB_AT - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 28)
+                If bPartsList_ColUnitVisible(28) = True Then sCellText_PL(28) = sCellText_PL(28) & " " & sUnit_Area(iUnit_Area_Pointer_PartsList, 1)
 
                 sTmp_PosAnz = Int(Val(sSYSALIO_PartsList(lRowCounter, 29))).ToString
-                sDummi_PL(29) = sTmp_Lst.Substring(0, iPLB_VT - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 29)
-                If bPartsList_ColUnitVisible(29) = True Then sDummi_PL(29) = sDummi_PL(29) & " " & sUnit_Volume(iUnit_Volume_Pointer_PartsList, 1)
+                sCellText_PL(29) = sTmp_Lst.Substring(0, iPLB_VT - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 29)
+                If bPartsList_ColUnitVisible(29) = True Then sCellText_PL(29) = sCellText_PL(29) & " " & sUnit_Volume(iUnit_Volume_Pointer_PartsList, 1)
 
                 sTmp_PosAnz = Int(Val(sSYSALIO_PartsList(lRowCounter, 30))).ToString
-                sDummi_PL(30) = sTmp_Lst.Substring(0, iPLB_VT - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 30)
-                If bPartsList_ColUnitVisible(30) = True Then sDummi_PL(30) = sDummi_PL(30) & " " & sUnit_Volume(iUnit_Volume_Pointer_PartsList, 1)
+                sCellText_PL(30) = sTmp_Lst.Substring(0, iPLB_VT - sTmp_PosAnz.Length) & sSYSALIO_PartsList(lRowCounter, 30)
+                If bPartsList_ColUnitVisible(30) = True Then sCellText_PL(30) = sCellText_PL(30) & " " & sUnit_Volume(iUnit_Volume_Pointer_PartsList, 1)
 
                 '-----------------------------------------------------------------------------------------------------------------------------
                 ' short designation and row adding
@@ -820,21 +820,21 @@ Partial Public Class frm_sysalio_main
                         ' the hidden C6 takes field 7, C10 takes the short designation, and C31
                         ' and C32 stay empty. Any change to the column order must be repeated in
                         ' all six Rows.Add calls.
-                        .Rows.Add(sSYSALIO_PartsList(lRowCounter, 0), sSYSALIO_PartsList(lRowCounter, 1), sDummi_PL(2), sSYSALIO_PartsList(lRowCounter, 3), sSYSALIO_PartsList(lRowCounter, 4), sSYSALIO_PartsList(lRowCounter, 24), sSYSALIO_PartsList(lRowCounter, 5), sSYSALIO_PartsList(lRowCounter, 7), sSYSALIO_PartsList(lRowCounter, 8), sSYSALIO_PartsList(lRowCounter, 9), sBezK_Tmp, sDummi_PL(11), sSYSALIO_PartsList(lRowCounter, 12), sSYSALIO_PartsList(lRowCounter, 13), sDummi_PL(14), sSYSALIO_PartsList(lRowCounter, 15), sDummi_PL(17), sDummi_PL(18), sDummi_PL(25), sDummi_PL(26), sDummi_PL(19), sDummi_PL(20), sDummi_PL(21), sDummi_PL(22), sDummi_PL(27), sDummi_PL(28), sDummi_PL(29), sDummi_PL(30), sSYSALIO_PartsList(lRowCounter, 23))
+                        .Rows.Add(sSYSALIO_PartsList(lRowCounter, 0), sSYSALIO_PartsList(lRowCounter, 1), sCellText_PL(2), sSYSALIO_PartsList(lRowCounter, 3), sSYSALIO_PartsList(lRowCounter, 4), sSYSALIO_PartsList(lRowCounter, 24), sSYSALIO_PartsList(lRowCounter, 5), sSYSALIO_PartsList(lRowCounter, 7), sSYSALIO_PartsList(lRowCounter, 8), sSYSALIO_PartsList(lRowCounter, 9), sBezK_Tmp, sCellText_PL(11), sSYSALIO_PartsList(lRowCounter, 12), sSYSALIO_PartsList(lRowCounter, 13), sCellText_PL(14), sSYSALIO_PartsList(lRowCounter, 15), sCellText_PL(17), sCellText_PL(18), sCellText_PL(25), sCellText_PL(26), sCellText_PL(19), sCellText_PL(20), sCellText_PL(21), sCellText_PL(22), sCellText_PL(27), sCellText_PL(28), sCellText_PL(29), sCellText_PL(30), sSYSALIO_PartsList(lRowCounter, 23))
                     Case 4  ' Alu
                         sBezK_Tmp = Replace(sSYSALIO_PartsList(lRowCounter, 10), sCProfil_BezK(iAnz_Serie, 1), sCProfil_BezK(iAnz_Serie, iCProfil_BezK_No(iAnz_Serie)))
-                        .Rows.Add(sSYSALIO_PartsList(lRowCounter, 0), sSYSALIO_PartsList(lRowCounter, 1), sDummi_PL(2), sSYSALIO_PartsList(lRowCounter, 3), sSYSALIO_PartsList(lRowCounter, 4), sSYSALIO_PartsList(lRowCounter, 24), sSYSALIO_PartsList(lRowCounter, 5), sSYSALIO_PartsList(lRowCounter, 7), sSYSALIO_PartsList(lRowCounter, 8), sSYSALIO_PartsList(lRowCounter, 9), sBezK_Tmp, sDummi_PL(11), sSYSALIO_PartsList(lRowCounter, 12), sSYSALIO_PartsList(lRowCounter, 13), sDummi_PL(14), sSYSALIO_PartsList(lRowCounter, 15), sDummi_PL(17), sDummi_PL(18), sDummi_PL(25), sDummi_PL(26), sDummi_PL(19), sDummi_PL(20), sDummi_PL(21), sDummi_PL(22), sDummi_PL(27), sDummi_PL(28), sDummi_PL(29), sDummi_PL(30), sSYSALIO_PartsList(lRowCounter, 23))
+                        .Rows.Add(sSYSALIO_PartsList(lRowCounter, 0), sSYSALIO_PartsList(lRowCounter, 1), sCellText_PL(2), sSYSALIO_PartsList(lRowCounter, 3), sSYSALIO_PartsList(lRowCounter, 4), sSYSALIO_PartsList(lRowCounter, 24), sSYSALIO_PartsList(lRowCounter, 5), sSYSALIO_PartsList(lRowCounter, 7), sSYSALIO_PartsList(lRowCounter, 8), sSYSALIO_PartsList(lRowCounter, 9), sBezK_Tmp, sCellText_PL(11), sSYSALIO_PartsList(lRowCounter, 12), sSYSALIO_PartsList(lRowCounter, 13), sCellText_PL(14), sSYSALIO_PartsList(lRowCounter, 15), sCellText_PL(17), sCellText_PL(18), sCellText_PL(25), sCellText_PL(26), sCellText_PL(19), sCellText_PL(20), sCellText_PL(21), sCellText_PL(22), sCellText_PL(27), sCellText_PL(28), sCellText_PL(29), sCellText_PL(30), sSYSALIO_PartsList(lRowCounter, 23))
                     Case 7  ' Alu punched
                         sBezK_Tmp = Replace(sSYSALIO_PartsList(lRowCounter, 10), sVAProfil_BezK(iAnz_Serie, 1), sVAProfil_BezK(iAnz_Serie, iVAProfil_BezK_No(iAnz_Serie)))
-                        .Rows.Add(sSYSALIO_PartsList(lRowCounter, 0), sSYSALIO_PartsList(lRowCounter, 1), sDummi_PL(2), sSYSALIO_PartsList(lRowCounter, 3), sSYSALIO_PartsList(lRowCounter, 4), sSYSALIO_PartsList(lRowCounter, 24), sSYSALIO_PartsList(lRowCounter, 5), sSYSALIO_PartsList(lRowCounter, 7), sSYSALIO_PartsList(lRowCounter, 8), sSYSALIO_PartsList(lRowCounter, 9), sBezK_Tmp, sDummi_PL(11), sSYSALIO_PartsList(lRowCounter, 12), sSYSALIO_PartsList(lRowCounter, 13), sDummi_PL(14), sSYSALIO_PartsList(lRowCounter, 15), sDummi_PL(17), sDummi_PL(18), sDummi_PL(25), sDummi_PL(26), sDummi_PL(19), sDummi_PL(20), sDummi_PL(21), sDummi_PL(22), sDummi_PL(27), sDummi_PL(28), sDummi_PL(29), sDummi_PL(30), sSYSALIO_PartsList(lRowCounter, 23))
+                        .Rows.Add(sSYSALIO_PartsList(lRowCounter, 0), sSYSALIO_PartsList(lRowCounter, 1), sCellText_PL(2), sSYSALIO_PartsList(lRowCounter, 3), sSYSALIO_PartsList(lRowCounter, 4), sSYSALIO_PartsList(lRowCounter, 24), sSYSALIO_PartsList(lRowCounter, 5), sSYSALIO_PartsList(lRowCounter, 7), sSYSALIO_PartsList(lRowCounter, 8), sSYSALIO_PartsList(lRowCounter, 9), sBezK_Tmp, sCellText_PL(11), sSYSALIO_PartsList(lRowCounter, 12), sSYSALIO_PartsList(lRowCounter, 13), sCellText_PL(14), sSYSALIO_PartsList(lRowCounter, 15), sCellText_PL(17), sCellText_PL(18), sCellText_PL(25), sCellText_PL(26), sCellText_PL(19), sCellText_PL(20), sCellText_PL(21), sCellText_PL(22), sCellText_PL(27), sCellText_PL(28), sCellText_PL(29), sCellText_PL(30), sSYSALIO_PartsList(lRowCounter, 23))
                     Case 8 ' Alu rb
                         sBezK_Tmp = Replace(sSYSALIO_PartsList(lRowCounter, 10), sAluProfil_BezK(iAnz_Serie, 1), sAluProfil_BezK(iAnz_Serie, iAluProfil_BezK_No(iAnz_Serie)))
-                        .Rows.Add(sSYSALIO_PartsList(lRowCounter, 0), sSYSALIO_PartsList(lRowCounter, 1), sDummi_PL(2), sSYSALIO_PartsList(lRowCounter, 3), sSYSALIO_PartsList(lRowCounter, 4), sSYSALIO_PartsList(lRowCounter, 24), sSYSALIO_PartsList(lRowCounter, 5), sSYSALIO_PartsList(lRowCounter, 7), sSYSALIO_PartsList(lRowCounter, 8), sSYSALIO_PartsList(lRowCounter, 9), sBezK_Tmp, sDummi_PL(11), sSYSALIO_PartsList(lRowCounter, 12), sSYSALIO_PartsList(lRowCounter, 13), sDummi_PL(14), sSYSALIO_PartsList(lRowCounter, 15), sDummi_PL(17), sDummi_PL(18), sDummi_PL(25), sDummi_PL(26), sDummi_PL(19), sDummi_PL(20), sDummi_PL(21), sDummi_PL(22), sDummi_PL(27), sDummi_PL(28), sDummi_PL(29), sDummi_PL(30), sSYSALIO_PartsList(lRowCounter, 23))
+                        .Rows.Add(sSYSALIO_PartsList(lRowCounter, 0), sSYSALIO_PartsList(lRowCounter, 1), sCellText_PL(2), sSYSALIO_PartsList(lRowCounter, 3), sSYSALIO_PartsList(lRowCounter, 4), sSYSALIO_PartsList(lRowCounter, 24), sSYSALIO_PartsList(lRowCounter, 5), sSYSALIO_PartsList(lRowCounter, 7), sSYSALIO_PartsList(lRowCounter, 8), sSYSALIO_PartsList(lRowCounter, 9), sBezK_Tmp, sCellText_PL(11), sSYSALIO_PartsList(lRowCounter, 12), sSYSALIO_PartsList(lRowCounter, 13), sCellText_PL(14), sSYSALIO_PartsList(lRowCounter, 15), sCellText_PL(17), sCellText_PL(18), sCellText_PL(25), sCellText_PL(26), sCellText_PL(19), sCellText_PL(20), sCellText_PL(21), sCellText_PL(22), sCellText_PL(27), sCellText_PL(28), sCellText_PL(29), sCellText_PL(30), sSYSALIO_PartsList(lRowCounter, 23))
                     Case 9 ' brass rb
                         sBezK_Tmp = Replace(sSYSALIO_PartsList(lRowCounter, 10), sBrassProfil_BezK(iAnz_Serie, 1), sBrassProfil_BezK(iAnz_Serie, iBrassProfil_BezK_No(iAnz_Serie)))
-                        .Rows.Add(sSYSALIO_PartsList(lRowCounter, 0), sSYSALIO_PartsList(lRowCounter, 1), sDummi_PL(2), sSYSALIO_PartsList(lRowCounter, 3), sSYSALIO_PartsList(lRowCounter, 4), sSYSALIO_PartsList(lRowCounter, 24), sSYSALIO_PartsList(lRowCounter, 5), sSYSALIO_PartsList(lRowCounter, 7), sSYSALIO_PartsList(lRowCounter, 8), sSYSALIO_PartsList(lRowCounter, 9), sBezK_Tmp, sDummi_PL(11), sSYSALIO_PartsList(lRowCounter, 12), sSYSALIO_PartsList(lRowCounter, 13), sDummi_PL(14), sSYSALIO_PartsList(lRowCounter, 15), sDummi_PL(17), sDummi_PL(18), sDummi_PL(25), sDummi_PL(26), sDummi_PL(19), sDummi_PL(20), sDummi_PL(21), sDummi_PL(22), sDummi_PL(27), sDummi_PL(28), sDummi_PL(29), sDummi_PL(30), sSYSALIO_PartsList(lRowCounter, 23))
+                        .Rows.Add(sSYSALIO_PartsList(lRowCounter, 0), sSYSALIO_PartsList(lRowCounter, 1), sCellText_PL(2), sSYSALIO_PartsList(lRowCounter, 3), sSYSALIO_PartsList(lRowCounter, 4), sSYSALIO_PartsList(lRowCounter, 24), sSYSALIO_PartsList(lRowCounter, 5), sSYSALIO_PartsList(lRowCounter, 7), sSYSALIO_PartsList(lRowCounter, 8), sSYSALIO_PartsList(lRowCounter, 9), sBezK_Tmp, sCellText_PL(11), sSYSALIO_PartsList(lRowCounter, 12), sSYSALIO_PartsList(lRowCounter, 13), sCellText_PL(14), sSYSALIO_PartsList(lRowCounter, 15), sCellText_PL(17), sCellText_PL(18), sCellText_PL(25), sCellText_PL(26), sCellText_PL(19), sCellText_PL(20), sCellText_PL(21), sCellText_PL(22), sCellText_PL(27), sCellText_PL(28), sCellText_PL(29), sCellText_PL(30), sSYSALIO_PartsList(lRowCounter, 23))
                     Case Else
-                        .Rows.Add(sSYSALIO_PartsList(lRowCounter, 0), sSYSALIO_PartsList(lRowCounter, 1), sDummi_PL(2), sSYSALIO_PartsList(lRowCounter, 3), sSYSALIO_PartsList(lRowCounter, 4), sSYSALIO_PartsList(lRowCounter, 24), sSYSALIO_PartsList(lRowCounter, 5), sSYSALIO_PartsList(lRowCounter, 7), sSYSALIO_PartsList(lRowCounter, 8), sSYSALIO_PartsList(lRowCounter, 9), sSYSALIO_PartsList(lRowCounter, 10), sDummi_PL(11), sSYSALIO_PartsList(lRowCounter, 12), sSYSALIO_PartsList(lRowCounter, 13), sDummi_PL(14), sSYSALIO_PartsList(lRowCounter, 15), sDummi_PL(17), sDummi_PL(18), sDummi_PL(25), sDummi_PL(26), sDummi_PL(19), sDummi_PL(20), sDummi_PL(21), sDummi_PL(22), sDummi_PL(27), sDummi_PL(28), sDummi_PL(29), sDummi_PL(30), sSYSALIO_PartsList(lRowCounter, 23))
+                        .Rows.Add(sSYSALIO_PartsList(lRowCounter, 0), sSYSALIO_PartsList(lRowCounter, 1), sCellText_PL(2), sSYSALIO_PartsList(lRowCounter, 3), sSYSALIO_PartsList(lRowCounter, 4), sSYSALIO_PartsList(lRowCounter, 24), sSYSALIO_PartsList(lRowCounter, 5), sSYSALIO_PartsList(lRowCounter, 7), sSYSALIO_PartsList(lRowCounter, 8), sSYSALIO_PartsList(lRowCounter, 9), sSYSALIO_PartsList(lRowCounter, 10), sCellText_PL(11), sSYSALIO_PartsList(lRowCounter, 12), sSYSALIO_PartsList(lRowCounter, 13), sCellText_PL(14), sSYSALIO_PartsList(lRowCounter, 15), sCellText_PL(17), sCellText_PL(18), sCellText_PL(25), sCellText_PL(26), sCellText_PL(19), sCellText_PL(20), sCellText_PL(21), sCellText_PL(22), sCellText_PL(27), sCellText_PL(28), sCellText_PL(29), sCellText_PL(30), sSYSALIO_PartsList(lRowCounter, 23))
                 End Select
 
                 '-----------------------------------------------------------------------------------------------------------------------------

@@ -878,7 +878,7 @@ Friend Module mdl_sysalio_dim
     ''' column.
     ''' </summary>
     Public sSYSALIO_PartsListTemp(iPL_ColAnz) As String 'Datensätze für Sortiertool + Bearbeitungsdatensätze
-    Public sDummi_PL(iPL_ColAnz) As String
+    Public sCellText_PL(iPL_ColAnz) As String
 
     Public iPartsList_MultiPos(10 - 1) As Integer 'Fehlermeldunge
 
@@ -935,7 +935,7 @@ Friend Module mdl_sysalio_dim
     Public dCL_ClampAdd(10 - 1) As Decimal
     Public dCL_LLmin(10 - 1) As Decimal
 
-    Public sDummi_CL(26 - 1) As String 'max. hat das Array Schneidliste 25 Spalten -> bei Array anfang bei 0
+    Public sCellText_CL(26 - 1) As String 'max. hat das Array Schneidliste 25 Spalten -> bei Array anfang bei 0
 
     Public iCutList_SortField(26 - 1) As Integer
 
@@ -944,7 +944,7 @@ Friend Module mdl_sysalio_dim
     ''' </summary>
     Public sCutListBar_HZ_Field(100 - 1) As String
     Public sCutListBar_HZ_Field_CutAdd(100 - 1) As String
-    Public sDummi_CLBar(26 - 1) As String
+    Public sCellText_CLBar(26 - 1) As String
 
     Public iCutPosAnzahl(10 - 1) As Integer
 
@@ -988,7 +988,7 @@ Friend Module mdl_sysalio_dim
     ''' holds for iOL_StangenAnz and sDefCalc_GFX_FullFileName.
     ''' </summary>
     Public iOCL_StangenAnz() = New Object(9) {} 'Anzahl der gleichen Stangen pro PL-Eintrag
-    Public sDummi_OCL(26 - 1) As String 'max. hat das Array Schneidliste 25 Spalten -> bei Array anfang bei 0
+    Public sCellText_OCL(26 - 1) As String 'max. hat das Array Schneidliste 25 Spalten -> bei Array anfang bei 0
 
     Public iOffCutList_SortField(22 - 1) As Integer
 
@@ -1005,7 +1005,7 @@ Friend Module mdl_sysalio_dim
     ''' </summary>
     Public sSYSALIO_OrderList(10000 - 1, 21 - 1) As String 'Projektdatei word komplett in diesem Array gespeicher
     Public iOL_StangenAnz() = New Object(9) {} 'Anzahl der gleichen Stangen pro PL-Eintrag
-    Public sDummi_OL(26 - 1) As String 'max. hat das Array Schneidliste 25 Spalten -> bei Array anfang bei 0
+    Public sCellText_OL(26 - 1) As String 'max. hat das Array Schneidliste 25 Spalten -> bei Array anfang bei 0
 
     Public iOrderList_SortField(21 - 1) As Integer
 

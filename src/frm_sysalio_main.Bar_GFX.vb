@@ -7,7 +7,7 @@ Partial Public Class frm_sysalio_main
   ''' steps and differ only in width and scale. Any change to one block has to be repeated in its _H
   ''' and _Q copies.
   ''' </summary>
-  Public Sub Create_Bar_GFX_44()
+  Public Sub Create_Bar_GFX()
     Dim clampx As Boolean
 
     Dim sLenHA As String

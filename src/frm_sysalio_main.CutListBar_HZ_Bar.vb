@@ -164,7 +164,7 @@ Partial Public Class frm_sysalio_main
 
     ''' <summary>
     ''' Selects a bar (a scheme when bCutListBar_Sum) and shows it in the same order as
-    ''' frm_sysalio_print's Bar_Restorer: pointers, Bar_MoveManager, Create_Bar_GFX_44,
+    ''' frm_sysalio_print's Bar_Restorer: pointers, Bar_MoveManager, Create_Bar_GFX,
     ''' Fill_DGV_CutListBar.
     ''' </summary>
     Private Sub ComboBox_Bar_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_Bar.SelectedIndexChanged
@@ -176,14 +176,14 @@ Partial Public Class frm_sysalio_main
             iCutListBar_Bar_Pointer = ComboBox_Bar.SelectedIndex + 1
         End If
         Bar_MoveManager()
-        Create_Bar_GFX_44()
+        Create_Bar_GFX()
         Fill_DGV_CutListBar()
     End Sub
 
     ''' <summary>
     ''' Shows the data of the bar iCutListBar_Bar_Pointer of group iCutListBar_HZ_Pointer (scheme
     ''' iCLB_Sum_Bar_Pointer) in the labels of Panel_CutListBar and enables the move buttons within
-    ''' 1..iCLB_Sum_StangenAnz. The bar picture and the grid are left to Create_Bar_GFX_44 and
+    ''' 1..iCLB_Sum_StangenAnz. The bar picture and the grid are left to Create_Bar_GFX and
     ''' Fill_DGV_CutListBar.
     ''' </summary>
     Public Sub Bar_MoveManager()

@@ -133,7 +133,7 @@ Partial Public Class frm_sysalio_print
             mdl_sysalio_dim.iCLB_Sum_Bar_Pointer = mdl_sysalio_dim.iCLB_Sum_StangenAnz_Counter
             mdl_sysalio_dim.iCutListBar_Bar_Pointer = mdl_sysalio_dim.iCLB_SumShowMap(mdl_sysalio_dim.iCLB_Sum_Bar_Pointer)
             frm_sysalio_main.Bar_MoveManager()
-            frm_sysalio_main.Create_Bar_GFX_44()
+            frm_sysalio_main.Create_Bar_GFX()
             frm_sysalio_main.Fill_DGV_CutListBar()
 
             ' Both orientations' bar images are copied, but only the one matching the page

@@ -400,7 +400,7 @@ Partial Public Class frm_sysalio_print
         iCLB_Sum_Bar_Pointer = iCLB_Sum_Bar_Pointer_Old
         iCutListBar_Bar_Pointer = iCLB_SumShowMap(iCLB_Sum_Bar_Pointer)
         Call frm_sysalio_main.Bar_MoveManager()
-        Call frm_sysalio_main.Create_Bar_GFX_44()
+        Call frm_sysalio_main.Create_Bar_GFX()
         Call frm_sysalio_main.Fill_DGV_CutListBar()
     End Sub
 #End Region

@@ -1,4 +1,0 @@
-Partial Class Form_SYSALIO_Import
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -565,7 +565,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Laenge = "051"
                     ' Under set 1 a single angle gives "051" whatever its sign. Angle 1 = -30 and
                     ' angle 1 = 30 both give "051" with "30".
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 1
@@ -578,7 +578,7 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 2
                     sTmp_Laenge = "051"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 2
@@ -588,7 +588,7 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 3
                     sTmp_Laenge = "051"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 3
@@ -598,7 +598,7 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 4
                     sTmp_Laenge = "051"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 4 4
@@ -618,30 +618,30 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = dAS_Winkel(2).ToString
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     sTmp_Laenge = "053"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(1).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 2 4
                     sTmp_Laenge = "053"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(2).ToString
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 1
                     sTmp_Laenge = "053"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(3).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 4 2
                     sTmp_Laenge = "053"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(4).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 3
                     sTmp_Laenge = "054"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(3).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
 
                     'w2->w1
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 2
                     sTmp_Laenge = "054"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(2).ToString
 
                     'w1->w4
@@ -652,26 +652,26 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 1
                     sTmp_Laenge = "054"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(1) * -1).ToString
 
                     'w4->w1
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 1
                     sTmp_Laenge = "055"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(1).ToString
 
                     'w1->w4
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 1 4
                     sTmp_Laenge = "055"
                     sTmp_Gehrg_Pos1 = CStr(dAS_Winkel(4))
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(1) * -1).ToString
 
                     'w2->w3
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 3
                     sTmp_Laenge = "055"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
                 End If
             ' Set 2 codes start at "060". A negative angle 1 or angle 3 on its own matches no
             ' pattern here and keeps "000".
@@ -687,7 +687,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 4
                     sTmp_Laenge = "061"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 4 4
                     sTmp_Laenge = "061"
@@ -695,7 +695,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 2
                     sTmp_Laenge = "061"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 2 4
@@ -704,12 +704,12 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = dAS_Winkel(4).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 2
                     sTmp_Laenge = "062"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 2 4
                     sTmp_Laenge = "063"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(4).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 3
                     sTmp_Laenge = "064"
@@ -727,18 +727,18 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     sTmp_Laenge = "066"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(1).ToString
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 1
                     sTmp_Laenge = "066"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(3).ToString
 
                     'w1->w4
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 1 4
                     sTmp_Laenge = "067"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(4) * -1).ToString
 
                     'w4->w1
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 3
@@ -759,7 +759,7 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 1
                     sTmp_Laenge = "041"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 1
@@ -768,7 +768,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 2
                     sTmp_Laenge = "041"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 2
@@ -778,7 +778,7 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 3
                     sTmp_Laenge = "041"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 3
@@ -788,7 +788,7 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 4
                     sTmp_Laenge = "041"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 4 4
@@ -803,12 +803,12 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = dAS_Winkel(1).ToString
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 1
                     sTmp_Laenge = "042"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(1) * -1).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 3 1
                     sTmp_Laenge = "042"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 3 1
                     sTmp_Laenge = "042"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(4).ToString
@@ -816,45 +816,45 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     sTmp_Laenge = "043"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(1).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 3 1
                     sTmp_Laenge = "043"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(2).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(4) * -1).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 1 3
                     sTmp_Laenge = "043"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(4).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 4 3
                     sTmp_Laenge = "044"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
 
                     'w4->w1
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 1 2
                     sTmp_Laenge = "044"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(4).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(1) * -1).ToString
 
                     'w3->w4
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 3
                     sTmp_Laenge = "044"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2)).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(3)).ToString
+                    sTmp_Gehrg_Pos1 = dAS_Winkel(2).ToString
+                    sTmp_Gehrg_Pos2 = dAS_Winkel(3).ToString
 
                     'w1->w4
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 1
                     sTmp_Laenge = "044"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(1).ToString
 
                     'w4->w1
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 1 4
                     sTmp_Laenge = "045"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(1) * -1).ToString
 
                     'w1->w4
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 1 4
@@ -865,14 +865,14 @@ Partial Public Class Form_SYSALIO_AS_Import
                     'w2->w3
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 3
                     sTmp_Laenge = "045"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(2).ToString
 
                     'w3->w2
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 2
                     sTmp_Laenge = "045"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(3).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
 
                 End If
             ' Under set 4 the sign of a single angle selects the code. Angle 3 = 30 gives "021",
@@ -901,23 +901,23 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     sTmp_Laenge = "023"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(1).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 3
                     sTmp_Laenge = "024"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 3
                     sTmp_Laenge = "024"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     sTmp_Laenge = "025"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(3) * -1).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 2 4
                     'gehrngswinile
@@ -928,8 +928,8 @@ Partial Public Class Form_SYSALIO_AS_Import
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 2 4
                     'gehrungswinkel
                     sTmp_Laenge = "027"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 2
                     'gehrungswinkel
                     'stimmt
@@ -940,7 +940,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     'gehrungswinkel
                     'stimmt
                     sTmp_Laenge = "028"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 4 4
                     'gehrungswinkel
@@ -952,32 +952,32 @@ Partial Public Class Form_SYSALIO_AS_Import
                     'gehrungswinkel
                     'stimmt
                     sTmp_Laenge = "029"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 2 4
                     'gehrungswinkel
                     'stimmt
                     sTmp_Laenge = "030"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(4).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 2
                     'gehrungswinkel
                     'stimmt
                     sTmp_Laenge = "031"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(2).ToString
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 1
                     'gehrungswinkel
                     'stimmt
                     sTmp_Laenge = "032"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(4) * -1).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 2
                     'gehrungswinkel
                     'stimmt
                     sTmp_Laenge = "033"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(3).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 1 4
                     'gehrungswinkel
                     'stimmt
@@ -990,7 +990,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     'stimmt
                     'w1->w4
                     sTmp_Laenge = "034"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(4).ToString
 
 
@@ -999,8 +999,8 @@ Partial Public Class Form_SYSALIO_AS_Import
                     'stimmt
                     'w1->4
                     sTmp_Laenge = "035"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(4) * -1).ToString
 
                 End If
             ' Set 5 codes run from "070" to "078".
@@ -1016,11 +1016,11 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 1
                     sTmp_Laenge = "071"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 3
                     sTmp_Laenge = "071"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 1
                     sTmp_Laenge = "071"
@@ -1034,11 +1034,11 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     sTmp_Laenge = "073"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(1).ToString
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 1
                     sTmp_Laenge = "073"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(3).ToString
                     '-------------
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 2
@@ -1048,7 +1048,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                 '-------------------------------
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 4
                     sTmp_Laenge = "074"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 4 4
                     sTmp_Laenge = "074"
@@ -1056,7 +1056,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 2
                     sTmp_Laenge = "074"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 '--------------------------------
 
@@ -1066,21 +1066,21 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = dAS_Winkel(2).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 2
                     sTmp_Laenge = "075"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 2 1
                     sTmp_Laenge = "076"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(4).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 2
                     sTmp_Laenge = "077"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(3).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 1 2
                     sTmp_Laenge = "078"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(4).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(1) * -1).ToString
 
                 End If
             ' Set 6 codes run from "080" to "094". Most sign patterns have their own code.
@@ -1098,11 +1098,11 @@ Partial Public Class Form_SYSALIO_AS_Import
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     sTmp_Laenge = "082"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(3).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(1) * -1).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 3
                     sTmp_Laenge = "083"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 1
                     sTmp_Laenge = "083"
@@ -1112,15 +1112,15 @@ Partial Public Class Form_SYSALIO_AS_Import
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     sTmp_Laenge = "084"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(3) * -1).ToString
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 4
                     sTmp_Laenge = "085"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(1) * -1).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 4
                     sTmp_Laenge = "086"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 2
@@ -1133,19 +1133,19 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 2 4
                     sTmp_Laenge = "088"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(4) * -1).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 4 2
                     sTmp_Laenge = "089"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(4).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 4 4
                     sTmp_Laenge = "090"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(4).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(1).ToString
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 1 4
                     sTmp_Laenge = "091"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(1).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 3
                     sTmp_Laenge = "092"
@@ -1153,7 +1153,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = dAS_Winkel(3).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     sTmp_Laenge = "093"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(3).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 2 4
                     sTmp_Laenge = "094"
@@ -1177,12 +1177,12 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 2
                     sTmp_Laenge = "102"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 2 2
                     sTmp_Laenge = "103"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(4).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 2 4
                     'w3->w1 Gehrungswinkel stimmen -> check the angles position
@@ -1196,7 +1196,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                 '-------
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then
                     sTmp_Laenge = "108"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(1).ToString
 
                 End If
@@ -1223,12 +1223,12 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then
                     sTmp_Laenge = "131"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 2
                     'Gehrungswinkel
                     sTmp_Laenge = "132"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 4 4
@@ -1237,13 +1237,13 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 2 2
                     sTmp_Laenge = "133"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(4).ToString
                     '-----------
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 2
                     sTmp_Laenge = "133"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(3).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(1) * -1).ToString
                     ''''''''''''''''''''
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     sTmp_Laenge = "134"
@@ -1251,8 +1251,8 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = dAS_Winkel(1).ToString
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 4 3
                     sTmp_Laenge = "135"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(1) * -1).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 4 3
                     sTmp_Laenge = "135"
@@ -1262,7 +1262,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 2
                     sTmp_Laenge = "136"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(3) * -1).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 2
                     'gehrungswinkel
@@ -1274,7 +1274,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     'gehrungswinkel
                     'stimmt
                     sTmp_Laenge = "137"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 1
@@ -1300,14 +1300,14 @@ Partial Public Class Form_SYSALIO_AS_Import
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 3
                     'GEHRUNGSWINKEL
                     sTmp_Laenge = "232"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 1
                     'GEHRUNGSWINKEL
                     sTmp_Laenge = "233"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(3).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(1) * -1).ToString
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 1
                     'GEHRUNGSWINKEL
                     sTmp_Laenge = "234"
@@ -1315,20 +1315,20 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = dAS_Winkel(1).ToString
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     sTmp_Laenge = "235"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(1) * -1).ToString
 
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     'GEHRUNGSWINKEL
                     sTmp_Laenge = "236"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(1).ToString
 
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 2
                     'GEHRUNGSWINKEL
                     sTmp_Laenge = "237"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 2 2
@@ -1339,12 +1339,12 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 2 4
                     sTmp_Laenge = "239"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(4).ToString
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 2 4
                     sTmp_Laenge = "240"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(4) * -1).ToString
 
                     '----------------
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 2 4
@@ -1354,12 +1354,12 @@ Partial Public Class Form_SYSALIO_AS_Import
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 2 4
                     sTmp_Laenge = "242"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(2).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(4) * -1).ToString
 
                     '-----------------------
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 2
                     sTmp_Laenge = "243"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 3
@@ -1375,7 +1375,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 3 4
                     'GEHRUNGSWINKEL
                     sTmp_Laenge = "246"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 End If
@@ -1395,12 +1395,12 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 1
                     sTmp_Laenge = "161"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 3
                     sTmp_Laenge = "161"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 1
@@ -1417,7 +1417,7 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then
                     sTmp_Laenge = "163"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(1).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then
@@ -1427,12 +1427,12 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 2
                     sTmp_Laenge = "164"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 4
                     sTmp_Laenge = "164"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 4 4
@@ -1450,30 +1450,30 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 2
                     sTmp_Laenge = "165"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 4 2
                     sTmp_Laenge = "166"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(4).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 2
                     sTmp_Laenge = "166"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(2).ToString
 
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 2
                     sTmp_Laenge = "167"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(3).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
 
 
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 1 4
                     sTmp_Laenge = "167"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(4) * -1).ToString
 
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 1 4
                     sTmp_Laenge = "167"
@@ -1483,7 +1483,7 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 2
                     sTmp_Laenge = "168"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(2).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 2
@@ -1504,7 +1504,7 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 1
                     sTmp_Laenge = "171"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     sTmp_Laenge = "171"
@@ -1512,7 +1512,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     sTmp_Laenge = "171"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     sTmp_Laenge = "171"
@@ -1520,7 +1520,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 3
                     sTmp_Laenge = "171"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 3
                     sTmp_Laenge = "171"
@@ -1528,7 +1528,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 3 3
                     sTmp_Laenge = "171"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 3 3
                     sTmp_Laenge = "171"
@@ -1542,18 +1542,18 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 3
                     sTmp_Laenge = "173"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(1).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 2
                     sTmp_Laenge = "174"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(3).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
 
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 4 1
                     sTmp_Laenge = "175"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(4).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(1) * -1).ToString
 
                 End If
 
@@ -1567,7 +1567,7 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 1
                     sTmp_Laenge = "181"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 1
                     sTmp_Laenge = "181"
@@ -1575,7 +1575,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 2
                     sTmp_Laenge = "181"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(2) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) = 0.0 Then ' 2 2
                     sTmp_Laenge = "181"
@@ -1583,7 +1583,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 3
                     sTmp_Laenge = "181"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(3) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 3
                     sTmp_Laenge = "181"
@@ -1591,7 +1591,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 4
                     sTmp_Laenge = "181"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
                     sTmp_Gehrg_Pos2 = "0"
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 4 4
                     sTmp_Laenge = "181"
@@ -1600,8 +1600,8 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) < 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 2
                     sTmp_Laenge = "182"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(2) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(2) * -1).ToString
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     sTmp_Laenge = "182"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(3).ToString
@@ -1610,10 +1610,10 @@ Partial Public Class Form_SYSALIO_AS_Import
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) < 0.0 And dAS_Winkel(4) = 0.0 Then ' 1 3
                     sTmp_Laenge = "183"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(3) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(3) * -1).ToString
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 1
                     sTmp_Laenge = "183"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(1) * -1).ToString
                     sTmp_Gehrg_Pos2 = dAS_Winkel(3).ToString
 
                 ElseIf dAS_Winkel(1) = 0.0 And dAS_Winkel(2) > 0.0 And dAS_Winkel(3) > 0.0 And dAS_Winkel(4) = 0.0 Then ' 3 2
@@ -1623,8 +1623,8 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf dAS_Winkel(1) < 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) < 0.0 Then ' 4 1
                     sTmp_Laenge = "185"
-                    sTmp_Gehrg_Pos1 = CDec(dAS_Winkel(4) * -1).ToString
-                    sTmp_Gehrg_Pos2 = CDec(dAS_Winkel(1) * -1).ToString
+                    sTmp_Gehrg_Pos1 = (dAS_Winkel(4) * -1).ToString
+                    sTmp_Gehrg_Pos2 = (dAS_Winkel(1) * -1).ToString
                 ElseIf dAS_Winkel(1) > 0.0 And dAS_Winkel(2) = 0.0 And dAS_Winkel(3) = 0.0 And dAS_Winkel(4) > 0.0 Then ' 4 1
                     sTmp_Laenge = "185"
                     sTmp_Gehrg_Pos1 = dAS_Winkel(4).ToString

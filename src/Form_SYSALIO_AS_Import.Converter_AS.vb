@@ -8,7 +8,7 @@ Partial Public Class Form_SYSALIO_AS_Import
     ''' stays unused, because all loops start at 1.
     ''' </summary>
     Private Sub SYSALIO_Converter_AS(iTxtRowCount As Integer)
-        Dim DummyString As String
+        Dim sHalbzeug As String
         ' Source of the leading zeros for the position number. Thirty-two characters cover the
         ' digit count of any Integer row count.
         Dim sNull As String = "00000000000000000000000000000000"
@@ -177,44 +177,44 @@ Partial Public Class Form_SYSALIO_AS_Import
 
                 ElseIf sASteel_Halbzeug(i).Substring(0, 3) = "QRO" And sASteel_Halbzeug(i).Contains("k") Then
                     iASteel_Auswahl(i) = 4 '(Quadrat mit Kante - Stahl)
-                    DummyString = Replace(sASteel_Halbzeug(i), "k", "")
-                    DummyString = Replace(DummyString, "QRO", "")
+                    sHalbzeug = Replace(sASteel_Halbzeug(i), "k", "")
+                    sHalbzeug = Replace(sHalbzeug, "QRO", "")
 
-                    For iEntry = 1 To DummyString.Length
-                        If (DummyString.Substring(iEntry - 1, 1) = "x" Or DummyString.Substring(iEntry - 1, 1) = "X") Then
+                    For iEntry = 1 To sHalbzeug.Length
+                        If (sHalbzeug.Substring(iEntry - 1, 1) = "x" Or sHalbzeug.Substring(iEntry - 1, 1) = "X") Then
                             ' Copies the part up to and including the first x in front of the
                             ' text, so the square side is given twice. "QRO60x4k" becomes "60x4",
                             ' then "60x60x4". Without any x the text passes unchanged.
-                            DummyString = DummyString.Substring(0, iEntry) & DummyString
+                            sHalbzeug = sHalbzeug.Substring(0, iEntry) & sHalbzeug
                             Exit For
                         End If
                     Next
                     ' The prefix is removed again in the call argument, so the call receives only
                     ' the doubled size text.
-                    DummyString = "QRO" & DummyString
+                    sHalbzeug = "QRO" & sHalbzeug
 
-                    HZ_Converter_AS(i, iASteel_HAuswahl(i), iASteel_Auswahl(i), sASteel_iMaterial(i), Replace(DummyString, "QRO", ""))
+                    HZ_Converter_AS(i, iASteel_HAuswahl(i), iASteel_Auswahl(i), sASteel_iMaterial(i), Replace(sHalbzeug, "QRO", ""))
                 ElseIf sASteel_Halbzeug(i).Substring(0, 3) = "QRO" Then
                     iASteel_Auswahl(i) = 1 '(Quadrat - Stahl)
                     'MDI-Report
-                    DummyString = Replace(sASteel_Halbzeug(i), "QRO", "")
+                    sHalbzeug = Replace(sASteel_Halbzeug(i), "QRO", "")
 
-                    For iEntry = 1 To DummyString.Length
-                        If (DummyString.Substring(iEntry - 1, 1) = "x" Or DummyString.Substring(iEntry - 1, 1) = "X") Then
+                    For iEntry = 1 To sHalbzeug.Length
+                        If (sHalbzeug.Substring(iEntry - 1, 1) = "x" Or sHalbzeug.Substring(iEntry - 1, 1) = "X") Then
                             ' Same doubling as for the edged square: "QRO50x3" gives "50x50x3".
-                            DummyString = DummyString.Substring(0, iEntry) & DummyString
+                            sHalbzeug = sHalbzeug.Substring(0, iEntry) & sHalbzeug
                             Exit For
                         End If
                     Next
-                    DummyString = "QRO" & DummyString
-                    HZ_Converter_AS(i, iASteel_HAuswahl(i), iASteel_Auswahl(i), sASteel_iMaterial(i), Replace(DummyString, "QRO", ""))
+                    sHalbzeug = "QRO" & sHalbzeug
+                    HZ_Converter_AS(i, iASteel_HAuswahl(i), iASteel_Auswahl(i), sASteel_iMaterial(i), Replace(sHalbzeug, "QRO", ""))
                 ElseIf sASteel_Halbzeug(i).Substring(0, 3) = "RHS" And sASteel_Halbzeug(i).Contains("k") Then
                     iASteel_Auswahl(i) = 5 '(Rechteck mit Kante - Stahl)
                     ' Every lowercase k is removed before the RHS prefix, so "RHS100x50x4k" gives
                     ' "100x50x4".
-                    DummyString = Replace(sASteel_Halbzeug(i), "k", "")
+                    sHalbzeug = Replace(sASteel_Halbzeug(i), "k", "")
 
-                    HZ_Converter_AS(i, iASteel_HAuswahl(i), iASteel_Auswahl(i), sASteel_iMaterial(i), Replace(DummyString, "RHS", ""))
+                    HZ_Converter_AS(i, iASteel_HAuswahl(i), iASteel_Auswahl(i), sASteel_iMaterial(i), Replace(sHalbzeug, "RHS", ""))
                 ElseIf sASteel_Halbzeug(i).Substring(0, 3) = "RHS" Then
                     iASteel_Auswahl(i) = 2 '(Rechteck - Stahl)
 
@@ -234,16 +234,16 @@ Partial Public Class Form_SYSALIO_AS_Import
                     bAS_FL_OK = True
                     ' Text after "FL", trimmed. It is the split source, and it is later reused to
                     ' keep the imported spelling.
-                    DummyString = Trim(sASteel_Halbzeug(i).Substring(2))
+                    sHalbzeug = Trim(sASteel_Halbzeug(i).Substring(2))
                     Dim sThick As String = ""
                     Dim sWidth As String = ""
 
                     ' IndexOf is case-sensitive, so only a lowercase x splits the size. "FL10X100"
                     ' keeps its order and is looked up as written.
-                    iEntry = DummyString.IndexOf("x")
+                    iEntry = sHalbzeug.IndexOf("x")
                     If iEntry >= 0 Then
-                        sThick = DummyString.Substring(0, iEntry)
-                        sWidth = DummyString.Substring(iEntry + 1)
+                        sThick = sHalbzeug.Substring(0, iEntry)
+                        sWidth = sHalbzeug.Substring(iEntry + 1)
                         ' Val reads only a period as the decimal separator and stops at the first
                         ' character it cannot read, hence the comma replacement. When the first
                         ' number is the smaller one, the text is turned around so the larger one
@@ -252,7 +252,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                         If Val(Replace(sThick, ",", ".")) < Val(Replace(sWidth, ",", ".")) Then
                             bAS_FL_OK = False
                             ' Keeps the imported text so it can be put back after the lookups.
-                            DummyString = sASteel_Halbzeug(i)
+                            sHalbzeug = sASteel_Halbzeug(i)
                             sASteel_Halbzeug(i) = "FL" & sWidth & "x" & sThick
                         End If
                     End If
@@ -273,7 +273,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     If bAS_FL_OK = False Then
                         ' Restores the imported spelling, so column 23 and the auto-assign lookup
                         ' see "FL10x100" even though the lookups used "FL100x10".
-                        sASteel_Halbzeug(i) = DummyString
+                        sASteel_Halbzeug(i) = sHalbzeug
                     End If
                 ElseIf sASteel_Halbzeug(i).Substring(0, 2) = "RB" Then
                     ' RB and RD both use group 26.
@@ -293,11 +293,11 @@ Partial Public Class Form_SYSALIO_AS_Import
                     End If
                 ElseIf sASteel_Halbzeug(i).Substring(0, 2) = "RV" Then
                     iASteel_Auswahl(i) = 23 '(Rechteck ohne Radius - Stahl)
-                    DummyString = Replace(sASteel_Halbzeug(i), "x", "X")
+                    sHalbzeug = Replace(sASteel_Halbzeug(i), "x", "X")
                     '<<----- NEW 20220223
-                    DummyString = DummyString.Substring(0, DummyString.Length - sASteel_Halbzeug(i).IndexOf("X") + 1)
+                    sHalbzeug = sHalbzeug.Substring(0, sHalbzeug.Length - sASteel_Halbzeug(i).IndexOf("X") + 1)
 
-                    HZ_Converter_AS(i, iASteel_HAuswahl(i), iASteel_Auswahl(i), sASteel_iMaterial(i), Replace(DummyString, "RV", ""))
+                    HZ_Converter_AS(i, iASteel_HAuswahl(i), iASteel_Auswahl(i), sASteel_iMaterial(i), Replace(sHalbzeug, "RV", ""))
                 ElseIf sASteel_Halbzeug(i).Substring(0, 1) = "L" Then
                     ' The change to capital X stays in sASteel_Halbzeug(i), so column 23 and the
                     ' auto-assign lookup also see "X".
@@ -330,12 +330,12 @@ Partial Public Class Form_SYSALIO_AS_Import
                     '"UE 160*80*10" -> "UPE 160"
                     HZ_Converter_AS(i, iASteel_HAuswahl(i), iASteel_Auswahl(i), sASteel_iMaterial(i), Replace(sASteel_Halbzeug(i), "U", ""))
                 ElseIf sASteel_Halbzeug(i).Substring(0, 1) = "T" Then
-                    DummyString = sASteel_Halbzeug(i).Substring(1)
+                    sHalbzeug = sASteel_Halbzeug(i).Substring(1)
                     ' A T size is passed as the trimmed number twice, joined by x: "T50" becomes
                     ' "50x50".
-                    DummyString = Trim(sASteel_Halbzeug(i).Substring(1)) & "x" & Trim(sASteel_Halbzeug(i).Substring(1))
+                    sHalbzeug = Trim(sASteel_Halbzeug(i).Substring(1)) & "x" & Trim(sASteel_Halbzeug(i).Substring(1))
                     iASteel_Auswahl(i) = 14 '(T-Profil - Stahl)
-                    HZ_Converter_AS(i, iASteel_HAuswahl(i), iASteel_Auswahl(i), sASteel_iMaterial(i), DummyString)
+                    HZ_Converter_AS(i, iASteel_HAuswahl(i), iASteel_Auswahl(i), sASteel_iMaterial(i), sHalbzeug)
                 ElseIf sASteel_Halbzeug(i).Substring(0, 1) = "Z" Then
                     iASteel_Auswahl(i) = 15 '(Z-Profil - Stahl)
                     HZ_Converter_AS(i, iASteel_HAuswahl(i), iASteel_Auswahl(i), sASteel_iMaterial(i), Replace(sASteel_Halbzeug(i), "Z", ""))
@@ -359,8 +359,8 @@ Partial Public Class Form_SYSALIO_AS_Import
                     '---------------------------------------------------
                 ElseIf sASteel_Halbzeug(i).Substring(0, 3) = "RHS" And sASteel_Halbzeug(i).Contains("k") Then
                     iASteel_Auswahl(i) = 10 '(Rechteck mit Kante - VA=V2A)
-                    DummyString = Replace(sASteel_Halbzeug(i), "k", "")
-                    HZ_Converter_AS(i, iASteel_HAuswahl(i), iASteel_Auswahl(i), sASteel_iMaterial(i), Replace(DummyString, "RHS", ""))
+                    sHalbzeug = Replace(sASteel_Halbzeug(i), "k", "")
+                    HZ_Converter_AS(i, iASteel_HAuswahl(i), iASteel_Auswahl(i), sASteel_iMaterial(i), Replace(sHalbzeug, "RHS", ""))
                     '---------------------------------------------------
                 ElseIf sASteel_Halbzeug(i).Substring(0, 2) = "RO" Then
                     iASteel_Auswahl(i) = 18 '(Rechteck - VA=V2A)

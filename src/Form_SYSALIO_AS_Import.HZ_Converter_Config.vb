@@ -57,13 +57,13 @@ Partial Public Class Form_SYSALIO_AS_Import
                 If iStlIndex > 0 Then
                     'Abmessungen
 
-                    Dim iLen_BauKasten_IO_UnivStahl_Dim1 As Integer = sSProfil_BezK(iHZC_Auswahl, 1).Length
+                    Dim iLen_BezK As Integer = sSProfil_BezK(iHZC_Auswahl, 1).Length
                     For i = 1 To iSProfil_TypAnz(iHZC_Auswahl)
                         ' The catalogue text loses its German short-designation prefix (column 1, which the
                         ' names carry), its spaces and its decimal commas, so "100 x 5,5" becomes "100x5.5".
                         ' The first match wins. The imported dimension is only trimmed, so spaces inside it
                         ' prevent a match.
-                        If Replace(Replace(sSProfil_GeoData(iHZC_Auswahl, i, 0).Substring(iLen_BauKasten_IO_UnivStahl_Dim1), " ", ""), ",", ".").Contains(Trim(sHZC_Abm)) = True Then
+                        If Replace(Replace(sSProfil_GeoData(iHZC_Auswahl, i, 0).Substring(iLen_BezK), " ", ""), ",", ".").Contains(Trim(sHZC_Abm)) = True Then
                             iStlGeoIndex = i
                             Exit For
                         End If
@@ -117,9 +117,9 @@ Partial Public Class Form_SYSALIO_AS_Import
                 If iStlIndex > 0 Then
                     'Abmessungen
 
-                    Dim iLen_BauKasten_IO_UnivStahl_Dim1 As Integer = sVAProfil_BezK(iHZC_Auswahl, 1).Length
+                    Dim iLen_BezK As Integer = sVAProfil_BezK(iHZC_Auswahl, 1).Length
                     For i = 1 To iVAProfil_TypAnz(iHZC_Auswahl)
-                        If Replace(Replace(sVAProfil_GeoData(iHZC_Auswahl, i, 0).Substring(iLen_BauKasten_IO_UnivStahl_Dim1), " ", ""), ",", ".").Contains(Trim(sHZC_Abm)) = True Then
+                        If Replace(Replace(sVAProfil_GeoData(iHZC_Auswahl, i, 0).Substring(iLen_BezK), " ", ""), ",", ".").Contains(Trim(sHZC_Abm)) = True Then
                             iStlGeoIndex = i
                             Exit For
                         End If

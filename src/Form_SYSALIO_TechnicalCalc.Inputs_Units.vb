@@ -423,9 +423,9 @@ Partial Public Class Form_SYSALIO_TechnicalCalc
     ''' first.
     ''' </summary>
     Private Sub Show_Material()
-        Dim XChangeOrgName As Double = Val(sTC_Mat(4))
+        Dim dLeadName As Double = Val(sTC_Mat(4))
 
-        Select Case XChangeOrgName
+        Select Case dLeadName
             Case 1
                 Label_Mat_Text.Text = sTC_Mat(1) + "  " + "(" + sTC_Mat(2) + " / " + sTC_Mat(3) + ")"
             Case 2

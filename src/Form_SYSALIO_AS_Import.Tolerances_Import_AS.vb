@@ -232,9 +232,9 @@ Tol_Error:
             Dim dLength As Decimal
             dLength = Val(sImported_Length)
 
-            Dim X As Integer
-            ' X runs from 1 to 4 and matches the sFStep labels.
-            X = ComboBox_TolClass.SelectedIndex + 1
+            Dim iClass As Integer
+            ' iClass runs from 1 to 4 and matches the sFStep labels.
+            iClass = ComboBox_TolClass.SelectedIndex + 1
 
             Dim sFStep(5) As String
             sFStep(1) = "(f)"
@@ -242,33 +242,33 @@ Tol_Error:
             sFStep(3) = "(c)"
             sFStep(4) = "(v)"
 
-            Dim Y As Integer
-            Y = 0
+            Dim iLengthRange As Integer
+            iLengthRange = 0
 
-            ' Y is the length band. Each limit excludes its lower bound, so 3 gives band 1 and
+            ' iLengthRange is the length band. Each limit excludes its lower bound, so 3 gives band 1 and
             ' 2500 gives band 8. Lengths under 0.5 and over 8000 both fall to band 0.
-            If dLength >= 0.5 Then Y = 1
-            If dLength > 3 Then Y = 2
-            If dLength > 6 Then Y = 3
-            If dLength > 30 Then Y = 4
-            If dLength > 120 Then Y = 5
-            If dLength > 400 Then Y = 6
+            If dLength >= 0.5 Then iLengthRange = 1
+            If dLength > 3 Then iLengthRange = 2
+            If dLength > 6 Then iLengthRange = 3
+            If dLength > 30 Then iLengthRange = 4
+            If dLength > 120 Then iLengthRange = 5
+            If dLength > 400 Then iLengthRange = 6
 
-            If dLength > 1000 Then Y = 7
-            If dLength > 2000 Then Y = 8
-            If dLength > 4000 Then Y = 9
-            If dLength > 8000 Then Y = 0
+            If dLength > 1000 Then iLengthRange = 7
+            If dLength > 2000 Then iLengthRange = 8
+            If dLength > 4000 Then iLengthRange = 9
+            If dLength > 8000 Then iLengthRange = 0
 
-            dPE_TolC_Length_Tol = dLTol_LengthField(X, Y)
+            dPE_TolC_Length_Tol = dLTol_LengthField(iClass, iLengthRange)
 
             ' A zero table value is shown as not available, with both limits at 0.
             If dPE_TolC_Length_Tol = 0 Then
                 sAS_TolString_OT = "0" : sAS_TolString_UT = "0"
-                sAS_TolString = "[± n/a  " & sFStep(X) & "]"
+                sAS_TolString = "[± n/a  " & sFStep(iClass) & "]"
             Else
                 sAS_TolString_OT = dPE_TolC_Length_Tol
                 sAS_TolString_UT = "-" & dPE_TolC_Length_Tol
-                sAS_TolString = "[± " & dPE_TolC_Length_Tol & "  " & sFStep(X) & "]"
+                sAS_TolString = "[± " & dPE_TolC_Length_Tol & "  " & sFStep(iClass) & "]"
             End If
 
 

@@ -245,8 +245,8 @@ Tol_Error:
             Dim iLengthRange As Integer
             iLengthRange = 0
 
-            ' iLengthRange is the length band. Each limit excludes its lower bound, so 3 gives band 1 and
-            ' 2500 gives band 8. Lengths under 0.5 and over 8000 both fall to band 0.
+            ' iLengthRange is the length band. Each limit excludes its lower bound, so 3 gives
+            ' band 1 and 2500 gives band 8. Lengths under 0.5 and over 8000 both fall to band 0.
             If dLength >= 0.5 Then iLengthRange = 1
             If dLength > 3 Then iLengthRange = 2
             If dLength > 6 Then iLengthRange = 3

@@ -140,6 +140,7 @@ Partial Public Class Form_SYSALIO_Import
     End Sub
 
     Private Sub ComboBox_TolClass_DrawItem(sender As Object, e As DrawItemEventArgs) Handles ComboBox_TolClass.DrawItem
+        If e.Index < 0 Then Exit Sub
         Dim text As String = CStr(ComboBox_TolClass.Items(e.Index))
         If (e.State And DrawItemState.HotLight) <> 0 Or (e.State And DrawItemState.Selected) <> 0 Then
             e.DrawBackground()

@@ -100,8 +100,6 @@ Public Class frm_sysalio_datastructure
         Label_Path_UserData.Text = sUserDataFolder
         '
         Panel_BaseFolder.Enabled = CheckBox_PDF_ShowButton.Checked
-        ' Show_Data also runs from CheckedChanged. It reloads every field from the stored globals,
-        ' so toggling the checkbox replaces unsaved edits in this dialog with the saved values.
         Panel_SubFolder.Enabled = CheckBox_PDF_ShowButton.Checked
         Panel_FileName.Enabled = CheckBox_PDF_ShowButton.Checked
         '
@@ -196,7 +194,9 @@ Public Class frm_sysalio_datastructure
 
 #Region "Checkboxen________________________________________________________________________________________________"
     Private Sub CheckBox_PDF_ShowButton_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_PDF_ShowButton.CheckedChanged
-        Show_Data()
+        Panel_BaseFolder.Enabled = CheckBox_PDF_ShowButton.Checked
+        Panel_SubFolder.Enabled = CheckBox_PDF_ShowButton.Checked
+        Panel_FileName.Enabled = CheckBox_PDF_ShowButton.Checked
     End Sub
 #End Region
 

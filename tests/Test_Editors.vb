@@ -212,9 +212,12 @@ Module Test_Editors
             sPDescr(1) = "P1"
             f = New frm_sysalio_datastructure
             f.Show()
-            f.CheckBox_PDF_ShowButton.Checked = True   'refills the dialog from the globals
+            f.CheckBox_PDF_ShowButton.Checked = True
             f.Label_Path_UserData.Text = sNew
             f.RadioButton_RS2.Checked = True
+            f.CheckBox_PDF_ShowButton.Checked = False
+            f.CheckBox_PDF_ShowButton.Checked = True
+            Check(f.Label_Path_UserData.Text = sNew And f.RadioButton_RS2.Checked And f.Panel_SubFolder.Enabled, "the PDF button tick keeps the dialog's edits")
             Run(f, "Button_Apply_Click")
             f.Dispose()
         Finally

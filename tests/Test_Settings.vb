@@ -88,7 +88,7 @@ Module Test_Settings
         bStart = True
         Global.sysalio.My.MyProject.Forms.frm_sysalio_main.Fill_DGV_PartsList()
         bStart = False
-        ' Mode 1, parts list: the remarks option follows the angle column (CheckBox10).
+        ' Mode 1, parts list: the complementary-angle option follows the angle column (CheckBox10).
         bPartsList_ColVisible(17) = True
         bPartsList_ColVisible(19) = False
         ' As the main window's button does.

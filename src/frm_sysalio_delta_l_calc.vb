@@ -61,9 +61,9 @@ Public Class frm_sysalio_delta_l_calc
         ' A stored value of 0 counts as unset. L0 falls back to 1000 mm and T0 to 20 °C, so a T0
         ' of exactly 0 °C reopens as 20.
         If dDeltaLCalc_L0 = 0 Then dDeltaLCalc_L0 = 1000
-        TextBox_Dim1.Text = dDeltaLCalc_L0.ToString
+        TextBox_Dim1.Text = Replace(dDeltaLCalc_L0.ToString, ",", ".")
         If dDeltaLCalc_T0 = 0 Then dDeltaLCalc_T0 = 20
-        TextBox_Dim2.Text = dDeltaLCalc_T0.ToString
+        TextBox_Dim2.Text = Replace(dDeltaLCalc_T0.ToString, ",", ".")
 
         'AutoMat?
         If sDeltaLCalc_SYSALIO_MatID.Length > 1 Then
@@ -727,7 +727,7 @@ Public Class frm_sysalio_delta_l_calc
                     If dDeltaLCalc_Tmin <= -80 And dDeltaLCalc_AlphaField(15) <> 0 Then dDeltaLCalc_Alpha_Tmin = dDeltaLCalc_AlphaField(15)
                     ' The chosen coefficient is written back so the locked box shows it, manual
                     ' mode starts from it and the clipboard text lists it.
-                    TextBox_Dim5.Text = dDeltaLCalc_Alpha_Tmin.ToString
+                    TextBox_Dim5.Text = Replace(dDeltaLCalc_Alpha_Tmin.ToString, ",", ".")
                     dDeltaLCalc_Alpha_Tmax = 0
                     For i = 26 To 15 Step -1
                         If dDeltaLCalc_Alpha_Tmax = 0 Then dDeltaLCalc_Alpha_Tmax = dDeltaLCalc_AlphaField(i)
@@ -745,7 +745,7 @@ Public Class frm_sysalio_delta_l_calc
                     If dDeltaLCalc_Tmax <= -25 And dDeltaLCalc_AlphaField(17) <> 0 Then dDeltaLCalc_Alpha_Tmax = dDeltaLCalc_AlphaField(17)
                     If dDeltaLCalc_Tmax <= -50 And dDeltaLCalc_AlphaField(16) <> 0 Then dDeltaLCalc_Alpha_Tmax = dDeltaLCalc_AlphaField(16)
                     If dDeltaLCalc_Tmax <= -80 And dDeltaLCalc_AlphaField(15) <> 0 Then dDeltaLCalc_Alpha_Tmax = dDeltaLCalc_AlphaField(15)
-                    TextBox_Dim6.Text = dDeltaLCalc_Alpha_Tmax.ToString
+                    TextBox_Dim6.Text = Replace(dDeltaLCalc_Alpha_Tmax.ToString, ",", ".")
                 End If
 
                 'dDeltaT für Tminmax Berechnung

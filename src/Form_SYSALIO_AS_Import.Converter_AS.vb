@@ -295,7 +295,7 @@ Partial Public Class Form_SYSALIO_AS_Import
                     iASteel_Auswahl(i) = 23 '(Rechteck ohne Radius - Stahl)
                     sHalbzeug = Replace(sASteel_Halbzeug(i), "x", "X")
                     '<<----- NEW 20220223
-                    sHalbzeug = sHalbzeug.Substring(0, sHalbzeug.Length - sASteel_Halbzeug(i).IndexOf("X") + 1)
+                    sHalbzeug = sHalbzeug.Substring(0, sHalbzeug.IndexOf("X"))
 
                     HZ_Converter_AS(i, iASteel_HAuswahl(i), iASteel_Auswahl(i), sASteel_iMaterial(i), Replace(sHalbzeug, "RV", ""))
                 ElseIf sASteel_Halbzeug(i).Substring(0, 1) = "L" Then

@@ -132,6 +132,24 @@ Module Test_ImportExport
         Check(IO.File.Exists(sASImp_Config_FileNameFull), "AS configuration saved")
     End Sub
 
+    'Square bars written RV with a lowercase or a capital X: both are looked up by their side, "RV20x20" as VKT 20.
+    Public Sub Test_Import_AS_SquareBar()
+        Fresh_PartsList("import_as_rv")
+        iImp_Config_Anz = 0
+        Dim f As Form_SYSALIO_AS_Import = Forms.Form_SYSALIO_AS_Import
+        sASImp_Config_FileNameFull = IO.Path.Combine(sUserDataFolder, "as.imp")
+        Dim sFile As String = IO.Path.Combine(sUserDataFolder, "as.csv")
+        IO.File.WriteAllText(sFile, "Hall 3" & vbCrLf & "P-1" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf &
+            "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "A1;2;Bar;RV20x20;S235JR;1000;0;0;0;0" & vbCrLf &
+            "A2;1;Bar;RV30X30;S235JR;500;0;0;0;0" & vbCrLf, System.Text.Encoding.UTF8)
+
+        Run(f, "SYSALIO_Import_AS", sFile)
+
+        Check(iPartsList_Count = 2, "two parts: " & iPartsList_Count)
+        Check(sSYSALIO_PartsList(1, 6) = "23" And sSYSALIO_PartsList(1, 10) = "VKT 20 - S235JR", "RV20x20 found: " & sSYSALIO_PartsList(1, 10))
+        Check(sSYSALIO_PartsList(2, 10) = "VKT 30 - S235JR", "RV30X30 found: " & sSYSALIO_PartsList(2, 10))
+    End Sub
+
     'CSV export of three parts: position, quantity, drawing number, length; dot becomes comma.
     Public Sub Test_Export_CSV()
         Fresh_Folders("export")

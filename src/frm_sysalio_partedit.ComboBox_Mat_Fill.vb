@@ -72,12 +72,13 @@ Partial Public Class frm_sysalio_partedit
                         .Items.Add(mdl_sysalio_dim.sSProfil_Mat(mdl_sysalio_dim.iAuswahl, Zeile, Zaehler + 1) & Rueckgabe)
                     Next Zeile
                     ' The stored pointer is 1-based while SelectedIndex is 0-based. A pointer
-                    ' below 1 is raised to 1 and written back into the shared array, so the stored
-                    ' value changes as well as the selection.
+                    ' below 1 is raised to 1, and one past the end of the list (a part saved
+                    ' before the profile lost materials) is lowered to the last row. Both are
+                    ' written back into the shared array, so the stored value changes as well as
+                    ' the selection. With a count of 0 the pointer ends at 0 and nothing is
+                    ' selected.
                     If mdl_sysalio_dim.iSProfil_MatPointer(mdl_sysalio_dim.iAuswahl) < 1 Then mdl_sysalio_dim.iSProfil_MatPointer(mdl_sysalio_dim.iAuswahl) = 1
-                    ' This assumes the list holds at least as many rows as the pointer. With a
-                    ' count of 0 or a pointer past the end, setting SelectedIndex throws
-                    ' ArgumentOutOfRangeException.
+                    If mdl_sysalio_dim.iSProfil_MatPointer(mdl_sysalio_dim.iAuswahl) > .Items.Count Then mdl_sysalio_dim.iSProfil_MatPointer(mdl_sysalio_dim.iAuswahl) = .Items.Count
                     .SelectedIndex = mdl_sysalio_dim.iSProfil_MatPointer(mdl_sysalio_dim.iAuswahl) - 1
 
                 ' This has the same row layout and pointer handling as kind "2", read from the
@@ -121,6 +122,7 @@ Partial Public Class frm_sysalio_partedit
                         .Items.Add(mdl_sysalio_dim.sCProfil_Mat(mdl_sysalio_dim.iAuswahl, Zeile, Zaehler + 1) & Rueckgabe)
                     Next Zeile
                     If mdl_sysalio_dim.iCProfil_MatPointer(mdl_sysalio_dim.iAuswahl) < 1 Then mdl_sysalio_dim.iCProfil_MatPointer(mdl_sysalio_dim.iAuswahl) = 1
+                    If mdl_sysalio_dim.iCProfil_MatPointer(mdl_sysalio_dim.iAuswahl) > .Items.Count Then mdl_sysalio_dim.iCProfil_MatPointer(mdl_sysalio_dim.iAuswahl) = .Items.Count
                     .SelectedIndex = mdl_sysalio_dim.iCProfil_MatPointer(mdl_sysalio_dim.iAuswahl) - 1
 
                 ' This has the same row layout and pointer handling as kind "2", read from the
@@ -164,6 +166,7 @@ Partial Public Class frm_sysalio_partedit
                         .Items.Add(mdl_sysalio_dim.sVAProfil_Mat(mdl_sysalio_dim.iAuswahl, Zeile, Zaehler + 1) & Rueckgabe)
                     Next Zeile
                     If mdl_sysalio_dim.iVAProfil_MatPointer(mdl_sysalio_dim.iAuswahl) < 1 Then mdl_sysalio_dim.iVAProfil_MatPointer(mdl_sysalio_dim.iAuswahl) = 1
+                    If mdl_sysalio_dim.iVAProfil_MatPointer(mdl_sysalio_dim.iAuswahl) > .Items.Count Then mdl_sysalio_dim.iVAProfil_MatPointer(mdl_sysalio_dim.iAuswahl) = .Items.Count
                     .SelectedIndex = mdl_sysalio_dim.iVAProfil_MatPointer(mdl_sysalio_dim.iAuswahl) - 1
 
                 ' This has the same row layout and pointer handling as kind "2", read from the
@@ -207,6 +210,7 @@ Partial Public Class frm_sysalio_partedit
                         .Items.Add(mdl_sysalio_dim.sAluProfil_Mat(mdl_sysalio_dim.iAuswahl, Zeile, Zaehler + 1) & Rueckgabe)
                     Next Zeile
                     If mdl_sysalio_dim.iAluProfil_MatPointer(mdl_sysalio_dim.iAuswahl) < 1 Then mdl_sysalio_dim.iAluProfil_MatPointer(mdl_sysalio_dim.iAuswahl) = 1
+                    If mdl_sysalio_dim.iAluProfil_MatPointer(mdl_sysalio_dim.iAuswahl) > .Items.Count Then mdl_sysalio_dim.iAluProfil_MatPointer(mdl_sysalio_dim.iAuswahl) = .Items.Count
                     .SelectedIndex = mdl_sysalio_dim.iAluProfil_MatPointer(mdl_sysalio_dim.iAuswahl) - 1
 
                 ' This has the same row layout and pointer handling as kind "2", read from the
@@ -250,6 +254,7 @@ Partial Public Class frm_sysalio_partedit
                         .Items.Add(mdl_sysalio_dim.sBrassProfil_Mat(mdl_sysalio_dim.iAuswahl, Zeile, Zaehler + 1) & Rueckgabe)
                     Next Zeile
                     If mdl_sysalio_dim.iBrassProfil_MatPointer(mdl_sysalio_dim.iAuswahl) < 1 Then mdl_sysalio_dim.iBrassProfil_MatPointer(mdl_sysalio_dim.iAuswahl) = 1
+                    If mdl_sysalio_dim.iBrassProfil_MatPointer(mdl_sysalio_dim.iAuswahl) > .Items.Count Then mdl_sysalio_dim.iBrassProfil_MatPointer(mdl_sysalio_dim.iAuswahl) = .Items.Count
                     .SelectedIndex = mdl_sysalio_dim.iBrassProfil_MatPointer(mdl_sysalio_dim.iAuswahl) - 1
 
             End Select

@@ -3,9 +3,8 @@ Partial Public Class frm_sysalio_main
 
     ''' <summary>
     ''' Recomputes weight, volume, area and prices for one row of the list chosen by iDGV_Type (1
-    ''' parts, 2 cut, 3 off-cut, 4 order) and writes them back as text. iSYSALIO_ListPos must be a valid
-    ''' row both of that list and of sSYSALIO_PartsList, because columns 27 to 30 of the parts list are
-    ''' written every time.
+    ''' parts, 2 cut, 3 off-cut, 4 order) and writes them back as text. Area and volume (columns 27 to
+    ''' 30) are kept only by the parts list.
     ''' </summary>
     Public Sub Mass_Price_Actualizer(ByVal iDGV_Type As Integer, ByVal iSYSALIO_ListPos As Integer)
 
@@ -327,27 +326,29 @@ Partial Public Class frm_sysalio_main
 
         End If
 
-        'Store Surface Area
-        sSYSALIO_PartsList(iSYSALIO_ListPos, 27) = dSurfaceArea.ToString("f3")
-        'Store TotalSurface Area
-        sSYSALIO_PartsList(iSYSALIO_ListPos, 28) = dTotalSurfaceArea.ToString("f3")
+        If iDGV_Type = 1 Then
+            'Store Surface Area
+            sSYSALIO_PartsList(iSYSALIO_ListPos, 27) = dSurfaceArea.ToString("f3")
+            'Store TotalSurface Area
+            sSYSALIO_PartsList(iSYSALIO_ListPos, 28) = dTotalSurfaceArea.ToString("f3")
 
-        ' A single area that rounds to 0 is stored as plain "0" instead of a formatted zero, and
-        ' its total cell is set to "0" as well.
-        If dSurfaceArea = 0 Then
-            sSYSALIO_PartsList(iSYSALIO_ListPos, 27) = "0"
-            sSYSALIO_PartsList(iSYSALIO_ListPos, 28) = "0"
-        End If
+            ' A single area that rounds to 0 is stored as plain "0" instead of a formatted zero, and
+            ' its total cell is set to "0" as well.
+            If dSurfaceArea = 0 Then
+                sSYSALIO_PartsList(iSYSALIO_ListPos, 27) = "0"
+                sSYSALIO_PartsList(iSYSALIO_ListPos, 28) = "0"
+            End If
 
-        'Store Volume
-        sSYSALIO_PartsList(iSYSALIO_ListPos, 29) = dVolume.ToString("f3")
-        'Store Total Volume
-        sSYSALIO_PartsList(iSYSALIO_ListPos, 30) = dTotalVolume.ToString("f3")
+            'Store Volume
+            sSYSALIO_PartsList(iSYSALIO_ListPos, 29) = dVolume.ToString("f3")
+            'Store Total Volume
+            sSYSALIO_PartsList(iSYSALIO_ListPos, 30) = dTotalVolume.ToString("f3")
 
-        ' Same rule for volume: a single volume that rounds to 0 stores "0" in both cells.
-        If dVolume = 0 Then
-            sSYSALIO_PartsList(iSYSALIO_ListPos, 29) = "0"
-            sSYSALIO_PartsList(iSYSALIO_ListPos, 30) = "0"
+            ' Same rule for volume: a single volume that rounds to 0 stores "0" in both cells.
+            If dVolume = 0 Then
+                sSYSALIO_PartsList(iSYSALIO_ListPos, 29) = "0"
+                sSYSALIO_PartsList(iSYSALIO_ListPos, 30) = "0"
+            End If
         End If
 
         '++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++

@@ -168,6 +168,13 @@ Module Test_PartsList
         m.Mass_Price_Actualizer(1, 1)
         Check(Val(sSYSALIO_PartsList(1, 21)) = 7.85 And Val(sSYSALIO_PartsList(1, 22)) = 15.7, "unit/total price 7.85/15.70, got " & sSYSALIO_PartsList(1, 21) & "/" & sSYSALIO_PartsList(1, 22))
         Check(Val(Replace(sSYSALIO_PartsList(1, 27), ",", ".")) < 1, "area not taken from the designation, got " & sSYSALIO_PartsList(1, 27))
+        ' With an area column (code 12): the two parts' total area stays when a cut of the part is recalculated.
+        iSProfil_GeoAnz(1) = 3 : sSProfil_GeoTypUnit(1, 0, 3) = "12" : sSProfil_GeoData(1, 2, 3) = "0.2"
+        m.Mass_Price_Actualizer(1, 1)
+        ReDim sSYSALIO_CutList(1, 24)
+        sSYSALIO_CutList(1, 5) = "2" : sSYSALIO_CutList(1, 6) = "1" : sSYSALIO_CutList(1, 8) = "2" : sSYSALIO_CutList(1, 9) = "1" : sSYSALIO_CutList(1, 11) = "1250"
+        m.Mass_Price_Actualizer(2, 1)
+        Check(Val(Replace(sSYSALIO_PartsList(1, 28), ",", ".")) = 0.501, "parts list total area 0.501 after the cut, got " & sSYSALIO_PartsList(1, 28))
     End Sub
 
     'The main window's buttons: the first of three parts is moved down, then deleted.

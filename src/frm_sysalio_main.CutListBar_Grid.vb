@@ -354,8 +354,8 @@ Partial Public Class frm_sysalio_main
                         ' Entries whose bar field is "XXXXX" get their length cell highlighted
                         ' with the markup style.
                         If sSYSALIO_CutList(n, 1) = "XXXXX" Then
-                            .Item("C11", n - 1).Selected = True
-                            .Item("C11", n - 1).Style = DefaultCellStyle_Bar_Markup
+                            .Item("C11", .Rows.Count - 1).Selected = True
+                            .Item("C11", .Rows.Count - 1).Style = DefaultCellStyle_Bar_Markup
                         End If
                     End If
                 Next

@@ -119,6 +119,26 @@ Module Test_CutCalc
         Check(f.Label_Schemes_Text.Text = "2 x" And sCLB_dyn_PL_Pos(1, 1) = "01 (1), 01 (3)", "scheme of two bars lists both parts: " & sCLB_dyn_PL_Pos(1, 1))
     End Sub
 
+    'The per-bar view of a bar whose cuts come after another bar's in the cut list: its over-length cut
+    '("XXXXX") is marked in the bar's own row.
+    Public Sub Test_CutCalc_Bar_Markup()
+        Fresh_Folders("cutcalc_markup")
+        Start_Init()
+        CutCalc_Input(1)
+        iCutList_Count = 3
+        ReDim sSYSALIO_CutList(iCutList_Count, 24)
+        For n As Integer = 1 To iCutList_Count
+            For c As Integer = 0 To 24 : sSYSALIO_CutList(n, c) = "0" : Next
+            sSYSALIO_CutList(n, 0) = n.ToString : sSYSALIO_CutList(n, 1) = "# 1 - 0001" : sSYSALIO_CutList(n, 5) = "-1" : sSYSALIO_CutList(n, 11) = "1000"
+        Next
+        sSYSALIO_CutList(3, 1) = "XXXXX"
+        sSYSALIO_CutListBars(1) = "XXXXX" : iCutListBar_Bar_Pointer = 1
+        bCutListBar_NoBar = False : bCutListBar_Sum = False : bCutList_ShowSum = False
+        Dim f As frm_sysalio_main = sysalio.My.MyProject.Forms.frm_sysalio_main
+        f.Fill_DGV_CutListBar()
+        Check(f.DataGridView_CutListBar.Item("C11", 0).Style.BackColor = Color.FromArgb(249, 164, 168), "the bar's one row is marked")
+    End Sub
+
     'Two sets of the parts list: the cut list's sum row holds both sets, as its rows add up.
     Public Sub Test_CutCalc_SumRow_Sets()
         Fresh_Folders("cutcalc_sum")

@@ -53,8 +53,8 @@ Partial Public Class frm_sysalio_main
                 sCLB_AddInfo(2) = dCL_Lieferlaenge(iCutListBar_HZ_Pointer).ToString & " " & sUnit_Length
                 sCLB_AddInfo(4) = sCutListBar_HZ_Field_CutAdd(iCutListBar_HZ_Pointer) & " " & sUnit_Length
                 If bUse_EndAdd Then sCLB_AddInfo(5) = dCL_EndAdd(iCutListBar_HZ_Pointer).ToString & " " & sUnit_Length Else sCLB_AddInfo(5) = "0" & " " & sUnit_Length
-                sCLB_AddInfo(6) = dCL_Lieferlaenge(iCutListBar_HZ_Pointer).ToString("f2") & " " & sUnit_Length
-                sCLB_AddInfo(7) = ((dCL_Lieferlaenge(iCutListBar_HZ_Pointer) - dCL_Lieferlaenge(iCutListBar_HZ_Pointer)) / dCL_Lieferlaenge(iCutListBar_HZ_Pointer) * 100).ToString & " %"
+                sCLB_AddInfo(6) = Label_Offcut_Text.Text & " " & sUnit_Length
+                sCLB_AddInfo(7) = ((dCL_Lieferlaenge(iCutListBar_HZ_Pointer) - Val(Replace(Label_Offcut_Text.Text, ",", "."))) / dCL_Lieferlaenge(iCutListBar_HZ_Pointer) * 100).ToString & " %"
                 If bCutListBar_Sum Then
                     ' m counts the matching rows from 1. It is the per-bar index into the sCLB_dyn
                     ' arrays, so their order must follow the order of the rows in sSYSALIO_CutList.

@@ -117,6 +117,11 @@ Module Test_Print
             Check(iInk > dgv.Rows.Count * 6, "list " & iType & ": rows drawn, ink rows " & iInk)
         Next
 
+        'The print data of the bar shown: its offcut and efficiency as the bar view shows them.
+        fMain.Create_CLB_PrintData()
+        Check(sCLB_AddInfo(6) = fMain.Label_Offcut_Text.Text & " " & sUnit_Length, "offcut " & sCLB_AddInfo(6) & ", bar view " & fMain.Label_Offcut_Text.Text)
+        Check(Math.Abs(Val(Replace(Replace(sCLB_AddInfo(7), " %", ""), ",", ".")) - Val(Replace(fMain.Label_Efficiency_Text.Text, ",", "."))) < 0.01, "efficiency " & sCLB_AddInfo(7) & ", bar view " & fMain.Label_Efficiency_Text.Text)
+
         'All bars of the shown product (summary mode, PrintDocument2), one scheme a page.
         Dim f2 As New frm_sysalio_print
         Run(fMain, "Bitmap_Loader")

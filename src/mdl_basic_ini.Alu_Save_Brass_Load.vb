@@ -116,10 +116,12 @@ Partial Module mdl_basic_ini
             iAluProfil_Anz = 16
             iAluProfil_UniqueIDCounter = 16
 
+        Else
+            Exit Sub
         End If
 
-        ' Reached for every header, including one matching neither branch, so the file is always
-        ' rewritten in the SYSALIO045 layout.
+        ' Reached for the two old headers only, so such a file is rewritten in the SYSALIO045
+        ' layout; a file with any other header is left as it is.
         Alu_Profile_Save(sUserDataFolder & "\sfp-08.rdb")
 
     End Sub
@@ -533,9 +535,11 @@ Partial Module mdl_basic_ini
             iBrassProfil_Anz = 18
             iBrassProfil_UniqueIDCounter = 18
 
+        Else
+            Exit Sub
         End If
 
-        ' Reached for every header, so brass data is always rewritten to sfp-09.rdb.
+        ' Reached for the two old headers only, so such brass data is rewritten to sfp-09.rdb.
         Brass_Profile_Save(sUserDataFolder & "\sfp-09.rdb")
 
     End Sub

@@ -1,7 +1,7 @@
 Partial Module mdl_basic_ini
 	''' <summary>
 	''' Converts a SYSALIO030 or SYSALIO042 table still held in sDB_Field. Template values from
-	''' Tmp_Profile_Load are merged in, and the result is always saved to sfp-01.rdb, so the next
+	''' Tmp_Profile_Load are merged in, and the result is saved to sfp-01.rdb, so the next
 	''' load takes the SYSALIO045 path.
 	''' </summary>
 	Public Sub S_Profile_Update()
@@ -68,6 +68,8 @@ Partial Module mdl_basic_ini
 
 			iSProfil_Anz = 40
 			iSProfil_UniqueIDCounter = 40
+		Else
+			Exit Sub
 		End If
 
 		S_Profile_Save(sUserDataFolder + "\sfp-01.rdb")

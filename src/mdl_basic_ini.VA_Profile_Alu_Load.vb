@@ -129,7 +129,7 @@ Partial Module mdl_basic_ini
 			Next
 
 		Else
-			' Older or unknown tags are handed to the upgrade routine, which rewrites the file in
+			' Older or unknown tags are handed to the upgrade routine, which rewrites an old file in
 			' the current format.
 			VA_Profile_Update()
 		End If
@@ -139,7 +139,7 @@ Partial Module mdl_basic_ini
 
 	''' <summary>
 	''' Converts a SYSALIO030 or SYSALIO042 table still held in sDB_Field. Template values from
-	''' Tmp_Profile_Load are merged in, and the result is always saved to sfp-07.rdb, so the next
+	''' Tmp_Profile_Load are merged in, and the result is saved to sfp-07.rdb, so the next
 	''' load takes the SYSALIO045 path.
 	''' </summary>
 	Public Sub VA_Profile_Update()
@@ -216,11 +216,13 @@ Partial Module mdl_basic_ini
 
 			iVAProfil_Anz = 31
 			iVAProfil_UniqueIDCounter = 31
+		Else
+			Exit Sub
 		End If
 
 
-		' This save also runs when neither tag matched, and it rewrites the current arrays under
-		' the SYSALIO045 tag.
+		' Only the two old tags reach this save, which rewrites the current arrays under the
+		' SYSALIO045 tag. A file with any other tag is left as it is.
 		VA_Profile_Save(sUserDataFolder + "\sfp-07.rdb")
 	End Sub
 

@@ -111,6 +111,22 @@ Module Test_Databases
         End Try
     End Sub
 
+    'A profile file whose tag is neither the current nor an old one (here a later version's) is left as it
+    'is, not overwritten with the profiles held in memory.
+    Public Sub Test_Databases_Profile_UnknownTag()
+        Fresh_Folders("db_unknown")
+        For Each sName As String In New String() {"sfp-01.rdb", "sfp-07.rdb", "sfp-08.rdb", "sfp-09.rdb"}
+            Dim sFile As String = IO.Path.Combine(sUserDataFolder, sName)
+            IO.File.WriteAllText(sFile, IO.File.ReadAllText(Shipped(sName).Replace("\", IO.Path.DirectorySeparatorChar)).Replace("SYSALIO045-", "SYSALIO047-"), Text.Encoding.Unicode)
+            Dim bBefore() As Byte = IO.File.ReadAllBytes(sFile)
+            If sName = "sfp-01.rdb" Then S_Profile_Load(sUserDataFolder & "\" & sName)
+            If sName = "sfp-07.rdb" Then VA_Profile_Load(sUserDataFolder & "\" & sName)
+            If sName = "sfp-08.rdb" Then Alu_Profile_Load(sUserDataFolder & "\" & sName)
+            If sName = "sfp-09.rdb" Then Brass_Profile_Load(sUserDataFolder & "\" & sName)
+            Check(IO.File.ReadAllBytes(sFile).SequenceEqual(bBefore), sName & " with an unknown tag kept")
+        Next
+    End Sub
+
     Sub To_042(ByVal sFile As String, ByVal sKind As String)
         sFile = sFile.Replace("\", IO.Path.DirectorySeparatorChar)
         IO.File.WriteAllText(sFile, IO.File.ReadAllText(sFile).Replace("SYSALIO045-" & sKind, "SYSALIO042-" & sKind), Text.Encoding.Unicode)

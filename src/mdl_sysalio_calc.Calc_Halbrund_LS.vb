@@ -33,7 +33,7 @@ Partial Module mdl_sysalio_calc
             Dim J_z As Decimal = J_x + J_y
             ' cm⁴ times 10 over a distance in mm gives cm³.
             Dim W_x As Decimal = (10 * J_x) / Sy_r
-            Dim W_y As Decimal = ((10 * J_x) / Sy_r) * (-1)
+            Dim W_y As Decimal = (10 * J_y) / d_2
             Dim W_z As Decimal = 10 * J_x / Sy
 
             Dim J_t As Decimal = Math.PI * d_2 * d_2 * d_2 / 8 / 1000

@@ -107,6 +107,14 @@ Module Test_Calculators
         Check(fb.TextBox_I.Text = "0.083" And fb.TextBox_W.Text = "0.167", "I (code 14) and W (code 22) reach the bending calculator, was " & fb.TextBox_I.Text & " / " & fb.TextBox_W.Text)
         Check(fb.TextBox_EModul.Text = "210000" And fb.TextBox_SigmaBzul.Text = "235", "E and Re from material columns 8 and 34")
         fb.Close()
+        'The half-round bar's Wel,z is Iz over the radius (0.393 cm³ for d = 20), not the negated Wel,y.
+        f = New Form_SYSALIO_TechnicalCalc
+        f.Show()
+        f.ComboBox_Templates.SelectedIndex = 5
+        f.TextBox_Dim1.Text = "20" : f.TextBox_Dim7.Text = "1000"
+        Run(f, "Calc_Technical")
+        Check(iTC_AI_Pointer(12) = 24 And Cell(f.DataGridView_Results, 12 - iTC_Standard_Start) = "0,393", "half-round Wel,z, was " & Cell(f.DataGridView_Results, 12 - iTC_Standard_Start))
+        f.Close()
     End Sub
 
     Public Sub Test_DeltaLCalc_Manual_And_CustomMaterial()

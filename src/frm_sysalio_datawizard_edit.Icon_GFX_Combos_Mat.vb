@@ -359,9 +359,9 @@ Partial Public Class frm_sysalio_datawizard_edit
 
         With DataGridView_Mat
 
-            .RowCount = 1
-            ' Setting ColumnCount to 0 removes every column and with them the existing rows, so
-            ' the grid is rebuilt from scratch on each call.
+            ' Rows go before the columns, so no current cell is left behind while Mono removes
+            ' the columns, and the grid is rebuilt from scratch on each call.
+            .RowCount = 0
             .ColumnCount = 0
             .Refresh()
             .RowTemplate.Height = 20

@@ -138,6 +138,32 @@ Module Test_Editors
         Check(sCProfil_GeoData(1, 2, 0) = "30" AndAlso sCProfil_Mat(1, 1, 2) = "Profilwerkstoff", "size names and material reloaded")
         tDriver.Stop()
     End Sub
+
+    'Removing the wizard material picked in the grid takes its type rows with it and leaves the grid whole.
+    Public Sub Test_DataWizard_Material_Remove()
+        Fresh_Folders("datawizard_matremove")
+        Language_Stub()
+        Start_Driver()
+        iMatAnz = 0 : iCMatAnz = 0 : iCMat_Last_ID = 0 : iCMatColAnz = 40
+        New_CMaterial("Werkstoff A") : New_CMaterial("Werkstoff B") : New_CMaterial("Werkstoff C")
+        iDW_HAuswahl = 4 : iDataWizard_Mode = 1
+        Dim w As New frm_sysalio_datawizard_edit
+        w.Show()
+        For i As Integer = 1 To 3
+            iDW_MatAddTableNo = 2 : iDW_MatAddIndex = i
+            Run(w, "Material_Add")
+        Next
+        qSizes.Enqueue("20") : qSizes.Enqueue("30")
+        Run(w, "Button_Dim_Add_Click")
+        Run(w, "Button_Dim_Add_Click")
+
+        w.DataGridView_Mat.CurrentCell = w.DataGridView_Mat.Rows(1).Cells(2)   'the user picks the second material
+        Run(w, "Button_Mat_Remove_Click")
+        Check(iDW_MatAnz = 2 AndAlso w.DataGridView_Mat.ColumnCount = 6 AndAlso w.DataGridView_Mat.RowCount = 2, "grid refilled after the remove")
+        Check(sDW_Typ(2, 1) = "20 - Werkstoff C" AndAlso sDW_Typ(3, 1) = "30 - Werkstoff A", "type rows of the second material removed")
+        w.Dispose()
+        tDriver.Stop()
+    End Sub
     'A cross-section template in the wizard: its inputs are free dimensions, its results carry the technical-value codes of the template table.
     Public Sub Test_DataWizard_Template_Codes()
         Fresh_Folders("datawizard_template")

@@ -412,6 +412,8 @@ Partial Public Class frm_sysalio_datawizard_edit
             .Columns("C4").SortMode = DataGridViewColumnSortMode.NotSortable
             .Columns("C8").SortMode = DataGridViewColumnSortMode.NotSortable
             bFillMode = False
+            ' The row the refilled grid shows selected becomes the material that Remove acts on.
+            Call DataGridView_Mat_SelectionChanged(Nothing, EventArgs.Empty)
 
             ' The HGW choice is only offered when the grid has at least one row.
             If .RowCount > 0 Then

@@ -139,7 +139,7 @@ Module Test_Editors
         tDriver.Stop()
     End Sub
 
-    'Removing the wizard material picked in the grid takes its type rows with it and leaves the grid whole.
+    'Removing a wizard material takes the one the grid shows selected, with its type rows, and leaves the grid whole.
     Public Sub Test_DataWizard_Material_Remove()
         Fresh_Folders("datawizard_matremove")
         Language_Stub()
@@ -161,6 +161,11 @@ Module Test_Editors
         Run(w, "Button_Mat_Remove_Click")
         Check(iDW_MatAnz = 2 AndAlso w.DataGridView_Mat.ColumnCount = 6 AndAlso w.DataGridView_Mat.RowCount = 2, "grid refilled after the remove")
         Check(sDW_Typ(2, 1) = "20 - Werkstoff C" AndAlso sDW_Typ(3, 1) = "30 - Werkstoff A", "type rows of the second material removed")
+
+        Check(w.DataGridView_Mat.Rows(0).Selected, "first row shown selected after the refill")
+        Run(w, "Button_Mat_Remove_Click")
+        Check(iDW_MatAnz = 1 AndAlso sDW_Mat(1, 2) = "Werkstoff C", "the selected first material removed")
+        Check(sDW_Typ(1, 1) = "20 - Werkstoff C" AndAlso sDW_Typ(2, 1) = "30 - Werkstoff C", "its type rows removed with it")
         w.Dispose()
         tDriver.Stop()
     End Sub

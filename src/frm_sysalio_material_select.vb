@@ -200,6 +200,8 @@ Public Class frm_sysalio_material_select
             Label_Info_Mat_M.Text = sLX_MatSelect(3) & ": " & iMatAnz.ToString
             Label_Info_Mat_C.Text = sLX_MatSelect(4) & ": " & iCMatAnz.ToString
 
+            ' An empty list leaves no material chosen (index 0).
+            iMaterialEditor_Index = 0
             ' Erste Zeile aufrufen 
             If .Rows.Count > 0 Then
                 .Rows(0).Selected = True
@@ -489,6 +491,8 @@ Public Class frm_sysalio_material_select
 
     Private Sub Button_Apply_Click(sender As Object, e As System.EventArgs) Handles Button_Apply.Click
 
+        ' With no material chosen (an empty list) Apply hands nothing on.
+        If iMaterialEditor_Index = 0 Then Exit Sub
         ' Mode 2 falls through to Case Else, which hands the choice to the wire data editor.
         Select Case iMaterialEditor_Mode
             Case 3

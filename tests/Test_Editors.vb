@@ -73,6 +73,16 @@ Module Test_Editors
         s.Dispose()
         C_Mat_Load(sFile)
         Check(iCMatAnz = 0, "deleted material gone after reload")
+
+        'Apply in the empty user view hands the data wizard no material, not the standard view's last choice
+        iMatAnz = 1 : sMat(1, 0) = "M_1" : sMat(1, 1) = "S235JR"
+        iMaterialEditor_Mode = 2 : iDW_MatAnz = 0 : iDW_MatAddTableNo = 0
+        s = New frm_sysalio_material_select
+        s.Show()
+        s.RadioButton_Mat_C.Checked = True
+        Run(s, "Button_Apply_Click")
+        s.Dispose()
+        Check(iDW_MatAddTableNo = 0, "no material handed on from the empty user view, got table " & iDW_MatAddTableNo)
         tDriver.Stop()
     End Sub
 
@@ -169,6 +179,7 @@ Module Test_Editors
         w.Dispose()
         tDriver.Stop()
     End Sub
+
     'A cross-section template in the wizard: its inputs are free dimensions, its results carry the technical-value codes of the template table.
     Public Sub Test_DataWizard_Template_Codes()
         Fresh_Folders("datawizard_template")

@@ -132,24 +132,6 @@ Module Test_ImportExport
         Check(IO.File.Exists(sASImp_Config_FileNameFull), "AS configuration saved")
     End Sub
 
-    'Square bars written RV with a lowercase or a capital X: both are looked up by their side, "RV20x20" as VKT 20.
-    Public Sub Test_Import_AS_SquareBar()
-        Fresh_PartsList("import_as_rv")
-        iImp_Config_Anz = 0
-        Dim f As Form_SYSALIO_AS_Import = Forms.Form_SYSALIO_AS_Import
-        sASImp_Config_FileNameFull = IO.Path.Combine(sUserDataFolder, "as.imp")
-        Dim sFile As String = IO.Path.Combine(sUserDataFolder, "as.csv")
-        IO.File.WriteAllText(sFile, "Hall 3" & vbCrLf & "P-1" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf &
-            "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "A1;2;Bar;RV20x20;S235JR;1000;0;0;0;0" & vbCrLf &
-            "A2;1;Bar;RV30X30;S235JR;500;0;0;0;0" & vbCrLf, System.Text.Encoding.UTF8)
-
-        Run(f, "SYSALIO_Import_AS", sFile)
-
-        Check(iPartsList_Count = 2, "two parts: " & iPartsList_Count)
-        Check(sSYSALIO_PartsList(1, 6) = "23" And sSYSALIO_PartsList(1, 10) = "VKT 20 - S235JR", "RV20x20 found: " & sSYSALIO_PartsList(1, 10))
-        Check(sSYSALIO_PartsList(2, 10) = "VKT 30 - S235JR", "RV30X30 found: " & sSYSALIO_PartsList(2, 10))
-    End Sub
-
     'CSV export of three parts: position, quantity, drawing number, length; dot becomes comma.
     Public Sub Test_Export_CSV()
         Fresh_Folders("export")
@@ -237,8 +219,9 @@ Module Test_ImportExport
     End Sub
 
     'The AS import finds shipped steel sizes: the size names start with the short designation, which the
-    'match cuts off (RHS100x50x5 is "RRO warm 100x50x5", 10.99 kg/m; QRO60x5 is looked up as 60x60x5); a size
-    'not in the catalogue stays unresolved.
+    'match cuts off (RHS100x50x5 is "RRO warm 100x50x5", 10.99 kg/m; QRO60x5 is looked up as 60x60x5; square
+    'bars written RV with a lowercase or a capital X by their side, "RV20x20" as VKT 20); a size not in the
+    'catalogue stays unresolved.
     Public Sub Test_Import_AS_ShippedSize()
         Fresh_PartsList("import_as_shipped")
         iImp_Config_Anz = 0
@@ -247,7 +230,8 @@ Module Test_ImportExport
         Dim sFile As String = IO.Path.Combine(sUserDataFolder, "as.csv")
         IO.File.WriteAllText(sFile, "Hall 3" & vbCrLf & "P-1" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf &
             "-" & vbCrLf & "-" & vbCrLf & "-" & vbCrLf & "A1;2;Frame;RHS100x50x5;S235JR;1000;0;0;0;0" & vbCrLf &
-            "A2;1;Post;RHS100x50x4;S235JR;500;0;0;0;0" & vbCrLf & "A3;1;Rail;QRO60x5;S235JR;500;0;0;0;0" & vbCrLf, System.Text.Encoding.UTF8)
+            "A2;1;Post;RHS100x50x4;S235JR;500;0;0;0;0" & vbCrLf & "A3;1;Rail;QRO60x5;S235JR;500;0;0;0;0" & vbCrLf &
+            "A4;2;Bar;RV20x20;S235JR;1000;0;0;0;0" & vbCrLf & "A5;1;Bar;RV30X30;S235JR;500;0;0;0;0" & vbCrLf, System.Text.Encoding.UTF8)
 
         Run(f, "SYSALIO_Import_AS", sFile)
         Dim m As New frm_sysalio_main
@@ -255,8 +239,10 @@ Module Test_ImportExport
 
         Check(sSYSALIO_PartsList(1, 5) = "2" And sSYSALIO_PartsList(1, 6) = "2" And sSYSALIO_PartsList(1, 8) = "2" And sSYSALIO_PartsList(1, 10) = "RRO warm 100x50x5 - S235JR", "RHS 100x50x5 found: " & sSYSALIO_PartsList(1, 10))
         Check(Val(sSYSALIO_PartsList(1, 26)) = 21.98, "mass of two 1 m bars 21.98 kg, got " & sSYSALIO_PartsList(1, 26))
-        Check(iPartsList_Count = 3 And sSYSALIO_PartsList(2, 5) = "-1", "100x50x4 unresolved")
+        Check(iPartsList_Count = 5 And sSYSALIO_PartsList(2, 5) = "-1", "100x50x4 unresolved")
         Check(sSYSALIO_PartsList(3, 10) = "QRO warm 60x60x5 - S235JR", "QRO 60x5 found: " & sSYSALIO_PartsList(3, 10))
+        Check(sSYSALIO_PartsList(4, 6) = "23" And sSYSALIO_PartsList(4, 10) = "VKT 20 - S235JR", "RV20x20 found: " & sSYSALIO_PartsList(4, 10))
+        Check(sSYSALIO_PartsList(5, 10) = "VKT 30 - S235JR", "RV30X30 found: " & sSYSALIO_PartsList(5, 10))
     End Sub
 
 End Module

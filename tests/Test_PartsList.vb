@@ -95,32 +95,21 @@ Module Test_PartsList
         f3.TextBox_Stck.Text = "9"
         Run(f3, "Button_Cancel_Click")
         Check(bPartEdit_Canceled = True And iPartsList_Count = 1 And sSYSALIO_PartsList(1, 2) = "5", "cancel changes nothing")
-    End Sub
 
-    'A part saved on material 2, edited after the data wizard left the profile one material: the editor opens on it.
-    Public Sub Test_PartEdit_MatPointer_PastEnd()
-        Setup_Catalogue()
-        iPartEditMode = 1
-        Dim f As New frm_sysalio_partedit
-        Run(f, "frm_sysalio_partedit_Load")
-        Run(f, "Button_Advanced_Click")
-        f.RadioButton1.Checked = True
-        f.ComboBox_Auswahl.SelectedIndex = 1
-        f.ComboBox_Mat.SelectedIndex = 1
-        Run(f, "Button_Apply_Click")
+        ' The data wizard left the profile one material: the part on material 2 opens on the one left.
         iSProfil_MatAnz(1) = 1
         sSProfil_Typ(1, 2, 1) = "FL 50x5 S235JR"
-        iPartEditMode = 3 : iDB_Index = 1
-        Dim f2 As New frm_sysalio_partedit
-        Run(f2, "frm_sysalio_partedit_Load")
-        Check(f2.ComboBox_Mat.SelectedIndex = 0, "the one material left is selected, got " & f2.ComboBox_Mat.SelectedIndex)
-        Run(f2, "Button_Apply_Click")
+        iPartEditMode = 3
+        Dim f5 As New frm_sysalio_partedit
+        Run(f5, "frm_sysalio_partedit_Load")
+        Check(f5.ComboBox_Mat.SelectedIndex = 0, "the one material left is selected, got " & f5.ComboBox_Mat.SelectedIndex)
+        Run(f5, "Button_Apply_Click")
         Check(sSYSALIO_PartsList(1, 9) = "1" And sSYSALIO_PartsList(1, 10) = "FL 50x5 S235JR", "material 1 written, got " & sSYSALIO_PartsList(1, 9) & " " & sSYSALIO_PartsList(1, 10))
         ' A profile saved with no material left opens with an empty material list.
         iSProfil_MatAnz(1) = 0
-        Dim f3 As New frm_sysalio_partedit
-        Run(f3, "frm_sysalio_partedit_Load")
-        Check(f3.ComboBox_Mat.Items.Count = 0 And f3.ComboBox_Mat.SelectedIndex = -1, "no material, none selected")
+        Dim f6 As New frm_sysalio_partedit
+        Run(f6, "frm_sysalio_partedit_Load")
+        Check(f6.ComboBox_Mat.Items.Count = 0 And f6.ComboBox_Mat.SelectedIndex = -1, "no material, none selected")
     End Sub
 
     'A part with an ISO 2768 class gets the table tolerance in a fresh session, the tolerance calculator never opened.

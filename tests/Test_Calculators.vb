@@ -141,24 +141,27 @@ Module Test_Calculators
         Dim oCulture As System.Globalization.CultureInfo = System.Threading.Thread.CurrentThread.CurrentCulture
         System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("de-DE")
         Dim bOld As Boolean = bShareware
-        bShareware = False
-        iCMatAnz = 1 : sCMat(1, 0) = "C_1" : sCMat(1, 1) = "Eigenes Material"
-        For i = 15 To 26
-            sCMat(1, i) = ""
-        Next
-        sCMat(1, 18) = "0.000012" : sCMat(1, 19) = "0.000012"
-        sDeltaLCalc_SYSALIO_MatID = "C_1"
-        Dim f As New frm_sysalio_delta_l_calc
-        dDeltaLCalc_L0 = 1000.5D : dDeltaLCalc_T0 = 20.5D 'as kept from an earlier opening
-        f.Show()
-        Check(f.RadioButton_Alpha_A.Checked, "a passed material selects the automatic coefficient")
-        f.RadioButton_Alpha_M.Checked = True
-        Check(dDeltaLCalc_L0 = 1000.5D And dDeltaLCalc_T0 = 20.5D, "L0 1000.5 and T0 20.5 survive reopening, was " & dDeltaLCalc_L0 & " / " & dDeltaLCalc_T0)
-        Check(dDeltaLCalc_Alpha_Tmin = 0.000012D And dDeltaLCalc_Alpha_Tmax = 0.000012D, "manual mode keeps the automatic coefficients, was " & dDeltaLCalc_Alpha_Tmin & " / " & dDeltaLCalc_Alpha_Tmax)
-        Check(dDeltaLCalc_DeltaL_Tminmax = 1.2006D, "delta L total 1.2006 mm, was " & dDeltaLCalc_DeltaL_Tminmax)
-        f.Close()
-        bShareware = bOld
-        System.Threading.Thread.CurrentThread.CurrentCulture = oCulture
+        Try
+            bShareware = False
+            iCMatAnz = 1 : sCMat(1, 0) = "C_1" : sCMat(1, 1) = "Eigenes Material"
+            For i = 15 To 26
+                sCMat(1, i) = ""
+            Next
+            sCMat(1, 18) = "0.000012" : sCMat(1, 19) = "0.000012"
+            sDeltaLCalc_SYSALIO_MatID = "C_1"
+            Dim f As New frm_sysalio_delta_l_calc
+            dDeltaLCalc_L0 = 1000.5D : dDeltaLCalc_T0 = 20.5D 'as kept from an earlier opening
+            f.Show()
+            Check(f.RadioButton_Alpha_A.Checked, "a passed material selects the automatic coefficient")
+            f.RadioButton_Alpha_M.Checked = True
+            Check(dDeltaLCalc_L0 = 1000.5D And dDeltaLCalc_T0 = 20.5D, "L0 1000.5 and T0 20.5 survive reopening, was " & dDeltaLCalc_L0 & " / " & dDeltaLCalc_T0)
+            Check(dDeltaLCalc_Alpha_Tmin = 0.000012D And dDeltaLCalc_Alpha_Tmax = 0.000012D, "manual mode keeps the automatic coefficients, was " & dDeltaLCalc_Alpha_Tmin & " / " & dDeltaLCalc_Alpha_Tmax)
+            Check(dDeltaLCalc_DeltaL_Tminmax = 1.2006D, "delta L total 1.2006 mm, was " & dDeltaLCalc_DeltaL_Tminmax)
+            f.Close()
+        Finally
+            bShareware = bOld
+            System.Threading.Thread.CurrentThread.CurrentCulture = oCulture
+        End Try
     End Sub
 
     Public Sub Test_ToleranceCalc_Linear()
